@@ -1,0 +1,4 @@
+Partial Public Class AFisEkle
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class BSfaturaEkle
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class SFisDegistir
+    Inherits System.Windows.Forms.Form
+
+End Class

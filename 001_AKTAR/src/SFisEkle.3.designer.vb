@@ -1,0 +1,4 @@
+Partial Class SFisEkle
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class SİrsaliyeDegistir
+    Inherits System.Windows.Forms.Form
+
+End Class

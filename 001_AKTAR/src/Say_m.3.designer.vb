@@ -1,0 +1,4 @@
+Partial Class Sayım
+    Inherits System.Windows.Forms.Form
+
+End Class

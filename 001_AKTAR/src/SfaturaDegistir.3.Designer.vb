@@ -1,0 +1,4 @@
+Partial Class SfaturaDegistir
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class SfaturaEkle
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,538 @@
+Imports System.Data.OleDb
+Partial Public Class afaturaEkle
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Reformats BYekün to N2 and writes the amount in words to yyekün. The text must parse as a
+    ''' number. Assigning the reformatted text raises this handler once more, and because that pass
+    ''' leaves the text unchanged, it stops there.
+    ''' </summary>
+    Private Sub BYekün_TextChanged(sender As Object, e As EventArgs) Handles BYekün.TextChanged
+        Dim YTL As String
+        Dim kurus As String
+
+        'Ondalık kısmı ayırma
+        BYekün.Text = CSng(BYekün.Text).ToString("N2")
+        Dim Dstr, LeftD, RightD As String
+        ' The Mid offsets below assume the N2 text uses one-character group and decimal
+        ' separators. For example, 1234.56 shown as "1.234,56" gives LeftD "1234" and RightD "56".
+        Dstr = BYekün.Text
+
+        ' Only amounts below 100000 are split; larger ones leave both parts at "0".
+        LeftD = "0"
+        If CDbl(Dstr) = 0 Then LeftD = "0"
+        If CDbl(Dstr) < 10 And CDbl(Dstr) > 0 Then LeftD = Mid(Dstr, 1, 1)
+        If CDbl(Dstr) < 100 And CDbl(Dstr) > 9.99 Then LeftD = Mid(Dstr, 1, 2)
+        If CDbl(Dstr) < 1000 And CDbl(Dstr) > 99.99 Then LeftD = Mid(Dstr, 1, 3)
+        If CDbl(Dstr) < 10000 And CDbl(Dstr) > 999.99 Then LeftD = (Mid(Dstr, 1, 1) & Mid(Dstr, 3, 3))
+        If CDbl(Dstr) < 100000 And CDbl(Dstr) > 9999.99 Then LeftD = (Mid(Dstr, 1, 2) & Mid(Dstr, 4, 3))
+
+        RightD = "0"
+        If CDbl(Dstr) = 0 Then RightD = "0"
+        If CDbl(Dstr) < 10 And CDbl(Dstr) > 0 Then RightD = Mid(Dstr, 3, 2)
+        If CDbl(Dstr) < 100 And CDbl(Dstr) > 9 Then RightD = Mid(Dstr, 4, 2)
+        If CDbl(Dstr) < 1000 And CDbl(Dstr) > 99 Then RightD = Mid(Dstr, 5, 2)
+        If CDbl(Dstr) < 10000 And CDbl(Dstr) > 999 Then RightD = Mid(Dstr, 7, 2)
+        If CDbl(Dstr) < 100000 And CDbl(Dstr) > 9999 Then RightD = Mid(Dstr, 8, 2)
+        'Ondalık kısmı ayırma biter
+
+
+        YTL = çevir(LeftD)
+        kurus = çevir(RightD)
+        ' The words are joined without spaces, e.g. 1234.56 gives "BinİkiYüzOtuzDörtTLElliAltıKr".
+        yyekün.Text = YTL & "TL" & kurus & "Kr"
+    End Sub
+
+    ''' <summary>
+    ''' Spells a digit string of up to 18 digits in Turkish. It is left-padded to 18 and read as six
+    ''' groups of three, each followed by its scale word from yaziKatlar. A non-digit character
+    ''' fails the Integer conversion, and all zeros gives "sıfır".
+    ''' </summary>
+    Function çevir(ByVal sayi As String) As String
+        Dim iKisim(3), i, basamaksayisi As Integer
+        Dim sonuc As String
+        Dim YaziBir(), yaziyuzler(), yaziKatlar() As Object
+        Dim basamak As Object = 18 '(Long ayracı 18,12 Integer ayracı 15,9)
+
+        YaziBir = New Object() {"", "Bir", "İki", "Üç", "Dört", "Beş", "Altı", "Yedi", "Sekiz", "Dokuz"}
+        yaziyuzler = New Object() {"", "On", "Yirmi", "Otuz", "Kırk", "Elli", "Altmış", "Yetmiş", "Seksen", "Doksan"}
+        yaziKatlar = New Object() {"Katrilyon", "Trilyon", "Milyar", "Milyon", "Bin", ""}
+        çevir = ""
+        basamaksayisi = Len(sayi)
+        sayi = sayi.PadLeft(basamak, "0"c)
+        For i = 0 To (basamak / 3) - 1
+            iKisim(1) = Mid(sayi, i * 3 + 1, 1)
+            iKisim(2) = Mid(sayi, i * 3 + 2, 1)
+            iKisim(3) = Mid(sayi, i * 3 + 3, 1)
+            ' A hundreds digit of 1 reads "Yüz", not "BirYüz".
+            If iKisim(1) = 0 Then
+                sonuc = ""
+            ElseIf iKisim(1) = 1 Then
+                sonuc = "Yüz"
+            Else
+                sonuc = YaziBir(iKisim(1)) + ("Yüz")
+            End If
+            ' yaziyuzler holds the tens words, indexed by the middle digit.
+            sonuc = sonuc + yaziyuzler(iKisim(2)) + YaziBir(iKisim(3))
+
+            ' An all-zero group adds nothing, not even its scale word.
+            If sonuc <> "" Then
+                sonuc = sonuc + yaziKatlar(i)
+                ' A lone 1 in the thousands group reads "Bin", not "BirBin". Only group 4 carries
+                ' "Bin", so the i > 1 test always holds there. For example, "1234" gives "Bin"
+                ' from "001" and "İkiYüzOtuzDört" from "234".
+                If i > 1 And sonuc = "BirBin" Then sonuc = "Bin"
+            End If
+
+            If sonuc <> "" Then
+                çevir = çevir & sonuc & ""
+            End If
+        Next
+        If Trim(çevir) = "" Then çevir = "sıfır"
+        çevir = Trim(çevir)
+    End Function
+
+    ''' <summary>
+    ''' Uses the same reformat pattern as BYekün, so the text must parse as a number.
+    ''' </summary>
+    Private Sub BKDV_TextChanged(sender As Object, e As EventArgs) Handles BKDV.TextChanged
+        BKDV.Text = CSng(BKDV.Text).ToString("N2")
+    End Sub
+
+    ''' <summary>
+    ''' F3 opens FStokFisWin without blocking; Show returns at once.
+    ''' </summary>
+    Private Sub BCariKodu_Bul_KeyDown(sender As Object, e As KeyEventArgs) Handles BCariKodu_Bul.KeyDown
+        If e.KeyValue = Keys.F3 Then
+            FStokFisWin.Show()
+        End If
+    End Sub
+
+    Private Sub dg1_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles dg1.CellContentClick
+        ' Header clicks have RowIndex -1 and carry no line.
+        If e.RowIndex < 0 Then Exit Sub
+        ' Columns 0 and 8 are not copied; column 9 goes to HHSatırno.
+        HStokKodu.Text = dg1.Item(1, e.RowIndex).Value
+
+        HStokAdı.Text = dg1.Item(2, e.RowIndex).Value
+        HKdvOranı.Text = dg1.Item(3, e.RowIndex).Value
+
+        HBirim.Text = dg1.Item(4, e.RowIndex).Value
+        HMiktar.Text = dg1.Item(5, e.RowIndex).Value
+
+        HFiyat.Text = dg1.Item(6, e.RowIndex).Value
+        HTutar.Text = dg1.Item(7, e.RowIndex).Value
+        HHSatırno.Text = dg1.Item(9, e.RowIndex).Value
+
+        ' Switches the entry buttons to edit mode for the loaded line.
+        EKLE.Text = "= DEĞİŞTİR"
+        SİL.Visible = True
+    End Sub
+
+    ''' <summary>
+    ''' Recomputes BTevkifat and BYekün for the share chosen in BT.
+    ''' </summary>
+    Private Sub TVar_CheckedChanged(sender As Object, e As EventArgs) Handles TVar.CheckedChanged
+        If BToplam.Text = "" Then
+            MsgBox("Aratoplam 1.000 TL veya üzeri olmalıdır.")
+        Else
+            ' The warning does not stop the calculation; totals below 1000 are still computed.
+            If CDbl(BToplam.Text) < 1000 Then MsgBox("Aratoplam 1.000 TL veya üzeri olmalıdır.")
+            If BKDV.Text = "" Then Exit Sub
+
+            ' Only "3/10", "7/10", "5/10" and "2/10" are handled; any other BT text leaves the
+            ' fields as they were.
+            If BT.Text = "3/10" Then
+                If TVar.Checked = True Then
+                    ' An empty net is treated as 0 so that the CDbl calls below can read it.
+                    If BNetToplam.Text = "" Then BNetToplam.Text = 0
+                    ' BNetToplam is positive only after Bİskonto applied a discount, so the net is
+                    ' the base here; otherwise BToplam is.
+                    If CDbl(BNetToplam.Text) > 0 Then
+                        Dim KDV18 = CDbl(BKdv18.Text)
+                        Dim KDV8 = CDbl(BKdv8.Text)
+                        Dim KDV1 = CDbl(BKdv1.Text)
+                        ' Example: VAT of 180 + 16 + 4 = 200 gives 60 withheld, and BYekün becomes
+                        ' the net plus 140.
+                        Dim Efsane3 = (KDV18 + KDV8 + KDV1) * (3 / 10)
+                        ' Assigning BTevkifat raises its handler, which rounds the value to N2.
+                        BTevkifat.Text = Efsane3
+                        Dim Pil As Double
+                        Pil = CDbl(BNetToplam.Text)
+                        ' Assigning BYekün runs the word spelling again.
+                        BYekün.Text = Pil + (KDV18 + KDV8 + KDV1 - Efsane3)
+                    End If
+
+                    If CDbl(BNetToplam.Text) = 0 Then
+                        Dim KDVHesapla = CDbl(BToplam.Text)
+                        Dim KDV18, KDV8, KDV1 As Double
+                        Dim Efsane3 = (KDV18 + KDV8 + KDV1) * (3 / 10)
+                        BTevkifat.Text = Efsane3
+                        Dim ViRa As Double
+                        ViRa = CDbl(BToplam.Text)
+                        BYekün.Text = ViRa + (KDV18 + KDV8 + KDV1 - Efsane3)
+                    End If
+                End If
+
+                ' Without withholding, BTevkifat is 0 and BYekün gets the full BKDV.
+                If TVar.Checked = False Then
+                    Dim KDVHesapla = CDbl(BKDV.Text)
+                    BTevkifat.Text = "0"
+                    If CDbl(BNetToplam.Text) > 0 Then
+                        Dim ZAMBAK As Double
+                        ZAMBAK = CDbl(BNetToplam.Text)
+                        BYekün.Text = ZAMBAK + KDVHesapla
+                    End If
+                    If CDbl(BNetToplam.Text) = 0 Then
+                        Dim ZAMBAK As Double
+                        ZAMBAK = CDbl(BToplam.Text)
+                        BYekün.Text = ZAMBAK + KDVHesapla
+                    End If
+                End If
+            End If
+
+            If BT.Text = "7/10" Then
+                If TVar.Checked = True Then
+                    If BNetToplam.Text = "" Then BNetToplam.Text = 0
+
+                    If CDbl(BNetToplam.Text) > 0 Then
+                        Dim KDV18 = CDbl(BKdv18.Text)
+                        Dim KDV8 = CDbl(BKdv8.Text)
+                        Dim KDV1 = CDbl(BKdv1.Text)
+                        Dim Efsane7 = (KDV18 + KDV8 + KDV1) * (7 / 10)
+                        BTevkifat.Text = Efsane7
+                        Dim Pil As Double
+                        Pil = CDbl(BNetToplam.Text)
+                        BYekün.Text = Pil + (KDV18 + KDV8 + KDV1 - Efsane7)
+                    End If
+
+                    If CDbl(BNetToplam.Text) = 0 Then
+                        Dim KDVHesapla = CDbl(BToplam.Text)
+                        Dim KDV18, KDV8, KDV1 As Double
+                        Dim Efsane7 = (KDV18 + KDV8 + KDV1) * (7 / 10)
+                        BTevkifat.Text = Efsane7
+                        Dim ViRa As Double
+                        ViRa = CDbl(BToplam.Text)
+                        BYekün.Text = ViRa + (KDV18 + KDV8 + KDV1 - Efsane7)
+                    End If
+                End If
+
+                If TVar.Checked = False Then
+                    Dim KDVHesapla = CDbl(BKDV.Text)
+                    BTevkifat.Text = "0"
+                    If CDbl(BNetToplam.Text) > 0 Then
+                        Dim ZAMBAK As Double
+                        ZAMBAK = CDbl(BNetToplam.Text)
+                        BYekün.Text = ZAMBAK + KDVHesapla
+                    End If
+
+                    If CDbl(BNetToplam.Text) = 0 Then
+                        Dim ZAMBAK As Double
+                        ZAMBAK = CDbl(BToplam.Text)
+                        BYekün.Text = ZAMBAK + KDVHesapla
+                    End If
+                End If
+            End If
+
+            If BT.Text = "5/10" Then
+                If TVar.Checked = True Then
+                    If BNetToplam.Text = "" Then BNetToplam.Text = 0
+
+                    If CDbl(BNetToplam.Text) > 0 Then
+                        Dim KDV18 = CDbl(BKdv18.Text)
+                        Dim KDV8 = CDbl(BKdv8.Text)
+                        Dim KDV1 = CDbl(BKdv1.Text)
+                        ' With half withheld, the remaining VAT equals the withheld amount, so
+                        ' adding BTevkifat below matches net + VAT − withheld. It reads the
+                        ' N2-rounded text.
+                        Dim Efsane5 = (KDV18 + KDV8 + KDV1) / 2
+                        BTevkifat.Text = Efsane5
+                        Dim Pil As Double
+                        Pil = CDbl(BNetToplam.Text)
+                        BYekün.Text = Pil + (CDbl(BTevkifat.Text))
+                    End If
+
+                    If CDbl(BNetToplam.Text) = 0 Then
+                        Dim KDVHesapla = CDbl(BToplam.Text)
+                        Dim KDV18, KDV8, KDV1 As Double
+                        Dim Efsane5 = (KDV18 + KDV8 + KDV1) / 2
+                        BTevkifat.Text = Efsane5
+                        Dim ViRa As Double
+                        ViRa = CDbl(BToplam.Text)
+                        BYekün.Text = ViRa + (CDbl(BTevkifat.Text))
+                    End If
+                End If
+
+                If TVar.Checked = False Then
+                    Dim KDVHesapla = CDbl(BKDV.Text)
+                    BTevkifat.Text = "0"
+                    If CDbl(BNetToplam.Text) > 0 Then
+                        Dim ZAMBAK As Double
+                        ZAMBAK = CDbl(BNetToplam.Text)
+                        BYekün.Text = ZAMBAK + KDVHesapla
+                    End If
+                    If CDbl(BNetToplam.Text) = 0 Then
+                        Dim ZAMBAK As Double
+                        ZAMBAK = CDbl(BToplam.Text)
+                        BYekün.Text = ZAMBAK + KDVHesapla
+                    End If
+                End If
+            End If
+
+            If BT.Text = "2/10" Then
+                If TVar.Checked = True Then
+                    If BNetToplam.Text = "" Then BNetToplam.Text = 0
+
+                    If CDbl(BNetToplam.Text) > 0 Then
+                        Dim KDV18 = CDbl(BKdv18.Text)
+                        Dim KDV8 = CDbl(BKdv8.Text)
+                        Dim KDV1 = CDbl(BKdv1.Text)
+                        ' Dividing by 5 gives the 2/10 share.
+                        Dim Efsane2 = (KDV18 + KDV8 + KDV1) / 5
+                        BTevkifat.Text = Efsane2
+                        Dim Pil As Double
+                        Pil = CDbl(BNetToplam.Text)
+                        BYekün.Text = Pil + KDV18 + KDV8 + KDV1 - CDbl(BTevkifat.Text)
+                    End If
+                    If CDbl(BNetToplam.Text) = 0 Then
+                        Dim KDVHesapla = CDbl(BToplam.Text)
+                        Dim KDV18, KDV8, KDV1 As Double
+                        Dim Efsane2 = (KDV18 + KDV8 + KDV1) / 5
+                        BTevkifat.Text = Efsane2
+                        Dim ViRa As Double
+                        ViRa = CDbl(BToplam.Text)
+                        BYekün.Text = ViRa + KDV18 + KDV8 + KDV1 - CDbl(BTevkifat.Text)
+                    End If
+                End If
+
+                If TVar.Checked = False Then
+                    Dim KDVHesapla = CDbl(BKDV.Text)
+                    BTevkifat.Text = "0"
+                    If CDbl(BNetToplam.Text) > 0 Then
+                        Dim ZAMBAK As Double
+                        ZAMBAK = CDbl(BNetToplam.Text)
+                        BYekün.Text = ZAMBAK + KDVHesapla
+                    End If
+                    If CDbl(BNetToplam.Text) = 0 Then
+                        Dim ZAMBAK As Double
+                        ZAMBAK = CDbl(BToplam.Text)
+                        BYekün.Text = ZAMBAK + KDVHesapla
+                    End If
+                End If
+            End If
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Enter moves focus on to S.
+    ''' </summary>
+    Private Sub P_KeyDown(sender As Object, e As KeyEventArgs)
+        If e.KeyValue = Keys.Enter Then
+            S.Select()
+        End If
+    End Sub
+
+    Private Sub P_KeyPress(sender As Object, e As KeyPressEventArgs)
+        ' Only digits and Backspace pass, so whole numbers only.
+        If Not Char.IsDigit(e.KeyChar) And Not e.KeyChar = ControlChars.Back Then
+            ' Geçersiz bir tuşa basılmışsa
+            e.Handled = True
+        End If
+
+    End Sub
+
+    Private Sub p_Leave(sender As Object, e As EventArgs)
+
+    End Sub
+
+    Private Sub P_MouseClick(sender As Object, e As MouseEventArgs)
+        P.SelectAll()
+
+    End Sub
+
+    ''' <summary>
+    ''' Enter moves focus on to BAçıklama1.
+    ''' </summary>
+    Private Sub S_KeyDown(sender As Object, e As KeyEventArgs)
+        If e.KeyValue = Keys.Enter Then
+            BAçıklama1.Select()
+        End If
+
+    End Sub
+
+    Private Sub S_KeyPress(sender As Object, e As KeyPressEventArgs)
+        If Not Char.IsDigit(e.KeyChar) And Not e.KeyChar = ControlChars.Back Then
+            ' Geçersiz bir tuşa basılmışsa
+            e.Handled = True
+        End If
+    End Sub
+
+    Private Sub S_Leave(sender As Object, e As EventArgs)
+
+    End Sub
+
+    Private Sub S_MouseClick(sender As Object, e As MouseEventArgs)
+        S.SelectAll()
+
+    End Sub
+
+    ''' <summary>
+    ''' Rebuilds the totals from the saved lines of BBelgeNo, and for a positive discount scales the
+    ''' VAT down with the net. Bİskonto must hold a number.
+    ''' </summary>
+    Private Sub Bİskonto_TextChanged(sender As Object, e As EventArgs) Handles Bİskonto.TextChanged
+        If CDbl(Bİskonto.Text) = 0 Then
+            BNetToplam.Text = 0
+
+            Dim ACON1 As OleDbConnection
+            ' A relative Data Source is resolved against the process's current directory.
+            ACON1 = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
+            ' OleDb binds "?" placeholders by position; the parameter name is not used.
+            Dim ADA1 As New OleDb.OleDbDataAdapter("SELECT SUM (HTutar) FROM AFATURAH where HBelgeNo=?", ACON1)
+            ADA1.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
+            ACON1.Open()
+            Dim ACTABLE1 As New DataTable
+            ADA1.Fill(ACTABLE1)
+            ACON1.Close()
+            Dim Toplam As Double = Nothing
+            Toplam = 0
+            ' With no lines for the document, SUM returns one null row, and its empty string does
+            ' not convert to Double.
+            Toplam = ACTABLE1.Rows.Item(0).ItemArray(0).ToString
+            BToplam.Text = Toplam
+
+            Dim ADA As New OleDb.OleDbDataAdapter("SELECT SUM (HKdvliTutar) FROM AFATURAH where HBelgeNo=?", ACON1)
+            ADA.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
+            ACON1.Open()
+            Dim ACTABLE As New DataTable
+            ADA.Fill(ACTABLE)
+            ACON1.Close()
+            Dim YekünToplam As Double = Nothing
+            YekünToplam = 0
+            YekünToplam = ACTABLE.Rows.Item(0).ItemArray(0).ToString
+            BYekün.Text = YekünToplam
+
+            ' BYekün is read back after its handler has reformatted it to N2.
+            BKDV.Text = CDbl(BYekün.Text) - CDbl(BToplam.Text)
+        End If
+
+        If CDbl(Bİskonto.Text) > 0 Then
+            BNetToplam.Text = 0
+
+            Dim ACON1 As OleDbConnection
+            ACON1 = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
+            Dim ADA1 As New OleDb.OleDbDataAdapter("SELECT SUM (HTutar) FROM AFATURAH where HBelgeNo=?", ACON1)
+            ADA1.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
+            ACON1.Open()
+            Dim ACTABLE1 As New DataTable
+            ADA1.Fill(ACTABLE1)
+            ACON1.Close()
+            Dim Toplam As Double = Nothing
+            Toplam = 0
+            Toplam = ACTABLE1.Rows.Item(0).ItemArray(0).ToString
+            BToplam.Text = Toplam
+
+            Dim ADA As New OleDb.OleDbDataAdapter("SELECT SUM (HKdvliTutar) FROM AFATURAH where HBelgeNo=?", ACON1)
+            ADA.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
+            ACON1.Open()
+            Dim ACTABLE As New DataTable
+            ADA.Fill(ACTABLE)
+            ACON1.Close()
+            Dim YekünToplam As Double = Nothing
+            YekünToplam = 0
+            YekünToplam = ACTABLE.Rows.Item(0).ItemArray(0).ToString
+            BYekün.Text = YekünToplam
+
+            BKDV.Text = CDbl(BYekün.Text) - CDbl(BToplam.Text)
+
+
+            Dim KDV1 = CDbl(BKDV.Text)
+            Dim Aratoplam = CDbl(BToplam.Text)
+            Dim İskonto = CDbl(Bİskonto.Text)
+            Dim Net = Aratoplam - İskonto
+
+
+            BNetToplam.Text = Net
+
+            ' This keeps the blended VAT rate of the lines. For example, subtotal 1000, VAT 180
+            ' and discount 100 give net 900, ratio 0.18, VAT 162 and total 1062. A zero subtotal
+            ' makes the ratio NaN or infinite, because Double division does not throw.
+            Dim Orantı = KDV1 / Aratoplam
+            Dim YENİKDV = Net * Orantı
+
+            Dim YeniYekün = Net + YENİKDV
+
+            BKDV.Text = YENİKDV
+            BYekün.Text = YeniYekün
+
+            BNetToplam.Text = CSng(BNetToplam.Text).ToString("N2")
+            ' Reformatting Bİskonto raises this handler again. That pass repeats the queries with
+            ' the same value and, since the text is then unchanged, ends there.
+            Bİskonto.Text = CSng(Bİskonto.Text).ToString("N2")
+        Else
+            ' Zero and negative discounts also land here. If the text changes, this handler runs
+            ' again and takes the zero branch.
+            Bİskonto.Text = 0
+
+        End If
+
+    End Sub
+
+    Private Sub BNetToplam_TextChanged(sender As Object, e As EventArgs) Handles BNetToplam.TextChanged
+
+
+    End Sub
+
+    Private Sub BTevkifat_TextChanged(sender As Object, e As EventArgs) Handles BTevkifat.TextChanged
+        BTevkifat.Text = CSng(BTevkifat.Text).ToString("N2")
+    End Sub
+
+    Private Sub P_TextChanged(sender As Object, e As EventArgs)
+
+    End Sub
+
+    Private Sub PT_TextChanged(sender As Object, e As EventArgs)
+
+        ' Empty text becomes 0 first, because CSng cannot read an empty string. Each assignment
+        ' re-enters this handler until the text is already in N2 form.
+        If PT.Text = "" Then PT.Text = 0
+
+        PT.Text = CSng(PT.Text).ToString("N2")
+
+    End Sub
+
+    Private Sub BCariKodu_KeyPress(sender As Object, e As KeyPressEventArgs) Handles BCariKodu.KeyPress
+
+    End Sub
+
+    Private Sub BCariKodu_TextChanged(sender As Object, e As EventArgs) Handles BCariKodu.TextChanged
+
+    End Sub
+
+    Private Sub S_TextChanged(sender As Object, e As EventArgs)
+
+    End Sub
+
+    Private Sub ST_TextChanged(sender As Object, e As EventArgs)
+
+        If ST.Text = "" Then
+            ST.Text = 0
+        End If
+
+        ST.Text = CSng(ST.Text).ToString("N2")
+
+    End Sub
+
+    ''' <summary>
+    ''' Only digits and Backspace pass, so no decimal separator can be typed. KeyPress does not see
+    ''' pasted text.
+    ''' </summary>
+    Private Sub HKdvOranı_KeyPress(sender As Object, e As KeyPressEventArgs) Handles HKdvOranı.KeyPress
+        If Not Char.IsDigit(e.KeyChar) And Not e.KeyChar = ControlChars.Back Then
+            ' Geçersiz bir tuşa basılmışsa
+            e.Handled = True
+        End If
+    End Sub
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class afaturaEkle
+    Inherits System.Windows.Forms.Form
+
+End Class
