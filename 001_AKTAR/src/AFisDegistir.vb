@@ -280,8 +280,8 @@ Public Class AFisDegistir
             If Onlar <> "" Then Deger = Deger & Onlar & ""
         Next Sayac
         ' A string of zeros or an empty string produces no words, so it is spelled as "Sıfır".
-        If Trim(Deger) = "" Then Deger = "Sıfır"
-        Return (Trim(Deger))
+        If Strings.Trim(Deger) = "" Then Deger = "Sıfır"
+        Return (Strings.Trim(Deger))
     End Function
     Private Sub BKDV_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
         BKDV.Text = CSng(BKDV.Text).ToString("N2")

@@ -3,6 +3,7 @@ Partial Public Class AfaturaDegistir
   Inherits System.Windows.Forms.Form
 
   Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Dim i As Integer
     Dim co As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
     Dim da As New OleDbDataAdapter("select * from FATURA_DIZAYNI", co)
     co.Open()

@@ -102,7 +102,7 @@ Partial Public Class AfaturaDegistir
             dKRxxxx = Mid(dd, 8, 2)
         End If
         ' Both parts are passed to çevir as digit strings, then joined with "TL " and "Kr".
-        yyekün.Text = çevir(dTLxxxx) & "TL " & çevir(dKRxxxx) & "Kr"
+        yyekün.Text = AFisDegistir.çevir(dTLxxxx) & "TL " & AFisDegistir.çevir(dKRxxxx) & "Kr"
     End Sub
 
     Private Sub EKLE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

@@ -247,6 +247,7 @@ Partial Public Class CariHareket
             e.Graphics.DrawString("Nakli Yekün", New Font(fontFamilyName, fontSize, FontStyle.Regular),
                                        New SolidBrush(Color.Black), 120, 170)
 
+            Dim format11 As String
             format11 = CSng(Borç1).ToString("N2")
 
             e.Graphics.DrawString(format11, New Font(fontFamilyName, fontSize, FontStyle.Regular),

@@ -452,6 +452,27 @@ Partial Public Class DATADataSet
         Return type
     End Function
     
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub NORTENIX_SATIS_FATURA_HARERowChangeEventHandler(ByVal sender As Object, ByVal e As NORTENIX_SATIS_FATURA_HARERowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub NORTENIX_SATIS_FATURA_BILGIRowChangeEventHandler(ByVal sender As Object, ByVal e As NORTENIX_SATIS_FATURA_BILGIRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub NORTENIX_CARIRowChangeEventHandler(ByVal sender As Object, ByVal e As NORTENIX_CARIRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub NORTENIX_STOKRowChangeEventHandler(ByVal sender As Object, ByVal e As NORTENIX_STOKRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub SMAKBUZBRowChangeEventHandler(ByVal sender As Object, ByVal e As SMAKBUZBRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub OZELKOD_FATURARowChangeEventHandler(ByVal sender As Object, ByVal e As OZELKOD_FATURARowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub BANKARowChangeEventHandler(ByVal sender As Object, ByVal e As BANKARowChangeEvent)
+    
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>

@@ -1,6 +1,11 @@
 Partial Class FaturaDizaynı
     Inherits System.Windows.Forms.Form
 
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
@@ -2325,4 +2330,152 @@ Partial Class FaturaDizaynı
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents KAYDET As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents KAPAT As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents s28 As System.Windows.Forms.TextBox
+    Friend WithEvents k29 As System.Windows.Forms.TextBox
+    Friend WithEvents s26 As System.Windows.Forms.TextBox
+    Friend WithEvents k27 As System.Windows.Forms.TextBox
+    Friend WithEvents s24 As System.Windows.Forms.TextBox
+    Friend WithEvents k25 As System.Windows.Forms.TextBox
+    Friend WithEvents s22 As System.Windows.Forms.TextBox
+    Friend WithEvents k23 As System.Windows.Forms.TextBox
+    Friend WithEvents s20 As System.Windows.Forms.TextBox
+    Friend WithEvents k21 As System.Windows.Forms.TextBox
+    Friend WithEvents s18 As System.Windows.Forms.TextBox
+    Friend WithEvents k19 As System.Windows.Forms.TextBox
+    Friend WithEvents s16 As System.Windows.Forms.TextBox
+    Friend WithEvents k17 As System.Windows.Forms.TextBox
+    Friend WithEvents s14 As System.Windows.Forms.TextBox
+    Friend WithEvents k15 As System.Windows.Forms.TextBox
+    Friend WithEvents s12 As System.Windows.Forms.TextBox
+    Friend WithEvents k13 As System.Windows.Forms.TextBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents GETIR As System.Windows.Forms.Button
+    Friend WithEvents Label59 As System.Windows.Forms.Label
+    Friend WithEvents Form As System.Windows.Forms.ComboBox
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents s80 As System.Windows.Forms.TextBox
+    Friend WithEvents k81 As System.Windows.Forms.TextBox
+    Friend WithEvents n79 As System.Windows.Forms.TextBox
+    Friend WithEvents n77 As System.Windows.Forms.TextBox
+    Friend WithEvents n78 As System.Windows.Forms.TextBox
+    Friend WithEvents s75 As System.Windows.Forms.TextBox
+    Friend WithEvents k76 As System.Windows.Forms.TextBox
+    Friend WithEvents s73 As System.Windows.Forms.TextBox
+    Friend WithEvents k74 As System.Windows.Forms.TextBox
+    Friend WithEvents s71 As System.Windows.Forms.TextBox
+    Friend WithEvents k72 As System.Windows.Forms.TextBox
+    Friend WithEvents s69 As System.Windows.Forms.TextBox
+    Friend WithEvents k70 As System.Windows.Forms.TextBox
+    Friend WithEvents n68 As System.Windows.Forms.TextBox
+    Friend WithEvents n66 As System.Windows.Forms.TextBox
+    Friend WithEvents n67 As System.Windows.Forms.TextBox
+    Friend WithEvents s64 As System.Windows.Forms.TextBox
+    Friend WithEvents k65 As System.Windows.Forms.TextBox
+    Friend WithEvents s62 As System.Windows.Forms.TextBox
+    Friend WithEvents k63 As System.Windows.Forms.TextBox
+    Friend WithEvents s60 As System.Windows.Forms.TextBox
+    Friend WithEvents k61 As System.Windows.Forms.TextBox
+    Friend WithEvents s58 As System.Windows.Forms.TextBox
+    Friend WithEvents k59 As System.Windows.Forms.TextBox
+    Friend WithEvents s56 As System.Windows.Forms.TextBox
+    Friend WithEvents k57 As System.Windows.Forms.TextBox
+    Friend WithEvents s54 As System.Windows.Forms.TextBox
+    Friend WithEvents k55 As System.Windows.Forms.TextBox
+    Friend WithEvents s52 As System.Windows.Forms.TextBox
+    Friend WithEvents k53 As System.Windows.Forms.TextBox
+    Friend WithEvents s50 As System.Windows.Forms.TextBox
+    Friend WithEvents k51 As System.Windows.Forms.TextBox
+    Friend WithEvents s48 As System.Windows.Forms.TextBox
+    Friend WithEvents k49 As System.Windows.Forms.TextBox
+    Friend WithEvents s10 As System.Windows.Forms.TextBox
+    Friend WithEvents k11 As System.Windows.Forms.TextBox
+    Friend WithEvents s8 As System.Windows.Forms.TextBox
+    Friend WithEvents k9 As System.Windows.Forms.TextBox
+    Friend WithEvents s6 As System.Windows.Forms.TextBox
+    Friend WithEvents k7 As System.Windows.Forms.TextBox
+    Friend WithEvents s4 As System.Windows.Forms.TextBox
+    Friend WithEvents k5 As System.Windows.Forms.TextBox
+    Friend WithEvents s2 As System.Windows.Forms.TextBox
+    Friend WithEvents k3 As System.Windows.Forms.TextBox
+    Friend WithEvents s0 As System.Windows.Forms.TextBox
+    Friend WithEvents k1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents f98 As System.Windows.Forms.TextBox
+    Friend WithEvents s46 As System.Windows.Forms.TextBox
+    Friend WithEvents k47 As System.Windows.Forms.TextBox
+    Friend WithEvents s44 As System.Windows.Forms.TextBox
+    Friend WithEvents k45 As System.Windows.Forms.TextBox
+    Friend WithEvents s42 As System.Windows.Forms.TextBox
+    Friend WithEvents k43 As System.Windows.Forms.TextBox
+    Friend WithEvents s40 As System.Windows.Forms.TextBox
+    Friend WithEvents k41 As System.Windows.Forms.TextBox
+    Friend WithEvents s38 As System.Windows.Forms.TextBox
+    Friend WithEvents k39 As System.Windows.Forms.TextBox
+    Friend WithEvents s36 As System.Windows.Forms.TextBox
+    Friend WithEvents k37 As System.Windows.Forms.TextBox
+    Friend WithEvents s34 As System.Windows.Forms.TextBox
+    Friend WithEvents k35 As System.Windows.Forms.TextBox
+    Friend WithEvents s32 As System.Windows.Forms.TextBox
+    Friend WithEvents k33 As System.Windows.Forms.TextBox
+    Friend WithEvents s30 As System.Windows.Forms.TextBox
+    Friend WithEvents k31 As System.Windows.Forms.TextBox
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents s103 As System.Windows.Forms.TextBox
+    Friend WithEvents k104 As System.Windows.Forms.TextBox
+    Friend WithEvents s101 As System.Windows.Forms.TextBox
+    Friend WithEvents k102 As System.Windows.Forms.TextBox
+    Friend WithEvents n105 As System.Windows.Forms.TextBox
+    Friend WithEvents k107 As System.Windows.Forms.TextBox
+    Friend WithEvents s99 As System.Windows.Forms.TextBox
+    Friend WithEvents s106 As System.Windows.Forms.TextBox
+    Friend WithEvents k100 As System.Windows.Forms.TextBox
+    Friend WithEvents n120 As System.Windows.Forms.TextBox
+    Friend WithEvents k110 As System.Windows.Forms.TextBox
+    Friend WithEvents n114 As System.Windows.Forms.TextBox
+    Friend WithEvents s109 As System.Windows.Forms.TextBox
+    Friend WithEvents n117 As System.Windows.Forms.TextBox
+    Friend WithEvents s96 As System.Windows.Forms.TextBox
+    Friend WithEvents k113 As System.Windows.Forms.TextBox
+    Friend WithEvents k97 As System.Windows.Forms.TextBox
+    Friend WithEvents s121 As System.Windows.Forms.TextBox
+    Friend WithEvents s112 As System.Windows.Forms.TextBox
+    Friend WithEvents s94 As System.Windows.Forms.TextBox
+    Friend WithEvents k122 As System.Windows.Forms.TextBox
+    Friend WithEvents k95 As System.Windows.Forms.TextBox
+    Friend WithEvents n108 As System.Windows.Forms.TextBox
+    Friend WithEvents s118 As System.Windows.Forms.TextBox
+    Friend WithEvents s92 As System.Windows.Forms.TextBox
+    Friend WithEvents n111 As System.Windows.Forms.TextBox
+    Friend WithEvents k93 As System.Windows.Forms.TextBox
+    Friend WithEvents k119 As System.Windows.Forms.TextBox
+    Friend WithEvents k116 As System.Windows.Forms.TextBox
+    Friend WithEvents s90 As System.Windows.Forms.TextBox
+    Friend WithEvents s115 As System.Windows.Forms.TextBox
+    Friend WithEvents k91 As System.Windows.Forms.TextBox
+    Friend WithEvents s88 As System.Windows.Forms.TextBox
+    Friend WithEvents k89 As System.Windows.Forms.TextBox
+    Friend WithEvents s86 As System.Windows.Forms.TextBox
+    Friend WithEvents k87 As System.Windows.Forms.TextBox
+    Friend WithEvents s84 As System.Windows.Forms.TextBox
+    Friend WithEvents k85 As System.Windows.Forms.TextBox
+    Friend WithEvents s82 As System.Windows.Forms.TextBox
+    Friend WithEvents k83 As System.Windows.Forms.TextBox
+    Friend WithEvents Label50 As System.Windows.Forms.Label
+    Friend WithEvents Label51 As System.Windows.Forms.Label
+    Friend WithEvents Label52 As System.Windows.Forms.Label
 End Class

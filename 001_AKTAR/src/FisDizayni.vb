@@ -16,12 +16,12 @@ Partial Public Class FisDizaynı
     Friend WithEvents Label55 As System.Windows.Forms.Label
     Friend WithEvents Label56 As System.Windows.Forms.Label
 
-    Private Sub KAPAT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub KAPAT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KAPAT.Click
         Giris.Show()
         Me.Close()
     End Sub
 
-    Private Sub FaturaDizaynı_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FaturaDizaynı_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' "DATA.mdb" has no folder, so it is resolved against the process's current directory, not
         ' necessarily the executable's folder.
         Dim BAGLAN As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
@@ -175,7 +175,7 @@ Partial Public Class FisDizaynı
         k122.Text = Dt_Tablo.Rows(0).ItemArray(122).ToString
     End Sub
 
-    Private Sub KAYDET_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub KAYDET_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KAYDET.Click
         If System.IO.File.Exists("c:\windows\lisanssys.txt") = True Then
             Dim LS As String = System.IO.File.ReadAllText("C:\\windows\\lisanssys.Txt")
             ' The file's whole text must equal this value exactly. ReadAllText keeps any trailing

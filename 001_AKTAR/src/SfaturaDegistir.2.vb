@@ -72,7 +72,7 @@ Partial Public Class SfaturaDegistir
         If YEKUN1 < 100000 And YEKUN1 > 9999.99 Then yekun4 = Mid(YEKUN1, 8, 2)
         If YEKUN1 < 1000000 And YEKUN1 > 99999.99 Then yekun4 = Mid(YEKUN1, 9, 2)
         ' Writes lira and kuruş in words from the two digit strings.
-        yyekün.Text = çevir(yekun3) & "TL" & " " & çevir(yekun4) & "Kr"
+        yyekün.Text = AFisDegistir.çevir(yekun3) & "TL" & " " & AFisDegistir.çevir(yekun4) & "Kr"
     End Sub
 
     Private Sub ZARF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

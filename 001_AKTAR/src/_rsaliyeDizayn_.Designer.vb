@@ -1,6 +1,11 @@
 Partial Class İrsaliyeDizaynı
     Inherits System.Windows.Forms.Form
 
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
@@ -1873,4 +1878,81 @@ Partial Class İrsaliyeDizaynı
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents StokKoduLabel As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents Label46 As System.Windows.Forms.Label
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents Label49 As System.Windows.Forms.Label
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents s80 As System.Windows.Forms.TextBox
+    Friend WithEvents k81 As System.Windows.Forms.TextBox
+    Friend WithEvents n79 As System.Windows.Forms.TextBox
+    Friend WithEvents n77 As System.Windows.Forms.TextBox
+    Friend WithEvents n78 As System.Windows.Forms.TextBox
+    Friend WithEvents s75 As System.Windows.Forms.TextBox
+    Friend WithEvents k76 As System.Windows.Forms.TextBox
+    Friend WithEvents s73 As System.Windows.Forms.TextBox
+    Friend WithEvents k74 As System.Windows.Forms.TextBox
+    Friend WithEvents s71 As System.Windows.Forms.TextBox
+    Friend WithEvents k72 As System.Windows.Forms.TextBox
+    Friend WithEvents s69 As System.Windows.Forms.TextBox
+    Friend WithEvents k70 As System.Windows.Forms.TextBox
+    Friend WithEvents k61 As System.Windows.Forms.TextBox
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents s98 As System.Windows.Forms.TextBox
+    Friend WithEvents k99 As System.Windows.Forms.TextBox
+    Friend WithEvents s96 As System.Windows.Forms.TextBox
+    Friend WithEvents k97 As System.Windows.Forms.TextBox
+    Friend WithEvents s94 As System.Windows.Forms.TextBox
+    Friend WithEvents k95 As System.Windows.Forms.TextBox
+    Friend WithEvents s92 As System.Windows.Forms.TextBox
+    Friend WithEvents k93 As System.Windows.Forms.TextBox
+    Friend WithEvents s90 As System.Windows.Forms.TextBox
+    Friend WithEvents k91 As System.Windows.Forms.TextBox
+    Friend WithEvents s88 As System.Windows.Forms.TextBox
+    Friend WithEvents k89 As System.Windows.Forms.TextBox
+    Friend WithEvents s86 As System.Windows.Forms.TextBox
+    Friend WithEvents k87 As System.Windows.Forms.TextBox
+    Friend WithEvents s84 As System.Windows.Forms.TextBox
+    Friend WithEvents k85 As System.Windows.Forms.TextBox
+    Friend WithEvents s82 As System.Windows.Forms.TextBox
+    Friend WithEvents k83 As System.Windows.Forms.TextBox
+    Friend WithEvents Label50 As System.Windows.Forms.Label
+    Friend WithEvents Label51 As System.Windows.Forms.Label
+    Friend WithEvents Label52 As System.Windows.Forms.Label
 End Class

@@ -1,0 +1,22 @@
+#!/bin/bash
+# Builds everything and runs all tests: ./test.sh
+# Prints the runner's result as "N passed, N failed"; exits non-zero when the build or a test fails.
+set -e
+cd "$(dirname "$0")"
+ROOT=$PWD
+dotnet build 002_DEVIR/src/DEVIR.vbproj -nologo -v q
+dotnet build 001_AKTAR/tests/AKTAR.Tests.vbproj -nologo -v q
+OUT=$ROOT/001_AKTAR/tests/bin/Debug/net48
+source stubs/ortam.sh "$OUT"
+RUNNER=$(find "${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48" -name xunit.console.exe)
+set +e
+xvfb-run -a mono "$RUNNER" "$OUT/AKTAR.Tests.dll" -noshadow "$@" 2>&1 | tee /tmp/aktar-test.log
+set -e
+ozet=$(grep -E "Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+" /tmp/aktar-test.log | tail -1)
+toplam=$(echo "$ozet" | sed -E 's/.*Total: ([0-9]+).*/\1/')
+hata=$(echo "$ozet" | sed -E 's/.*Errors: ([0-9]+).*/\1/')
+basarisiz=$(echo "$ozet" | sed -E 's/.*Failed: ([0-9]+).*/\1/')
+atlanan=$(echo "$ozet" | sed -E 's/.*Skipped: ([0-9]+).*/\1/')
+[ -n "$ozet" ] || { echo "0 passed, 1 failed"; exit 1; }
+echo "$((toplam - basarisiz - atlanan)) passed, $((basarisiz + hata)) failed"
+[ "$basarisiz" = 0 ] && [ "$hata" = 0 ]
