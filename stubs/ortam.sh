@@ -2,7 +2,7 @@
 # (DESIGN.md): Turkish formats, backslash paths, stubs/bin on PATH (excel.exe, explorer), the
 # report/picture folders, and the local SMTP server that stands in for the mail server (port 2525).
 OUT=$1
-export LANG=tr_TR.UTF-8 LC_ALL=tr_TR.UTF-8 MONO_IOMAP=all
+export LANG=tr_TR.UTF-8 MONO_IOMAP=all
 export PATH="$(cd "$(dirname "${BASH_SOURCE[0]}")" && pwd)/bin:$PATH"
 mkdir -p "$OUT/RAPOR" "$OUT/RESIM" "$OUT/posta"
 if ! (echo > /dev/tcp/127.0.0.1/2525) 2>/dev/null; then

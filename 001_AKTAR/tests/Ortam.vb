@@ -1,6 +1,6 @@
 ' Test helper: runs each test on one UI thread (the program's default form instances live per
-' thread), makes a fresh DATA.mdb/CONFIG.mdb from the shipped schema and closes message boxes,
-' recording their text.
+' thread), makes a fresh DATA.mdb/CONFIG.mdb from the shipped schema, closes message boxes
+' (recording their text) and hands each modal form the program opens to the test.
 Imports System.IO
 Imports System.Reflection
 Imports System.Threading
@@ -8,26 +8,30 @@ Imports System.Threading
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Public Module Ortam
-    Private uiThread As Thread
     Private kontrol As Form
-    Private WithEvents kapatici As Timer
+    Private WithEvents kapatici As System.Windows.Forms.Timer
     Public ReadOnly Mesajlar As New List(Of String)
+    ''' The answer given to message boxes (Yes/No questions included).
     Public Cevap As DialogResult = DialogResult.Yes
+    ''' What a test does with each modal form (other than a message box) that the program opens;
+    ''' without it the form is closed.
+    Public Diyalog As Action(Of Form)
+    Private ReadOnly gorulen As New HashSet(Of Form)
 
     Private Sub Baslat()
         If kontrol IsNot Nothing Then Return
         Dim hazir As New ManualResetEvent(False)
-        uiThread = New Thread(Sub()
-                                  kontrol = New Form()
-                                  Dim h = kontrol.Handle
-                                  kapatici = New Timer() With {.Interval = 50}
-                                  kapatici.Start()
-                                  hazir.Set()
-                                  Application.Run()
-                              End Sub)
-        uiThread.IsBackground = True
-        uiThread.SetApartmentState(ApartmentState.STA)
-        uiThread.Start()
+        Dim ui As New Thread(Sub()
+                                 kontrol = New Form()
+                                 Dim h = kontrol.Handle
+                                 kapatici = New System.Windows.Forms.Timer() With {.Interval = 50}
+                                 kapatici.Start()
+                                 hazir.Set()
+                                 Application.Run()
+                             End Sub)
+        ui.IsBackground = True
+        ui.SetApartmentState(ApartmentState.STA)
+        ui.Start()
         hazir.WaitOne()
     End Sub
 
@@ -35,21 +39,27 @@ Public Module Ortam
     Public Sub Calis(govde As Action)
         Baslat()
         Dim hata As Exception = Nothing
-        kontrol.Invoke(New Action(Sub()
-                                      Try
-                                          YeniVeritabani()
-                                          Mesajlar.Clear()
-                                          Cevap = DialogResult.Yes
-                                          govde()
-                                      Catch ex As Exception
-                                          hata = ex
-                                      Finally
-                                          For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                              If f IsNot kontrol Then f.Dispose()
-                                          Next
-                                      End Try
-                                  End Sub))
-        If hata IsNot Nothing Then Throw New Exception(hata.Message, hata)
+        Dim bitti As New ManualResetEvent(False)
+        kontrol.BeginInvoke(New Action(Sub()
+                                           Try
+                                               YeniVeritabani()
+                                               Mesajlar.Clear()
+                                               gorulen.Clear()
+                                               Cevap = DialogResult.Yes
+                                               Diyalog = Nothing
+                                               govde()
+                                           Catch ex As Exception
+                                               hata = ex
+                                           Finally
+                                               Diyalog = Nothing
+                                               For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                                   If f IsNot kontrol Then f.Dispose()
+                                               Next
+                                               bitti.Set()
+                                           End Try
+                                       End Sub))
+        If Not bitti.WaitOne(TimeSpan.FromMinutes(2)) Then Throw New TimeoutException("test did not finish")
+        If hata IsNot Nothing Then Throw New Exception(hata.ToString(), hata)
     End Sub
 
     Public ReadOnly Property Klasor As String
@@ -61,12 +71,8 @@ Public Module Ortam
     Private Sub YeniVeritabani()
         Directory.SetCurrentDirectory(Klasor)
         For Each ad In {"DATA", "CONFIG"}
-            Dim db = Path.Combine(Klasor, ad & ".mdb")
-            If File.Exists(db) Then File.Delete(db)
-            Dim p = Process.Start(New ProcessStartInfo("sqlite3", db) With {.RedirectStandardInput = True, .UseShellExecute = False})
-            p.StandardInput.Write(File.ReadAllText(Path.Combine(Klasor, ad & ".sql")))
-            p.StandardInput.Close()
-            p.WaitForExit()
+            If File.Exists(ad & ".mdb") Then File.Delete(ad & ".mdb")
+            Process.Start(New ProcessStartInfo("sqlite3", ad & ".mdb "".read " & ad & ".sql""") With {.UseShellExecute = False}).WaitForExit()
         Next
     End Sub
 
@@ -86,6 +92,8 @@ Public Module Ortam
                 Mesajlar.Add(If(metin Is Nothing, f.Text, CStr(metin.GetValue(f))))
                 f.DialogResult = Cevap
                 f.Close()
+            ElseIf f.Visible AndAlso f.Modal AndAlso gorulen.Add(f) Then
+                If Diyalog Is Nothing Then f.Close() Else Diyalog(f)
             End If
         Next
     End Sub

@@ -1,7 +1,6 @@
 ' Stands in for Jet (Microsoft.Jet.OLEDB.4.0) behind System.Data.OleDb, handing the work to SQLite
 ' (Mono.Data.Sqlite): turns the Access SQL the program sends into SQLite SQL, converts values the way
 ' Jet converts them on a Turkish system, and reads results back with Jet's types.
-Imports System.Data.Common
 Imports System.Globalization
 Imports System.Text.RegularExpressions
 Imports Mono.Data.Sqlite
@@ -14,16 +13,19 @@ Namespace Global.System.Data.OleDb
         Public ReadOnly Tables As New Dictionary(Of String, String)
         ' folded table name -> folded column name -> {canonical column name, declared type}
         Public ReadOnly Columns As New Dictionary(Of String, Dictionary(Of String, String()))
-        Private Version As Long
+        Private SchemaVersion As Long
 
         Private Shared ReadOnly Loaded As New Dictionary(Of String, JetSchema)
 
         Public Shared Function Load(ByVal con As SqliteConnection, ByVal path As String) As JetSchema
-            Dim version As Long = CLng(New SqliteCommand("PRAGMA schema_version", con).ExecuteScalar())
+            Dim version As Long
+            Using c As New SqliteCommand("PRAGMA schema_version", con)
+                version = CLng(c.ExecuteScalar())
+            End Using
             SyncLock Loaded
                 Dim s As JetSchema = Nothing
-                If Loaded.TryGetValue(path, s) AndAlso s.Version = version Then Return s
-                s = New JetSchema With {.Version = version}
+                If Loaded.TryGetValue(path, s) AndAlso s.SchemaVersion = version Then Return s
+                s = New JetSchema With {.SchemaVersion = version}
                 Dim names As New List(Of String)
                 Using r = New SqliteCommand("SELECT name FROM sqlite_master WHERE type IN ('table','view')", con).ExecuteReader()
                     While r.Read() : names.Add(r.GetString(0)) : End While
@@ -80,13 +82,13 @@ Namespace Global.System.Data.OleDb
         Public ReadOnly Targets As New List(Of String())
     End Class
 
-    Friend Module JetSql
-        Public ReadOnly Turkish As New CultureInfo("tr-TR")
-        Private ReadOnly IsoDate As New Regex("^\d{4}-\d\d-\d\d \d\d:\d\d:\d\d$")
-        Private ReadOnly Keywords As New HashSet(Of String)(("SELECT FROM WHERE AND OR NOT LIKE IN IS NULL AS ON JOIN INNER LEFT RIGHT " &
+    Friend NotInheritable Class JetSql
+        Public Shared ReadOnly Turkish As New CultureInfo("tr-TR")
+        Private Shared ReadOnly IsoDate As New Regex("^\d{4}-\d\d-\d\d \d\d:\d\d:\d\d$")
+        Private Shared ReadOnly Keywords As New HashSet(Of String)(("SELECT FROM WHERE AND OR NOT LIKE IN IS NULL AS ON JOIN INNER LEFT RIGHT " &
             "OUTER GROUP ORDER BY HAVING ASC DESC INSERT INTO VALUES UPDATE SET DELETE DISTINCT SUM MAX MIN COUNT").Split(" "c))
 
-        Public Function Tokenize(ByVal sql As String) As List(Of JetToken)
+        Public Shared Function Tokenize(ByVal sql As String) As List(Of JetToken)
             Dim toks As New List(Of JetToken)
             Dim i As Integer = 0
             While i < sql.Length
@@ -128,7 +130,7 @@ Namespace Global.System.Data.OleDb
         End Function
 
         ''' <summary>Access SQL to SQLite SQL.</summary>
-        Public Function Translate(ByVal sql As String, ByVal schema As JetSchema) As JetStatement
+        Public Shared Function Translate(ByVal sql As String, ByVal schema As JetSchema) As JetStatement
             Dim all = Tokenize(sql)
             Dim toks = all.FindAll(Function(t) t.Kind <> JetTok.Space)
             ' The tables the statement names, for its unqualified column names.
@@ -141,6 +143,7 @@ Namespace Global.System.Data.OleDb
                 Select Case t.Kind
                     Case JetTok.Word, JetTok.Bracket
                         If t.Kind = JetTok.Word AndAlso Keywords.Contains(JetSchema.Fold(t.Name)) Then Continue For
+                        If k > 0 AndAlso JetSchema.Fold(toks(k - 1).Text) = "AS" Then Continue For ' an alias
                         Dim f = JetSchema.Fold(t.Name)
                         Dim col = ColumnAt(toks, k, schema, used)
                         If schema.Tables.ContainsKey(f) AndAlso ((k + 1 < toks.Count AndAlso toks(k + 1).Text = ".") OrElse
@@ -171,7 +174,7 @@ Namespace Global.System.Data.OleDb
             For k As Integer = 1 To toks.Count - 1
                 Dim t = toks(k)
                 If (t.Kind = JetTok.Param OrElse t.Kind = JetTok.Str) AndAlso t.Target Is Nothing AndAlso toks(k - 1).Kind = JetTok.Op AndAlso
-                   Array.IndexOf({"=", "<>", "<", ">", "<=", ">=", "=>", "=<"}, toks(k - 1).Text.Trim()) >= 0 Then
+                   Array.IndexOf({"=", "<>", "<", ">", "<=", ">="}, toks(k - 1).Text) >= 0 Then
                     Dim q = k - 2
                     While q > 0 AndAlso toks(q).Text = ")" : q -= 1 : End While
                     If q >= 0 Then t.Target = ColumnAt(toks, q, schema, used)
@@ -193,9 +196,9 @@ Namespace Global.System.Data.OleDb
         End Function
 
         ''' <summary>The {column, type} that the name at k is (T.col or col of a table the statement names), or Nothing.</summary>
-        Private Function ColumnAt(ByVal toks As List(Of JetToken), ByVal k As Integer, ByVal schema As JetSchema, ByVal used As List(Of String)) As String()
+        Private Shared Function ColumnAt(ByVal toks As List(Of JetToken), ByVal k As Integer, ByVal schema As JetSchema, ByVal used As List(Of String)) As String()
             If toks(k).Kind <> JetTok.Word AndAlso toks(k).Kind <> JetTok.Bracket Then Return Nothing
-            If k >= 2 AndAlso toks(k - 1).Text = "." Then Return schema.Column(JetSchema.Fold(toks(k - 2).Name), toks(k).Name)
+            If k >= 2 AndAlso toks(k - 1).Text = "." Then Return schema.Column(JetSchema.Fold(If(toks(k - 2).Name, "")), toks(k).Name)
             For Each table In used.Concat(schema.Columns.Keys)
                 Dim c = schema.Column(table, toks(k).Name)
                 If c IsNot Nothing Then Return c
@@ -204,7 +207,7 @@ Namespace Global.System.Data.OleDb
         End Function
 
         ''' <summary>INSERT INTO T (a, b) VALUES (?, 'x') / SELECT x, ?: each plain value goes to its column.</summary>
-        Private Sub InsertTargets(ByVal toks As List(Of JetToken), ByVal schema As JetSchema)
+        Private Shared Sub InsertTargets(ByVal toks As List(Of JetToken), ByVal schema As JetSchema)
             Dim k = toks.FindIndex(Function(t) t.Text = "(")
             If k < 3 Then Return
             Dim table = JetSchema.Fold(toks(k - 1).Name)
@@ -234,17 +237,17 @@ Namespace Global.System.Data.OleDb
             Next
         End Sub
 
-        Public Function Iso(ByVal d As Date) As String
+        Public Shared Function Iso(ByVal d As Date) As String
             Return d.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture)
         End Function
 
         ''' <summary>A date as the program writes and matches it: dd.MM.yyyy, and the time when it has one.</summary>
-        Public Function DateText(ByVal d As Date) As String
+        Public Shared Function DateText(ByVal d As Date) As String
             Return d.ToString(If(d.TimeOfDay = TimeSpan.Zero, "dd.MM.yyyy", "dd.MM.yyyy HH:mm:ss"), CultureInfo.InvariantCulture)
         End Function
 
         ''' <summary>The .NET type Jet gives a column of the declared type, or Nothing.</summary>
-        Public Function TypeOfDecl(ByVal decl As String) As Type
+        Public Shared Function TypeOfDecl(ByVal decl As String) As Type
             Dim d = If(decl, "").ToUpperInvariant()
             If d.Contains("(") Then d = d.Substring(0, d.IndexOf("("c)).Trim()
             Select Case d
@@ -262,7 +265,7 @@ Namespace Global.System.Data.OleDb
         ''' way Jet converts it there: text to number or date with the Turkish formats ("12,50",
         ''' "05.12.2024"), dates as ISO text that sorts and compares as a date, numbers and dates into a
         ''' text column as the program writes them. What does not convert stays as it is.</summary>
-        Public Function ToStore(ByVal v As Object, ByVal target As String()) As Object
+        Public Shared Function ToStore(ByVal v As Object, ByVal target As String()) As Object
             If v Is Nothing OrElse IsDBNull(v) Then Return DBNull.Value
             Dim t = If(target Is Nothing, Nothing, TypeOfDecl(target(1)))
             If t Is GetType(String) Then
@@ -283,7 +286,7 @@ Namespace Global.System.Data.OleDb
 
         ''' <summary>Reads all rows into a table whose columns have Jet's types: by the declared type
         ''' of the column, else (expressions: Sum, Max, ...) by the values.</summary>
-        Public Function ReadTable(ByVal r As SqliteDataReader) As DataTable
+        Public Shared Function ReadTable(ByVal r As SqliteDataReader) As DataTable
             Dim n = r.FieldCount
             Dim rows As New List(Of Object())
             While r.Read()
@@ -325,7 +328,7 @@ Namespace Global.System.Data.OleDb
             Return table
         End Function
 
-        Private Function Infer(ByVal rows As List(Of Object()), ByVal i As Integer) As Type
+        Private Shared Function Infer(ByVal rows As List(Of Object()), ByVal i As Integer) As Type
             Dim seen As New HashSet(Of Type)
             Dim dates = True
             For Each v In rows
@@ -343,13 +346,13 @@ Namespace Global.System.Data.OleDb
         End Function
 
         ''' <summary>A value as Jet's LIKE sees it: a date as dd.MM.yyyy, a number in the Turkish format.</summary>
-        Public Function LikeText(ByVal v As Object) As String
+        Public Shared Function LikeText(ByVal v As Object) As String
             If TypeOf v Is String AndAlso IsoDate.IsMatch(CStr(v)) Then
                 Return DateText(Date.ParseExact(CStr(v), "yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture))
             End If
             Return Convert.ToString(v, CultureInfo.CurrentCulture)
         End Function
-    End Module
+    End Class
 
     ''' <summary>Jet's LIKE: % and _ wildcards, without regard to case (Turkish letters included),
     ''' dates matched as dd.MM.yyyy. SQLite calls like(pattern, value) for "value LIKE pattern".</summary>
@@ -359,8 +362,8 @@ Namespace Global.System.Data.OleDb
 
         Public Overrides Function Invoke(ByVal args() As Object) As Object
             If IsDBNull(args(0)) OrElse IsDBNull(args(1)) Then Return DBNull.Value
-            Dim pattern = "^" & Regex.Escape(JetSchema.Fold(LikeText(args(0)))).Replace("%", ".*").Replace("_", ".") & "$"
-            Return If(Regex.IsMatch(JetSchema.Fold(LikeText(args(1))), pattern, RegexOptions.Singleline), 1, 0)
+            Dim pattern = "^" & Regex.Escape(JetSchema.Fold(JetSql.LikeText(args(0)))).Replace("%", ".*").Replace("_", ".") & "$"
+            Return If(Regex.IsMatch(JetSchema.Fold(JetSql.LikeText(args(1))), pattern, RegexOptions.Singleline), 1, 0)
         End Function
     End Class
 
@@ -371,7 +374,7 @@ Namespace Global.System.Data.OleDb
         Inherits SqliteFunction
 
         Public Overrides Function Compare(ByVal param1 As String, ByVal param2 As String) As Integer
-            Return String.Compare(JetSchema.Fold(param1), JetSchema.Fold(param2), Turkish, CompareOptions.None)
+            Return String.Compare(JetSchema.Fold(param1), JetSchema.Fold(param2), JetSql.Turkish, CompareOptions.None)
         End Function
     End Class
 

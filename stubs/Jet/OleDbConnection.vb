@@ -68,10 +68,10 @@ Namespace Global.System.Data.OleDb
             ' The file's name as Jet finds it on Windows: backslashes, any case.
             Dim path = IO.Path.GetFullPath(DataSource.Replace("\"c, IO.Path.DirectorySeparatorChar))
             Dim dir = IO.Path.GetDirectoryName(path)
+            Dim name = IO.Path.GetFileName(path)
             If IO.Directory.Exists(dir) Then
-                For Each f In IO.Directory.GetFiles(dir)
-                    If String.Equals(IO.Path.GetFileName(f), IO.Path.GetFileName(path), StringComparison.OrdinalIgnoreCase) Then path = f
-                Next
+                Dim files = IO.Directory.GetFiles(dir).Select(Function(f) IO.Path.GetFileName(f)).ToList()
+                path = IO.Path.Combine(dir, If(files.Find(Function(f) f = name), If(files.Find(Function(f) String.Equals(f, name, StringComparison.OrdinalIgnoreCase)), name)))
             End If
             If Not IO.File.Exists(path) Then Throw New IO.FileNotFoundException("Could not find file '" & path & "'.", path)
             Sqlite = New SqliteConnection("Data Source=" & path)
