@@ -10,7 +10,7 @@ OUT=$ROOT/001_AKTAR/tests/bin/Debug/net48
 source stubs/ortam.sh "$OUT"
 RUNNER=$(find "${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48" -name xunit.console.exe)
 set +e
-xvfb-run -a mono "$RUNNER" "$OUT/AKTAR.Tests.dll" -noshadow -noappdomain "$@" 2>&1 | tee "$OUT/test.log"
+xvfb-run -a mono "$RUNNER" "$OUT/AKTAR.Tests.dll" -noshadow "$@" 2>&1 | tee "$OUT/test.log"
 set -e
 ozet=$(grep -aE "Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+" "$OUT/test.log" | tail -1)
 toplam=$(echo "$ozet" | sed -E 's/.*Total: ([0-9]+).*/\1/')
