@@ -249,5 +249,172 @@ Partial Public Class SMakbuzEkle
         End If
     End Sub
 
+    Private Sub BToplam_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BToplam.TextChanged
+        BToplam.Text = CSng(BToplam.Text).ToString("N2")
+    End Sub
+
+    Private Sub BStopaj_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BStopaj.TextChanged
+        BStopaj.Text = CSng(BStopaj.Text).ToString("N2")
+    End Sub
+
+    Private Sub BNetToplam_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BNetToplam.TextChanged
+        BNetToplam.Text = CSng(BNetToplam.Text).ToString("N2")
+    End Sub
+
+    Private Sub BKDV_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BKDV.TextChanged
+        BKDV.Text = CSng(BKDV.Text).ToString("N2")
+    End Sub
+
+    ''' <summary>
+    ''' Formats the total and writes it out in words into yyekün, which KAYDET saves as BYYekün: 980
+    ''' gives "DokuzYüzSeksenTL SıfırKr".
+    ''' </summary>
+    Private Sub BYekün_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BYekün.TextChanged
+        BYekün.Text = CType(BYekün.Text, Single).ToString("N2")
+        Dim s As String = BYekün.Text
+        Dim s1 As String
+        Dim s2 As String
+        ' Lira and kuruş are cut from the N2 text by position, as in the sales screens.
+        s1 = "0"
+        If s = 0 Then s1 = "0"
+        If s < 10 And s > 0 Then s1 = Mid(s, 1, 1)
+        If s < 100 And s > 9 Then s1 = Mid(s, 1, 2)
+        If s < 1000 And s > 99 Then s1 = Mid(s, 1, 3)
+        If s < 10000 And s > 999 Then s1 = Mid(s, 1, 1) + Mid(s, 3, 3)
+        If s < 100000 And s > 9999 Then s1 = Mid(s, 1, 2) + Mid(s, 4, 3)
+        s2 = "0"
+        If s = 0 Then s2 = "0"
+        If s < 10 And s > 0 Then s2 = Mid(s, 3, 2)
+        If s < 100 And s > 9 Then s2 = Mid(s, 4, 2)
+        If s < 1000 And s > 99 Then s2 = Mid(s, 5, 2)
+        If s < 10000 And s > 999 Then s2 = Mid(s, 7, 2)
+        If s < 100000 And s > 9999 Then s2 = Mid(s, 8, 2)
+        yyekün.Text = çevir(s1) + "TL " + çevir(s2) + "Kr"
+    End Sub
+
+    ''' <summary>
+    ''' Spells a digit string as Turkish words with no spaces: "1250" gives "BinİkiYüzElli".
+    ''' </summary>
+    Function çevir(ByVal sayi As String) As String
+        Dim say As String, sayi0() As Integer, srs As Object(), srs0 As Object(), i As Integer, gs As Object()
+        Dim sayi2 As Object = 18
+        gs = New Object() {"", "Bir", "İki", "Üç", "Dört", "Beş", "Altı", "Yedi", "Sekiz", "Dokuz"}
+        srs = New Object() {"", "On", "Yirmi", "Otuz", "Kırk", "Elli", "Altmış", "Yetmiş", "Seksen", "Doksan"}
+        srs0 = New Object() {"Katrilyon", "Trilyon", "Milyar", "Milyon", "Bin", ""}
+        ReDim sayi0(3)
+        çevir = ""
+        sayi = sayi.PadLeft(sayi2, "0"c)
+        For i = 0 To sayi2 / 3 - 1
+            sayi0(1) = CInt(Mid(sayi, i * 3 + 1, 1))
+            sayi0(2) = CInt(Mid(sayi, i * 3 + 2, 1))
+            sayi0(3) = CInt(Mid(sayi, i * 3 + 3, 1))
+            If sayi0(1) = 0 Then
+                say = ""
+            ElseIf sayi0(1) = 1 Then
+                say = "Yüz"
+            Else
+                say = gs(sayi0(1)) + "Yüz"
+            End If
+            say = say + srs(sayi0(2)) + gs(sayi0(3))
+            If say <> "" Then say = say + srs0(i)
+            If i > 1 And say = "BirBin" Then say = "Bin"
+            If say <> "" Then çevir = çevir + say + ""
+        Next
+        If Trim(çevir) = "" Then çevir = "Sıfır"
+        çevir = Trim(çevir)
+    End Function
+
+    Private Sub Button1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Button1.KeyDown
+        ' F3 (114) opens the earlier-sales window.
+        If e.KeyValue = 114 Then
+            FStokFisWin.Show()
+        End If
+    End Sub
+
+    Private Sub HStokAdı_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles HStokAdı.KeyDown
+        ' Enter moves on to the VAT rate.
+        If e.KeyValue = 13 Then
+            HKdvOranı.Select()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Prints the receipt on one page, every position taken from the first FIS_DIZAYNI row (as the
+    ''' sales receipt prints): the account and date fields, the lines from SMakbuzH (service at the
+    ''' stock-name column, amount at the amount column), then gross total, withholding (in the
+    ''' discount place), net, VAT, withheld VAT, total and the total in words. A y of 0 leaves a
+    ''' field out.
+    ''' </summary>
+    Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        Dim BAğlantı As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
+        Dim ADaptor As New OleDbDataAdapter("select * from FIS_DIZAYNI", BAğlantı)
+        Dim Dizayn As New DataTable
+        Dim ADaptor2 As New OleDbDataAdapter("select * from SMakbuzH where HBelgeNo=?", BAğlantı)
+        ADaptor2.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
+        Dim Satırlar As New DataTable
+        BAğlantı.Open()
+        ADaptor.Fill(Dizayn)
+        ADaptor2.Fill(Satırlar)
+        BAğlantı.Close()
+
+        Dim yazı As New Font("Tahoma", 10, FontStyle.Regular)
+        Dim fırça As New SolidBrush(Color.Black)
+        Dim sagaYasla As New StringFormat
+        sagaYasla.Alignment = StringAlignment.Far
+        ' Pairs of FIS_DIZAYNI column positions (y, x) and the text printed there.
+        Dim alanlar As New List(Of Object())
+        alanlar.Add(New Object() {12, 13, BCariKodu.Text})
+        alanlar.Add(New Object() {14, 15, BÜnvan1.Text})
+        alanlar.Add(New Object() {16, 17, BÜnvan2.Text})
+        alanlar.Add(New Object() {18, 19, BAdres1.Text})
+        alanlar.Add(New Object() {20, 21, BAdres2.Text})
+        alanlar.Add(New Object() {22, 23, Bİlçe.Text})
+        alanlar.Add(New Object() {24, 25, Bİl.Text})
+        alanlar.Add(New Object() {26, 27, BVergiDairesi.Text})
+        alanlar.Add(New Object() {28, 29, BVergiNumarası.Text})
+        alanlar.Add(New Object() {2, 3, BBelgeNo.Text})
+        alanlar.Add(New Object() {4, 5, BGün.Text})
+        alanlar.Add(New Object() {6, 7, BAy.Text})
+        alanlar.Add(New Object() {8, 9, BYıl.Text})
+        alanlar.Add(New Object() {54, 55, BSaat.Text})
+        alanlar.Add(New Object() {56, 57, BAçıklama1.Text})
+        alanlar.Add(New Object() {58, 59, BAçıklama2.Text})
+        alanlar.Add(New Object() {46, 47, yyekün.Text})
+        For Each alan As Object() In alanlar
+            Dim y As Integer = Dizayn.Rows(0).ItemArray(alan(0))
+            Dim x As Integer = Dizayn.Rows(0).ItemArray(alan(1))
+            If y <> 0 Then e.Graphics.DrawString(alan(2), yazı, fırça, x, y)
+        Next
+
+        ' Lines are 15 units apart, from the first line position of the layout.
+        Dim ady As Integer = Dizayn.Rows(0).ItemArray(32)
+        Dim adx As Integer = Dizayn.Rows(0).ItemArray(33)
+        Dim tuy As Integer = Dizayn.Rows(0).ItemArray(38)
+        Dim tux As Integer = Dizayn.Rows(0).ItemArray(39)
+        Dim kdy As Integer = Dizayn.Rows(0).ItemArray(80)
+        Dim kdx As Integer = Dizayn.Rows(0).ItemArray(81)
+        Dim kayma As Integer = 0
+        For Each satır As DataRow In Satırlar.Rows
+            e.Graphics.DrawString(satır("HStokAdı").ToString, yazı, fırça, adx, ady + kayma)
+            If kdy <> 0 Then e.Graphics.DrawString(satır("HKdvOranı").ToString, yazı, fırça, kdx, kdy + kayma)
+            If tuy <> 0 Then e.Graphics.DrawString(CType(satır("HTutar"), Single).ToString("N2"), yazı, fırça, tux, tuy + kayma, sagaYasla)
+            kayma = kayma + 15
+        Next
+
+        ' Amounts are right-aligned at their x positions.
+        Dim toplamlar As New List(Of Object())
+        toplamlar.Add(New Object() {40, 41, BToplam.Text})
+        toplamlar.Add(New Object() {82, 83, BStopaj.Text})
+        toplamlar.Add(New Object() {84, 85, BNetToplam.Text})
+        toplamlar.Add(New Object() {42, 43, BKDV.Text})
+        toplamlar.Add(New Object() {86, 87, BTevkifat.Text})
+        toplamlar.Add(New Object() {44, 45, BYekün.Text})
+        For Each alan As Object() In toplamlar
+            Dim y As Integer = Dizayn.Rows(0).ItemArray(alan(0))
+            Dim x As Integer = Dizayn.Rows(0).ItemArray(alan(1))
+            If y <> 0 Then e.Graphics.DrawString(alan(2), yazı, fırça, x, y, sagaYasla)
+        Next
+        e.HasMorePages = False
+    End Sub
 
 End Class
