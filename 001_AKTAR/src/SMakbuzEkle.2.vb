@@ -289,40 +289,8 @@ Partial Public Class SMakbuzEkle
         If s < 1000 And s > 99 Then s2 = Mid(s, 5, 2)
         If s < 10000 And s > 999 Then s2 = Mid(s, 7, 2)
         If s < 100000 And s > 9999 Then s2 = Mid(s, 8, 2)
-        yyekün.Text = çevir(s1) + "TL " + çevir(s2) + "Kr"
+        yyekün.Text = AFisDegistir.çevir(s1) + "TL " + AFisDegistir.çevir(s2) + "Kr"
     End Sub
-
-    ''' <summary>
-    ''' Spells a digit string as Turkish words with no spaces: "1250" gives "BinİkiYüzElli".
-    ''' </summary>
-    Function çevir(ByVal sayi As String) As String
-        Dim say As String, sayi0() As Integer, srs As Object(), srs0 As Object(), i As Integer, gs As Object()
-        Dim sayi2 As Object = 18
-        gs = New Object() {"", "Bir", "İki", "Üç", "Dört", "Beş", "Altı", "Yedi", "Sekiz", "Dokuz"}
-        srs = New Object() {"", "On", "Yirmi", "Otuz", "Kırk", "Elli", "Altmış", "Yetmiş", "Seksen", "Doksan"}
-        srs0 = New Object() {"Katrilyon", "Trilyon", "Milyar", "Milyon", "Bin", ""}
-        ReDim sayi0(3)
-        çevir = ""
-        sayi = sayi.PadLeft(sayi2, "0"c)
-        For i = 0 To sayi2 / 3 - 1
-            sayi0(1) = CInt(Mid(sayi, i * 3 + 1, 1))
-            sayi0(2) = CInt(Mid(sayi, i * 3 + 2, 1))
-            sayi0(3) = CInt(Mid(sayi, i * 3 + 3, 1))
-            If sayi0(1) = 0 Then
-                say = ""
-            ElseIf sayi0(1) = 1 Then
-                say = "Yüz"
-            Else
-                say = gs(sayi0(1)) + "Yüz"
-            End If
-            say = say + srs(sayi0(2)) + gs(sayi0(3))
-            If say <> "" Then say = say + srs0(i)
-            If i > 1 And say = "BirBin" Then say = "Bin"
-            If say <> "" Then çevir = çevir + say + ""
-        Next
-        If Trim(çevir) = "" Then çevir = "Sıfır"
-        çevir = Trim(çevir)
-    End Function
 
     Private Sub Button1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Button1.KeyDown
         ' F3 (114) opens the earlier-sales window.
