@@ -30,10 +30,10 @@ Partial Public Class afaturaEkle
         RightD = "0"
         If CDbl(Dstr) = 0 Then RightD = "0"
         If CDbl(Dstr) < 10 And CDbl(Dstr) > 0 Then RightD = Mid(Dstr, 3, 2)
-        If CDbl(Dstr) < 100 And CDbl(Dstr) > 9 Then RightD = Mid(Dstr, 4, 2)
-        If CDbl(Dstr) < 1000 And CDbl(Dstr) > 99 Then RightD = Mid(Dstr, 5, 2)
-        If CDbl(Dstr) < 10000 And CDbl(Dstr) > 999 Then RightD = Mid(Dstr, 7, 2)
-        If CDbl(Dstr) < 100000 And CDbl(Dstr) > 9999 Then RightD = Mid(Dstr, 8, 2)
+        If CDbl(Dstr) < 100 And CDbl(Dstr) > 9.99 Then RightD = Mid(Dstr, 4, 2)
+        If CDbl(Dstr) < 1000 And CDbl(Dstr) > 99.99 Then RightD = Mid(Dstr, 5, 2)
+        If CDbl(Dstr) < 10000 And CDbl(Dstr) > 999.99 Then RightD = Mid(Dstr, 7, 2)
+        If CDbl(Dstr) < 100000 And CDbl(Dstr) > 9999.99 Then RightD = Mid(Dstr, 8, 2)
         'Ondalık kısmı ayırma biter
 
 
@@ -333,7 +333,7 @@ Partial Public Class afaturaEkle
         End If
     End Sub
 
-    Private Sub P_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub P_KeyPress(sender As Object, e As KeyPressEventArgs) Handles P.KeyPress
         ' Only digits and Backspace pass, so whole numbers only.
         If Not Char.IsDigit(e.KeyChar) And Not e.KeyChar = ControlChars.Back Then
             ' Geçersiz bir tuşa basılmışsa
@@ -361,7 +361,7 @@ Partial Public Class afaturaEkle
 
     End Sub
 
-    Private Sub S_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub S_KeyPress(sender As Object, e As KeyPressEventArgs) Handles S.KeyPress
         If Not Char.IsDigit(e.KeyChar) And Not e.KeyChar = ControlChars.Back Then
             ' Geçersiz bir tuşa basılmışsa
             e.Handled = True
@@ -488,11 +488,11 @@ Partial Public Class afaturaEkle
         BTevkifat.Text = CSng(BTevkifat.Text).ToString("N2")
     End Sub
 
-    Private Sub P_TextChanged(sender As Object, e As EventArgs)
+    Private Sub P_TextChanged(sender As Object, e As EventArgs) Handles P.TextChanged
 
     End Sub
 
-    Private Sub PT_TextChanged(sender As Object, e As EventArgs)
+    Private Sub PT_TextChanged(sender As Object, e As EventArgs) Handles PT.TextChanged
 
         ' Empty text becomes 0 first, because CSng cannot read an empty string. Each assignment
         ' re-enters this handler until the text is already in N2 form.
@@ -533,6 +533,251 @@ Partial Public Class afaturaEkle
             ' Geçersiz bir tuşa basılmışsa
             e.Handled = True
         End If
+    End Sub
+
+    Private Sub PT_KeyPress(sender As Object, e As KeyPressEventArgs) Handles PT.KeyPress
+        If Not Char.IsDigit(e.KeyChar) And Not e.KeyChar = ControlChars.Back Then
+            e.Handled = True
+        End If
+    End Sub
+
+    Private Sub ST_KeyPress(sender As Object, e As KeyPressEventArgs) Handles ST.KeyPress
+        If Not Char.IsDigit(e.KeyChar) And Not e.KeyChar = ControlChars.Back Then
+            e.Handled = True
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Only the two-character rates 00, 01, 08 and 18 are accepted; anything else goes back to "00".
+    ''' </summary>
+    Private Sub HKdvOranı_Leave(sender As Object, e As EventArgs) Handles HKdvOranı.Leave
+        If HKdvOranı.Text = "00" Or HKdvOranı.Text = "01" Or HKdvOranı.Text = "08" Or HKdvOranı.Text = "18" Then
+            Exit Sub
+        End If
+        MsgBox("Yanlış Kdv Oranı yazdınız. (Örn. 00 veya 01 veya 08 veya 18 olmalıdır.)")
+        HKdvOranı.Text = "00"
+        HKdvOranı.Select()
+    End Sub
+
+    Private Sub BAçıklama1_KeyDown(sender As Object, e As KeyEventArgs) Handles BAçıklama1.KeyDown
+        If e.KeyValue = 13 Then
+            BAçıklama2.Select()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' I is the invoice discount in percent of the subtotal; IT gets the amount, e.g. 10 of 1.000,00
+    ''' gives 100,00.
+    ''' </summary>
+    Private Sub I_TextChanged(sender As Object, e As EventArgs) Handles I.TextChanged
+        If BToplam.Text = "" Or I.Text = "" Then
+            I.Text = 0
+            I.SelectAll()
+            Exit Sub
+        End If
+        If I.Text > 100 Then
+            I.Text = 0
+            I.SelectAll()
+        End If
+        IT.Text = BToplam.Text / 100 * I.Text
+        IT.Text = CSng(IT.Text).ToString("N2")
+    End Sub
+
+    Private Sub I_KeyDown(sender As Object, e As KeyEventArgs) Handles I.KeyDown
+        If e.KeyValue = 13 Then
+            IT.Select()
+        End If
+    End Sub
+
+    Private Sub I_Leave(sender As Object, e As EventArgs) Handles I.Leave
+    End Sub
+
+    Private Sub I_MouseClick(sender As Object, e As MouseEventArgs) Handles I.MouseClick
+        I.SelectAll()
+    End Sub
+
+    Private Sub IT_KeyDown(sender As Object, e As KeyEventArgs) Handles IT.KeyDown
+        If e.KeyValue = Keys.Enter Then
+            BAçıklama1.Select()
+        End If
+    End Sub
+
+    Private Sub IT_KeyPress(sender As Object, e As KeyPressEventArgs) Handles IT.KeyPress
+        If Not Char.IsDigit(e.KeyChar) And e.KeyChar <> ChrW(8) And e.KeyChar <> ChrW(44) Then
+            e.Handled = True
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The invoice discount is the line discounts (KISKTUTAR) plus IT; Bİskonto_TextChanged then
+    ''' rebuilds net, VAT and grand total from the saved lines.
+    ''' </summary>
+    Private Sub IT_Leave(sender As Object, e As EventArgs) Handles IT.Leave
+        If BToplam.Text = "" Or BToplam.Text = "0" Then
+            MsgBox("Toplam Sıfır Olamaz")
+            IT.Text = "0"
+            Exit Sub
+        End If
+        If IT.Text = "" Then
+            IT.Text = 0
+        End If
+        IT.Text = CSng(IT.Text).ToString("N2")
+        Dim d As Double = KISKTUTAR.Text
+        Dim t As Double = IT.Text
+        Bİskonto.Text = d + t
+    End Sub
+
+    Private Sub IT_MouseClick(sender As Object, e As MouseEventArgs) Handles IT.MouseClick
+        IT.SelectAll()
+    End Sub
+
+    Private Sub IT_TextChanged(sender As Object, e As EventArgs) Handles IT.TextChanged
+    End Sub
+
+    Private Sub BStopaj_KeyDown(sender As Object, e As KeyEventArgs) Handles BStopaj.KeyDown
+        If e.KeyValue = 13 Then
+            BYekün.Select()
+        End If
+    End Sub
+
+    Private Sub BStopaj_KeyPress(sender As Object, e As KeyPressEventArgs) Handles BStopaj.KeyPress
+        If (Not Char.IsDigit(e.KeyChar)) And Not e.KeyChar = ControlChars.Back And Not e.KeyChar = ","c Then
+            e.Handled = True
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The withholding (stopaj) comes off the grand total: net + VAT - tevkifat - stopaj, e.g. net
+    ''' 1000, VAT 180, tevkifat 0 and stopaj 50 give 1130.
+    ''' </summary>
+    Private Sub BStopaj_Leave(sender As Object, e As EventArgs) Handles BStopaj.Leave
+        If BToplam.Text = "" Then
+            BStopaj.Text = 0
+        Else
+            If BStopaj.Text = "" Then
+                BStopaj.Text = 0
+            Else
+                Dim ilk As Double = BStopaj.Text
+                If BTevkifat.Text = "" Then BTevkifat.Text = 0
+                Dim tevkifatt As Double = BTevkifat.Text
+                Dim net As Double = BNetToplam.Text
+                Dim kdv As Double = BKDV.Text
+                BYekün.Text = net + kdv - tevkifatt - ilk
+            End If
+            BStopaj.Text = CSng(BStopaj.Text).ToString("N2")
+        End If
+    End Sub
+
+    Private Sub BStopaj_MouseClick(sender As Object, e As MouseEventArgs) Handles BStopaj.MouseClick
+        BStopaj.SelectAll()
+    End Sub
+
+    Private Sub BStopaj_TextChanged(sender As Object, e As EventArgs) Handles BStopaj.TextChanged
+    End Sub
+
+    ''' <summary>
+    ''' The due date is today plus the payment days of the account; empty or 0 means today.
+    ''' </summary>
+    Private Sub BVadeGün_TextChanged(sender As Object, e As EventArgs) Handles BVadeGün.TextChanged
+        If BVadeGün.Text = "" Or BVadeGün.Text = "0" Then
+            BVadeTarihi.Text = Today
+        Else
+            Dim vade As Integer = BVadeGün.Text
+            BVadeTarihi.Text = DateAdd(DateInterval.Day, vade, Date.Now.Date)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Otomatik No: the next purchase invoice number, the highest BBelgeNo plus one in five digits.
+    ''' </summary>
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Dim baglanti As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
+        Dim KOMUT As New OleDbDataAdapter("select max (BBelgeNo) from AFATURAB ", baglanti)
+        Dim Tablo As New DataTable
+        baglanti.Open()
+        KOMUT.Fill(Tablo)
+        baglanti.Close()
+        If IsDBNull(Tablo.Rows(0).ItemArray(0)) Then
+            BBelgeNo.Text = "00001"
+        Else
+            Dim sonno As Integer = Tablo.Rows(0).ItemArray(0).ToString
+            BBelgeNo.Text = Format(sonno + 1, "00000")
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The sale prices of the stock (Fiyat1 to Fiyat3) are shown locked; Kilit Aç opens them for
+    ''' editing and Fiyat Değiştir writes them to the STOK card and locks them again.
+    ''' </summary>
+    Private Sub KilitAc_Click(sender As Object, e As EventArgs) Handles KilitAc.Click
+        Fiyat1.ReadOnly = False
+        Fiyat2.ReadOnly = False
+        Fiyat3.ReadOnly = False
+        Fiyat1.Select()
+    End Sub
+
+    Private Sub FiyatDeg_Click(sender As Object, e As EventArgs) Handles FiyatDeg.Click
+        Dim baglanti As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
+        Dim komut As New OleDbCommand
+        baglanti.Open()
+        komut.Connection = baglanti
+        komut.CommandText = "UPDATE STOK SET [Fiyat1]=?, [Fiyat2]=?, [Fiyat3]=? where StokKodu=?"
+        komut.Parameters.AddWithValue("?", Fiyat1.Text)
+        komut.Parameters.AddWithValue("?", Fiyat2.Text)
+        komut.Parameters.AddWithValue("?", Fiyat3.Text)
+        komut.Parameters.AddWithValue("?", HStokKodu.Text)
+        komut.ExecuteNonQuery()
+        baglanti.Close()
+        Fiyat1.ReadOnly = True
+        Fiyat2.ReadOnly = True
+        Fiyat3.ReadOnly = True
+        MsgBox("Fiyatlar değiştirildi.")
+    End Sub
+
+    Private Sub Fiyat1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Fiyat1.KeyPress, Fiyat2.KeyPress, Fiyat3.KeyPress
+        If Not Char.IsDigit(e.KeyChar) And Not e.KeyChar = Chr(8) And Not e.KeyChar = "," Then
+            e.Handled = True
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' An emptied price becomes "0"; any other is shown to four decimals, e.g. "12,5" as "12,5000".
+    ''' </summary>
+    Private Sub Fiyat1_Leave(sender As Object, e As EventArgs) Handles Fiyat1.Leave, Fiyat2.Leave, Fiyat3.Leave
+        Dim kutu As TextBox = sender
+        If kutu.Text = "" Then
+            kutu.Text = "0"
+        End If
+        If kutu.Text = "0" Then Exit Sub
+        kutu.Text = CSng(kutu.Text).ToString("N4")
+    End Sub
+
+    Private Sub Fiyat1_MouseClick(sender As Object, e As MouseEventArgs) Handles Fiyat1.MouseClick, Fiyat2.MouseClick, Fiyat3.MouseClick
+        CType(sender, TextBox).SelectAll()
+    End Sub
+
+    Private Sub Fiyat1_TextChanged(sender As Object, e As EventArgs) Handles Fiyat1.TextChanged, Fiyat2.TextChanged, Fiyat3.TextChanged
+    End Sub
+
+    Private Sub BAçıklama_TextChanged(sender As Object, e As EventArgs) Handles BAçıklama.TextChanged
+    End Sub
+
+    Private Sub HBirim_TextChanged(sender As Object, e As EventArgs) Handles HBirim.TextChanged
+    End Sub
+
+    Private Sub HStokAdı_TextChanged(sender As Object, e As EventArgs) Handles HStokAdı.TextChanged
+    End Sub
+
+    Private Sub HStokKodu_TextChanged(sender As Object, e As EventArgs) Handles HStokKodu.TextChanged
+    End Sub
+
+    Private Sub BPartNo_SelectedIndexChanged(sender As Object, e As EventArgs) Handles BPartNo.SelectedIndexChanged
+    End Sub
+
+    Private Sub ÖzelKod1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ÖzelKod1.SelectedIndexChanged
+    End Sub
+
+    Private Sub Label51_Click(sender As Object, e As EventArgs) Handles Label51.Click
     End Sub
 
 End Class
