@@ -5,7 +5,76 @@ Partial Public Class AfaturaDegistir
 
     Private d As Integer
 
-    Private Sub BCariKodu_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    ''' <summary>
+    ''' Loads the purchase invoice named in BBelgeNo (set by the list before Show): the header from
+    ''' AFATURAB by column position, the lines from AFATURAH, and the VAT per rate from the lines.
+    ''' </summary>
+    Private Sub AFatura_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim baglanti As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
+        Dim adaptor As New OleDbDataAdapter("select * from AFATURAB where BBelgeNo=? ", baglanti)
+        adaptor.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
+        baglanti.Open()
+        Dim table As New DataTable
+        adaptor.Fill(table)
+        baglanti.Close()
+        If table.Rows.Count = 0 Then
+            MsgBox(BBelgeNo.Text & " Nolu fatura bulunamadı.")
+            Exit Sub
+        End If
+        BÖdeme.Text = table.Rows(0).ItemArray(1).ToString
+        BAçıklama.Text = table.Rows(0).ItemArray(2).ToString
+        ' Assigning BCariKodu runs its TextChanged lookup, which fills title, address and tax fields.
+        BCariKodu.Text = table.Rows(0).ItemArray(3).ToString
+        BÜnvan1.Text = table.Rows(0).ItemArray(4).ToString
+        BAy.Text = table.Rows(0).ItemArray(5).ToString
+        BGün.Text = table.Rows(0).ItemArray(6).ToString
+        BToplam.Text = table.Rows(0).ItemArray(7).ToString
+        BKDV.Text = table.Rows(0).ItemArray(8).ToString
+        ' BYekün's TextChanged formats it and writes the amount in words into yyekün.
+        BYekün.Text = table.Rows(0).ItemArray(9).ToString
+        BAçıklama1.Text = table.Rows(0).ItemArray(10).ToString
+        BAçıklama2.Text = table.Rows(0).ItemArray(11).ToString
+        Bİskonto.Text = table.Rows(0).ItemArray(13).ToString
+        BNetToplam.Text = table.Rows(0).ItemArray(14).ToString
+        TVar.Text = table.Rows(0).ItemArray(15).ToString
+        BTevkifat.Text = table.Rows(0).ItemArray(16).ToString
+        P.Text = table.Rows(0).ItemArray(17).ToString
+        PT.Text = table.Rows(0).ItemArray(18).ToString
+        S.Text = table.Rows(0).ItemArray(19).ToString
+        ST.Text = table.Rows(0).ItemArray(20).ToString
+
+        Dim adaptordg1 As New OleDbDataAdapter("select * from AFATURAH where HBelgeNo=?", baglanti)
+        adaptordg1.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
+        baglanti.Open()
+        Dim tabledg1 As New DataTable
+        adaptordg1.Fill(tabledg1)
+        dg1.DataSource = tabledg1
+        baglanti.Close()
+        ' SatırSayısı holds the line count.
+        SatırSayısı.Text = tabledg1.Rows.Count
+        BYıl.Text = Today.Year
+        BSaat.Text = Format(Now.Hour, "00") & ":" & Format(Now.Minute, "00")
+
+        ' VAT per rate code: the line amounts at '01', '08' and '18' times the rate.
+        Dim oranlar() As String = {"01", "08", "18"}
+        Dim kutular() As TextBox = {BKdv1, BKdv8, BKdv18}
+        For k As Integer = 0 To 2
+            Dim adaptork As New OleDbDataAdapter("SELECT SUM (HTutar) FROM AFATURAH where HBelgeNo=? and HKDVOranı=? ", baglanti)
+            adaptork.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
+            adaptork.SelectCommand.Parameters.AddWithValue("?", oranlar(k))
+            baglanti.Open()
+            Dim tablek As New DataTable
+            adaptork.Fill(tablek)
+            baglanti.Close()
+            Dim kdv As Double = 0
+            If tablek.Rows(0).ItemArray(0).ToString <> "" Then
+                kdv = CDbl(tablek.Rows(0).ItemArray(0).ToString) * CInt(oranlar(k)) / 100
+            End If
+            kutular(k).Text = CSng(kdv).ToString("N2")
+        Next
+    End Sub
+
+    Private Sub BCariKodu_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BCariKodu.TextChanged
         ' Jet 4.0 is a 32-bit-only provider, so the process must run as 32-bit. The relative
         ' DATA.mdb is resolved against the current working directory.
         Dim bak1 As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
@@ -44,7 +113,7 @@ Partial Public Class AfaturaDegistir
         End If
     End Sub
 
-    Private Sub BYekün_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BYekün_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BYekün.TextChanged
         ' Reformatting first fixes the character positions that the Mid calls below rely on. When
         ' this runs as the TextChanged handler, this write raises the event again, but that pass
         ' finds the text already in N2 form and sets the same value, so it does not repeat.
@@ -61,19 +130,19 @@ Partial Public Class AfaturaDegistir
         If dd < 10 And dd > 0 Then
             dTLxxxx = Mid(dd, 1, 1)
         End If
-        If dd < 100 And dd > 9 Then
+        If dd < 100 And dd >= 10 Then
             dTLxxxx = Mid(dd, 1, 2)
         End If
-        If dd < 1000 And dd > 99 Then
+        If dd < 1000 And dd >= 100 Then
             dTLxxxx = Mid(dd, 1, 3)
         End If
-        If dd < 10000 And dd > 999 Then
+        If dd < 10000 And dd >= 1000 Then
             ' Mid positions assume the N2 layout with one-character group and decimal separators.
             ' For example, "1.234,56" gives "1" & "234" = "1234" lira here and Mid(dd, 7, 2) =
             ' "56" kuruş below.
             dTLxxxx = Mid(dd, 1, 1) & Mid(dd, 3, 3)
         End If
-        If dd < 100000 And dd > 9999 Then
+        If dd < 100000 And dd >= 10000 Then
             ' "12.345,67" gives "12" & "345" = "12345". Amounts of 100000 and above, or below
             ' zero, match no branch, so both parts stay "0".
             dTLxxxx = Mid(dd, 1, 2) & Mid(dd, 4, 3)
@@ -89,23 +158,23 @@ Partial Public Class AfaturaDegistir
         If dd < 10 And dd > 0 Then
             dKRxxxx = Mid(dd, 3, 2)
         End If
-        If dd < 100 And dd > 9 Then
+        If dd < 100 And dd >= 10 Then
             dKRxxxx = Mid(dd, 4, 2)
         End If
-        If dd < 1000 And dd > 99 Then
+        If dd < 1000 And dd >= 100 Then
             dKRxxxx = Mid(dd, 5, 2)
         End If
-        If dd < 10000 And dd > 999 Then
+        If dd < 10000 And dd >= 1000 Then
             dKRxxxx = Mid(dd, 7, 2)
         End If
-        If dd < 100000 And dd > 9999 Then
+        If dd < 100000 And dd >= 10000 Then
             dKRxxxx = Mid(dd, 8, 2)
         End If
         ' Both parts are passed to çevir as digit strings, then joined with "TL " and "Kr".
         yyekün.Text = AFisDegistir.çevir(dTLxxxx) & "TL " & AFisDegistir.çevir(dKRxxxx) & "Kr"
     End Sub
 
-    Private Sub EKLE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EKLE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EKLE.Click
         SatırSayısı.Text = 0
         If SatırSayısı.Text >= 20 Then
             MsgBox("Belge En fazla 20 Satırdan Oluşabilir") : HStokKodu.Select()
@@ -149,7 +218,7 @@ Partial Public Class AfaturaDegistir
                         komut.Connection = bak
 
                         If EKLE.Text = "+ EKLE" Then
-                            komut.CommandText = "insert into AFATURAH ( [HBelgeNo], [HStokKodu], [HStokAdı], [HKdvOranı], [HBirim], [HMiktar], [HFiyat], [HTutar],[HkdvliTutar],[HSatırNo],[Hİsk1],[Hİsk2],[Hİsk3],[HİskTutar]) VALUES (?,?,?,?,?,?,?,?,?,?)"
+                            komut.CommandText = "insert into AFATURAH ( [HBelgeNo], [HStokKodu], [HStokAdı], [HKdvOranı], [HBirim], [HMiktar], [HFiyat], [HTutar],[HkdvliTutar],[HSatırNo],[Hİsk1],[Hİsk2],[Hİsk3],[HİskTutar]) VALUES (?,?,?,?,?,?,?,?,?,?,'0','0','0','0')"
                             komut.Parameters.AddWithValue("@HBelgeNo", BBelgeNo.Text)
                             komut.Parameters.AddWithValue("@HStokKodu", HStokKodu.Text)
                             komut.Parameters.AddWithValue("@HStokAdi", HStokAdı.Text)
@@ -362,7 +431,7 @@ Partial Public Class AfaturaDegistir
         End If
     End Sub
 
-    Private Sub P_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub P_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles P.TextChanged
     End Sub
 
 End Class

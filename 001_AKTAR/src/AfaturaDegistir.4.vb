@@ -7,7 +7,7 @@ Partial Public Class AfaturaDegistir
     ''' Deletes the selected invoice line and its stock movement, after two confirmations. It then
     ''' reloads the grid, recomputes totals and VAT, and rewrites the ledger and the header.
     ''' </summary>
-    Private Sub SİL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SİL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SİL.Click
         Dim Sonuc As Microsoft.VisualBasic.MsgBoxResult
         Sonuc = MsgBox("Satır SİLME işlemi yapılsınmı?", MsgBoxStyle.YesNo)
         If Sonuc = MsgBoxResult.No Then
@@ -191,19 +191,19 @@ Partial Public Class AfaturaDegistir
         HStokKodu.Select()
     End Sub
 
-    Private Sub HMiktar_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub HMiktar_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles HMiktar.KeyDown
         If e.KeyValue = Keys.Enter Then
             HFiyat.Select()
         End If
     End Sub
 
-    Private Sub HMiktar_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub HMiktar_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles HMiktar.KeyPress
         ' Only digits, backspace and comma get through. Comma is the decimal separator, and minus
         ' signs and periods are rejected.
         If Not Char.IsDigit(e.KeyChar) And e.KeyChar <> ControlChars.Back And e.KeyChar <> "," Then e.Handled = True
     End Sub
 
-    Private Sub HMiktar_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub HMiktar_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles HMiktar.Leave
 
         ' The amount is recomputed only for a non-zero quantity. Example: 3 × 12,5 gives 37,50.
         If HMiktar.Text = 0 Then
@@ -215,11 +215,11 @@ Partial Public Class AfaturaDegistir
 
     End Sub
 
-    Private Sub HMiktar_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub HMiktar_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles HMiktar.MouseClick
         HMiktar.SelectAll()
     End Sub
 
-    Private Sub HMiktar_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HMiktar_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HMiktar.TextChanged
         ' An empty box becomes "0" so the implicit numeric conversions in the Leave handlers never
         ' see "".
         If HMiktar.Text = "" Then
@@ -227,7 +227,7 @@ Partial Public Class AfaturaDegistir
             HMiktar.SelectAll()
         End If
     End Sub
-    Private Sub HFiyat_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub HFiyat_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles HFiyat.KeyDown
         If e.KeyValue = Keys.Enter Then
             HTutar.Select()
         End If
@@ -243,11 +243,11 @@ Partial Public Class AfaturaDegistir
         End If
     End Sub
 
-    Private Sub HFiyat_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub HFiyat_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles HFiyat.KeyPress
         If Not Char.IsDigit(e.KeyChar) And e.KeyChar <> ControlChars.Back And e.KeyChar <> "," Then e.Handled = True
     End Sub
 
-    Private Sub HFiyat_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub HFiyat_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles HFiyat.Leave
 
         If HFiyat.Text = "0" Then
             Exit Sub
@@ -258,11 +258,11 @@ Partial Public Class AfaturaDegistir
         HTutar.Text = CSng(HTutar.Text).ToString("N2")
     End Sub
 
-    Private Sub HFiyat_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub HFiyat_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles HFiyat.MouseClick
         HFiyat.SelectAll()
     End Sub
 
-    Private Sub HFiyat_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HFiyat_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HFiyat.TextChanged
         ' A lone comma is also reset, since it cannot convert to a number.
         If HFiyat.Text = "" Or HFiyat.Text = "," Then
             HFiyat.Text = "0"
@@ -270,7 +270,7 @@ Partial Public Class AfaturaDegistir
         End If
     End Sub
 
-    Private Sub HTutar_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub HTutar_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles HTutar.KeyDown
         If e.KeyValue = Keys.Enter Then
             EKLE.Select()
         End If
@@ -286,7 +286,7 @@ Partial Public Class AfaturaDegistir
         End If
     End Sub
 
-    Private Sub HTutar_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub HTutar_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles HTutar.KeyPress
         If Not Char.IsDigit(e.KeyChar) And e.KeyChar <> ControlChars.Back And e.KeyChar <> "," Then e.Handled = True
     End Sub
 
@@ -295,7 +295,7 @@ Partial Public Class AfaturaDegistir
     ''' price is derived from the amount, for example 37,50 / 3 gives 12,5000. With quantity "0" the
     ''' price is left as it is.
     ''' </summary>
-    Private Sub HTutar_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub HTutar_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles HTutar.Leave
         Dim snc As String = HMiktar.Text * HFiyat.Text
 
         snc = CSng(snc).ToString("N2")
@@ -310,11 +310,11 @@ Partial Public Class AfaturaDegistir
         HTutar.Text = CSng(HTutar.Text).ToString("N2")
     End Sub
 
-    Private Sub HTutar_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub HTutar_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles HTutar.MouseClick
         HTutar.SelectAll()
     End Sub
 
-    Private Sub HTutar_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HTutar_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HTutar.TextChanged
         If HTutar.Text = "" Then
             HTutar.Text = "0"
             HTutar.SelectAll()
@@ -325,7 +325,7 @@ Partial Public Class AfaturaDegistir
     ''' Fixed column indexes follow the column order of "select * from AFATURAH". Column 9 supplies
     ''' the line number that SİL deletes by.
     ''' </summary>
-    Private Sub dg1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dg1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dg1.CellContentClick
 
         HStokKodu.Text = dg1.Item(1, e.RowIndex).Value
         HStokAdı.Text = dg1.Item(2, e.RowIndex).Value
@@ -343,7 +343,7 @@ Partial Public Class AfaturaDegistir
 
     End Sub
 
-    Private Sub DEĞİŞTİR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DEĞİŞTİR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DEĞİŞTİR.Click
         Dim Sonuc As Microsoft.VisualBasic.MsgBoxResult
         Sonuc = MsgBox("Belge DEĞİŞTİRME yapılsınmı mı?", MsgBoxStyle.YesNo)
         If Sonuc = MsgBoxResult.No Then
@@ -394,7 +394,7 @@ Partial Public Class AfaturaDegistir
         AFaturaListe.Show()
     End Sub
 
-    Private Sub ODEME_KAYDET_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ODEME_KAYDET_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ODEME_KAYDET.Click
         Dim Sonuc As Microsoft.VisualBasic.MsgBoxResult
         Sonuc = MsgBox("Ödeme Şekli KAYDETME işlemi yapılsınmı?", MsgBoxStyle.YesNo)
         If Sonuc = MsgBoxResult.No Then
