@@ -37,7 +37,7 @@ Partial Public Class afaturaEkle
             Exit Sub
         End If
 
-        If HTutar.Text = "0" Then
+        If CDbl(HTutar.Text) = 0 Then
             MsgBox("Dikkat.Hareket Satırındaki TUTAR sıfır olamaz.")
             HStokKodu.Select()
             Exit Sub

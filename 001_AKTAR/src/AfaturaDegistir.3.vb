@@ -201,7 +201,7 @@ Partial Public Class AfaturaDegistir
                     ' document number. Only the first failure is reported.
                     If BCariKodu.Text = "" Then
                         MsgBox("Cari Kodu Seçiniz.") : BCariKodu.Select()
-                    ElseIf HTutar.Text = "0" Then
+                    ElseIf CDbl(HTutar.Text) = 0 Then
                         MsgBox("Dikkat.Hareket Satırındaki TUTAR sıfır olamaz.") : HStokKodu.Select()
                     ElseIf BBelgeNo.Text = "0" Or BBelgeNo.Text = "" Then
                         MsgBox("Dikkat.Belge numarasını kontrol ediniz.") : HStokKodu.Select()
