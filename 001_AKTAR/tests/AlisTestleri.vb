@@ -1,0 +1,386 @@
+Imports System.IO
+Imports System.Reflection
+Imports AKTAR.My
+
+''' Purchase invoices (afaturaEkle, AfaturaDegistir, AFaturaListe) and purchase receipts (AFisEkle,
+''' AFisDegistir, AFisListe), driven through the forms the "Alış Faturası" / "Alış Fişi" menus open.
+Public Class AlisTestleri
+
+    ' ---- helpers: the key, leave and grid events a user's action raises, through the controls' own
+    ' On... methods, so the program's Handles clauses receive them.
+    Private Shared Sub Olay(c As Object, ad As String, arg As EventArgs)
+        Dim t = c.GetType()
+        Dim m As MethodInfo = Nothing
+        While m Is Nothing
+            m = t.GetMethod(ad, BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.DeclaredOnly)
+            t = t.BaseType
+        End While
+        m.Invoke(c, {arg})
+    End Sub
+    Private Shared Sub Yaz(c As Control, metin As String, Optional enter As Boolean = False)
+        c.Text = metin
+        If enter Then Olay(c, "OnKeyDown", New KeyEventArgs(Keys.Enter)) Else Olay(c, "OnLeave", EventArgs.Empty)
+    End Sub
+    Private Shared Sub CiftTikla(g As DataGridView, kod As String)
+        Dim satir = g.Rows.Cast(Of DataGridViewRow)().First(Function(r) Convert.ToString(r.Cells(0).Value) = kod).Index
+        Olay(g, "OnCellDoubleClick", New DataGridViewCellEventArgs(0, satir))
+    End Sub
+    Private Shared Function Deger(sql As String, ParamArray p() As Object) As Object
+        Return Ortam.Sorgu(sql, p).Rows(0)(0)
+    End Function
+
+    Private Shared Sub Veri()
+        Ortam.Sorgu("insert into CARI (CariKodu, İsim1, İsim2, Adres1, İlçe, İl, VergiDairesi, VergiNumarası, UygulanacakFiyat, İlgili4) values ('T001','TEDARİKÇİ A.Ş.','','Cad. 1','Merkez','Ankara','Çankaya','1234567890','Fiyat4','30')")
+        Ortam.Sorgu("insert into STOK values ('S001','G1','GRUP','KALEM','ADET','18','HARİÇ',10,12,15,5,'8690000000011')")
+        Ortam.Sorgu("insert into STOK values ('S002','G1','GRUP','DEFTER','ADET','08','HARİÇ',20,22,25,8,'8690000000028')")
+        Ortam.Sorgu("insert into OZELKOD_FATURA values ('01','PROJE-A')")
+        Ortam.Sorgu("insert into OZELKOD_FATURA values ('02','PROJE-B')")
+    End Sub
+
+    ''' A new purchase invoice as the list's EKLE opens it. Its Load keeps its licence check: on this
+    ''' machine it shows "Lisans hatası" and closes the form; the test refuses that one close (and only
+    ''' the close that follows the licence message) to get behind the check, as the tests get behind
+    ''' Login's.
+    Private Shared Function YeniFatura() As AKTAR.afaturaEkle
+        Dim f = MyProject.Forms.afaturaEkle
+        AddHandler f.FormClosing, Sub(s, e) If Ortam.Mesajlar.Count > 0 AndAlso Ortam.Mesajlar.Last().StartsWith("Lisans hatası") Then e.Cancel = True
+        Dim liste = MyProject.Forms.AFaturaListe
+        liste.Show()
+        liste.EKLE.PerformClick()
+        Return f
+    End Function
+
+    ''' Typed entry: the account and the stocks by code and Enter, quantity and price by leaving the
+    ''' boxes, two lines (10 × 5 at 18 % and 5 × 7,5 at 8 %).
+    Private Shared Sub Satirlar(cari As TextBox, stok As TextBox, miktar As TextBox, fiyat As TextBox, ekle As Button)
+        Yaz(cari, "T001", True)
+        For Each s In {({"S001", "10", "5"}), ({"S002", "5", "7,5"})}
+            Yaz(stok, s(0), True)
+            Yaz(miktar, s(1))
+            Yaz(fiyat, s(2))
+            ekle.PerformClick()
+        Next
+    End Sub
+    Private Shared Sub Satirlar(f As AKTAR.afaturaEkle)
+        Satirlar(f.BCariKodu, f.HStokKodu, f.HMiktar, f.HFiyat, f.EKLE)
+    End Sub
+    Private Shared Sub Satirlar(f As AKTAR.AFisEkle)
+        Satirlar(f.BCariKodu, f.HStokKodu, f.HMiktar, f.HFiyat, f.EKLE)
+    End Sub
+
+    Private Shared Function YeniFis() As AKTAR.AFisEkle
+        MyProject.Forms.AFisListe.Show()
+        MyProject.Forms.AFisListe.EKLE.PerformClick()
+        Return MyProject.Forms.AFisEkle
+    End Function
+
+    Private Shared Function KayitliFatura() As AKTAR.AfaturaDegistir
+        Dim f = YeniFatura()
+        Satirlar(f)
+        f.BVadeGün.Text = "0"
+        f.BÖdeme.Text = "CARİ HESABA"
+        f.KAYDET.PerformClick()
+        CiftTikla(MyProject.Forms.AFaturaListe.dgafaturalist, "00001")
+        Return MyProject.Forms.AfaturaDegistir
+    End Function
+
+    Private Shared Function KayitliFis(odeme As String) As AKTAR.AFisEkle
+        Dim f = YeniFis()
+        Yaz(f.BBelgeNo, "00007", True)
+        Satirlar(f)
+        f.BÖdeme.Text = odeme
+        f.KAYDET.PerformClick()
+        Return f
+    End Function
+
+    ' ---- jobs
+
+    <Fact>
+    Public Sub Alis_faturasi_secicilerle_iki_satir_kaydedilir_ve_listede_gorunur()
+        Ortam.Calis(Sub()
+                        Veri()
+                        Dim f = YeniFatura()
+                        Assert.Contains("Lisans hatası : Lisans dosyası bulunamadı.", Ortam.Mesajlar)
+                        Assert.Equal("00001", f.BBelgeNo.Text)
+                        Ortam.Diyalog = Sub(d)
+                                            Dim g = CType(d, AKTAR.FCariWin).dgcari
+                                            Dim satir = g.Rows.Cast(Of DataGridViewRow)().First(Function(r) Convert.ToString(r.Cells(0).Value) = "T001").Index
+                                            Olay(g, "OnCellMouseDoubleClick", New DataGridViewCellMouseEventArgs(0, satir, 1, 1, New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0)))
+                                        End Sub
+                        f.BCariKodu_Bul.PerformClick()
+                        Assert.Equal("TEDARİKÇİ A.Ş.", f.BÜnvan1.Text)
+                        Assert.Equal(Today.AddDays(30), CDate(f.BVadeTarihi.Text))
+                        For Each s In {({"S001", "10", "5"}), ({"S002", "5", "7,5"})}
+                            f.HStokKodu_Bul.PerformClick()
+                            CiftTikla(MyProject.Forms.FStokWİn.dgstok, s(0))
+                            Yaz(f.HMiktar, s(1))
+                            Yaz(f.HFiyat, s(2))
+                            f.EKLE.PerformClick()
+                        Next
+                        Assert.Equal(2, f.dg1.Rows.Count)
+                        Assert.Equal({"87,50", "12,00", "99,50", "9,00", "3,00", "DoksanDokuzTLElliKr"},
+                                     {f.BToplam.Text, f.BKDV.Text, f.BYekün.Text, f.BKdv18.Text, f.BKdv8.Text, f.yyekün.Text})
+                        f.ÖzelKod1.SelectedIndex = 1
+                        f.BÖdeme.Text = "NAKİT"
+                        f.KAYDET.PerformClick()
+
+                        Dim b = Ortam.Sorgu("select BTipi, BCariKodu, BToplam, BKDV, BYekün, BAçıklama2 from AFATURAB where BBelgeNo='00001'").Rows(0)
+                        Assert.Equal({"NAKİT", "T001", "87.5", "12", "99.5", "PROJE-B"}, b.ItemArray.Select(Function(x) Convert.ToString(x, Globalization.CultureInfo.InvariantCulture)).ToArray())
+                        Assert.Equal(2L, Deger("select count(*) from AFATURAH where HBelgeNo='00001'"))
+                        Assert.Equal(15.0, Deger("select sum(Giren) from FIS_STOK where BelgeTürü='AFATURA' and BelgeNo='00001'"))
+                        ' the supplier is credited with the total and, paid in cash, debited with it
+                        Assert.Equal(99.5, Deger("select sum(Alacak) from FIS_CARI where CariKodu='T001' and BelgeNo='00001'"))
+                        Assert.Equal(99.5, Deger("select sum(Borç) from FIS_CARI where CariKodu='T001' and BelgeNo='00001'"))
+                        Assert.Equal(Today.AddDays(30), CDate(Deger("select Vade from FIS_CARI where Alacak>0")))
+                        ' the purchase price (Fiyat4) of each stock becomes the line's price
+                        Assert.Equal(7.5, Deger("select Fiyat4 from STOK where StokKodu='S002'"))
+                        Dim liste = MyProject.Forms.AFaturaListe
+                        Assert.True(liste.Visible)
+                        Assert.Equal("1", liste.KayıtSayısı.Text)
+                        Assert.Equal("00001", liste.dgafaturalist(0, 0).Value)
+                        Assert.True(f.IsDisposed)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Alis_faturasi_listeden_acilir_satiri_degisir_silinir_odemesi_degisir()
+        Ortam.Calis(Sub()
+                        Veri()
+                        Dim d = KayitliFatura()
+                        Assert.Equal({"00001", "TEDARİKÇİ A.Ş.", "99,50", "DoksanDokuzTL ElliKr", "9,00"}, {d.BBelgeNo.Text, d.BÜnvan1.Text, d.BYekün.Text, d.yyekün.Text, d.BKdv18.Text})
+                        Assert.Equal(2, d.dg1.Rows.Count)
+                        ' change the second line's quantity from 5 to 6
+                        Olay(d.dg1, "OnCellContentClick", New DataGridViewCellEventArgs(1, 1))
+                        Assert.Equal("= DEĞİŞTİR", d.EKLE.Text)
+                        Yaz(d.HMiktar, "6")
+                        d.EKLE.PerformClick()
+                        Assert.Equal("107,60", d.BYekün.Text)
+                        Assert.Equal(107.6, Deger("select BYekün from AFATURAB"))
+                        Assert.Equal(107.6, Deger("select Alacak from FIS_CARI where BelgeNo='00001'"))
+                        Assert.Equal(6.0, Deger("select Giren from FIS_STOK where StokKodu='S002'"))
+                        ' delete the first line
+                        Olay(d.dg1, "OnCellContentClick", New DataGridViewCellEventArgs(1, 0))
+                        d.SİL.PerformClick()
+                        Assert.Equal(1, d.dg1.Rows.Count)
+                        Assert.Equal(0L, Deger("select count(*) from FIS_STOK where StokKodu='S001'"))
+                        Assert.Equal(48.6, Deger("select BYekün from AFATURAB"))
+                        ' cash payment replaces the ledger rows: supplier settled, KASA credited
+                        d.BÖdeme.Text = "NAKİT"
+                        d.ODEME_KAYDET.PerformClick()
+                        Assert.Equal(3L, Deger("select count(*) from FIS_CARI where BelgeNo='00001'"))
+                        Assert.Equal(0.0, Deger("select sum(Alacak)-sum(Borç) from FIS_CARI where CariKodu='T001'"))
+                        Assert.Equal(48.6, Deger("select Alacak from FIS_CARI where CariKodu='00000'"))
+                        Assert.Equal("NAKİT", Deger("select BTipi from AFATURAB"))
+                        d.DEĞİŞTİR.PerformClick()
+                        Assert.True(MyProject.Forms.AFaturaListe.Visible)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Alis_faturasi_girisi_iptal_edilince_satirlari_silinir()
+        Ortam.Calis(Sub()
+                        Veri()
+                        Dim f = YeniFatura()
+                        Satirlar(f)
+                        Assert.Equal(2L, Deger("select count(*) from AFATURAH"))
+                        Ortam.Cevap = DialogResult.No
+                        f.İPTALET.PerformClick()
+                        Assert.Equal(2L, Deger("select count(*) from AFATURAH"))
+                        Ortam.Cevap = DialogResult.Yes
+                        f.İPTALET.PerformClick()
+                        Assert.Equal(0L, Deger("select count(*) from AFATURAH"))
+                        Assert.True(f.IsDisposed)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Alis_fisi_iki_satirla_kaydedilir_kredi_kartiyla_odenir()
+        Ortam.Calis(Sub()
+                        Veri()
+                        Dim f = KayitliFis("KREDİ KARTI")
+                        Assert.Equal("DoksanDokuzTL ElliKr", f.yyekün.Text)
+                        Assert.Equal("A.Fiş 00007 - TEDARİKÇİ A.Ş.", Deger("select BAçıklama from AFISB where BBelgeNo='00007'"))
+                        Assert.Equal(99.5, Deger("select BYekün from AFISB"))
+                        Assert.Equal(2L, Deger("select count(*) from AFISH where HBelgeNo='00007'"))
+                        Assert.Equal(15.0, Deger("select sum(Giren) from FIS_STOK where BelgeTürü='AFis' and BelgeNo='00007'"))
+                        Assert.Equal(0.0, Deger("select sum(Alacak)-sum(Borç) from FIS_CARI where CariKodu='T001'"))
+                        Assert.Equal(99.5, Deger("select Alacak from FIS_CARI where CariKodu='00001'"))
+                        Dim liste = MyProject.Forms.AFisListe
+                        Assert.True(liste.Visible)
+                        Assert.Equal("1", liste.KayıtSayısı.Text)
+                        Assert.Equal("00007", liste.dgafislist(0, 0).Value)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Alis_fisi_listeden_acilir_odemesi_degisir_ve_iptal_edilir()
+        Ortam.Calis(Sub()
+                        Veri()
+                        KayitliFis("CARİ HESABA")
+                        CiftTikla(MyProject.Forms.AFisListe.dgafislist, "00007")
+                        Dim d = MyProject.Forms.AFisDegistir
+                        Assert.Equal({"T001", "99,50", "DoksanDokuzTL ElliKr", "9,00"}, {d.BCariKodu.Text, d.BYekün.Text, d.yyekün.Text, d.BKdv18.Text})
+                        Assert.Equal(2, d.dg1.Rows.Count)
+                        d.BÖdeme.Text = "NAKİT"
+                        d.ODEME_KAYDET.PerformClick()
+                        Assert.Equal("NAKİT", Deger("select BTipi from AFISB"))
+                        Assert.Equal(99.5, Deger("select Alacak from FIS_CARI where CariKodu='00000'"))
+                        Assert.Equal(0.0, Deger("select sum(Alacak)-sum(Borç) from FIS_CARI where CariKodu='T001'"))
+                        d.İPTALET.PerformClick()
+                        For Each t In {"AFISB", "AFISH", "FIS_STOK", "FIS_CARI"}
+                            Assert.Equal(0L, Deger("select count(*) from " & t))
+                        Next
+                        Assert.True(MyProject.Forms.AFisListe.Visible)
+                    End Sub)
+    End Sub
+
+    ''' The export has no button on AFisDegistir, so its handler is called directly. It writes the
+    ''' other program's import record into its data folder (D:\nortenix60\DATATS10, which Mono maps
+    ''' beside the program here), then starts that program's import command, which is not here.
+    <Fact>
+    Public Sub Alis_fisi_aktarim_dosyasi_yazilir()
+        Ortam.Calis(Sub()
+                        Veri()
+                        KayitliFis("CARİ HESABA")
+                        CiftTikla(MyProject.Forms.AFisListe.dgafislist, "00007")
+                        Dim d = MyProject.Forms.AFisDegistir
+                        Directory.CreateDirectory("D:/nortenix60/DATATS10")
+                        Dim dosya = "D:/nortenix60/DATATS10/A1234567.TXT"
+                        Try
+                            Dim hata = Assert.Throws(Of TargetInvocationException)(
+                                Sub() GetType(AKTAR.AFisDegistir).GetMethod("TXTVER_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(d, {d, EventArgs.Empty}))
+                            Assert.IsType(Of FileNotFoundException)(hata.InnerException)
+                            Assert.Contains("txt hazır", Ortam.Mesajlar)
+                            Dim beklenen = "BS" & "00007   " & "A" & "A.Fiş 00007 - TEDARİKÇİ A.Ş.".PadRight(50) & "T001".PadRight(15) &
+                                           "TEDARİKÇİ A.Ş.".PadRight(25) & "A" & Format(Today.Month, "00") & Format(Today.Day, "00") & "99999999"
+                            Assert.Equal({beklenen}, File.ReadAllLines(dosya))
+                        Finally
+                            Directory.Delete("D:", True)
+                        End Try
+                    End Sub)
+    End Sub
+
+    ' ---- rules and refusals
+
+    <Fact>
+    Public Sub Sifir_ya_da_bos_tutarli_satir_reddedilir()
+        Ortam.Calis(Sub()
+                        Veri()
+                        Dim f = YeniFatura()
+                        Yaz(f.BCariKodu, "T001", True)
+                        Yaz(f.HStokKodu, "S001", True)
+                        f.HTutar.Text = ""
+                        Assert.Equal("0", f.HTutar.Text)
+                        f.EKLE.PerformClick()
+                        Assert.Equal("Dikkat.Hareket Satırındaki TUTAR sıfır olamaz.", Ortam.Mesajlar.Last())
+                        ' a quantity of 0 leaves the amount formatted as "0,00"
+                        Yaz(f.HMiktar, "0")
+                        Assert.Equal("0,00", f.HTutar.Text)
+                        Ortam.Mesajlar.Clear()
+                        f.EKLE.PerformClick()
+                        Assert.Equal("Dikkat.Hareket Satırındaki TUTAR sıfır olamaz.", Ortam.Mesajlar.Last())
+                        Dim fis = YeniFis()
+                        Yaz(fis.BBelgeNo, "00003", True)
+                        Yaz(fis.BCariKodu, "T001", True)
+                        Yaz(fis.HStokKodu, "S001", True)
+                        Yaz(fis.HMiktar, "0")
+                        Ortam.Mesajlar.Clear()
+                        fis.EKLE.PerformClick()
+                        Assert.Equal("Dikkat.Hareket Satırındaki TUTAR sıfır olamaz.", Ortam.Mesajlar.Last())
+                        Assert.Equal(0L, Deger("select count(*) from AFATURAH"))
+                        Assert.Equal(0L, Deger("select count(*) from AFISH"))
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Kullanilmis_belge_numarasi_ve_eksik_baslik_reddedilir()
+        Ortam.Calis(Sub()
+                        Veri()
+                        KayitliFis("CARİ HESABA")
+                        Dim fis = YeniFis()
+                        Yaz(fis.BBelgeNo, "00007", True)
+                        Assert.Equal("Belge numarasını değiştiriniz.", Ortam.Mesajlar.Last())
+                        Assert.Equal("0", fis.BBelgeNo.Text)
+                        Dim f = YeniFatura()
+                        f.HStokKodu.Text = "S001"
+                        f.HTutar.Text = "10"
+                        f.EKLE.PerformClick()
+                        Assert.Equal("Cari Kodu Seçiniz.", Ortam.Mesajlar.Last())
+                        Satirlar(f)
+                        f.KAYDET.PerformClick()
+                        Assert.Equal("Dikkat.Ödeme Şekli boş olamaz.", Ortam.Mesajlar.Last())
+                        Assert.Equal(0L, Deger("select count(*) from AFATURAB"))
+                        Yaz(f.HKdvOranı, "05")
+                        Assert.Equal("Yanlış Kdv Oranı yazdınız. (Örn. 00 veya 01 veya 08 veya 18 olmalıdır.)", Ortam.Mesajlar.Last())
+                        Assert.Equal("00", f.HKdvOranı.Text)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Iskonto_ve_stopaj_alis_faturasi_toplamini_dusurur()
+        Ortam.Calis(Sub()
+                        Veri()
+                        Dim f = YeniFatura()
+                        Satirlar(f)
+                        ' 10 % of 87,50; the VAT keeps its share of the net: 12 × 78,75 / 87,5 = 10,80
+                        f.I.Text = "10"
+                        Assert.Equal("8,75", f.IT.Text)
+                        Yaz(f.IT, f.IT.Text)
+                        Assert.Equal({"8,75", "78,75", "10,80", "89,55"}, {f.Bİskonto.Text, f.BNetToplam.Text, f.BKDV.Text, f.BYekün.Text})
+                        Yaz(f.BStopaj, "5")
+                        Assert.Equal({"5,00", "84,55"}, {f.BStopaj.Text, f.BYekün.Text})
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Satis_fiyatlari_kilit_acilinca_stok_kartina_yazilir()
+        Ortam.Calis(Sub()
+                        Veri()
+                        Dim f = YeniFatura()
+                        Yaz(f.BCariKodu, "T001", True)
+                        f.HStokKodu_Bul.PerformClick()
+                        CiftTikla(MyProject.Forms.FStokWİn.dgstok, "S001")
+                        Assert.Equal({"10,0000", "12,0000", "15,0000"}, {f.Fiyat1.Text, f.Fiyat2.Text, f.Fiyat3.Text})
+                        Assert.True(f.Fiyat1.ReadOnly)
+                        f.KilitAc.PerformClick()
+                        Assert.False(f.Fiyat1.ReadOnly)
+                        Yaz(f.Fiyat1, "11,5")
+                        Yaz(f.Fiyat3, "16")
+                        Assert.Equal("11,5000", f.Fiyat1.Text)
+                        f.FiyatDeg.PerformClick()
+                        Assert.True(f.Fiyat1.ReadOnly)
+                        Dim r = Ortam.Sorgu("select Fiyat1, Fiyat2, Fiyat3 from STOK where StokKodu='S001'").Rows(0)
+                        Assert.Equal({11.5, 12.0, 16.0}, r.ItemArray.Cast(Of Double)().ToArray())
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Otomatik_no_bir_sonraki_fatura_numarasini_verir()
+        Ortam.Calis(Sub()
+                        Veri()
+                        KayitliFatura().Close()
+                        Dim f = YeniFatura()
+                        f.BBelgeNo.Text = ""
+                        f.Button1.PerformClick()
+                        Assert.Equal("00002", f.BBelgeNo.Text)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Yekun_yaziyla_yazilir()
+        Ortam.Calis(Sub()
+                        Dim fatura As New AKTAR.afaturaEkle()
+                        Dim degistir As New AKTAR.AfaturaDegistir()
+                        For Each ornek In {({"5,07", "BeşTLYediKr", "BeşTL YediKr"}),
+                                           ({"99,5", "DoksanDokuzTLElliKr", "DoksanDokuzTL ElliKr"}),
+                                           ({"1234,56", "BinİkiYüzOtuzDörtTLElliAltıKr", "BinİkiYüzOtuzDörtTL ElliAltıKr"})}
+                            fatura.BYekün.Text = ornek(0)
+                            degistir.BYekün.Text = ornek(0)
+                            Assert.Equal(ornek(1), fatura.yyekün.Text)
+                            Assert.Equal(ornek(2), degistir.yyekün.Text)
+                        Next
+                        fatura.Dispose()
+                        degistir.Dispose()
+                    End Sub)
+    End Sub
+End Class
