@@ -138,6 +138,11 @@ Public Class AlisTestleri
                         Assert.True(liste.Visible)
                         Assert.Equal("1", liste.KayıtSayısı.Text)
                         Assert.Equal("00001", liste.dgafaturalist(0, 0).Value)
+                        ' the filter boxes narrow the list together: date by any part of it, account by prefix
+                        liste.Tarih.Text = Format(Today, ".MM.yyyy")
+                        Assert.Equal("1", liste.KayıtSayısı.Text)
+                        liste.CariKodu.Text = "X"
+                        Assert.Equal("0", liste.KayıtSayısı.Text)
                         Assert.True(f.IsDisposed)
                     End Sub)
     End Sub
@@ -306,6 +311,9 @@ Public Class AlisTestleri
                         f.HTutar.Text = "10"
                         f.EKLE.PerformClick()
                         Assert.Equal("Cari Kodu Seçiniz.", Ortam.Mesajlar.Last())
+                        Yaz(f.BCariKodu, "T001", True)
+                        f.KAYDET.PerformClick()
+                        Assert.Equal("Dikkat.Yekün sıfır boş olamaz.", Ortam.Mesajlar.Last())
                         Satirlar(f)
                         f.KAYDET.PerformClick()
                         Assert.Equal("Dikkat.Ödeme Şekli boş olamaz.", Ortam.Mesajlar.Last())
