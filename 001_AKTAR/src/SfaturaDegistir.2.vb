@@ -40,7 +40,7 @@ Partial Public Class SfaturaDegistir
 
     End Sub
 
-    Private Sub BYekün_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BYekün_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BYekün.TextChanged
 
         ' Assumes the comma is the decimal separator, as the key filters allow only digits and
         ' ",". "n" adds group separators and two decimals, e.g. 1234,5 becomes "1.234,50".
@@ -252,7 +252,7 @@ Partial Public Class SfaturaDegistir
         End If
     End Sub
 
-    Private Sub dg1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dg1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dg1.CellContentClick
 
         ' Grid columns 1–7 and 9 map to the line fields. Column 9 is the line number that
         ' identifies the row being changed.

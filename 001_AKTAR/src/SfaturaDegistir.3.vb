@@ -11,8 +11,9 @@ Partial Public Class SfaturaDegistir
     ''' </summary>
     Private Sub EKLE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EKLE.Click
 
-        ' SatırSayısı holds the running line number written to HSatırNo on insert.
-        SatırSayısı.Text = 0
+        ' SatırSayısı holds the running line number written to HSatırNo on insert: the next
+        ' after the lines the grid shows.
+        SatırSayısı.Text = dg1.Rows.Count
 
         Dim hatasoruksicaksilsin As MsgBoxResult
 
@@ -112,7 +113,7 @@ Partial Public Class SfaturaDegistir
 
         If EKLE.Text = "+ EKLE" Then
 
-            komut2.CommandText = "insert into SFATURAH ( [HBelgeNo], [HStokKodu], [HStokAdı], [HKdvOranı], [HBirim], [HMiktar], [HFiyat], [HTutar],[HkdvliTutar],[HSatırNo],[Hİsk1],[Hİsk2],[Hİsk3],[HİskTutar]) VALUES (?,?,?,?,?,?,?,?,?,?)"
+            komut2.CommandText = "insert into SFATURAH ( [HBelgeNo], [HStokKodu], [HStokAdı], [HKdvOranı], [HBirim], [HMiktar], [HFiyat], [HTutar],[HkdvliTutar],[HSatırNo],[Hİsk1],[Hİsk2],[Hİsk3],[HİskTutar]) VALUES (?,?,?,?,?,?,?,?,?,?,'0','0','0','0')"
             ' OleDb binds "?" by position, so the order of these values must follow the column
             ' list.
             komut2.Parameters.AddWithValue("?", BBelgeNo.Text)
@@ -451,7 +452,7 @@ Partial Public Class SfaturaDegistir
     ''' Deletes the selected line (HHSatırno) of the current document, then recomputes totals
     ''' and rewrites the ledger and header.
     ''' </summary>
-    Private Sub SİL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SİL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SİL.Click
 
         Dim hatasoruksicaksilsin As MsgBoxResult
 

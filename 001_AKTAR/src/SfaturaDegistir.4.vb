@@ -7,7 +7,7 @@ Partial Public Class SfaturaDegistir
     ''' debit for the total, plus for cash or card a matching credit and a debit on the settlement
     ''' account.
     ''' </summary>
-    Private Sub ODEME_KAYDET_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ODEME_KAYDET_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ODEME_KAYDET.Click
         Dim cevap1 As Integer
         cevap1 = MsgBox("Ödeme Şekli KAYDETME işlemi yapılsınmı?", MsgBoxStyle.YesNo)
         If cevap1 = vbNo Then
@@ -211,7 +211,7 @@ Partial Public Class SfaturaDegistir
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Panel6.Visible = False
     End Sub
-    Private Sub DEĞİŞTİR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DEĞİŞTİR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DEĞİŞTİR.Click
         Dim cevap As Integer
         cevap = MsgBox("Belge DEĞİŞTİRME yapılsınmı mı?", MsgBoxStyle.YesNo)
         If cevap = vbNo Then

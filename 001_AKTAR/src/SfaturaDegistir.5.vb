@@ -9,7 +9,7 @@ Partial Public Class SfaturaDegistir
     ''' boxes are compared with 0 and used in arithmetic, and strings such as "8" are assigned to
     ''' Integers.
     ''' </summary>
-    Private Sub PrintDocument3_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrintDocument3_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument3.PrintPage
         ' Implicit conversion makes T start as "0". A caption that matches none of the seven
         ' strings below therefore prints with layout "0". The matches are exact and
         ' case-sensitive, including the dotted capital İ, so a changed caption falls back to that
