@@ -389,5 +389,8 @@ Partial Public Class SfaturaEkle
         Me.Close()
     End Sub
 
+    Private Sub PrintPreviewDialog1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintPreviewDialog1.Load
+
+    End Sub
 
 End Class
