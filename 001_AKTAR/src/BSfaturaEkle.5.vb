@@ -10,11 +10,11 @@ Partial Public Class BSfaturaEkle
     End Sub
 
   
-    Private Sub BToplam_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BToplam_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BToplam.TextChanged
         BToplam.Text = CSng(BToplam.Text).ToString("N2")
     End Sub
 
-    Private Sub BYekün_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BYekün_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BYekün.TextChanged
         ' Writing Text inside its own TextChanged raises the event once more. The second pass
         ' produces the same N2 text, so it stops there.
         BYekün.Text = CSng(BYekün.Text).ToString("N2")
