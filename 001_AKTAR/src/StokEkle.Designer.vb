@@ -459,7 +459,6 @@ Partial Class StokEkle
         Me.Resim.BackColor = System.Drawing.SystemColors.Menu
         Me.Resim.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Resim.ErrorImage = CType(resources.GetObject("Resim.ErrorImage"), System.Drawing.Image)
-        Me.Resim.ImageLocation = ".\resim_yok.jpg"
         Me.Resim.Location = New System.Drawing.Point(392, 3)
         Me.Resim.Name = "Resim"
         Me.Resim.Size = New System.Drawing.Size(183, 124)
