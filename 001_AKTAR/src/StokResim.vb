@@ -51,7 +51,8 @@ Public Class StokResim
     End Sub
 
     Sub PictureBoxaResimYukle(ByVal Dosya As String)
-        resim.Image = System.Drawing.Image.FromFile(Dosya)
+        ' GDI+ on Mono reads only the platform's separator, so the folder marks are turned into it.
+        resim.Image = System.Drawing.Image.FromFile(Dosya.Replace("\", IO.Path.DirectorySeparatorChar))
         resim.Width = resim.Image.Width
         resim.Height = resim.Image.Height
         resim.Visible = True
