@@ -8,11 +8,13 @@ dotnet build 002_DEVIR/src/DEVIR.vbproj -nologo -v q
 dotnet build 001_AKTAR/tests/AKTAR.Tests.vbproj -nologo -v q
 OUT=$ROOT/001_AKTAR/tests/bin/Debug/net48
 source stubs/ortam.sh "$OUT"
-RUNNER=$(find "${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48" -name xunit.console.exe)
+# The runner sits beside the tests and runs them in its own AppDomain, so that the program finds
+# its folder (My.Application.Info.DirectoryPath) and no domain unload waits on the forms.
+cp -n "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net48/* "$OUT/"
 set +e
-xvfb-run -a mono "$RUNNER" "$OUT/AKTAR.Tests.dll" -noshadow "$@" 2>&1 | tee /tmp/aktar-test.log
+xvfb-run -a mono "$OUT/xunit.console.exe" "$OUT/AKTAR.Tests.dll" -noshadow -noappdomain "$@" 2>&1 | tee "$OUT/test.log"
 set -e
-ozet=$(grep -E "Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+" /tmp/aktar-test.log | tail -1)
+ozet=$(grep -aE "Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+" "$OUT/test.log" | tail -1)
 toplam=$(echo "$ozet" | sed -E 's/.*Total: ([0-9]+).*/\1/')
 hata=$(echo "$ozet" | sed -E 's/.*Errors: ([0-9]+).*/\1/')
 basarisiz=$(echo "$ozet" | sed -E 's/.*Failed: ([0-9]+).*/\1/')

@@ -93,7 +93,9 @@ Public Module Ortam
                 f.DialogResult = Cevap
                 f.Close()
             ElseIf f.Visible AndAlso f.Modal AndAlso gorulen.Add(f) Then
-                If Diyalog Is Nothing Then f.Close() Else Diyalog(f)
+                ' Posted, so that the timer can go on ticking inside the modal loops it opens.
+                Dim d = Diyalog
+                If d Is Nothing Then f.Close() Else f.BeginInvoke(New Action(Sub() d(f)))
             End If
         Next
     End Sub
