@@ -74,40 +74,40 @@ Public Class SSiparisDegistir
         Dim TOPLAMTUTAR As Double
         TOPLAMTUTAR = 0
         If miktar = 1 Then
-            ' Indices 7 and 8 follow the column order of "select *" on SSIPARISH, because the grid
-            ' was just rebound to that query. Reordering the table's columns changes what gets
-            ' summed.
-            TOPLAMTUTAR = dg1.Item(7, 0).Value
+            ' Indices 9 and 10 (HTutar, HKdvliTutar) follow the column order of "select *" on
+            ' SSIPARISH, because the grid was just rebound to that query. Reordering the table's
+            ' columns changes what gets summed.
+            TOPLAMTUTAR = dg1.Item(9, 0).Value
         End If
         If miktar = 2 Then
-            TOPLAMTUTAR = dg1.Item(7, 0).Value + Convert.ToInt32(dg1.Item(7, 1).Value)
+            TOPLAMTUTAR = dg1.Item(9, 0).Value + Convert.ToInt32(dg1.Item(9, 1).Value)
         End If
         If miktar = 3 Then
-            TOPLAMTUTAR = dg1.Item(7, 0).Value + Convert.ToInt32(dg1.Item(7, 1).Value) + Convert.ToInt32(dg1.Item(7, 2).Value)
+            TOPLAMTUTAR = dg1.Item(9, 0).Value + Convert.ToInt32(dg1.Item(9, 1).Value) + Convert.ToInt32(dg1.Item(9, 2).Value)
         End If
         If miktar = 4 Then
-            TOPLAMTUTAR = dg1.Item(7, 0).Value + Convert.ToInt32(dg1.Item(7, 1).Value) + Convert.ToInt32(dg1.Item(7, 2).Value) + Convert.ToInt32(dg1.Item(7, 3).Value)
+            TOPLAMTUTAR = dg1.Item(9, 0).Value + Convert.ToInt32(dg1.Item(9, 1).Value) + Convert.ToInt32(dg1.Item(9, 2).Value) + Convert.ToInt32(dg1.Item(9, 3).Value)
         End If
         If miktar = 5 Then
-            TOPLAMTUTAR = dg1.Item(7, 0).Value + Convert.ToInt32(dg1.Item(7, 1).Value) + Convert.ToInt32(dg1.Item(7, 2).Value) + Convert.ToInt32(dg1.Item(7, 3).Value) + Convert.ToInt32(dg1.Item(7, 4).Value)
+            TOPLAMTUTAR = dg1.Item(9, 0).Value + Convert.ToInt32(dg1.Item(9, 1).Value) + Convert.ToInt32(dg1.Item(9, 2).Value) + Convert.ToInt32(dg1.Item(9, 3).Value) + Convert.ToInt32(dg1.Item(9, 4).Value)
         End If
         BToplam.Text = TOPLAMTUTAR
         Dim TOPLAMtutar1 As Double
         TOPLAMtutar1 = 0
         If miktar = 1 Then
-            TOPLAMtutar1 = dg1.Item(8, 0).Value
+            TOPLAMtutar1 = dg1.Item(10, 0).Value
         End If
         If miktar = 2 Then
-            TOPLAMtutar1 = dg1.Item(8, 0).Value + Convert.ToInt32(dg1.Item(8, 1).Value)
+            TOPLAMtutar1 = dg1.Item(10, 0).Value + Convert.ToInt32(dg1.Item(10, 1).Value)
         End If
         If miktar = 3 Then
-            TOPLAMtutar1 = dg1.Item(8, 0).Value + Convert.ToInt32(dg1.Item(8, 1).Value) + Convert.ToInt32(dg1.Item(8, 2).Value)
+            TOPLAMtutar1 = dg1.Item(10, 0).Value + Convert.ToInt32(dg1.Item(10, 1).Value) + Convert.ToInt32(dg1.Item(10, 2).Value)
         End If
         If miktar = 4 Then
-            TOPLAMtutar1 = dg1.Item(8, 0).Value + Convert.ToInt32(dg1.Item(8, 1).Value) + Convert.ToInt32(dg1.Item(8, 2).Value) + Convert.ToInt32(dg1.Item(8, 3).Value)
+            TOPLAMtutar1 = dg1.Item(10, 0).Value + Convert.ToInt32(dg1.Item(10, 1).Value) + Convert.ToInt32(dg1.Item(10, 2).Value) + Convert.ToInt32(dg1.Item(10, 3).Value)
         End If
         If miktar = 5 Then
-            TOPLAMtutar1 = dg1.Item(8, 0).Value + Convert.ToInt32(dg1.Item(8, 1).Value) + Convert.ToInt32(dg1.Item(8, 2).Value) + Convert.ToInt32(dg1.Item(8, 3).Value) + Convert.ToInt32(dg1.Item(8, 4).Value)
+            TOPLAMtutar1 = dg1.Item(10, 0).Value + Convert.ToInt32(dg1.Item(10, 1).Value) + Convert.ToInt32(dg1.Item(10, 2).Value) + Convert.ToInt32(dg1.Item(10, 3).Value) + Convert.ToInt32(dg1.Item(10, 4).Value)
         End If
         BYekün.Text = TOPLAMtutar1
         ' Both operands were already reformatted to N2 by their TextChanged handlers, so this
