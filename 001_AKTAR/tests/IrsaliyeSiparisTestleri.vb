@@ -1,0 +1,530 @@
+' Dispatch notes (SİrsaliyeListe/Ekle/Degistir, İrsaliyeDizaynı), sales orders (SSiparisListe/Ekle/
+' Degistir) and order delivery (SSiparisTeslim, SSiparisTeslimListe), driven through their forms.
+Imports System.Drawing
+Imports System.Drawing.Printing
+Imports System.Reflection
+Imports AKTAR.My
+
+Public Class IrsaliyeSiparisTestleri
+
+    Private Shared Sub Tus(c As Control, k As Keys)
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyEventArgs(k)})
+    End Sub
+
+    Private Shared Sub Ayril(c As Control)
+        GetType(Control).GetMethod("OnLeave", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    Private Shared Sub Tikla(g As DataGridView, olay As String, satir As Integer)
+        GetType(DataGridView).GetMethod(olay, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(1, satir)})
+    End Sub
+
+    Private Shared Function Sayi(sql As String, ParamArray degerler() As Object) As Integer
+        Return Ortam.Sorgu(sql, degerler).Rows.Count
+    End Function
+
+    ''' The first page a PrintDocument draws, rendered as the print preview renders it.
+    Private Shared Function Sayfa(d As PrintDocument) As Bitmap
+        Dim pc As New PreviewPrintController()
+        d.PrintController = pc
+        d.Print()
+        Return CType(pc.GetPreviewPageInfo()(0).Image, Bitmap)
+    End Function
+
+    ''' Whether anything dark is drawn in the box (page units: 1/100 inch = 1 pixel).
+    Private Shared Function Murekkep(b As Bitmap, x As Integer, y As Integer, w As Integer, h As Integer) As Boolean
+        For i = x To x + w - 1
+            For j = y To y + h - 1
+                If b.GetPixel(i, j).R < 128 Then Return True
+            Next
+        Next
+        Return False
+    End Function
+
+    Private Shared Sub Veri()
+        Ortam.Sorgu("insert into CARI (CariKodu, İsim1, İsim2, Adres1, İl, VergiDairesi, VergiNumarası, UygulanacakFiyat) values " &
+                    "('C001','ALİ VELİ TİC.','LTD. ŞTİ.','ATATÜRK CAD. 5','İZMİR','KONAK','1234567890','Fiyat1'), " &
+                    "('C002','DENİZ GIDA','','','ANKARA','','','Fiyat1')")
+        Ortam.Sorgu("insert into STOK (StokKodu, Stokİsmi, Birim, KDVOranı, Fiyat1) values ('S1','VİDA','ADET','18',12.5), ('S2','SOMUN','KUTU','08',40)")
+    End Sub
+
+    ''' SİrsaliyeListe's EKLE as the user clicks it. SİrsaliyeEkle's Load refuses for want of the
+    ''' licence file and closes the form (that refusal stays in force and is recorded); the test keeps
+    ''' the window open to work behind it.
+    Private Shared Function YeniIrsaliye() As AKTAR.SİrsaliyeEkle
+        Dim liste = MyProject.Forms.SİrsaliyeListe
+        liste.Show()
+        Dim f = MyProject.Forms.SİrsaliyeEkle
+        Dim h = f.Handle
+        Dim tut As FormClosingEventHandler = Sub(s, e) e.Cancel = True
+        AddHandler f.FormClosing, tut
+        liste.EKLE.PerformClick()
+        RemoveHandler f.FormClosing, tut
+        Return f
+    End Function
+
+    Private Shared Sub Satir(f As AKTAR.SİrsaliyeEkle, kod As String, miktar As String)
+        f.HStokKodu.Text = kod : Tus(f.HStokKodu, Keys.Enter)
+        f.HMiktar.Text = miktar : Ayril(f.HMiktar)
+        f.EKLE.PerformClick()
+    End Sub
+
+    ''' A note with two lines (4 × 12,50 at 18 %, 3 × 40 at 8 %), saved; returns its number.
+    Private Shared Function IrsaliyeKaydet(Optional cari As String = "C001") As String
+        Dim f = YeniIrsaliye()
+        Dim no = f.BBelgeNo.Text
+        f.BCariKodu.Text = cari : Tus(f.BCariKodu, Keys.Enter)
+        Satir(f, "S1", "4")
+        Satir(f, "S2", "3")
+        f.KAYDET.PerformClick()
+        Return no
+    End Function
+
+    Private Shared Function IrsaliyeAc(no As String) As AKTAR.SİrsaliyeDegistir
+        Dim liste = MyProject.Forms.SİrsaliyeListe
+        liste.Show()
+        liste.BelgeNo.Text = no
+        Tikla(liste.dgsirsaliyelist, "OnCellDoubleClick", 0)
+        Return MyProject.Forms.SİrsaliyeDegistir
+    End Function
+
+    ' ---------------------------------------------------------------- dispatch notes
+
+    <Fact>
+    Public Sub Irsaliye_menuden_iki_satirla_girilir_kaydedilir_ve_listede_sayilir()
+        Ortam.Calis(Sub()
+                        Veri()
+                        MyProject.Forms.Giris.ŞatışİrsaliyesiToolStripMenuItem.PerformClick()
+                        Assert.True(MyProject.Forms.SİrsaliyeListe.Visible)
+                        Dim f = YeniIrsaliye()
+                        Assert.Equal("100001", f.BBelgeNo.Text)
+                        f.BCariKodu.Text = "C001" : Tus(f.BCariKodu, Keys.Enter)
+                        Assert.Equal("ALİ VELİ TİC.", f.BÜnvan1.Text)
+                        Satir(f, "S1", "4")
+                        Satir(f, "S2", "3")
+                        Assert.Equal(2, f.dg1.Rows.Count)
+                        Assert.Equal("170,00", f.BToplam.Text)
+                        Assert.Equal("9,60", f.BKdv8.Text)
+                        Assert.Equal("9,00", f.BKdv18.Text)
+                        Assert.Equal("18,60", f.BKDV.Text)
+                        Assert.Equal("188,60", f.BYekün.Text)
+                        Assert.Equal("YüzSeksenSekizTLAltmışKr", f.yyekün.Text)
+                        f.KAYDET.PerformClick()
+                        Assert.True(f.IsDisposed)
+                        Dim b = Ortam.Sorgu("select BTipi, BCariKodu, BYekün from SIRSALIYEB where BBelgeNo=100001")
+                        Assert.Equal("BEKLEYEN", b.Rows(0)(0))
+                        Assert.Equal(188.6, CDbl(b.Rows(0)(2)), 6)
+                        Assert.Equal(2, Sayi("select * from SIRSALIYEH where HBelgeNo=100001"))
+                        Dim s = Ortam.Sorgu("select StokKodu, Çıkan, CariKodu from FIS_STOK where BelgeTürü='SIRSALIYE' and BelgeNo='100001' order by StokKodu")
+                        Assert.Equal({"S1", "S2"}, s.Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray())
+                        Assert.Equal({4.0, 3.0}, s.Rows.Cast(Of DataRow).Select(Function(r) CDbl(r(1))).ToArray())
+                        Assert.Equal("1", MyProject.Forms.SİrsaliyeListe.KayıtSayısı.Text)
+                        Assert.Equal("100002", YeniIrsaliye().BBelgeNo.Text)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Irsaliye_girisi_lisans_dosyasi_olmadan_kapanir()
+        Ortam.Calis(Sub()
+                        Dim liste = MyProject.Forms.SİrsaliyeListe
+                        liste.Show()
+                        Dim f = MyProject.Forms.SİrsaliyeEkle
+                        Try
+                            liste.EKLE.PerformClick()
+                        Catch ex As ObjectDisposedException
+                            ' Mono's Show meets the form its Load already closed.
+                        End Try
+                        Assert.True(f.IsDisposed)
+                        Assert.Contains("Lisans hatası : Lisans dosyası bulunamadı.", Ortam.Mesajlar)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Irsaliye_satiri_secilip_degistirilir_toplamlar_izler()
+        Ortam.Calis(Sub()
+                        Veri()
+                        Dim f = YeniIrsaliye()
+                        f.BCariKodu.Text = "C001" : Tus(f.BCariKodu, Keys.Enter)
+                        Satir(f, "S1", "4")
+                        Satir(f, "S2", "3")
+                        Tikla(f.dg1, "OnCellContentClick", 0)
+                        Assert.Equal("= DEĞİŞTİR", f.EKLE.Text)
+                        Assert.Equal("S1", f.HStokKodu.Text)
+                        f.HMiktar.Text = "2" : Ayril(f.HMiktar)
+                        f.EKLE.PerformClick()
+                        Dim h = Ortam.Sorgu("select HMiktar, HTutar from SIRSALIYEH where HBelgeNo=100001 and HSatırNo=1")
+                        Assert.Equal(2.0, CDbl(h.Rows(0)(0)))
+                        Assert.Equal(25.0, CDbl(h.Rows(0)(1)))
+                        Assert.Equal(2, Sayi("select * from SIRSALIYEH"))
+                        Assert.Equal("145,00", f.BToplam.Text)
+                        Assert.Equal("4,50", f.BKdv18.Text)
+                        Assert.Equal("+ EKLE", f.EKLE.Text)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Irsaliye_satiri_ve_kaydi_eksik_bilgide_reddedilir()
+        Ortam.Calis(Sub()
+                        Veri()
+                        Dim f = YeniIrsaliye()
+                        f.KAYDET.PerformClick()
+                        Assert.Contains("Dikkat.CariKodu boş olamaz.", Ortam.Mesajlar)
+                        Satir(f, "S1", "4")
+                        Assert.Contains("Cari Kodu Seçiniz.", Ortam.Mesajlar)
+                        f.BCariKodu.Text = "C001" : Tus(f.BCariKodu, Keys.Enter)
+                        f.KAYDET.PerformClick()
+                        Assert.Contains("Dikkat.Yekün sıfır boş olamaz.", Ortam.Mesajlar)
+                        f.HStokKodu.Text = "S1" : Tus(f.HStokKodu, Keys.Enter)
+                        f.HFiyat.Text = "0" : f.HTutar.Text = "0"
+                        f.EKLE.PerformClick()
+                        Assert.Contains("Dikkat.Hareket Satırındaki TUTAR sıfır olamaz.", Ortam.Mesajlar)
+                        Ortam.Cevap = DialogResult.No
+                        Satir(f, "S1", "4")
+                        Assert.Equal(0, Sayi("select * from SIRSALIYEH"))
+                        Assert.Equal(0, Sayi("select * from SIRSALIYEB"))
+                        Ortam.Cevap = DialogResult.Yes
+                        IrsaliyeKaydet()
+                        Dim g = YeniIrsaliye()
+                        g.BBelgeNo.Text = "100001"
+                        g.BCariKodu.Text = "C001" : Tus(g.BCariKodu, Keys.Enter)
+                        Satir(g, "S2", "1")
+                        Assert.Contains("Belge numarasını değiştiriniz.", Ortam.Mesajlar)
+                        Assert.Equal(2, Sayi("select * from SIRSALIYEH"))
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Kaydedilmeyen_irsaliye_kapatilinca_satirlari_silinir()
+        Ortam.Calis(Sub()
+                        Veri()
+                        Dim f = YeniIrsaliye()
+                        f.BCariKodu.Text = "C001" : Tus(f.BCariKodu, Keys.Enter)
+                        Satir(f, "S1", "4")
+                        Satir(f, "S2", "3")
+                        Ortam.Cevap = DialogResult.No
+                        f.KAPAT.PerformClick()
+                        Assert.Equal(2, Sayi("select * from SIRSALIYEH"))
+                        Ortam.Cevap = DialogResult.Yes
+                        f.KAPAT.PerformClick()
+                        Assert.True(f.IsDisposed)
+                        Assert.Equal(0, Sayi("select * from SIRSALIYEH"))
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Irsaliye_listesi_suzulur_ve_satir_degistirme_ekranini_acar()
+        Ortam.Calis(Sub()
+                        Veri()
+                        IrsaliyeKaydet("C001")
+                        IrsaliyeKaydet("C002")
+                        Dim liste = MyProject.Forms.SİrsaliyeListe
+                        Assert.Equal("2", liste.KayıtSayısı.Text)
+                        liste.CariKodu.Text = "C002"
+                        Assert.Equal("1", liste.KayıtSayısı.Text)
+                        Assert.Equal("100002", CStr(liste.dgsirsaliyelist(0, 0).Value))
+                        liste.CariKodu.Text = ""
+                        liste.Tarih.Text = Today.ToString("MM.yyyy")
+                        Assert.Equal("2", liste.KayıtSayısı.Text)
+                        liste.Tarih.Text = "13.1999"
+                        Assert.Equal("0", liste.KayıtSayısı.Text)
+                        liste.Tarih.Text = ""
+                        Dim d = IrsaliyeAc("100001")
+                        Assert.True(d.Visible)
+                        Assert.True(liste.IsDisposed)
+                        Assert.Equal("C001", d.BCariKodu.Text)
+                        Assert.Equal("LTD. ŞTİ.", d.Bünvan2.Text)
+                        Assert.Equal("BEKLEYEN", d.BTipi.Text)
+                        Assert.Equal(2, d.dg1.Rows.Count)
+                        Assert.Equal("9,60", d.BKdv8.Text)
+                        Assert.Equal("9,00", d.BKdv18.Text)
+                        Assert.Equal("188,60", d.BYekün.Text)
+                        d.KAPAT.PerformClick()
+                        Assert.True(MyProject.Forms.SİrsaliyeListe.Visible)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Irsaliye_faturalanir_ikinci_kez_faturalanmaz()
+        Ortam.Calis(Sub()
+                        Veri()
+                        IrsaliyeKaydet()
+                        IrsaliyeAc("100001").FATURALA.PerformClick()
+                        Dim fb = Ortam.Sorgu("select BBelgeNo, BCariKodu, BYekün from SFATURAB")
+                        Assert.Equal(1, fb.Rows.Count)
+                        Assert.Equal(100001L, CLng(fb.Rows(0)(0)))
+                        Assert.Equal(188.6, CDbl(fb.Rows(0)(2)), 6)
+                        Assert.Equal(2, Sayi("select * from SFATURAH where HBelgeNo=100001"))
+                        Dim c = Ortam.Sorgu("select Borç, BelgeTürü from FIS_CARI where CariKodu='C001'")
+                        Assert.Equal(188.6, CDbl(c.Rows(0)(0)), 6)
+                        Assert.Equal("SFATURA", c.Rows(0)(1))
+                        Dim b = Ortam.Sorgu("select BTipi, BAçıklama2 from SIRSALIYEB")
+                        Assert.Equal("FATURALANDI", b.Rows(0)(0))
+                        Assert.Equal("Fatura No: 100001", b.Rows(0)(1))
+                        IrsaliyeAc("100001").FATURALA.PerformClick()
+                        Assert.Contains("Bu belge için önce fatura oluşturulmuş.İşlem yapılamadı.", Ortam.Mesajlar)
+                        Assert.Equal(1, Sayi("select * from SFATURAB"))
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Irsaliye_iptal_edilince_satirlari_ve_stok_hareketleri_silinir()
+        Ortam.Calis(Sub()
+                        Veri()
+                        IrsaliyeKaydet()
+                        Dim d = IrsaliyeAc("100001")
+                        Ortam.Cevap = DialogResult.No
+                        d.İPTALET.PerformClick()
+                        Assert.Equal(1, Sayi("select * from SIRSALIYEB"))
+                        Ortam.Cevap = DialogResult.Yes
+                        d.İPTALET.PerformClick()
+                        Assert.Equal(0, Sayi("select * from SIRSALIYEB"))
+                        Assert.Equal(0, Sayi("select * from SIRSALIYEH"))
+                        Assert.Equal(0, Sayi("select * from FIS_STOK"))
+                        Assert.Equal("0", MyProject.Forms.SİrsaliyeListe.KayıtSayısı.Text)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Irsaliye_yazdir_kaydet_kaydeder_ve_dizayna_gore_onizler()
+        Ortam.Calis(Sub()
+                        Veri()
+                        Dim f = YeniIrsaliye()
+                        f.BCariKodu.Text = "C001" : Tus(f.BCariKodu, Keys.Enter)
+                        Satir(f, "S1", "4")
+                        Satir(f, "S2", "3")
+                        Dim onizleme As PrintPreviewDialog = Nothing
+                        Ortam.Diyalog = Sub(dlg)
+                                            If TypeOf dlg Is PrintPreviewDialog Then onizleme = dlg
+                                            dlg.DialogResult = DialogResult.OK
+                                            dlg.Close()
+                                        End Sub
+                        f.ÖNİZLEME.PerformClick()
+                        Assert.NotNull(onizleme)
+                        Assert.Same(f.PrintDocument1, onizleme.Document)
+                        Assert.Equal(1, Sayi("select * from SIRSALIYEB"))
+                        Assert.Equal(2, Sayi("select * from FIS_STOK"))
+                        ' Layout row: belge no at (x 620, y 60), lines from y 260, yekün at (760, 920).
+                        Dim p = Sayfa(f.PrintDocument1)
+                        Assert.True(Murekkep(p, 620, 60, 60, 15))
+                        Assert.True(Murekkep(p, 60, 260, 40, 15))
+                        Assert.True(Murekkep(p, 60, 280, 40, 15))
+                        Assert.False(Murekkep(p, 60, 300, 700, 15))
+                        Assert.True(Murekkep(p, 700, 920, 60, 15))
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Irsaliye_dizayni_yuklenir_kaydedilir_ve_baski_onu_izler()
+        Ortam.Calis(Sub()
+                        Veri()
+                        IrsaliyeKaydet()
+                        MyProject.Forms.Giris.İrsaliyeDizaynıToolStripMenuItem.PerformClick()
+                        Dim dz = MyProject.Forms.İrsaliyeDizaynı
+                        Assert.True(dz.Visible)
+                        Assert.Equal("60", dz.s2.Text)
+                        Assert.Equal("620", dz.k3.Text)
+                        Assert.Equal("KDV %8", dz.n78.Text)
+                        dz.k3.Text = "300"
+                        Ortam.Cevap = DialogResult.No
+                        dz.KAYDET.PerformClick()
+                        Assert.Equal(620L, CLng(Ortam.Sorgu("select BBelgeNo_k from IRSALIYE_DIZAYNI").Rows(0)(0)))
+                        Ortam.Cevap = DialogResult.Yes
+                        dz.KAYDET.PerformClick()
+                        Assert.Contains("Değiştirme işlemi yapıldı.", Ortam.Mesajlar)
+                        Dim r = Ortam.Sorgu("select BBelgeNo_k, BBelgeNo_s, BKdv8_s from IRSALIYE_DIZAYNI").Rows(0)
+                        Assert.Equal(300L, CLng(r(0)))
+                        Assert.Equal(60L, CLng(r(1)))
+                        Assert.Equal(840L, CLng(r(2)))
+                        dz.KAPAT.PerformClick()
+                        Dim d = IrsaliyeAc("100001")
+                        Dim onizleme As PrintPreviewDialog = Nothing
+                        Ortam.Diyalog = Sub(dlg)
+                                            If TypeOf dlg Is PrintPreviewDialog Then onizleme = dlg
+                                            dlg.DialogResult = DialogResult.OK
+                                            dlg.Close()
+                                        End Sub
+                        d.ÖNİZLEME.PerformClick()
+                        Assert.NotNull(onizleme)
+                        Dim p = Sayfa(d.PrintDocument1)
+                        Assert.True(Murekkep(p, 300, 60, 60, 15))
+                        Assert.False(Murekkep(p, 620, 60, 60, 15))
+                        Assert.True(Murekkep(p, 60, 260, 40, 15))
+                    End Sub)
+    End Sub
+
+    ' ---------------------------------------------------------------- sales orders
+
+    ''' Order 5001 of C001 with two lines. No screen of the program writes an order header
+    ''' (SSiparisEkle's KAYDET is empty, the others only update), so it is put in as it arrives.
+    Private Shared Sub Siparis()
+        Ortam.Sorgu("insert into SSIPARISB (BBelgeNo, BTipi, BAçıklama, BCariKodu, BÜnvan, BTarih, BOnay, BToplam, BKDV, BYekün, BAçıklama1, BAçıklama2) " &
+                    "values (5001,'Onay Bekliyor','S.Sip. 5001','C001','ALİ VELİ TİC.','10.12.2026','',170,18.6,188.6,'','')")
+        Ortam.Sorgu("insert into SSIPARISH (HBelgeNo, HSatırNo, HStokKodu, HStokAdı, HKdvOranı, HBirim, HMiktar, HFiyat, HTutar, HKdvliTutar, HTeslimMiktar, HKalanMiktar) values " &
+                    "(5001,1,'S1','VİDA','18','ADET',4,12.5,50,59,0,4), (5001,2,'S2','SOMUN','08','KUTU',3,40,120,129.6,0,3)")
+    End Sub
+
+    Private Shared Function SiparisAc() As AKTAR.SSiparisDegistir
+        Dim liste = MyProject.Forms.SSiparisListe
+        liste.Show()
+        Tikla(liste.dgssiparislist, "OnCellDoubleClick", 0)
+        Return MyProject.Forms.SSiparisDegistir
+    End Function
+
+    <Fact>
+    Public Sub Siparis_listeden_acilir_degistirilir_ve_onaylanir()
+        Ortam.Calis(Sub()
+                        Veri()
+                        Siparis()
+                        Dim liste = MyProject.Forms.SSiparisListe
+                        liste.Show()
+                        Assert.Equal("1", liste.KayıtSayısı.Text)
+                        liste.CariKodu.Text = "C002"
+                        Assert.Equal("0", liste.KayıtSayısı.Text)
+                        liste.CariKodu.Text = ""
+                        liste.EKLE.PerformClick()
+                        Assert.True(MyProject.Forms.SSiparisEkle.Visible)
+                        Dim d = SiparisAc()
+                        Assert.Equal("Onay Bekliyor", d.BTipi.Text)
+                        Assert.Equal("C001", d.BCariKodu.Text)
+                        Assert.Equal("10.12.2026", d.BTarih.Text)
+                        Assert.Equal(2, d.dg1.Rows.Count)
+                        Assert.Equal("VİDA", CStr(d.dg1(2, 0).Value))
+                        Assert.Equal("188,60", d.BYekün.Text)
+                        d.BTipi.Text = "Hazır"
+                        d.BAçıklama1.Text = "ACELE"
+                        d.KAYDET.PerformClick()
+                        Dim b = Ortam.Sorgu("select BTipi, BAçıklama1, BOnay from SSIPARISB").Rows(0)
+                        Assert.Equal("Hazır", b(0))
+                        Assert.Equal("ACELE", b(1))
+                        Assert.Equal("", b(2))
+                        d.BTipi.Text = "Onaylandı"
+                        d.KAYDET.PerformClick()
+                        Assert.StartsWith(Today.ToString("dd.MM.yyyy"), CStr(Ortam.Sorgu("select BOnay from SSIPARISB").Rows(0)(0)))
+                        d.KAPAT.PerformClick()
+                        Assert.True(MyProject.Forms.SSiparisListe.Visible)
+                        Assert.Equal("Onaylandı", CStr(MyProject.Forms.SSiparisListe.dgssiparislist(2, 0).Value))
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Siparis_onizlenir_ve_iptal_edilir()
+        Ortam.Calis(Sub()
+                        Veri()
+                        Siparis()
+                        Dim d = SiparisAc()
+                        Dim onizleme As PrintPreviewDialog = Nothing
+                        Ortam.Diyalog = Sub(dlg)
+                                            If TypeOf dlg Is PrintPreviewDialog Then onizleme = dlg
+                                            dlg.Close()
+                                        End Sub
+                        d.ÖNİZLEME.PerformClick()
+                        Assert.Same(d.PrintDocument1, onizleme.Document)
+                        Dim p = Sayfa(d.PrintDocument1)
+                        Assert.True(Murekkep(p, 50, 120, 40, 15))
+                        Assert.True(Murekkep(p, 550, 120, 40, 15))
+                        Ortam.Cevap = DialogResult.No
+                        d.İPTALET.PerformClick()
+                        Assert.Equal(1, Sayi("select * from SSIPARISB"))
+                        Ortam.Cevap = DialogResult.Yes
+                        d.İPTALET.PerformClick()
+                        Assert.Equal(0, Sayi("select * from SSIPARISB"))
+                        Assert.Equal(0, Sayi("select * from SSIPARISH"))
+                        Assert.Equal("0", MyProject.Forms.SSiparisListe.KayıtSayısı.Text)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Siparis_satiri_yalniz_yeni_numaraya_eklenir_toplamlar_tutarlardan()
+        Ortam.Calis(Sub()
+                        Veri()
+                        Siparis()
+                        Dim d = SiparisAc()
+                        d.BCariKodu.Text = "C001" : Tus(d.BCariKodu, Keys.Enter)
+                        d.HStokKodu.Text = "S1" : Tus(d.HStokKodu, Keys.Enter)
+                        d.HMiktar.Text = "2" : Ayril(d.HMiktar)
+                        d.EKLE.PerformClick()
+                        Assert.Contains("Belge numarasını değiştiriniz.", Ortam.Mesajlar)
+                        Assert.Equal(2, Sayi("select * from SSIPARISH"))
+                        d.BBelgeNo.Text = "5002"
+                        For Each s In {({"S1", "4"}), ({"S2", "5"})}
+                            d.HStokKodu.Text = s(0) : Tus(d.HStokKodu, Keys.Enter)
+                            d.HMiktar.Text = s(1) : Ayril(d.HMiktar)
+                            d.EKLE.PerformClick()
+                        Next
+                        Assert.Equal(2, Sayi("select * from SSIPARISH where HBelgeNo=5002"))
+                        Assert.Equal("250,00", d.BToplam.Text)
+                        Assert.Equal("275,00", d.BYekün.Text)
+                        Assert.Equal("25,00", d.BKDV.Text)
+                    End Sub)
+    End Sub
+
+    ' ---------------------------------------------------------------- order delivery
+
+    <Fact>
+    Public Sub Siparis_teslim_edilir_loga_yazilir_ve_teslim_listesinde_gorunur()
+        Ortam.Calis(Sub()
+                        Veri()
+                        Siparis()
+                        Dim liste = MyProject.Forms.SSiparisListe
+                        liste.Show()
+                        liste.dgssiparislist.CurrentCell = liste.dgssiparislist(0, 0)
+                        liste.TESLİM.PerformClick()
+                        Dim t = MyProject.Forms.SSiparisTeslim
+                        Assert.True(t.Visible)
+                        Assert.Equal("Onay Bekliyor", t.BTipi.Text)
+                        Assert.Equal(2, t.dg1.Rows.Count)
+                        Tikla(t.dg1, "OnCellContentDoubleClick", 1)
+                        Assert.Equal("S2", t.HStokKodu.Text)
+                        Assert.Equal("SOMUN", t.HStokAdı.Text)
+                        Assert.Equal("KUTU", t.HBirim.Text)
+                        Assert.Equal("3", t.HMiktar.Text)
+                        t.HTeslimEdilen.Text = "3"
+                        Assert.Equal("0", t.HKalan.Text)
+                        t.BTipi.Text = "Teslim Edildi"
+                        t.KAYDET.PerformClick()
+                        Assert.True(t.IsDisposed)
+                        Dim b = Ortam.Sorgu("select BTipi, BToplam from SSIPARISB").Rows(0)
+                        Assert.Equal("Teslim Edildi", b(0))
+                        Assert.Equal(0.0, CDbl(b(1)))
+                        Assert.Equal(1, Sayi("select * from SSIPARISB_LOG where BBelgeNo=5001"))
+                        Dim tl = MyProject.Forms.SSiparisTeslimListe
+                        tl.Show()
+                        Assert.Equal("1", tl.KayıtSayısı.Text)
+                        Tikla(tl.dgsteslimlist, "OnCellDoubleClick", 0)
+                        Dim t2 = MyProject.Forms.SSiparisTeslim
+                        Assert.Equal("Teslim Edildi", t2.BTipi.Text)
+                        t2.KAYDET.PerformClick()
+                        Assert.StartsWith(Today.ToString("dd.MM.yyyy"), CStr(Ortam.Sorgu("select BTeslimTarihi from SSIPARISB_LOG").Rows(0)(0)))
+                        Assert.Equal(1, Sayi("select * from SSIPARISB_LOG"))
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Siparis_kismen_teslim_edilir_fazlasi_reddedilir()
+        Ortam.Calis(Sub()
+                        Veri()
+                        Dim liste = MyProject.Forms.SSiparisListe
+                        liste.Show()
+                        liste.TESLİM.PerformClick()
+                        Assert.Contains("Sipariş seçiniz.", Ortam.Mesajlar)
+                        Siparis()
+                        liste.Close()
+                        liste = MyProject.Forms.SSiparisListe
+                        liste.Show()
+                        liste.dgssiparislist.CurrentCell = liste.dgssiparislist(0, 0)
+                        liste.TESLİM.PerformClick()
+                        Dim t = MyProject.Forms.SSiparisTeslim
+                        Tikla(t.dg1, "OnCellContentDoubleClick", 0)
+                        t.HTeslimEdilen.Text = "6"
+                        Assert.Contains("Sipariş miktarını geçtiniz.", Ortam.Mesajlar)
+                        Assert.Equal("0", t.HTeslimEdilen.Text)
+                        Assert.Equal("4", t.HKalan.Text)
+                        t.HTeslimEdilen.Text = "3"
+                        Assert.Equal("1", t.HKalan.Text)
+                        t.BTipi.Text = "Eksik Var"
+                        t.KAYDET.PerformClick()
+                        Assert.Equal("Eksik Var", CStr(Ortam.Sorgu("select BTipi from SSIPARISB").Rows(0)(0)))
+                        Assert.Equal(1, Sayi("select * from SSIPARISB_LOG where BBelgeNo=5001"))
+                    End Sub)
+    End Sub
+End Class
