@@ -201,6 +201,12 @@ Public Class FStokWİn
         End If
 
 
+        If İşlem.Text = "FIYATGOR" Then
+            Fiyatgor.HStokKodu.Text = dt.Rows(0).ItemArray(0).ToString
+            Me.Close()
+            Fiyatgor.HStokKodu.Select()
+        End If
+
         If İşlem.Text = "SAYIM" Then
 
             Sayım.HStokKodu.Text = dt.Rows(0).ItemArray(0).ToString

@@ -10,7 +10,7 @@ Partial Public Class SFisDegistir
     ''' </summary>
     Private Sub EKLE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EKLE.Click
 
-        SatırSayısı.Text = 0
+        SatırSayısı.Text = dg1.Rows.Count
 
         If SatırSayısı.Text >= 20 Then
             MsgBox("Belge En fazla 20 Satırdan Oluşabilir")

@@ -141,6 +141,13 @@ Public Class SatisFisTestleri
                         Assert.Equal(28.9, Sayi("select BKDV from SFISB where BBelgeNo=100001"), 6)
                         Assert.Equal(233.9, Sayi("select Borç from FIS_CARI where BelgeNo='100001'"))
                         Assert.Equal(10.0, Sayi("select Çıkan from FIS_STOK where StokKodu='S01'"))
+                        ' A line added here is numbered after the ones the receipt has.
+                        d.HStokKodu.Text = "S02"
+                        Tus(d.HStokKodu, Keys.Enter)
+                        Yaz(d.HMiktar, "1")
+                        Olay(d.HFiyat, "OnLeave", EventArgs.Empty)
+                        Tikla(d.EKLE)
+                        Assert.Equal(3.0, Sayi("select count(distinct HSatırNo) from SFISH where HBelgeNo=100001"))
                     End Sub)
     End Sub
 

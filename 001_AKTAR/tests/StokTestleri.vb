@@ -450,7 +450,9 @@ Public Class StokTestleri
                         f.HStokKodu.Text = "8690000000024"
                         Enter(f.HStokKodu)
                         Assert.Equal({"SİLGİ", "08", "Ad", "4,0000", "8690000000024", ""}, {f.HStokAdı.Text, f.HKdvOranı.Text, f.HBirim.Text, f.HFiyat1.Text, f.HBarkod.Text, f.HStokKodu.Text})
-                        f.HStokKodu.Text = "S0001"
+                        f.HStokKodu_Bul.PerformClick()
+                        CiftTikla(AKTAR.My.MyProject.Forms.FStokWİn.dgstok, 0, "S0001")
+                        Assert.Equal("S0001", f.HStokKodu.Text)
                         Enter(f.HStokKodu)
                         Assert.Equal({"KALEM", "15,0000"}, {f.HStokAdı.Text, f.HFiyat1.Text})
                     End Sub)
