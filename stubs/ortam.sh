@@ -1,6 +1,7 @@
 # Sourced by test.sh and run.sh with the program's output folder: sets up what the stand-ins need
 # (DESIGN.md): Turkish formats, backslash paths, stubs/bin on PATH (excel.exe, explorer), the
-# report/picture folders, and the local SMTP server that stands in for the mail server (port 2525).
+# report/picture folders, the local SMTP server that stands in for the mail server (port 2525),
+# and CUPS with its PDF queue standing in for the printer (print preview needs one under Mono).
 OUT=$1
 export LANG=tr_TR.UTF-8 MONO_IOMAP=all
 export PATH="$(cd "$(dirname "${BASH_SOURCE[0]}")" && pwd)/bin:$PATH"
@@ -8,4 +9,8 @@ mkdir -p "$OUT/RAPOR" "$OUT/RESIM" "$OUT/posta"
 if ! (echo > /dev/tcp/127.0.0.1/2525) 2>/dev/null; then
   /usr/bin/python3 -m aiosmtpd -n -l localhost:2525 -c aiosmtpd.handlers.Mailbox "$OUT/posta" >/dev/null 2>&1 &
   sleep 1
+fi
+if command -v cupsd >/dev/null; then
+  pgrep -x cupsd >/dev/null || cupsd || true
+  lpstat -p PDF >/dev/null 2>&1 || lpadmin -p PDF -E -v cups-pdf:/ -m lsb/usr/cups-pdf/CUPS-PDF_opt.ppd || true
 fi
