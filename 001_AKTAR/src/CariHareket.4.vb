@@ -24,7 +24,7 @@ Partial Public Class CariHareket
         Dim sorgu_ac As New OleDbDataAdapter("select * from FIS_CARI where FişNo=? and Açıklama=? ", baglanti)
         ' OleDb ignores parameter names, so these values must stay in the same order as the ?
         ' marks.
-        sorgu_ac.SelectCommand.Parameters.AddWithValue("?", Convert.ToString(dgcarilist.Item(0, e.RowIndex).Value))
+        sorgu_ac.SelectCommand.Parameters.AddWithValue("?", Convert.ToString(dgcarilist.Item(1, e.RowIndex).Value))
         sorgu_ac.SelectCommand.Parameters.AddWithValue("?", Convert.ToString(dgcarilist.Item(2, e.RowIndex).Value))
         baglanti.Open()
         Dim tablo As New DataTable()

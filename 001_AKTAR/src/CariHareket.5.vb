@@ -136,11 +136,11 @@ Partial Public Class CariHareket
             rowim = dgcarilist.Rows.Count
             tablo = "<table border='0' width='650'> <tr><td width='100'>Tarih</td><td width='100'>Açıklama</td><td width='100' align='right'>Borç</td><td width='100' align='right'>Alacak</td></tr>"
             ' rowim holds the row count as text. indexim - 1 turns the 1-based counter into a
-            ' 0-based row index. Grid columns 1 to 4 map to the Tarih, Açıklama, Borç and Alacak
+            ' 0-based row index. Grid columns 0, 2, 3 and 4 map to the Tarih, Açıklama, Borç and Alacak
             ' headers.
             For indexim = 1 To rowim
                 tablo = tablo & " <tr> "
-                col1 = dgcarilist.Item(1, indexim - 1).Value
+                col1 = dgcarilist.Item(0, indexim - 1).Value
                 col2 = dgcarilist.Item(2, indexim - 1).Value
                 col3 = dgcarilist.Item(3, indexim - 1).Value
                 Dim bir1 As Single

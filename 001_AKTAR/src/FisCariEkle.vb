@@ -405,7 +405,7 @@ Public Class FisCariEkle
         End If
     End Sub
 
-    Private Sub ToplamBorç_TextChanged(sender As Object, e As EventArgs)
+    Private Sub ToplamBorç_TextChanged(sender As Object, e As EventArgs) Handles ToplamBorç.TextChanged
         If ToplamBorç.Text = "" Then
             ToplamBorç.Text = "0"
         End If
