@@ -6,10 +6,10 @@ OUT=$1
 export LANG=tr_TR.UTF-8 MONO_IOMAP=all
 export PATH="$(cd "$(dirname "${BASH_SOURCE[0]}")" && pwd)/bin:$PATH"
 mkdir -p "$OUT/RAPOR" "$OUT/RESIM" "$OUT/posta/tmp" "$OUT/posta/new" "$OUT/posta/cur"
-if ! (echo > /dev/tcp/127.0.0.1/2525) 2>/dev/null; then
-  /usr/bin/python3 -m aiosmtpd -n -l localhost:2525 -c aiosmtpd.handlers.Mailbox "$OUT/posta" >/dev/null 2>&1 &
-  sleep 1
-fi
+# One mail server, saving into this output folder (an earlier one may save elsewhere).
+pkill -f "aiosmtpd -n -l localhost:2525" && sleep 1
+/usr/bin/python3 -m aiosmtpd -n -l localhost:2525 -c aiosmtpd.handlers.Mailbox "$OUT/posta" >/dev/null 2>&1 &
+sleep 1
 if command -v cupsd >/dev/null; then
   pgrep -x cupsd >/dev/null || cupsd || true
   lpstat -p PDF >/dev/null 2>&1 || lpadmin -p PDF -E -v cups-pdf:/ -m lsb/usr/cups-pdf/CUPS-PDF_opt.ppd || true
