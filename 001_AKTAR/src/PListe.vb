@@ -8,7 +8,7 @@ Partial Public Class PListe
     ''' number and row counter. A page visits at most 68 result rows, counting rows that are
     ''' skipped as well as rows that are printed.
     ''' </summary>
-    Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         Dim fontb As Integer
         Dim fonta As Integer
         Dim fontismi As String = "Tahoma"
