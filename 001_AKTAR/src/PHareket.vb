@@ -133,6 +133,7 @@ Public Class PHareket
             PFisEkle.FişNo.Text = "00001"
             PFisEkle.PersonelKodu.Text = Me.PersonelKodu.Text
             PFisEkle.Adı.Text = Me.Adı.Text
+            PFisEkle.Soyadı.Text = Me.Soyadı.Text
             PFisEkle.ISLEM.Text = "EKLE"
             PFisEkle.Tarih.Text = Today
             PFisEkle.Açıklama.Text = ""
@@ -307,13 +308,12 @@ Public Class PHareket
         dbase = "c:\MIBELIO\data.mdb"
         Dim ilkTarih As String
         Dim sonTarih As String
-        ' Assigning the date to a string uses the current culture's short date. The Mid calls
-        ' assume day.month.year with two-digit fields.
-        ilkTarih = Tarih11.Value
+        ' The date is written as dd.MM.yyyy, so the Mid calls take two-digit day and month fields.
+        ilkTarih = Tarih11.Value.ToString("dd.MM.yyyy")
         sayı = Mid(ilkTarih, 1, 2)
         sgün = Mid(ilkTarih, 4, 2)
         syıl = Mid(ilkTarih, 7, 4)
-        sonTarih = Tarih22.Value
+        sonTarih = Tarih22.Value.ToString("dd.MM.yyyy")
         sayı2 = Mid(sonTarih, 1, 2)
         sgün2 = Mid(sonTarih, 4, 2)
         syıl2 = Mid(sonTarih, 7, 4)
@@ -354,11 +354,11 @@ Public Class PHareket
         dbase = "c:\MIBELIO\data.mdb"
         Dim ilkTarih As String
         Dim sonTarih As String
-        ilkTarih = Tarih11.Value
+        ilkTarih = Tarih11.Value.ToString("dd.MM.yyyy")
         sayı = Mid(ilkTarih, 1, 2)
         sgün = Mid(ilkTarih, 4, 2)
         syıl = Mid(ilkTarih, 7, 4)
-        sonTarih = Tarih22.Value
+        sonTarih = Tarih22.Value.ToString("dd.MM.yyyy")
         sayı2 = Mid(sonTarih, 1, 2)
         sgün2 = Mid(sonTarih, 4, 2)
         syıl2 = Mid(sonTarih, 7, 4)
