@@ -87,8 +87,7 @@ Public Class GirisTestleri
                         Assert.Equal(CStr(Today.Year), giris.e5.Text)
                         Assert.Equal("0312 000 00 00", giris.e7.Text)
                         Assert.True(giris.kart.Available And giris.satış.Available And giris.fiş.Available And giris.Rapor.Available)
-                        ' Mono's tr-TR short date is d.MM.yyyy: the regional notice warns, and the start goes on.
-                        Assert.Contains(Ortam.Mesajlar, Function(m) m.StartsWith("Bölgesel Ayarlarınızdaki Tarih Formatının"))
+                        Assert.DoesNotContain(Ortam.Mesajlar, Function(m) m.StartsWith("Bölgesel Ayarlarınızdaki"))
                         Assert.True(giris.Visible)
                     End Sub)
     End Sub
@@ -97,7 +96,16 @@ Public Class GirisTestleri
     Public Sub Acilis_hayir_olan_menuleri_gizler_bos_yili_ister()
         Calis(Sub()
                         Ortam.Sorgu("update PARAMETRELER set CariParametre='Hayır', RaporParametre='Hayır', ÇalışmaYılı=''")
-                        Dim giris = GirisAc()
+                        ' Regional settings other than dd.MM.yyyy only bring the notice.
+                        Dim tarih = Threading.Thread.CurrentThread.CurrentCulture.DateTimeFormat
+                        tarih.ShortDatePattern = "d.MM.yyyy"
+                        Dim giris As AKTAR.Giris
+                        Try
+                            giris = GirisAc()
+                        Finally
+                            tarih.ShortDatePattern = "dd.MM.yyyy"
+                        End Try
+                        Assert.Contains(Ortam.Mesajlar, Function(m) m.StartsWith("Bölgesel Ayarlarınızdaki Tarih Formatının"))
                         Assert.False(giris.kart.Available)
                         Assert.False(giris.Rapor.Available)
                         Assert.True(giris.satış.Available And giris.fiş.Available)
@@ -227,7 +235,7 @@ Public Class GirisTestleri
                         giris.BölgeselAyarlarToolStripMenuItem.PerformClick()
                         Assert.Equal("Lisans yok|Lisansınız bulunamıyor. Lütfen Programcınız ile irtibat kurunuz.", goruldu("Lisans"))
                         Assert.Contains("Lisans sözleşmesi", goruldu("Sözleşme"), StringComparison.OrdinalIgnoreCase)
-                        Assert.Equal("d.MM.yyyy|Uygun değil|,|Uygun|.|Uygun", goruldu("Bölgesel"))
+                        Assert.Equal("dd.MM.yyyy|Uygun|,|Uygun|.|Uygun", goruldu("Bölgesel"))
                         Assert.False(File.Exists("c:\windows\as\asdsys.txt"))
                     End Sub)
     End Sub

@@ -9,6 +9,7 @@ Imports System.Threading
 
 Public Module Ortam
     Private kontrol As Form
+    Private kultur As Globalization.CultureInfo
     Private WithEvents kapatici As System.Windows.Forms.Timer
     Public ReadOnly Mesajlar As New List(Of String)
     ''' The answer given to message boxes (Yes/No questions included).
@@ -20,6 +21,9 @@ Public Module Ortam
 
     Private Sub Baslat()
         If kontrol IsNot Nothing Then Return
+        ' The regional settings the program asks for, as the start sets them (stubs/Bolgesel).
+        kultur = CType(Thread.CurrentThread.CurrentCulture.Clone(), Globalization.CultureInfo)
+        kultur.DateTimeFormat.ShortDatePattern = "dd.MM.yyyy"
         Dim hazir As New ManualResetEvent(False)
         Dim ui As New Thread(Sub()
                                  kontrol = New Form()
@@ -42,6 +46,7 @@ Public Module Ortam
         Dim bitti As New ManualResetEvent(False)
         kontrol.BeginInvoke(New Action(Sub()
                                            Try
+                                               Thread.CurrentThread.CurrentCulture = kultur
                                                YeniVeritabani()
                                                Mesajlar.Clear()
                                                gorulen.Clear()

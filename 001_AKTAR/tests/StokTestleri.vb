@@ -419,7 +419,7 @@ Public Class StokTestleri
                         a.StokKodu.Text = "S0001"
                         Enter(a.StokKodu)
                         Assert.Equal("KALEM", a.Stokİsmi.Text)
-                        Assert.Equal({"1.03.2026;AFATURA;1;alış;T0001;20;0;100", "5.03.2026;SFATURA;2;satış;M0001;0;8;96"}, Satirlar(a.dghareket))
+                        Assert.Equal({"01.03.2026;AFATURA;1;alış;T0001;20;0;100", "05.03.2026;SFATURA;2;satış;M0001;0;8;96"}, Satirlar(a.dghareket))
                         Assert.Equal({"2", "20,00", "8,00", "12,00", "100,00", "96,00"}, {a.KayıtSayısı.Text, a.ToplamGiren.Text, a.ToplamÇıkan.Text, a.Kalan.Text, a.GirenTutar.Text, a.ÇıkanTutar.Text})
                         a.KAPAT.PerformClick()
                         Assert.True(AKTAR.My.MyProject.Forms.StokListe.Visible)
@@ -619,7 +619,7 @@ Public Class StokTestleri
                                                             ayik = Satirlar(w.dgstokfis)
                                                         End Sub)
                         liste.HAREKETLER.PerformClick()
-                        Assert.Equal({"1.03.2026;alış;20;0;;;;", "5.03.2026;satış;0;8;;;;"}, tum)
+                        Assert.Equal({"01.03.2026;alış;20;0;;;;", "05.03.2026;satış;0;8;;;;"}, tum)
                         Assert.Equal({"5.03.2026;satış;0;8;;;;"}, ayik)
                     End Sub)
     End Sub
