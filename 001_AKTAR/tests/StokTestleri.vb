@@ -620,7 +620,7 @@ Public Class StokTestleri
                                                         End Sub)
                         liste.HAREKETLER.PerformClick()
                         Assert.Equal({"01.03.2026;alış;20;0;;;;", "05.03.2026;satış;0;8;;;;"}, tum)
-                        Assert.Equal({"5.03.2026;satış;0;8;;;;"}, ayik)
+                        Assert.Equal({"05.03.2026;satış;0;8;;;;"}, ayik)
                     End Sub)
     End Sub
 
