@@ -308,12 +308,13 @@ Public Class PHareket
         dbase = "c:\MIBELIO\data.mdb"
         Dim ilkTarih As String
         Dim sonTarih As String
-        ' The date is written as dd.MM.yyyy, so the Mid calls take two-digit day and month fields.
-        ilkTarih = Tarih11.Value.ToString("dd.MM.yyyy")
+        ' Assigning the date to a string uses the current culture's short date. The Mid calls
+        ' assume day.month.year with two-digit fields.
+        ilkTarih = Tarih11.Value
         sayı = Mid(ilkTarih, 1, 2)
         sgün = Mid(ilkTarih, 4, 2)
         syıl = Mid(ilkTarih, 7, 4)
-        sonTarih = Tarih22.Value.ToString("dd.MM.yyyy")
+        sonTarih = Tarih22.Value
         sayı2 = Mid(sonTarih, 1, 2)
         sgün2 = Mid(sonTarih, 4, 2)
         syıl2 = Mid(sonTarih, 7, 4)
@@ -354,11 +355,11 @@ Public Class PHareket
         dbase = "c:\MIBELIO\data.mdb"
         Dim ilkTarih As String
         Dim sonTarih As String
-        ilkTarih = Tarih11.Value.ToString("dd.MM.yyyy")
+        ilkTarih = Tarih11.Value
         sayı = Mid(ilkTarih, 1, 2)
         sgün = Mid(ilkTarih, 4, 2)
         syıl = Mid(ilkTarih, 7, 4)
-        sonTarih = Tarih22.Value.ToString("dd.MM.yyyy")
+        sonTarih = Tarih22.Value
         sayı2 = Mid(sonTarih, 1, 2)
         sgün2 = Mid(sonTarih, 4, 2)
         syıl2 = Mid(sonTarih, 7, 4)

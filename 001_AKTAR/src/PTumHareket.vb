@@ -101,14 +101,14 @@ Public Class PTumHareket
         raport = xlBook.Worksheets(1)
 
 
-        ' The picker date is written as dd.MM.yyyy, so "05.03.2016" gives day 05, month 03 and
-        ' year 2016.
-        GundemTakvimTarihi4 = Tarih11.Value.ToString("dd.MM.yyyy")
+        ' Converts the picker date to text in the current culture. The Mid offsets assume
+        ' dd.MM.yyyy, so "05.03.2016 00:00:00" gives day 05, month 03 and year 2016.
+        GundemTakvimTarihi4 = Tarih11.Value()
         GünBas = Mid(GundemTakvimTarihi4, 1, 2)
         AyBas = Mid(GundemTakvimTarihi4, 4, 2)
         YılBas = Mid(GundemTakvimTarihi4, 7, 4)
 
-        GundemTakvimTarihi4 = Tarih22.Value.ToString("dd.MM.yyyy")
+        GundemTakvimTarihi4 = Tarih22.Value()
         GünSon = Mid(GundemTakvimTarihi4, 1, 2)
         AySon = Mid(GundemTakvimTarihi4, 4, 2)
         YılSon = Mid(GundemTakvimTarihi4, 7, 4)

@@ -17,7 +17,7 @@ Public Class Önemli
         ' The database file path is relative, so it is resolved against the working directory.
         Dim baglan As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
         ' çeklist
-        Dim S_GUN As String = Today.ToString("dd.MM.yyyy")
+        Dim S_GUN As String = Today
         Dim S_GUN1 As String = Mid(S_GUN, 1, 2)
         Dim S_AY As String = Mid(S_GUN, 4, 2)
         Dim S_YIL As String = Mid(S_GUN, 7, 4)
@@ -30,14 +30,14 @@ Public Class Önemli
         dgceklist.DataSource = tablo1
         baglan.Close()
         ' FATURA LIST
-        Dim sTarihi As String = Tarih33.Value.ToString("dd.MM.yyyy")
+        Dim sTarihi As String = Tarih33.Value
         ' Mid takes day, month and year from positions 1, 4 and 7, so this assumes the current
         ' culture prints dates day-first as dd.MM.yyyy, e.g. "05.03.2016" gives 05, 03 and 2016.
         Dim ilkGun As String = Mid(sTarihi, 1, 2)
         Dim ilkAy As String = Mid(sTarihi, 4, 2)
         Dim ilkYıl As String = Mid(sTarihi, 7, 4)
 
-        Dim set_Tarihi As String = Tarih44.Value.ToString("dd.MM.yyyy")
+        Dim set_Tarihi As String = Tarih44.Value
         Dim sonGun As String = Mid(set_Tarihi, 1, 2)
         Dim sonAy As String = Mid(set_Tarihi, 4, 2)
         Dim sonYıl As String = Mid(set_Tarihi, 7, 4)
@@ -160,12 +160,12 @@ Public Class Önemli
     Private Sub UYGULA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UYGULA.Click
         Dim baglan14 As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
         ' çeklist
-        Dim sTarihi As String = Tarih11.Value.ToString("dd.MM.yyyy")
+        Dim sTarihi As String = Tarih11.Value
         Dim ilkGun As String = Mid(sTarihi, 1, 2)
         Dim ilkAy As String = Mid(sTarihi, 4, 2)
         Dim ilkYıl As String = Mid(sTarihi, 7, 4)
 
-        Dim set_Tarihi As String = Tarih22.Value.ToString("dd.MM.yyyy")
+        Dim set_Tarihi As String = Tarih22.Value
         Dim sonGun As String = Mid(set_Tarihi, 1, 2)
         Dim sonAy As String = Mid(set_Tarihi, 4, 2)
         Dim sonYıl As String = Mid(set_Tarihi, 7, 4)
@@ -182,12 +182,12 @@ Public Class Önemli
         Dim baglan15 As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
 
         ' FATURA LIST
-        Dim sTarihi15 As String = Tarih33.Value.ToString("dd.MM.yyyy")
+        Dim sTarihi15 As String = Tarih33.Value
         Dim ilkGun15 As String = Mid(sTarihi15, 1, 2)
         Dim ilkAy15 As String = Mid(sTarihi15, 4, 2)
         Dim ilkYıl15 As String = Mid(sTarihi15, 7, 4)
 
-        Dim set_Tarihi15 As String = Tarih44.Value.ToString("dd.MM.yyyy")
+        Dim set_Tarihi15 As String = Tarih44.Value
         Dim sonGun15 As String = Mid(set_Tarihi15, 1, 2)
         Dim sonAy15 As String = Mid(set_Tarihi15, 4, 2)
         Dim sonYıl15 As String = Mid(set_Tarihi15, 7, 4)
@@ -203,7 +203,7 @@ Public Class Önemli
     Private Sub FtVade1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FtVade1.Click
         Dim baglan14 As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
         ' FATURA LIST
-        Dim sTarih22 As String = Today.ToString("dd.MM.yyyy")
+        Dim sTarih22 As String = Today
         ' Assigning the string converts it with the current culture, so the picker gets today's
         ' date.
         Tarih33.Value = sTarih22
@@ -212,7 +212,7 @@ Public Class Önemli
         Dim ilkAy As String = Mid(sTarih22, 4, 2)
         Dim ilkYıl As String = Mid(sTarih22, 7, 4)
 
-        Dim set_Tarihi As String = Today.ToString("dd.MM.yyyy")
+        Dim set_Tarihi As String = Today
         Tarih44.Value = set_Tarihi
         Dim sonGun As String = Mid(set_Tarihi, 1, 2)
         Dim sonAy As String = Mid(set_Tarihi, 4, 2)
@@ -230,8 +230,8 @@ Public Class Önemli
         Dim baglan14 As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
         ' FATURA LIST
         Dim ilkGun As String = "01"
-        Dim ilkAy As String = Mid(Today.ToString("dd.MM.yyyy"), 4, 2)
-        Dim ilkYıl As String = Mid(Today.ToString("dd.MM.yyyy"), 7, 4)
+        Dim ilkAy As String = Mid(Today, 4, 2)
+        Dim ilkYıl As String = Mid(Today, 7, 4)
         Dim ilkTarih As String
         ' The picker text is built day-first, while the query below puts the month first.
         ilkTarih = ilkGun & "/" & ilkAy & "/" & ilkYıl
@@ -239,8 +239,8 @@ Public Class Önemli
 
         ' DaysInMonth gives the true last day, e.g. 29 for February 2024 and 30 for April.
         Dim sonGun As String = CStr(Date.DaysInMonth(Today.Year, Today.Month))
-        Dim sonAy As String = Mid(Today.ToString("dd.MM.yyyy"), 4, 2)
-        Dim sonYıl As String = Mid(Today.ToString("dd.MM.yyyy"), 7, 4)
+        Dim sonAy As String = Mid(Today, 4, 2)
+        Dim sonYıl As String = Mid(Today, 7, 4)
         Dim songelen As String
         songelen = sonGun & "/" & sonAy & "/" & sonYıl
         Tarih44.Value = songelen
@@ -259,7 +259,7 @@ Public Class Önemli
         ' FATURA LIST
         Dim ilkGun As String = "01"
         Dim ilkAy As String = "01"
-        Dim ilkYıl As String = Mid(Today.ToString("dd.MM.yyyy"), 7, 4)
+        Dim ilkYıl As String = Mid(Today, 7, 4)
         Dim ilkTarih As String
         ilkTarih = ilkGun & "/" & ilkAy & "/" & ilkYıl
         Tarih33.Value = ilkTarih
@@ -267,7 +267,7 @@ Public Class Önemli
         ' December always has 31 days, so fixed end values cover the whole year.
         Dim sonGun As String = "31"
         Dim sonAy As String = "12"
-        Dim sonYıl As String = Mid(Today.ToString("dd.MM.yyyy"), 7, 4)
+        Dim sonYıl As String = Mid(Today, 7, 4)
         Dim songelen As String
         songelen = sonGun & "/" & sonAy & "/" & sonYıl
         Tarih44.Value = songelen
