@@ -6,8 +6,8 @@ OUT=$1
 export LANG=tr_TR.UTF-8 MONO_IOMAP=all
 export PATH="$(cd "$(dirname "${BASH_SOURCE[0]}")" && pwd)/bin:$PATH"
 mkdir -p "$OUT/RAPOR" "$OUT/RESIM" "$OUT/posta/tmp" "$OUT/posta/new" "$OUT/posta/cur"
-# The program's install folder C:\MIBELIO, named in full by some exports: under Mono a drive-letter
-# path lies under the working directory, so C:\MIBELIO and c:\MIBELIO lead back to the output folder.
+# The program's install folder on drive C:, named in full by some exports: under Mono a drive-letter
+# path lies under the working directory, so that folder leads back to the output folder.
 for d in C: c:; do mkdir -p "$OUT/$d"; [ -e "$OUT/$d/MIBELIO" ] || ln -s .. "$OUT/$d/MIBELIO"; done
 # One mail server, saving into this output folder (an earlier one may save elsewhere).
 pkill -f "aiosmtpd -n -l localhost:2525" && sleep 1
