@@ -75,12 +75,12 @@ Partial Public Class SfaturaDegistir
         yyekün.Text = AFisDegistir.çevir(yekun3) & "TL" & " " & AFisDegistir.çevir(yekun4) & "Kr"
     End Sub
 
-    Private Sub ZARF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ZARF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ZARF.Click
         ' Clearing ZRF means the sender block prints only if "GA" is typed again.
         Panel6.Visible = True : ZRF.Text = ""
     End Sub
 
-    Private Sub PrintDocument2_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrintDocument2_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument2.PrintPage
         ' Sender details come from the first PARAMETRELER row, read by column position.
         Dim baglanti As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
         Dim adapter As New OleDbDataAdapter("select * from  PARAMETRELER ", baglanti)

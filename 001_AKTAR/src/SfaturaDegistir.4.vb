@@ -148,14 +148,14 @@ Partial Public Class SfaturaDegistir
         End If
         MsgBox("Kayıt Edildi.")
     End Sub
-    Private Sub TarihDeg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TarihDeg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TarihDeg.Click
         Panel4.Visible = True
     End Sub
     Private Sub TextBox9_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
     End Sub
     Private Sub Vade_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
     End Sub
-    Private Sub VadeKaydet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub VadeKaydet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VadeKaydet.Click
         Dim cevap As Integer
         cevap = MsgBox("Vade Tarihi değiştirilsin mi?", MsgBoxStyle.YesNo)
         If cevap = vbNo Then
@@ -180,13 +180,13 @@ Partial Public Class SfaturaDegistir
         baglanti.Close()
         Panel5.Visible = False
     End Sub
-    Private Sub VadeDeg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub VadeDeg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VadeDeg.Click
         Panel5.Visible = True
     End Sub
-    Private Sub TarihKaydet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TarihKaydet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TarihKaydet.Click
         Panel4.Visible = False
     End Sub
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' Button1 and Button2 differ only in the value placed in ZRF before the print dialog and
         ' preview.
         ZRF.Text = "GA"
@@ -198,7 +198,7 @@ Partial Public Class SfaturaDegistir
             PrintPreviewDialog2.ShowDialog()
         End If
     End Sub
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         ZRF.Text = "A"
         PrintPreviewDialog2.Document = PrintDocument2
         PrintDocument2.DefaultPageSettings.Landscape = True
@@ -208,7 +208,7 @@ Partial Public Class SfaturaDegistir
             PrintPreviewDialog2.ShowDialog()
         End If
     End Sub
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Panel6.Visible = False
     End Sub
     Private Sub DEĞİŞTİR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DEĞİŞTİR.Click
