@@ -131,6 +131,7 @@ Public Class FCariWin
             SİrsaliyeEkle.BUygulanacakFiyat.Text = (odabilgileribilgi.Rows(0).ItemArray(12).ToString)
             SİrsaliyeEkle.BVadeGün.Text = (odabilgileribilgi.Rows(0).ItemArray(16).ToString)
         End If
+        If İşlem.Text = "SSIPARIS" Then SSiparisEkle.BCariKodu.Text = (odabilgileribilgi.Rows(0).ItemArray(0).ToString)
         If İşlem.Text = "AFATURA" Then
             afaturaEkle.BCariKodu.Text = (odabilgileribilgi.Rows(0).ItemArray(0).ToString)
             afaturaEkle.BÜnvan1.Text = (odabilgileribilgi.Rows(0).ItemArray(1).ToString)

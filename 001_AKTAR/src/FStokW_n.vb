@@ -155,6 +155,7 @@ Public Class FStokWİn
 
         End If
 
+        If İşlem.Text = "SSIPARIS" Then SSiparisEkle.HStokKodu.Text = dt.Rows(0).ItemArray(0).ToString : Me.Close()
         If İşlem.Text = "AFATURA" Then
             afaturaEkle.HStokKodu.Text = dt.Rows(0).ItemArray(0).ToString
             afaturaEkle.HStokAdı.Text = dt.Rows(0).ItemArray(3).ToString
