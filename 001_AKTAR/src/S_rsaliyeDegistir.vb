@@ -61,6 +61,10 @@ Partial Public Class SİrsaliyeDegistir
             CnAra.Close()
             ' The year comes from today's date, not from the stored note.
             BYıl.Text = Today.Year
+            ' The entry row starts at zero, so the Leave handlers always have numbers to multiply.
+            HMiktar.Text = "0"
+            HFiyat.Text = "0"
+            HTutar.Text = "0"
 
 
             '*************************************************************************
@@ -377,8 +381,250 @@ Partial Public Class SİrsaliyeDegistir
 
     End Sub
 
-    Private Sub KAYDET_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KAYDET.Click
+    ''' <summary>
+    ''' Adds a new line or changes the one picked in the grid, depending on the button caption. It
+    ''' then recomputes the totals from the stored lines, writes them to the header and posts the
+    ''' note's stock movements again.
+    ''' </summary>
+    Private Sub EKLE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EKLE.Click
+        SatırSayısı.Text = dg1.Rows.Count
+        If SatırSayısı.Text >= 20 Then
+            MsgBox("Belge En fazla 20 Satırdan Oluşabilir")
+            HStokKodu.Select()
+            Exit Sub
+        End If
+        Dim Mesaj As MsgBoxResult
+        If EKLE.Text = "+ EKLE" Then Mesaj = MsgBox("Satır EKLE işlemi yapılsınmı?", MsgBoxStyle.YesNo)
+        If EKLE.Text = "= DEĞİŞTİR" Then Mesaj = MsgBox("Satır DEĞİŞTİR işlemi yapılsınmı?", MsgBoxStyle.YesNo)
+        If Mesaj = MsgBoxResult.No Then Exit Sub
+        If EKLE.Text = "+ EKLE" Then Mesaj = MsgBox("Tekrar : Satır EKLE işlemi yapılsınmı?", MsgBoxStyle.YesNo)
+        If EKLE.Text = "= DEĞİŞTİR" Then Mesaj = MsgBox("Tekrar : Satır DEĞİŞTİR işlemi yapılsınmı?", MsgBoxStyle.YesNo)
+        If Mesaj = MsgBoxResult.No Then Exit Sub
+        If BCariKodu.Text = "" Then
+            MsgBox("Cari Kodu Seçiniz.")
+            BCariKodu.Select()
+            Exit Sub
+        End If
+        If HTutar.Text = "0" Then
+            MsgBox("Dikkat.Hareket Satırındaki TUTAR sıfır olamaz.")
+            HStokKodu.Select()
+            Exit Sub
+        End If
+        If BBelgeNo.Text = "0" Or BBelgeNo.Text = "" Then
+            MsgBox("Dikkat.Belge numarasını kontrol ediniz.")
+            HStokKodu.Select()
+            Exit Sub
+        End If
 
+        ' Amount with VAT: 100 at rate "18" gives 118.
+        Dim HTutarKdvli As String = CDbl(HTutar.Text) * (CDbl(HKdvOranı.Text) / 100) + CDbl(HTutar.Text)
+        ' A new line is numbered after the note's lines; a changed one keeps HHSatırno.
+        If EKLE.Text = "+ EKLE" Then SatırSayısı.Text = SatırSayısı.Text + 1
+
+        Dim Baglanti As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
+        Dim KomutH As New OleDb.OleDbCommand
+        Baglanti.Open()
+        KomutH.Connection = Baglanti
+        If EKLE.Text = "+ EKLE" Then
+            KomutH.CommandText = "insert into SIRSALIYEH ( [HBelgeNo], [HStokKodu], [HStokAdı], [HKdvOranı], [HBirim], [HMiktar], [HFiyat], [HTutar],[HkdvliTutar],[HSatırNo]) VALUES (?,?,?,?,?,?,?,?,?,?)"
+            KomutH.Parameters.AddWithValue("?", BBelgeNo.Text)
+            KomutH.Parameters.AddWithValue("?", HStokKodu.Text)
+            KomutH.Parameters.AddWithValue("?", HStokAdı.Text)
+            KomutH.Parameters.AddWithValue("?", HKdvOranı.Text)
+            KomutH.Parameters.AddWithValue("?", HBirim.Text)
+            KomutH.Parameters.AddWithValue("?", HMiktar.Text)
+            KomutH.Parameters.AddWithValue("?", HFiyat.Text)
+            KomutH.Parameters.AddWithValue("?", HTutar.Text)
+            KomutH.Parameters.AddWithValue("?", HTutarKdvli)
+            KomutH.Parameters.AddWithValue("?", SatırSayısı.Text)
+        End If
+        If EKLE.Text = "= DEĞİŞTİR" Then
+            ' The last two values fill the WHERE clause: line number, then note number.
+            KomutH.CommandText = "UPDATE SIRSALIYEH SET [HStokKodu]=?, [HStokAdı]=?, [HKdvOranı]=?, [HBirim]=?, [HMiktar]=?, [HFiyat]=?, [HTutar]=?,[HkdvliTutar]=? where HSatırno= ? and HBelgeNo= ?"
+            KomutH.Parameters.AddWithValue("?", HStokKodu.Text)
+            KomutH.Parameters.AddWithValue("?", HStokAdı.Text)
+            KomutH.Parameters.AddWithValue("?", HKdvOranı.Text)
+            KomutH.Parameters.AddWithValue("?", HBirim.Text)
+            KomutH.Parameters.AddWithValue("?", HMiktar.Text)
+            KomutH.Parameters.AddWithValue("?", HFiyat.Text)
+            KomutH.Parameters.AddWithValue("?", HTutar.Text)
+            KomutH.Parameters.AddWithValue("?", HTutarKdvli)
+            KomutH.Parameters.AddWithValue("?", HHSatırno.Text)
+            KomutH.Parameters.AddWithValue("?", BBelgeNo.Text)
+        End If
+        KomutH.ExecuteNonQuery()
+        Baglanti.Close()
+
+        Dim Tablo As New OleDb.OleDbDataAdapter("select * from SIRSALIYEH where HBelgeNo=?", Baglanti)
+        Tablo.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
+        Baglanti.Open()
+        Dim Satırlar As New DataTable
+        Tablo.Fill(Satırlar)
+        dg1.DataSource = Satırlar
+        Baglanti.Close()
+
+        ' Totals: net and gross sums, then VAT per rate on the net amounts of that rate.
+        Dim Toplamlar As New OleDb.OleDbDataAdapter("SELECT SUM (HTutar), SUM (HKdvliTutar) FROM SIRSALIYEH where HBelgeNo=?", Baglanti)
+        Toplamlar.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
+        Baglanti.Open()
+        Dim ToplamTablo As New DataTable
+        Toplamlar.Fill(ToplamTablo)
+        Baglanti.Close()
+        BToplam.Text = CSng(ToplamTablo.Rows(0).ItemArray(0).ToString).ToString("N2")
+        BYekün.Text = ToplamTablo.Rows(0).ItemArray(1).ToString
+        For Each Oran As String In {"01", "08", "18"}
+            Dim Kdv As New OleDb.OleDbDataAdapter("SELECT SUM (HTutar) FROM SIRSALIYEH where HBelgeNo=? and HKDVOranı=? ", Baglanti)
+            Kdv.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
+            Kdv.SelectCommand.Parameters.AddWithValue("?", Oran)
+            Baglanti.Open()
+            Dim KdvTablo As New DataTable
+            Kdv.Fill(KdvTablo)
+            Baglanti.Close()
+            Dim KdvTutarı As Double = 0
+            If KdvTablo.Rows(0).ItemArray(0).ToString <> "" Then KdvTutarı = CDbl(KdvTablo.Rows(0).ItemArray(0).ToString) * CDbl(Oran) / 100
+            If Oran = "01" Then BKdv1.Text = CSng(KdvTutarı).ToString("N2")
+            If Oran = "08" Then BKdv8.Text = CSng(KdvTutarı).ToString("N2")
+            If Oran = "18" Then BKdv18.Text = CSng(KdvTutarı).ToString("N2")
+        Next
+        BKDV.Text = CSng(BYekün.Text - BToplam.Text).ToString("N2")
+
+        Dim KomutB As New OleDb.OleDbCommand
+        Baglanti.Open()
+        KomutB.Connection = Baglanti
+        KomutB.CommandText = "UPDATE SIRSALIYEB SET [BToplam]=?, [BKDV]=?, [BYekün]=?, [BAçıklama1]=?, [BAçıklama2]=? where BBelgeNo= ?"
+        KomutB.Parameters.AddWithValue("?", BToplam.Text)
+        KomutB.Parameters.AddWithValue("?", BKDV.Text)
+        KomutB.Parameters.AddWithValue("?", BYekün.Text)
+        KomutB.Parameters.AddWithValue("?", BAçıklama1.Text)
+        KomutB.Parameters.AddWithValue("?", BAçıklama2.Text)
+        KomutB.Parameters.AddWithValue("?", BBelgeNo.Text)
+        KomutB.ExecuteNonQuery()
+        Baglanti.Close()
+        StokHareketleri()
+
+        HStokKodu.Text = ""
+        HStokAdı.Text = ""
+        HKdvOranı.Text = "00"
+        HBirim.Text = ""
+        HMiktar.Text = "0"
+        HFiyat.Text = "0"
+        HTutar.Text = "0"
+        EKLE.Text = "+ EKLE"
+        MsgBox("İrsaliye kaydedildi.")
+        HStokKodu.Select()
+    End Sub
+
+    ''' <summary>
+    ''' Posts the note's stock movements again: its SIRSALIYE rows in FIS_STOK are deleted and
+    ''' every SIRSALIYEH line is written back as an outgoing movement with the header's date,
+    ''' description and customer, as SİrsaliyeEkle's KAYDET first posts them.
+    ''' </summary>
+    Private Sub StokHareketleri()
+        Dim Baglanti As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
+        Dim Komut As New OleDb.OleDbCommand
+        Baglanti.Open()
+        Komut.Connection = Baglanti
+        Komut.CommandText = "delete * from FIS_STOK where BelgeNo=? and BelgeTürü='SIRSALIYE'"
+        Komut.Parameters.AddWithValue("?", BBelgeNo.Text)
+        Komut.ExecuteNonQuery()
+        Komut.Parameters.Clear()
+        Komut.CommandText = "INSERT INTO FIS_STOK ( FişNo,Tarih, StokKodu, StokAdı, Açıklama,BelgeTürü, Çıkan, BelgeNo, Alacak, Tutar, Kdvli, CariKodu ) SELECT SIRSALIYEH.HBelgeNo, SIRSALIYEB.BTarih, SIRSALIYEH.HStokKodu, SIRSALIYEH.HStokAdı, SIRSALIYEB.BAçıklama,'SIRSALIYE', SIRSALIYEH.HMiktar, SIRSALIYEH.HBelgeNo, SIRSALIYEH.HFiyat, SIRSALIYEH.HTutar, SIRSALIYEH.HKDVliTutar, SIRSALIYEB.BCariKodu FROM SIRSALIYEH, SIRSALIYEB WHERE SIRSALIYEB.BBelgeNo=SIRSALIYEH.HBelgeNo and SIRSALIYEH.HBelgeNo= ?"
+        Komut.Parameters.AddWithValue("?", BBelgeNo.Text)
+        Komut.ExecuteNonQuery()
+        Baglanti.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Loads the clicked line into the entry row and switches EKLE to change mode. Column 9 holds
+    ''' the line number.
+    ''' </summary>
+    Private Sub dg1_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dg1.CellContentClick
+        If e.RowIndex < 0 Then Exit Sub
+        HStokKodu.Text = dg1.Item(1, e.RowIndex).Value
+        HStokAdı.Text = dg1.Item(2, e.RowIndex).Value
+        HKdvOranı.Text = dg1.Item(3, e.RowIndex).Value
+        HBirim.Text = dg1.Item(4, e.RowIndex).Value
+        HMiktar.Text = dg1.Item(5, e.RowIndex).Value
+        HFiyat.Text = dg1.Item(6, e.RowIndex).Value
+        HTutar.Text = dg1.Item(7, e.RowIndex).Value
+        HHSatırno.Text = dg1.Item(9, e.RowIndex).Value
+        EKLE.Text = "= DEĞİŞTİR"
+    End Sub
+
+    ''' <summary>
+    ''' Enter looks the typed stock code up in STOK and fills the line from it, the price from the
+    ''' customer's price list.
+    ''' </summary>
+    Private Sub HStokKodu_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles HStokKodu.KeyDown
+        If e.KeyValue = Keys.Enter Then
+            Dim Baglanti As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
+            Dim Adaptor As New OleDb.OleDbDataAdapter("select * from STOK where StokKodu=? ", Baglanti)
+            Adaptor.SelectCommand.Parameters.AddWithValue("?", HStokKodu.Text)
+            Baglanti.Open()
+            Dim Tablo As New DataTable
+            Adaptor.Fill(Tablo)
+            Baglanti.Close()
+            If Tablo.Rows.Count = 0 Then
+                MsgBox(HStokKodu.Text & " Kodlu stok kartı bulunamadı.")
+                HStokKodu.Text = ""
+                HStokAdı.Text = ""
+                HKdvOranı.Text = ""
+                HBirim.Text = ""
+                HFiyat.Text = "0"
+                HStokKodu.Select()
+                Exit Sub
+            End If
+            HStokKodu.Text = Tablo.Rows(0).ItemArray(0).ToString
+            HStokAdı.Text = Tablo.Rows(0).ItemArray(3).ToString
+            HKdvOranı.Text = Tablo.Rows(0).ItemArray(5).ToString
+            HBirim.Text = Tablo.Rows(0).ItemArray(4).ToString
+            If BUygulanacakFiyat.Text = "Fiyat1" Then HFiyat.Text = Tablo.Rows(0).ItemArray(7).ToString
+            If BUygulanacakFiyat.Text = "Fiyat2" Then HFiyat.Text = Tablo.Rows(0).ItemArray(8).ToString
+            If BUygulanacakFiyat.Text = "Fiyat3" Then HFiyat.Text = Tablo.Rows(0).ItemArray(9).ToString
+            If BUygulanacakFiyat.Text = "Fiyat4" Then HFiyat.Text = Tablo.Rows(0).ItemArray(10).ToString
+            HMiktar.Select()
+        End If
+    End Sub
+
+    Private Sub HFiyat_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles HFiyat.Leave
+        ' A price of "0" means none has been entered yet, so the amount is left as it is.
+        If HFiyat.Text = "0" Then Exit Sub
+        HTutar.Text = CDbl(HFiyat.Text) * CDbl(HMiktar.Text)
+        HFiyat.Text = CSng(HFiyat.Text).ToString("N4")
+        HTutar.Text = CSng(HTutar.Text).ToString("N2")
+    End Sub
+
+    Private Sub HMiktar_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles HMiktar.Leave
+        ' A zero quantity leaves the amount alone; the amount is price times quantity.
+        If HMiktar.Text <> 0 Then HTutar.Text = CDbl(HFiyat.Text) * CDbl(HMiktar.Text)
+        HFiyat.Text = CSng(HFiyat.Text).ToString("N4")
+        HTutar.Text = CSng(HTutar.Text).ToString("N2")
+    End Sub
+
+    ''' <summary>
+    ''' Saves the header's totals and notes, posts the note's stock movements again from its lines,
+    ''' then goes back to a reloaded list.
+    ''' </summary>
+    Private Sub KAYDET_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KAYDET.Click
+        If MsgBox("Belge KAYIT edilsin mi?", MsgBoxStyle.YesNo) <> MsgBoxResult.Yes Then Exit Sub
+        Dim Baglanti As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
+        Dim Komut As New OleDb.OleDbCommand
+        Baglanti.Open()
+        Komut.Connection = Baglanti
+        Komut.CommandText = "UPDATE SIRSALIYEB SET [BToplam]=?, [BKDV]=?, [BYekün]=?, [BAçıklama1]=?, [BAçıklama2]=? where BBelgeNo= ?"
+        Komut.Parameters.AddWithValue("?", BToplam.Text)
+        Komut.Parameters.AddWithValue("?", BKDV.Text)
+        Komut.Parameters.AddWithValue("?", BYekün.Text)
+        Komut.Parameters.AddWithValue("?", BAçıklama1.Text)
+        Komut.Parameters.AddWithValue("?", BAçıklama2.Text)
+        Komut.Parameters.AddWithValue("?", BBelgeNo.Text)
+        Komut.ExecuteNonQuery()
+        Baglanti.Close()
+        StokHareketleri()
+        MsgBox("İrsaliye kaydedildi.")
+        SİrsaliyeListe.Close()
+        SİrsaliyeListe.Show()
+        Me.Close()
     End Sub
 
     ''' <summary>
