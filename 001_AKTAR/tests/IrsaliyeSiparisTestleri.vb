@@ -354,13 +354,21 @@ Public Class IrsaliyeSiparisTestleri
 
     ' ---------------------------------------------------------------- sales orders
 
-    ''' Order 5001 of C001 with two lines. No screen of the program writes an order header
-    ''' (SSiparisEkle's KAYDET is empty, the others only update), so it is put in as it arrives.
+    ''' Order 5001 of C001 entered in SSiparisEkle as SSiparisListe's EKLE opens it: two lines
+    ''' (4 × 12,50 at 18 %, 3 × 40 at 8 %), KAYDET.
     Private Shared Sub Siparis()
-        Ortam.Sorgu("insert into SSIPARISB (BBelgeNo, BTipi, BAçıklama, BCariKodu, BÜnvan, BTarih, BOnay, BToplam, BKDV, BYekün, BAçıklama1, BAçıklama2) " &
-                    "values (5001,'Onay Bekliyor','S.Sip. 5001','C001','ALİ VELİ TİC.','10.12.2026','',170,18.6,188.6,'','')")
-        Ortam.Sorgu("insert into SSIPARISH (HBelgeNo, HSatırNo, HStokKodu, HStokAdı, HKdvOranı, HBirim, HMiktar, HFiyat, HTutar, HKdvliTutar, HTeslimMiktar, HKalanMiktar) values " &
-                    "(5001,1,'S1','VİDA','18','ADET',4,12.5,50,59,0,4), (5001,2,'S2','SOMUN','08','KUTU',3,40,120,129.6,0,3)")
+        Dim liste = MyProject.Forms.SSiparisListe
+        liste.Show()
+        liste.EKLE.PerformClick()
+        Dim f = MyProject.Forms.SSiparisEkle
+        f.BBelgeNo.Text = "5001" : Tus(f.BBelgeNo, Keys.Enter)
+        f.BCariKodu.Text = "C001" : Tus(f.BCariKodu, Keys.Enter)
+        For Each s In {({"S1", "4"}), ({"S2", "3"})}
+            f.HStokKodu.Text = s(0) : Tus(f.HStokKodu, Keys.Enter)
+            f.HMiktar.Text = s(1) : Ayril(f.HMiktar)
+            f.EKLE.PerformClick()
+        Next
+        f.KAYDET.PerformClick()
     End Sub
 
     Private Shared Function SiparisAc() As AKTAR.SSiparisDegistir
@@ -371,32 +379,64 @@ Public Class IrsaliyeSiparisTestleri
     End Function
 
     <Fact>
-    Public Sub Siparis_listeden_acilir_degistirilir_ve_onaylanir()
+    Public Sub Siparis_listeden_iki_satirla_girilir_kaydedilir_acilir_degistirilir_ve_onaylanir()
         Ortam.Calis(Sub()
                         Veri()
-                        Siparis()
                         Dim liste = MyProject.Forms.SSiparisListe
                         liste.Show()
-                        Assert.Equal("1", liste.KayıtSayısı.Text)
-                        liste.CariKodu.Text = "C002"
-                        Assert.Equal("0", liste.KayıtSayısı.Text)
-                        liste.CariKodu.Text = ""
                         liste.EKLE.PerformClick()
-                        Assert.True(MyProject.Forms.SSiparisEkle.Visible)
+                        Dim f = MyProject.Forms.SSiparisEkle
+                        Assert.True(f.Visible)
+                        Assert.Equal(Today.ToString("dd.MM.yyyy"), f.BTarih.Text)
+                        f.BBelgeNo.Text = "5001" : Tus(f.BBelgeNo, Keys.Enter)
+                        ' The pickers, as their buttons open them: C001, then S2's row.
+                        Ortam.Diyalog = Sub(w)
+                                            If TypeOf w Is AKTAR.FCariWin Then
+                                                Dim g = CType(w, AKTAR.FCariWin).dgcari
+                                                Dim i = g.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(0).Value) = "C001").Index
+                                                GetType(DataGridView).GetMethod("OnCellMouseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, {New DataGridViewCellMouseEventArgs(0, i, 1, 1, New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0))})
+                                            Else
+                                                Dim g = CType(w, AKTAR.FStokWİn).dgstok
+                                                Tikla(g, "OnCellDoubleClick", g.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(0).Value) = "S2").Index)
+                                            End If
+                                        End Sub
+                        f.BCariKodu_Bul.PerformClick()
+                        Assert.Equal("ALİ VELİ TİC.", f.BÜnvan1.Text)
+                        Assert.Equal("Fiyat1", f.BUygulanacakFiyat.Text)
+                        f.HStokKodu_Bul.PerformClick()
+                        Assert.Equal("SOMUN", f.HStokAdı.Text)
+                        Ortam.Diyalog = Nothing
+                        f.HMiktar.Text = "3" : Ayril(f.HMiktar)
+                        f.EKLE.PerformClick()
+                        f.HStokKodu.Text = "S1" : Tus(f.HStokKodu, Keys.Enter)
+                        f.HMiktar.Text = "4" : Ayril(f.HMiktar)
+                        f.EKLE.PerformClick()
+                        Assert.Equal(2, f.dg1.Rows.Count)
+                        Assert.Equal({"170,00", "18,60", "188,60"}, {f.BToplam.Text, f.BKDV.Text, f.BYekün.Text})
+                        Assert.Equal("S.Sip. 5001 - ALİ VELİ TİC. / " & f.BTarih.Text, f.BAçıklama.Text)
+                        f.KAYDET.PerformClick()
+                        Assert.True(f.IsDisposed)
+                        Assert.Contains("Sipariş kaydedildi.", Ortam.Mesajlar)
+                        Dim b = Ortam.Sorgu("select BTipi, BCariKodu, BToplam, BYekün, BTarih, BOnay from SSIPARISB where BBelgeNo=5001").Rows(0)
+                        Assert.Equal({"Onay Bekliyor", "C001"}, {CStr(b(0)), CStr(b(1))})
+                        Assert.Equal({170.0, 188.6}, {CDbl(b(2)), Math.Round(CDbl(b(3)), 6)})
+                        Assert.Equal("", b(5))
+                        liste = MyProject.Forms.SSiparisListe
+                        Assert.True(liste.Visible)
+                        Assert.Equal("1", liste.KayıtSayısı.Text)
+                        Assert.Equal("5001", CStr(liste.dgssiparislist(0, 0).Value))
                         Dim d = SiparisAc()
                         Assert.Equal("Onay Bekliyor", d.BTipi.Text)
                         Assert.Equal("C001", d.BCariKodu.Text)
-                        Assert.Equal("10.12.2026", d.BTarih.Text)
+                        Assert.Equal(Today.ToString("dd.MM.yyyy"), d.BTarih.Text)
                         Assert.Equal(2, d.dg1.Rows.Count)
-                        Assert.Equal("VİDA", CStr(d.dg1(2, 0).Value))
+                        Assert.Equal("SOMUN", CStr(d.dg1(2, 0).Value))
                         Assert.Equal("188,60", d.BYekün.Text)
                         d.BTipi.Text = "Hazır"
                         d.BAçıklama1.Text = "ACELE"
                         d.KAYDET.PerformClick()
-                        Dim b = Ortam.Sorgu("select BTipi, BAçıklama1, BOnay from SSIPARISB").Rows(0)
-                        Assert.Equal("Hazır", b(0))
-                        Assert.Equal("ACELE", b(1))
-                        Assert.Equal("", b(2))
+                        b = Ortam.Sorgu("select BTipi, BAçıklama1, BOnay from SSIPARISB").Rows(0)
+                        Assert.Equal({"Hazır", "ACELE", ""}, {CStr(b(0)), CStr(b(1)), CStr(b(2))})
                         d.BTipi.Text = "Onaylandı"
                         d.KAYDET.PerformClick()
                         Assert.StartsWith(Today.ToString("dd.MM.yyyy"), CStr(Ortam.Sorgu("select BOnay from SSIPARISB").Rows(0)(0)))
