@@ -244,6 +244,42 @@ Public Class IrsaliyeSiparisTestleri
     End Sub
 
     <Fact>
+    Public Sub Kayitli_irsaliyenin_satiri_degistirilir_eklenir_toplamlar_ve_stok_hareketleri_izler()
+        Ortam.Calis(Sub()
+                        Veri()
+                        IrsaliyeKaydet()
+                        Dim tarih = CStr(Ortam.Sorgu("select Tarih from FIS_STOK").Rows(0)(0))
+                        Dim d = IrsaliyeAc("100001")
+                        Tikla(d.dg1, "OnCellContentClick", 0)
+                        Assert.Equal("= DEĞİŞTİR", d.EKLE.Text)
+                        Assert.Equal("S1", d.HStokKodu.Text)
+                        d.HMiktar.Text = "2" : Ayril(d.HMiktar)
+                        d.EKLE.PerformClick()
+                        Assert.Equal("+ EKLE", d.EKLE.Text)
+                        d.HStokKodu.Text = "S2" : Tus(d.HStokKodu, Keys.Enter)
+                        d.HMiktar.Text = "5" : Ayril(d.HMiktar)
+                        d.EKLE.PerformClick()
+                        Assert.Equal(3, d.dg1.Rows.Count)
+                        Assert.Equal({"345,00", "25,60", "4,50", "30,10", "375,10"}, {d.BToplam.Text, d.BKdv8.Text, d.BKdv18.Text, d.BKDV.Text, d.BYekün.Text})
+                        Dim h = Ortam.Sorgu("select HSatırNo, HStokKodu, HMiktar, HTutar from SIRSALIYEH order by HSatırNo")
+                        Assert.Equal({1.0, 2.0, 3.0}, h.Rows.Cast(Of DataRow).Select(Function(r) CDbl(r(0))).ToArray())
+                        Assert.Equal({25.0, 120.0, 200.0}, h.Rows.Cast(Of DataRow).Select(Function(r) CDbl(r(3))).ToArray())
+                        d.BAçıklama1.Text = "EK SATIR"
+                        d.KAYDET.PerformClick()
+                        Assert.True(d.IsDisposed)
+                        Assert.True(MyProject.Forms.SİrsaliyeListe.Visible)
+                        Dim b = Ortam.Sorgu("select BToplam, BYekün, BAçıklama1 from SIRSALIYEB").Rows(0)
+                        Assert.Equal(345.0, CDbl(b(0)))
+                        Assert.Equal(375.1, CDbl(b(1)), 6)
+                        Assert.Equal("EK SATIR", b(2))
+                        Dim s = Ortam.Sorgu("select StokKodu, Çıkan, Tarih, CariKodu from FIS_STOK where BelgeTürü='SIRSALIYE' and BelgeNo='100001' order by Çıkan")
+                        Assert.Equal({"S1", "S2", "S2"}, s.Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray())
+                        Assert.Equal({2.0, 3.0, 5.0}, s.Rows.Cast(Of DataRow).Select(Function(r) CDbl(r(1))).ToArray())
+                        Assert.All(s.Rows.Cast(Of DataRow), Sub(r) Assert.Equal({tarih, "C001"}, {CStr(r(2)), CStr(r(3))}))
+                    End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Irsaliye_faturalanir_ikinci_kez_faturalanmaz()
         Ortam.Calis(Sub()
                         Veri()
@@ -443,6 +479,42 @@ Public Class IrsaliyeSiparisTestleri
                         d.KAPAT.PerformClick()
                         Assert.True(MyProject.Forms.SSiparisListe.Visible)
                         Assert.Equal("Onaylandı", CStr(MyProject.Forms.SSiparisListe.dgssiparislist(2, 0).Value))
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Siparis_girisi_eksik_bilgide_ve_kullanilan_numarada_reddedilir_kaydedilmeyen_satirlari_kapatinca_silinir()
+        Ortam.Calis(Sub()
+                        Veri()
+                        Siparis()
+                        MyProject.Forms.SSiparisListe.EKLE.PerformClick()
+                        Dim f = MyProject.Forms.SSiparisEkle
+                        f.KAYDET.PerformClick()
+                        Assert.Contains("Dikkat.BelgeNo boş olamaz.", Ortam.Mesajlar)
+                        f.BBelgeNo.Text = "5001" : Tus(f.BBelgeNo, Keys.Enter)
+                        Assert.Contains("Belge numarasını değiştiriniz.", Ortam.Mesajlar)
+                        f.HStokKodu.Text = "S1" : Tus(f.HStokKodu, Keys.Enter)
+                        f.HMiktar.Text = "1" : Ayril(f.HMiktar)
+                        f.EKLE.PerformClick()
+                        Assert.Equal(2, Sayi("select * from SSIPARISH"))
+                        f.BBelgeNo.Text = "5002"
+                        f.KAYDET.PerformClick()
+                        Assert.Contains("Dikkat.CariKodu boş olamaz.", Ortam.Mesajlar)
+                        f.BCariKodu.Text = "C002" : Tus(f.BCariKodu, Keys.Enter)
+                        f.KAYDET.PerformClick()
+                        Assert.Contains("Dikkat.Yekün sıfır boş olamaz.", Ortam.Mesajlar)
+                        f.HTutar.Text = "0"
+                        f.EKLE.PerformClick()
+                        Assert.Contains("Dikkat.Hareket Satırındaki TUTAR sıfır olamaz.", Ortam.Mesajlar)
+                        f.HMiktar.Text = "1" : Ayril(f.HMiktar)
+                        f.EKLE.PerformClick()
+                        Assert.Equal(1, Sayi("select * from SSIPARISH where HBelgeNo=5002"))
+                        Assert.True(f.BBelgeNo.ReadOnly)
+                        f.KAPAT.PerformClick()
+                        Assert.True(f.IsDisposed)
+                        Assert.Equal(0, Sayi("select * from SSIPARISH where HBelgeNo=5002"))
+                        Assert.Equal(2, Sayi("select * from SSIPARISH"))
+                        Assert.Equal(1, Sayi("select * from SSIPARISB"))
                     End Sub)
     End Sub
 
