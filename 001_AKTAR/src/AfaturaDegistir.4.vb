@@ -561,4 +561,37 @@ Partial Public Class AfaturaDegistir
         End If
         MsgBox("Kayıt Edildi.")
     End Sub
+    Private Sub KAPAT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KAPAT.Click
+        Me.Close()
+        AFaturaListe.Show()
+    End Sub
+
+    ''' <summary>
+    ''' Deletes the invoice with its lines and its account and stock movements, as AFisDegistir's
+    ''' İPTALET does for a receipt.
+    ''' </summary>
+    Private Sub İPTALET_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles İPTALET.Click
+        If MsgBox("Belge İPTAL edilsin mi?", MsgBoxStyle.YesNo) = MsgBoxResult.No Then Exit Sub
+        If MsgBox("Tekrar: Belge İPTAL edilsin mi?", MsgBoxStyle.YesNo) = MsgBoxResult.No Then Exit Sub
+
+        Dim bgl As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
+        Dim f As New OleDbCommand
+        f.Connection = bgl
+        bgl.Open()
+        ' The one parameter, the document number, serves each of the four deletes.
+        f.Parameters.AddWithValue("?", BBelgeNo.Text)
+        f.CommandText = "delete * from AFATURAB where BBelgeNo=?"
+        f.ExecuteNonQuery()
+        f.CommandText = "delete * from AFATURAH where HBelgeNo=?"
+        f.ExecuteNonQuery()
+        f.CommandText = "delete * from FIS_CARI where BelgeNo=? and BelgeTürü='AFATURA'"
+        f.ExecuteNonQuery()
+        f.CommandText = "delete * from FIS_STOK where BelgeNo=? and BelgeTürü='AFATURA'"
+        f.ExecuteNonQuery()
+        bgl.Close()
+
+        AFaturaListe.Close()
+        AFaturaListe.Show()
+        Me.Close()
+    End Sub
 End Class

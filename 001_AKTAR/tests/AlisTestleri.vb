@@ -182,6 +182,32 @@ Public Class AlisTestleri
     End Sub
 
     <Fact>
+    Public Sub Alis_faturasi_degistirden_kapatilir_ve_iptal_edilir()
+        Ortam.Calis(Sub()
+                        Veri()
+                        Dim d = KayitliFatura()
+                        d.KAPAT.PerformClick()
+                        Assert.True(d.IsDisposed)
+                        Dim liste = MyProject.Forms.AFaturaListe
+                        Assert.True(liste.Visible)
+                        CiftTikla(liste.dgafaturalist, "00001")
+                        d = MyProject.Forms.AfaturaDegistir
+                        Dim sayilar = Function() {"AFATURAB", "AFATURAH", "FIS_STOK", "FIS_CARI"}.Select(Function(t) Deger("select count(*) from " & t)).ToArray()
+                        Ortam.Cevap = DialogResult.No
+                        d.İPTALET.PerformClick()
+                        Assert.Equal(New Object() {1L, 2L, 2L, 1L}, sayilar())
+                        Assert.False(d.IsDisposed)
+                        Ortam.Cevap = DialogResult.Yes
+                        d.İPTALET.PerformClick()
+                        Assert.Equal(New Object() {0L, 0L, 0L, 0L}, sayilar())
+                        Assert.Equal({"Belge İPTAL edilsin mi?", "Tekrar: Belge İPTAL edilsin mi?"}, Ortam.Mesajlar.Skip(Ortam.Mesajlar.Count - 2))
+                        Assert.True(d.IsDisposed)
+                        Assert.True(MyProject.Forms.AFaturaListe.Visible)
+                        Assert.Equal("0", MyProject.Forms.AFaturaListe.KayıtSayısı.Text)
+                    End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Alis_faturasi_girisi_iptal_edilince_satirlari_silinir()
         Ortam.Calis(Sub()
                         Veri()
