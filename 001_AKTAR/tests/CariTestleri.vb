@@ -65,7 +65,11 @@ Public Class CariTestleri
     Private Shared Sub YaziciOnayla()
         Ortam.Diyalog = Sub(f As Form)
                             If TypeOf f Is PrintPreviewDialog Then
-                                f.BeginInvoke(New Action(Sub() f.Close()))
+                                ' Closed once the preview has drawn its pages.
+                                f.BeginInvoke(New Action(Sub()
+                                                             Ortam.Bekle(500)
+                                                             f.Close()
+                                                         End Sub))
                             Else
                                 f.DialogResult = DialogResult.OK
                                 f.Close()
