@@ -693,4 +693,199 @@ Public Class AFisDegistir
         End If
         MsgBox("Kayıt Edildi.")
     End Sub
+
+    ''' <summary>
+    ''' A clicked line (columns of "select * from AFISH") is loaded for change; EKLE then changes it.
+    ''' </summary>
+    Private Sub dg1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dg1.CellContentClick
+        If e.RowIndex < 0 Then Exit Sub
+        HStokKodu.Text = dg1.Item(1, e.RowIndex).Value
+        HStokAdı.Text = dg1.Item(2, e.RowIndex).Value
+        HKdvOranı.Text = dg1.Item(3, e.RowIndex).Value
+        HBirim.Text = dg1.Item(4, e.RowIndex).Value
+        HMiktar.Text = dg1.Item(5, e.RowIndex).Value
+        HFiyat.Text = dg1.Item(6, e.RowIndex).Value
+        HTutar.Text = dg1.Item(7, e.RowIndex).Value
+        HHSatırno.Text = dg1.Item(9, e.RowIndex).Value
+        EKLE.Text = "= DEĞİŞTİR"
+    End Sub
+
+    ''' <summary>
+    ''' Adds a line to the saved receipt (or changes the clicked one) in AFISH, as SFisDegistir's and
+    ''' AfaturaDegistir's EKLE do: after two confirmations, the totals and VAT per rate are made
+    ''' again from the lines and written to AFISB, the AFis ledger rows take the new total on their
+    ''' side (the supplier's credit and, for cash or card, the settling rows), and the line's stock
+    ''' movement is written (a new line) or changed.
+    ''' </summary>
+    Private Sub EKLE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EKLE.Click
+        Dim cevap As MsgBoxResult
+        If EKLE.Text = "+ EKLE" Then cevap = MsgBox("Satır EKLE işlemi yapılsınmı?", MsgBoxStyle.YesNo)
+        If EKLE.Text = "= DEĞİŞTİR" Then cevap = MsgBox("Satır DEĞİŞTİR işlemi yapılsınmı?", MsgBoxStyle.YesNo)
+        If cevap = MsgBoxResult.No Then Exit Sub
+        If EKLE.Text = "+ EKLE" Then cevap = MsgBox("Tekrar : Satır EKLE işlemi yapılsınmı?", MsgBoxStyle.YesNo)
+        If EKLE.Text = "= DEĞİŞTİR" Then cevap = MsgBox("Tekrar : Satır DEĞİŞTİR işlemi yapılsınmı?", MsgBoxStyle.YesNo)
+        If cevap = MsgBoxResult.No Then Exit Sub
+
+        If BCariKodu.Text = "" Then
+            MsgBox("Cari Kodu Seçiniz.")
+            BCariKodu.Select()
+            Exit Sub
+        End If
+        If CDbl(HTutar.Text) = 0 Then
+            MsgBox("Dikkat.Hareket Satırındaki TUTAR sıfır olamaz.")
+            HStokKodu.Select()
+            Exit Sub
+        End If
+        If BBelgeNo.Text = "0" Or BBelgeNo.Text = "" Then
+            MsgBox("Dikkat.Belge numarasını kontrol ediniz.")
+            HStokKodu.Select()
+            Exit Sub
+        End If
+        ' Line amount with VAT, e.g. 100 at "18" gives 118; a new line is numbered after the others.
+        Dim kdvli As String = (HTutar.Text * (HKdvOranı.Text / 100)) + HTutar.Text
+        SatırSayısı.Text = dg1.Rows.Count
+        If EKLE.Text = "+ EKLE" Then SatırSayısı.Text = SatırSayısı.Text + 1
+
+        Dim baglanti As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
+        Dim komut As New OleDb.OleDbCommand
+        baglanti.Open()
+        komut.Connection = baglanti
+        If EKLE.Text = "+ EKLE" Then
+            komut.CommandText = "insert into AFISH ( [HBelgeNo], [HStokKodu], [HStokAdı], [HKdvOranı], [HBirim], [HMiktar], [HFiyat], [HTutar],[HkdvliTutar],[HSatırNo],[Hİsk1],[Hİsk2],[Hİsk3],[HİskTutar]) VALUES (?,?,?,?,?,?,?,?,?,?,'0','0','0','0')"
+            komut.Parameters.AddWithValue("?", BBelgeNo.Text)
+        Else
+            komut.CommandText = "UPDATE AFISH SET [HStokKodu]=?, [HStokAdı]=?, [HKdvOranı]=?, [HBirim]=?, [HMiktar]=?, [HFiyat]=?, [HTutar]=?,[HkdvliTutar]=? where HSatırno= ? and HBelgeNo= ?"
+        End If
+        komut.Parameters.AddWithValue("?", HStokKodu.Text)
+        komut.Parameters.AddWithValue("?", HStokAdı.Text)
+        komut.Parameters.AddWithValue("?", HKdvOranı.Text)
+        komut.Parameters.AddWithValue("?", HBirim.Text)
+        komut.Parameters.AddWithValue("?", HMiktar.Text)
+        komut.Parameters.AddWithValue("?", HFiyat.Text)
+        komut.Parameters.AddWithValue("?", HTutar.Text)
+        komut.Parameters.AddWithValue("?", kdvli)
+        If EKLE.Text = "+ EKLE" Then
+            komut.Parameters.AddWithValue("?", SatırSayısı.Text)
+        Else
+            komut.Parameters.AddWithValue("?", HHSatırno.Text)
+            komut.Parameters.AddWithValue("?", BBelgeNo.Text)
+        End If
+        komut.ExecuteNonQuery()
+
+        ' The line's incoming stock: a new line gets its movement, as AFisEkle's save writes them; a
+        ' changed line's movement (found by the receipt and stock code) takes the new figures.
+        Dim stok As New OleDb.OleDbCommand
+        stok.Connection = baglanti
+        If EKLE.Text = "+ EKLE" Then
+            stok.CommandText = "INSERT INTO FIS_STOK ( FişNo,Tarih, StokKodu, StokAdı, Açıklama,BelgeTürü, Giren, BelgeNo, Alacak, Tutar, Kdvli, CariKodu,İşlemTipi ) VALUES (?,?,?,?,?,'AFis',?,?,?,?,?,?,'')"
+            stok.Parameters.AddWithValue("?", BBelgeNo.Text)
+            stok.Parameters.AddWithValue("?", BGün.Text & "." & BAy.Text & "." & BYıl.Text)
+            stok.Parameters.AddWithValue("?", HStokKodu.Text)
+            stok.Parameters.AddWithValue("?", HStokAdı.Text)
+            stok.Parameters.AddWithValue("?", BAçıklama.Text)
+            stok.Parameters.AddWithValue("?", HMiktar.Text)
+            stok.Parameters.AddWithValue("?", BBelgeNo.Text)
+            stok.Parameters.AddWithValue("?", HFiyat.Text)
+            stok.Parameters.AddWithValue("?", HTutar.Text)
+            stok.Parameters.AddWithValue("?", kdvli)
+            stok.Parameters.AddWithValue("?", BCariKodu.Text)
+        Else
+            stok.CommandText = "UPDATE FIS_STOK SET [Giren]=?, [Alacak]=?, [Tutar]=?, [Kdvli]=? WHERE [BelgeTürü]='AFis' and [BelgeNo]=? and [StokKodu]=?"
+            stok.Parameters.AddWithValue("?", HMiktar.Text)
+            stok.Parameters.AddWithValue("?", HFiyat.Text)
+            stok.Parameters.AddWithValue("?", HTutar.Text)
+            stok.Parameters.AddWithValue("?", kdvli)
+            stok.Parameters.AddWithValue("?", BBelgeNo.Text)
+            stok.Parameters.AddWithValue("?", HStokKodu.Text)
+        End If
+        stok.ExecuteNonQuery()
+        baglanti.Close()
+
+        Dim satirlar As New OleDb.OleDbDataAdapter("select * from AFISH where HBelgeNo=?", baglanti)
+        satirlar.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
+        baglanti.Open()
+        Dim tablo As New DataTable
+        satirlar.Fill(tablo)
+        dg1.DataSource = tablo
+        baglanti.Close()
+
+        ' Totals from the saved lines: subtotal, discount (line discounts and IT), net, grand total
+        ' with VAT, VAT per rate code on the amounts before VAT.
+        BToplam.Text = CSng(Toplam("SELECT SUM (HTutar) FROM AFISH where HBelgeNo=?", "")).ToString("N2")
+        Bİskonto.Text = CSng(Toplam("SELECT SUM (HİskTutar) FROM AFISH where HBelgeNo=?", "") + CDbl(IT.Text)).ToString("N2")
+        BNetToplam.Text = CSng(BToplam.Text - Bİskonto.Text).ToString("N2")
+        BYekün.Text = Toplam("SELECT SUM (HKdvliTutar) FROM AFISH where HBelgeNo=?", "")
+        BKdv1.Text = CSng(Toplam("SELECT SUM (HTutar) FROM AFISH where HBelgeNo=? and HKDVOranı=?", "01") * 0.01).ToString("N2")
+        BKdv8.Text = CSng(Toplam("SELECT SUM (HTutar) FROM AFISH where HBelgeNo=? and HKDVOranı=?", "08") * 0.08).ToString("N2")
+        BKdv18.Text = CSng(Toplam("SELECT SUM (HTutar) FROM AFISH where HBelgeNo=? and HKDVOranı=?", "18") * 0.18).ToString("N2")
+        BKDV.Text = CSng(BYekün.Text - BToplam.Text).ToString("N2")
+
+        Dim baslik As New OleDb.OleDbCommand("UPDATE AFISB SET [BToplam]=?, [BKDV]=?, [BYekün]=?, [BAçıklama1]=?, [BAçıklama2]=?, [Bİskonto]=?, [BNetToplam]=? where BBelgeNo= ?", baglanti)
+        baslik.Parameters.AddWithValue("?", BToplam.Text)
+        baslik.Parameters.AddWithValue("?", BKDV.Text)
+        baslik.Parameters.AddWithValue("?", BYekün.Text)
+        baslik.Parameters.AddWithValue("?", BAçıklama1.Text)
+        baslik.Parameters.AddWithValue("?", BAçıklama2.Text)
+        baslik.Parameters.AddWithValue("?", Bİskonto.Text)
+        baslik.Parameters.AddWithValue("?", BNetToplam.Text)
+        baslik.Parameters.AddWithValue("?", BBelgeNo.Text)
+        baglanti.Open()
+        baslik.ExecuteNonQuery()
+        ' Each ledger row keeps its side: the credits (supplier, KASA or card) and the supplier's
+        ' settling debit take the new total.
+        For Each taraf As String In {"Alacak", "Borç"}
+            Dim cari As New OleDb.OleDbCommand("UPDATE FIS_CARI SET [" & taraf & "]=? WHERE [BelgeTürü]='AFis' and [BelgeNo]=? and [" & taraf & "]<>0", baglanti)
+            cari.Parameters.AddWithValue("?", BYekün.Text)
+            cari.Parameters.AddWithValue("?", BBelgeNo.Text)
+            cari.ExecuteNonQuery()
+        Next
+        baglanti.Close()
+
+        HStokKodu.Text = ""
+        HStokAdı.Text = ""
+        HKdvOranı.Text = "00"
+        HBirim.Text = ""
+        HMiktar.Text = "0"
+        HFiyat.Text = "0"
+        HTutar.Text = "0"
+        EKLE.Text = "+ EKLE"
+        MsgBox("Fiş kaydedildi.")
+        HStokKodu.Select()
+    End Sub
+
+    ''' <summary>
+    ''' One SUM over this receipt's lines (and a rate code where the SQL has a second ?); no line
+    ''' gives 0.
+    ''' </summary>
+    Private Function Toplam(ByVal sql As String, ByVal oran As String) As Double
+        Dim baglanti As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
+        Dim adaptor As New OleDb.OleDbDataAdapter(sql, baglanti)
+        adaptor.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
+        If oran <> "" Then adaptor.SelectCommand.Parameters.AddWithValue("?", oran)
+        baglanti.Open()
+        Dim tablo As New DataTable
+        adaptor.Fill(tablo)
+        baglanti.Close()
+        If IsDBNull(tablo.Rows(0).ItemArray(0)) Then Return 0
+        Return CDbl(tablo.Rows(0).ItemArray(0))
+    End Function
+
+    ''' <summary>
+    ''' Saves the receipt's description lines (the payment has its own KAYDET beside it) and goes
+    ''' back to the list, as AfaturaDegistir's DEĞİŞTİR does.
+    ''' </summary>
+    Private Sub KAYDET_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KAYDET.Click
+        If MsgBox("Belge KAYIT edilsin mi?", MsgBoxStyle.YesNo) = MsgBoxResult.No Then Exit Sub
+        Dim baglanti As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
+        Dim sorgu As New OleDb.OleDbCommand("UPDATE AFISB SET [BAçıklama1]=?, [BAçıklama2]=? where BBelgeNo= ?", baglanti)
+        sorgu.Parameters.AddWithValue("?", BAçıklama1.Text)
+        sorgu.Parameters.AddWithValue("?", BAçıklama2.Text)
+        sorgu.Parameters.AddWithValue("?", BBelgeNo.Text)
+        baglanti.Open()
+        sorgu.ExecuteNonQuery()
+        baglanti.Close()
+        MsgBox("Kayıt Edildi.")
+        Me.Close()
+        AFisListe.Show()
+    End Sub
 End Class

@@ -630,4 +630,51 @@ Partial Public Class AFisEkle
         komut.ExecuteNonQuery()
         baglanti.Close()
     End Sub
+
+    ''' <summary>
+    ''' Closes after asking; the lines of a receipt that was never saved are deleted (as afaturaEkle's
+    ''' KAPAT), then the list is made again.
+    ''' </summary>
+    Private Sub KAPAT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KAPAT.Click
+        If MsgBox("Kapatmak istiyormusunuz.", MsgBoxStyle.YesNo) = MsgBoxResult.No Then Exit Sub
+
+        Dim baglanti As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
+        Dim adaptor As New OleDbDataAdapter("select * from AFISB where BBelgeNo=?", baglanti)
+        adaptor.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
+        baglanti.Open()
+        Dim tablo As New DataTable
+        adaptor.Fill(tablo)
+        baglanti.Close()
+        If tablo.Rows.Count = 0 Then
+            Dim komut As New OleDbCommand("delete * from AFISH where HBelgeNo=?", baglanti)
+            komut.Parameters.AddWithValue("?", BBelgeNo.Text)
+            baglanti.Open()
+            komut.ExecuteNonQuery()
+            baglanti.Close()
+        End If
+        Me.Close()
+        AFisListe.Close()
+        AFisListe.Show()
+    End Sub
+
+    ''' <summary>
+    ''' Cancel, after two confirmations, removes this number's header, lines and AFis ledger rows, as
+    ''' afaturaEkle's İPTAL ET does; the receipt being entered loses its lines.
+    ''' </summary>
+    Private Sub İPTALET_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles İPTALET.Click
+        If MsgBox("Belge İPTAL edilsin mi?", MsgBoxStyle.YesNo) = MsgBoxResult.No Then Exit Sub
+        If MsgBox("Tekrar: Belge İPTAL edilsin mi?", MsgBoxStyle.YesNo) = MsgBoxResult.No Then Exit Sub
+
+        Dim baglanti As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
+        baglanti.Open()
+        For Each sql As String In {"delete * from AFISB where BBelgeNo=?", "delete * from AFISH where HBelgeNo=?", "delete * from FIS_CARI where BelgeNo=? and BelgeTürü='AFis'"}
+            Dim komut As New OleDbCommand(sql, baglanti)
+            komut.Parameters.AddWithValue("?", BBelgeNo.Text)
+            komut.ExecuteNonQuery()
+        Next
+        baglanti.Close()
+
+        AFisListe.Show()
+        Me.Close()
+    End Sub
 End Class

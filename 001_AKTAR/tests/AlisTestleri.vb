@@ -391,4 +391,66 @@ Public Class AlisTestleri
                         degistir.Dispose()
                     End Sub)
     End Sub
+
+    ' ==== g3: AFisEkle KAPAT / İPTAL ET, AFisDegistir EKLE / KAYDET ====
+
+    <Fact>
+    Public Sub Alis_fisi_girisi_iptal_edilince_ya_da_kapatilinca_satirlari_silinir()
+        Ortam.Calis(Sub()
+                        Veri()
+                        Dim f = YeniFis()
+                        Yaz(f.BBelgeNo, "00003", True)
+                        Satirlar(f)
+                        Ortam.Cevap = DialogResult.No
+                        f.İPTALET.PerformClick()
+                        Assert.Equal(2L, Deger("select count(*) from AFISH"))
+                        Ortam.Cevap = DialogResult.Yes
+                        f.İPTALET.PerformClick()
+                        Assert.Equal(0L, Deger("select count(*) from AFISH"))
+                        Assert.True(f.IsDisposed)
+                        f = YeniFis()
+                        Yaz(f.BBelgeNo, "00004", True)
+                        Satirlar(f)
+                        f.KAPAT.PerformClick()
+                        Assert.Equal(0L, Deger("select count(*) from AFISH"))
+                        Assert.True(f.IsDisposed)
+                        Assert.True(MyProject.Forms.AFisListe.Visible)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Alis_fisi_degistirilirken_satir_eklenir_degisir_ve_aciklamasi_kaydedilir()
+        Ortam.Calis(Sub()
+                        Veri()
+                        KayitliFis("NAKİT")
+                        CiftTikla(MyProject.Forms.AFisListe.dgafislist, "00007")
+                        Dim d = MyProject.Forms.AFisDegistir
+                        ' a third line, typed: 2 × DEFTER 7,5 at 8 % = 16,20 with VAT
+                        d.HStokKodu.Text = "S002" : d.HStokAdı.Text = "DEFTER" : d.HKdvOranı.Text = "08"
+                        d.HMiktar.Text = "2" : d.HFiyat.Text = "7,5" : d.HTutar.Text = "15"
+                        d.EKLE.PerformClick()
+                        Assert.Equal(3, d.dg1.Rows.Count)
+                        Assert.Equal({"102,50", "13,20", "115,70", "4,20", "YüzOnBeşTL YetmişKr"}, {d.BToplam.Text, d.BKDV.Text, d.BYekün.Text, d.BKdv8.Text, d.yyekün.Text})
+                        Assert.Equal(3L, Deger("select HSatırNo from AFISH where HStokKodu='S002' and HMiktar=2"))
+                        Assert.Equal(115.7, Deger("select BYekün from AFISB"))
+                        Assert.Equal(17.0, Deger("select sum(Giren) from FIS_STOK where BelgeTürü='AFis'"))
+                        ' paid in cash: the supplier stays settled, KASA is credited with the new total
+                        Assert.Equal(0.0, Deger("select sum(Alacak)-sum(Borç) from FIS_CARI where CariKodu='T001'"))
+                        Assert.Equal(115.7, Deger("select Alacak from FIS_CARI where CariKodu='00000'"))
+                        ' the first line (10 × KALEM 5 at 18 %) becomes 20 × 5
+                        Olay(d.dg1, "OnCellContentClick", New DataGridViewCellEventArgs(1, 0))
+                        Assert.Equal("= DEĞİŞTİR", d.EKLE.Text)
+                        d.HMiktar.Text = "20" : d.HTutar.Text = "100"
+                        d.EKLE.PerformClick()
+                        Assert.Equal(174.7, Deger("select BYekün from AFISB"), 6)
+                        Assert.Equal(20.0, Deger("select Giren from FIS_STOK where StokKodu='S001'"))
+                        Assert.Equal(3L, Deger("select count(*) from AFISH"))
+                        d.BAçıklama1.Text = "İRSALİYE 12"
+                        d.KAYDET.PerformClick()
+                        Assert.Equal("İRSALİYE 12", Deger("select BAçıklama1 from AFISB"))
+                        Assert.True(d.IsDisposed)
+                        Assert.True(MyProject.Forms.AFisListe.Visible)
+                    End Sub)
+    End Sub
+    ' ==== end g3
 End Class
