@@ -151,6 +151,68 @@ Partial Public Class SFisDegistir
 
     End Sub
 
+    ''' <summary>
+    ''' Saves the payment type and the description lines in SFISB and writes this receipt's SFiS
+    ''' ledger rows again for that payment, as SfaturaDegistir's payment KAYDET does: the account's
+    ''' debit for the total and, for cash or card, its credit and the KASA (00000) or KREDİ KARTI
+    ''' (00001) debit, under one new FişNo (the rows SFisEkle writes); then back to the list.
+    ''' </summary>
+    Private Sub KAYDET_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KAYDET.Click
+        If MsgBox("Belge KAYIT edilsin mi?", MsgBoxStyle.YesNo) = MsgBoxResult.No Then Exit Sub
+
+        Dim bgl As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
+        bgl.Open()
+        Dim k As New OleDbCommand("UPDATE SFISB SET [BTipi]=?, [BAçıklama1]=?, [BAçıklama2]=? where BBelgeNo= ?", bgl)
+        k.Parameters.AddWithValue("?", BÖdeme.Text)
+        k.Parameters.AddWithValue("?", BAçıklama1.Text)
+        k.Parameters.AddWithValue("?", BAçıklama2.Text)
+        k.Parameters.AddWithValue("?", BBelgeNo.Text)
+        k.ExecuteNonQuery()
+        Dim sil As New OleDbCommand("delete * from FIS_CARI where BelgeNo=? and BelgeTürü='SFiS'", bgl)
+        sil.Parameters.AddWithValue("?", BBelgeNo.Text)
+        sil.ExecuteNonQuery()
+
+        ' The next FişNo is the highest plus one, "00001" for an empty FIS_CARI.
+        Dim enbuyuk As New OleDbDataAdapter("select max (FişNo) from FIS_CARI ", bgl)
+        Dim tablo As New DataTable
+        enbuyuk.Fill(tablo)
+        Dim fisno As Integer = 1
+        If Not IsDBNull(tablo.Rows(0).ItemArray(0)) Then fisno = tablo.Rows(0).ItemArray(0) + 1
+
+        Dim fno As String = Format(fisno, "00000")
+        Cari(bgl, fno, BCariKodu.Text, BÜnvan1.Text, "nakit", BAçıklama.Text, BYekün.Text, "0")
+        If BÖdeme.Text = "NAKİT" Then
+            Cari(bgl, fno, BCariKodu.Text, BÜnvan1.Text, "nakit", BAçıklama.Text & "-Nakit Tahsilat", "0", BYekün.Text)
+            Cari(bgl, fno, "00000", "KASA", "nakit", BAçıklama.Text & "-Nakit Tahsilat", BYekün.Text, "0")
+        End If
+        If BÖdeme.Text = "KREDİ KARTI" Then
+            Cari(bgl, fno, BCariKodu.Text, BÜnvan1.Text, "Kredi Kartı", BAçıklama.Text & "-Kredi Kartı Tahsilat", "0", BYekün.Text)
+            Cari(bgl, fno, "00001", "KREDİ KARTI", "Kredi Kartı", BAçıklama.Text & "-Kredi Kartı Tahsilat", BYekün.Text, "0")
+        End If
+        bgl.Close()
+        MsgBox("Kayıt Edildi.")
+
+        Me.Close()
+        SFisListe.Show()
+    End Sub
+
+    ''' <summary>
+    ''' One FIS_CARI row of this receipt (BelgeTürü 'SFiS') on the open connection.
+    ''' </summary>
+    Private Sub Cari(ByVal bgl As OleDbConnection, ByVal fisno As String, ByVal kod As String, ByVal isim As String, ByVal tip As String, ByVal aciklama As String, ByVal borc As String, ByVal alacak As String)
+        Dim c As New OleDbCommand("insert into FIS_CARI ( [FişNo], [Tarih], [Carikodu], [İsim1], [BelgeTürü], [BelgeNo], [İşlemTipi], [Açıklama], [Borç], [Alacak]) VALUES (?,?,?,?,'SFiS',?,?,?,?,? )", bgl)
+        c.Parameters.AddWithValue("?", fisno)
+        c.Parameters.AddWithValue("?", BGün.Text & "." & BAy.Text & "." & BYıl.Text)
+        c.Parameters.AddWithValue("?", kod)
+        c.Parameters.AddWithValue("?", isim)
+        c.Parameters.AddWithValue("?", BBelgeNo.Text)
+        c.Parameters.AddWithValue("?", tip)
+        c.Parameters.AddWithValue("?", aciklama)
+        c.Parameters.AddWithValue("?", borc)
+        c.Parameters.AddWithValue("?", alacak)
+        c.ExecuteNonQuery()
+    End Sub
+
     Private Sub ÖNİZLEME_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ÖNİZLEME.Click
         PrintPreviewDialog1.Document = PrintDocument1
         PrintDialog1.PrinterSettings = PrintDocument1.PrinterSettings

@@ -273,15 +273,23 @@ Partial Public Class SFisDegistir
         Dim komut5 As New OleDbCommand
         baglan5.Open()
         komut5.Connection = baglan5
-        ' Only the stock movement matching the current stock code and name is changed. When no row
-        ' matches, nothing is written.
+        ' A changed line changes the stock movement matching its stock code and name.
         komut5.CommandText = "UPDATE FIS_STOK SET [Çıkan]=?, [Alacak]=?, [Tutar]=? WHERE [BelgeTürü]='SFiS' and [BelgeNo]=? and [StokKodu]=? and [StokAdı]=?"
+        ' A new line has no movement yet: it gets one, as SFisEkle's save writes them.
+        If EKLE.Text = "+ EKLE" Then komut5.CommandText = "INSERT INTO FIS_STOK ( Çıkan, Alacak, Tutar, BelgeNo, StokKodu, StokAdı, FişNo, Tarih, Açıklama, BelgeTürü, Kdvli, CariKodu ) VALUES (?,?,?,?,?,?,?,?,?,'SFiS',?,?)"
         komut5.Parameters.AddWithValue("?", HMiktar.Text)
         komut5.Parameters.AddWithValue("?", HFiyat.Text)
         komut5.Parameters.AddWithValue("?", HTutar.Text)
         komut5.Parameters.AddWithValue("?", BBelgeNo.Text)
         komut5.Parameters.AddWithValue("?", HStokKodu.Text)
         komut5.Parameters.AddWithValue("?", HStokAdı.Text)
+        If EKLE.Text = "+ EKLE" Then
+            komut5.Parameters.AddWithValue("?", BBelgeNo.Text)
+            komut5.Parameters.AddWithValue("?", BGün.Text & "." & BAy.Text & "." & BYıl.Text)
+            komut5.Parameters.AddWithValue("?", BAçıklama.Text)
+            komut5.Parameters.AddWithValue("?", HTutarKdvli)
+            komut5.Parameters.AddWithValue("?", BCariKodu.Text)
+        End If
         komut5.ExecuteNonQuery()
         baglan5.Close()
 

@@ -1033,29 +1033,79 @@ Partial Public Class SFisEkle
     End Sub
 
     ''' <summary>
-    ''' Saves the header in SFISB, the stock movements from its lines in FIS_STOK and the account
-    ''' debit in FIS_CARI (with the payment rows for cash and card), then goes back to the list.
+    ''' Saves the receipt, then goes back to the list.
     ''' </summary>
     Private Sub KAYDET_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KAYDET.Click
+        If Not FisKaydet() Then Exit Sub
+        SFisListe.Close()
+        SFisListe.Show()
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' YAZDIR - KAYDET: saves the receipt as KAYDET does, then shows the print dialog and the preview
+    ''' of PrintDocument1 (the FIS_DIZAYNI layout), as SfaturaEkle's ÖNİZLEME does, and goes back to
+    ''' the list.
+    ''' </summary>
+    Private Sub ÖNİZLEME_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ÖNİZLEME.Click
+        If Not FisKaydet() Then Exit Sub
+        PrintPreviewDialog1.Document = PrintDocument1
+        PrintDialog1.PrinterSettings = PrintDocument1.PrinterSettings
+        PrintPreviewDialog1.PrintPreviewControl.Zoom = 1
+        If PrintDialog1.ShowDialog() = DialogResult.OK Then
+            PrintPreviewDialog1.WindowState = FormWindowState.Maximized
+            PrintPreviewDialog1.ShowDialog()
+        End If
+        SFisListe.Close()
+        SFisListe.Show()
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Cancel, after two confirmations, removes this number's header, lines and SFiS ledger rows, as
+    ''' SfaturaEkle's İPTAL ET does; the receipt being entered loses its lines.
+    ''' </summary>
+    Private Sub İPTALET_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles İPTALET.Click
+        If MsgBox("Belge İPTAL edilsin mi?", MsgBoxStyle.YesNo) = MsgBoxResult.No Then Exit Sub
+        If MsgBox("Tekrar: Belge İPTAL edilsin mi?", MsgBoxStyle.YesNo) = MsgBoxResult.No Then Exit Sub
+
+        Dim baglan As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
+        baglan.Open()
+        For Each sql As String In {"delete * from SFISB where BBelgeNo=?", "delete * from SFISH where HBelgeNo=?", "delete * from FIS_CARI where BelgeNo=? and BelgeTürü='SFiS'"}
+            Dim command As New OleDbCommand(sql, baglan)
+            command.Parameters.AddWithValue("?", BBelgeNo.Text)
+            command.ExecuteNonQuery()
+        Next
+        baglan.Close()
+
+        SFisListe.Show()
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Saves the header in SFISB, the stock movements from its lines in FIS_STOK and the account
+    ''' debit in FIS_CARI (with the payment rows for cash and card); False when a check refuses.
+    ''' </summary>
+    Private Function FisKaydet() As Boolean
         If BBelgeNo.Text = "" Then
             MsgBox("Dikkat.BelgeNo boş olamaz.")
             BBelgeNo.Select()
-            Exit Sub
+            Return False
         End If
         If BCariKodu.Text = "" Then
             MsgBox("Dikkat.Cari Kodu boş olamaz.")
             BCariKodu.Select()
-            Exit Sub
+            Return False
         End If
         If BYekün.Text = "" Then
             MsgBox("Dikkat.Yekün sıfır boş olamaz.")
             BCariKodu.Select()
-            Exit Sub
+            Return False
         End If
         If BÖdeme.Text = "" Then
             MsgBox("Dikkat.Ödeme Şekli boş olamaz.")
             BCariKodu.Select()
-            Exit Sub
+            Return False
         End If
 
         Dim SONGÜN As String = BGün.Text & "." & BAy.Text & "." & BYıl.Text
@@ -1165,11 +1215,8 @@ Partial Public Class SFisEkle
             commandCari6.ExecuteNonQuery()
         End If
         baglan2.Close()
-
-        SFisListe.Close()
-        SFisListe.Show()
-        Me.Close()
-    End Sub
+        Return True
+    End Function
 
     ''' <summary>
     ''' Closes after asking; the lines of a receipt that was never saved are deleted.

@@ -148,6 +148,8 @@ Public Class SatisFisTestleri
                         Olay(d.HFiyat, "OnLeave", EventArgs.Empty)
                         Tikla(d.EKLE)
                         Assert.Equal(3.0, Sayi("select count(distinct HSatırNo) from SFISH where HBelgeNo=100001"))
+                        ' and its stock goes out with it
+                        Assert.Equal(3.0, Sayi("select sum(Çıkan) from FIS_STOK where StokKodu='S02'"))
                     End Sub)
     End Sub
 
@@ -176,6 +178,68 @@ Public Class SatisFisTestleri
                         s = Sayfa(d.PrintDocument1)
                         Assert.False(Murekkep(s, 620, 60))
                         Assert.True(Murekkep(s, 400, 500))
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Satis_fisi_yazdir_kaydet_ile_kaydedilir_ve_FIS_DIZAYNI_yerlesimiyle_onizlenir()
+        Ortam.Calis(Sub()
+                        Dim f = YeniFis()
+                        Satir(f, "S01", "4")
+                        Satir(f, "S02", "2")
+                        f.BÖdeme.Text = "CARİ HESABA"
+                        Dim onizleme As PrintPreviewDialog = Nothing
+                        Dim basilan As Bitmap = Nothing
+                        Ortam.Diyalog = Sub(w)
+                                            If TypeOf w Is PrintPreviewDialog Then
+                                                onizleme = w
+                                                basilan = Sayfa(f.PrintDocument1)
+                                                w.Close()
+                                            Else
+                                                w.DialogResult = DialogResult.OK
+                                            End If
+                                        End Sub
+                        Tikla(f.ÖNİZLEME)
+                        ' Saved before the preview, as KAYDET saves it: header, lines, stock, account debit.
+                        Assert.Same(f.PrintDocument1, onizleme.Document)
+                        Assert.Equal(145.4, Sayi("select BYekün from SFISB where BBelgeNo=100001"), 6)
+                        Assert.Equal(6.0, Sayi("select sum(Çıkan) from FIS_STOK where BelgeNo='100001'"))
+                        Assert.Equal(145.4, Sayi("select Borç from FIS_CARI where CariKodu='C001'"), 6)
+                        ' Document number and the first line's name where FIS_DIZAYNI puts them.
+                        Assert.True(Murekkep(basilan, 620, 60))
+                        Assert.True(Murekkep(basilan, 160, 260))
+                        Assert.True(f.IsDisposed)
+                        Assert.Equal("1", AKTAR.My.MyProject.Forms.SFisListe.KayıtSayısı.Text)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Satis_fisi_yazdir_kaydet_odemesiz_reddedilir_ve_onizlemez()
+        Ortam.Calis(Sub()
+                        Dim f = YeniFis()
+                        Satir(f, "S01", "1")
+                        Tikla(f.ÖNİZLEME)
+                        Assert.Contains("Dikkat.Ödeme Şekli boş olamaz.", Ortam.Mesajlar)
+                        Assert.Equal(0.0, Sayi("select count(*) from SFISB"))
+                        Assert.False(f.IsDisposed)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Satis_fisi_odemesi_ve_aciklamasi_kaydedilince_cari_satirlari_yeniden_yazilir()
+        Ortam.Calis(Sub()
+                        Dim d = KayitliFis()
+                        d.BÖdeme.Text = "NAKİT"
+                        d.BAçıklama1.Text = "TESLİM EDİLDİ"
+                        Tikla(d.KAYDET)
+                        Dim b = Ortam.Sorgu("select BTipi, BAçıklama1 from SFISB where BBelgeNo=100001").Rows(0)
+                        Assert.Equal({"NAKİT", "TESLİM EDİLDİ"}, b.ItemArray.Select(Function(x) x.ToString()).ToArray())
+                        ' Cash: the account's debit and credit and the cash account's debit, once each.
+                        Assert.Equal(3.0, Sayi("select count(*) from FIS_CARI where BelgeTürü='SFiS' and BelgeNo='100001'"))
+                        Assert.Equal(0.0, Sayi("select sum(Borç)-sum(Alacak) from FIS_CARI where CariKodu='C001'"), 6)
+                        Assert.Equal(145.4, Sayi("select Borç from FIS_CARI where CariKodu='00000'"), 6)
+                        Assert.True(d.IsDisposed)
+                        Assert.Equal("1", AKTAR.My.MyProject.Forms.SFisListe.KayıtSayısı.Text)
                     End Sub)
     End Sub
 
@@ -246,6 +310,23 @@ Public Class SatisFisTestleri
                         Tikla(f.KAPAT)
                         Assert.Equal(0.0, Sayi("select count(*) from SFISH"))
                         Assert.True(f.IsDisposed)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Satis_fisi_girisi_iptal_edilince_satirlari_silinir()
+        Ortam.Calis(Sub()
+                        Dim f = YeniFis()
+                        Satir(f, "S01", "2")
+                        Satir(f, "S02", "1")
+                        Ortam.Cevap = DialogResult.No
+                        Tikla(f.İPTALET)
+                        Assert.Equal(2.0, Sayi("select count(*) from SFISH"))
+                        Ortam.Cevap = DialogResult.Yes
+                        Tikla(f.İPTALET)
+                        Assert.Equal(0.0, Sayi("select count(*) from SFISH"))
+                        Assert.True(f.IsDisposed)
+                        Assert.True(AKTAR.My.MyProject.Forms.SFisListe.Visible)
                     End Sub)
     End Sub
 
