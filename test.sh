@@ -12,7 +12,8 @@ source stubs/ortam.sh "$OUT"
 # its folder (My.Application.Info.DirectoryPath) and no domain unload waits on the forms.
 cp -n "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net48/* "$OUT/"
 set +e
-xvfb-run -a mono "$OUT/xunit.console.exe" "$OUT/AKTAR.Tests.dll" -noshadow -noappdomain "$@" 2>&1 | tee "$OUT/test.log"
+# Mono may hang in its shutdown after the summary: the run is bounded.
+timeout -k 10 900 xvfb-run -a mono "$OUT/xunit.console.exe" "$OUT/AKTAR.Tests.dll" -noshadow -noappdomain "$@" 2>&1 | tee "$OUT/test.log"
 set -e
 ozet=$(grep -aE "Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+" "$OUT/test.log" | tail -1)
 toplam=$(echo "$ozet" | sed -E 's/.*Total: ([0-9]+).*/\1/')
