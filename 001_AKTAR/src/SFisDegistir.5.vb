@@ -453,8 +453,11 @@ Partial Public Class SFisDegistir
         BKdv18.Text = stoktoplamkdv18
         BKdv18.Text = CType(BKdv18.Text, Single).ToString("N2")
 
-        ' Discount is not recomputed on delete. VAT is always the sum with VAT minus the total,
-        ' and Bİskonto and BNetToplam are saved with their current values.
+        ' Discount is not recomputed on delete: Bİskonto is saved with its current value and the
+        ' net is the total minus it, as EKLE computes it. VAT is always the sum with VAT minus the
+        ' total.
+        BNetToplam.Text = BToplam.Text - Bİskonto.Text
+        BNetToplam.Text = CType(BNetToplam.Text, Single).ToString("N2")
         BKDV.Text = BYekün.Text - BToplam.Text
         BKDV.Text = CType(BKDV.Text, Single).ToString("N2")
 

@@ -170,6 +170,7 @@ Partial Public Class SMakbuzEkle
         ekle2.Parameters.AddWithValue("?", BBelgeNo.Text)
         ekle2.ExecuteNonQuery()
         baglan.Close()
+        SMakbuzListe.Close()
         SMakbuzListe.Show()
         Me.Close()
     End Sub
@@ -201,6 +202,16 @@ Partial Public Class SMakbuzEkle
 
         baglan.Open()
         ekle.Connection = baglan
+        ' A saved receipt opened from the list is replaced: its header and its ledger row go first,
+        ' as İPTAL ET removes them.
+        ekle.CommandText = "delete * from SMakbuzB where BBelgeNo=?"
+        ekle.Parameters.AddWithValue("?", BBelgeNo.Text)
+        ekle.ExecuteNonQuery()
+        ekle.Parameters.Clear()
+        ekle.CommandText = "delete * from FIS_CARI where BelgeNo=? and BelgeTürü='SMakbuz'"
+        ekle.Parameters.AddWithValue("?", BBelgeNo.Text)
+        ekle.ExecuteNonQuery()
+        ekle.Parameters.Clear()
 
         ' Jet OLE DB parameters are positional. The AddWithValue calls below must stay in the same
         ' order as these 17 columns. BTipi is filled from HStokAdı.
@@ -369,7 +380,8 @@ Partial Public Class SMakbuzEkle
     End Sub
 
     ''' <summary>
-    ''' Closing deletes only the SMakbuzH line rows for this number. Header and ledger rows stay.
+    ''' Closing deletes the SMakbuzH line rows of an unsaved receipt (no SMakbuzB header for its
+    ''' number); a saved one keeps them. Header and ledger rows stay.
     ''' </summary>
     Private Sub KAPAT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KAPAT.Click
         Dim B As MsgBoxResult
@@ -378,11 +390,15 @@ Partial Public Class SMakbuzEkle
         Dim baglan As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=DATA.mdb")
         Dim ekle As New OleDbCommand
         Dim ekle2 As New OleDbCommand
+        Dim kayitli As New OleDbDataAdapter("select * from SMakbuzB where BBelgeNo=?", baglan)
+        kayitli.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
+        Dim Tablo As New DataTable
         baglan.Open()
+        kayitli.Fill(Tablo)
         ekle2.Connection = baglan
         ekle2.CommandText = "delete * from SMakbuzH where HBelgeNo=?"
         ekle2.Parameters.AddWithValue("?", BBelgeNo.Text)
-        ekle2.ExecuteNonQuery()
+        If Tablo.Rows.Count = 0 Then ekle2.ExecuteNonQuery()
         baglan.Close()
         Me.Close()
         SMakbuzListe.Close()

@@ -81,8 +81,8 @@ Public Class SMakbuzListe
         SMakbuzEkle.BÜnvan1.Text = satir("BÜnvan").ToString
         SMakbuzEkle.BGün.Text = satir("BGün").ToString
         SMakbuzEkle.BAy.Text = satir("BAy").ToString
-        ' BTarih is stored as "dd.mm.yyyy", so its last four characters are the year.
-        SMakbuzEkle.BYıl.Text = Microsoft.VisualBasic.Right(satir("BTarih").ToString, 4)
+        ' BTarih is read back as a date: the year box takes its year.
+        SMakbuzEkle.BYıl.Text = Year(satir("BTarih"))
         SMakbuzEkle.BToplam.Text = satir("BToplam").ToString
         SMakbuzEkle.BStopaj.Text = satir("BStopaj").ToString
         SMakbuzEkle.BNetToplam.Text = satir("BNet").ToString

@@ -331,6 +331,25 @@ Public Class SatisFisTestleri
     End Sub
 
     <Fact>
+    Public Sub Satis_fisi_satiri_silinince_net_toplam_yeniden_hesaplanir()
+        Ortam.Calis(Sub()
+                        Dim f = YeniFis()
+                        Satir(f, "S01", "4")
+                        Satir(f, "S02", "2")
+                        Satir(f, "S01", "8")
+                        f.BÖdeme.Text = "CARİ HESABA"
+                        Tikla(f.KAYDET)
+                        Olay(AKTAR.My.MyProject.Forms.SFisListe.dgsfislist, "OnCellDoubleClick", New DataGridViewCellEventArgs(0, 0))
+                        Dim d = AKTAR.My.MyProject.Forms.SFisDegistir
+                        Olay(d.dg1, "OnCellContentClick", New DataGridViewCellEventArgs(2, 1))
+                        Tikla(d.SİL)
+                        ' 50 + 100 left: the net saved and the net the preview prints (BNetToplam).
+                        Assert.Equal(150.0, Sayi("select BNetToplam from SFISB where BBelgeNo=100001"))
+                        Assert.Equal("150,00", d.BNetToplam.Text)
+                    End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Fis_dizayni_yuklenir_ama_lisanssiz_kaydetmez()
         Ortam.Calis(Sub()
                         Dim fd = AKTAR.My.MyProject.Forms.FisDizaynı
@@ -362,6 +381,16 @@ Public Class SatisFisTestleri
             Yaz(m.HTutar, s.Split("|"c)(1))
             Tikla(m.EKLE)
         Next
+        Return m
+    End Function
+
+    ' Receipt 501 saved, then opened again from the list; the close after its Load's licence
+    ' message is refused (as AlisTestleri gets behind afaturaEkle's).
+    Private Shared Function KayitliMakbuz() As SMakbuzEkle
+        Tikla(YeniMakbuz().KAYDET)
+        Dim m = AKTAR.My.MyProject.Forms.SMakbuzEkle
+        AddHandler m.FormClosing, Sub(s, e) If Ortam.Mesajlar.Last().StartsWith("Lisans hatası") Then e.Cancel = True
+        Olay(AKTAR.My.MyProject.Forms.SMakbuzListe.dgsmakbuzlist, "OnCellDoubleClick", New DataGridViewCellEventArgs(0, 0))
         Return m
     End Function
 
@@ -439,6 +468,42 @@ Public Class SatisFisTestleri
                         Tikla(m.EKLE)
                         Assert.Contains("Belge numarasını değiştiriniz.", Ortam.Mesajlar)
                         Assert.Equal(2.0, Sayi("select count(*) from SMAKBUZH"))
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Makbuz_listeden_acilinca_yili_gosterilir()
+        Ortam.Calis(Sub()
+                        Assert.Equal("2026", KayitliMakbuz().BYıl.Text)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Makbuz_listeden_acilip_kapatilinca_satirlari_kalir()
+        Ortam.Calis(Sub()
+                        Tikla(KayitliMakbuz().KAPAT)
+                        Assert.Equal(2.0, Sayi("select count(*) from SMAKBUZH where HBelgeNo=501"))
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Makbuz_listeden_acilip_degistirilince_yerine_kaydedilir()
+        Ortam.Calis(Sub()
+                        Dim m = KayitliMakbuz()
+                        m.Svar.Checked = True
+                        Tikla(m.KAYDET)
+                        Assert.Equal(1.0, Sayi("select count(*) from SMAKBUZB"))
+                        Assert.Equal(1770.0, Sayi("select BYekün from SMAKBUZB where BBelgeNo=501"))
+                        Assert.Equal(1.0, Sayi("select count(*) from FIS_CARI where BelgeTürü='SMakbuz'"))
+                        Assert.Equal(1770.0, Sayi("select Borç from FIS_CARI where BelgeTürü='SMakbuz'"))
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Makbuz_listeden_acilip_iptal_edilince_listeden_kalkar()
+        Ortam.Calis(Sub()
+                        Tikla(KayitliMakbuz().İPTALET)
+                        Assert.Equal("0", AKTAR.My.MyProject.Forms.SMakbuzListe.KayıtSayısı.Text)
                     End Sub)
     End Sub
 End Class
