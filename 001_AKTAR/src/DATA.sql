@@ -2,6 +2,8 @@
 -- Columns stand in the order the code's positional reads (select * ... ItemArray(n)) need.
 -- Column types tell the OleDb stand-in how to store and read each value:
 -- TEXT COLLATE NOCASE, INTEGER, DOUBLE (numbers and amounts), DATETIME (dates, stored as 'yyyy-MM-dd HH:mm:ss').
+-- Number columns that an insert leaves out and a sum reads start at 0 (DEFAULT 0), as Access's number fields do.
+-- Slip numbers that the code writes with leading zeros and builds other values from are TEXT (FIS_PER.FişNo, "00001").
 
 -- Firm parameters: one row. Login = admin password, 1-10 firm details (Giris shows 1, 2, 5,
 -- 6, 9), 11-14 menu switches ("Hayır" hides Kart, Satış, Fiş, Rapor), 16 working year.
@@ -55,24 +57,24 @@ CREATE TABLE OZELKOD_FATURA (
 -- Account movements. 16 Kayıt / 17 Değiştirme: who entered / changed the slip, and when.
 CREATE TABLE FIS_CARI (
   FişNo INTEGER, Tarih DATETIME, CariKodu TEXT COLLATE NOCASE, İsim1 TEXT COLLATE NOCASE, BelgeTürü TEXT COLLATE NOCASE, BelgeNo TEXT COLLATE NOCASE,
-  İşlemTipi TEXT COLLATE NOCASE, Açıklama TEXT COLLATE NOCASE, Borç DOUBLE, Alacak DOUBLE, ÇekNo TEXT COLLATE NOCASE, HesapNo TEXT COLLATE NOCASE,
+  İşlemTipi TEXT COLLATE NOCASE, Açıklama TEXT COLLATE NOCASE, Borç DOUBLE DEFAULT 0, Alacak DOUBLE DEFAULT 0, ÇekNo TEXT COLLATE NOCASE, HesapNo TEXT COLLATE NOCASE,
   Banka TEXT COLLATE NOCASE, Şubesi TEXT COLLATE NOCASE, Vade DATETIME, Tutar DOUBLE, Kayıt TEXT COLLATE NOCASE, Değiştirme TEXT COLLATE NOCASE
 );
 
 -- Stock movements.
 CREATE TABLE FIS_STOK (
   FişNo INTEGER, Tarih DATETIME, StokKodu TEXT COLLATE NOCASE, StokAdı TEXT COLLATE NOCASE, Açıklama TEXT COLLATE NOCASE, BelgeTürü TEXT COLLATE NOCASE,
-  BelgeNo TEXT COLLATE NOCASE, CariKodu TEXT COLLATE NOCASE, İşlemTipi TEXT COLLATE NOCASE, Giren DOUBLE, Çıkan DOUBLE, Borç DOUBLE,
-  Alacak DOUBLE, Tutar DOUBLE, Kdvli DOUBLE, HareketNotu TEXT COLLATE NOCASE
+  BelgeNo TEXT COLLATE NOCASE, CariKodu TEXT COLLATE NOCASE, İşlemTipi TEXT COLLATE NOCASE, Giren DOUBLE DEFAULT 0, Çıkan DOUBLE DEFAULT 0, Borç DOUBLE DEFAULT 0,
+  Alacak DOUBLE DEFAULT 0, Tutar DOUBLE DEFAULT 0, Kdvli DOUBLE DEFAULT 0, HareketNotu TEXT COLLATE NOCASE
 );
 
 -- Personnel movements (slips, wages, advances).
 CREATE TABLE FIS_PER (
-  FişNo INTEGER, Tarih DATETIME, PersonelKodu TEXT COLLATE NOCASE, Adı TEXT COLLATE NOCASE, Soyadı TEXT COLLATE NOCASE, Açıklama TEXT COLLATE NOCASE,
+  FişNo TEXT COLLATE NOCASE, Tarih DATETIME, PersonelKodu TEXT COLLATE NOCASE, Adı TEXT COLLATE NOCASE, Soyadı TEXT COLLATE NOCASE, Açıklama TEXT COLLATE NOCASE,
   Borç DOUBLE, Alacak DOUBLE, ÇlşBölüm TEXT COLLATE NOCASE, GünlükÇlşSaati DOUBLE, YevmiyeGünÜcreti DOUBLE,
   YevmiyeGün DOUBLE, ToplamYevmiyeÜcreti DOUBLE, MesaiSaatÜcreti DOUBLE, MesaiSaat DOUBLE,
   ToplamMesaiÜcreti DOUBLE, ToplamÜcret DOUBLE, NakitAvans DOUBLE, BankaAvans DOUBLE,
-  Kalan DOUBLE, Banka TEXT COLLATE NOCASE, Kesinti1 DOUBLE, Eklenti1 DOUBLE, NakitAvans2 DOUBLE,
+  Kalan DOUBLE, Banka TEXT COLLATE NOCASE, Kesinti1 DOUBLE, Eklenti1 DOUBLE, NakitAvans2 DOUBLE DEFAULT 0,
   Dönem TEXT COLLATE NOCASE, BesAvans DOUBLE
 );
 
@@ -102,7 +104,7 @@ CREATE TABLE SFATURAB (
 CREATE TABLE SFATURAH (
   HBelgeNo INTEGER, HStokKodu TEXT COLLATE NOCASE, HStokAdı TEXT COLLATE NOCASE, HKdvOranı TEXT COLLATE NOCASE, HBirim TEXT COLLATE NOCASE,
   HMiktar DOUBLE, HFiyat DOUBLE, HTutar DOUBLE, HKdvliTutar DOUBLE, HSatırNo INTEGER,
-  Hİsk1 DOUBLE, Hİsk2 DOUBLE, Hİsk3 DOUBLE, HİskTutar DOUBLE
+  Hİsk1 DOUBLE DEFAULT 0, Hİsk2 DOUBLE DEFAULT 0, Hİsk3 DOUBLE DEFAULT 0, HİskTutar DOUBLE DEFAULT 0
 );
 
 CREATE TABLE AFATURAB (

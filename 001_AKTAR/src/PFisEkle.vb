@@ -150,7 +150,6 @@ Public Class PFisEkle
                                         If sonid = 0 Or sonid <= 0 Then
 
                                             BankaFisNo.Text = "00001"
-                                            Exit Sub
                                         Else
 
                                             ' The maximum comes back as text and is converted
@@ -164,6 +163,8 @@ Public Class PFisEkle
                                             Dim yeni As String = Format(eklenen, "00000")
 
                                             BankaFisNo.Text = yeni
+
+                                        End If
 
                                             '-----CARI
 
@@ -181,8 +182,6 @@ Public Class PFisEkle
                                             KOMUT8.Parameters.AddWithValue("@Banka", Convert.ToString(Banka.SelectedValue))
                                             KOMUT8.ExecuteNonQuery()
                                             MsgBox("" & Banka.Text & " Bankasına " & bankaavans.Text & " Alacak Tekrar Kayıt Edildi.")
-
-                                        End If
 
                                     End If
                                 End If
@@ -244,7 +243,6 @@ Public Class PFisEkle
                                     If sonid = 0 Or sonid <= 0 Then
 
                                         BankaFisNo.Text = "00001"
-                                        Exit Sub
                                     Else
 
                                         Dim id As Integer = BILGILER.Rows(0).ItemArray(0).ToString()
@@ -253,6 +251,8 @@ Public Class PFisEkle
                                         Dim yeni3 As String = Format(eklenen, "00000")
 
                                         BankaFisNo.Text = yeni3
+
+                                    End If
 
                                         '-----CARI
 
@@ -268,8 +268,6 @@ Public Class PFisEkle
                                         KOMUT8.ExecuteNonQuery()
                                         MsgBox("" & Banka.Text & " Bankasına " & bankaavans.Text & " Alacak Kayıt Edildi.")
 
-
-                                    End If
 
                                 End If
                             End If

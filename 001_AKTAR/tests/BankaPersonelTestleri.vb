@@ -308,7 +308,7 @@ Public Class BankaPersonelTestleri
                         Assert.Contains("ZİRAAT Bankasına 1000 Alacak Kayıt Edildi.", Ortam.Mesajlar)
 
                         Dim fis = Ortam.Sorgu("select FişNo, PersonelKodu, Adı, Soyadı, ÇlşBölüm, YevmiyeGünÜcreti, YevmiyeGün, ToplamÜcret, NakitAvans, BankaAvans, Kalan, Borç, Alacak, Banka, Dönem from FIS_PER")
-                        Assert.Equal("1;P001;AHMET;YILMAZ;ÜRETİM;1000;22;22000;500;1000;20500;1500;22000;ZİRAAT;03-2021", String.Join(";", fis.Rows(0).ItemArray))
+                        Assert.Equal("00001;P001;AHMET;YILMAZ;ÜRETİM;1000;22;22000;500;1000;20500;1500;22000;ZİRAAT;03-2021", String.Join(";", fis.Rows(0).ItemArray))
                         ' The bank advance is a bank voucher of ZİRAAT under the next FIS_CARI number.
                         Dim banka = Ortam.Sorgu("select FişNo, BelgeTürü, BelgeNo, Açıklama, Borç, Alacak, Banka from FIS_CARI where FişNo = 8")
                         Assert.Equal("8;Banka Fiş;P00001;PERSONEL-AHMET YILMAZ-;1000;0;B01", String.Join(";", banka.Rows(0).ItemArray))
@@ -320,6 +320,43 @@ Public Class BankaPersonelTestleri
                         Assert.Equal("22.000,00", hareket.ToplamAlacak.Text)
                         Assert.Equal("0,00", hareket.GenelBorç.Text)
                         Assert.Equal("20.500,00", hareket.GenelAlacak.Text)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Bos_defterde_ilk_personel_fisinin_banka_avansi_bankaya_yazilir()
+        Ortam.Calis(Sub()
+                        Dim liste = PersonelListesi()
+                        Ortam.Sorgu("delete from FIS_CARI")
+                        PersonelFisi(Hareketler(liste, 0), "03-2021", "0", "3000")
+                        Assert.Equal(1L, Deger("select count(*) from FIS_PER"))
+                        Assert.Equal("1;P00001;3000;B01", String.Join(";", Ortam.Sorgu("select FişNo, BelgeNo, Borç, Banka from FIS_CARI").Rows(0).ItemArray))
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Personel_fisinin_banka_avansi_degistirilir_ve_silinir()
+        Ortam.Calis(Sub()
+                        PersonelFisi(Hareketler(PersonelListesi(), 0), "03-2021", "0", "3000")
+                        ' The slip opened from PHareket's grid, then changed to 4000 and saved, then deleted.
+                        For Each islem In {"4000", "SİL"}
+                            Forms.PFisEkle = Nothing
+                            Ortam.Diyalog = Sub(f)
+                                                Dim fis = CType(f, AKTAR.PFisEkle)
+                                                If islem = "SİL" Then fis.SIL.PerformClick() : Return
+                                                Cagir(fis, "Banka_MouseClick", fis.Banka, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+                                                fis.bankaavans.Text = islem
+                                                fis.EKLE.PerformClick()
+                                            End Sub
+                            Cagir(Forms.PHareket, "dgcarilist_CellContentDoubleClick", Forms.PHareket.dgcarilist, New DataGridViewCellEventArgs(1, 0))
+                            ' The bank's movements, from the bank list (the slip's screen brings PHareket back).
+                            Forms.BankaListe.Show()
+                            Cagir(Forms.BankaListe, "dgbankalist_CellDoubleClick", Forms.BankaListe.dgbankalist, New DataGridViewCellEventArgs(0, 0))
+                            Assert.Equal(If(islem = "SİL", "0,00", "4.000,00"), Forms.BankaHareket.ToplamBorç.Text)
+                            Forms.BankaHareket.KAPAT.PerformClick()
+                        Next
+                        Assert.Contains("ZİRAAT Bankasına 4000 Alacak Değiştirildi.", Ortam.Mesajlar)
+                        Assert.Equal(0L, Deger("select count(*) from FIS_CARI where BelgeNo like 'P%'"))
                     End Sub)
     End Sub
 

@@ -407,6 +407,41 @@ Public Class StokTestleri
     End Sub
 
     <Fact>
+    Public Sub Alis_ve_satis_faturasindan_sonra_kalan_listede_secicide_ve_raporda_dogrudur()
+        Ortam.Calis(Sub()
+                        IkiKart()
+                        Calistir("insert into CARI (CariKodu, İsim1, UygulanacakFiyat) values ('M0001', 'MÜŞTERİ LTD.', 'Fiyat1')")
+                        ' A purchase invoice of 10 and a sales invoice of 4 of S0001, from their lists. Both
+                        ' screens keep their licence check: the close that follows its message is refused.
+                        For Each k In {({"10", "AFaturaListe", "afaturaEkle"}), ({"4", "SFaturaListe", "SfaturaEkle"})}
+                            Dim liste As Form = CallByName(AKTAR.My.MyProject.Forms, k(1), CallType.Get)
+                            Dim f As Form = CallByName(AKTAR.My.MyProject.Forms, k(2), CallType.Get)
+                            Dim c = Function(x As Form, ad As String) As Object
+                                        Return x.Controls.Find(ad, True)(0)
+                                    End Function
+                            AddHandler f.FormClosing, Sub(s, e) e.Cancel = Ortam.Mesajlar.Last().StartsWith("Lisans hatası")
+                            liste.Show()
+                            c(liste, "EKLE").PerformClick()
+                            c(f, "BCariKodu").Text = "M0001" : Enter(c(f, "BCariKodu"))
+                            c(f, "HStokKodu").Text = "S0001" : Enter(c(f, "HStokKodu"))
+                            c(f, "HMiktar").Text = k(0) : Olay(c(f, "HMiktar"), "OnLeave", EventArgs.Empty)
+                            c(f, "HFiyat").Text = "5" : Olay(c(f, "HFiyat"), "OnLeave", EventArgs.Empty)
+                            c(f, "EKLE").PerformClick()
+                            c(f, "BÖdeme").Text = "CARİ HESABA"
+                            c(f, "KAYDET").PerformClick()
+                        Next
+                        Dim kalan = Function(g As DataGridView) g.Item(g.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.DataPropertyName = "Kalan").Index, Satir(g, 0, "S0001")).FormattedValue
+                        AKTAR.My.MyProject.Forms.StokListe.Show()
+                        Assert.Equal("6", kalan(AKTAR.My.MyProject.Forms.StokListe.dgstoklist))
+                        AKTAR.My.MyProject.Forms.FStokWİn.Show()
+                        Assert.Equal("6", kalan(AKTAR.My.MyProject.Forms.FStokWİn.dgstok))
+                        Dim r = AKTAR.My.MyProject.Forms.rapor3
+                        r.Show()
+                        Assert.Equal({"S0001;KALEM;10;4;6"}, Satirlar(r.dgstoklist))
+                    End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Stok_analizi_stok_listesinden_acilir_ve_giris_cikis_kalan_tutarlari_verir()
         Ortam.Calis(Sub()
                         Hareketler()
@@ -619,8 +654,8 @@ Public Class StokTestleri
                                                             ayik = Satirlar(w.dgstokfis)
                                                         End Sub)
                         liste.HAREKETLER.PerformClick()
-                        Assert.Equal({"01.03.2026;alış;20;0;;;;", "05.03.2026;satış;0;8;;;;"}, tum)
-                        Assert.Equal({"05.03.2026;satış;0;8;;;;"}, ayik)
+                        Assert.Equal({"01.03.2026;alış;20;0;0,00;0,00;;", "05.03.2026;satış;0;8;0,00;0,00;;"}, tum)
+                        Assert.Equal({"05.03.2026;satış;0;8;0,00;0,00;;"}, ayik)
                     End Sub)
     End Sub
 
