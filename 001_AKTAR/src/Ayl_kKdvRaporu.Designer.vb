@@ -195,6 +195,7 @@ Partial Class AylıkKdvRaporu
         Me.dg.Name = "dg"
         Me.dg.ReadOnly = True
         Me.dg.RowHeadersWidth = 10
+        Me.dg.RowTemplate.Height = 36
         Me.dg.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.dg.Size = New System.Drawing.Size(490, 228)
         Me.dg.TabIndex = 193
@@ -265,6 +266,7 @@ Partial Class AylıkKdvRaporu
         Me.dg1.Name = "dg1"
         Me.dg1.ReadOnly = True
         Me.dg1.RowHeadersWidth = 10
+        Me.dg1.RowTemplate.Height = 36
         Me.dg1.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.dg1.Size = New System.Drawing.Size(490, 228)
         Me.dg1.TabIndex = 195
@@ -355,6 +357,7 @@ Partial Class AylıkKdvRaporu
         Me.dg11.Name = "dg11"
         Me.dg11.ReadOnly = True
         Me.dg11.RowHeadersWidth = 10
+        Me.dg11.RowTemplate.Height = 36
         Me.dg11.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.dg11.Size = New System.Drawing.Size(490, 228)
         Me.dg11.TabIndex = 196
@@ -425,6 +428,7 @@ Partial Class AylıkKdvRaporu
         Me.dg22.Name = "dg22"
         Me.dg22.ReadOnly = True
         Me.dg22.RowHeadersWidth = 10
+        Me.dg22.RowTemplate.Height = 36
         Me.dg22.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.dg22.Size = New System.Drawing.Size(490, 228)
         Me.dg22.TabIndex = 197

@@ -449,6 +449,7 @@ Public Class FStokWİn
             StokEkle.Fiyat2.Text = "0"
             StokEkle.Fiyat3.Text = "0"
             StokEkle.Fiyat4.Text = "0"
+            StokEkle.Barkodu.Text = ""
             StokEkle.ShowDialog()
             StokEkle.StokKodu.Select()
 
@@ -467,6 +468,7 @@ Public Class FStokWİn
             StokEkle.Fiyat2.Text = "0"
             StokEkle.Fiyat3.Text = "0"
             StokEkle.Fiyat4.Text = "0"
+            StokEkle.Barkodu.Text = ""
             StokEkle.ShowDialog()
             StokEkle.StokKodu.Select()
 

@@ -15,11 +15,13 @@ Partial Public Class Rapor1
         Dim pstep As Integer
         Dim toproweli As Integer
         ' BOYUT picks three linked values: the font size, the row step and the rows per page.
-        ' NORMAL gives 10 pt, 15 and 70. KÜÇÜK gives 7 pt, 10 and 90. No other text sets them, so
-        ' all three stay at 0.
+        ' NORMAL and NORMAL-ÇİZGİLİ give 10 pt, 15 and 70. KÜÇÜK gives 7 pt, 10 and 90.
         If BOYUT.Text = "NORMAL" Then YSAT = "10"
         If BOYUT.Text = "NORMAL" Then YSATt = "15"
         If BOYUT.Text = "NORMAL" Then toproweli = "70"
+        If BOYUT.Text = "NORMAL-ÇİZGİLİ" Then YSAT = "10"
+        If BOYUT.Text = "NORMAL-ÇİZGİLİ" Then YSATt = "15"
+        If BOYUT.Text = "NORMAL-ÇİZGİLİ" Then toproweli = "70"
         If BOYUT.Text = "KÜÇÜK" Then YSAT = "7"
         If BOYUT.Text = "KÜÇÜK" Then YSATt = "10"
         If BOYUT.Text = "KÜÇÜK" Then toproweli = "90"

@@ -14,7 +14,7 @@ Partial Public Class Sayım
         If e.KeyValue = Keys.F1 Then
             ' The value goes into İşlem before ShowDialog, because the modal call does not return
             ' until the lookup window closes.
-            FStokWİn.İşlem.Text = "AFATURA"
+            FStokWİn.İşlem.Text = "SAYIM"
             FStokWİn.ShowDialog()
         End If
 

@@ -201,4 +201,51 @@ Public Class RaporTestleri
                         Assert.Equal("1", ekran.KayıtSayısı.Text)
                     End Sub)
     End Sub
+
+    <Fact>
+    Public Sub Aylik_kdv_raporu_satirlari_hucre_yazisina_yeter()
+        Ortam.Calis(Sub()
+                        OrnekBelgeler()
+                        Ortam.Sorgu("INSERT INTO SFISB (BBelgeNo, BAy, BToplam, BKDV, BYekün) VALUES (9, '03', 10, 1.8, 11.8)")
+                        GirisYuklu()
+                        MyProject.Forms.Giris.AylıkKDVRaporuToolStripMenuItem.PerformClick()
+                        Dim rapor = MyProject.Forms.AylıkKdvRaporu
+                        ' Mono draws a cell's text only where the row holds the text's height and
+                        ' 4 px (the border and the text's padding).
+                        For Each g In {rapor.dg, rapor.dg1, rapor.dg11, rapor.dg22}
+                            Assert.All(g.Rows(0).Cells.Cast(Of DataGridViewCell), Sub(c) Assert.True(c.OwningRow.Height >= c.PreferredSize.Height + 4, g.Name))
+                        Next
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Cari_bakiye_raporu_normal_cizgili_boyutta_filtreli_onizlenir()
+        Ortam.Calis(Sub()
+                        OrnekBelgeler()
+                        Ortam.Sorgu("INSERT INTO FIS_CARI (FişNo, Tarih, CariKodu, Borç, Alacak) VALUES (1, '2026-03-07 00:00:00', 'C1', 172, 0)")
+                        GirisYuklu()
+                        MyProject.Forms.Giris.CariBakiyeRaporuToolStripMenuItem.PerformClick()
+                        Dim r = MyProject.Forms.Rapor1
+                        r.Tarih1.Value = New Date(2026, 1, 1) : r.Tarih2.Value = New Date(2026, 12, 31)
+                        r.CariKodu1.Text = "C1" : r.CariKodu2.Text = "C1"
+                        r.BOYUT.Text = "NORMAL-ÇİZGİLİ"
+                        Dim sayfa = 0
+                        AddHandler r.PrintDocument2.PrintPage, Sub(s, e) sayfa += 1
+                        ' Print dialog answered OK, preview closed once it has drawn its page.
+                        Ortam.Diyalog = Sub(f)
+                                            If TypeOf f Is PrintPreviewDialog Then
+                                                f.BeginInvoke(New Action(Sub()
+                                                                             Ortam.Bekle(500)
+                                                                             f.Close()
+                                                                         End Sub))
+                                            Else
+                                                f.DialogResult = DialogResult.OK
+                                                f.Close()
+                                            End If
+                                        End Sub
+                        r.FYAZDIR.PerformClick()
+                        Assert.Empty(Ortam.Mesajlar)
+                        Assert.True(sayfa >= 1)
+                    End Sub)
+    End Sub
 End Class

@@ -551,6 +551,38 @@ Public Class StokTestleri
     End Sub
 
     <Fact>
+    Public Sub Sayimda_F1_stok_secicisi_secilen_stoku_sayim_satirina_yazar()
+        Ortam.Calis(Sub()
+                        IkiKart()
+                        Dim s = Sayim("70001")
+                        AKTAR.My.MyProject.Forms.FStokWİn = Nothing
+                        Ortam.Diyalog = Sub(f) Sonra(f, Sub() CiftTikla(CType(f, AKTAR.FStokWİn).dgstok, 0, "S0002"))
+                        Olay(s.HStokKodu, "OnKeyDown", New KeyEventArgs(Keys.F1))
+                        Assert.Equal({"S0002", "SİLGİ", "08", "Ad"}, {s.HStokKodu.Text, s.HStokAdı.Text, s.HKdvOranı.Text, s.HBirim.Text})
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Stok_secicinin_yeni_stok_kartina_onceki_kartin_barkodu_gelmez()
+        Ortam.Calis(Sub()
+                        IkiKart()
+                        ' The card screen keeps what the last card left in it (a closed dialog stays).
+                        AKTAR.My.MyProject.Forms.StokEkle.Barkodu.Text = "8690000000024"
+                        AKTAR.My.MyProject.Forms.FStokWİn = Nothing
+                        Dim w = AKTAR.My.MyProject.Forms.FStokWİn
+                        w.Show()
+                        Ortam.Diyalog = Sub(f) Sonra(f, Sub()
+                                                            Dim s = CType(f, AKTAR.StokEkle)
+                                                            s.kodup.PerformClick()
+                                                            s.Stokİsmi.Text = "CETVEL" : s.Birim.Text = "Ad" : s.KDVOranı.Text = "18" : s.KDVTipi.Text = "Dahil"
+                                                            s.KAYDET.PerformClick()
+                                                        End Sub)
+                        w.Ekle.PerformClick()
+                        Assert.Equal("", Ortam.Sorgu("select Barkodu from STOK where StokKodu='S0003'").Rows(0)(0))
+                    End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Stok_secicide_ad_basi_ad_ici_kod_ve_barkodla_aranir()
         Ortam.Calis(Sub()
                         IkiKart()
