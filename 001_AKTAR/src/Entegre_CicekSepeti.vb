@@ -1,8 +1,8 @@
 ''' <summary>
 ''' Marketplace integration screen. Only its name, the warning Giris shows before opening it and
 ''' Giris's "Entegre-Çiçek Sepeti Aktif" box tell what it does: it loads the marketplace's order
-''' list into the program, from which the invoices are then cut. Loading again replaces the list,
-''' which is what the warning is about. It writes nothing to DATA.mdb.
+''' list into a list on screen and shows its row count; it cuts no invoice. Loading again replaces
+''' the list, which is what the warning is about. It writes nothing to DATA.mdb.
 ''' </summary>
 Public Class Entegre_CicekSepeti
 
