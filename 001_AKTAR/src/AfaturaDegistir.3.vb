@@ -175,7 +175,8 @@ Partial Public Class AfaturaDegistir
     End Sub
 
     Private Sub EKLE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EKLE.Click
-        SatırSayısı.Text = 0
+        ' The next line number follows the lines the grid shows.
+        SatırSayısı.Text = dg1.Rows.Count
         If SatırSayısı.Text >= 20 Then
             MsgBox("Belge En fazla 20 Satırdan Oluşabilir") : HStokKodu.Select()
         Else
@@ -412,6 +413,17 @@ Partial Public Class AfaturaDegistir
                             komut7.Parameters.AddWithValue("@Tutar", HTutar.Text)
                             komut7.Parameters.AddWithValue("@BelgeNo", BBelgeNo.Text)
                             komut7.Parameters.AddWithValue("@StokKodu", HStokKodu.Text)
+                            ' A new line has no movement yet: it gets one, as afaturaEkle's save
+                            ' writes them.
+                            If EKLE.Text = "+ EKLE" Then
+                                komut7.CommandText = "INSERT INTO FIS_STOK ( Giren, Alacak, Tutar, BelgeNo, StokKodu, StokAdı, FişNo, Tarih, Açıklama, BelgeTürü, Kdvli, CariKodu ) VALUES (?,?,?,?,?,?,?,?,?,'AFATURA',?,?)"
+                                komut7.Parameters.AddWithValue("@StokAdi", HStokAdı.Text)
+                                komut7.Parameters.AddWithValue("@FisNo", BBelgeNo.Text)
+                                komut7.Parameters.AddWithValue("@Tarih", BGün.Text & "." & BAy.Text & "." & BYıl.Text)
+                                komut7.Parameters.AddWithValue("@Aciklama", BAçıklama.Text)
+                                komut7.Parameters.AddWithValue("@Kdvli", HkdvliTutar)
+                                komut7.Parameters.AddWithValue("@CariKodu", BCariKodu.Text)
+                            End If
                             komut7.ExecuteNonQuery()
                             bak7.Close()
                             ' The line fields are cleared only after the FIS_STOK update, because

@@ -183,7 +183,7 @@ Partial Public Class SİrsaliyeDegistir
         e.Graphics.DrawString(BGün.Text, New Font(yazitipi, yazitipib, FontStyle.Regular), New SolidBrush(Color.Black), gunX, gunY)
         e.Graphics.DrawString(BAy.Text, New Font(yazitipi, yazitipib, FontStyle.Regular), New SolidBrush(Color.Black), ayX, ayY)
 
-        e.Graphics.DrawString("2019", New Font(yazitipi, yazitipib, FontStyle.Regular), New SolidBrush(Color.Black), yilX, yilY)
+        e.Graphics.DrawString(BYıl.Text, New Font(yazitipi, yazitipib, FontStyle.Regular), New SolidBrush(Color.Black), yilX, yilY)
         If tarihY = 0 Then
 
         Else
@@ -202,7 +202,7 @@ Partial Public Class SİrsaliyeDegistir
         If yil2Y = 0 Then
 
         Else
-            e.Graphics.DrawString("2019", New Font(yazitipi, yazitipib, FontStyle.Regular), New SolidBrush(Color.Black), yil2X, yil2Y)
+            e.Graphics.DrawString(BYıl.Text, New Font(yazitipi, yazitipib, FontStyle.Regular), New SolidBrush(Color.Black), yil2X, yil2Y)
         End If
         If saatY = 0 Then
 

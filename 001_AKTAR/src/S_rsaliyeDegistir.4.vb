@@ -191,7 +191,7 @@ Partial Public Class SİrsaliyeDegistir
         komutozellestirmeinsert.Parameters.AddWithValue("?", BGün.Text & "." & BAy.Text & "." & BYıl.Text)
         komutozellestirmeinsert.Parameters.AddWithValue("?", BCariKodu.Text)
         komutozellestirmeinsert.Parameters.AddWithValue("?", BÜnvan1.Text)
-        komutozellestirmeinsert.Parameters.AddWithValue("?", BBelgeNo.Text)
+        komutozellestirmeinsert.Parameters.AddWithValue("?", yeninumara)
         komutozellestirmeinsert.Parameters.AddWithValue("?", BAçıklama.Text)
         komutozellestirmeinsert.Parameters.AddWithValue("?", BYekün.Text)
         MsgBox(komutozellestirmeinsert.CommandText)

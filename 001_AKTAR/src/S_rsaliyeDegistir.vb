@@ -405,7 +405,7 @@ Partial Public Class SİrsaliyeDegistir
             BCariKodu.Select()
             Exit Sub
         End If
-        If HTutar.Text = "0" Then
+        If CDbl(HTutar.Text) = 0 Then
             MsgBox("Dikkat.Hareket Satırındaki TUTAR sıfır olamaz.")
             HStokKodu.Select()
             Exit Sub

@@ -46,9 +46,7 @@ Partial Public Class SİrsaliyeEkle
             GoTo Biten
         End If
         ''TUTAR kontrolü
-        If HTutar.Text = "0" Then
-            ' This compares text, so only the exact string "0" stops here. An amount already
-            ' reformatted by the Leave handlers does not equal it.
+        If CDbl(HTutar.Text) = 0 Then
             MsgBox("Dikkat.Hareket Satırındaki TUTAR sıfır olamaz.")
             HStokKodu.Select()
             GoTo Biten

@@ -164,7 +164,7 @@ Partial Public Class SİrsaliyeEkle
         End If
         e.Graphics.DrawString(BGün.Text, New Font(tekst, tekst_boyutu, FontStyle.Regular), New SolidBrush(Color.Black), gun_sat_, gun_sut_)
         e.Graphics.DrawString(BAy.Text, New Font(tekst, tekst_boyutu, FontStyle.Regular), New SolidBrush(Color.Black), ay_sat_, ay_sut_)
-        e.Graphics.DrawString("2019", New Font(tekst, tekst_boyutu, FontStyle.Regular), New SolidBrush(Color.Black), yil_sat_, yil_sut_)
+        e.Graphics.DrawString(BYıl.Text, New Font(tekst, tekst_boyutu, FontStyle.Regular), New SolidBrush(Color.Black), yil_sat_, yil_sut_)
         If tarih_sut_ = False Then
         Else
             e.Graphics.DrawString("Tarih", New Font(tekst, tekst_boyutu, FontStyle.Regular), New SolidBrush(Color.Black), tarih_sat_, tarih_sut_)
@@ -180,7 +180,7 @@ Partial Public Class SİrsaliyeEkle
         End If
         If yil2_sut_ = False Then
         Else
-            e.Graphics.DrawString("2019", New Font(tekst, tekst_boyutu, FontStyle.Regular), New SolidBrush(Color.Black), yil2_sat_, yil2_sut_)
+            e.Graphics.DrawString(BYıl.Text, New Font(tekst, tekst_boyutu, FontStyle.Regular), New SolidBrush(Color.Black), yil2_sat_, yil2_sut_)
         End If
         If saat_sut_ = False Then
         Else

@@ -409,6 +409,15 @@ Partial Public Class SfaturaDegistir
                 komut7.Parameters.AddWithValue("?", HStokKodu.Text)
                 komut7.Parameters.AddWithValue("?", HStokAdı.Text)
             End If
+            ' A new line has no movement yet: it gets one, as SfaturaEkle's save writes them.
+            If EKLE.Text = "+ EKLE" Then
+                komut7.CommandText = "INSERT INTO FIS_STOK ( Çıkan, Alacak, Tutar, BelgeNo, StokKodu, StokAdı, FişNo, Tarih, Açıklama, BelgeTürü, Kdvli, CariKodu ) VALUES (?,?,?,?,?,?,?,?,?,'SFATURA',?,?)"
+                komut7.Parameters.AddWithValue("?", BBelgeNo.Text)
+                komut7.Parameters.AddWithValue("?", BGün.Text & "." & BAy.Text & "." & BYıl.Text)
+                komut7.Parameters.AddWithValue("?", BAçıklama.Text)
+                komut7.Parameters.AddWithValue("?", kdvliysa)
+                komut7.Parameters.AddWithValue("?", BCariKodu.Text)
+            End If
 
             komut7.ExecuteNonQuery()
             baglanti7.Close()

@@ -68,6 +68,9 @@ Partial Public Class SfaturaDegistir
         dg1.DataSource = iadtb
         bgnect.Close()
         BYıl.Text = Today.Year
+        HMiktar.Text = "0"
+        HFiyat.Text = "0"
+        HTutar.Text = "0"
 
         Dim Hours As Integer = Now.Hour.ToString
         Dim Minutes As Integer = Now.Minute.ToString

@@ -182,6 +182,19 @@ Public Class AlisTestleri
     End Sub
 
     <Fact>
+    Public Sub Alis_faturasi_degistirde_eklenen_satir_sona_numaralanir_ve_stok_hareketi_yazar()
+        Ortam.Calis(Sub()
+                        Veri()
+                        Dim d = KayitliFatura()
+                        d.HStokKodu.Text = "S001" : d.HStokAdı.Text = "KALEM" : d.HKdvOranı.Text = "18"
+                        d.HMiktar.Text = "3" : d.HFiyat.Text = "5" : d.HTutar.Text = "15"
+                        d.EKLE.PerformClick()
+                        Assert.Equal("1 S001 10|2 S002 5|3 S001 3", String.Join("|", Ortam.Sorgu("select HSatırNo, HStokKodu, HMiktar from AFATURAH order by HSatırNo").Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray))))
+                        Assert.Equal("10 50 T001|3 15 T001", String.Join("|", Ortam.Sorgu("select Giren, Tutar, CariKodu from FIS_STOK where BelgeTürü='AFATURA' and StokKodu='S001' order by Tutar desc").Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray))))
+                    End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Alis_faturasi_degistirden_kapatilir_ve_iptal_edilir()
         Ortam.Calis(Sub()
                         Veri()

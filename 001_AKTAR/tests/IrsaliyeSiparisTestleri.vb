@@ -194,6 +194,28 @@ Public Class IrsaliyeSiparisTestleri
     End Sub
 
     <Fact>
+    Public Sub Miktar_kutusundan_cikilan_bos_satir_irsaliyeye_girmez()
+        Ortam.Calis(Sub()
+                        Veri()
+                        IrsaliyeKaydet()
+                        Dim d = IrsaliyeAc("100001")
+                        Ayril(d.HMiktar)
+                        Assert.Equal("0,00", d.HTutar.Text)
+                        d.EKLE.PerformClick()
+                        Assert.Equal("Dikkat.Hareket Satırındaki TUTAR sıfır olamaz.", Ortam.Mesajlar.Last())
+                        Dim f = YeniIrsaliye()
+                        f.BCariKodu.Text = "C001" : Tus(f.BCariKodu, Keys.Enter)
+                        Ortam.Mesajlar.Clear()
+                        Ayril(f.HMiktar)
+                        Assert.Equal("0,00", f.HTutar.Text)
+                        f.EKLE.PerformClick()
+                        Assert.Equal("Dikkat.Hareket Satırındaki TUTAR sıfır olamaz.", Ortam.Mesajlar.Last())
+                        Assert.Equal(2, Sayi("select * from SIRSALIYEH"))
+                        Assert.Equal(2, Sayi("select * from FIS_STOK"))
+                    End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Kaydedilmeyen_irsaliye_kapatilinca_satirlari_silinir()
         Ortam.Calis(Sub()
                         Veri()
@@ -303,6 +325,19 @@ Public Class IrsaliyeSiparisTestleri
     End Sub
 
     <Fact>
+    Public Sub Irsaliyeden_kesilen_faturanin_cari_hareketi_fatura_numarasini_tasir()
+        Ortam.Calis(Sub()
+                        Veri()
+                        IrsaliyeKaydet("C001")
+                        IrsaliyeKaydet("C002")
+                        IrsaliyeAc("100002").FATURALA.PerformClick()
+                        Dim c = Ortam.Sorgu("select BelgeNo, CariKodu from FIS_CARI where BelgeTürü='SFATURA'")
+                        Assert.Equal(1, c.Rows.Count)
+                        Assert.Equal("100001 C002", String.Join(" ", c.Rows(0).ItemArray))
+                    End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Irsaliye_iptal_edilince_satirlari_ve_stok_hareketleri_silinir()
         Ortam.Calis(Sub()
                         Veri()
@@ -346,6 +381,30 @@ Public Class IrsaliyeSiparisTestleri
                         Assert.True(Murekkep(p, 60, 280, 40, 15))
                         Assert.False(Murekkep(p, 60, 300, 700, 15))
                         Assert.True(Murekkep(p, 700, 920, 60, 15))
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Irsaliye_onizlemesi_yili_belgenin_yil_alanindan_basar()
+        Ortam.Calis(Sub()
+                        Veri()
+                        IrsaliyeKaydet()
+                        ' The layout's two year boxes, at (680, 90) and (680, 120): drawn from the
+                        ' year field, they stay blank while it is empty.
+                        Dim yillar = Function(d As PrintDocument)
+                                         Dim p = Sayfa(d)
+                                         Return {Murekkep(p, 680, 90, 60, 15), Murekkep(p, 680, 120, 60, 15)}
+                                     End Function
+                        Dim g = IrsaliyeAc("100001")
+                        Assert.Equal({True, True}, yillar(g.PrintDocument1))
+                        g.BYıl.Text = ""
+                        Assert.Equal({False, False}, yillar(g.PrintDocument1))
+                        Dim f = YeniIrsaliye()
+                        f.BCariKodu.Text = "C001" : Tus(f.BCariKodu, Keys.Enter)
+                        Satir(f, "S1", "4")
+                        Assert.Equal({True, True}, yillar(f.PrintDocument1))
+                        f.BYıl.Text = ""
+                        Assert.Equal({False, False}, yillar(f.PrintDocument1))
                     End Sub)
     End Sub
 
