@@ -12,8 +12,12 @@ source stubs/ortam.sh "$OUT"
 # its folder (My.Application.Info.DirectoryPath) and no domain unload waits on the forms.
 cp -n "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net48/* "$OUT/"
 set +e
-# Mono may hang in its shutdown after the summary: the run is bounded.
-timeout -k 10 900 xvfb-run -a mono "$OUT/xunit.console.exe" "$OUT/AKTAR.Tests.dll" -noshadow -noappdomain "$@" 2>&1 | tee "$OUT/test.log"
+# Mono may hang in its shutdown after the summary: the run is bounded. A crash there (libgdiplus
+# freeing fonts) may leave a copy of the runner behind, holding the output open: the log is
+# written to a file, and that copy is ended.
+timeout -k 10 900 xvfb-run -a mono "$OUT/xunit.console.exe" "$OUT/AKTAR.Tests.dll" -noshadow -noappdomain "$@" > "$OUT/test.log" 2>&1
+pkill -9 -f "$OUT/xunit.console.exe"
+cat "$OUT/test.log"
 set -e
 ozet=$(grep -aE "Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+" "$OUT/test.log" | tail -1)
 toplam=$(echo "$ozet" | sed -E 's/.*Total: ([0-9]+).*/\1/')
