@@ -62,7 +62,7 @@ Public Class CariTestleri
     Private Shared modalHata As Exception
 
     ''' Print dialog answered OK, preview closed once up.
-    Private Shared Sub YaziciOnayla()
+    Friend Shared Sub YaziciOnayla()
         Ortam.Diyalog = Sub(f As Form)
                             If TypeOf f Is PrintPreviewDialog Then
                                 ' Closed once the preview has drawn its pages.

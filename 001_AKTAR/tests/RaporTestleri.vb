@@ -231,18 +231,7 @@ Public Class RaporTestleri
                         r.BOYUT.Text = "NORMAL-ÇİZGİLİ"
                         Dim sayfa = 0
                         AddHandler r.PrintDocument2.PrintPage, Sub(s, e) sayfa += 1
-                        ' Print dialog answered OK, preview closed once it has drawn its page.
-                        Ortam.Diyalog = Sub(f)
-                                            If TypeOf f Is PrintPreviewDialog Then
-                                                f.BeginInvoke(New Action(Sub()
-                                                                             Ortam.Bekle(500)
-                                                                             f.Close()
-                                                                         End Sub))
-                                            Else
-                                                f.DialogResult = DialogResult.OK
-                                                f.Close()
-                                            End If
-                                        End Sub
+                        CariTestleri.YaziciOnayla()
                         r.FYAZDIR.PerformClick()
                         Assert.Empty(Ortam.Mesajlar)
                         Assert.True(sayfa >= 1)
