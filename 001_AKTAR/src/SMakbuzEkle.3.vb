@@ -176,22 +176,33 @@ Partial Public Class SMakbuzEkle
     End Sub
 
     Private Sub KAYDET_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KAYDET.Click
+        If Not MakbuzuKaydet() Then Exit Sub
+        SMakbuzListe.Close()
+        SMakbuzListe.Show()
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Saves the receipt and its ledger row for KAYDET and ÖNİZLEME, in place of a saved one with
+    ''' the same number. False when a check refuses it.
+    ''' </summary>
+    Private Function MakbuzuKaydet() As Boolean
         ' Saving requires a document number, an account code and a non-empty total, checked in
         ' that order.
         If BBelgeNo.Text = "" Then
             MsgBox("Dikkat.BelgeNo boş olamaz.")
             BBelgeNo.Select()
-            Exit Sub
+            Exit Function
         End If
         If BCariKodu.Text = "" Then
             MsgBox("Dikkat.CariKodu boş olamaz.")
             BCariKodu.Select()
-            Exit Sub
+            Exit Function
         End If
         If BYekün.Text = "" Then
             MsgBox("Dikkat.Yekün sıfır boş olamaz.")
             BCariKodu.Select()
-            Exit Sub
+            Exit Function
         End If
         ' The date is stored as text "dd.mm.yyyy". Day "05" and month "03" give "05.03." followed
         ' by BYıl.
@@ -283,10 +294,8 @@ Partial Public Class SMakbuzEkle
 
         ekle2.ExecuteNonQuery()
         baglan.Close()
-        SMakbuzListe.Close()
-        SMakbuzListe.Show()
-        Me.Close()
-    End Sub
+        Return True
+    End Function
 
     Private Sub BCariKodu_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BCariKodu.KeyDown
         ' F3 opens FStokFisWin without blocking. F1 opens FCariWin as a modal dialog. Enter looks
@@ -406,92 +415,11 @@ Partial Public Class SMakbuzEkle
     End Sub
 
     ''' <summary>
-    ''' Preview first saves the receipt and its ledger row exactly as KAYDET does, then offers
-    ''' printing.
+    ''' Preview first saves the receipt and its ledger row through MakbuzuKaydet, as KAYDET does,
+    ''' then offers printing.
     ''' </summary>
     Private Sub ÖNİZLEME_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ÖNİZLEME.Click
-
-        If BBelgeNo.Text = "" Then
-            MsgBox("Dikkat.BelgeNo boş olamaz.")
-            BBelgeNo.Select()
-            Exit Sub
-        End If
-        If BCariKodu.Text = "" Then
-            MsgBox("Dikkat.CariKodu boş olamaz.")
-            BCariKodu.Select()
-            Exit Sub
-        End If
-        If BYekün.Text = "" Then
-            MsgBox("Dikkat.Yekün sıfır boş olamaz.")
-            BCariKodu.Select()
-            Exit Sub
-        End If
-        Dim Tarih As String = BGün.Text & "." & BAy.Text & "." & BYıl.Text
-        Dim baglan As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=DATA.mdb")
-        Dim ekle As New OleDbCommand
-
-        baglan.Open()
-        ekle.Connection = baglan
-        ekle.CommandText = "insert into SMakbuzB ( [BBelgeNo], [BTipi], [BAçıklama], [BCariKodu], [BÜnvan], [BAy], [BGün], [BToplam], [BKDV], [BYekün], [BAçıklama1], [BAçıklama2], [BTarih], [BStopaj], [BNet], [BYYekün], [BTevkifat]) VALUES (?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)"
-        ekle.Parameters.AddWithValue("?", BBelgeNo.Text)
-        ekle.Parameters.AddWithValue("?", HStokAdı.Text)
-        ekle.Parameters.AddWithValue("?", BAçıklama.Text)
-        ekle.Parameters.AddWithValue("?", BCariKodu.Text)
-        ekle.Parameters.AddWithValue("?", BÜnvan1.Text)
-        ekle.Parameters.AddWithValue("?", BAy.Text)
-        ekle.Parameters.AddWithValue("?", BGün.Text)
-        ekle.Parameters.AddWithValue("?", BToplam.Text)
-        ekle.Parameters.AddWithValue("?", BKDV.Text)
-        ekle.Parameters.AddWithValue("?", BYekün.Text)
-        ekle.Parameters.AddWithValue("?", BAçıklama1.Text)
-        ekle.Parameters.AddWithValue("?", BAçıklama2.Text)
-        ekle.Parameters.AddWithValue("?", Tarih)
-        ekle.Parameters.AddWithValue("?", BStopaj.Text)
-        ekle.Parameters.AddWithValue("?", BNetToplam.Text)
-        ekle.Parameters.AddWithValue("?", yyekün.Text)
-        ekle.Parameters.AddWithValue("?", BTevkifat.Text)
-        MsgBox("Makbuz kaydedildi.")
-        ekle.ExecuteNonQuery()
-        baglan.Close()
-
-
-        Dim baglan2 As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=DATA.mdb")
-        Dim AddAdaptor As New OleDb.OleDbDataAdapter("select max (FişNo) from FIS_CARI ", baglan2)
-        Dim AddAdaptor2 As New OleDb.OleDbDataAdapter("select * from FIS_CARI ", baglan2)
-        baglan2.Open()
-        Dim Ds3 As DataTable
-        Dim Ds4 As DataTable
-        Ds3 = New DataTable
-        Ds4 = New DataTable
-        AddAdaptor.Fill(Ds3)
-        AddAdaptor2.Fill(Ds4)
-        baglan2.Close()
-        Dim gel As Double
-        gel = Ds4.Rows.Count
-        Dim say As String
-        If gel = 0 Then
-            say = "00001"
-        Else
-            say = Ds3.Rows(0).ItemArray(0) + 1
-        End If
-
-        Dim ekle2 As New OleDbCommand
-        baglan.Open()
-        ekle2.Connection = baglan
-        Dim sayi As Integer
-        sayi = say
-        Dim Fno As String = Format(sayi, "00000")
-        ekle2.CommandText = "insert into FIS_CARI ( [FişNo], [Tarih], [Carikodu], [İsim1], [BelgeTürü], [BelgeNo], [İşlemTipi], [Açıklama], [Borç], [Alacak]) VALUES (?,?,?,?,'SMakbuz',?,'nakit',?,?,'0' )"
-        ekle2.Parameters.AddWithValue("?", Fno)
-        ekle2.Parameters.AddWithValue("?", BGün.Text & "." & BAy.Text & "." & BYıl.Text)
-        ekle2.Parameters.AddWithValue("?", BCariKodu.Text)
-        ekle2.Parameters.AddWithValue("?", BÜnvan1.Text)
-        ekle2.Parameters.AddWithValue("?", BBelgeNo.Text)
-        ekle2.Parameters.AddWithValue("?", BAçıklama.Text)
-        ekle2.Parameters.AddWithValue("?", BYekün.Text)
-
-        ekle2.ExecuteNonQuery()
-        baglan.Close()
+        If Not MakbuzuKaydet() Then Exit Sub
 
         PrintPreviewDialog1.Document = PrintDocument1
         PrintDialog1.PrinterSettings = PrintDocument1.PrinterSettings

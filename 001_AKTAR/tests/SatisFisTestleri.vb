@@ -500,6 +500,18 @@ Public Class SatisFisTestleri
     End Sub
 
     <Fact>
+    Public Sub Makbuz_listeden_acilip_onizlenince_yerine_kaydedilir()
+        Ortam.Calis(Sub()
+                        Dim m = KayitliMakbuz()
+                        CariTestleri.YaziciOnayla()
+                        Tikla(m.ÖNİZLEME)
+                        Assert.Equal(1.0, Sayi("select count(*) from SMAKBUZB"))
+                        Assert.Equal(1.0, Sayi("select count(*) from FIS_CARI where BelgeTürü='SMakbuz'"))
+                        Assert.Equal("1", AKTAR.My.MyProject.Forms.SMakbuzListe.KayıtSayısı.Text)
+                    End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Makbuz_listeden_acilip_iptal_edilince_listeden_kalkar()
         Ortam.Calis(Sub()
                         Tikla(KayitliMakbuz().İPTALET)
