@@ -15,8 +15,13 @@ set +e
 # Mono may hang in its shutdown after the summary: the run is bounded. A crash there (libgdiplus
 # freeing fonts) may leave a copy of the runner behind, holding the output open: the log is
 # written to a file, and that copy is ended.
-timeout -k 10 900 xvfb-run -a mono "$OUT/xunit.console.exe" "$OUT/AKTAR.Tests.dll" -noshadow -noappdomain "$@" > "$OUT/test.log" 2>&1
-pkill -9 -f "$OUT/xunit.console.exe"
+# The same crash may also stop a run before its summary (the finalizer freeing a font while a form
+# draws): such a run, with no summary, is run once more.
+for deneme in 1 2; do
+  timeout -k 10 900 xvfb-run -a mono "$OUT/xunit.console.exe" "$OUT/AKTAR.Tests.dll" -noshadow -noappdomain "$@" > "$OUT/test.log" 2>&1
+  pkill -9 -f "$OUT/xunit.console.exe"
+  grep -aqE "Total: [0-9]+, Errors" "$OUT/test.log" && break
+done
 cat "$OUT/test.log"
 set -e
 ozet=$(grep -aE "Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+" "$OUT/test.log" | tail -1)
