@@ -391,8 +391,9 @@ Public Class AFisDegistir
 
     ''' <summary>
     ''' Runs on every change, including each keystroke and each assignment made in code. That
-    ''' includes the assignments below, so they trigger the lookup again. If no card matches, the
-    ''' fields are cleared and focus returns to the code box.
+    ''' includes the assignments below, so they trigger the lookup again. If no card matches while
+    ''' the code box has focus, nothing happens. Otherwise the fields are cleared and focus returns
+    ''' to the code box.
     ''' </summary>
     Private Sub BCariKodu_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BCariKodu.TextChanged
         Dim baglanti As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
@@ -405,6 +406,7 @@ Public Class AFisDegistir
         Dim sayı As Double
         sayı = table.Rows.Count
         If sayı = 0 Or sayı = -1 Then
+            If BCariKodu.Focused Then Exit Sub
             MsgBox(BCariKodu.Text & " Kodlu cari kart bulunamadı.")
             BCariKodu.Text = ""
             BÜnvan1.Text = ""
@@ -512,24 +514,25 @@ Public Class AFisDegistir
 
             Dim fontx As String = "Tahoma"
 
-
+            Using f14 As New Font(fontx, 14, FontStyle.Regular), f12 As New Font(fontx, 12, FontStyle.Regular), br As New SolidBrush(Color.Black)
             '--HANDADRES--print adr
-            e.Graphics.DrawString("GÖNDERİCİ:", New Font(fontx, 14, FontStyle.Regular), New SolidBrush(Color.Black), 350, 230)
-            e.Graphics.DrawString(GÖNDERİCİ_ADI, New Font(fontx, 14, FontStyle.Regular), New SolidBrush(Color.Black), 350, 250)
-            e.Graphics.DrawString(ADRES1, New Font(fontx, 14, FontStyle.Regular), New SolidBrush(Color.Black), 350, 270)
-            e.Graphics.DrawString(ADRES2, New Font(fontx, 12, FontStyle.Regular), New SolidBrush(Color.Black), 350, 290)
-            e.Graphics.DrawString(İLİ, New Font(fontx, 12, FontStyle.Regular), New SolidBrush(Color.Black), 350, 310)
+            e.Graphics.DrawString("GÖNDERİCİ:", f14, br, 350, 230)
+            e.Graphics.DrawString(GÖNDERİCİ_ADI, f14, br, 350, 250)
+            e.Graphics.DrawString(ADRES1, f14, br, 350, 270)
+            e.Graphics.DrawString(ADRES2, f12, br, 350, 290)
+            e.Graphics.DrawString(İLİ, f12, br, 350, 310)
 
-            e.Graphics.DrawString(İLÇESİ & "/" & POSTAKODU, New Font(fontx, 12, FontStyle.Regular), New SolidBrush(Color.Black), 400, 330)
+            e.Graphics.DrawString(İLÇESİ & "/" & POSTAKODU, f12, br, 400, 330)
 
             '--konihandadres --print adr
 
-            e.Graphics.DrawString("ALICI:", New Font(fontx, 14, FontStyle.Regular), New SolidBrush(Color.Black), 820, 410)
-            e.Graphics.DrawString(BÜnvan1.Text, New Font(fontx, 14, FontStyle.Regular), New SolidBrush(Color.Black), 820, 430)
-            e.Graphics.DrawString(Bünvan2.Text, New Font(fontx, 14, FontStyle.Regular), New SolidBrush(Color.Black), 820, 450)
-            e.Graphics.DrawString(BAdres1.Text, New Font(fontx, 12, FontStyle.Regular), New SolidBrush(Color.Black), 820, 470)
-            e.Graphics.DrawString(BAdres2.Text, New Font(fontx, 12, FontStyle.Regular), New SolidBrush(Color.Black), 820, 490)
-            e.Graphics.DrawString(Bİlçe.Text & "/" & Bİl.Text, New Font(fontx, 12, FontStyle.Regular), New SolidBrush(Color.Black), 820, 510)
+            e.Graphics.DrawString("ALICI:", f14, br, 820, 410)
+            e.Graphics.DrawString(BÜnvan1.Text, f14, br, 820, 430)
+            e.Graphics.DrawString(Bünvan2.Text, f14, br, 820, 450)
+            e.Graphics.DrawString(BAdres1.Text, f12, br, 820, 470)
+            e.Graphics.DrawString(BAdres2.Text, f12, br, 820, 490)
+            e.Graphics.DrawString(Bİlçe.Text & "/" & Bİl.Text, f12, br, 820, 510)
+            End Using
 
         End If
 
