@@ -107,7 +107,7 @@ Partial Public Class AfaturaDegistir
             snc1 = Kdvtop1.Rows(0).ItemArray(0).ToString * 0.01
         End If
         BKdv1.Text = snc1
-        BKdv1.Text = CSng(BKdv1.Text).ToString("N2")
+        BKdv1.Text = CDbl(BKdv1.Text).ToString("N2")
 
         '-------% 8--------
 
@@ -125,7 +125,7 @@ Partial Public Class AfaturaDegistir
             snc8 = Kdvtop8.Rows(0).ItemArray(0).ToString * 0.08
         End If
         BKdv8.Text = snc8
-        BKdv8.Text = CSng(BKdv8.Text).ToString("N2")
+        BKdv8.Text = CDbl(BKdv8.Text).ToString("N2")
 
         '-------% 18--------
 
@@ -143,11 +143,11 @@ Partial Public Class AfaturaDegistir
             snc18 = Kdvtop18.Rows(0).ItemArray(0).ToString * 0.18
         End If
         BKdv18.Text = snc18
-        BKdv18.Text = CSng(BKdv18.Text).ToString("N2")
+        BKdv18.Text = CDbl(BKdv18.Text).ToString("N2")
         ' Total VAT is the VAT-inclusive sum minus the net sum, not the sum of the three rate
         ' amounts. Example: 1180 - 1000 gives 180.00.
         BKDV.Text = CDbl(BYekün.Text) - BToplam.Text
-        BKDV.Text = CSng(BKDV.Text).ToString("N2")
+        BKDV.Text = CDbl(BKDV.Text).ToString("N2")
         Dim CARİSİL As OleDbCommand
         CARİSİL = New OleDbCommand
 
@@ -155,12 +155,17 @@ Partial Public Class AfaturaDegistir
         CARİSİL.Connection = Baglanti
 
 
-        ' Every ledger row of this invoice gets credit equal to the VAT-inclusive total and debit
-        ' '0'.
-        CARİSİL.CommandText = "UPDATE FIS_CARI SET [Alacak]=?, [Borç]='0' WHERE [BelgeTürü]='AFATURA' and [BelgeNo]=?"
+        ' Credit rows of this invoice get the VAT-inclusive total as credit, and debit rows get it
+        ' as debit.
+        CARİSİL.CommandText = "UPDATE FIS_CARI SET [Alacak]=?, [Borç]='0' WHERE [BelgeTürü]='AFATURA' and [BelgeNo]=? and [Borç]=0"
         CARİSİL.Parameters.AddWithValue("@Alacak", BYekün.Text)
         CARİSİL.Parameters.AddWithValue("@BelgeNo", BBelgeNo.Text)
 
+        CARİSİL.ExecuteNonQuery()
+        CARİSİL.Parameters.Clear()
+        CARİSİL.CommandText = "UPDATE FIS_CARI SET [Borç]=? WHERE [BelgeTürü]='AFATURA' and [BelgeNo]=? and [Borç]<>0"
+        CARİSİL.Parameters.AddWithValue("@Borc", BYekün.Text)
+        CARİSİL.Parameters.AddWithValue("@BelgeNo", BBelgeNo.Text)
         CARİSİL.ExecuteNonQuery()
 
         Baglanti.Close()
@@ -210,8 +215,8 @@ Partial Public Class AfaturaDegistir
         Else
             HTutar.Text = HFiyat.Text * HMiktar.Text
         End If
-        HFiyat.Text = CSng(HFiyat.Text).ToString("N4")
-        HTutar.Text = CSng(HTutar.Text).ToString("N2")
+        HFiyat.Text = CDbl(HFiyat.Text).ToString("N4")
+        HTutar.Text = CDbl(HTutar.Text).ToString("N2")
 
     End Sub
 
@@ -238,7 +243,7 @@ Partial Public Class AfaturaDegistir
             Dim KdvOran As Double = HKdvOranı.Text
             KdvOran = KdvOran / 100 + 1
             HFiyat.Text = Fiyat / KdvOran
-            HFiyat.Text = CSng(HFiyat.Text).ToString("N4")
+            HFiyat.Text = CDbl(HFiyat.Text).ToString("N4")
             HFiyat.SelectAll()
         End If
     End Sub
@@ -254,8 +259,8 @@ Partial Public Class AfaturaDegistir
         End If
         HTutar.Text = HFiyat.Text * HMiktar.Text
 
-        HFiyat.Text = CSng(HFiyat.Text).ToString("N4")
-        HTutar.Text = CSng(HTutar.Text).ToString("N2")
+        HFiyat.Text = CDbl(HFiyat.Text).ToString("N4")
+        HTutar.Text = CDbl(HTutar.Text).ToString("N2")
     End Sub
 
     Private Sub HFiyat_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles HFiyat.MouseClick
@@ -281,7 +286,7 @@ Partial Public Class AfaturaDegistir
             Dim KdvOran As Double = HKdvOranı.Text
             KdvOran = KdvOran / 100 + 1
             HTutar.Text = Fiyat / KdvOran
-            HTutar.Text = CSng(HTutar.Text).ToString("N2")
+            HTutar.Text = CDbl(HTutar.Text).ToString("N2")
             HTutar.SelectAll()
         End If
     End Sub
@@ -298,7 +303,7 @@ Partial Public Class AfaturaDegistir
     Private Sub HTutar_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles HTutar.Leave
         Dim snc As String = HMiktar.Text * HFiyat.Text
 
-        snc = CSng(snc).ToString("N2")
+        snc = CDbl(snc).ToString("N2")
         If snc = HTutar.Text Then
             Exit Sub
         End If
@@ -306,8 +311,8 @@ Partial Public Class AfaturaDegistir
         Else
             HFiyat.Text = HTutar.Text / HMiktar.Text
         End If
-        HFiyat.Text = CSng(HFiyat.Text).ToString("N4")
-        HTutar.Text = CSng(HTutar.Text).ToString("N2")
+        HFiyat.Text = CDbl(HFiyat.Text).ToString("N4")
+        HTutar.Text = CDbl(HTutar.Text).ToString("N2")
     End Sub
 
     Private Sub HTutar_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles HTutar.MouseClick
@@ -326,6 +331,7 @@ Partial Public Class AfaturaDegistir
     ''' the line number that SİL deletes by.
     ''' </summary>
     Private Sub dg1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dg1.CellContentClick
+        If e.RowIndex < 0 Then Exit Sub
 
         HStokKodu.Text = dg1.Item(1, e.RowIndex).Value
         HStokAdı.Text = dg1.Item(2, e.RowIndex).Value
@@ -338,8 +344,8 @@ Partial Public Class AfaturaDegistir
         ' The form switches to change mode for the clicked line, and deletion becomes available.
         EKLE.Text = "= DEĞİŞTİR"
         SİL.Visible = True
-        HFiyat.Text = CSng(HFiyat.Text).ToString("N4")
-        HTutar.Text = CSng(HTutar.Text).ToString("N2")
+        HFiyat.Text = CDbl(HFiyat.Text).ToString("N4")
+        HTutar.Text = CDbl(HTutar.Text).ToString("N2")
 
     End Sub
 
