@@ -16,16 +16,17 @@ Partial Public Class BSfaturaEkle
 
             Dim TUTAR As Double '******KDV'li fiyatı kdv'siz fiyata çevirmek için alınmış yeni değişken. Yeni Fiyat Kdv'siz fiyattır.
             Dim MUHAMMET As Double   '******Eski hali KDV'li Fiyat, yeni hali KDV'siz fiyattır.
-            Dim ahmet As Single     '******Kdv'siz Fiyatı para formatına çevirmek için tanımlanan değişken
+            Dim ahmet As Double     '******Kdv'siz Fiyatı para formatına çevirmek için tanımlanan değişken
 
+            If HKdvOranı.Text = "" Then Exit Sub
             MUHAMMET = CDbl(HTutar.Text)
             TUTAR = CDbl(HKdvOranı.Text) ' kdv oranı değişkene aktarılıyor.
             ' This turns the rate into a divisor: a rate of 18 gives 1.18, so a VAT-inclusive 118
             ' becomes a net 100.
             TUTAR = (TUTAR / 100) + 1
             HTutar.Text = CStr(MUHAMMET / TUTAR)
-            ahmet = CSng(HTutar.Text)
-            ' The net amount is rounded to two decimals through Single, and the text is selected
+            ahmet = CDbl(HTutar.Text)
+            ' The net amount is rounded to two decimals, and the text is selected
             ' so the next keystroke replaces it.
             HTutar.Text = ahmet.ToString("N2")
             HTutar.SelectAll()   'İÇERİSİNDEKİ YAZILARI SEÇER
@@ -48,7 +49,7 @@ Partial Public Class BSfaturaEkle
     Private Sub HTutar_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles HTutar.Leave
         Dim LorvoTo As String                  'TUTAR = MİKTAR*FİYAT
         LorvoTo = CDbl(HMiktar.Text) * CDbl(HFiyat.Text)
-        LorvoTo = CSng(LorvoTo).ToString("N2")
+        LorvoTo = CDbl(LorvoTo).ToString("N2")
         ' The check compares the N2-formatted text, so only a change that shows at two decimals
         ' counts as an edit of the amount.
         If LorvoTo = HTutar.Text Then Exit Sub 'FİYAT DEĞİŞTİRİLİYOR.
@@ -57,8 +58,8 @@ Partial Public Class BSfaturaEkle
         Else
             HFiyat.Text = CDbl(HTutar.Text) / CDbl(HMiktar.Text)
         End If
-        HFiyat.Text = CSng(HFiyat.Text).ToString("N4")
-        HTutar.Text = CSng(HTutar.Text).ToString("N2")
+        HFiyat.Text = CDbl(HFiyat.Text).ToString("N4")
+        HTutar.Text = CDbl(HTutar.Text).ToString("N2")
     End Sub
 
     Private Sub HTutar_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles HTutar.MouseClick
@@ -241,8 +242,8 @@ Partial Public Class BSfaturaEkle
                 Exit Sub
             End If
 
-            HFiyat.Text = CSng(HFiyat.Text).ToString("N4")
-            HTutar.Text = CSng(HTutar.Text).ToString("N2")
+            HFiyat.Text = CDbl(HFiyat.Text).ToString("N4")
+            HTutar.Text = CDbl(HTutar.Text).ToString("N2")
 
             If BCariKodu.Text = "" Then
                 MsgBox("Cari Kodu Seçiniz.")
@@ -299,6 +300,7 @@ Partial Public Class BSfaturaEkle
             Dim VB As OleDbConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
             Dim dta As New OleDbCommand
             VB.Open()
+            Try
             dta.Connection = VB
 
 
@@ -334,7 +336,10 @@ Partial Public Class BSfaturaEkle
             End If
 
             dta.ExecuteNonQuery()
-            VB.Close()
+            Finally
+                VB.Close()
+                dta.Dispose()
+            End Try
 
             '*****************************
 
@@ -415,7 +420,7 @@ Partial Public Class BSfaturaEkle
                 ŞUBAT = TABLOTOPLAM4.Rows(0).ItemArray(0).ToString() * 0.01
             End If
             BKdv1.Text = ŞUBAT
-            BKdv1.Text = CSng(BKdv1.Text).ToString("N2")
+            BKdv1.Text = CDbl(BKdv1.Text).ToString("N2")
             '*********
             Dim NİSAN As OleDbDataAdapter = New OleDbDataAdapter("SELECT SUM (HTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='08' ", BEĞENDİ)
             NİSAN.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
@@ -429,7 +434,7 @@ Partial Public Class BSfaturaEkle
                 MAYİS = TABLOTOPLAM2.Rows(0).ItemArray(0).ToString() * 0.08
             End If
             BKdv8.Text = MAYİS
-            BKdv8.Text = CSng(BKdv8.Text).ToString("N2")
+            BKdv8.Text = CDbl(BKdv8.Text).ToString("N2")
             '*********
             Dim HAZİRAN As OleDbDataAdapter = New OleDbDataAdapter("SELECT SUM (HTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='18' ", BEĞENDİ)
             HAZİRAN.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
@@ -443,7 +448,7 @@ Partial Public Class BSfaturaEkle
                 TEMMUZ = TABLOTOPLAM3.Rows(0).ItemArray(0).ToString() * 0.18
             End If
             BKdv18.Text = TEMMUZ
-            BKdv18.Text = CSng(BKdv18.Text).ToString("N2")
+            BKdv18.Text = CDbl(BKdv18.Text).ToString("N2")
 
             ' Total VAT is gross minus net, not the sum of the three rate boxes, so lines at any
             ' other rate still count here.
@@ -485,6 +490,7 @@ Partial Public Class BSfaturaEkle
         Dim BAĞLAN As OleDbConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
         Dim KOMUT As New OleDbCommand
         BAĞLAN.Open()
+        Try
         KOMUT.Connection = BAĞLAN
         ' Three deletes remove the header, the lines and the customer ledger entry for this
         ' document number. Each delete runs separately, with no transaction joining them.
@@ -512,6 +518,9 @@ Partial Public Class BSfaturaEkle
         NADAS.Parameters.AddWithValue("?", BBelgeNo.Text)
         NADAS.ExecuteNonQuery()
         BAĞLAN.Close()
+        Finally
+            BAĞLAN.Dispose()
+        End Try
 
         Giris.Show()
         Close()
