@@ -24,7 +24,7 @@ Partial Public Class BSfaturaEkle
         ' Only an empty total is rejected. A total of "0" passes and is saved.
         If BYekün.Text = "" Then
             MsgBox("Dikkat.Yekün sıfır boş olamaz.")
-            BCariKodu.Select()
+            BYekün.Select()
             Exit Sub
         End If
 
@@ -372,6 +372,7 @@ Partial Public Class BSfaturaEkle
         If BBelgeNo.Text = "" Or BBelgeNo.Text = " " Or BBelgeNo.Text = "  " Or BBelgeNo.Text = "   " Then
             MsgBox("Belge numarası boş olamaz.")
             BBelgeNo.Select()
+            CariBaglan.Close()
             Exit Sub
         Else
             ' AŞAĞIDA BELGEBAŞI BOŞMU DOLUMU KONTROL EDİLECEK
@@ -390,6 +391,7 @@ Partial Public Class BSfaturaEkle
             ' If a header exists the invoice counts as saved and the form just closes. Otherwise
             ' only the unsaved lines under this number are deleted before returning to Giris.
             If Counting1 > 0 Then
+                CariBaglan.Close()
                 Close()
             Else
                 ReferansSİLkomutu.CommandText = "delete * from SFATURAH where HBelgeNo=?"
