@@ -207,6 +207,8 @@ Partial Public Class BSfaturaEkle
         bvms = ""
         Dim d, bvstok, bvmiktar, urunkodu, tsatir, bvstokkod, bvstokadi As String
         Dim bvy As Single
+        Dim rsatirfont As New Font(rfont, rboyut, FontStyle.Regular)
+        Dim rsatirfirca As New SolidBrush(Color.Black)
         ' genelt is cleared at the start of every job because it is Static.
         If sayac = 1 Then
             genelt = 0
@@ -233,17 +235,17 @@ Partial Public Class BSfaturaEkle
                 d = bvy.ToString("N2")
 
                 If urunkoduy = 0 Then
-                Else : e.Graphics.DrawString(bvstokkod, New Font(rfont, rboyut, FontStyle.Regular), New SolidBrush(Color.Black), urunkodux, urunkoduy + kayit)
+                Else : e.Graphics.DrawString(bvstokkod, rsatirfont, rsatirfirca, urunkodux, urunkoduy + kayit)
                 End If
-                e.Graphics.DrawString(bvstokadi, New Font(rfont, rboyut, FontStyle.Regular), New SolidBrush(Color.Black), urunaciklamax, urunaciklamay + kayit)
-                e.Graphics.DrawString(urunkodu, New Font(rfont, rboyut, FontStyle.Regular), New SolidBrush(Color.Black), miktarx, miktary + kayit, pStringdorme)
-                e.Graphics.DrawString(tsatir, New Font(rfont, rboyut, FontStyle.Regular), New SolidBrush(Color.Black), fiyatx, fiyaty + kayit, pStringdorme)
-                e.Graphics.DrawString(d, New Font(rfont, rboyut, FontStyle.Regular), New SolidBrush(Color.Black), tutarx, tutary + kayit, pStringdorme)
+                e.Graphics.DrawString(bvstokadi, rsatirfont, rsatirfirca, urunaciklamax, urunaciklamay + kayit)
+                e.Graphics.DrawString(urunkodu, rsatirfont, rsatirfirca, miktarx, miktary + kayit, pStringdorme)
+                e.Graphics.DrawString(tsatir, rsatirfont, rsatirfirca, fiyatx, fiyaty + kayit, pStringdorme)
+                e.Graphics.DrawString(d, rsatirfont, rsatirfirca, tutarx, tutary + kayit, pStringdorme)
                 If miktar2y = 0 Then
-                Else : e.Graphics.DrawString(bvmiktar, New Font(rfont, rboyut, FontStyle.Regular), New SolidBrush(Color.Black), miktar2x, miktar2y + kayit)
+                Else : e.Graphics.DrawString(bvmiktar, rsatirfont, rsatirfirca, miktar2x, miktar2y + kayit)
                 End If
                 If capay = 0 Then
-                Else : e.Graphics.DrawString(bvstok, New Font(rfont, rboyut, FontStyle.Regular), New SolidBrush(Color.Black), capax, capay + kayit)
+                Else : e.Graphics.DrawString(bvstok, rsatirfont, rsatirfirca, capax, capay + kayit)
                 End If
 
 
@@ -258,25 +260,25 @@ Partial Public Class BSfaturaEkle
             ' With exactly 20 lines the code still takes the carry-over path. Page two then prints
             ' the carried total and the totals, with no item rows.
             If bvno < 20 Then
-                e.Graphics.DrawString(BToplam.Text, New Font(rfont, rboyut, FontStyle.Regular), New SolidBrush(Color.Black), toplamx, toplamy, pStringdorme)
+                e.Graphics.DrawString(BToplam.Text, rsatirfont, rsatirfirca, toplamx, toplamy, pStringdorme)
                 If kdvy = 0 Then
-                Else : e.Graphics.DrawString(BKDV.Text, New Font(rfont, rboyut, FontStyle.Regular), New SolidBrush(Color.Black), kdvx, kdvy, pStringdorme)
+                Else : e.Graphics.DrawString(BKDV.Text, rsatirfont, rsatirfirca, kdvx, kdvy, pStringdorme)
                 End If
                 If kdv1y = 0 Then
-                Else : e.Graphics.DrawString(BKdv1.Text, New Font(rfont, rboyut, FontStyle.Regular), New SolidBrush(Color.Black), kdv1x, kdv1y, pStringdorme)
+                Else : e.Graphics.DrawString(BKdv1.Text, rsatirfont, rsatirfirca, kdv1x, kdv1y, pStringdorme)
                 End If
                 If kdv8y = 0 Then
-                Else : e.Graphics.DrawString(BKdv8.Text, New Font(rfont, rboyut, FontStyle.Regular), New SolidBrush(Color.Black), kdv8x, kdv8y, pStringdorme)
+                Else : e.Graphics.DrawString(BKdv8.Text, rsatirfont, rsatirfirca, kdv8x, kdv8y, pStringdorme)
                 End If
                 If kdv18y = 0 Then
-                Else : e.Graphics.DrawString(BKdv18.Text, New Font(rfont, rboyut, FontStyle.Regular), New SolidBrush(Color.Black), kdv18x, kdv18y, pStringdorme)
+                Else : e.Graphics.DrawString(BKdv18.Text, rsatirfont, rsatirfirca, kdv18x, kdv18y, pStringdorme)
                 End If
-                e.Graphics.DrawString(BYekün.Text, New Font(rfont, rboyut, FontStyle.Regular), New SolidBrush(Color.Black), yekunx, yekuny, pStringdorme)
-                e.Graphics.DrawString(yyekün.Text, New Font(rfont, rboyut, FontStyle.Regular), New SolidBrush(Color.Black), yekun2x, yekun2y)
-            Else : e.Graphics.DrawString("Nakli Tutar", New Font(rfont, rboyut, FontStyle.Regular), New SolidBrush(Color.Black), urunaciklamax, urunaciklamay + kayit)
+                e.Graphics.DrawString(BYekün.Text, rsatirfont, rsatirfirca, yekunx, yekuny, pStringdorme)
+                e.Graphics.DrawString(yyekün.Text, rsatirfont, rsatirfirca, yekun2x, yekun2y)
+            Else : e.Graphics.DrawString("Nakli Tutar", rsatirfont, rsatirfirca, urunaciklamax, urunaciklamay + kayit)
                 bvy = genelt
                 bvms = bvy.ToString("N2")
-                e.Graphics.DrawString(bvms, New Font(rfont, rboyut, FontStyle.Regular), New SolidBrush(Color.Black), tutarx, tutary + kayit, pStringdorme)
+                e.Graphics.DrawString(bvms, rsatirfont, rsatirfirca, tutarx, tutary + kayit, pStringdorme)
 
             End If
             ' After page one the counter becomes 2. With fewer than 20 lines the job ends here and
@@ -292,15 +294,16 @@ Partial Public Class BSfaturaEkle
                 sayac = 1 : e.HasMorePages = False
             Else
                 If sayac = 2 Then
+                    sayac = 1
                     ' Page two prints rows 21 through 40 at most.
                     If bvno >= 40 Then yh = 40
                     If bvno < 40 Then yh = bvno
                     ' The carried total from page one is printed one 20-unit line above the first
                     ' row position of page two.
-                    e.Graphics.DrawString("Nakli Tutar", New Font(rfont, rboyut, FontStyle.Regular), New SolidBrush(Color.Black), urunaciklamax, urunaciklamay - 20)
+                    e.Graphics.DrawString("Nakli Tutar", rsatirfont, rsatirfirca, urunaciklamax, urunaciklamay - 20)
                     bvy = genelt
                     bvms = bvy.ToString("N2")
-                    e.Graphics.DrawString(bvms, New Font(rfont, rboyut, FontStyle.Regular), New SolidBrush(Color.Black), tutarx, tutary - 20, pStringdorme)
+                    e.Graphics.DrawString(bvms, rsatirfont, rsatirfirca, tutarx, tutary - 20, pStringdorme)
 
                     ' yatay is a local, so it starts at 0 on this call, and row 21 prints at the
                     ' layout's first-row position.
@@ -316,25 +319,25 @@ Partial Public Class BSfaturaEkle
                         d = bvdt.Rows(yh2 - 1).ItemArray(7).ToString
 
                         bvy = CSng(tsatir)
-                        tsatir = bvy.ToString("N2")
+                        tsatir = bvy.ToString("N4")
                         bvy = CSng(d)
                         d = bvy.ToString("N2")
 
 
                         If urunkoduy = 0 Then
-                        Else : e.Graphics.DrawString(bvstokkod, New Font(rfont, rboyut, FontStyle.Regular), New SolidBrush(Color.Black), urunkodux, urunkoduy + yatay)
+                        Else : e.Graphics.DrawString(bvstokkod, rsatirfont, rsatirfirca, urunkodux, urunkoduy + yatay)
                         End If
 
-                        e.Graphics.DrawString(bvstokadi, New Font(rfont, rboyut, FontStyle.Regular), New SolidBrush(Color.Black), urunaciklamax, urunaciklamay + yatay)
-                        e.Graphics.DrawString(urunkodu, New Font(rfont, rboyut, FontStyle.Regular), New SolidBrush(Color.Black), miktarx, miktary + yatay, pStringdorme)
-                        e.Graphics.DrawString(tsatir, New Font(rfont, rboyut, FontStyle.Regular), New SolidBrush(Color.Black), fiyatx, fiyaty + yatay, pStringdorme)
-                        e.Graphics.DrawString(d, New Font(rfont, rboyut, FontStyle.Regular), New SolidBrush(Color.Black), tutarx, tutary + yatay, pStringdorme)
+                        e.Graphics.DrawString(bvstokadi, rsatirfont, rsatirfirca, urunaciklamax, urunaciklamay + yatay)
+                        e.Graphics.DrawString(urunkodu, rsatirfont, rsatirfirca, miktarx, miktary + yatay, pStringdorme)
+                        e.Graphics.DrawString(tsatir, rsatirfont, rsatirfirca, fiyatx, fiyaty + yatay, pStringdorme)
+                        e.Graphics.DrawString(d, rsatirfont, rsatirfirca, tutarx, tutary + yatay, pStringdorme)
                         If miktar2y = 0 Then
-                        Else : e.Graphics.DrawString(bvmiktar, New Font(rfont, rboyut, FontStyle.Regular), New SolidBrush(Color.Black), miktar2x, miktar2y + yatay)
+                        Else : e.Graphics.DrawString(bvmiktar, rsatirfont, rsatirfirca, miktar2x, miktar2y + yatay)
                         End If
 
                         If capay = 0 Then
-                        Else : e.Graphics.DrawString(bvstok, New Font(rfont, rboyut, FontStyle.Regular), New SolidBrush(Color.Black), capax, capay + yatay)
+                        Else : e.Graphics.DrawString(bvstok, rsatirfont, rsatirfirca, capax, capay + yatay)
                         End If
                         yatay = yatay + 20
                         kayit = kayit + yh2
@@ -342,21 +345,22 @@ Partial Public Class BSfaturaEkle
                     ' Page two uses fixed offsets from toplamy instead of the layout's kdvy and
                     ' yekuny. Labels go 200 units left of toplamx, 20 units apart. The per-rate
                     ' KDV fields are not printed on this page.
-                    e.Graphics.DrawString(BToplam.Text, New Font(rfont, rboyut, FontStyle.Regular), New SolidBrush(Color.Black), toplamx, toplamy, pStringdorme)
-                    e.Graphics.DrawString(BKDV.Text, New Font(rfont, rboyut, FontStyle.Regular), New SolidBrush(Color.Black), kdvx, toplamy + 60, pStringdorme)
-                    e.Graphics.DrawString(BYekün.Text, New Font(rfont, rboyut, FontStyle.Regular), New SolidBrush(Color.Black), yekunx, toplamy + 100, pStringdorme)
-                    e.Graphics.DrawString(yyekün.Text, New Font(rfont, rboyut, FontStyle.Regular), New SolidBrush(Color.Black), yekun2x, yekun2y)
-                    e.Graphics.DrawString("Toplam", New Font(rfont, rboyut, FontStyle.Regular), New SolidBrush(Color.Black), toplamx - 200, toplamy)
-                    e.Graphics.DrawString("İskonto", New Font(rfont, rboyut, FontStyle.Regular), New SolidBrush(Color.Black), toplamx - 200, toplamy + 20)
-                    e.Graphics.DrawString("NetToplam", New Font(rfont, rboyut, FontStyle.Regular), New SolidBrush(Color.Black), toplamx - 200, toplamy + 40)
-                    e.Graphics.DrawString("Kdv % 18", New Font(rfont, rboyut, FontStyle.Regular), New SolidBrush(Color.Black), toplamx - 200, toplamy + 60)
-                    e.Graphics.DrawString("Tevkifat 5/10", New Font(rfont, rboyut, FontStyle.Regular), New SolidBrush(Color.Black), toplamx - 200, toplamy + 80)
-                    e.Graphics.DrawString("Yekün", New Font(rfont, rboyut, FontStyle.Regular), New SolidBrush(Color.Black), toplamx - 200, toplamy + 100)
+                    e.Graphics.DrawString(BToplam.Text, rsatirfont, rsatirfirca, toplamx, toplamy, pStringdorme)
+                    e.Graphics.DrawString(BKDV.Text, rsatirfont, rsatirfirca, kdvx, toplamy + 60, pStringdorme)
+                    e.Graphics.DrawString(BYekün.Text, rsatirfont, rsatirfirca, yekunx, toplamy + 100, pStringdorme)
+                    e.Graphics.DrawString(yyekün.Text, rsatirfont, rsatirfirca, yekun2x, yekun2y)
+                    e.Graphics.DrawString("Toplam", rsatirfont, rsatirfirca, toplamx - 200, toplamy)
+                    e.Graphics.DrawString("İskonto", rsatirfont, rsatirfirca, toplamx - 200, toplamy + 20)
+                    e.Graphics.DrawString("NetToplam", rsatirfont, rsatirfirca, toplamx - 200, toplamy + 40)
+                    e.Graphics.DrawString("Kdv % 18", rsatirfont, rsatirfirca, toplamx - 200, toplamy + 60)
+                    e.Graphics.DrawString("Tevkifat 5/10", rsatirfont, rsatirfirca, toplamx - 200, toplamy + 80)
+                    e.Graphics.DrawString("Yekün", rsatirfont, rsatirfirca, toplamx - 200, toplamy + 100)
 
                     ' This resets the counter so the next print job starts again at page one.
                     sayac = 1 : e.HasMorePages = False
                 End If
             End If
         End If
+        rsatirfont.Dispose() : rsatirfirca.Dispose()
     End Sub
 End Class
