@@ -35,6 +35,7 @@ Partial Public Class BSfaturaEkle
         Dim sql1 As OleDbConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
         Dim kmt1 As OleDbCommand = New OleDbCommand
         sql1.Open()
+        Try
         kmt1.Connection = sql1
         If EKLE.Text = "+ EKLE" Then
             kmt1.CommandText = "insert into SFATURAH ( [HBelgeNo], [HStokKodu], [HStokAdı], [HKdvOranı], [HBirim], [HMiktar], [HFiyat], [HTutar],[HkdvliTutar],[HSatırNo]) VALUES (?,?,?,?,?,?,?,?,?,?)"
@@ -48,7 +49,9 @@ Partial Public Class BSfaturaEkle
             kmt1.Parameters.AddRange({New OleDbParameter("?", HStokKodu.Text), New OleDbParameter("?", HStokAdı.Text), New OleDbParameter("?", HKdvOranı.Text), New OleDbParameter("?", HBirim.Text), New OleDbParameter("?", HMiktar.Text), New OleDbParameter("?", HFiyat.Text), New OleDbParameter("?", HTutar.Text), New OleDbParameter("?", BBhKdvTutar), New OleDbParameter("?", HHSatırno.Text), New OleDbParameter("?", BBelgeNo.Text)})
         End If
         kmt1.ExecuteNonQuery()
+        Finally
         sql1.Close()
+        End Try
 
         'Satırları Listele
         Dim sql2 As OleDbConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
@@ -112,7 +115,7 @@ Partial Public Class BSfaturaEkle
             Kdv1 = CDbl(dt3.Rows(0).ItemArray(0).ToString) * 0.01
         End If
         BKdv1.Text = Kdv1
-        BKdv1.Text = CSng((BKdv1.Text)).ToString("N2")
+        BKdv1.Text = CDbl((BKdv1.Text)).ToString("N2")
         'TuFarı8
         Dim da4 As OleDbDataAdapter = New OleDbDataAdapter("SELECT SUM (HTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='08' ", sql2)
         da4.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
@@ -126,7 +129,7 @@ Partial Public Class BSfaturaEkle
             Kdv8 = CDbl(dt4.Rows(0).ItemArray(0).ToString) * 0.08
         End If
         BKdv8.Text = Kdv8
-        BKdv8.Text = CSng((BKdv8.Text)).ToString("N2")
+        BKdv8.Text = CDbl((BKdv8.Text)).ToString("N2")
         'TuFarı18
         Dim da5 As OleDbDataAdapter = New OleDbDataAdapter("SELECT SUM (HTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='18' ", sql2)
         da5.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
@@ -140,7 +143,7 @@ Partial Public Class BSfaturaEkle
             Kdv18 = CDbl(dt5.Rows(0).ItemArray(0).ToString) * 0.18
         End If
         BKdv18.Text = Kdv18
-        BKdv18.Text = CSng((BKdv18.Text)).ToString("N2")
+        BKdv18.Text = CDbl((BKdv18.Text)).ToString("N2")
         ' Total tax is the tax-inclusive total minus the net total. For example, 118 - 100 = 18.
         BKDV.Text = CDbl(BYekün.Text) - CDbl(BToplam.Text)
 
@@ -268,7 +271,7 @@ Partial Public Class BSfaturaEkle
             Kdv = CDbl(HKdvOranı.Text)
             Kdv = Kdv / 100 + 1
             HFiyat.Text = Fiyat1 / Kdv
-            HFiyat.Text = CSng((HFiyat.Text)).ToString("N2")
+            HFiyat.Text = CDbl((HFiyat.Text)).ToString("N2")
             HFiyat.SelectAll()
         End If
     End Sub
@@ -285,8 +288,8 @@ Partial Public Class BSfaturaEkle
         ' Amount is price times quantity. For example, 2,5 * 4 gives 10,00. The price is then
         ' shown with four decimals and the amount with two.
         HTutar.Text = CDbl(HFiyat.Text) * CDbl(HMiktar.Text)
-        HFiyat.Text = CSng((HFiyat.Text)).ToString("N4")
-        HTutar.Text = CSng((HTutar.Text)).ToString("N2")
+        HFiyat.Text = CDbl((HFiyat.Text)).ToString("N4")
+        HTutar.Text = CDbl((HTutar.Text)).ToString("N2")
     End Sub
 
     Private Sub HFiyat_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles HFiyat.MouseClick
