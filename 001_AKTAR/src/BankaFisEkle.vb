@@ -54,8 +54,11 @@ Public Class BankaFisEkle
         Dim Ekleme As New OleDb.OleDbCommand
         'Veritabanı bağlantısını açıyoruz.
         Baglanti1.Open()
+        Dim Tx As OleDb.OleDbTransaction = Baglanti1.BeginTransaction()
+        Try
         'command nesnesinin bağlantısını yaptırıyoruz.
         Ekleme.Connection = Baglanti1
+        Ekleme.Transaction = Tx
         '**********************HESAP HAREKETLERİ İÇİN KAYIT EKLEMEK*****************************
         Ekleme.CommandText = "insert into FIS_CARI ([FişNo], [Tarih], [CariKodu],[İsim1], [BelgeTürü], [BelgeNo], [İşlemTipi], [Açıklama], [Borç], [Alacak],[ÇekNo],[HesapNo],[Banka],[Şubesi],[Vade],[Tutar]) VALUES (?,?,'','','Banka Fiş','000','Nakit',?,?,?,'',?,?,?,'','')"
         ' OLE DB binds "?" by position, not by name, so these calls must follow the placeholder
@@ -89,8 +92,13 @@ Public Class BankaFisEkle
             'command nesnesi araılığıyla komutumuz çalıştırılıyor.
             Ekleme.ExecuteNonQuery()
         End If
-
-        Baglanti1.Close()
+            Tx.Commit()
+        Catch
+            Tx.Rollback()
+            Throw
+        Finally
+            Baglanti1.Close()
+        End Try
 
         'Kaydettikten sonra form kapatılacak ve banka hareketleri formu açılacak.
         Close()
