@@ -85,22 +85,22 @@ Partial Public Class CariHareket
         genelfark0 = toplamala - toplambor
 
         If toplambor >= 0 Then
-            ToplamBorç.Text = CType(toplambor, Single).ToString("N2")
+            ToplamBorç.Text = CType(toplambor, Double).ToString("N2")
         Else
             ToplamBorç.Text = "0,00"
         End If
         If toplamala >= 0 Then
-            ToplamAlacak.Text = CType(toplamala, Single).ToString("N2")
+            ToplamAlacak.Text = CType(toplamala, Double).ToString("N2")
         Else
             ToplamAlacak.Text = "0,00"
         End If
         If genelfark >= 0 Then
-            GenelBorç.Text = CType(genelfark, Single).ToString("N2")
+            GenelBorç.Text = CType(genelfark, Double).ToString("N2")
         Else
             GenelBorç.Text = "0,00"
         End If
         If genelfark0 >= 0 Then
-            GenelAlacak.Text = CType(genelfark0, Single).ToString("N2")
+            GenelAlacak.Text = CType(genelfark0, Double).ToString("N2")
         Else
             GenelAlacak.Text = "0,00"
         End If
@@ -162,24 +162,24 @@ Partial Public Class CariHareket
         ' Setting Text here raises TextChanged again, but the second pass yields the same string,
         ' and reassigning identical text raises no further event. The text must be numeric in the
         ' current culture or the conversion throws.
-        ToplamBorç.Text = CType(ToplamBorç.Text, System.Single).ToString("N2")
+        ToplamBorç.Text = CType(ToplamBorç.Text, System.Double).ToString("N2")
     End Sub
 
     Private Sub ToplamAlacak_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToplamAlacak.TextChanged
-        ToplamAlacak.Text = CType(ToplamAlacak.Text, System.Single).ToString("N2")
+        ToplamAlacak.Text = CType(ToplamAlacak.Text, System.Double).ToString("N2")
 
 
     End Sub
 
     Private Sub GenelBorç_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GenelBorç.TextChanged
 
-        GenelBorç.Text = CType(GenelBorç.Text, System.Single).ToString("N2")
+        GenelBorç.Text = CType(GenelBorç.Text, System.Double).ToString("N2")
 
     End Sub
 
     Private Sub GenelAlacak_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles GenelAlacak.TextChanged
 
-        GenelAlacak.Text = CType(GenelAlacak.Text, System.Single).ToString("N2")
+        GenelAlacak.Text = CType(GenelAlacak.Text, System.Double).ToString("N2")
     End Sub
 
     Private Sub YAZDIR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles YAZDIR.Click
