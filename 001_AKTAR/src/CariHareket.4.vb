@@ -156,6 +156,8 @@ Partial Public Class CariHareket
 
         Dim SatirNo As Integer
 
+        Dim satirFont As New Font(fntAPTETANIM, lngAPFONTKALINLIK, FontStyle.Regular)
+        Dim satirFirca As New SolidBrush(Black)
         ' The loop counts from 1, so each row is read at index SatirNo - 1.
         For SatirNo = 1 To NumRows
             Dim DegisenTarih As Date
@@ -174,9 +176,8 @@ Partial Public Class CariHareket
             If DegisenAlacak > 0 Then FaturaBakiyeAlacak += DegisenAlacak
 
 
-            ' Formatting goes through Single, which keeps about seven significant digits, so
-            ' 1234567.89 prints as 1.234.567,88.
-            Dim x As Single = DegisenBorc
+            ' Formatting goes through Double, so 1234567.89 prints as 1.234.567,89.
+            Dim x As Double = DegisenBorc
             DegisenBorc = x.ToString("N2")
 
             x = DegisenAlacak
@@ -185,29 +186,30 @@ Partial Public Class CariHareket
             x = FaturaBakiyeBorc
             DegisenBakiye = x.ToString("N2")
 
-            e.Graphics.DrawString(DegisenTarih, New Font(fntAPTETANIM, lngAPFONTKALINLIK, FontStyle.Regular), New SolidBrush(Black), 50, (270 + SatirNo0))   'SOLDAKİ SATIR
-            e.Graphics.DrawString(DegisenAciklama, New Font(fntAPTETANIM, lngAPFONTKALINLIK, FontStyle.Regular), New SolidBrush(Black), 170, (270 + SatirNo0))   'SOLDAKİ SATIR
-            e.Graphics.DrawString(DegisenBorc, New Font(fntAPTETANIM, lngAPFONTKALINLIK, FontStyle.Regular), New SolidBrush(Black), 600, (270 + SatirNo0), myFormat2)
-            e.Graphics.DrawString(DegisenAlacak, New Font(fntAPTETANIM, lngAPFONTKALINLIK, FontStyle.Regular), New SolidBrush(Black), 700, (270 + SatirNo0), myFormat2)
-            e.Graphics.DrawString(DegisenBakiye, New Font(fntAPTETANIM, lngAPFONTKALINLIK, FontStyle.Regular), New SolidBrush(Black), 800, (270 + SatirNo0), myFormat2)
+            e.Graphics.DrawString(DegisenTarih, satirFont, satirFirca, 50, (270 + SatirNo0))   'SOLDAKİ SATIR
+            e.Graphics.DrawString(DegisenAciklama, satirFont, satirFirca, 170, (270 + SatirNo0))   'SOLDAKİ SATIR
+            e.Graphics.DrawString(DegisenBorc, satirFont, satirFirca, 600, (270 + SatirNo0), myFormat2)
+            e.Graphics.DrawString(DegisenAlacak, satirFont, satirFirca, 700, (270 + SatirNo0), myFormat2)
+            e.Graphics.DrawString(DegisenBakiye, satirFont, satirFirca, 800, (270 + SatirNo0), myFormat2)
             ' Each entry line sits 20 units below the previous one, starting at 270.
             SatirNo0 += 20 ' yazıların arasını 20 birim aşağıya kaydırır.
             SatirNo2 += SatirNo
 
         Next
-        e.Graphics.DrawString("-----------", New Font(fntAPTETANIM, lngAPFONTKALINLIK, FontStyle.Regular), New SolidBrush(Black), 600, (270 + SatirNo0), myFormat2)
-        e.Graphics.DrawString("-----------", New Font(fntAPTETANIM, lngAPFONTKALINLIK, FontStyle.Regular), New SolidBrush(Black), 700, (270 + SatirNo0), myFormat2)
-        e.Graphics.DrawString("-----------", New Font(fntAPTETANIM, lngAPFONTKALINLIK, FontStyle.Regular), New SolidBrush(Black), 800, (270 + SatirNo0), myFormat2)
+        e.Graphics.DrawString("-----------", satirFont, satirFirca, 600, (270 + SatirNo0), myFormat2)
+        e.Graphics.DrawString("-----------", satirFont, satirFirca, 700, (270 + SatirNo0), myFormat2)
+        e.Graphics.DrawString("-----------", satirFont, satirFirca, 800, (270 + SatirNo0), myFormat2)
 
         ' The totals are drawn from the raw Double, not through N2 like the rows above.
-        e.Graphics.DrawString(FaturaBakiyeBorc2, New Font(fntAPTETANIM, lngAPFONTKALINLIK, FontStyle.Regular), New SolidBrush(Black), 600, (290 + SatirNo0), myFormat2)
-        e.Graphics.DrawString(FaturaBakiyeAlacak, New Font(fntAPTETANIM, lngAPFONTKALINLIK, FontStyle.Regular), New SolidBrush(Black), 700, (290 + SatirNo0), myFormat2)
+        e.Graphics.DrawString(FaturaBakiyeBorc2, satirFont, satirFirca, 600, (290 + SatirNo0), myFormat2)
+        e.Graphics.DrawString(FaturaBakiyeAlacak, satirFont, satirFirca, 700, (290 + SatirNo0), myFormat2)
         ' DegisenBakiye still holds the last row's text, which is the final running balance.
-        e.Graphics.DrawString(DegisenBakiye, New Font(fntAPTETANIM, lngAPFONTKALINLIK, FontStyle.Regular), New SolidBrush(Black), 800, (290 + SatirNo0), myFormat2)
+        e.Graphics.DrawString(DegisenBakiye, satirFont, satirFirca, 800, (290 + SatirNo0), myFormat2)
         ' The closing sentence is printed only for a debit balance; a zero or credit balance
         ' prints nothing here.
-        If FaturaBakiyeBorc > 0 Then e.Graphics.DrawString("Yukarıdaki cari hesap kartı " & DegisenBakiye & " TL Borçludur", New Font(fntAPTETANIM, lngAPFONTKALINLIK, FontStyle.Regular), New SolidBrush(Black), 100, (350 + SatirNo0))
-
+        If FaturaBakiyeBorc > 0 Then e.Graphics.DrawString("Yukarıdaki cari hesap kartı " & DegisenBakiye & " TL Borçludur", satirFont, satirFirca, 100, (350 + SatirNo0))
+        satirFont.Dispose()
+        satirFirca.Dispose()
     End Sub
     ''' <summary>
     ''' The grid lists only entries between the two pickers, but every total below sums all entries
@@ -288,7 +290,7 @@ Partial Public Class CariHareket
         Borç4 = Borç - Alacak
         Borç5 = Alacak - Borç
         If Borç >= 0 Then
-            ToplamBorç.Text = CSng(Borç).ToString("N2")
+            ToplamBorç.Text = CDbl(Borç).ToString("N2")
         Else
             ' This literal always uses a comma, while N2 follows the current culture's separator.
             ToplamBorç.Text = "0,00"
@@ -296,20 +298,20 @@ Partial Public Class CariHareket
 
 
         If Alacak >= 0 Then
-            ToplamAlacak.Text = CSng(Alacak).ToString("N2")
+            ToplamAlacak.Text = CDbl(Alacak).ToString("N2")
         Else
             ToplamAlacak.Text = "0,00"
         End If
 
 
         If Borç4 >= 0 Then
-            GenelBorç.Text = CSng(Borç4).ToString("N2")
+            GenelBorç.Text = CDbl(Borç4).ToString("N2")
         Else
             GenelBorç.Text = "0,00"
         End If
 
         If Borç5 >= 0 Then
-            GenelAlacak.Text = CSng(Borç5).ToString("N2")
+            GenelAlacak.Text = CDbl(Borç5).ToString("N2")
         Else
             GenelAlacak.Text = "0,00"
         End If
