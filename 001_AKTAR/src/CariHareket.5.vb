@@ -7,6 +7,8 @@ Partial Public Class CariHareket
 
     Private Sub EXCEL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EXCEL.Click
         Dim xlapp As Object = CreateObject("Excel.Application")
+        xlapp.DisplayAlerts = False
+        Try
         Dim book As Object = xlapp.Workbooks.Add
         Dim worksheet As Object = book.Worksheets(1)
         Dim baglan As String = My.Application.Info.DirectoryPath.ToString & "\data.mdb"
@@ -36,7 +38,9 @@ Partial Public Class CariHareket
 
         ' SaveAs needs the RAPOR folder to exist under the application directory.
         book.SaveAs(My.Application.Info.DirectoryPath.ToString & "\RAPOR\CARIHAREKET.XLS")
-        xlapp.Quit()
+        Finally
+            xlapp.Quit()
+        End Try
         ' The report is reopened in a new Excel process after the automation instance has quit.
         Process.Start("excel.exe", My.Application.Info.DirectoryPath.ToString & "\RAPOR\CARIHAREKET.XLS")
     End Sub
@@ -95,9 +99,8 @@ Partial Public Class CariHareket
             Port = "587"
             Password = "SMTP_PASSWORD_PLACEHOLDER"
             If System.IO.File.Exists(My.Application.Info.DirectoryPath.ToString & "\CONFIG.mdb") = True Then
-                ' Data Source is relative, so it resolves against the process's current directory,
-                ' not the folder checked above.
-                Dim oleBaglanti As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=CONFIG.mdb")
+                ' Data Source points to the same folder checked above.
+                Dim oleBaglanti As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & My.Application.Info.DirectoryPath.ToString & "\CONFIG.mdb")
                 Dim oleDataAdapter As New System.Data.OleDb.OleDbDataAdapter("select * from EMAIL WHERE ID='1' ", oleBaglanti)
                 oleBaglanti.Open()
                 Dim dt As New DataTable()
@@ -143,15 +146,14 @@ Partial Public Class CariHareket
                 col1 = dgcarilist.Item(0, indexim - 1).Value
                 col2 = dgcarilist.Item(2, indexim - 1).Value
                 col3 = dgcarilist.Item(3, indexim - 1).Value
-                Dim bir1 As Single
-                ' Non-numeric cell text throws here. Single keeps about seven significant digits,
-                ' so on large amounts the cents can shift: 1234567.89 becomes "1,234,567.88" in
-                ' en-US.
+                Dim bir1 As Decimal
+                ' Non-numeric cell text throws here. Decimal keeps the cents exact on large
+                ' amounts.
                 bir1 = col3
                 ' N2 follows the current culture, e.g. 1234.5 gives "1.234,50" under tr-TR.
                 col3 = bir1.ToString("N2")
                 col4 = dgcarilist.Item(4, indexim - 1).Value
-                Dim iki2 As Single
+                Dim iki2 As Decimal
                 iki2 = col4
                 col4 = iki2.ToString("N2")
                 Dim dizim() As String = {" <td width='100'> ", col1, " </td> <td width='350'> ", col2, " </td> <td width='100' align='right'> ", col3, " </td> <td width='100' align='right'> ", col4, " </td> </tr> "}
@@ -232,7 +234,7 @@ Partial Public Class CariHareket
         End If
         If Giris.e7.Text = "" Then
             MsgBox("Parametreler>Firma Parametreleri>Telefon ve Fax No yazınız.")
-            gidecekmail.Select()
+            gidecekmail2.Select()
             Exit Sub
         End If
         Dim inet As Boolean
@@ -253,7 +255,7 @@ Partial Public Class CariHareket
             Port = "587"
             Password = "SMTP_PASSWORD_PLACEHOLDER"
             If System.IO.File.Exists(My.Application.Info.DirectoryPath.ToString & "\CONFIG.mdb") = True Then
-                Dim oleBaglanti As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=CONFIG.mdb")
+                Dim oleBaglanti As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & My.Application.Info.DirectoryPath.ToString & "\CONFIG.mdb")
                 Dim oleDataAdapter As New System.Data.OleDb.OleDbDataAdapter("select * from EMAIL WHERE ID='1' ", oleBaglanti)
                 oleBaglanti.Open()
                 Dim dt As New DataTable()
