@@ -35,7 +35,7 @@ Public Class CariListe
     Private Sub EKLE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EKLE.Click
         Dim oledbBaglantim As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & "DATA.mdb")
         Dim tablo2, tablo As DataTable
-        Dim tabloAdaptoru As New OleDbDataAdapter("select max (carikodu) from CARI where carikodu", oledbBaglantim)
+        Dim tabloAdaptoru As New OleDbDataAdapter("select max (carikodu) from CARI", oledbBaglantim)
         Dim tabloAdaptoru2 As New OleDbDataAdapter("select * from CARI ", oledbBaglantim)
         oledbBaglantim.Open()
         tablo = New DataTable
@@ -197,8 +197,8 @@ Public Class CariListe
         End If
         ' Seçilen1 and Seçilen2 are only set by a content click, and HAREKETLER reads its account
         ' code from them.
-        Seçilen1.Text = dgcarilist.Item(0, e.RowIndex).Value
-        Seçilen2.Text = dgcarilist.Item(1, e.RowIndex).Value
+        Seçilen1.Text = Convert.ToString(dgcarilist.Item(0, e.RowIndex).Value)
+        Seçilen2.Text = Convert.ToString(dgcarilist.Item(1, e.RowIndex).Value)
     End Sub
 
     Private Sub HAREKETLER_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HAREKETLER.Click
@@ -256,10 +256,14 @@ Public Class CariListe
         '=== OFFİCE 2013 VS. ÜZERİ YENİ EXCEL SAYFA YAPISI BURDA BİTİYOR ====
         source.Refresh(False)
         ' The RAPOR folder must already exist under the program folder.
-        oBook.SaveAs(My.Application.Info.DirectoryPath.ToString & "\RAPOR\CARI.XLS")
-        ' The hidden instance quits before the file is reopened, so the saved workbook is no
-        ' longer held open by it.
-        oExcel.Quit()
+        Try
+            oBook.SaveAs(My.Application.Info.DirectoryPath.ToString & "\RAPOR\CARI.XLS")
+        Finally
+            ' The hidden instance quits before the file is reopened, so the saved workbook is no
+            ' longer held open by it.
+            oBook.Close(False)
+            oExcel.Quit()
+        End Try
         System.Diagnostics.Process.Start("excel.exe", My.Application.Info.DirectoryPath.ToString & "\RAPOR\CARI.XLS")
 
 
