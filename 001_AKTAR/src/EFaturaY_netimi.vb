@@ -1,6 +1,7 @@
 Imports System.Data.OleDb
 Imports System.IO.Path
 Imports System.io.directory
+Imports System.Runtime.InteropServices
 Public Class EFaturaYönetimi
     Private Sub EFaturaYönetimi_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         If Giris.e5.Text = "" Then
@@ -12,18 +13,20 @@ Public Class EFaturaYönetimi
         ' The picker parses this text, so the day.month.year order depends on the current culture.
         Tarih11.Text = "01.01." + Giris.e5.Text
         Tarih22.Text = "31.12." + Giris.e5.Text
-        ' This relative path is resolved from the current directory, while the export builds its
-        ' path from the application folder.
-        Dim baglan As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
+        ' Like the export, this path is built from the application folder.
+        Dim baglan As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & My.Application.Info.DirectoryPath.ToString & "\DATA.mdb")
         ' The LEFT JOINs give one row per invoice line. An invoice with no lines still shows, with
         ' empty line columns, and an unknown customer code leaves the customer columns empty. The
         ' query must stay identical to the export query so the grid matches the file.
         Dim DataAdapter As New OleDbDataAdapter("SELECT SFATURAB.BBelgeNo AS [FATURA NO], SFATURAB.BCariKodu AS [CARI KODU], CARI.VergiNumarası AS [VKN/TCKNO], SFATURAB.BÜnvan AS ÜNVAN, CARI.VergiDairesi AS [VERGİ DAİRESİ], CARI.Adres1 AS ADRES, 'EARSIVFATURA' AS [FATURA SENARYOSU], 'SATIS' AS [FATURA TİPİ], SFATURAB.BTarih AS [FATURA TARİHİ], '00:00:00' AS [FATURA SAATİ], 'TRY' AS [PARA BİRİMİ], '' AS KUR, '' AS [İRSALİYE NUMARASI], '' AS [İRSALİYE TARIHI], '' AS [SİPARIS NUMARASI], '' AS [SİPARIS TARIHI], SFATURAH.HStokKodu AS [STOK KODU], SFATURAH.HStokAdı AS [MAL/HIZMET], SFATURAH.HMiktar AS MİKTAR, 'C62' AS [BİRİM KODU], SFATURAH.HFiyat AS [BİRİM FIYAT], SFATURAH.Hİsk1 AS [İSKONTO ORANI], SFATURAH.HKdvOranı AS [KDV ORANI], '' AS [OIV ORANI], SFATURAB.BAçıklama1 AS [NOT], '' AS [VERGİ MUAFİYET SEBEBİ], 'KAGIT' AS [GONDERIM SEKLI], 'NORMAL' AS [E-ARSIV TIPI], 'test@izibiz.com.tr' AS EMAIL, '' AS [ODEME SEKLİ] FROM (SFATURAB LEFT JOIN SFATURAH ON SFATURAB.BBelgeNo = SFATURAH.HBelgeNo) LEFT JOIN CARI ON SFATURAB.BCariKodu = CARI.CARIKODU;", baglan)
         baglan.Open()
+        Try
         Dim dt = New DataTable
         DataAdapter.Fill(dt)
         dgsfaturalist.DataSource = dt
-        baglan.Close()
+        Finally
+            baglan.Close()
+        End Try
         ' This counts invoice lines rather than invoices, and it has no blank new row because
         ' adding rows is off.
         KayıtSayısı.Text = dgsfaturalist.Rows.Count
@@ -37,6 +40,8 @@ Public Class EFaturaYönetimi
         Dim xlQryTbl As Object
 
         app = CreateObject("Excel.Application")
+        app.DisplayAlerts = False
+        Try
         wbook = app.Workbooks.Add
         wsheet = wbook.Worksheets(1)
         ConnStr = My.Application.Info.DirectoryPath.ToString & "\data.mdb"
@@ -47,7 +52,13 @@ Public Class EFaturaYönetimi
         xlQryTbl.Refresh(False)
         ' The RAPOR folder must already exist under the application folder.
         wbook.SaveAs(My.Application.Info.DirectoryPath.ToString & "\RAPOR\EFATURA.XLS")
-        app.Quit()
+        Finally
+            app.Quit()
+            If xlQryTbl IsNot Nothing AndAlso Marshal.IsComObject(xlQryTbl) Then Marshal.ReleaseComObject(xlQryTbl)
+            If wsheet IsNot Nothing AndAlso Marshal.IsComObject(wsheet) Then Marshal.ReleaseComObject(wsheet)
+            If wbook IsNot Nothing AndAlso Marshal.IsComObject(wbook) Then Marshal.ReleaseComObject(wbook)
+            If Marshal.IsComObject(app) Then Marshal.ReleaseComObject(app)
+        End Try
         MsgBox("Rapor Klasörüne Efatura.xls Dosyası Oluşturuldu.", MsgBoxStyle.OkOnly)
     End Sub
 
