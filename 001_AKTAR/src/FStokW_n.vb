@@ -51,6 +51,7 @@ Public Class FStokWİn
         dt = New DataTable
         da.Fill(dt)
         baglan.Close()
+        If dt.Rows.Count = 0 Then Exit Sub
 
 
         ' İşlem is filled by the opening screen and names the form to receive the item. Matching
@@ -239,6 +240,7 @@ Public Class FStokWİn
 
             ' Enter uses the code that RowEnter last stored, not the current cell, so it needs a
             ' row to have been entered. Only SFATURA is served from the keyboard.
+            If dgstok.CurrentRow Is Nothing Then Exit Sub
             StokKodu = SeçilenEnter.Text
 
             Dim baglan As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
@@ -293,6 +295,7 @@ Public Class FStokWİn
         Dim StokKodu As String
         Dim NewMiktar2 As Single
         If e.KeyValue = 13 Then
+            If dgstok.CurrentRow Is Nothing Then Exit Sub
             StokKodu = SeçilenEnter.Text
 
             Dim baglan As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
@@ -406,6 +409,7 @@ Public Class FStokWİn
     ''' Feeds the history window opened by GHareketler with the clicked row's code and name.
     ''' </summary>
     Private Sub dgstok_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgstok.CellContentClick
+        If e.RowIndex < 0 Then Exit Sub
         FStokFisWin.StokKodu.Text = dgstok(0, e.RowIndex).Value
         FStokFisWin.StokAdı.Text = dgstok(1, e.RowIndex).Value
     End Sub
