@@ -182,15 +182,13 @@ Public Class FisCariEkle
             cevap2 = a - b
 
             If b >= 0 Then
-                ' CSng narrows the Double to Single, which keeps about seven significant digits,
-                ' so large totals are rounded in the display.
-                ToplamBorç.Text = CSng(b).ToString("N2")
+                ToplamBorç.Text = CDbl(b).ToString("N2")
             Else
                 ToplamBorç.Text = "0,00"
             End If
 
             If a >= 0 Then
-                ToplamAlacak.Text = CSng(a).ToString("N2")
+                ToplamAlacak.Text = CDbl(a).ToString("N2")
             Else
                 ToplamAlacak.Text = "0,00"
             End If
@@ -198,13 +196,13 @@ Public Class FisCariEkle
             ' Negative balances are clamped to 0,00. The "0,00" literals assume a culture whose
             ' decimal separator is a comma.
             If cevap >= 0 Then
-                GenelBorç.Text = CSng(cevap).ToString("N2")
+                GenelBorç.Text = CDbl(cevap).ToString("N2")
             Else
                 GenelBorç.Text = "0,00"
             End If
 
             If cevap2 >= 0 Then
-                GenelAlacak.Text = CSng(cevap2).ToString("N2")
+                GenelAlacak.Text = CDbl(cevap2).ToString("N2")
             Else
                 GenelAlacak.Text = "0,00"
             End If
@@ -256,13 +254,13 @@ Public Class FisCariEkle
 
         ' A negative difference is shown as 0, so each box shows only its own side of the balance.
         If cevap >= 0 Then
-            GenelBorç.Text = CSng(cevap).ToString("N2")
+            GenelBorç.Text = CDbl(cevap).ToString("N2")
         Else
             GenelBorç.Text = 0
         End If
 
         If cevap2 >= 0 Then
-            GenelAlacak.Text = CSng(cevap2).ToString("N2")
+            GenelAlacak.Text = CDbl(cevap2).ToString("N2")
         Else
             GenelAlacak.Text = 0
         End If
@@ -278,7 +276,7 @@ Public Class FisCariEkle
             Else
                 ' This reformats to two decimals in the current culture, e.g. "1234,5" becomes
                 ' "1.234,50".
-                Borç.Text = CSng(Borç.Text).ToString("N2")
+                Borç.Text = CDbl(Borç.Text).ToString("N2")
                 EKLE.Select()
             End If
         End If
@@ -300,7 +298,7 @@ Public Class FisCariEkle
         If Borç.Text = "0" Then
             Exit Sub
         End If
-        Borç.Text = CSng(Borç.Text).ToString("N2")
+        Borç.Text = CDbl(Borç.Text).ToString("N2")
     End Sub
 
     Private Sub Alacak_KeyDown(sender As Object, e As KeyEventArgs) Handles Alacak.KeyDown
@@ -320,7 +318,7 @@ Public Class FisCariEkle
         If Alacak.Text = "0" Then
             Exit Sub
         End If
-        Alacak.Text = CSng(Alacak.Text).ToString("N2")
+        Alacak.Text = CDbl(Alacak.Text).ToString("N2")
     End Sub
 
     Private Sub Alacak_MouseClick(sender As Object, e As MouseEventArgs) Handles Alacak.MouseClick
@@ -410,16 +408,16 @@ Public Class FisCariEkle
             ToplamBorç.Text = "0"
         End If
 
-        ToplamBorç.Text = CSng(ToplamBorç.Text).ToString("N2")
+        ToplamBorç.Text = CDbl(ToplamBorç.Text).ToString("N2")
     End Sub
 
     Private Sub ToplamAlacak_TextChanged(sender As Object, e As EventArgs) Handles ToplamAlacak.TextChanged
-        ' An empty total becomes "0" before CSng, because CSng("") throws.
+        ' An empty total becomes "0" before CDbl, because CDbl("") throws.
         If ToplamAlacak.Text = "" Then
             ToplamAlacak.Text = "0"
         End If
 
-        ToplamAlacak.Text = CSng(ToplamAlacak.Text).ToString("N2")
+        ToplamAlacak.Text = CDbl(ToplamAlacak.Text).ToString("N2")
     End Sub
 
     ''' <summary>
@@ -427,11 +425,11 @@ Public Class FisCariEkle
     ''' the same string, so no further event follows and the recursion stops.
     ''' </summary>
     Private Sub GenelBorç_TextChanged(sender As Object, e As EventArgs) Handles GenelBorç.TextChanged
-        GenelBorç.Text = CSng(GenelBorç.Text).ToString("N2")
+        GenelBorç.Text = CDbl(GenelBorç.Text).ToString("N2")
     End Sub
 
     Private Sub GenelAlacak_TextChanged(sender As Object, e As EventArgs) Handles GenelAlacak.TextChanged
-        GenelAlacak.Text = CSng(GenelAlacak.Text).ToString("N2")
+        GenelAlacak.Text = CDbl(GenelAlacak.Text).ToString("N2")
     End Sub
 
     Private Sub İPTAL_Click(sender As Object, e As EventArgs) Handles İPTAL.Click
@@ -513,6 +511,7 @@ Public Class FisCariEkle
        ("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
         Dim myCommand1 As New OleDb.OleDbCommand
         myConnection1.Open()
+        Try
         myCommand1.Connection = myConnection1
 
         ' OleDb binds each "?" by position and ignores the parameter names, so the AddWithValue
@@ -531,7 +530,9 @@ Public Class FisCariEkle
         myCommand1.Parameters.AddWithValue("@Alacak", Alacak.Text)
 
         myCommand1.ExecuteNonQuery()
+        Finally
         myConnection1.Close()
+        End Try
 
 
         Dim a, b, cevap, cevap2 As Double
@@ -581,13 +582,13 @@ Public Class FisCariEkle
         cevap2 = a - b
 
         If cevap >= 0 Then
-            GenelBorç.Text = CSng(cevap).ToString("N2")
+            GenelBorç.Text = CDbl(cevap).ToString("N2")
         Else
             GenelBorç.Text = 0
         End If
 
         If cevap2 >= 0 Then
-            GenelAlacak.Text = CSng(cevap2).ToString("N2")
+            GenelAlacak.Text = CDbl(cevap2).ToString("N2")
         Else
             GenelAlacak.Text = 0
         End If
@@ -658,7 +659,11 @@ Public Class FisCariEkle
       ("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
         Dim myCommand1 As New OleDb.OleDbCommand
         myConnection1.Open()
+        Dim Aktarım As OleDb.OleDbTransaction = Nothing
+        Try
         myCommand1.Connection = myConnection1
+        Aktarım = myConnection1.BeginTransaction()
+        myCommand1.Transaction = Aktarım
 
         If İşlemTipi.Text = "Çek Verdik" Or İşlemTipi.Text = "Senet Verdik" Then
             ' BelgeTürü, BelgeNo and the cheque fields come from SQL literals here, not from the
@@ -739,7 +744,13 @@ Public Class FisCariEkle
 
         End If
 
+        Aktarım.Commit()
+        Catch
+        If Aktarım IsNot Nothing Then Aktarım.Rollback()
+        Throw
+        Finally
         myConnection1.Close()
+        End Try
 
         ' Every row is written before the preview opens. The fields are not cleared, so the
         ' voucher shows exactly the values just saved, prefix included.
@@ -756,55 +767,62 @@ Public Class FisCariEkle
     ''' voucher is always a single page.
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(sender As Object, e As Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
-        e.Graphics.DrawString("TAHSİL/TEDİYE MAKBUZU ", New Font("Tahoma", 18, FontStyle.Bold), New SolidBrush(Color.Black), 250, 50)
+        Dim fırça As New SolidBrush(Color.Black)
+        Dim başlık As New Font("Tahoma", 18, FontStyle.Bold)
+        e.Graphics.DrawString("TAHSİL/TEDİYE MAKBUZU ", başlık, fırça, 250, 50)
+        başlık.Dispose()
 
         Dim Nesne As String = "Tahoma"
         ' The string "10" is converted to the Integer 10 on assignment.
         Dim Boyut As Integer = "10"
+        Dim yazı As New Font(Nesne, Boyut, FontStyle.Regular)
 
         Dim sag As New StringFormat()
         sag.Alignment = StringAlignment.Far
 
-        e.Graphics.DrawString("Fiş No :", New Font(Nesne, Boyut, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100)
-        e.Graphics.DrawString("Tarih  :", New Font(Nesne, Boyut, FontStyle.Regular), New SolidBrush(Color.Black), 580, 140)
+        e.Graphics.DrawString("Fiş No :", yazı, fırça, 580, 100)
+        e.Graphics.DrawString("Tarih  :", yazı, fırça, 580, 140)
 
-        e.Graphics.DrawString("Cari Kodu :", New Font(Nesne, Boyut, FontStyle.Regular), New SolidBrush(Color.Black), 50, 100)
-        e.Graphics.DrawString("Cari Ünvanı :", New Font(Nesne, Boyut, FontStyle.Regular), New SolidBrush(Color.Black), 50, 140)
+        e.Graphics.DrawString("Cari Kodu :", yazı, fırça, 50, 100)
+        e.Graphics.DrawString("Cari Ünvanı :", yazı, fırça, 50, 140)
 
-        e.Graphics.DrawString("İşlem Tipi", New Font(Nesne, Boyut, FontStyle.Regular), New SolidBrush(Color.Black), 50, 200)
-        e.Graphics.DrawString("-----------", New Font(Nesne, Boyut, FontStyle.Regular), New SolidBrush(Color.Black), 50, 220)
-        e.Graphics.DrawString("-----------", New Font(Nesne, Boyut, FontStyle.Regular), New SolidBrush(Color.Black), 50, 260)
+        e.Graphics.DrawString("İşlem Tipi", yazı, fırça, 50, 200)
+        e.Graphics.DrawString("-----------", yazı, fırça, 50, 220)
+        e.Graphics.DrawString("-----------", yazı, fırça, 50, 260)
 
-        e.Graphics.DrawString("Vade Tarihi", New Font(Nesne, Boyut, FontStyle.Regular), New SolidBrush(Color.Black), 150, 200)
-        e.Graphics.DrawString("-----------", New Font(Nesne, Boyut, FontStyle.Regular), New SolidBrush(Color.Black), 150, 220)
-        e.Graphics.DrawString("-----------", New Font(Nesne, Boyut, FontStyle.Regular), New SolidBrush(Color.Black), 150, 260)
+        e.Graphics.DrawString("Vade Tarihi", yazı, fırça, 150, 200)
+        e.Graphics.DrawString("-----------", yazı, fırça, 150, 220)
+        e.Graphics.DrawString("-----------", yazı, fırça, 150, 260)
 
-        e.Graphics.DrawString("A ç ı k l a m a", New Font(Nesne, Boyut, FontStyle.Regular), New SolidBrush(Color.Black), 250, 200)
-        e.Graphics.DrawString("------------------------------------------------", New Font(Nesne, Boyut, FontStyle.Regular), New SolidBrush(Color.Black), 250, 220)
-        e.Graphics.DrawString("------------------------------------------------", New Font(Nesne, Boyut, FontStyle.Regular), New SolidBrush(Color.Black), 250, 260)
+        e.Graphics.DrawString("A ç ı k l a m a", yazı, fırça, 250, 200)
+        e.Graphics.DrawString("------------------------------------------------", yazı, fırça, 250, 220)
+        e.Graphics.DrawString("------------------------------------------------", yazı, fırça, 250, 260)
 
-        e.Graphics.DrawString("Borç", New Font(Nesne, Boyut, FontStyle.Regular), New SolidBrush(Color.Black), 600, 200)
-        e.Graphics.DrawString("-----------", New Font(Nesne, Boyut, FontStyle.Regular), New SolidBrush(Color.Black), 600, 220)
-        e.Graphics.DrawString("-----------", New Font(Nesne, Boyut, FontStyle.Regular), New SolidBrush(Color.Black), 600, 260)
+        e.Graphics.DrawString("Borç", yazı, fırça, 600, 200)
+        e.Graphics.DrawString("-----------", yazı, fırça, 600, 220)
+        e.Graphics.DrawString("-----------", yazı, fırça, 600, 260)
 
-        e.Graphics.DrawString("Alacak", New Font(Nesne, Boyut, FontStyle.Regular), New SolidBrush(Color.Black), 700, 200)
-        e.Graphics.DrawString("-----------", New Font(Nesne, Boyut, FontStyle.Regular), New SolidBrush(Color.Black), 700, 220)
-        e.Graphics.DrawString("-----------", New Font(Nesne, Boyut, FontStyle.Regular), New SolidBrush(Color.Black), 700, 260)
+        e.Graphics.DrawString("Alacak", yazı, fırça, 700, 200)
+        e.Graphics.DrawString("-----------", yazı, fırça, 700, 220)
+        e.Graphics.DrawString("-----------", yazı, fırça, 700, 260)
 
-        e.Graphics.DrawString(FişNo.Text, New Font(Nesne, Boyut, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100)
-        e.Graphics.DrawString(Tarih.Text, New Font(Nesne, Boyut, FontStyle.Regular), New SolidBrush(Color.Black), 680, 140)
+        e.Graphics.DrawString(FişNo.Text, yazı, fırça, 680, 100)
+        e.Graphics.DrawString(Tarih.Text, yazı, fırça, 680, 140)
 
-        e.Graphics.DrawString(CariKodu.Text, New Font(Nesne, Boyut, FontStyle.Regular), New SolidBrush(Color.Black), 150, 100)
-        e.Graphics.DrawString(İsim1.Text, New Font(Nesne, Boyut, FontStyle.Regular), New SolidBrush(Color.Black), 150, 140)
+        e.Graphics.DrawString(CariKodu.Text, yazı, fırça, 150, 100)
+        e.Graphics.DrawString(İsim1.Text, yazı, fırça, 150, 140)
 
-        e.Graphics.DrawString(İşlemTipi.Text, New Font(Nesne, Boyut, FontStyle.Regular), New SolidBrush(Color.Black), 50, 240)
-        e.Graphics.DrawString(Açıklama.Text, New Font(Nesne, Boyut, FontStyle.Regular), New SolidBrush(Color.Black), 250, 240)
+        e.Graphics.DrawString(İşlemTipi.Text, yazı, fırça, 50, 240)
+        e.Graphics.DrawString(Açıklama.Text, yazı, fırça, 250, 240)
 
-        e.Graphics.DrawString(Borç.Text, New Font(Nesne, Boyut, FontStyle.Regular), New SolidBrush(Color.Black), 600, 240)
-        e.Graphics.DrawString(Alacak.Text, New Font(Nesne, Boyut, FontStyle.Regular), New SolidBrush(Color.Black), 700, 240)
+        e.Graphics.DrawString(Borç.Text, yazı, fırça, 600, 240)
+        e.Graphics.DrawString(Alacak.Text, yazı, fırça, 700, 240)
 
-        e.Graphics.DrawString("Yukarıdaki işlem cari hesabınıza kaydedilmiştir.", New Font(Nesne, Boyut, FontStyle.Regular), New SolidBrush(Color.Black), 450, 300)
-        e.Graphics.DrawString("Saygılarımızla", New Font(Nesne, Boyut, FontStyle.Regular), New SolidBrush(Color.Black), 550, 320)
+        e.Graphics.DrawString("Yukarıdaki işlem cari hesabınıza kaydedilmiştir.", yazı, fırça, 450, 300)
+        e.Graphics.DrawString("Saygılarımızla", yazı, fırça, 550, 320)
+
+        yazı.Dispose()
+        fırça.Dispose()
 
     End Sub
 End Class
