@@ -187,11 +187,13 @@ Public Class FisCariListe
 
     Private Sub EXCEL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EXCEL.Click
         Dim ExcelUyg As Object
-        Dim ExcelKitap As Object
-        Dim ExcelSayfa As Object
+        Dim ExcelKitap As Object = Nothing
+        Dim ExcelSayfa As Object = Nothing
         Dim DizinYol As String
 
         ExcelUyg = CreateObject("Excel.Application")
+        ExcelUyg.DisplayAlerts = False
+        Try
         ExcelKitap = ExcelUyg.Workbooks.Add
 
         ExcelSayfa = ExcelKitap.Worksheets(1)
@@ -207,7 +209,12 @@ Public Class FisCariListe
         ExcelKitap.SaveAs(My.Application.Info.DirectoryPath.ToString + "\RAPOR\FISCARI.XLS")
         ' Excel is closed once the file is saved, then the saved file is opened again in a
         ' separate excel.exe process for the user.
-        ExcelUyg.Quit()
+        Finally
+            ExcelUyg.Quit()
+            If ExcelSayfa IsNot Nothing AndAlso System.Runtime.InteropServices.Marshal.IsComObject(ExcelSayfa) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(ExcelSayfa)
+            If ExcelKitap IsNot Nothing AndAlso System.Runtime.InteropServices.Marshal.IsComObject(ExcelKitap) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(ExcelKitap)
+            If System.Runtime.InteropServices.Marshal.IsComObject(ExcelUyg) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(ExcelUyg)
+        End Try
         System.Diagnostics.Process.Start("excel.exe", My.Application.Info.DirectoryPath.ToString + "\RAPOR\FISCARI.XLS")
     End Sub
 
