@@ -22,8 +22,8 @@ Public Class FisCariWin
         dgcari.Item(e.ColumnIndex, e.RowIndex).Selected = True
         ' Columns 0 and 1 are CariKodu and İsim1 only because of the column order in both selects.
         ' Entering any cell copies them, so arrow keys also change the receipt form.
-        FisCariEkle.CariKodu.Text = dgcari.Item(0, e.RowIndex).Value
-        FisCariEkle.İsim1.Text = dgcari.Item(1, e.RowIndex).Value
+        FisCariEkle.CariKodu.Text = Convert.ToString(dgcari.Item(0, e.RowIndex).Value)
+        FisCariEkle.İsim1.Text = Convert.ToString(dgcari.Item(1, e.RowIndex).Value)
         FisCariEkle.CariKodu.Select()
     End Sub
 
@@ -38,8 +38,8 @@ Public Class FisCariWin
     Private Sub dgcari_CellMouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles dgcari.CellMouseDoubleClick
         ' A header double-click gives row index -1, which the Item lookup would reject.
         If e.RowIndex < 0 Then Return
-        FisCariEkle.CariKodu.Text = dgcari.Item(0, e.RowIndex).Value
-        FisCariEkle.İsim1.Text = dgcari.Item(1, e.RowIndex).Value
+        FisCariEkle.CariKodu.Text = Convert.ToString(dgcari.Item(0, e.RowIndex).Value)
+        FisCariEkle.İsim1.Text = Convert.ToString(dgcari.Item(1, e.RowIndex).Value)
         Close()
         FisCariEkle.CariKodu.Select()
     End Sub
