@@ -196,6 +196,7 @@ Partial Public Class FisDizaynı
         Dim BAGLAN As OleDb.OleDbConnection
         Dim KOMUT As OleDb.OleDbCommand
         Dim CEVAP As Integer
+        Dim ETKILENEN As Integer
 
         ' The user is asked only after the license check passes, so demo copies never see this
         ' prompt.
@@ -207,6 +208,7 @@ Partial Public Class FisDizaynı
         ' The connection is opened only after both the license check and the confirmation have
         ' passed, so an early Exit Sub leaves nothing open.
         BAGLAN.Open()
+        Try
 
         KOMUT.Connection = BAGLAN
         KOMUT.CommandText = "UPDATE FIS_DIZAYNI SET [BTipi_k]=?, [BBelgeNo_s]=?, [BBelgeNo_k]=?, [BGün_s]=?, [Bgün_k]=?, [BAy_s]=?, [Bay_k]=?" &
@@ -251,9 +253,15 @@ Partial Public Class FisDizaynı
             KOMUT.Parameters.AddWithValue("?", DEGER.Text)
         Next
         ' Every row whose Btipi_s equals s0's text is updated. If s0 was edited to a value not in
-        ' the table, no row changes, and the success message below is still shown.
-        KOMUT.ExecuteNonQuery()
-        BAGLAN.Close()
+        ' the table, no row changes, and the user is told that nothing was saved.
+        ETKILENEN = KOMUT.ExecuteNonQuery()
+        Finally
+            BAGLAN.Close()
+        End Try
+        If ETKILENEN = 0 Then
+            MsgBox("Kayıt bulunamadı, değiştirme işlemi yapılmadı.")
+            Exit Sub
+        End If
         MsgBox("Değiştirme işlemi yapıldı.")
 
         Exit Sub
