@@ -80,19 +80,19 @@ Public Class FisStokDegistir
             ' 40 out shows 110,00.
             fark = toPGiren - toPÇıkan
             If toPGiren >= 0 Then
-                ToplamGiren.Text = CSng(toPGiren).ToString("N2")
+                ToplamGiren.Text = toPGiren.ToString("N2")
             Else
                 ToplamGiren.Text = "0,00"
             End If
 
             If toPÇıkan >= 0 Then
-                ToplamÇıkan.Text = CSng(toPÇıkan).ToString("N2")
+                ToplamÇıkan.Text = toPÇıkan.ToString("N2")
             Else
                 ToplamÇıkan.Text = "0,00"
             End If
 
             If fark <> 0 Then
-                Kalan.Text = CSng(fark).ToString("N2")
+                Kalan.Text = fark.ToString("N2")
             Else
                 Kalan.Text = "0,00"
             End If
