@@ -40,6 +40,7 @@ Public Class FisStokEkle
         ' necessarily the program folder.
         Dim BAGLAN As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
         Dim komut As New OleDb.OleDbCommand
+        Try
         BAGLAN.Open()
         komut.Connection = BAGLAN
         ' The placeholders are positional and OleDb ignores the parameter names, so the
@@ -58,7 +59,11 @@ Public Class FisStokEkle
         komut.Parameters.AddWithValue("@Tutar", Tutar.Text)
         komut.Parameters.AddWithValue("@BelgeNo", BelgeNo.Text)
         komut.ExecuteNonQuery()
-        BAGLAN.Close()
+        Finally
+            komut.Dispose()
+            BAGLAN.Close()
+            BAGLAN.Dispose()
+        End Try
         Me.Close()
         FisStokListe.Close()
         FisStokListe.Show()
