@@ -222,7 +222,10 @@ Public Class FisStokListe
         Dim XlObj, XlBook, XlSheet
         Dim veritabani As String
 
-        XlObj = CreateObject("Excel.Application") : XlBook = XlObj.Workbooks.Add
+        XlObj = CreateObject("Excel.Application")
+        XlObj.DisplayAlerts = False
+        Try
+        XlBook = XlObj.Workbooks.Add
         XlSheet = XlBook.Worksheets(1)
         ' Excel opens the database in its own process, so the path is built from the application
         ' folder instead of the relative "DATA.mdb" used elsewhere.
@@ -234,7 +237,10 @@ Public Class FisStokListe
             ' Refresh(False) fills the sheet synchronously, so the data is there before SaveAs.
             ' The RAPOR folder must already exist.
             .Refresh(False) : XlBook.SaveAs(My.Application.Info.DirectoryPath.ToString + "\RAPOR\FIS_STOK.XLS")
-        End With : XlObj.Quit()
+        End With
+        Finally
+            XlObj.Quit()
+        End Try
         System.Diagnostics.Process.Start("excel.exe", My.Application.Info.DirectoryPath.ToString + "\RAPOR\FIS_STOK.XLS")
     End Sub
 
