@@ -26,7 +26,7 @@ Public Class Fiyatgor
                 Me.HFiyat1.Text = dt.Rows(0).ItemArray(9).ToString()
                 ' Shows four decimals, e.g. 12.5 becomes 12.5000 with the current culture's
                 ' separator.
-                Me.HFiyat1.Text = CSng(Me.HFiyat1.Text).ToString("N4")
+                If Me.HFiyat1.Text.Trim() <> "" Then Me.HFiyat1.Text = CDec(Me.HFiyat1.Text).ToString("N4")
                 ' Must run before the input is cleared below.
                 Me.HBarkod.Text = Me.HStokKodu.Text
 
