@@ -26,10 +26,13 @@ Public Class FormBaBs
             da.SelectCommand.Parameters.AddWithValue("?", Convert.ToString(dgsfaturalist.Item(1, e.RowIndex).Value))
             da.SelectCommand.Parameters.AddWithValue("?", AYLIK.Text)
             cn.Open()
-            dt = New DataTable
-            da.Fill(dt)
-            hareketliste.DataSource = dt
-            cn.Close()
+            Try
+                dt = New DataTable
+                da.Fill(dt)
+                hareketliste.DataSource = dt
+            Finally
+                cn.Close()
+            End Try
         End If
         ' ComboBox1 can be typed into. Text that matches neither option leaves both grids
         ' unchanged.
@@ -39,10 +42,13 @@ Public Class FormBaBs
             da.SelectCommand.Parameters.AddWithValue("?", Convert.ToString(dgsfaturalist.Item(1, e.RowIndex).Value))
             da.SelectCommand.Parameters.AddWithValue("?", AYLIK.Text)
             cn.Open()
-            dt = New DataTable
-            da.Fill(dt)
-            hareketliste.DataSource = dt
-            cn.Close()
+            Try
+                dt = New DataTable
+                da.Fill(dt)
+                hareketliste.DataSource = dt
+            Finally
+                cn.Close()
+            End Try
         End If
     End Sub
 
@@ -75,7 +81,7 @@ Public Class FormBaBs
             daCAGRI2.Fill(dtCAGRI2)
             cnCAGRI.Close()
             Dim bulundu1 As Double
-            bulundu1 = dtCAGRI2.Rows.Count
+            bulundu1 = dtCAGRI.Rows.Count
             If bulundu1 = 0 Or bulundu1 = -1 Then
                 MsgBox("Veri Yok.")
                 Exit Sub
@@ -107,7 +113,7 @@ Public Class FormBaBs
             daCAGRI2.Fill(dtCAGRI2)
             cnCAGRI.Close()
             Dim bulundu1 As Double
-            bulundu1 = dtCAGRI2.Rows.Count
+            bulundu1 = dtCAGRI.Rows.Count
             If bulundu1 = 0 Or bulundu1 = -1 Then
                 MsgBox("Veri Yok.")
                 Exit Sub
