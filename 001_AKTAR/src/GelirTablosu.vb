@@ -14,14 +14,17 @@ Public Class GelirTablosu
         ' count in no total.
         Dim sorgu As New OleDb.OleDbDataAdapter("SELECT STOK.GrupKodu, Sum(FIS_STOK.Tutar) AS ToplaTutar, Sum(FIS_STOK.Kdvli) AS ToplaKdvli FROM STOK INNER JOIN FIS_STOK ON STOK.StokKodu = FIS_STOK.StokKodu GROUP BY STOK.GrupKodu;", baglanti)
         baglanti.Open()
+        Try
 
         Dim oku As New DataTable()
         sorgu.Fill(oku)
 
         'Bilgileri ekrana yolluyoruz 
         dgstoklist.DataSource = oku
+        Finally
         'Veritabanını kapatmayı unutmuyoruz. 
         baglanti.Close()
+        End Try
         'Kayıt sayısını veriyoruz. 
         KayıtSayısı.Text = dgstoklist.Rows.Count
     End Sub
