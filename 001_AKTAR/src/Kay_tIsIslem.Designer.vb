@@ -547,7 +547,7 @@ Partial Class KayıtIsIslem
         Me.RandevuTarihi.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
         Me.RandevuTarihi.Location = New System.Drawing.Point(420, 496)
         Me.RandevuTarihi.Margin = New System.Windows.Forms.Padding(4)
-        Me.RandevuTarihi.MaxLength = 2
+        Me.RandevuTarihi.MaxLength = 32767
         Me.RandevuTarihi.Name = "RandevuTarihi"
         Me.RandevuTarihi.Size = New System.Drawing.Size(126, 26)
         Me.RandevuTarihi.TabIndex = 8
