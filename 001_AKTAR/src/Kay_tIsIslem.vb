@@ -24,6 +24,7 @@ Public Class KayıtIsIslem
         MyCommand = New System.Data.OleDb.OleDbCommand
 
         MyConnection.Open()
+        Try
         MyCommand.Connection = MyConnection
         ' The ? marks are positional, so each AddWithValue below must follow this column list
         ' exactly. Reordering either side shifts values into the wrong columns.
@@ -43,7 +44,9 @@ Public Class KayıtIsIslem
         MyCommand.Parameters.AddWithValue("@KaydıKapat", KaydıKapat.Text)
         MyCommand.Parameters.AddWithValue("@İşBitişTarihi", İşBitişTarihi.Text)
         MyCommand.ExecuteNonQuery()
-        MyConnection.Close()
+        Finally
+            MyConnection.Close()
+        End Try
         MsgBox("Kayıt işlemi yapıldı.")
         ' Closing and reshowing the KayıtIs default instance gives a fresh form after the write.
         Me.Close()
@@ -95,6 +98,7 @@ Public Class KayıtIsIslem
         MyCommand = New System.Data.OleDb.OleDbCommand
 
         MyConnection.Open()
+        Try
         MyCommand.Connection = MyConnection
         ' OleDb ignores parameter names and binds by position, so the values must be added in the
         ' same order as the ? marks. The last one, @EskiKayıtNo, fills the WHERE clause. KayıtNo
@@ -116,7 +120,9 @@ Public Class KayıtIsIslem
         MyCommand.Parameters.AddWithValue("@İşBitişTarihi", İşBitişTarihi.Text)
         MyCommand.Parameters.AddWithValue("@EskiKayıtNo", KayıtNo.Text)
         MyCommand.ExecuteNonQuery()
-        MyConnection.Close()
+        Finally
+            MyConnection.Close()
+        End Try
         MsgBox("Değiştirme işlemi yapıldı.")
         Me.Close()
         KayıtIs.Close()
