@@ -56,7 +56,7 @@ Public Class Login
                     End If
 
                 Else
-                    File.WriteAllText(My.Application.Info.DirectoryPath.ToString + "\yedek.txt", Date.Today)
+                    yedek.Show()
                 End If
 
             Else
