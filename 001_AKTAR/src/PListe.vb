@@ -30,9 +30,9 @@ Partial Public Class PListe
         ' KÜÇÜK advances 10 units per printed row with 7-point text.
         If BOYUT.Text = "KÜÇÜK" Then fontb = "7"
         If BOYUT.Text = "KÜÇÜK" Then fonta = "10"
-        Dim siralamaAlani As String
+        Dim siralamaAlani As String = "FIS_PER.PersonelKodu"
         If SIRALAMA.Text = "PersonelKodu" Then siralamaAlani = "FIS_PER." & SIRALAMA.Text
-        If SIRALAMA.Text = "Adı" Then siralamaAlani = "PERSONEL." & SIRALAMA.Text
+        If SIRALAMA.Text = "Adı" Then siralamaAlani = "PERSONEL." & SIRALAMA.Text & ", FIS_PER.PersonelKodu"
         Dim aylikbaslangic As String = ""
         If AYLIK.Text = "OCAK" Then aylikbaslangic = "%.01.%"
         If AYLIK.Text = "ŞUBAT" Then aylikbaslangic = "%.02.%"
@@ -62,7 +62,7 @@ Partial Public Class PListe
         ' period. The INNER JOIN drops entries whose PersonelKodu has no PERSONEL row. The
         ' loops read columns by position: 0 code, 1 Adı, 2 Soyadı, 3 ToplaBorç, 4 ToplaAlacak,
         ' 5 ÇalıştığıBölüm. Reordering the SELECT list shifts every read below.
-        Dim com3 As New OleDb.OleDbDataAdapter("SELECT FIS_PER.PersonelKodu, PERSONEL.Adı, PERSONEL.Soyadı, Sum(FIS_PER.Borç) AS ToplaBorç, Sum(FIS_PER.Alacak) AS ToplaAlacak, PERSONEL.ÇalıştığıBölüm FROM FIS_PER INNER JOIN PERSONEL ON FIS_PER.PersonelKodu = PERSONEL.PersonelKodu WHERE (((FIS_PER.Dönem) Like ?)) GROUP BY FIS_PER.PersonelKodu, PERSONEL.Adı, PERSONEL.Soyadı, PERSONEL.ÇalıştığıBölüm HAVING (((PERSONEL.ÇalıştığıBölüm) Like ?));", baglan)
+        Dim com3 As New OleDb.OleDbDataAdapter("SELECT FIS_PER.PersonelKodu, PERSONEL.Adı, PERSONEL.Soyadı, Sum(FIS_PER.Borç) AS ToplaBorç, Sum(FIS_PER.Alacak) AS ToplaAlacak, PERSONEL.ÇalıştığıBölüm FROM FIS_PER INNER JOIN PERSONEL ON FIS_PER.PersonelKodu = PERSONEL.PersonelKodu WHERE (((FIS_PER.Dönem) Like ?)) GROUP BY FIS_PER.PersonelKodu, PERSONEL.Adı, PERSONEL.Soyadı, PERSONEL.ÇalıştığıBölüm HAVING (((PERSONEL.ÇalıştığıBölüm) Like ?)) ORDER BY " & siralamaAlani & ";", baglan)
         ' OLE DB binds each ? by position and ignores the parameter names. @Donem must be
         ' added before @Bolum to match the WHERE placeholder and then the HAVING one.
         ' DönemSeç.Text is used as a LIKE pattern. Without wildcards it must equal the stored
@@ -93,7 +93,7 @@ Partial Public Class PListe
         Static FISCARI1sayfanumarasi As Integer = 1
         ' Kacincikayit counts result rows visited since the job began. This includes rows
         ' dropped by the code check or the balance filter, so a page can print fewer than 68
-        ' lines. Its page limits are cumulative multiples of 68: 68, 136, 204 and 272.
+        ' lines. Its page limits are cumulative multiples of 68: 68, 136, 204, 272 and so on.
         Static Kacincikayit As Integer = 0
         ' kacinci is the 1-based index of the first row not yet visited, and later pages start
         ' their loop from it. Example: page 1 stops after row 68, so kacinci becomes 69 and
@@ -269,11 +269,12 @@ a0:
                 ' The counter steps for every visited row, printed or not, including the
                 ' excluded codes that jump here.
                 Kacincikayit = Kacincikayit + 1
-                ' Once 68 rows have been visited, this saves the next row index, advances the
-                ' page and asks for another page. Leaving here skips the totals block below,
-                ' so the column totals appear only on the page where the loop runs out of
-                ' rows.
-                If Kacincikayit = 68 Then
+                ' Once 68 rows have been visited, or the next row would fall below the page,
+                ' this records the limit, saves the next row index, advances the page and
+                ' asks for another page. Leaving here skips the totals block below, so the
+                ' column totals appear only on the page where the loop runs out of rows.
+                If Kacincikayit = 68 Or 140 + satiracma + fonta > e.PageBounds.Bottom Then
+                    Kacincikayit = 68
                     kacinci = i + 1
                     FISCARI1sayfanumarasi = FISCARI1sayfanumarasi + 1
                     e.HasMorePages = True
@@ -461,7 +462,8 @@ b0:
                 ' Kacincikayit continues from 68, so this page also visits at most 68 rows.
                 Kacincikayit = Kacincikayit + 1
                 ' The cumulative limit of 136 is two pages of 68 rows.
-                If Kacincikayit = 136 Then
+                If Kacincikayit = 136 Or 140 + satiracma1 + fonta > e.PageBounds.Bottom Then
+                    Kacincikayit = 136
                     kacinci = i + 1
                     FISCARI1sayfanumarasi = FISCARI1sayfanumarasi + 1
                     e.HasMorePages = True
@@ -638,7 +640,8 @@ c0:
                 ' Visits continue from 136 toward the next limit.
                 Kacincikayit = Kacincikayit + 1
                 ' The cumulative limit of 204 is three pages of 68 rows.
-                If Kacincikayit = 204 Then
+                If Kacincikayit = 204 Or 140 + satiracma1 + fonta > e.PageBounds.Bottom Then
+                    Kacincikayit = 204
                     kacinci = i + 1
                     FISCARI1sayfanumarasi = FISCARI1sayfanumarasi + 1
                     e.HasMorePages = True
@@ -811,7 +814,8 @@ d0:
                 ' Visits continue from 204.
                 Kacincikayit = Kacincikayit + 1
                 ' The cumulative limit of 272 is four pages of 68 rows.
-                If Kacincikayit = 272 Then
+                If Kacincikayit = 272 Or 140 + satiracma1 + fonta > e.PageBounds.Bottom Then
+                    Kacincikayit = 272
                     kacinci = i + 1
                     FISCARI1sayfanumarasi = FISCARI1sayfanumarasi + 1
                     e.HasMorePages = True
@@ -838,16 +842,16 @@ d0:
             e.HasMorePages = True
             Exit Sub
         End If
-        ' Ends a job that finished on page 4 and restores the statics.
-        If FISCARI1sayfanumarasi = 5 And Kacincikayit < 272 Then
+        ' Ends a job that finished on page 4 or a later page and restores the statics.
+        If FISCARI1sayfanumarasi >= 5 And Kacincikayit < (FISCARI1sayfanumarasi - 1) * 68 Then
             FISCARI1sayfanumarasi = 1
             Kacincikayit = 0
             e.HasMorePages = False
             Exit Sub
         End If
-        ' Fifth page, reached when page 4 hit its limit. Header and layout match the earlier
-        ' pages, and the loop resumes at kacinci.
-        If FISCARI1sayfanumarasi = 5 And Kacincikayit = 272 Then
+        ' Fifth and later pages, each reached when the previous page hit its limit. Header and
+        ' layout match the earlier pages, and the loop resumes at kacinci.
+        If FISCARI1sayfanumarasi >= 5 And Kacincikayit = (FISCARI1sayfanumarasi - 1) * 68 Then
             e.Graphics.DrawString("Personel Kodu : " & CariKodu1.Text & " / Aylık : " & AYLIK.Text & " / Çalıştığı Bölüm : " & BölümSec.Text & " / Bakiye Tipi : " & BakiyeTipi.Text, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 50, 80)
             e.Graphics.DrawString("Personel Kodu", New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 10, 120)
             e.Graphics.DrawString("Adı Soyadı", New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 150, 120)
@@ -981,7 +985,8 @@ d0:
                 End If
 e0:
                 Kacincikayit = Kacincikayit + 1
-                If Kacincikayit = 272 Then
+                If Kacincikayit = FISCARI1sayfanumarasi * 68 Or 140 + satiracma1 + fonta > e.PageBounds.Bottom Then
+                    Kacincikayit = FISCARI1sayfanumarasi * 68
                     kacinci = i + 1
                     FISCARI1sayfanumarasi = FISCARI1sayfanumarasi + 1
                     e.HasMorePages = True
