@@ -1,4 +1,4 @@
-Public Class PTumHareket
+﻿Public Class PTumHareket
 
     Private Sub KAPAT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KAPAT.Click
 
@@ -97,6 +97,8 @@ Public Class PTumHareket
 
 
         xlApp = CreateObject("Excel.Application")
+        Try
+        xlApp.DisplayAlerts = False
         xlBook = xlApp.Workbooks.Add
         raport = xlBook.Worksheets(1)
 
@@ -131,9 +133,21 @@ Public Class PTumHareket
 
         xlBook.SaveAs("C:\MIBELIO\RAPOR\PERTUMHAREKET.XLS")
 
-        xlApp.Quit()
+        Finally
+            xlApp.Quit()
+            ComBırak(raport2)
+            ComBırak(raport)
+            ComBırak(xlBook)
+            ComBırak(xlApp)
+        End Try
 
         Process.Start("excel.exe", "C:\MIBELIO\RAPOR\PERTUMHAREKET.XLS")
 
+    End Sub
+
+    Private Sub ComBırak(ByVal nesne As Object)
+        If nesne IsNot Nothing AndAlso System.Runtime.InteropServices.Marshal.IsComObject(nesne) Then
+            System.Runtime.InteropServices.Marshal.ReleaseComObject(nesne)
+        End If
     End Sub
 End Class
