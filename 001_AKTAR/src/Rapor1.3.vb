@@ -6,8 +6,7 @@ Partial Public Class Rapor1
     ''' is True. No state passes through the arguments. The Static locals carry it from call to
     ''' call: sayfasayi is the page about to print, satir3 records where a page stopped on the row
     ''' limit, ilksatir2 is the 1-based row where the next page resumes, and the three running
-    ''' totals sum every page. The query runs again on every call, including the last call, which
-    ''' draws nothing.
+    ''' totals sum every page. The query runs again on every call.
     ''' </summary>
     Private Sub PrintDocument2_PrintPage(sender As System.Object, e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument2.PrintPage
         Dim YSAT As Integer
@@ -116,12 +115,14 @@ Partial Public Class Rapor1
         Connection.Open()
         Dim DataSetBul1 As New DataTable
         Dim tepe As Integer
-        dataadapt1.Fill(DataSetBul1)
-
-        Connection.Close()
+        Try
+            dataadapt1.Fill(DataSetBul1)
+        Finally
+            Connection.Close()
+        End Try
         ' Static locals live as long as the form instance, so they survive from one print job to
-        ' the next. Only sayfasayi is set back to 1 when a job ends. The totals are cleared when
-        ' page 1 starts. satir3 and ilksatir2 keep whatever the last job left in them.
+        ' the next. Only sayfasayi is set back to 1 when a job ends. The totals, satir3 and
+        ' ilksatir2 are cleared when page 1 starts.
         Static ilksatir2 As Integer = 0
         tepe = DataSetBul1.Rows.Count
         ' When the query returns no rows, a message box appears and nothing is drawn.
@@ -145,6 +146,8 @@ Partial Public Class Rapor1
                 toplaborc2 = 0
                 toplab3 = 0
                 toplaal3 = 0
+                satir3 = 0
+                ilksatir2 = 0
                 e.Graphics.DrawString("CARİ HESAP BAKİYE RAPORU-FİLTRELİ ", New Font("Tahoma", 18, FontStyle.Regular), New SolidBrush(Color.Black), 50, 5)
                 ' Now is turned into text with the current culture's date and time format.
                 e.Graphics.DrawString(Now, New Font("Tahoma", 12, FontStyle.Regular), New SolidBrush(Color.Black), 600, 10)
@@ -375,11 +378,10 @@ Partial Public Class Rapor1
                 e.Graphics.DrawString(top32, New Font(raporfont, YSAT, FontStyle.Regular), New SolidBrush(Color.Black), 680, 80 + pstep, formatRight)
                 e.Graphics.DrawString(top31, New Font(raporfont, YSAT, FontStyle.Regular), New SolidBrush(Color.Black), 780, 80 + pstep, formatRight)
 
-                ' This is the last data page: all rows fitted. The code still asks for one more
-                ' page, so that the next call lands in the branch where satir3 is below sayfasayi.
-                ' That call ends the job and sets sayfasayi back to 1.
-                sayfasayi = sayfasayi + 1
-                e.HasMorePages = True
+                ' This is the last data page: all rows fitted. The job ends here and sayfasayi
+                ' goes back to 1.
+                sayfasayi = 1
+                e.HasMorePages = False
             ElseIf sayfasayi = 2 And satir3 < 2 Then
                 sayfasayi = 1
                 e.HasMorePages = False
@@ -563,13 +565,14 @@ Partial Public Class Rapor1
                 e.Graphics.DrawString(top32, New Font(raporfont, YSAT, FontStyle.Regular), New SolidBrush(Color.Black), 680, 80 + pstep, formatRight)
                 e.Graphics.DrawString(top31, New Font(raporfont, YSAT, FontStyle.Regular), New SolidBrush(Color.Black), 780, 80 + pstep, formatRight)
 
-                sayfasayi = sayfasayi + 1
-                e.HasMorePages = True
+                sayfasayi = 1
+                e.HasMorePages = False
 
             ElseIf sayfasayi = 3 And satir3 < 3 Then
                 sayfasayi = 1
                 e.HasMorePages = False
             ElseIf sayfasayi = 3 And satir3 = 3 Then
+                e.Graphics.FillRectangle(Brushes.LightGray, New Rectangle(New Point(5, 50), size2))
                 e.Graphics.DrawString("Cari :   " & CariKodu1.Text & " - " & CariKodu2.Text & "   Tarih :   " & Tarih1.Text & " - " & Tarih2.Text & "   Bakiye :   " & BakiyeTipi.Text & "   Boyut :   " & BOYUT.Text & "   Sıralma :   " & SIRALAMA.Text & "   ÖzelKod1 :   " & ÖZELKOD1.Text, New Font("Tahoma", 6, FontStyle.Regular), New SolidBrush(Color.Black), 50, 35)
                 e.Graphics.DrawString("Cari Kodu", New Font(raporfont, YSAT, FontStyle.Regular), New SolidBrush(Color.Black), 30, 50)
                 e.Graphics.DrawString("Ünvan", New Font(raporfont, YSAT, FontStyle.Regular), New SolidBrush(Color.Black), 100, 50)
@@ -740,8 +743,8 @@ Partial Public Class Rapor1
                 e.Graphics.DrawString(top32, New Font(raporfont, YSAT, FontStyle.Regular), New SolidBrush(Color.Black), 680, 80 + pstep, formatRight)
                 e.Graphics.DrawString(top31, New Font(raporfont, YSAT, FontStyle.Regular), New SolidBrush(Color.Black), 780, 80 + pstep, formatRight)
 
-                sayfasayi = sayfasayi + 1
-                e.HasMorePages = True
+                sayfasayi = 1
+                e.HasMorePages = False
 
             ElseIf sayfasayi = 4 And satir3 < 4 Then
                 sayfasayi = 1
@@ -919,8 +922,8 @@ Partial Public Class Rapor1
                 e.Graphics.DrawString(top32, New Font(raporfont, YSAT, FontStyle.Regular), New SolidBrush(Color.Black), 680, 80 + pstep, formatRight)
                 e.Graphics.DrawString(top31, New Font(raporfont, YSAT, FontStyle.Regular), New SolidBrush(Color.Black), 780, 80 + pstep, formatRight)
 
-                sayfasayi = sayfasayi + 1
-                e.HasMorePages = True
+                sayfasayi = 1
+                e.HasMorePages = False
 
             ElseIf sayfasayi = 5 And satir3 < 5 Then
                 sayfasayi = 1
@@ -1098,19 +1101,20 @@ Partial Public Class Rapor1
                 e.Graphics.DrawString(top31, New Font(raporfont, YSAT, FontStyle.Regular), New SolidBrush(Color.Black), 780, 80 + pstep, formatRight)
 
 
-                sayfasayi = sayfasayi + 1
-                e.HasMorePages = True
+                sayfasayi = 1
+                e.HasMorePages = False
 
             Else
-                ' Only five pages can carry rows. That is 5 × 70 = 350 rows with NORMAL and 5 × 90
-                ' = 450 with KÜÇÜK. When sayfasayi reaches 6, both paths only reset sayfasayi to 1
-                ' and end the job, whatever satir3 holds.
+                ' Five page blocks exist, each holding 70 rows with NORMAL or 90 with KÜÇÜK. When
+                ' page 5 breaks, the page 5 block runs again for the next rows, once per further
+                ' page.
                 If sayfasayi = 6 And satir3 < 6 Then
                     sayfasayi = 1
                     e.HasMorePages = False
                 ElseIf sayfasayi = 6 Then
-                    sayfasayi = 1
-                    e.HasMorePages = False
+                    sayfasayi = 5
+                    satir3 = 5
+                    PrintDocument2_PrintPage(sender, e)
                 End If
 
             End If
