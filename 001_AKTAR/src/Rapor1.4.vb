@@ -31,7 +31,7 @@ Partial Public Class Rapor1
             oQryTable = oSheet.QueryTables.Add( _
                   "OLEDB;Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" _
                   & myPath & ";", oSheet.Range("A1"), _
-                  "SELECT FIS_CARI.Carikodu,CARI.İsim1,Sum(FIS_CARI.Borç) AS ToplaBorç, Sum(FIS_CARI.Alacak) AS ToplaAlacak FROM FIS_CARI INNER JOIN CARI ON FIS_CARI.CariKodu = CARI.CariKodu GROUP BY FIS_CARI.CariKodu,CARI.İsim1;")
+                  "SELECT FIS_CARI.Carikodu,CARI.İsim1,Sum(FIS_CARI.Borç) AS ToplaBorç, Sum(FIS_CARI.Alacak) AS ToplaAlacak FROM FIS_CARI INNER JOIN CARI ON FIS_CARI.CariKodu = CARI.CariKodu GROUP BY FIS_CARI.CariKodu,CARI.İsim1 HAVING Sum(FIS_CARI.Borç) > Sum(FIS_CARI.Alacak);")
         End If
         ' False refreshes synchronously, so the rows are in the sheet before SaveAs.
         oQryTable.Refresh(False)
