@@ -17,9 +17,9 @@ Public Class Rapor2
         baglanti.Close()
 
 
-        ' Sums are grouped by both CariKodu and İsim1. If one code has entries under two names,
-        ' several rows come back and only the first row's totals are shown.
-        Dim myAdapter3 As OleDbDataAdapter = New OleDbDataAdapter("SELECT FIS_CARI.CariKodu, FIS_CARI.İsim1, Sum(FIS_CARI.Borç) AS ToplaBorç, Sum(FIS_CARI.Alacak) AS ToplaAlacak FROM(FIS_CARI)GROUP BY FIS_CARI.CariKodu, FIS_CARI.İsim1 HAVING (((FIS_CARI.CariKodu)=?));", baglanti)
+        ' Sums are grouped by CariKodu only, so one code gives one row even if its entries carry
+        ' different names.
+        Dim myAdapter3 As OleDbDataAdapter = New OleDbDataAdapter("SELECT FIS_CARI.CariKodu, Max(FIS_CARI.İsim1) AS İsim, Sum(FIS_CARI.Borç) AS ToplaBorç, Sum(FIS_CARI.Alacak) AS ToplaAlacak FROM(FIS_CARI)GROUP BY FIS_CARI.CariKodu HAVING (((FIS_CARI.CariKodu)=?));", baglanti)
         myAdapter3.SelectCommand.Parameters.AddWithValue("@CariKodu", CariKodu.Text)
 
 
@@ -50,8 +50,7 @@ Public Class Rapor2
 
 
             Dim toplamBorç1, toplamAlacak1 As Double
-            ' These read back the N2 text, so the net uses the values after they passed through
-            ' Single.
+            ' These read back the N2 text, so the net uses the values as they are shown.
             toplamBorç1 = ToplamBorç.Text
             toplamAlacak1 = ToplamAlacak.Text
 
@@ -100,6 +99,8 @@ Public Class Rapor2
         If rowsayısı = 0 Or rowsayısı <= 0 Then
 
             Rapor2FisEkle.FişNo.Text = "00001"
+            Rapor2FisEkle.CariKodu.Text = CariKodu.Text
+            Rapor2FisEkle.İsim1.Text = Cariİsmi.Text
 
             Rapor2FisEkle.ShowDialog()
 
@@ -121,23 +122,23 @@ Public Class Rapor2
     End Sub
 
     ''' <summary>
-    ''' Assigning the same text again does not raise TextChanged, so this reformat runs once. CSng
+    ''' Assigning the same text again does not raise TextChanged, so this reformat runs once. CDec
     ''' throws on empty or non-numeric text, so every value written to these boxes must parse.
     ''' </summary>
     Private Sub ToplamBorç_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToplamBorç.TextChanged
-        ToplamBorç.Text = CSng(ToplamBorç.Text).ToString("N2")
+        ToplamBorç.Text = CDec(ToplamBorç.Text).ToString("N2")
     End Sub
 
     Private Sub ToplamAlacak_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToplamAlacak.TextChanged
-        ToplamAlacak.Text = CSng(ToplamAlacak.Text).ToString("N2")
+        ToplamAlacak.Text = CDec(ToplamAlacak.Text).ToString("N2")
     End Sub
 
     Private Sub GenelBorç_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles GenelBorç.TextChanged
-        GenelBorç.Text = CSng(GenelBorç.Text).ToString("N2")
+        GenelBorç.Text = CDec(GenelBorç.Text).ToString("N2")
     End Sub
 
     Private Sub GenelAlacak_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles GenelAlacak.TextChanged
-        GenelAlacak.Text = CSng(GenelAlacak.Text).ToString("N2")
+        GenelAlacak.Text = CDec(GenelAlacak.Text).ToString("N2")
     End Sub
 
     Private Sub YAZDIR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles YAZDIR.Click
@@ -150,11 +151,14 @@ Public Class Rapor2
 
     Private Sub Tarih1_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Tarih1.Leave
 
+        Dim tarih As Date
+        If Not Date.TryParse(Tarih1.Text, tarih) Then Exit Sub
+
         Dim baglanti As OleDbConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
 
         Dim myAdapter As OleDbDataAdapter = New OleDbDataAdapter("select (Tarih),(Açıklama),(Borç),(Alacak) from FIS_CARI where CariKodu =? and Tarih =>? ", baglanti)
         myAdapter.SelectCommand.Parameters.AddWithValue("@CariKodu", CariKodu.Text)
-        myAdapter.SelectCommand.Parameters.AddWithValue("@Tarih", Tarih1.Text)
+        myAdapter.SelectCommand.Parameters.AddWithValue("@Tarih", tarih)
 
         baglanti.Open()
         Dim myDataTable As DataTable = New DataTable
@@ -165,7 +169,7 @@ Public Class Rapor2
 
         ' Only the grid is filtered by date. These totals still cover all of the customer's
         ' entries.
-        Dim myAdapter3 As OleDbDataAdapter = New OleDbDataAdapter("SELECT FIS_CARI.CariKodu, FIS_CARI.İsim1, Sum(FIS_CARI.Borç) AS ToplaBorç, Sum(FIS_CARI.Alacak) AS ToplaAlacak FROM(FIS_CARI)GROUP BY FIS_CARI.CariKodu, FIS_CARI.İsim1 HAVING (((FIS_CARI.CariKodu)=?));", baglanti)
+        Dim myAdapter3 As OleDbDataAdapter = New OleDbDataAdapter("SELECT FIS_CARI.CariKodu, Max(FIS_CARI.İsim1) AS İsim, Sum(FIS_CARI.Borç) AS ToplaBorç, Sum(FIS_CARI.Alacak) AS ToplaAlacak FROM(FIS_CARI)GROUP BY FIS_CARI.CariKodu HAVING (((FIS_CARI.CariKodu)=?));", baglanti)
         myAdapter3.SelectCommand.Parameters.AddWithValue("@CariKodu", CariKodu.Text)
 
 
