@@ -102,6 +102,7 @@ Public Class Rapor4
         Dim EXCELCALISMAKITABI As Object, EXCELCALISMASAYFASI As Object, SORGU As Object
 
         EXCELAc = CreateObject("Excel.Application")
+        Try
         EXCELCALISMAKITABI = EXCELAc.Workbooks.Add
         With EXCELCALISMAKITABI
             EXCELCALISMASAYFASI = .Worksheets(1)
@@ -143,13 +144,18 @@ Public Class Rapor4
             ' Excel process started below.
             EXCELAc.Quit()
         End With
+        Catch
+            ExcelKapat(EXCELAc, EXCELCALISMAKITABI)
+            Throw
+        End Try
         'AÇMA AŞAMASI
-        Process.Start("excel.exe", My.Application.Info.DirectoryPath.ToString + "\RAPOR\MUHASEBECI.XLS")
+        Process.Start("excel.exe", """" + My.Application.Info.DirectoryPath.ToString + "\RAPOR\MUHASEBECI.XLS" + """")
 
         Dim EXCELAc1 As Object
         Dim EXCELCALISMAKITABI1 As Object, EXCELCALISMASAYFASI1 As Object, SORGU1 As Object
 
         EXCELAc1 = CreateObject("Excel.Application")
+        Try
         EXCELCALISMAKITABI1 = EXCELAc1.Workbooks.Add
         With EXCELCALISMAKITABI1
             EXCELCALISMASAYFASI1 = .Worksheets(1)
@@ -189,10 +195,14 @@ EXCELCALISMASAYFASI1.Range("A1"),
             .SaveAs(My.Application.Info.DirectoryPath.ToString + "\RAPOR\MUHASEBECI_TEVK.XLS")
             EXCELAc1.Quit()
         End With
+        Catch
+            ExcelKapat(EXCELAc1, EXCELCALISMAKITABI1)
+            Throw
+        End Try
 
         'AÇMA AŞAMASI
 
-        Process.Start("excel.exe", My.Application.Info.DirectoryPath.ToString + "\RAPOR\MUHASEBECI_TEVK.XLS")
+        Process.Start("excel.exe", """" + My.Application.Info.DirectoryPath.ToString + "\RAPOR\MUHASEBECI_TEVK.XLS" + """")
 
     End Sub
     ''' <summary>
@@ -248,6 +258,7 @@ EXCELCALISMASAYFASI1.Range("A1"),
         Dim EXCELCALISMAKITABI3 As Object, EXCELCALISMASAYFASI3 As Object, SORGU3 As Object
 
         EXCELAc3 = CreateObject("Excel.Application")
+        Try
         EXCELCALISMAKITABI3 = EXCELAc3.Workbooks.Add
         With EXCELCALISMAKITABI3
             EXCELCALISMASAYFASI3 = .Worksheets(1)
@@ -276,11 +287,16 @@ EXCELCALISMASAYFASI3.Range("A1"),
             EXCELAc3.Quit()
 
         End With
+        Catch
+            ExcelKapat(EXCELAc3, EXCELCALISMAKITABI3)
+            Throw
+        End Try
 
         Dim EXCELAc4 As Object
         Dim EXCELCALISMAKITABI4 As Object, EXCELCALISMASAYFASI4 As Object, SORGU4 As Object
 
         EXCELAc4 = CreateObject("Excel.Application")
+        Try
         EXCELCALISMAKITABI4 = EXCELAc4.Workbooks.Add
         With EXCELCALISMAKITABI4
             EXCELCALISMASAYFASI4 = .Worksheets(1)
@@ -302,11 +318,16 @@ EXCELCALISMASAYFASI4.Range("A1"),
             .SaveAs(My.Application.Info.DirectoryPath.ToString + "\RAPOR\MUHASEBECI_KKARTI.XLS")
             EXCELAc4.Quit()
         End With
+        Catch
+            ExcelKapat(EXCELAc4, EXCELCALISMAKITABI4)
+            Throw
+        End Try
 
         Dim EXCELAc5 As Object
         Dim EXCELCALISMAKITABI5 As Object, EXCELCALISMASAYFASI5 As Object, SORGU5 As Object
 
         EXCELAc5 = CreateObject("Excel.Application")
+        Try
         EXCELCALISMAKITABI5 = EXCELAc5.Workbooks.Add
         With EXCELCALISMAKITABI5
             EXCELCALISMASAYFASI5 = .Worksheets(1)
@@ -328,6 +349,10 @@ EXCELCALISMASAYFASI5.Range("A1"),
             .SaveAs(My.Application.Info.DirectoryPath.ToString + "\RAPOR\MUHASEBECI_CARI.XLS")
             EXCELAc5.Quit()
         End With
+        Catch
+            ExcelKapat(EXCELAc5, EXCELCALISMAKITABI5)
+            Throw
+        End Try
         ' The message appears only after all three workbooks have been saved and their Excel
         ' instances quit.
         MsgBox("Dosyalar " + My.Application.Info.DirectoryPath.ToString + "\RAPOR\ klasörüne oluşturuldu.")
@@ -390,6 +415,7 @@ EXCELCALISMASAYFASI5.Range("A1"),
         Dim EXCELAc As Object
         Dim EXCELCALISMAKITABI As Object, EXCELCALISMASAYFASI As Object, SORGU As Object
         EXCELAc = CreateObject("Excel.Application")
+        Try
         EXCELCALISMAKITABI = EXCELAc.Workbooks.Add
         With EXCELCALISMAKITABI
             EXCELCALISMASAYFASI = .Worksheets(1)
@@ -423,7 +449,18 @@ EXCELCALISMASAYFASI5.Range("A1"),
             ' instance no longer holds the file.
             EXCELAc.Quit()
         End With
+        Catch
+            ExcelKapat(EXCELAc, EXCELCALISMAKITABI)
+            Throw
+        End Try
         'AÇMA AŞAMASI
-        Process.Start("excel.exe", My.Application.Info.DirectoryPath.ToString + "\RAPOR\MUHASEBECI.XLS")
+        Process.Start("excel.exe", """" + My.Application.Info.DirectoryPath.ToString + "\RAPOR\MUHASEBECI.XLS" + """")
+    End Sub
+
+    ' Discards the unsaved workbook, quits the hidden Excel instance and releases it.
+    Private Sub ExcelKapat(ByVal uygulama As Object, ByVal kitap As Object)
+        If kitap IsNot Nothing Then kitap.Close(False)
+        uygulama.Quit()
+        If System.Runtime.InteropServices.Marshal.IsComObject(uygulama) Then System.Runtime.InteropServices.Marshal.FinalReleaseComObject(uygulama)
     End Sub
 End Class
