@@ -173,7 +173,7 @@ Public Class Rapor5
                 ' only before an entry is drawn, so an entry and all its stock lines stay on one
                 ' page, and a page can hold more than 60 lines. For example, 55 lines followed by
                 ' an entry with 10 stock lines leaves 66 lines on page 1. Page 2 then breaks after
-                ' 121 lines in all, so it holds about 55. Only pages 1 to 15 have a break branch.
+                ' 121 lines in all, so it holds about 55. Pages from 15 on share the last break branch.
                 If CariSıraNo = 1 And Fhsayisi > 60 Then
                     e.Graphics.DrawString("-----------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
@@ -415,7 +415,7 @@ Public Class Rapor5
                     istenensatir += 1
                     e.HasMorePages = True
                     Exit Sub
-                ElseIf CariSıraNo = 15 And Fhsayisi > 900 Then
+                ElseIf CariSıraNo >= 15 And Fhsayisi > 60 * CariSıraNo Then
                     e.Graphics.DrawString("-----------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
@@ -713,9 +713,13 @@ Public Class Rapor5
                 istenensatir = 1
                 Exit Sub
             End If
-            CariSıraNo += 1
-            istenensatir += 1
+            CariSıraNo = 1
+            istenensatir = 1
             e.HasMorePages = False
+            FhrktoplamSıraNo = 1
+            FhSırtoplam = 0
+            gidecekmiktar = 0
+            Fhsayisi = 0
         End If
 
     End Sub
