@@ -69,8 +69,11 @@ Partial Public Class Sayım
             Komut.Parameters.AddWithValue("?", HHSatırno.Text)
             Komut.Parameters.AddWithValue("?", BBelgeNo.Text)
         End If
-        Komut.ExecuteNonQuery()
-        conn.Close()
+        Try
+            Komut.ExecuteNonQuery()
+        Finally
+            conn.Close()
+        End Try
         'GÜNCELLEME--------------------------------------------------
 
         Dim connB As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
@@ -323,7 +326,7 @@ Partial Public Class Sayım
             KDVORAN = (KDVORAN / 100) + 1
             KDVSİZ = (KDVİLE / KDVORAN)
             HFiyat.Text = KDVSİZ
-            HFiyat.Text = CSng(HFiyat.Text).ToString("N2")
+            HFiyat.Text = CDbl(HFiyat.Text).ToString("N2")
             HFiyat.SelectAll()
         End If
     End Sub
@@ -340,8 +343,8 @@ Partial Public Class Sayım
         ' Amount is price times quantity, for example 2,5 * 4 = 10. Price is shown with four
         ' decimals and amount with two.
         HTutar.Text = HFiyat.Text * HMiktar.Text
-        HFiyat.Text = CSng(HFiyat.Text).ToString("N4")
-        HTutar.Text = CSng(HTutar.Text).ToString("N2")
+        HFiyat.Text = CDbl(HFiyat.Text).ToString("N4")
+        HTutar.Text = CDbl(HTutar.Text).ToString("N2")
     End Sub
 
     Private Sub HFiyat_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles HFiyat.MouseClick
@@ -373,8 +376,8 @@ Partial Public Class Sayım
         Else
             HTutar.Text = HFiyat.Text * HMiktar.Text
         End If
-        HFiyat.Text = CSng(HFiyat.Text).ToString("N4")
-        HTutar.Text = CSng(HTutar.Text).ToString("N2")
+        HFiyat.Text = CDbl(HFiyat.Text).ToString("N4")
+        HTutar.Text = CDbl(HTutar.Text).ToString("N2")
     End Sub
 
     Private Sub HMiktar_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles HMiktar.MouseClick
@@ -405,7 +408,7 @@ Partial Public Class Sayım
             sdo = (sdo / 100) + 1
             sdk = (sds / sdo)
             HTutar.Text = sdk
-            HTutar.Text = CSng(HTutar.Text).ToString("N2")
+            HTutar.Text = CDbl(HTutar.Text).ToString("N2")
             HTutar.SelectAll()
         End If
 
@@ -420,7 +423,7 @@ Partial Public Class Sayım
         ' If the amount still equals quantity times price at two decimals, the user did not
         ' edit it and nothing is recalculated.
         S = HMiktar.Text * HFiyat.Text
-        S = CSng(S).ToString("N2")
+        S = CDbl(S).ToString("N2")
         If S = HTutar.Text Then Exit Sub
         If HMiktar.Text = "0" Then
         Else
@@ -428,8 +431,8 @@ Partial Public Class Sayım
             ' as 2,5000. A zero quantity keeps the price as it is.
             HFiyat.Text = HTutar.Text / HMiktar.Text
         End If
-        HFiyat.Text = CSng(HFiyat.Text).ToString("N4")
-        HTutar.Text = CSng(HTutar.Text).ToString("N2")
+        HFiyat.Text = CDbl(HFiyat.Text).ToString("N4")
+        HTutar.Text = CDbl(HTutar.Text).ToString("N2")
     End Sub
 
     Private Sub HTutar_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles HTutar.MouseClick
@@ -464,7 +467,7 @@ Partial Public Class Sayım
 
     Private Sub BGün_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles BGün.Leave
         Dim S As Integer
-        S = BGün.Text
+        S = Val(BGün.Text)
         BGün.Text = Format(S, "00")
     End Sub
 
@@ -490,7 +493,7 @@ Partial Public Class Sayım
 
     Private Sub BAy_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles BAy.Leave
         Dim S As Integer
-        S = BAy.Text
+        S = Val(BAy.Text)
         ' Padding runs before the demo check below, so a typed "2" is compared as "02".
         BAy.Text = Format(S, "00")
 
