@@ -15,6 +15,7 @@ Partial Public Class SFisDegistir
 
         Dim s7 As String = "delete * from SFISB where BBelgeNo=?"
 
+        Try
         bgl.Open()
         k.Connection = bgl
         k.CommandText = s7
@@ -34,6 +35,9 @@ Partial Public Class SFisDegistir
 
         f.ExecuteNonQuery()
         bgl.Close()
+        Finally
+            bgl.Close()
+        End Try
 
         SFisListe.Show()
         Me.Close()
@@ -45,8 +49,8 @@ Partial Public Class SFisDegistir
     Private Sub BToplam_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         ' Assigning Text raises TextChanged again. The already formatted value parses back to the
         ' same string, so that second call does not change Text again. Empty or non-numeric text
-        ' makes CSng throw.
-        BToplam.Text = CSng(BToplam.Text).ToString("N2")
+        ' makes CDec throw.
+        BToplam.Text = CDec(BToplam.Text).ToString("N2")
     End Sub
     ''' <summary>
     ''' Spells a digit string as Turkish words with no spaces between parts. Input must be digits
@@ -90,7 +94,7 @@ Partial Public Class SFisDegistir
     Private Sub BKDV_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' Same re-entry rule as BToplam: the formatted value parses back unchanged. Empty or
         ' non-numeric text throws.
-        BKDV.Text = CSng(BKDV.Text).ToString("N2")
+        BKDV.Text = CDec(BKDV.Text).ToString("N2")
     End Sub
     Private Sub Panel3_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs)
 
@@ -99,6 +103,7 @@ Partial Public Class SFisDegistir
         Dim filenum As Short = FreeFile()
         Dim dim1 As String = "D:\nortenix60\DATATS10\A1234567.TXT"
         FileOpen(filenum, dim1, OpenMode.Output)
+        Try
 
         Dim BBelgeNoHS As String
 
@@ -135,9 +140,11 @@ Partial Public Class SFisDegistir
         ' Fixed-width line of 114 characters: "BS", belge no (8), "A", açıklama (50), cari kodu
         ' (15), ünvan (25), "A", ay (2), gün (2), then "99999999".
         PrintLine(filenum, "BS" & BBelgeNoHS & TLBToplamHS & BAçıklamaHS & BCariKoduHS & BÜnvan1HS & "A" & BAyHS & BGünHS & "99999999")
+        Finally
         ' The file is closed before the external program starts, so that program reads the
         ' complete line.
         FileClose(filenum)
+        End Try
         Dim prc As String
         MsgBox("txt hazır")
         prc = "D:\NORTENIX60\dsoftw D:\NORTENIX60\onln05ft 0510111FE000099990000000099999999SA1234567 00000000 ZZZZZZZZ d:\NORTENIX60\DATATS10"
@@ -162,6 +169,7 @@ Partial Public Class SFisDegistir
 
         Dim bgl As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
         bgl.Open()
+        Try
         Dim k As New OleDbCommand("UPDATE SFISB SET [BTipi]=?, [BAçıklama1]=?, [BAçıklama2]=? where BBelgeNo= ?", bgl)
         k.Parameters.AddWithValue("?", BÖdeme.Text)
         k.Parameters.AddWithValue("?", BAçıklama1.Text)
@@ -189,7 +197,9 @@ Partial Public Class SFisDegistir
             Cari(bgl, fno, BCariKodu.Text, BÜnvan1.Text, "Kredi Kartı", BAçıklama.Text & "-Kredi Kartı Tahsilat", "0", BYekün.Text)
             Cari(bgl, fno, "00001", "KREDİ KARTI", "Kredi Kartı", BAçıklama.Text & "-Kredi Kartı Tahsilat", BYekün.Text, "0")
         End If
-        bgl.Close()
+        Finally
+            bgl.Close()
+        End Try
         MsgBox("Kayıt Edildi.")
 
         Me.Close()
@@ -273,6 +283,7 @@ Partial Public Class SFisDegistir
 
         ' The four deletes run without a transaction. If a later one fails, rows already deleted
         ' stay deleted.
+        Try
         bgl.Open()
         k.Connection = bgl
         k.CommandText = s7
@@ -317,6 +328,9 @@ Partial Public Class SFisDegistir
 
         f.ExecuteNonQuery()
         bgl.Close()
+        Finally
+            bgl.Close()
+        End Try
 
         ' Closing disposes the default SFisListe instance, so Show creates a new one.
         SFisListe.Close()
