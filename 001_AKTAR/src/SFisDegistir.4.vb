@@ -66,20 +66,20 @@ Partial Public Class SFisDegistir
         ' or more, and negative amounts, match no branch and leave both parts at "0".
         If s = 0 Then s1 = "0"
         If s < 10 And s > 0 Then s1 = Mid(s, 1, 1)
-        If s < 100 And s > 9 Then s1 = Mid(s, 1, 2)
-        If s < 1000 And s > 99 Then s1 = Mid(s, 1, 3)
+        If s < 100 And s >= 10 Then s1 = Mid(s, 1, 2)
+        If s < 1000 And s >= 100 Then s1 = Mid(s, 1, 3)
         ' The split reads fixed character positions in the N2 text, so it assumes a one-character
         ' group separator after the first one or two digits. For example, 12345.67 formats as
         ' "12.345,67", giving s1 = "12" + "345" and s2 = "67" from position 8.
-        If s < 10000 And s > 999 Then s1 = Mid(s, 1, 1) + Mid(s, 3, 3)
-        If s < 100000 And s > 9999 Then s1 = Mid(s, 1, 2) + Mid(s, 4, 3)
+        If s < 10000 And s >= 1000 Then s1 = Mid(s, 1, 1) + Mid(s, 3, 3)
+        If s < 100000 And s >= 10000 Then s1 = Mid(s, 1, 2) + Mid(s, 4, 3)
         s2 = "0"
         If s = 0 Then s2 = "0"
         If s < 10 And s > 0 Then s2 = Mid(s, 3, 2)
-        If s < 100 And s > 9 Then s2 = Mid(s, 4, 2)
-        If s < 1000 And s > 99 Then s2 = Mid(s, 5, 2)
-        If s < 10000 And s > 999 Then s2 = Mid(s, 7, 2)
-        If s < 100000 And s > 9999 Then s2 = Mid(s, 8, 2)
+        If s < 100 And s >= 10 Then s2 = Mid(s, 4, 2)
+        If s < 1000 And s >= 100 Then s2 = Mid(s, 5, 2)
+        If s < 10000 And s >= 1000 Then s2 = Mid(s, 7, 2)
+        If s < 100000 And s >= 10000 Then s2 = Mid(s, 8, 2)
         yyekün.Text = çevir(s1) + "TL " + çevir(s2) + "Kr"
     End Sub
 
@@ -126,20 +126,22 @@ Partial Public Class SFisDegistir
             Dim telefon As String = Tablo.Rows(0).ItemArray(10).ToString
             Dim yazı As String = "Tahoma"
 
-            e.Graphics.DrawString("GÖNDERİCİ:", New Font(yazı, 14, FontStyle.Regular), New SolidBrush(Color.Black), 350, 230)
-            e.Graphics.DrawString(ünvan, New Font(yazı, 14, FontStyle.Regular), New SolidBrush(Color.Black), 350, 250)
-            e.Graphics.DrawString(ünvan1, New Font(yazı, 14, FontStyle.Regular), New SolidBrush(Color.Black), 350, 270)
-            e.Graphics.DrawString(CariAdı, New Font(yazı, 12, FontStyle.Regular), New SolidBrush(Color.Black), 350, 290)
-            e.Graphics.DrawString(Cariadresı, New Font(yazı, 12, FontStyle.Regular), New SolidBrush(Color.Black), 350, 310)
+            Using f14 As New Font(yazı, 14, FontStyle.Regular), f12 As New Font(yazı, 12, FontStyle.Regular), siyah As New SolidBrush(Color.Black)
+                e.Graphics.DrawString("GÖNDERİCİ:", f14, siyah, 350, 230)
+                e.Graphics.DrawString(ünvan, f14, siyah, 350, 250)
+                e.Graphics.DrawString(ünvan1, f14, siyah, 350, 270)
+                e.Graphics.DrawString(CariAdı, f12, siyah, 350, 290)
+                e.Graphics.DrawString(Cariadresı, f12, siyah, 350, 310)
 
-            e.Graphics.DrawString(ilçe + "/" + il, New Font(yazı, 12, FontStyle.Regular), New SolidBrush(Color.Black), 400, 330)
+                e.Graphics.DrawString(ilçe + "/" + il, f12, siyah, 400, 330)
 
-            e.Graphics.DrawString("ALICI:", New Font(yazı, 14, FontStyle.Regular), New SolidBrush(Color.Black), 820, 410)
-            e.Graphics.DrawString(BÜnvan1.Text, New Font(yazı, 14, FontStyle.Regular), New SolidBrush(Color.Black), 820, 430)
-            e.Graphics.DrawString(Bünvan2.Text, New Font(yazı, 14, FontStyle.Regular), New SolidBrush(Color.Black), 820, 450)
-            e.Graphics.DrawString(BAdres1.Text, New Font(yazı, 12, FontStyle.Regular), New SolidBrush(Color.Black), 820, 470)
-            e.Graphics.DrawString(BAdres2.Text, New Font(yazı, 12, FontStyle.Regular), New SolidBrush(Color.Black), 820, 490)
-            e.Graphics.DrawString(Bİlçe.Text + "/" + Bİl.Text, New Font(yazı, 12, FontStyle.Regular), New SolidBrush(Color.Black), 820, 510)
+                e.Graphics.DrawString("ALICI:", f14, siyah, 820, 410)
+                e.Graphics.DrawString(BÜnvan1.Text, f14, siyah, 820, 430)
+                e.Graphics.DrawString(Bünvan2.Text, f14, siyah, 820, 450)
+                e.Graphics.DrawString(BAdres1.Text, f12, siyah, 820, 470)
+                e.Graphics.DrawString(BAdres2.Text, f12, siyah, 820, 490)
+                e.Graphics.DrawString(Bİlçe.Text + "/" + Bİl.Text, f12, siyah, 820, 510)
+            End Using
         End If
 
 
@@ -155,6 +157,7 @@ Partial Public Class SFisDegistir
 
         ' Grid columns 1–7 and 9 fill the line fields, and column 8 is not read. The add button
         ' then switches to change mode and the delete button appears.
+        If e.RowIndex < 0 Then Exit Sub
         HStokKodu.Text = dg1.Item(1, e.RowIndex).Value
         HStokAdı.Text = dg1.Item(2, e.RowIndex).Value
         HKdvOranı.Text = dg1.Item(3, e.RowIndex).Value
@@ -176,11 +179,12 @@ Partial Public Class SFisDegistir
 
     Private Sub HMiktar_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles HMiktar.KeyPress
 
-        ' Only digits, backspace and the comma get through. Quantities are therefore entered with
+        ' Only digits, backspace and one comma get through. Quantities are therefore entered with
         ' a decimal comma and cannot be negative.
         If Not Char.IsDigit(e.KeyChar) And Not e.KeyChar = ChrW(Keys.Back) And Not e.KeyChar = "," Then
             e.Handled = True
         End If
+        If e.KeyChar = "," And HMiktar.Text.Contains(",") And Not HMiktar.SelectedText.Contains(",") Then e.Handled = True
     End Sub
 
     Private Sub HMiktar_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HMiktar.Leave
@@ -190,8 +194,8 @@ Partial Public Class SFisDegistir
             HTutar.Text = HFiyat.Text * HMiktar.Text
         End If
         ' The price keeps four decimals and the amount keeps two.
-        HFiyat.Text = CType(HFiyat.Text, Single).ToString("N4")
-        HTutar.Text = CType(HTutar.Text, Single).ToString("N2")
+        HFiyat.Text = CType(HFiyat.Text, Decimal).ToString("N4")
+        HTutar.Text = CType(HTutar.Text, Decimal).ToString("N2")
 
     End Sub
 
@@ -219,7 +223,7 @@ Partial Public Class SFisDegistir
             kdv = kdv / 100 + 1
             fiyat = fiyat / kdv
             HFiyat.Text = fiyat
-            HFiyat.Text = CType(HFiyat.Text, Single).ToString("N2")
+            HFiyat.Text = CType(HFiyat.Text, Decimal).ToString("N2")
             HFiyat.SelectAll()
         End If
 
@@ -229,6 +233,7 @@ Partial Public Class SFisDegistir
         If Not Char.IsDigit(e.KeyChar) And Not e.KeyChar = ChrW(Keys.Back) And Not e.KeyChar = "," Then
             e.Handled = True
         End If
+        If e.KeyChar = "," And HFiyat.Text.Contains(",") And Not HFiyat.SelectedText.Contains(",") Then e.Handled = True
 
     End Sub
 
@@ -238,8 +243,8 @@ Partial Public Class SFisDegistir
         ' amount.
         If HFiyat.Text = "0" Then Exit Sub
         HTutar.Text = HFiyat.Text * HMiktar.Text
-        HFiyat.Text = CType(HFiyat.Text, Single).ToString("N4")
-        HTutar.Text = CType(HTutar.Text, Single).ToString("N2")
+        HFiyat.Text = CType(HFiyat.Text, Decimal).ToString("N4")
+        HTutar.Text = CType(HTutar.Text, Decimal).ToString("N2")
     End Sub
 
     Private Sub HFiyat_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles HFiyat.MouseClick
@@ -265,7 +270,7 @@ Partial Public Class SFisDegistir
             kdv = kdv / 100 + 1
             fiyat = fiyat / kdv
             HTutar.Text = fiyat
-            HTutar.Text = CType(HTutar.Text, Single).ToString("N2")
+            HTutar.Text = CType(HTutar.Text, Decimal).ToString("N2")
             HTutar.SelectAll()
         End If
 
@@ -276,13 +281,14 @@ Partial Public Class SFisDegistir
         If Not Char.IsDigit(e.KeyChar) And Not e.KeyChar = ChrW(Keys.Back) And Not e.KeyChar = "," Then
             e.Handled = True
         End If
+        If e.KeyChar = "," And HTutar.Text.Contains(",") And Not HTutar.SelectedText.Contains(",") Then e.Handled = True
 
     End Sub
 
     Private Sub HTutar_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HTutar.Leave
 
         Dim yon As String = HMiktar.Text * HFiyat.Text
-        yon = CType(yon, Single).ToString("N2")
+        yon = CType(yon, Decimal).ToString("N2")
         ' If the amount still equals quantity times price rounded to two places, the price is left
         ' alone so rounding does not make it drift. Otherwise the price is back-solved: quantity 3
         ' and amount 10 give 3,3333.
@@ -291,8 +297,8 @@ Partial Public Class SFisDegistir
         Else
             HFiyat.Text = HTutar.Text / HMiktar.Text
         End If
-        HFiyat.Text = CType(HFiyat.Text, Single).ToString("N4")
-        HTutar.Text = CType(HTutar.Text, Single).ToString("N2")
+        HFiyat.Text = CType(HFiyat.Text, Decimal).ToString("N4")
+        HTutar.Text = CType(HTutar.Text, Decimal).ToString("N2")
     End Sub
 
     Private Sub HTutar_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles HTutar.MouseClick
