@@ -263,15 +263,15 @@ Partial Public Class SFisDegistir
         Dim sonDeger2 As Double
 
         ' Each sum is converted to Double through its string form, using the current culture.
-        SBorç = Tablo3.Rows(0).ItemArray(0).ToString
-        SAlacak = Tablo4.Rows(0).ItemArray(0).ToString
+        SBorç = If(IsDBNull(Tablo3.Rows(0).ItemArray(0)), "0", Tablo3.Rows(0).ItemArray(0).ToString)
+        SAlacak = If(IsDBNull(Tablo4.Rows(0).ItemArray(0)), "0", Tablo4.Rows(0).ItemArray(0).ToString)
 
         ' Debit minus credit over all FIS_CARI entries for this customer code gives the current
         ' balance.
         sonDeger2 = SBorç - SAlacak
-        ' The value round-trips through an N2 string so it keeps two decimals. CSng holds about
-        ' seven significant digits, so balances in the millions can no longer carry exact cents.
-        sonDeger2 = CSng(sonDeger2).ToString("N2")
+        ' The value round-trips through an N2 string so it keeps two decimals. The rounding is
+        ' done at Double precision.
+        sonDeger2 = sonDeger2.ToString("N2")
 
         Dim Begin7 As String = "Tahoma"
         ' The string converts to the integer 10, the point size used for all body text.
@@ -498,6 +498,7 @@ Partial Public Class SFisDegistir
 
 
             If SatırNo3 = 1 Then
+                printedGeneralTotal3 = 0
 
                 ' The first page holds at most 20 rows, so Pages ends up as the smaller of the row
                 ' count and 20.
