@@ -198,6 +198,7 @@ Partial Public Class SFisDegistir
                 BVergiDairesi.Text = ""
                 BVergiNumarası.Text = ""
                 BUygulanacakFiyat.Text = ""
+                BVadeGün.Text = ""
                 BCariKodu.Select()
                 Exit Sub
             End If
