@@ -30,24 +30,26 @@ Partial Public Class SFisEkle
             LİRA = "0"
         End If
         ' Lira digits are cut out of the N2 text by position, so this relies on two decimals and
-        ' one separator character. Values of 100000 or more match no branch, and their lira and
-        ' kuruş stay "0".
+        ' one separator character. Values of 100000 or more take the whole part of the number.
         If TUTAR < 10 And TUTAR > 0 Then
             LİRA = Mid(TUTAR, 1, 1)
         End If
-        If TUTAR < 100 And TUTAR > 9 Then
+        If TUTAR < 100 And TUTAR >= 10 Then
             LİRA = Mid(TUTAR, 1, 2)
         End If
-        If TUTAR < 1000 And TUTAR > 99 Then
+        If TUTAR < 1000 And TUTAR >= 100 Then
             LİRA = Mid(TUTAR, 1, 3)
         End If
-        If TUTAR < 10000 And TUTAR > 999 Then
+        If TUTAR < 10000 And TUTAR >= 1000 Then
             ' In the N2 text a thousands separator sits at position 2 or 3, so it is skipped. For
             ' example, "1.234,56" gives "1" and "234", which makes "1234".
             LİRA = Mid(TUTAR, 1, 1) & Mid(TUTAR, 3, 3)
         End If
-        If TUTAR < 100000 And TUTAR > 9999 Then
+        If TUTAR < 100000 And TUTAR >= 10000 Then
             LİRA = Mid(TUTAR, 1, 2) & Mid(TUTAR, 4, 3)
+        End If
+        If TUTAR >= 100000 Then
+            LİRA = Math.Truncate(CDbl(TUTAR)).ToString("0")
         End If
 
         KURUŞ = "0"
@@ -59,17 +61,20 @@ Partial Public Class SFisEkle
             ' gives "25" and "12.345,67" gives "67".
             KURUŞ = Mid(TUTAR, 3, 2)
         End If
-        If TUTAR < 100 And TUTAR > 9 Then
+        If TUTAR < 100 And TUTAR >= 10 Then
             KURUŞ = Mid(TUTAR, 4, 2)
         End If
-        If TUTAR < 1000 And TUTAR > 99 Then
+        If TUTAR < 1000 And TUTAR >= 100 Then
             KURUŞ = Mid(TUTAR, 5, 2)
         End If
-        If TUTAR < 10000 And TUTAR > 999 Then
+        If TUTAR < 10000 And TUTAR >= 1000 Then
             KURUŞ = Mid(TUTAR, 7, 2)
         End If
-        If TUTAR < 100000 And TUTAR > 9999 Then
+        If TUTAR < 100000 And TUTAR >= 10000 Then
             KURUŞ = Mid(TUTAR, 8, 2)
+        End If
+        If TUTAR >= 100000 Then
+            KURUŞ = Mid(TUTAR, Len(TUTAR) - 1, 2)
         End If
         yyekün.Text = çevir(LİRA) & "TL" & çevir(KURUŞ) & "Kr"
     End Sub
@@ -398,7 +403,9 @@ Partial Public Class SFisEkle
                 S_KDV = CDbl(BKDV.Text)
                 S_NETTOPLAM = CDbl(BNetToplam.Text)
 
-                ORAN = (S_KDV / S_NETTOPLAM)
+                ' BKDV here is BYekün - BToplam, and BYekün already holds the line discounts, so
+                ' the rate is the VAT over the total net of the line discounts.
+                ORAN = ((S_KDV + CDbl(KISKTUTAR.Text)) / (CDbl(BToplam.Text) - CDbl(KISKTUTAR.Text)))
                 S_KDV = S_NETTOPLAM * ORAN
                 SMT = S_NETTOPLAM + S_KDV
                 BKDV.Text = S_KDV
