@@ -182,13 +182,13 @@ Partial Public Class SFisEkle
         BnAkEk.Close()
         Dim x, y As Double
         ' The sum goes through a string and then to Double using the current culture. A customer
-        ' with no FIS_CARI rows makes SUM return NULL, and that conversion then fails.
-        y = dst.Rows(0).ItemArray(0).ToString
-        x = dst2.Rows(0).ItemArray(0).ToString
+        ' with no FIS_CARI rows makes SUM return NULL, which is read as 0.
+        y = If(IsDBNull(dst.Rows(0).ItemArray(0)), "0", dst.Rows(0).ItemArray(0).ToString)
+        x = If(IsDBNull(dst2.Rows(0).ItemArray(0)), "0", dst2.Rows(0).ItemArray(0).ToString)
         ' Example: debit 1500 and credit 400 give a balance of 1100.
         Dim cari As Double = y - x
-        ' Rounds the balance to two decimals by way of a Single and a formatted string.
-        cari = CType(cari, Single).ToString("N2")
+        ' Rounds the balance to two decimals by way of a formatted string.
+        cari = CType(cari, Double).ToString("N2")
 
 
         ' Throughout, a y position of 0 in the layout turns that field off. Fields without such a
@@ -407,13 +407,13 @@ Partial Public Class SFisEkle
                 Dim gray As String = DT3.Rows(i - 1).ItemArray(7).ToString
 
                 ' Column 6 is shown with four decimals, or with two when sfrw = 2.
-                black = CType(black, Single).ToString("N4")
+                black = CType(black, Double).ToString("N4")
 
                 If sfrw = 2 Then
-                    black = CType(black, Single).ToString("N2")
+                    black = CType(black, Double).ToString("N2")
                 End If
 
-                gray = CType(gray, Single).ToString("N2")
+                gray = CType(gray, Double).ToString("N2")
 
                 If c1y = 0 Then
                 Else : e.Graphics.DrawString(green, New Font(fontt, CType(fonts, Single), FontStyle.Regular), New SolidBrush(Color.Black), c1x, c1y + satırKayması)
@@ -499,7 +499,7 @@ Partial Public Class SFisEkle
                 ' The carried-forward line sits one step below the last row. After 20 rows that is
                 ' c2y + 300.
                 e.Graphics.DrawString("Nakli Tutar", New Font(fontt, CType(fonts, Single), FontStyle.Regular), New SolidBrush(Color.Black), c2x, c2y + satırKayması)
-                unitvalue = CType(toplam, Single).ToString("N2")
+                unitvalue = CType(toplam, Double).ToString("N2")
                 e.Graphics.DrawString(unitvalue, New Font(fontt, CType(fonts, Single), FontStyle.Regular), New SolidBrush(Color.Black), brx, bry + satırKayması, sagaYasla)
             End If
 
@@ -537,7 +537,7 @@ Partial Public Class SFisEkle
 
             ' The carried-forward total repeats 20 units above the first row position.
             e.Graphics.DrawString("Nakli Tutar", New Font(fontt, CType(fonts, Single), FontStyle.Regular), New SolidBrush(Color.Black), c2x, c2y - 20)
-            unitvalue = CType(toplam, Single).ToString("N2")
+            unitvalue = CType(toplam, Double).ToString("N2")
             e.Graphics.DrawString(unitvalue, New Font(fontt, CType(fonts, Single), FontStyle.Regular), New SolidBrush(Color.Black), brx, bry - 20, sagaYasla)
 
             Dim satırKayması2 As Integer
@@ -555,8 +555,8 @@ Partial Public Class SFisEkle
 
                 ' Page 2 always uses two decimals here and ignores sfrw. It draws the purple,
                 ' black and amount columns without the zero checks used on page 1.
-                black = CType(black, Single).ToString("N2")
-                gray = CType(gray, Single).ToString("N2")
+                black = CType(black, Double).ToString("N2")
+                gray = CType(gray, Double).ToString("N2")
 
                 If c1y = 0 Then
                 Else : e.Graphics.DrawString(green, New Font(fontt, CType(fonts, Single), FontStyle.Regular), New SolidBrush(Color.Black), c1x, c1y + satırKayması2)
