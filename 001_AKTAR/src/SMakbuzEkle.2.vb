@@ -32,6 +32,12 @@ Partial Public Class SMakbuzEkle
             Exit Sub
         End If
 
+        If Not IsNumeric(HTutar.Text) Or Not IsNumeric(HKdvOranı.Text) Then
+            MsgBox("Dikkat.Hareket Satırındaki TUTAR ve KDV oranı sayı olmalıdır.")
+            HTutar.Select()
+            Exit Sub
+        End If
+
         Dim kdvtutar As String
         ' This relies on implicit text-to-number conversion in the current culture. An amount of
         ' 100 at rate 18 gives 100 * 0.18 + 100 = 118, stored as text.
@@ -78,8 +84,7 @@ Partial Public Class SMakbuzEkle
         End If
         'Toplam toplaması
         Dim icsatirtoplam As Double = 0
-        ' Column 7 is summed only when the grid has 1 to 10 rows. At any other count,
-        ' icsatirtoplam keeps its starting value of 0.
+        ' Column 7 is summed for 1 to 10 rows below; larger grids are summed in a loop.
         If satirsayisi = 1 Then icsatirtoplam = dg1.Item(7, 0).Value
         If satirsayisi = 2 Then icsatirtoplam = dg1.Item(7, 0).Value + dg1.Item(7, 1).Value
         If satirsayisi = 3 Then icsatirtoplam = dg1.Item(7, 0).Value + dg1.Item(7, 1).Value + dg1.Item(7, 2).Value
@@ -90,6 +95,11 @@ Partial Public Class SMakbuzEkle
         If satirsayisi = 8 Then icsatirtoplam = dg1.Item(7, 0).Value + dg1.Item(7, 1).Value + dg1.Item(7, 2).Value + dg1.Item(7, 3).Value + dg1.Item(7, 4).Value + dg1.Item(7, 5).Value + dg1.Item(7, 6).Value + dg1.Item(7, 7).Value
         If satirsayisi = 9 Then icsatirtoplam = dg1.Item(7, 0).Value + dg1.Item(7, 1).Value + dg1.Item(7, 2).Value + dg1.Item(7, 3).Value + dg1.Item(7, 4).Value + dg1.Item(7, 5).Value + dg1.Item(7, 6).Value + dg1.Item(7, 7).Value + dg1.Item(7, 8).Value
         If satirsayisi = 10 Then icsatirtoplam = dg1.Item(7, 0).Value + dg1.Item(7, 1).Value + dg1.Item(7, 2).Value + dg1.Item(7, 3).Value + dg1.Item(7, 4).Value + dg1.Item(7, 5).Value + dg1.Item(7, 6).Value + dg1.Item(7, 7).Value + dg1.Item(7, 8).Value + dg1.Item(7, 9).Value
+        If satirsayisi > 10 Then
+            For i As Integer = 0 To CInt(satirsayisi) - 1
+                icsatirtoplam = icsatirtoplam + dg1.Item(7, i).Value
+            Next
+        End If
         BToplam.Text = icsatirtoplam
 
         Dim stopajtoplam As Double
@@ -105,7 +115,7 @@ Partial Public Class SMakbuzEkle
 
         'KDV Toplaması
         Dim kdvtoplam As Double = 0
-        ' Column 8 follows the same 1 to 10 row rule as the subtotal, so both sums always cover
+        ' Column 8 follows the same row rule as the subtotal, so both sums always cover
         ' the same rows.
         If satirsayisi = 1 Then kdvtoplam = dg1.Item(8, 0).Value
         If satirsayisi = 2 Then kdvtoplam = dg1.Item(8, 0).Value + dg1.Item(8, 1).Value
@@ -117,6 +127,11 @@ Partial Public Class SMakbuzEkle
         If satirsayisi = 8 Then kdvtoplam = dg1.Item(8, 0).Value + dg1.Item(8, 1).Value + dg1.Item(8, 2).Value + dg1.Item(8, 3).Value + dg1.Item(8, 4).Value + dg1.Item(8, 5).Value + dg1.Item(8, 6).Value + dg1.Item(8, 7).Value
         If satirsayisi = 9 Then kdvtoplam = dg1.Item(8, 0).Value + dg1.Item(8, 1).Value + dg1.Item(8, 2).Value + dg1.Item(8, 3).Value + dg1.Item(8, 4).Value + dg1.Item(8, 5).Value + dg1.Item(8, 6).Value + dg1.Item(8, 7).Value + dg1.Item(8, 8).Value
         If satirsayisi = 10 Then kdvtoplam = dg1.Item(8, 0).Value + dg1.Item(8, 1).Value + dg1.Item(8, 2).Value + dg1.Item(8, 3).Value + dg1.Item(8, 4).Value + dg1.Item(8, 5).Value + dg1.Item(8, 6).Value + dg1.Item(8, 7).Value + dg1.Item(8, 8).Value + dg1.Item(8, 9).Value
+        If satirsayisi > 10 Then
+            For i As Integer = 0 To CInt(satirsayisi) - 1
+                kdvtoplam = kdvtoplam + dg1.Item(8, i).Value
+            Next
+        End If
         ' VAT is the column 8 sum minus the column 7 subtotal shown in BToplam. For one saved line
         ' of 100 at 18%, the VAT-inclusive amount is 118, so this gives 118 - 100 = 18.
         BKDV.Text = kdvtoplam - BToplam.Text
