@@ -34,9 +34,9 @@ Partial Public Class SMakbuzEkle
                 BTevkifat.Text = Tevkifat
                 BYekün.Text = Toplam + (KDV - Tevkifat)
 
-                ' The raw value is written first, then read back through CSng and shown with two
+                ' The raw value is written first, then read back through CDbl and shown with two
                 ' decimals in the current culture.
-                BTevkifat.Text = CSng(BTevkifat.Text).ToString("N2")
+                BTevkifat.Text = CDbl(BTevkifat.Text).ToString("N2")
 
             End If
 
@@ -66,7 +66,7 @@ Partial Public Class SMakbuzEkle
                 BTevkifat.Text = Tevkifat
                 BYekün.Text = Toplam + (KDV - Tevkifat)
 
-                BTevkifat.Text = CSng(BTevkifat.Text).ToString("N2")
+                BTevkifat.Text = CDbl(BTevkifat.Text).ToString("N2")
 
             End If
 
@@ -95,7 +95,7 @@ Partial Public Class SMakbuzEkle
                 BTevkifat.Text = Tevkifat
                 BYekün.Text = Toplam + (KDV - Tevkifat)
 
-                BTevkifat.Text = CSng(BTevkifat.Text).ToString("N2")
+                BTevkifat.Text = CDbl(BTevkifat.Text).ToString("N2")
 
             End If
 
@@ -127,8 +127,8 @@ Partial Public Class SMakbuzEkle
                 BFarkKdv.Text = Fark
                 BYekün.Text = Toplam + (KDV - Tevkifat)
 
-                BTevkifat.Text = CSng(BTevkifat.Text).ToString("N2")
-                BFarkKdv.Text = CSng(BFarkKdv.Text).ToString("N2")
+                BTevkifat.Text = CDbl(BTevkifat.Text).ToString("N2")
+                BFarkKdv.Text = CDbl(BFarkKdv.Text).ToString("N2")
 
             End If
 
