@@ -17,8 +17,8 @@ Partial Public Class SMakbuzEkle
                 MsgBox("satır boş") : Exit Sub
             End If
             Mbir = 0
-            ' Column 7 holds each line's gross amount. Only row counts 1 to 10 have a case, so
-            ' more than ten rows leaves the gross total at 0.
+            ' Column 7 holds each line's gross amount. Row counts 1 to 10 have a case each, and
+            ' more than ten rows are summed in a loop.
             If Mta = 1 Then Mbir = dg1.Item(7, 0).Value
             If Mta = 2 Then Mbir = dg1.Item(7, 0).Value + dg1.Item(7, 1).Value
             If Mta = 3 Then Mbir = dg1.Item(7, 0).Value + dg1.Item(7, 1).Value + dg1.Item(7, 2).Value
@@ -29,6 +29,11 @@ Partial Public Class SMakbuzEkle
             If Mta = 8 Then Mbir = dg1.Item(7, 0).Value + dg1.Item(7, 1).Value + dg1.Item(7, 2).Value + dg1.Item(7, 3).Value + dg1.Item(7, 4).Value + dg1.Item(7, 5).Value + dg1.Item(7, 6).Value + dg1.Item(7, 7).Value
             If Mta = 9 Then Mbir = dg1.Item(7, 0).Value + dg1.Item(7, 1).Value + dg1.Item(7, 2).Value + dg1.Item(7, 3).Value + dg1.Item(7, 4).Value + dg1.Item(7, 5).Value + dg1.Item(7, 6).Value + dg1.Item(7, 7).Value + dg1.Item(7, 8).Value
             If Mta = 10 Then Mbir = dg1.Item(7, 0).Value + dg1.Item(7, 1).Value + dg1.Item(7, 2).Value + dg1.Item(7, 3).Value + dg1.Item(7, 4).Value + dg1.Item(7, 5).Value + dg1.Item(7, 6).Value + dg1.Item(7, 7).Value + dg1.Item(7, 8).Value + dg1.Item(7, 9).Value
+            If Mta > 10 Then
+                For i As Integer = 0 To CInt(Mta) - 1
+                    Mbir += dg1.Item(7, i).Value
+                Next
+            End If
             BToplam.Text = Mbir
             ' With the option checked the withholding is zero, so the net amount equals the gross.
             Mtüt = 0
@@ -48,6 +53,11 @@ Partial Public Class SMakbuzEkle
             If Mta = 8 Then Mbir = dg1.Item(8, 0).Value + dg1.Item(8, 1).Value + dg1.Item(8, 2).Value + dg1.Item(8, 3).Value + dg1.Item(8, 4).Value + dg1.Item(8, 5).Value + dg1.Item(8, 6).Value + dg1.Item(8, 7).Value
             If Mta = 9 Then Mbir = dg1.Item(8, 0).Value + dg1.Item(8, 1).Value + dg1.Item(8, 2).Value + dg1.Item(8, 3).Value + dg1.Item(8, 4).Value + dg1.Item(8, 5).Value + dg1.Item(8, 6).Value + dg1.Item(8, 7).Value + dg1.Item(8, 8).Value
             If Mta = 10 Then Mbir = dg1.Item(8, 0).Value + dg1.Item(8, 1).Value + dg1.Item(8, 2).Value + dg1.Item(8, 3).Value + dg1.Item(8, 4).Value + dg1.Item(8, 5).Value + dg1.Item(8, 6).Value + dg1.Item(8, 7).Value + dg1.Item(8, 8).Value + dg1.Item(8, 9).Value
+            If Mta > 10 Then
+                For i As Integer = 0 To CInt(Mta) - 1
+                    Mbir += dg1.Item(8, i).Value
+                Next
+            End If
             ' VAT is the VAT-inclusive total minus the gross. The text is converted back to a
             ' number at run time, so it must parse under the current culture. For example, 1180 -
             ' 1000 gives 180.
@@ -72,6 +82,11 @@ Partial Public Class SMakbuzEkle
             If Mta = 8 Then Mtop = dg1.Item(7, 0).Value + dg1.Item(7, 1).Value + dg1.Item(7, 2).Value + dg1.Item(7, 3).Value + dg1.Item(7, 4).Value + dg1.Item(7, 5).Value + dg1.Item(7, 6).Value + dg1.Item(7, 7).Value
             If Mta = 9 Then Mtop = dg1.Item(7, 0).Value + dg1.Item(7, 1).Value + dg1.Item(7, 2).Value + dg1.Item(7, 3).Value + dg1.Item(7, 4).Value + dg1.Item(7, 5).Value + dg1.Item(7, 6).Value + dg1.Item(7, 7).Value + dg1.Item(7, 8).Value
             If Mta = 10 Then Mtop = dg1.Item(7, 0).Value + dg1.Item(7, 1).Value + dg1.Item(7, 2).Value + dg1.Item(7, 3).Value + dg1.Item(7, 4).Value + dg1.Item(7, 5).Value + dg1.Item(7, 6).Value + dg1.Item(7, 7).Value + dg1.Item(7, 8).Value + dg1.Item(7, 9).Value
+            If Mta > 10 Then
+                For i As Integer = 0 To CInt(Mta) - 1
+                    Mtop += dg1.Item(7, i).Value
+                Next
+            End If
             BToplam.Text = Mtop
             ' The withholding is 20% of the gross, so 1000 gives 200 and a net amount of 800.
             Msat = Mtop / 100 * 20
@@ -90,6 +105,11 @@ Partial Public Class SMakbuzEkle
             If Mta = 8 Then Mbir = dg1.Item(8, 0).Value + dg1.Item(8, 1).Value + dg1.Item(8, 2).Value + dg1.Item(8, 3).Value + dg1.Item(8, 4).Value + dg1.Item(8, 5).Value + dg1.Item(8, 6).Value + dg1.Item(8, 7).Value
             If Mta = 9 Then Mbir = dg1.Item(8, 0).Value + dg1.Item(8, 1).Value + dg1.Item(8, 2).Value + dg1.Item(8, 3).Value + dg1.Item(8, 4).Value + dg1.Item(8, 5).Value + dg1.Item(8, 6).Value + dg1.Item(8, 7).Value + dg1.Item(8, 8).Value
             If Mta = 10 Then Mbir = dg1.Item(8, 0).Value + dg1.Item(8, 1).Value + dg1.Item(8, 2).Value + dg1.Item(8, 3).Value + dg1.Item(8, 4).Value + dg1.Item(8, 5).Value + dg1.Item(8, 6).Value + dg1.Item(8, 7).Value + dg1.Item(8, 8).Value + dg1.Item(8, 9).Value
+            If Mta > 10 Then
+                For i As Integer = 0 To CInt(Mta) - 1
+                    Mbir += dg1.Item(8, i).Value
+                Next
+            End If
             BKDV.Text = Mbir - BToplam.Text
             BYekün.Text = Mara + BKDV.Text
 
