@@ -20,6 +20,15 @@ Public Class SSiparisTeslim
             Dim komut As New OleDb.OleDbCommand
             baglanti3.Open()
             komut.Connection = baglanti3
+            komut.CommandText = "insert into SSIPARISB ([BTipi], [BAçıklama], [BCariKodu], [BÜnvan], [BTarih], [BToplam], [BKDV], [BYekün], [BAçıklama1], [BAçıklama2], [BBelgeNo]) VALUES (?, ?, ?, ?, ?, '0,00', '0', '0,00', ?, ?, ?)"
+            komut.Parameters.AddWithValue("BTipi", BTipi.Text)
+            komut.Parameters.AddWithValue("BAçıklama", BAçıklama.Text)
+            komut.Parameters.AddWithValue("BCariKodu", BCariKodu.Text)
+            komut.Parameters.AddWithValue("BÜnvan", BÜnvan1.Text)
+            komut.Parameters.AddWithValue("BTarih", BTarih.Text)
+            komut.Parameters.AddWithValue("BAçıklama1", BAçıklama1.Text)
+            komut.Parameters.AddWithValue("BAçıklama2", BAçıklama2.Text)
+            komut.Parameters.AddWithValue("BBelgeNo", BBelgeNo.Text)
             komut.ExecuteNonQuery()
             baglanti3.Close()
 
@@ -224,8 +233,11 @@ Public Class SSiparisTeslim
                 komut.Parameters.AddWithValue("BAçıklama2", BAçıklama2.Text)
                 komut.Parameters.AddWithValue("BBelgeNo", BBelgeNo.Text)
                 MsgBox(komut.CommandText)
-                komut.ExecuteNonQuery()
-                baglanti.Close()
+                Try
+                    komut.ExecuteNonQuery()
+                Finally
+                    baglanti.Close()
+                End Try
 
 
                 ''  LOG kaydı oluşturuyor
@@ -249,14 +261,16 @@ Public Class SSiparisTeslim
                         komut_log_kayit.CommandText = "insert into SSIPARISB_LOG ( [BBelgeNo], [BSiparisTarihi], [BOnayTarihi]) VALUES (?,'" & Today & "', '" & Today & "' )"
                     End If
                     If BTipi.Text = "Hazır" Then
-                        komut_log_kayit.CommandText = "insert into SSIPARISB_LOG ( [BBelgeNo], [BHazırlanmaTarihi] VALUES (?,'" & Today & "')"
+                        komut_log_kayit.CommandText = "insert into SSIPARISB_LOG ( [BBelgeNo], [BHazırlanmaTarihi]) VALUES (?,'" & Today & "')"
                     End If
                     If BTipi.Text = "Teslim Edildi" Then
-                        komut_log_kayit.CommandText = "insert into SSIPARISB_LOG ( [BBelgeNo], [BTeslimTarihi] VALUES (?,'" & Today & "')"
+                        komut_log_kayit.CommandText = "insert into SSIPARISB_LOG ( [BBelgeNo], [BTeslimTarihi]) VALUES (?,'" & Today & "')"
                     End If
-                    komut_log_kayit.CommandText = "insert into SSIPARISB_LOG ( [BBelgeNo], [BSiparisTarihi], [BOnayTarihi]) VALUES (?,'today', 'aaa' )"
-                    komut_log_kayit.ExecuteNonQuery()
-                    baglanti.Close()
+                    Try
+                        komut_log_kayit.ExecuteNonQuery()
+                    Finally
+                        baglanti.Close()
+                    End Try
                     ' Closing the default instance and calling Show again creates a new
                     ' SSiparisListe instance, so its Load runs again.
                     SSiparisListe.Close() : SSiparisListe.Show() : Me.Close()
@@ -281,8 +295,11 @@ Public Class SSiparisTeslim
                     If BTipi.Text = "Teslim Edildi" Then
                         baglanti_log_kayit11.CommandText = "update SSIPARISB_LOG set [BTeslimTarihi]='" & Today & "' where  [BBelgeNo]=?"
                     End If
-                    baglanti_log_kayit11.ExecuteNonQuery()
-                    baglanti.Close()
+                    Try
+                        baglanti_log_kayit11.ExecuteNonQuery()
+                    Finally
+                        baglanti.Close()
+                    End Try
                     SSiparisListe.Close() : SSiparisListe.Show() : Me.Close()
                 End If
             End If
@@ -384,37 +401,39 @@ Public Class SSiparisTeslim
     ''' inch.
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
-        e.Graphics.DrawString("******** SIPARIS BASKI ÖNİZLEME ********", New System.Drawing.Font("Tahoma", 12, FontStyle.Regular), New SolidBrush(Color.Red), 225, 20)
-
         ''Cari Bilgileri
         Dim yazıTipi As String = "Tahoma"
         ' CInt("10") gives a font size of 10 points.
         Dim boyut As Integer = CInt("10")
 
-        e.Graphics.DrawString("Cari Bilgileri :", New Font(yazıTipi, boyut, FontStyle.Regular), New SolidBrush(Color.Red), 50, 100)
-        e.Graphics.DrawString(BCariKodu.Text, New Font(yazıTipi, boyut, FontStyle.Regular), New SolidBrush(Color.Black), 50, 120)
-        e.Graphics.DrawString(BÜnvan1.Text, New Font(yazıTipi, boyut, FontStyle.Regular), New SolidBrush(Color.Black), 50, 140)
-        e.Graphics.DrawString(Bünvan2.Text, New Font(yazıTipi, boyut, FontStyle.Regular), New SolidBrush(Color.Black), 50, 160)
-        e.Graphics.DrawString(BAdres1.Text, New Font(yazıTipi, boyut, FontStyle.Regular), New SolidBrush(Color.Black), 50, 180)
-        e.Graphics.DrawString(BAdres2.Text, New Font(yazıTipi, boyut, FontStyle.Regular), New SolidBrush(Color.Black), 50, 200)
-        e.Graphics.DrawString(Bİlçe.Text, New Font(yazıTipi, boyut, FontStyle.Regular), New SolidBrush(Color.Black), 50, 220)
-        e.Graphics.DrawString(Bİl.Text, New Font(yazıTipi, boyut, FontStyle.Regular), New SolidBrush(Color.Black), 50, 240)
+        Using yazı As New Font(yazıTipi, boyut, FontStyle.Regular), kırmızı As New SolidBrush(Color.Red), siyah As New SolidBrush(Color.Black), başlık As New Font("Tahoma", 12, FontStyle.Regular)
+            e.Graphics.DrawString("******** SIPARIS BASKI ÖNİZLEME ********", başlık, kırmızı, 225, 20)
 
-        e.Graphics.DrawString("Vergi Bilgileri :", New Font(yazıTipi, boyut, FontStyle.Regular), New SolidBrush(Color.Red), 50, 300)
-        e.Graphics.DrawString(BVergiDairesi.Text, New Font(yazıTipi, boyut, FontStyle.Regular), New SolidBrush(Color.Black), 50, 320)
-        e.Graphics.DrawString(BVergiNumarası.Text, New Font(yazıTipi, boyut, FontStyle.Regular), New SolidBrush(Color.Black), 50, 340)
-        e.Graphics.DrawString("TC KİMLİK NO", New Font(yazıTipi, boyut, FontStyle.Regular), New SolidBrush(Color.Black), 50, 360)
+            e.Graphics.DrawString("Cari Bilgileri :", yazı, kırmızı, 50, 100)
+            e.Graphics.DrawString(BCariKodu.Text, yazı, siyah, 50, 120)
+            e.Graphics.DrawString(BÜnvan1.Text, yazı, siyah, 50, 140)
+            e.Graphics.DrawString(Bünvan2.Text, yazı, siyah, 50, 160)
+            e.Graphics.DrawString(BAdres1.Text, yazı, siyah, 50, 180)
+            e.Graphics.DrawString(BAdres2.Text, yazı, siyah, 50, 200)
+            e.Graphics.DrawString(Bİlçe.Text, yazı, siyah, 50, 220)
+            e.Graphics.DrawString(Bİl.Text, yazı, siyah, 50, 240)
 
-        ''Belge Bilgileri
-        e.Graphics.DrawString("Belge Bilgileri :", New Font(yazıTipi, boyut, FontStyle.Regular), New SolidBrush(Color.Red), 550, 100)
-        e.Graphics.DrawString(BBelgeNo.Text, New Font(yazıTipi, boyut, FontStyle.Regular), New SolidBrush(Color.Black), 550, 120)
-        e.Graphics.DrawString(BTarih.Text, New Font(yazıTipi, boyut, FontStyle.Regular), New SolidBrush(Color.Black), 550, 140)
+            e.Graphics.DrawString("Vergi Bilgileri :", yazı, kırmızı, 50, 300)
+            e.Graphics.DrawString(BVergiDairesi.Text, yazı, siyah, 50, 320)
+            e.Graphics.DrawString(BVergiNumarası.Text, yazı, siyah, 50, 340)
+            e.Graphics.DrawString("TC KİMLİK NO", yazı, siyah, 50, 360)
 
-        ''Hareket Bilgileri
-        e.Graphics.DrawString("Hareket Bilgileri :", New Font(yazıTipi, boyut, FontStyle.Regular), New SolidBrush(Color.Red), 50, 400)
-        e.Graphics.DrawString(HStokKodu.Text, New Font(yazıTipi, boyut, FontStyle.Regular), New SolidBrush(Color.Black), 50, 420)
-        e.Graphics.DrawString(HStokAdı.Text, New Font(yazıTipi, boyut, FontStyle.Regular), New SolidBrush(Color.Black), 180, 420)
-        e.Graphics.DrawString(HMiktar.Text, New Font(yazıTipi, boyut, FontStyle.Regular), New SolidBrush(Color.Black), 430, 420)
+            ''Belge Bilgileri
+            e.Graphics.DrawString("Belge Bilgileri :", yazı, kırmızı, 550, 100)
+            e.Graphics.DrawString(BBelgeNo.Text, yazı, siyah, 550, 120)
+            e.Graphics.DrawString(BTarih.Text, yazı, siyah, 550, 140)
+
+            ''Hareket Bilgileri
+            e.Graphics.DrawString("Hareket Bilgileri :", yazı, kırmızı, 50, 400)
+            e.Graphics.DrawString(HStokKodu.Text, yazı, siyah, 50, 420)
+            e.Graphics.DrawString(HStokAdı.Text, yazı, siyah, 180, 420)
+            e.Graphics.DrawString(HMiktar.Text, yazı, siyah, 430, 420)
+        End Using
     End Sub
     Private Sub BTipi_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BTipi.KeyDown
         If e.KeyValue = 13 Then
