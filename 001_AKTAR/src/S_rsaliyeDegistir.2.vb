@@ -28,6 +28,7 @@ Partial Public Class SİrsaliyeDegistir
         ' The relative path resolves against the process working directory.
         Baglanti = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
         SQLSBD = New OleDbCommand
+        Try
         Baglanti.Open()
         SQLSBD.Connection = Baglanti
         SQLSBD.CommandText = "delete * from SIRSALIYEB where BBelgeNo=?"
@@ -53,6 +54,9 @@ Partial Public Class SİrsaliyeDegistir
         SQLSD.Parameters.AddWithValue("?", BBelgeNo.Text)
         SQLSD.ExecuteNonQuery()
         Baglanti.Close()
+        Finally
+            Baglanti.Dispose()
+        End Try
 
         SİrsaliyeListe.Close()
         SİrsaliyeListe.Show()
