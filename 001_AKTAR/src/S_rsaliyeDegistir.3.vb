@@ -146,7 +146,7 @@ Partial Public Class SİrsaliyeDegistir
         Dim k, l As Integer
         Dim carikodu, adet, açıklama, aciklama, bolum, ücret, turu As String
         Dim carikodub, adetb, açıklamab, aciklamab, bolumb, ücretb, turub As String
-        Dim sayi As Single
+        Dim sayi As Double
 
         ' A Y of 0 in the layout means this form has no place for the field, so it is not drawn.
         ' Fields drawn without this check must always have a position.
@@ -314,11 +314,11 @@ Partial Public Class SİrsaliyeDegistir
                 ücret = tablo.Rows(k - 1).ItemArray(6).ToString
                 turu = tablo.Rows(k - 1).ItemArray(7).ToString
 
-                ' CSng on the cell text uses the current culture. An empty or non-numeric price or
+                ' CDbl on the cell text uses the current culture. An empty or non-numeric price or
                 ' amount throws and stops printing.
-                sayi = CSng(ücret)
+                sayi = CDbl(ücret)
                 ücret = sayi.ToString("N4")
-                sayi = CSng(turu)
+                sayi = CDbl(turu)
                 turu = sayi.ToString("N2")
 
                 If sutun1Y = 0 Then
@@ -403,7 +403,7 @@ Partial Public Class SİrsaliyeDegistir
                 ' Drawn in the row just below the last printed line. After 20 rows s3 is 400, so
                 ' this text lands at sutun2Y + 400.
                 e.Graphics.DrawString("Nakli Tutar", New Font(yazitipi, yazitipib, FontStyle.Regular), New SolidBrush(Color.Black), sutun2X, sutun2Y + s3)
-                sayi = CSng(ama)
+                sayi = ama
                 değer = sayi.ToString("N2")
                 e.Graphics.DrawString(değer, New Font(yazitipi, yazitipib, FontStyle.Regular), New SolidBrush(Color.Black), sutun5X, sutun5Y + s3, sf)
             End If
@@ -442,7 +442,7 @@ Partial Public Class SİrsaliyeDegistir
                     ' The carried-forward amount goes one row above the first line position, at Y
                     ' - 20, so row 21 can start at the layout's first row.
                     e.Graphics.DrawString("Nakli Tutar", New Font(yazitipi, yazitipib, FontStyle.Regular), New SolidBrush(Color.Black), sutun2X, sutun2Y - 20)
-                    sayi = CSng(ama)
+                    sayi = ama
                     değer = sayi.ToString("N2")
                     e.Graphics.DrawString(değer, New Font(yazitipi, yazitipib, FontStyle.Regular), New SolidBrush(Color.Black), sutun5X, sutun5Y - 20, sf)
                     ' l counts data rows from 1, so Rows(l - 1) starts at the 21st row. s4 starts
@@ -457,9 +457,9 @@ Partial Public Class SİrsaliyeDegistir
                         ücretb = tablo.Rows(l - 1).ItemArray(6).ToString
                         turub = tablo.Rows(l - 1).ItemArray(7).ToString
 
-                        sayi = CSng(ücretb)
-                        ücretb = sayi.ToString("N2")
-                        sayi = CSng(turub)
+                        sayi = CDbl(ücretb)
+                        ücretb = sayi.ToString("N4")
+                        sayi = CDbl(turub)
                         turub = sayi.ToString("N2")
 
                         If sutun1Y = 0 Then
