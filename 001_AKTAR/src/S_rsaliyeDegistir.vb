@@ -201,6 +201,7 @@ Partial Public Class SİrsaliyeDegistir
                 BVergiDairesi.Text = ""
                 BVergiNumarası.Text = ""
                 BUygulanacakFiyat.Text = ""
+                BVadeGün.Text = ""
 
                 BCariKodu.Select()
 
@@ -346,11 +347,10 @@ Partial Public Class SİrsaliyeDegistir
         Dim DosyaAcK As String
 
         DosyaAcK = "D:\nortenix60\DATATS10\A1234567.TXT"
-        FileOpen(DosyaAcD, DosyaAcK, OpenMode.Output)
 
         BelgeNoBoyu = 8
         ' Every field is padded with spaces to a fixed width. A value longer than its width gives
-        ' Space a negative count, which throws before PrintLine and leaves the file open.
+        ' Space a negative count, which throws before the file is opened.
         AdBelgeNo1 = BBelgeNo.Text + Space(BelgeNoBoyu - Len(BBelgeNo.Text))
         AdTipi = "A"
         AciklamaBoyu = 50
@@ -366,6 +366,7 @@ Partial Public Class SİrsaliyeDegistir
 
         ' Record layout: "BS", number 8, "A", description 50, customer code 15, title 25, "A",
         ' month 2, day 2, then "99999999". The total is 114 characters.
+        FileOpen(DosyaAcD, DosyaAcK, OpenMode.Output)
         PrintLine(DosyaAcD, "BS" + AdBelgeNo1 + AdTipi + AdAciklama1 + AdCariKodu1 + AdUnvan1 + "A" + AdAy1 + AdGun1 + "99999999")
 
         FileClose(DosyaAcD)
