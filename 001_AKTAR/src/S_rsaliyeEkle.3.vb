@@ -101,6 +101,8 @@ Partial Public Class SİrsaliyeEkle
         oleDbCommand1.Parameters.Clear()
         oleDbCommand1.Parameters.AddWithValue("@BelgeNo", BBelgeNo.Text)
         oleDbCommand1.ExecuteNonQuery()
+        oleDbCommand1.CommandText = "delete * from FIS_STOK where BelgeNo=? and BelgeTürü='SIRSALIYE'"
+        oleDbCommand1.ExecuteNonQuery()
         oleDbConnection.Close()
 
         SİrsaliyeListe.Show()
@@ -120,7 +122,7 @@ Partial Public Class SİrsaliyeEkle
             BCariKodu.Select()
         ElseIf BYekün.Text = "" Then
             MsgBox("Dikkat.Yekün sıfır boş olamaz.")
-            BCariKodu.Select()
+            BYekün.Select()
         ElseIf BYekün.Text <> "" Then
 
             Dim BTermin As String
@@ -156,8 +158,8 @@ Partial Public Class SİrsaliyeEkle
             OleDbCommand.Parameters.AddWithValue("@PT", PT.Text)
             OleDbCommand.Parameters.AddWithValue("@S", S.Text)
             OleDbCommand.Parameters.AddWithValue("@ST", ST.Text)
-            MsgBox("İrsaliye kaydedildi.")
             OleDbCommand.ExecuteNonQuery()
+            MsgBox("İrsaliye kaydedildi.")
 
             Baglanti.Close()
 
@@ -283,6 +285,7 @@ Partial Public Class SİrsaliyeEkle
         ' Only the empty string and one to three spaces count as blank.
         If BBelgeNo.Text = "" Or BBelgeNo.Text = " " Or BBelgeNo.Text = "  " Or BBelgeNo.Text = "   " Then
             MsgBox("Belge numarası boş olamaz.")
+            Baglanti.Close()
             BBelgeNo.Select()
         Else
 
@@ -299,6 +302,7 @@ Partial Public Class SİrsaliyeEkle
             If i > 0 Then
                 ' Closing and then showing the list's default instance makes a new list form that
                 ' loads its data again.
+                Baglanti.Close()
                 Me.Close()
                 SİrsaliyeListe.Close()
                 SİrsaliyeListe.Show()
@@ -328,7 +332,7 @@ Partial Public Class SİrsaliyeEkle
             BCariKodu.Select()
         ElseIf BYekün.Text = "" Then
             MsgBox("Dikkat.Yekün sıfır boş olamaz.")
-            BCariKodu.Select()
+            BYekün.Select()
         ElseIf BYekün.Text <> "" Then
 
             Dim BTermin As String
@@ -359,8 +363,8 @@ Partial Public Class SİrsaliyeEkle
             OleDbCommand.Parameters.AddWithValue("@PT", PT.Text)
             OleDbCommand.Parameters.AddWithValue("@S", S.Text)
             OleDbCommand.Parameters.AddWithValue("@ST", ST.Text)
-            MsgBox("İrsaliye kaydedildi.")
             OleDbCommand.ExecuteNonQuery()
+            MsgBox("İrsaliye kaydedildi.")
 
             Baglanti.Close()
 
