@@ -130,7 +130,7 @@ Partial Public Class SİrsaliyeEkle
         Dim kayit_sayisi As Integer
         Dim string_ As Integer
         Dim string2_ As Integer
-        Dim hm As Single
+        Dim hm As Double
 
         ' Comparing an Integer with False tests for zero, so a y of zero in the layout turns the
         ' field off. Only the y is checked. Only fields wrapped like this can be turned off; the
@@ -281,10 +281,10 @@ Partial Public Class SİrsaliyeEkle
                     miktar = sorgu_sonuc1x.Rows(x - 1).ItemArray(5).ToString
                     fiyat = sorgu_sonuc1x.Rows(x - 1).ItemArray(6).ToString
                     tutar = sorgu_sonuc1x.Rows(x - 1).ItemArray(7).ToString
-                    Dim fiyatX As Single = CType(fiyat, Single)
+                    Dim fiyatX As Decimal = CType(fiyat, Decimal)
                     ' Page one shows the unit price with four decimals; page two uses two.
                     fiyat = fiyatX.ToString("N4")
-                    Dim tutarX As Single = CType(tutar, Single)
+                    Dim tutarX As Decimal = CType(tutar, Decimal)
                     tutar = tutarX.ToString("N2")
                     If no_sut_ = False Then
                     Else
@@ -375,21 +375,21 @@ Partial Public Class SİrsaliyeEkle
                     sayfa = 1
                     e.HasMorePages = False
                 Else
-                    If sayfa = 2 Then
-                        If Row_Sayisi >= 40 Then
-                            kayit_sayisi = 40
+                    If sayfa >= 2 Then
+                        If Row_Sayisi >= sayfa * 20 Then
+                            kayit_sayisi = sayfa * 20
                         End If
-                        If Row_Sayisi < 40 Then
+                        If Row_Sayisi < sayfa * 20 Then
                             kayit_sayisi = Row_Sayisi
                         End If
-                        ' The total carried from page one goes one row (20 units) above the first
+                        ' The total carried from the previous page goes one row (20 units) above the first
                         ' line position.
                         e.Graphics.DrawString("Nakli Tutar", New Font(tekst, tekst_boyutu, FontStyle.Regular), New SolidBrush(Color.Black), stokkod_sat_, (stokkod_sut_ - 20))
                         hm = toplam
                         nak_tutar = hm.ToString("N2")
                         e.Graphics.DrawString(nak_tutar, New Font(tekst, tekst_boyutu, FontStyle.Regular), New SolidBrush(Color.Black), tutar_sat_, (tutar_sut_ - 20), sayfabasi)
                         Dim y As Integer
-                        For y = 21 To kayit_sayisi
+                        For y = (sayfa - 1) * 20 + 1 To kayit_sayisi
                             Dim stokad_yazdir As String
                             Dim stokkod_yazdir As String
                             Dim miktar As String
@@ -404,9 +404,9 @@ Partial Public Class SİrsaliyeEkle
                             miktar = sorgu_sonuc1x.Rows(y - 1).ItemArray(5).ToString
                             fiyat = sorgu_sonuc1x.Rows(y - 1).ItemArray(6).ToString
                             tutar = sorgu_sonuc1x.Rows(y - 1).ItemArray(7).ToString
-                            Dim fiyatX As Single = CType(fiyat, Single)
+                            Dim fiyatX As Decimal = CType(fiyat, Decimal)
                             fiyat = fiyatX.ToString("N2")
-                            Dim tutarX As Single = CType(tutar, Single)
+                            Dim tutarX As Decimal = CType(tutar, Decimal)
                             tutar = tutarX.ToString("N2")
                             If no_sut_ = False Then
                             Else
@@ -425,10 +425,21 @@ Partial Public Class SİrsaliyeEkle
                                 e.Graphics.DrawString(stokad_yazdir, New Font(tekst, tekst_boyutu, FontStyle.Regular), New SolidBrush(Color.Black), stokad_sat_, (stokad_sut_ + satirtop2))
                             End If
 
+                            toplam += tutar
+
                             satirtop2 += 20
                             string2_ += y
                         Next
-                        ' On page two the totals are placed in fixed 20-unit steps down from
+                        If Row_Sayisi > kayit_sayisi Then
+                            e.Graphics.DrawString("Nakli Tutar", New Font(tekst, tekst_boyutu, FontStyle.Regular), New SolidBrush(Color.Black), stokkod_sat_, (stokkod_sut_ + satirtop2))
+                            hm = toplam
+                            nak_tutar = hm.ToString("N2")
+                            e.Graphics.DrawString(nak_tutar, New Font(tekst, tekst_boyutu, FontStyle.Regular), New SolidBrush(Color.Black), tutar_sat_, (tutar_sut_ + satirtop2), sayfabasi)
+                            sayfa = sayfa + 1
+                            e.HasMorePages = True
+                            Exit Sub
+                        End If
+                        ' On the last page the totals are placed in fixed 20-unit steps down from
                         ' toplam_sut_, not at each field's own y, and none of them can be turned
                         ' off. KDV and Tevkifat use kdv_sat_ as their right edge.
                         e.Graphics.DrawString(BToplam.Text, New Font(tekst, tekst_boyutu, FontStyle.Regular), New SolidBrush(Color.Black), toplam_sat_, toplam_sut_, sayfabasi)
