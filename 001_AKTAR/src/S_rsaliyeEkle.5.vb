@@ -24,22 +24,24 @@ Partial Public Class SİrsaliyeEkle
         TL = "0"
         If sOkunacak = 0 Then TL = "0"
         If sOkunacak < 10 And sOkunacak > 0 Then TL = Mid(sOkunacak, 1, 1)
-        If sOkunacak < 100 And sOkunacak > 9 Then TL = Mid(sOkunacak, 1, 2)
-        If sOkunacak < 1000 And sOkunacak > 99 Then TL = Mid(sOkunacak, 1, 3)
+        If sOkunacak < 100 And sOkunacak >= 10 Then TL = Mid(sOkunacak, 1, 2)
+        If sOkunacak < 1000 And sOkunacak >= 100 Then TL = Mid(sOkunacak, 1, 3)
         ' The slicing assumes an N2 string with one-character group and decimal separators. For
         ' example, 1234.56 shown as "1.234,56" gives TL = "1" & "234" = "1234", and below gives Kr
-        ' "56". Amounts of 100000 or more match no range and leave TL at "0".
-        If sOkunacak < 10000 And sOkunacak > 999 Then TL = Mid(sOkunacak, 1, 1) & Mid(sOkunacak, 3, 3)
-        If sOkunacak < 100000 And sOkunacak > 9999 Then TL = Mid(sOkunacak, 1, 2) & Mid(sOkunacak, 4, 3)
+        ' "56". Amounts of 100000 or more take the whole-number part directly.
+        If sOkunacak < 10000 And sOkunacak >= 1000 Then TL = Mid(sOkunacak, 1, 1) & Mid(sOkunacak, 3, 3)
+        If sOkunacak < 100000 And sOkunacak >= 10000 Then TL = Mid(sOkunacak, 1, 2) & Mid(sOkunacak, 4, 3)
+        If sOkunacak >= 100000 Then TL = Math.Floor(CDbl(sOkunacak)).ToString("0")
         Kr = "0"
         If sOkunacak = 0 Then Kr = "0"
         ' Kr is always the two digits after the decimal separator, so "5,07" gives Kr "07", which
         ' is spelled as "Yedi".
         If sOkunacak < 10 And sOkunacak > 0 Then Kr = Mid(sOkunacak, 3, 2)
-        If sOkunacak < 100 And sOkunacak > 9 Then Kr = Mid(sOkunacak, 4, 2)
-        If sOkunacak < 1000 And sOkunacak > 99 Then Kr = Mid(sOkunacak, 5, 2)
-        If sOkunacak < 10000 And sOkunacak > 999 Then Kr = Mid(sOkunacak, 7, 2)
-        If sOkunacak < 100000 And sOkunacak > 9999 Then Kr = Mid(sOkunacak, 8, 2)
+        If sOkunacak < 100 And sOkunacak >= 10 Then Kr = Mid(sOkunacak, 4, 2)
+        If sOkunacak < 1000 And sOkunacak >= 100 Then Kr = Mid(sOkunacak, 5, 2)
+        If sOkunacak < 10000 And sOkunacak >= 1000 Then Kr = Mid(sOkunacak, 7, 2)
+        If sOkunacak < 100000 And sOkunacak >= 10000 Then Kr = Mid(sOkunacak, 8, 2)
+        If sOkunacak >= 100000 Then Kr = sOkunacak.Substring(sOkunacak.Length - 2)
         yyekün.Text = (çevir(TL) & "TL" & çevir(Kr) & "Kr")
     End Sub
 
@@ -104,6 +106,7 @@ Partial Public Class SİrsaliyeEkle
     ''' the line number.
     ''' </summary>
     Private Sub dg1_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dg1.CellContentClick
+        If e.RowIndex < 0 Then Exit Sub
 
         Me.HStokKodu.Text = Me.dg1.Item(1, e.RowIndex).Value
         Me.HStokAdı.Text = Me.dg1.Item(2, e.RowIndex).Value
@@ -200,6 +203,7 @@ Partial Public Class SİrsaliyeEkle
     ''' PT receives the amount, and Bİskonto receives PT plus ST.
     ''' </summary>
     Private Sub p_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles P.Leave
+        If P.Text = "" Then P.Text = 0
         If P.Text = 0 Then
             Dim sTutar As Double = 0
             Dim ts As Double = ST.Text
@@ -263,6 +267,7 @@ Partial Public Class SİrsaliyeEkle
     ''' Works like p_Leave, but for stock codes starting with "S", with ST holding the amount.
     ''' </summary>
     Private Sub S_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles S.Leave
+        If S.Text = "" Then S.Text = 0
         If S.Text = 0 Then
             Dim pTutar As Double = PT.Text
             Dim sTutar As Double = 0
@@ -326,7 +331,7 @@ Partial Public Class SİrsaliyeEkle
             conn.Close()
 
             Dim j As Double = 0
-            j = ds.Rows(0).ItemArray(0).ToString
+            If Not IsDBNull(ds.Rows(0).ItemArray(0)) Then j = ds.Rows(0).ItemArray(0).ToString
             BToplam.Text = j
 
 
@@ -340,7 +345,7 @@ Partial Public Class SİrsaliyeEkle
             conn.Close()
 
             Dim h As Double = 0
-            h = ds2.Rows(0).ItemArray(0).ToString
+            If Not IsDBNull(ds2.Rows(0).ItemArray(0)) Then h = ds2.Rows(0).ItemArray(0).ToString
             BYekün.Text = h
 
             ' VAT is derived as the difference between the VAT-inclusive sum and the plain sum.
@@ -363,7 +368,7 @@ Partial Public Class SİrsaliyeEkle
             conn.Close()
 
             Dim j As Double = 0
-            j = ds.Rows(0).ItemArray(0).ToString
+            If Not IsDBNull(ds.Rows(0).ItemArray(0)) Then j = ds.Rows(0).ItemArray(0).ToString
             BToplam.Text = j
 
 
@@ -377,7 +382,7 @@ Partial Public Class SİrsaliyeEkle
             conn.Close()
 
             Dim h As Double = 0
-            h = ds2.Rows(0).ItemArray(0).ToString
+            If Not IsDBNull(ds2.Rows(0).ItemArray(0)) Then h = ds2.Rows(0).ItemArray(0).ToString
             BYekün.Text = h
 
             BKDV.Text = BYekün.Text - BToplam.Text
