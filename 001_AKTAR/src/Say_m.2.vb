@@ -4,8 +4,8 @@ Partial Public Class Sayım
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Called once per printed page. Page one shows up to 20 items, and page two shows items 21 to
-    ''' 40 with the totals. The Static page counter and running total below carry state between
+    ''' Called once per printed page. Page one shows up to 20 items, and each later page shows the
+    ''' next 20 items, the last page with the totals. The Static page counter and running total below carry state between
     ''' calls, and between print jobs on the same form instance.
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
@@ -37,7 +37,7 @@ Partial Public Class Sayım
         Dim iskontoy, iskontox, nettoplamy, nettoplamx, tevkifaty, tevkifatx As Integer
         Dim kdv1y, kdv1x, kdv8y, kdv8x, kdv18y, kdv18x As Integer
         Dim sira, yuxari, satir2, buyut As Integer
-        Dim sayi As Single
+        Dim sayi As Double
 
         ' The relative Data Source is resolved against the process's current directory, not the
         ' executable's folder. The layout is read again on every page.
@@ -189,9 +189,8 @@ Partial Public Class Sayım
         If vnumarasiy = 0 Then
         Else
 
-            ' vnumarasiy only decides whether the tax number prints. The number is drawn at the
-            ' tax office's height, vdairesiy.
-            e.Graphics.DrawString(BVergiNumarası.Text, New System.Drawing.Font(ss, boyut, System.Drawing.FontStyle.Regular), New System.Drawing.SolidBrush(System.Drawing.Color.Black), vnumarasix, vdairesiy)
+            ' vnumarasiy decides whether the tax number prints and the height it is drawn at.
+            e.Graphics.DrawString(BVergiNumarası.Text, New System.Drawing.Font(ss, boyut, System.Drawing.FontStyle.Regular), New System.Drawing.SolidBrush(System.Drawing.Color.Black), vnumarasix, vnumarasiy)
         End If
 
         If belgenoy = 0 Then
@@ -325,7 +324,7 @@ Partial Public Class Sayım
         aktartar1 = ""
         Dim enson As Integer
         If sayfa = 1 Then
-            ' The running total restarts on page one. Page two reads it without changing it.
+            ' The running total restarts on page one. Later pages add their own items to it.
             toplm = 0
             ' enson = min(item count, 20), so the 21st row onward waits for page two.
             If kackayit >= 20 Then
@@ -349,13 +348,12 @@ Partial Public Class Sayım
                 birimfiyati = dt3.Rows(ssn - 1).ItemArray(6).ToString
                 tutar1 = dt3.Rows(ssn - 1).ItemArray(7).ToString
 
-                ' CSng keeps about 7 significant digits, so large amounts lose cents. For example,
-                ' 1234567.89 becomes 1234567.875, which prints as "1,234,567.88" in en-US. N4 and
+                ' CDbl keeps about 15 significant digits, so large amounts keep their cents. N4 and
                 ' N2 use the current culture's group and decimal separators.
-                sayi = CSng(birimfiyati)
+                sayi = CDbl(birimfiyati)
                 birimfiyati = sayi.ToString("N4")
 
-                sayi = CSng(tutar1)
+                sayi = CDbl(tutar1)
                 tutar1 = sayi.ToString("N2")
 
                 If kolon1y = 0 Then
@@ -379,8 +377,7 @@ Partial Public Class Sayım
                 End If
 
                 ' This adds the formatted two-decimal string, which VB converts back to a number.
-                ' The carried amount is therefore the sum of the line amounts as printed, after
-                ' Single rounding.
+                ' The carried amount is therefore the sum of the line amounts as printed.
                 toplm = toplm + tutar1
 
                 ' Rows are 20 units (0.2 inch) apart. Item n prints at column y + 20*(n-1), so
@@ -443,7 +440,7 @@ Partial Public Class Sayım
                 ' The carried-over label and amount are placed one row below the last item on page
                 ' one.
                 e.Graphics.DrawString("Nakli Tutar", New System.Drawing.Font(ss, boyut, System.Drawing.FontStyle.Regular), New System.Drawing.SolidBrush(System.Drawing.Color.Black), kolon2x, kolon2y + sira)
-                sayi = CSng(toplm)
+                sayi = CDbl(toplm)
                 aktartar1 = sayi.ToString("N2")
                 e.Graphics.DrawString(aktartar1, New System.Drawing.Font(ss, boyut, System.Drawing.FontStyle.Regular), New System.Drawing.SolidBrush(System.Drawing.Color.Black), kolon7x, kolon7y + sira, ws)
             End If
@@ -464,26 +461,26 @@ Partial Public Class Sayım
                 sayfa = 1
                 e.HasMorePages = False
             Else
-                If sayfa = 2 Then
+                If sayfa >= 2 Then
 
                     'Sayfa2 içeriği'
 
-                    If kackayit >= 40 Then
-                        ' enson = min(item count, 40). Rows after the 40th are not drawn on any
+                    If kackayit >= sayfa * 20 Then
+                        ' enson = min(item count, 20 * page number). Later rows wait for the next
                         ' page.
-                        enson = 40
+                        enson = sayfa * 20
                     End If
-                    If kackayit < 40 Then
+                    If kackayit < sayfa * 20 Then
                         enson = kackayit
                     End If
 
                     ' On page two, the carried amount sits one row (20 units) above the first item
                     ' row, at the column's own y minus 20.
                     e.Graphics.DrawString("Nakli Tutar", New System.Drawing.Font(ss, boyut, System.Drawing.FontStyle.Regular), New System.Drawing.SolidBrush(System.Drawing.Color.Black), kolon2x, kolon2y - 20)
-                    sayi = CSng(toplm)
+                    sayi = CDbl(toplm)
                     aktartar1 = sayi.ToString("N2")
                     e.Graphics.DrawString(aktartar1, New System.Drawing.Font(ss, boyut, System.Drawing.FontStyle.Regular), New System.Drawing.SolidBrush(System.Drawing.Color.Black), kolon7x, kolon7y - 20, ws)
-                    For ssn = 21 To enson
+                    For ssn = (sayfa - 1) * 20 + 1 To enson
                         Dim t_yazilacaksira, t_ürünismi, urunismi, t_bfiyat, t_bmiktar, birimfiyati, tutar1 As String
 
                         t_yazilacaksira = dt3.Rows(ssn - 1).ItemArray(1).ToString
@@ -494,12 +491,12 @@ Partial Public Class Sayım
                         birimfiyati = dt3.Rows(ssn - 1).ItemArray(6).ToString
                         tutar1 = dt3.Rows(ssn - 1).ItemArray(7).ToString
 
-                        sayi = CSng(birimfiyati)
-                        ' On this page the unit price is formatted with two decimals, not four as
-                        ' on page one.
-                        birimfiyati = sayi.ToString("N2")
+                        sayi = CDbl(birimfiyati)
+                        ' On this page the unit price is formatted with four decimals, as on
+                        ' page one.
+                        birimfiyati = sayi.ToString("N4")
 
-                        sayi = CSng(tutar1)
+                        sayi = CDbl(tutar1)
                         tutar1 = sayi.ToString("N2")
 
                         If kolon1y = 0 Then
@@ -520,11 +517,23 @@ Partial Public Class Sayım
                             e.Graphics.DrawString(urunismi, New System.Drawing.Font(ss, boyut, System.Drawing.FontStyle.Regular), New System.Drawing.SolidBrush(System.Drawing.Color.Black), kolon3x, kolon3y + satir2)
                         End If
 
-                        ' satir2 starts at zero on this call, so item 21 lands exactly on the
+                        toplm = toplm + tutar1
+
+                        ' satir2 starts at zero on this call, so the page's first item lands exactly on the
                         ' column's layout y.
                         satir2 = satir2 + 20
                         buyut = buyut + ssn
                     Next
+
+                    If kackayit > enson Then
+                        e.Graphics.DrawString("Nakli Tutar", New System.Drawing.Font(ss, boyut, System.Drawing.FontStyle.Regular), New System.Drawing.SolidBrush(System.Drawing.Color.Black), kolon2x, kolon2y + satir2)
+                        sayi = CDbl(toplm)
+                        aktartar1 = sayi.ToString("N2")
+                        e.Graphics.DrawString(aktartar1, New System.Drawing.Font(ss, boyut, System.Drawing.FontStyle.Regular), New System.Drawing.SolidBrush(System.Drawing.Color.Black), kolon7x, kolon7y + satir2, ws)
+                        sayfa = sayfa + 1
+                        e.HasMorePages = True
+                        Exit Sub
+                    End If
 
                     ' Page-two totals ignore the separate iskonto, nettoplam and tevkifat
                     ' positions and their zero checks. They stack under toplamy in 20-unit steps:
