@@ -37,20 +37,20 @@ Partial Public Class Sayım
         ' and length depends on the exact N2 layout, so a change of format or culture breaks the
         ' split.
         If aralık < 10 And aralık > 0 Then TL = Mid(aralık, 1, 1)
-        If aralık < 100 And aralık > 9 Then TL = Mid(aralık, 1, 2)
-        If aralık < 1000 And aralık > 99 Then TL = Mid(aralık, 1, 3)
+        If aralık < 100 And aralık >= 10 Then TL = Mid(aralık, 1, 2)
+        If aralık < 1000 And aralık >= 100 Then TL = Mid(aralık, 1, 3)
         ' From 1.000 up, N2 adds a group separator, so TL joins the digits on both sides of it.
         ' Example: 1234.56 shows as "1.234,56" under a Turkish culture, giving TL "1234" and Kr
         ' "56" from positions 7 and 8.
-        If aralık < 10000 And aralık > 999 Then TL = Mid(aralık, 1, 1) + (Mid(aralık, 3, 3))
-        If aralık < 100000 And aralık > 9999 Then TL = Mid(aralık, 1, 2) + (Mid(aralık, 4, 3))
+        If aralık < 10000 And aralık >= 1000 Then TL = Mid(aralık, 1, 1) + (Mid(aralık, 3, 3))
+        If aralık < 100000 And aralık >= 10000 Then TL = Mid(aralık, 1, 2) + (Mid(aralık, 4, 3))
         Kr = "0"
         If aralık = 0 Then Kr = "0"
         If aralık < 10 And aralık > 0 Then Kr = Mid(aralık, 3, 2)
-        If aralık < 100 And aralık > 9 Then Kr = Mid(aralık, 4, 2)
-        If aralık < 1000 And aralık > 99 Then Kr = Mid(aralık, 5, 2)
-        If aralık < 10000 And aralık > 999 Then Kr = Mid(aralık, 7, 2)
-        If aralık < 100000 And aralık > 9999 Then Kr = Mid(aralık, 8, 2)
+        If aralık < 100 And aralık >= 10 Then Kr = Mid(aralık, 4, 2)
+        If aralık < 1000 And aralık >= 100 Then Kr = Mid(aralık, 5, 2)
+        If aralık < 10000 And aralık >= 1000 Then Kr = Mid(aralık, 7, 2)
+        If aralık < 100000 And aralık >= 10000 Then Kr = Mid(aralık, 8, 2)
         yyekün.Text = çevir(TL) + "TL" + çevir(Kr) + "Kr"
 
 
@@ -113,6 +113,7 @@ Partial Public Class Sayım
     Private Sub dg1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dg1.CellContentClick
         ' The column indices follow the AFATURAH column order, since the grid is bound to a select
         ' * of that table.
+        If e.RowIndex < 0 Then Exit Sub
         HStokKodu.Text = dg1.Item(1, e.RowIndex).Value
         HStokAdı.Text = dg1.Item(2, e.RowIndex).Value
         HKdvOranı.Text = dg1.Item(3, e.RowIndex).Value
