@@ -8,7 +8,7 @@ Partial Public Class Sayım
             I.Text = 0
             I.SelectAll()
         Else
-            If I.Text = "" Or I.Text > 100 Then
+            If I.Text = "" OrElse Not IsNumeric(I.Text) OrElse I.Text > 100 Then
                 I.Text = 0
                 I.SelectAll()
             End If
