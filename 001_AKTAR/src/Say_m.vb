@@ -73,7 +73,7 @@ Partial Public Class Sayım
 
     ''' <summary>
     ''' Cancels after two confirmations. It removes the header, then the lines, then the account
-    ''' movements, each on its own open and close of the same connection.
+    ''' movements, then the stock movements, each on its own open and close of the same connection.
     ''' </summary>
     Private Sub İPTALET_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles İPTALET.Click
 
@@ -113,6 +113,13 @@ Partial Public Class Sayım
                 SQLCom2.CommandText = "delete * from FIS_CARI where BelgeNo=? and BelgeTürü='AFATURA'"
                 ' SQLCom2 is reused from the previous delete. Without Clear it would carry two
                 ' parameters for a single placeholder.
+                SQLCom2.Parameters.Clear()
+                SQLCom2.Parameters.AddWithValue("?", BBelgeNo.Text)
+                SQLCom2.ExecuteNonQuery()
+                SQLCon.Close()
+
+                SQLCon.Open()
+                SQLCom2.CommandText = "delete * from FIS_STOK where BelgeNo=? and BelgeTürü='AFATURA'"
                 SQLCom2.Parameters.Clear()
                 SQLCom2.Parameters.AddWithValue("?", BBelgeNo.Text)
                 SQLCom2.ExecuteNonQuery()
@@ -180,8 +187,11 @@ Partial Public Class Sayım
         Komut.Parameters.AddWithValue("?", S.Text)
         Komut.Parameters.AddWithValue("?", ST.Text)
         MsgBox("Fatura kaydedildi.")
-        Komut.ExecuteNonQuery()
-        SQLCon.Close()
+        Try
+            Komut.ExecuteNonQuery()
+        Finally
+            SQLCon.Close()
+        End Try
 
         Dim ab As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
         Dim ba As New OleDb.OleDbCommand
@@ -315,6 +325,7 @@ Partial Public Class Sayım
             ' Only empty text or one to three spaces count as a blank number here.
             If BBelgeNo.Text = "" Or BBelgeNo.Text = " " Or BBelgeNo.Text = "  " Or BBelgeNo.Text = "   " Then
                 MsgBox("Belge numarası boş olamaz.")
+                abc.Close()
                 BBelgeNo.Select()
                 Exit Sub
             Else
@@ -332,6 +343,7 @@ Partial Public Class Sayım
                 ' AFATURAH lines under this number belong to a document never saved, so they are
                 ' deleted before the screen closes.
                 If i > 0 Then
+                    abc.Close()
                     Close()
                     AFaturaListe.Close()
                     AFaturaListe.Show()
@@ -404,8 +416,11 @@ Partial Public Class Sayım
         Komut.Parameters.AddWithValue("?", S.Text)
         Komut.Parameters.AddWithValue("?", ST.Text)
         MsgBox("Fatura kaydedildi.")
-        Komut.ExecuteNonQuery()
-        SQLCon.Close()
+        Try
+            Komut.ExecuteNonQuery()
+        Finally
+            SQLCon.Close()
+        End Try
 
         Dim ab As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
         Dim ba As New OleDb.OleDbCommand
