@@ -19,7 +19,7 @@ Partial Public Class SfaturaDegistir
             MsgBox(BCariKodu.Text & " Kodlu cari kart bulunamadı.")
             ' On no match, the account fields are cleared and focus returns to the code box.
             BCariKodu.Text = "" : BÜnvan1.Text = "" : Bünvan2.Text = "" : BAdres1.Text = "" : BAdres2.Text = "" : Bİlçe.Text = "" : Bİl.Text = "" : BVergiDairesi.Text = "" : BVergiNumarası.Text = ""
-            BUygulanacakFiyat.Text = "" : BCariKodu.Select()
+            BUygulanacakFiyat.Text = "" : BVadeGün.Text = "" : BCariKodu.Select()
         Else
             ' Columns are read by position from "select *", so these indexes depend on the CARI
             ' column order.
