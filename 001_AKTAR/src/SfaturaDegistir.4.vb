@@ -13,7 +13,7 @@ Partial Public Class SfaturaDegistir
         If cevap1 = vbNo Then
             Exit Sub
         End If
-        Dim baglanti5 As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
+        Using baglanti5 As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
         Dim komut1 As New OleDbCommand
         baglanti5.Open()
         komut1.Connection = baglanti5
@@ -146,6 +146,7 @@ Partial Public Class SfaturaDegistir
 
             baglanti5.Close()
         End If
+        End Using
         MsgBox("Kayıt Edildi.")
     End Sub
     Private Sub TarihDeg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TarihDeg.Click
