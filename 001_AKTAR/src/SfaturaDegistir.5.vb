@@ -5,7 +5,8 @@ Partial Public Class SfaturaDegistir
     ''' <summary>
     ''' The page being printed is tracked in the Static Sfatura, not in the event arguments. The
     ''' first call prints up to 21 lines. With 21 or more lines it asks for a second call, which
-    ''' prints rows from index 20 up to index 39. The whole body depends on Option Strict Off: text
+    ''' prints rows from index 21 up to index 39, and each further call the next 19 rows. The
+    ''' whole body depends on Option Strict Off: text
     ''' boxes are compared with 0 and used in arithmetic, and strings such as "8" are assigned to
     ''' Integers.
     ''' </summary>
@@ -204,11 +205,10 @@ Partial Public Class SfaturaDegistir
             zAdaptercari.Fill(myTable)
             zAdaptercari1.Fill(myTable1)
             zconnn.Close()
-            ' SUM returns NULL when the customer has no FIS_CARI rows. ToString then gives "" and
-            ' CDbl("") throws InvalidCastException, so a non-empty customer code needs at least
-            ' one posting before this page can print.
-            DATA = CDbl(myTable.Rows(0).ItemArray(0).ToString())
-            CreditsDATA = CDbl((myTable1.Rows(0).ItemArray(0).ToString()))
+            ' SUM returns NULL when the customer has no FIS_CARI rows. Such a sum leaves its value
+            ' at 0.
+            If Not IsDBNull(myTable.Rows(0).ItemArray(0)) Then DATA = CDbl(myTable.Rows(0).ItemArray(0).ToString())
+            If Not IsDBNull(myTable1.Rows(0).ItemArray(0)) Then CreditsDATA = CDbl((myTable1.Rows(0).ItemArray(0).ToString()))
             ' For example, a BORÇ sum of 1500 and an ALACAK sum of 400 give Credits = 1100.
             Credits = DATA - CreditsDATA
             ' CSng keeps about seven significant digits before N2 formatting. Balances in the tens
@@ -236,13 +236,13 @@ Partial Public Class SfaturaDegistir
         Else
             e.Graphics.DrawString("Bu faturanın ödeme vadesi " & BVadeGün.Text & " gündür.", New System.Drawing.Font(YaziTipi, BOYUT, FontStyle.Bold), New System.Drawing.SolidBrush(System.Drawing.Color.Black), rsAlTBELGESİÜstHDAHK, rsALTBELGESİTasarımHDAHK + 20)
         End If
-        If rsALTBELGESİTasarımHDAHK = 0 Then
+        If rsALTBELGESİTasarımHDAHK = 0 Or Giris.Fatura.Text <> "A4Yatay" Then
         Else
-            e.Graphics.DrawString("Bu faturanın ödeme vadesi " & BVadeGün.Text & " gündür.", New System.Drawing.Font(YaziTipi, BOYUT, FontStyle.Bold), New System.Drawing.SolidBrush(System.Drawing.Color.Black), rsAlTBELGESİÜstHDAHK, rsALTBELGESİTasarımHDAHK + 20)
+            e.Graphics.DrawString("Bu faturanın ödeme vadesi " & BVadeGün.Text & " gündür.", New System.Drawing.Font(YaziTipi, BOYUT, FontStyle.Bold), New System.Drawing.SolidBrush(System.Drawing.Color.Black), CInt(rsAlTBELGESİÜstHDAHK + İKİNCİYATAYBASLA), rsALTBELGESİTasarımHDAHK + 20)
         End If
-        If rsALTBELGESİTasarımHDAHK = 0 Then
+        If rsALTBELGESİTasarımHDAHK = 0 Or Giris.Fatura.Text <> "A4Yatay" Then
         Else
-            e.Graphics.DrawString("Bu faturanın ödeme vadesi " & BVadeGün.Text & " gündür.", New System.Drawing.Font(YaziTipi, BOYUT, FontStyle.Bold), New System.Drawing.SolidBrush(System.Drawing.Color.Black), rsAlTBELGESİÜstHDAHK, rsALTBELGESİTasarımHDAHK + 20)
+            e.Graphics.DrawString("Bu faturanın ödeme vadesi " & BVadeGün.Text & " gündür.", New System.Drawing.Font(YaziTipi, BOYUT, FontStyle.Bold), New System.Drawing.SolidBrush(System.Drawing.Color.Black), CInt(rsAlTBELGESİÜstHDAHK + aralık), rsALTBELGESİTasarımHDAHK + 20)
         End If
         ' Most fields follow this pattern: a 0 in one value of the pair means the form has no
         ' slot, and the field is skipped. Which value is tested differs per field, so read the If
@@ -743,7 +743,7 @@ Partial Public Class SfaturaDegistir
             MsgBox(BBelgeNo.Text & " Nolu belgenin hareketleri bulunamadı.")
         Else
             ' Static locals live as long as this form instance and keep their values between
-            ' PrintPage calls and between print jobs. Sfatura is the page about to print, 1 or 2.
+            ' PrintPage calls and between print jobs. Sfatura is the page about to print, starting at 1.
             ' Each branch that ends the job sets it back to 1 so the next job starts on page 1.
             ' genel carries the running line total from the first page to the "Nakli Tutar" lines.
             Static Sfatura As Integer = 1
@@ -751,6 +751,7 @@ Partial Public Class SfaturaDegistir
             Dim teslim As String = ""
             Dim SatırLabel As Integer
             If Sfatura = 1 Then
+                genel = 0
                 ' For example, 30 lines give SatırLabel 21 on this page, and 12 lines give 12.
                 If count11 >= 21 Then SatırLabel = 21
                 If count11 < 21 Then SatırLabel = count11
@@ -927,14 +928,14 @@ Partial Public Class SfaturaDegistir
                             e.Graphics.DrawString(AKRABA3, New System.Drawing.Font(YaziTipi, BOYUT, FontStyle.Regular), New System.Drawing.SolidBrush(System.Drawing.Color.Black), CInt(rsOLUSTURMATARIHIALTÜstHDAHK2 + aralık), rsOLUSTURMATARIHIALTÜstHDAHK1 + aci1)
                         End If
 
-                        ' genel reads the N2 text back through CDbl, which parses in the current
-                        ' culture. "1.234,50" returns 1234.5 as long as formatting and parsing run
-                        ' under the same culture settings.
-                        genel += CDbl(AKRABA7)
-                        ' Each following line moves 20 units, 0.2 inch, further down.
-                        aci1 = aci1 + 20
-                        aci += gg
                     End If
+                    ' genel reads the N2 text back through CDbl, which parses in the current
+                    ' culture. "1.234,50" returns 1234.5 as long as formatting and parsing run
+                    ' under the same culture settings.
+                    genel += CDbl(AKRABA7)
+                    ' Each following line moves 20 units, 0.2 inch, further down.
+                    aci1 = aci1 + 20
+                    aci += gg
                 Next
                 ' Totals, tax amounts and currency symbols print on this page only when every line
                 ' fits, meaning fewer than 21. With 21 or more, this page ends with the carried
@@ -1184,7 +1185,6 @@ Partial Public Class SfaturaDegistir
                                          New System.Drawing.SolidBrush(System.Drawing.Color.Black), rsOTVTasarımSAG + aralık, rstasarımSAG, Yen)
                         End If
 
-                    End If
                     If Form.Text = "1 - DOVİZLİ(USD)" Then
 
                         If rsMALHEMCESonu = 0 Then
@@ -1218,6 +1218,7 @@ Partial Public Class SfaturaDegistir
                         End If
 
                     End If
+                    End If
                 Else
                     ' "Nakli Tutar" and the formatted genel are drawn at the row offset reached
                     ' after the lines above, in the description and amount columns.
@@ -1241,11 +1242,12 @@ Partial Public Class SfaturaDegistir
                 Sfatura = 1
 
                 e.HasMorePages = False
-            ElseIf Sfatura = 2 Then
-                ' The continuation loop runs gg from 21 to at most 40, so it reads rows at indexes
-                ' 20 to 39.
-                If count11 >= 40 Then SatırLabel = 40
-                If count11 < 40 Then SatırLabel = count11
+            ElseIf Sfatura >= 2 Then
+                ' Each continuation page reads up to 19 rows. The first one runs gg from 22 to at
+                ' most 40, so it reads rows at indexes 21 to 39; the next one starts at index 40.
+                Dim ilkSatır As Integer = 22 + 19 * (Sfatura - 2)
+                If count11 >= ilkSatır + 18 Then SatırLabel = ilkSatır + 18
+                If count11 < ilkSatır + 18 Then SatırLabel = count11
                 ' The carried amount goes one row (20 units) above the first line slot, in the
                 ' description and amount columns.
                 e.Graphics.DrawString("Nakli Tutar", New System.Drawing.Font(YaziTipi, BOYUT, FontStyle.Regular), New System.Drawing.SolidBrush(System.Drawing.Color.Black), rsYUKARISAGüstBELGETARIHÜstHDAHK, rsYUKARISAGüstBELGETARIHÜstTasarımHDAHK - 20)
@@ -1254,7 +1256,7 @@ Partial Public Class SfaturaDegistir
                 Dim g As Integer
                 Dim H As Integer
 
-                For gg = 21 To SatırLabel
+                For gg = ilkSatır To SatırLabel
                     ' The variable names differ from the first page, but each column lands in the
                     ' same slot. Column 1 goes to the columns 30/31 slot, 2 to the description
                     ' slot, 3 to the columns 80/81 slot, 4 to the columns 69/70 slot, and 5 to the
@@ -1288,10 +1290,19 @@ Partial Public Class SfaturaDegistir
                     Else
                         e.Graphics.DrawString(AKRABA1, New System.Drawing.Font(YaziTipi, BOYUT, FontStyle.Regular), New System.Drawing.SolidBrush(System.Drawing.Color.Black), rsOLUSTURMATARIHIALTÜstHDAHK2, rsOLUSTURMATARIHIALTÜstHDAHK1 + g)
                     End If
+                    genel += CDbl(akraba7)
                     ' The row spacing here is the same 20 units as on the first page.
                     g = g + 20
                     H = H + gg
                 Next
+                If count11 > SatırLabel Then
+                    e.Graphics.DrawString("Nakli Tutar", New System.Drawing.Font(YaziTipi, BOYUT, FontStyle.Regular), New System.Drawing.SolidBrush(System.Drawing.Color.Black), rsYUKARISAGüstBELGETARIHÜstHDAHK, rsYUKARISAGüstBELGETARIHÜstTasarımHDAHK + g)
+                    teslim = CSng(genel).ToString("N2")
+                    e.Graphics.DrawString(teslim, New System.Drawing.Font(YaziTipi, BOYUT, FontStyle.Regular), New System.Drawing.SolidBrush(System.Drawing.Color.Black), rsYUKARISAGüstBELGETÜRTemsilciHDAHK, rsYUKARISAGüstBELGETÜRTemsilciTasarımHDAHK + g, Yen)
+                    Sfatura = Sfatura + 1
+                    e.HasMorePages = True
+                    Exit Sub
+                End If
                 ' Continuation totals ignore the layout switches and stack in fixed 20-unit steps
                 ' below rsMALHEMCESonu. They are right-aligned at rsMALHEMCEBASI, except KDV and
                 ' Tevkifat at column 43's x and Yekün at column 45's. With rsMALHEMCESonu = 900
