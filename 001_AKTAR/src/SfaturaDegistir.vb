@@ -190,20 +190,17 @@ Partial Public Class SfaturaDegistir
         bakiyeToplamadaptr.Fill(bakiyetalep)
         bakiyetalepadaptr.Fill(bakiyeaVANSTOPLAM)
         cariconstr.Close()
-        ' SUM over no matching rows returns NULL. Its ToString is "", and the implicit conversion
-        ' of "" to Double throws InvalidCastException, so both sums must find at least one
-        ' FIS_CARI row for this customer.
-        Dim bakiyeBorc As Double = bakiyetalep.Rows(0).ItemArray(0).ToString
-        Dim bakiyealacak As Double = bakiyeaVANSTOPLAM.Rows(0).ItemArray(0).ToString
+        ' SUM over no matching rows returns NULL, which is read here as 0.
+        Dim bakiyeBorc As Double = If(IsDBNull(bakiyetalep.Rows(0).ItemArray(0)), 0, CDbl(bakiyetalep.Rows(0).ItemArray(0)))
+        Dim bakiyealacak As Double = If(IsDBNull(bakiyeaVANSTOPLAM.Rows(0).ItemArray(0)), 0, CDbl(bakiyeaVANSTOPLAM.Rows(0).ItemArray(0)))
         ' Worked example: debits 1500 and credits 500 give sonuc = 1000. With BYekün = 200, the
         ' "Önceki Bakiye" line shows 800. That equals the balance before this invoice only if this
         ' invoice's own debit is already included in FIS_CARI.
         Dim sonuc As Double = bakiyeBorc - bakiyealacak
-        ' CSng keeps about seven significant digits before formatting. So 1234567.89 prints as
-        ' 1.234.568,00 under Turkish number formatting; group and decimal marks always follow the
-        ' current culture.
-        Dim sonuctext As String = CSng(sonuc).ToString("N2")
-        Dim sonuc2text As String = CSng(sonuc - BYekün.Text).ToString("N2")
+        ' The balance is formatted as a Double, so 1234567.89 prints as 1.234.567,89 under
+        ' Turkish number formatting; group and decimal marks always follow the current culture.
+        Dim sonuctext As String = sonuc.ToString("N2")
+        Dim sonuc2text As String = CDbl(sonuc - BYekün.Text).ToString("N2")
 
         Dim _font As String = "Tahoma"
         ' The string "10" converts to the Integer 10. A new Font is built from these two values
@@ -367,8 +364,6 @@ Partial Public Class SfaturaDegistir
             e.Graphics.DrawString("Fatura Yekünü :   " & BYekün.Text, New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _BVadeGün2, _BVadeGün1)
         End If
 
-        ' sonuctext is the N2 text from the Single-rounded balance, so the seven-digit limit noted
-        ' above applies to this line.
         If _BOnceki = 0 Then
         Else
             e.Graphics.DrawString("Şimdiki Bakiye :   " & sonuctext, New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _BYeniB, _BOnceki)
@@ -490,7 +485,7 @@ Partial Public Class SfaturaDegistir
                     _BFİYATx = CSng(_BFİYATx).ToString("N2")
                 Else
                 End If
-                _Bky2yx = CSng(_Bky2yx).ToString("N2")
+                _Bky2yx = CDbl(_Bky2yx).ToString("N2")
 
                 ' The first line column is drawn at x = _yyekün, y = _BYekün plus the row offset;
                 ' _BYekün = 0 hides the column.
@@ -577,7 +572,7 @@ Partial Public Class SfaturaDegistir
             ' A single-page invoice. Only this branch draws the 999 stacked block, the tevkifat
             ' block and the currency signs on the totals. Every other sheet draws the plain totals
             ' only.
-            If Sayi < 21 Then
+            If Sayi <= 21 Then
                 ' _x18 = 999 is a switch, not a position. It stops BToplam and Bİskonto from being
                 ' drawn at their own places and turns on the stacked block below.
                 If _y2 = 0 Or _x18 = 999 Then
@@ -794,9 +789,8 @@ Partial Public Class SfaturaDegistir
                 ' The carry line goes one slot below the last row. With 21 rows, ilkyukseklik is
                 ' 420, so the label sits at _OTVTUTAR + 420 and the sum at _y1 + 420.
                 e.Graphics.DrawString("Nakli Tutar", New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _BÖdeme, _OTVTUTAR + ilkyukseklik)
-                ' CurrentPrice is narrowed to Single before formatting, so the seven-digit limit
-                ' also applies to the carried amount.
-                toplamfiyat = CSng(CurrentPrice).ToString("N2")
+                ' CurrentPrice is formatted as a Double, so the carried amount keeps its cents.
+                toplamfiyat = CurrentPrice.ToString("N2")
                 e.Graphics.DrawString(toplamfiyat, New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _x2, _y1 + ilkyukseklik, FormatStrim)
             End If
         End If
@@ -807,9 +801,8 @@ Partial Public Class SfaturaDegistir
         ' would also run in this call. Example: Sayi = 50 prints rows 1–21, then 22–42, then
         ' 43–50; 50 < 63 ends the job and resets CurrentLine.
         If CurrentLine = 1 Then
-            ' With Sayi exactly 21, this test is false, so a second sheet is requested and its
-            ' loop from 22 to 21 draws no rows.
-            If Sayi < 21 Then
+            ' With Sayi exactly 21, this test is true, so page 1 is the only sheet.
+            If Sayi <= 21 Then
                 CurrentLine = 1
                 ' Setting CurrentLine back to 1 is what makes the next print job start at page 1.
                 e.HasMorePages = False
@@ -826,7 +819,7 @@ Partial Public Class SfaturaDegistir
             ' The amount carried in from page 1 goes one slot (20 units) above the first row
             ' position. The layout must leave that slot free on continuation sheets.
             e.Graphics.DrawString("Nakli Tutar", New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _BÖdeme, _OTVTUTAR - 20)
-            toplamfiyat = CSng(CurrentPrice).ToString("N2")
+            toplamfiyat = CurrentPrice.ToString("N2")
             e.Graphics.DrawString(toplamfiyat, New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _x2, _y1 - 20, FormatStrim)
 
 
@@ -849,7 +842,7 @@ Partial Public Class SfaturaDegistir
                     _BFİYATx = CSng(_BFİYATx).ToString("N2")
                 Else
                 End If
-                _Bky2yx = CSng(_Bky2yx).ToString("N2")
+                _Bky2yx = CDbl(_Bky2yx).ToString("N2")
 
                 ' The row-drawing steps repeat page 1's, using the page-2 offset, but without the
                 ' per-line currency signs.
@@ -955,14 +948,13 @@ Partial Public Class SfaturaDegistir
             ' The carry line follows the last row drawn. On a final sheet with fewer than 21 rows,
             ' it sits just below that row and shows the sum of all printed amounts.
             e.Graphics.DrawString("Nakli Tutar", New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _BÖdeme, _OTVTUTAR + ikincicikaryukseklik)
-            toplamfiyat = CSng(CurrentPrice).ToString("N2")
+            toplamfiyat = CurrentPrice.ToString("N2")
             e.Graphics.DrawString(toplamfiyat, New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _x2, _y1 + ikincicikaryukseklik, FormatStrim)
         End If
 
-        ' Page 2 ends the job when Sayi < 42. At exactly 42, page 3 is requested and its loop from
-        ' 43 to 42 draws no rows.
+        ' Page 2 ends the job when Sayi <= 42.
         If CurrentLine = 2 Then
-            If Sayi < 42 Then
+            If Sayi <= 42 Then
                 CurrentLine = 1
                 e.HasMorePages = False
             Else
@@ -978,7 +970,7 @@ Partial Public Class SfaturaDegistir
 
             ' Carried-in amount for page 3: the sum of rows 1–42.
             e.Graphics.DrawString("Nakli Tutar", New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _BÖdeme, _OTVTUTAR - 20)
-            toplamfiyat = CSng(CurrentPrice).ToString("N2")
+            toplamfiyat = CurrentPrice.ToString("N2")
             e.Graphics.DrawString(toplamfiyat, New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _x2, _y1 - 20, FormatStrim)
             ' Row 43 is Rows(42) and prints in the first slot of this sheet.
             For z = 43 To xtx
@@ -998,7 +990,7 @@ Partial Public Class SfaturaDegistir
                     _BFİYATx = CSng(_BFİYATx).ToString("N2")
                 Else
                 End If
-                _Bky2yx = CSng(_Bky2yx).ToString("N2")
+                _Bky2yx = CDbl(_Bky2yx).ToString("N2")
 
                 If _BYekün = 0 Then
                 Else
@@ -1097,13 +1089,13 @@ Partial Public Class SfaturaDegistir
             End If
 
             e.Graphics.DrawString("Nakli Tutar", New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _BÖdeme, _OTVTUTAR + ucuncucikaryukseklik)
-            toplamfiyat = CSng(CurrentPrice).ToString("N2")
+            toplamfiyat = CurrentPrice.ToString("N2")
             e.Graphics.DrawString(toplamfiyat, New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _x2, _y1 + ucuncucikaryukseklik, FormatStrim)
         End If
 
-        ' Page 3 ends the job when Sayi < 63; otherwise page 4 follows.
+        ' Page 3 ends the job when Sayi <= 63; otherwise page 4 follows.
         If CurrentLine = 3 Then
-            If Sayi < 63 Then
+            If Sayi <= 63 Then
                 CurrentLine = 1
                 e.HasMorePages = False
             Else
@@ -1119,7 +1111,7 @@ Partial Public Class SfaturaDegistir
             If Sayi < 84 Then xtx = Sayi
 
             e.Graphics.DrawString("Nakli Tutar", New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _BÖdeme, _OTVTUTAR - 20)
-            toplamfiyat = CSng(CurrentPrice).ToString("N2")
+            toplamfiyat = CurrentPrice.ToString("N2")
             e.Graphics.DrawString(toplamfiyat, New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _x2, _y1 - 20, FormatStrim)
 
             ' Row 64 is Rows(63). The last slot on this sheet is at offset 400, and the carry line
@@ -1142,7 +1134,7 @@ Partial Public Class SfaturaDegistir
                     _BFİYATx = CSng(_BFİYATx).ToString("N2")
                 Else
                 End If
-                _Bky2yx = CSng(_Bky2yx).ToString("N2")
+                _Bky2yx = CDbl(_Bky2yx).ToString("N2")
 
                 If _BYekün = 0 Then
                 Else
@@ -1239,12 +1231,12 @@ Partial Public Class SfaturaDegistir
             End If
 
             e.Graphics.DrawString("Nakli Tutar", New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _BÖdeme, _OTVTUTAR + dorduncucikaryukseklik)
-            toplamfiyat = CSng(CurrentPrice).ToString("N2")
+            toplamfiyat = CurrentPrice.ToString("N2")
             e.Graphics.DrawString(toplamfiyat, New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _x2, _y1 + dorduncucikaryukseklik, FormatStrim)
         End If
-        ' Page 4 ends the job when Sayi < 84.
+        ' Page 4 ends the job when Sayi <= 84.
         If CurrentLine = 4 Then
-            If Sayi < 84 Then
+            If Sayi <= 84 Then
                 CurrentLine = 1
                 e.HasMorePages = False
             Else
@@ -1260,7 +1252,7 @@ Partial Public Class SfaturaDegistir
 
 
             e.Graphics.DrawString("Nakli Tutar", New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _BÖdeme, _OTVTUTAR - 20)
-            toplamfiyat = CSng(CurrentPrice).ToString("N2")
+            toplamfiyat = CurrentPrice.ToString("N2")
             e.Graphics.DrawString(toplamfiyat, New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _x2, _y1 - 20, FormatStrim)
 
             ' Row 85 is Rows(84).
@@ -1281,7 +1273,7 @@ Partial Public Class SfaturaDegistir
                     _BFİYATx = CSng(_BFİYATx).ToString("N2")
                 Else
                 End If
-                _Bky2yx = CSng(_Bky2yx).ToString("N2")
+                _Bky2yx = CDbl(_Bky2yx).ToString("N2")
 
                 If _BYekün = 0 Then
                 Else
@@ -1380,13 +1372,13 @@ Partial Public Class SfaturaDegistir
             End If
 
             e.Graphics.DrawString("Nakli Tutar", New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _BÖdeme, _OTVTUTAR + besincicikaryukseklik)
-            toplamfiyat = CSng(CurrentPrice).ToString("N2")
+            toplamfiyat = CurrentPrice.ToString("N2")
             e.Graphics.DrawString(toplamfiyat, New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _x2, _y1 + besincicikaryukseklik, FormatStrim)
         End If
 
-        ' Page 5 ends the job when Sayi < 105.
+        ' Page 5 ends the job when Sayi <= 105.
         If CurrentLine = 5 Then
-            If Sayi < 105 Then
+            If Sayi <= 105 Then
                 CurrentLine = 1
                 e.HasMorePages = False
             Else
@@ -1401,7 +1393,7 @@ Partial Public Class SfaturaDegistir
             If Sayi < 126 Then xtx = Sayi
 
             e.Graphics.DrawString("Nakli Tutar", New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _BÖdeme, _OTVTUTAR - 20)
-            toplamfiyat = CSng(CurrentPrice).ToString("N2")
+            toplamfiyat = CurrentPrice.ToString("N2")
             e.Graphics.DrawString(toplamfiyat, New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _x2, _y1 - 20, FormatStrim)
 
             ' Row 106 is Rows(105).
@@ -1422,7 +1414,7 @@ Partial Public Class SfaturaDegistir
                     _BFİYATx = CSng(_BFİYATx).ToString("N2")
                 Else
                 End If
-                _Bky2yx = CSng(_Bky2yx).ToString("N2")
+                _Bky2yx = CDbl(_Bky2yx).ToString("N2")
 
                 If _BYekün = 0 Then
                 Else
@@ -1521,14 +1513,14 @@ Partial Public Class SfaturaDegistir
             End If
 
             e.Graphics.DrawString("Nakli Tutar", New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _BÖdeme, _OTVTUTAR + altincikaryukseklik)
-            toplamfiyat = CSng(CurrentPrice).ToString("N2")
+            toplamfiyat = CurrentPrice.ToString("N2")
             e.Graphics.DrawString(toplamfiyat, New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _x2, _y1 + altincikaryukseklik, FormatStrim)
         End If
 
 
-        ' Page 6 ends the job when Sayi < 126.
+        ' Page 6 ends the job when Sayi <= 126.
         If CurrentLine = 6 Then
-            If Sayi < 126 Then
+            If Sayi <= 126 Then
                 CurrentLine = 1
                 e.HasMorePages = False
             Else
@@ -1543,7 +1535,7 @@ Partial Public Class SfaturaDegistir
             If Sayi < 147 Then xtx = Sayi
 
             e.Graphics.DrawString("Nakli Tutar", New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _BÖdeme, _OTVTUTAR - 20)
-            toplamfiyat = CSng(CurrentPrice).ToString("N2")
+            toplamfiyat = CurrentPrice.ToString("N2")
             e.Graphics.DrawString(toplamfiyat, New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _x2, _y1 - 20, FormatStrim)
 
             ' Row 127 is Rows(126).
@@ -1564,7 +1556,7 @@ Partial Public Class SfaturaDegistir
                     _BFİYATx = CSng(_BFİYATx).ToString("N2")
                 Else
                 End If
-                _Bky2yx = CSng(_Bky2yx).ToString("N2")
+                _Bky2yx = CDbl(_Bky2yx).ToString("N2")
 
                 If _BYekün = 0 Then
                 Else
@@ -1664,13 +1656,13 @@ Partial Public Class SfaturaDegistir
             End If
 
             e.Graphics.DrawString("Nakli Tutar", New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _BÖdeme, _OTVTUTAR + yedincikaryukseklik)
-            toplamfiyat = CSng(CurrentPrice).ToString("N2")
+            toplamfiyat = CurrentPrice.ToString("N2")
             e.Graphics.DrawString(toplamfiyat, New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _x2, _y1 + yedincikaryukseklik, FormatStrim)
         End If
 
-        ' Page 7 ends the job when Sayi < 147.
+        ' Page 7 ends the job when Sayi <= 147.
         If CurrentLine = 7 Then
-            If Sayi < 147 Then
+            If Sayi <= 147 Then
                 CurrentLine = 1
                 e.HasMorePages = False
             Else
@@ -1687,7 +1679,7 @@ Partial Public Class SfaturaDegistir
 
 
             e.Graphics.DrawString("Nakli Tutar", New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _BÖdeme, _OTVTUTAR - 20)
-            toplamfiyat = CSng(CurrentPrice).ToString("N2")
+            toplamfiyat = CurrentPrice.ToString("N2")
             e.Graphics.DrawString(toplamfiyat, New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _x2, _y1 - 20, FormatStrim)
 
             ' Row 148 is Rows(147).
@@ -1708,7 +1700,7 @@ Partial Public Class SfaturaDegistir
                     _BFİYATx = CSng(_BFİYATx).ToString("N2")
                 Else
                 End If
-                _Bky2yx = CSng(_Bky2yx).ToString("N2")
+                _Bky2yx = CDbl(_Bky2yx).ToString("N2")
 
                 If _BYekün = 0 Then
                 Else
@@ -1808,13 +1800,13 @@ Partial Public Class SfaturaDegistir
             End If
 
             e.Graphics.DrawString("Nakli Tutar", New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _BÖdeme, _OTVTUTAR + sekizincikaryukseklik)
-            toplamfiyat = CSng(CurrentPrice).ToString("N2")
+            toplamfiyat = CurrentPrice.ToString("N2")
             e.Graphics.DrawString(toplamfiyat, New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _x2, _y1 + sekizincikaryukseklik, FormatStrim)
         End If
 
-        ' Page 8 ends the job when Sayi < 168.
+        ' Page 8 ends the job when Sayi <= 168.
         If CurrentLine = 8 Then
-            If Sayi < 168 Then
+            If Sayi <= 168 Then
                 CurrentLine = 1
                 e.HasMorePages = False
             Else
@@ -1830,7 +1822,7 @@ Partial Public Class SfaturaDegistir
             If Sayi < 189 Then xtx = Sayi
 
             e.Graphics.DrawString("Nakli Tutar", New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _BÖdeme, _OTVTUTAR - 20)
-            toplamfiyat = CSng(CurrentPrice).ToString("N2")
+            toplamfiyat = CurrentPrice.ToString("N2")
             e.Graphics.DrawString(toplamfiyat, New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _x2, _y1 - 20, FormatStrim)
 
             ' Row 169 is Rows(168).
@@ -1851,7 +1843,7 @@ Partial Public Class SfaturaDegistir
                     _BFİYATx = CSng(_BFİYATx).ToString("N2")
                 Else
                 End If
-                _Bky2yx = CSng(_Bky2yx).ToString("N2")
+                _Bky2yx = CDbl(_Bky2yx).ToString("N2")
 
                 If _BYekün = 0 Then
                 Else
@@ -1949,13 +1941,13 @@ Partial Public Class SfaturaDegistir
             End If
 
             e.Graphics.DrawString("Nakli Tutar", New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _BÖdeme, _OTVTUTAR + dokuzuncukaryukseklik)
-            toplamfiyat = CSng(CurrentPrice).ToString("N2")
+            toplamfiyat = CurrentPrice.ToString("N2")
             e.Graphics.DrawString(toplamfiyat, New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _x2, _y1 + dokuzuncukaryukseklik, FormatStrim)
         End If
 
-        ' Page 9 ends the job when Sayi < 189.
+        ' Page 9 ends the job when Sayi <= 189.
         If CurrentLine = 9 Then
-            If Sayi < 189 Then
+            If Sayi <= 189 Then
                 CurrentLine = 1
                 e.HasMorePages = False
             Else
@@ -1971,7 +1963,7 @@ Partial Public Class SfaturaDegistir
             If Sayi < 210 Then xtx = Sayi
 
             e.Graphics.DrawString("Nakli Tutar", New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _BÖdeme, _OTVTUTAR - 20)
-            toplamfiyat = CSng(CurrentPrice).ToString("N2")
+            toplamfiyat = CurrentPrice.ToString("N2")
             e.Graphics.DrawString(toplamfiyat, New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _x2, _y1 - 20, FormatStrim)
 
             ' Row 190 is Rows(189).
@@ -1992,7 +1984,7 @@ Partial Public Class SfaturaDegistir
                     _BFİYATx = CSng(_BFİYATx).ToString("N2")
                 Else
                 End If
-                _Bky2yx = CSng(_Bky2yx).ToString("N2")
+                _Bky2yx = CDbl(_Bky2yx).ToString("N2")
 
                 If _BYekün = 0 Then
                 Else
@@ -2090,13 +2082,13 @@ Partial Public Class SfaturaDegistir
             End If
 
             e.Graphics.DrawString("Nakli Tutar", New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _BÖdeme, _OTVTUTAR + onuncukaryukseklik)
-            toplamfiyat = CSng(CurrentPrice).ToString("N2")
+            toplamfiyat = CurrentPrice.ToString("N2")
             e.Graphics.DrawString(toplamfiyat, New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _x2, _y1 + onuncukaryukseklik, FormatStrim)
         End If
 
-        ' Page 10 ends the job when Sayi < 210.
+        ' Page 10 ends the job when Sayi <= 210.
         If CurrentLine = 10 Then
-            If Sayi < 210 Then
+            If Sayi <= 210 Then
                 CurrentLine = 1
                 e.HasMorePages = False
             Else
@@ -2112,7 +2104,7 @@ Partial Public Class SfaturaDegistir
             If Sayi < 231 Then xtx = Sayi
 
             e.Graphics.DrawString("Nakli Tutar", New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _BÖdeme, _OTVTUTAR - 20)
-            toplamfiyat = CSng(CurrentPrice).ToString("N2")
+            toplamfiyat = CurrentPrice.ToString("N2")
             e.Graphics.DrawString(toplamfiyat, New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _x2, _y1 - 20, FormatStrim)
 
             ' Row 211 is Rows(210).
@@ -2133,7 +2125,7 @@ Partial Public Class SfaturaDegistir
                     _BFİYATx = CSng(_BFİYATx).ToString("N2")
                 Else
                 End If
-                _Bky2yx = CSng(_Bky2yx).ToString("N2")
+                _Bky2yx = CDbl(_Bky2yx).ToString("N2")
 
                 If _BYekün = 0 Then
                 Else
@@ -2231,13 +2223,13 @@ Partial Public Class SfaturaDegistir
             End If
 
             e.Graphics.DrawString("Nakli Tutar", New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _BÖdeme, _OTVTUTAR + onbirincikaryukseklik)
-            toplamfiyat = CSng(CurrentPrice).ToString("N2")
+            toplamfiyat = CurrentPrice.ToString("N2")
             e.Graphics.DrawString(toplamfiyat, New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _x2, _y1 + onbirincikaryukseklik, FormatStrim)
         End If
 
-        ' Page 11 ends the job when Sayi < 231.
+        ' Page 11 ends the job when Sayi <= 231.
         If CurrentLine = 11 Then
-            If Sayi < 231 Then
+            If Sayi <= 231 Then
                 CurrentLine = 1
                 e.HasMorePages = False
             Else
@@ -2253,7 +2245,7 @@ Partial Public Class SfaturaDegistir
             If Sayi < 252 Then xtx = Sayi
 
             e.Graphics.DrawString("Nakli Tutar", New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _BÖdeme, _OTVTUTAR - 20)
-            toplamfiyat = CSng(CurrentPrice).ToString("N2")
+            toplamfiyat = CurrentPrice.ToString("N2")
             e.Graphics.DrawString(toplamfiyat, New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _x2, _y1 - 20, FormatStrim)
 
             ' Row 232 is Rows(231).
@@ -2274,7 +2266,7 @@ Partial Public Class SfaturaDegistir
                     _BFİYATx = CSng(_BFİYATx).ToString("N2")
                 Else
                 End If
-                _Bky2yx = CSng(_Bky2yx).ToString("N2")
+                _Bky2yx = CDbl(_Bky2yx).ToString("N2")
 
                 If _BYekün = 0 Then
                 Else
@@ -2372,14 +2364,14 @@ Partial Public Class SfaturaDegistir
             End If
 
             e.Graphics.DrawString("Nakli Tutar", New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _BÖdeme, _OTVTUTAR + onikincikaryukseklik)
-            toplamfiyat = CSng(CurrentPrice).ToString("N2")
+            toplamfiyat = CurrentPrice.ToString("N2")
             e.Graphics.DrawString(toplamfiyat, New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _x2, _y1 + onikincikaryukseklik, FormatStrim)
         End If
 
 
-        ' Page 12 ends the job when Sayi < 252.
+        ' Page 12 ends the job when Sayi <= 252.
         If CurrentLine = 12 Then
-            If Sayi < 252 Then
+            If Sayi <= 252 Then
                 CurrentLine = 1
                 e.HasMorePages = False
             Else
@@ -2395,7 +2387,7 @@ Partial Public Class SfaturaDegistir
             If Sayi < 273 Then xtx = Sayi
 
             e.Graphics.DrawString("Nakli Tutar", New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _BÖdeme, _OTVTUTAR - 20)
-            toplamfiyat = CSng(CurrentPrice).ToString("N2")
+            toplamfiyat = CurrentPrice.ToString("N2")
             e.Graphics.DrawString(toplamfiyat, New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _x2, _y1 - 20, FormatStrim)
 
             ' Row 253 is Rows(252).
@@ -2416,7 +2408,7 @@ Partial Public Class SfaturaDegistir
                     _BFİYATx = CSng(_BFİYATx).ToString("N2")
                 Else
                 End If
-                _Bky2yx = CSng(_Bky2yx).ToString("N2")
+                _Bky2yx = CDbl(_Bky2yx).ToString("N2")
 
                 If _BYekün = 0 Then
                 Else
@@ -2517,14 +2509,14 @@ Partial Public Class SfaturaDegistir
             End If
 
             e.Graphics.DrawString("Nakli Tutar", New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _BÖdeme, _OTVTUTAR + onucuncucikaryukseklik)
-            toplamfiyat = CSng(CurrentPrice).ToString("N2")
+            toplamfiyat = CurrentPrice.ToString("N2")
             e.Graphics.DrawString(toplamfiyat, New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _x2, _y1 + onucuncucikaryukseklik, FormatStrim)
         End If
 
 
-        ' Page 13 ends the job when Sayi < 273.
+        ' Page 13 ends the job when Sayi <= 273.
         If CurrentLine = 13 Then
-            If Sayi < 273 Then
+            If Sayi <= 273 Then
                 CurrentLine = 1
                 e.HasMorePages = False
             Else
@@ -2541,7 +2533,7 @@ Partial Public Class SfaturaDegistir
             If Sayi < 294 Then xtx = Sayi
 
             e.Graphics.DrawString("Nakli Tutar", New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _BÖdeme, _OTVTUTAR - 20)
-            toplamfiyat = CSng(CurrentPrice).ToString("N2")
+            toplamfiyat = CurrentPrice.ToString("N2")
             e.Graphics.DrawString(toplamfiyat, New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _x2, _y1 - 20, FormatStrim)
 
             ' Row 274 is Rows(273).
@@ -2562,7 +2554,7 @@ Partial Public Class SfaturaDegistir
                     _BFİYATx = CSng(_BFİYATx).ToString("N2")
                 Else
                 End If
-                _Bky2yx = CSng(_Bky2yx).ToString("N2")
+                _Bky2yx = CDbl(_Bky2yx).ToString("N2")
 
                 If _BYekün = 0 Then
                 Else
@@ -2662,13 +2654,13 @@ Partial Public Class SfaturaDegistir
             End If
 
             e.Graphics.DrawString("Nakli Tutar", New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _BÖdeme, _OTVTUTAR + ondorduncukaryukseklik)
-            toplamfiyat = CSng(CurrentPrice).ToString("N2")
+            toplamfiyat = CurrentPrice.ToString("N2")
             e.Graphics.DrawString(toplamfiyat, New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _x2, _y1 + ondorduncukaryukseklik, FormatStrim)
         End If
 
-        ' Page 14 ends the job when Sayi < 294.
+        ' Page 14 ends the job when Sayi <= 294.
         If CurrentLine = 14 Then
-            If Sayi < 294 Then
+            If Sayi <= 294 Then
                 CurrentLine = 1
                 e.HasMorePages = False
             Else
@@ -2684,7 +2676,7 @@ Partial Public Class SfaturaDegistir
             If Sayi < 315 Then xtx = Sayi
 
             e.Graphics.DrawString("Nakli Tutar", New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _BÖdeme, _OTVTUTAR - 20)
-            toplamfiyat = CSng(CurrentPrice).ToString("N2")
+            toplamfiyat = CurrentPrice.ToString("N2")
             e.Graphics.DrawString(toplamfiyat, New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _x2, _y1 - 20, FormatStrim)
 
             ' Row 295 is Rows(294).
@@ -2705,7 +2697,7 @@ Partial Public Class SfaturaDegistir
                     _BFİYATx = CSng(_BFİYATx).ToString("N2")
                 Else
                 End If
-                _Bky2yx = CSng(_Bky2yx).ToString("N2")
+                _Bky2yx = CDbl(_Bky2yx).ToString("N2")
 
                 If _BYekün = 0 Then
                 Else
@@ -2806,18 +2798,18 @@ Partial Public Class SfaturaDegistir
             End If
 
             e.Graphics.DrawString("Nakli Tutar", New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _BÖdeme, _OTVTUTAR + onbesincikaryukseklik)
-            toplamfiyat = CSng(CurrentPrice).ToString("N2")
+            toplamfiyat = CurrentPrice.ToString("N2")
             e.Graphics.DrawString(toplamfiyat, New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _x2, _y1 + onbesincikaryukseklik, FormatStrim)
         End If
 
         ' Fifteen sheets is the limit. Both branches below set HasMorePages to False, so at most
         ' 315 lines are printed.
         If CurrentLine = 15 Then
-            If Sayi < 315 Then
+            If Sayi <= 315 Then
                 CurrentLine = 1
                 e.HasMorePages = False
             Else
-                CurrentLine = CurrentLine + 1
+                CurrentLine = 1
                 e.HasMorePages = False
             End If
             Exit Sub
