@@ -163,14 +163,19 @@ Partial Public Class SfaturaEkle
 
                     webpanelmiktartekrar = WebMiktar.Text
                     webtutartekrar = webtutarkdvsiz
+                    If CDbl(webpanelmiktartekrar) = 0 Then
+                        MsgBox("Miktar sıfır olamaz.")
+                        WebMiktar.Select()
+                        Exit Sub
+                    End If
 
                     ' Unit price of the product line is that remainder spread over the same
-                    ' quantity, so 764 / 2 = 382. A WebMiktar of 0 makes this division non-finite.
+                    ' quantity, so 764 / 2 = 382. A WebMiktar of 0 is stopped above this division.
                     webpanelişçilikbrm = webtutartekrar / webpanelmiktartekrar
 
                     ' SatırSayısı is text, so VB converts it to a number before adding the two new
                     ' lines.
-                    SatırSayısı.Text = SatırSayısı.Text + CDbl(2)
+                    If EKLE.Text = "+ EKLE" Then SatırSayısı.Text = SatırSayısı.Text + CDbl(2)
 
                     Dim conH As OleDb.OleDbConnection
                     conH = New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
@@ -178,6 +183,7 @@ Partial Public Class SfaturaEkle
                     Dim komH As OleDb.OleDbCommand
                     komH = New OleDb.OleDbCommand
 
+                    Try
                     conH.Open()
                     komH.Connection = conH
                     ' OLE DB parameters are positional, so this first value binds to HBelgeNo, the
@@ -193,9 +199,9 @@ Partial Public Class SfaturaEkle
                         komH.Parameters.AddWithValue("?", webpanelişçilikbrm)
                         komH.Parameters.AddWithValue("?", webtutartekrar)
                         komH.Parameters.AddWithValue("?", webtutartekrar)
+                        komH.ExecuteNonQuery()
                     End If
 
-                    komH.ExecuteNonQuery()
                     If EKLE.Text = "+ EKLE" Then
                         ' The labour line is stored at rate '18' with its VAT-inclusive total, so
                         ' it is the one that shows up in BKdv18 and in the gap between BYekün and
@@ -209,10 +215,11 @@ Partial Public Class SfaturaEkle
                         komH.Parameters.AddWithValue("?", Webİşçilik.Text)
                         komH.Parameters.AddWithValue("?", webtutar)
                         komH.Parameters.AddWithValue("?", webtutarkdvli)
+                        komH.ExecuteNonQuery()
                     End If
-                    komH.ExecuteNonQuery()
-
-                    conH.Close()
+                    Finally
+                        conH.Close()
+                    End Try
 
                     Dim conH2 As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
                     Dim daH As New OleDb.OleDbDataAdapter("select * from SFATURAH where HBelgeNo=?", conH2)
