@@ -10,9 +10,9 @@ Partial Public Class SfaturaEkle
 
     Private Sub EKLE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EKLE.Click
 
-        ' VB's And binds tighter than Or, so this reads as "fixed discount is 0, or (it is empty
-        ' and the button is in add mode)". In either case the fixed-discount block is skipped.
-        If BSabitİsk.Text = "0" Or BSabitİsk.Text = "" And EKLE.Text = "+ EKLE" Then
+        ' When the fixed discount is 0 or empty, the fixed-discount block is skipped in both add
+        ' and change mode.
+        If BSabitİsk.Text = "0" Or BSabitİsk.Text = "" Then
         Else
             ' An "X" in the first rate opts this line out of the fixed discount. Otherwise the
             ' fixed discount overwrites whatever rate 1 held.
@@ -91,7 +91,7 @@ Partial Public Class SfaturaEkle
 
             ' Unless UZUNSATIR is checked, a document holds at most 20 lines. The count already
             ' being 20 means the 21st line is refused.
-            If dd >= 20 Then
+            If dd >= 20 And EKLE.Text = "+ EKLE" Then
                 MsgBox("Belge En fazla 20 Satırdan Oluşabilir")
                 HStokKodu.Select()
                 Exit Sub
@@ -304,19 +304,19 @@ Partial Public Class SfaturaEkle
             itop = (satırdx.Rows(0).ItemArray(0).ToString())
 
             KISKTUTAR.Text = itop
-            KISKTUTAR.Text = CType(KISKTUTAR.Text, Single).ToString("N2")
+            KISKTUTAR.Text = CType(KISKTUTAR.Text, Double).ToString("N2")
             Dim ix1 As Double = KISKTUTAR.Text
             Dim ix2 As Double = IT.Text
 
             ' The document discount is the line discounts plus the value in IT.
             Bİskonto.Text = ix1 + ix2
-            Bİskonto.Text = CType(Bİskonto.Text, Single).ToString("N2")
+            Bİskonto.Text = CType(Bİskonto.Text, Double).ToString("N2")
 
 
             ' Net is gross minus the total discount. Example: 1000 gross with a 145 discount gives
             ' 855.00.
             BNetToplam.Text = BToplam.Text - Bİskonto.Text
-            BNetToplam.Text = CType(BNetToplam.Text, Single).ToString("N2")
+            BNetToplam.Text = CType(BNetToplam.Text, Double).ToString("N2")
 
             '=============================================================
             satırData1 = New OleDb.OleDbDataAdapter("SELECT SUM (HKdvliTutar) FROM SFATURAH where HBelgeNo=?  ", Bclk2)
@@ -332,7 +332,7 @@ Partial Public Class SfaturaEkle
 
             BYekün.Text = c
             '--------------------------------------------------------
-            komuta = New OleDb.OleDbDataAdapter("SELECT SUM (HTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='01' ", Bclk2)
+            komuta = New OleDb.OleDbDataAdapter("SELECT SUM (HTutar - HİskTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='01' ", Bclk2)
             komuta.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
             Bclk2.Open()
             Dim satır5 As DataTable
@@ -352,7 +352,7 @@ Partial Public Class SfaturaEkle
             BKdv1.Text = CType(BKdv1.Text, Single).ToString("N2")
 
             '---------------------------------------------------------------------
-            komuta1 = New OleDb.OleDbDataAdapter("SELECT SUM (HTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='08' ", Bclk2)
+            komuta1 = New OleDb.OleDbDataAdapter("SELECT SUM (HTutar - HİskTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='08' ", Bclk2)
             komuta1.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
             Bclk2.Open()
             Dim satır6 As DataTable
@@ -372,7 +372,7 @@ Partial Public Class SfaturaEkle
             BKdv8.Text = CType(BKdv8.Text, Single).ToString("N2")
 
             '--------------------------------------------------------------------
-            komuta2 = New OleDb.OleDbDataAdapter("SELECT SUM (HTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='18' ", Bclk2)
+            komuta2 = New OleDb.OleDbDataAdapter("SELECT SUM (HTutar - HİskTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='18' ", Bclk2)
             komuta2.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
             Bclk2.Open()
 
