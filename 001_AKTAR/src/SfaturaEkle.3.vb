@@ -107,7 +107,7 @@ Partial Public Class SfaturaEkle
         If TutarFiyat = HTutar.Text Then
         Else
             ' A quantity of "0" keeps the price as it is, avoiding a division by zero.
-            If HMiktar.Text = "0" Then
+            If CSng(HMiktar.Text) = 0 Then
             Else
                 HFiyat.Text = HTutar.Text / HMiktar.Text
             End If
@@ -338,6 +338,13 @@ Partial Public Class SfaturaEkle
         command2.ExecuteNonQuery()
         baglan.Close()
 
+        baglan.Open()
+        command2.CommandText = "delete * from FIS_STOK where BelgeNo=? and BelgeTürü='SFATURA'"
+        command2.Parameters.Clear()
+        command2.Parameters.AddWithValue("?", BBelgeNo.Text)
+        command2.ExecuteNonQuery()
+        baglan.Close()
+
         SFaturaListe.Show()
         Me.Close()
     End Sub
@@ -400,8 +407,11 @@ Partial Public Class SfaturaEkle
         command2.Parameters.AddWithValue("?", KISKTUTAR.Text)
         command2.Parameters.AddWithValue("?", Form.Text)
         MsgBox("Fatura kaydedildi.")
-        command2.ExecuteNonQuery()
-        baglan2.Close()
+        Try
+            command2.ExecuteNonQuery()
+        Finally
+            baglan2.Close()
+        End Try
 
         Dim DURUM As String
         DURUM = ""
