@@ -128,6 +128,7 @@ Partial Public Class SfaturaEkle
             If BBelgeNo.Text = "" Or BBelgeNo.Text = " " Or BBelgeNo.Text = "  " Or BBelgeNo.Text = "   " Then
                 MsgBox("Belge numarası boş olamaz.")
                 BBelgeNo.Select()
+                Baglanti2.Close()
                 Exit Sub
             End If
 
@@ -146,6 +147,7 @@ Partial Public Class SfaturaEkle
             Dim sayı As Double = t.Rows.Count
             '-----------{MÜKERRER KONTROL}
             If sayı > 0 Then
+                Baglanti2.Close()
                 Me.Close()
                 SFaturaListe.Close()
                 SFaturaListe.Show()
