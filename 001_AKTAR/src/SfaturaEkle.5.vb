@@ -222,9 +222,9 @@ Partial Public Class SfaturaEkle
 
         OkuyucuTop.Close()
         ' Boraalacak holds the BORÇ sum and BOraborc the ALACAK sum. A customer with no FIS_CARI
-        ' rows gives a null sum, whose empty text cannot convert to Double.
-        Dim Boraalacak As Double = CARITOP.Rows(0).ItemArray(0).ToString
-        Dim BOraborc As Double = CARITOP1.Rows(0).ItemArray(0).ToString
+        ' rows gives a null sum, which is read as 0.
+        Dim Boraalacak As Double = If(IsDBNull(CARITOP.Rows(0).ItemArray(0)), "0", CARITOP.Rows(0).ItemArray(0).ToString)
+        Dim BOraborc As Double = If(IsDBNull(CARITOP1.Rows(0).ItemArray(0)), "0", CARITOP1.Rows(0).ItemArray(0).ToString)
         ' The balance is debit minus credit. Example: BORÇ 1500 and ALACAK 400 give 1100. With an
         ' invoice total of 200, the current balance prints 1,100.00 and the previous one 900.
         Dim Oncekibakiye As Double = Boraalacak - BOraborc
@@ -662,27 +662,27 @@ Partial Public Class SfaturaEkle
                     ' With the 999 switch, net total sits at Bdeğer0_X, discount 20 units above it
                     ' and subtotal 40 above, all right-aligned to Bdeğer0_Y.
                     If Bİcraüst_X = 999 Then
-                        e.Graphics.DrawString("Net Toplam :" & BNetToplam.Text, New Font(fontAdı, CType(boyut, Single), FontStyle.Regular), New SolidBrush(Color.Black), Bdeğer0_Y, Bdeğer0_X, string_yazdır)
+                        e.Graphics.DrawString(BNetToplam.Text, New Font(fontAdı, CType(boyut, Single), FontStyle.Regular), New SolidBrush(Color.Black), Bdeğer0_Y, Bdeğer0_X, string_yazdır)
                     End If
 
                     If Bİcraüst_X = 999 Then
-                        e.Graphics.DrawString("İsk.Toplam :" & Bİskonto.Text, New Font(fontAdı, CType(boyut, Single), FontStyle.Regular), New SolidBrush(Color.Black), Bdeğer0_Y, Bdeğer0_X - 20, string_yazdır)
+                        e.Graphics.DrawString(Bİskonto.Text, New Font(fontAdı, CType(boyut, Single), FontStyle.Regular), New SolidBrush(Color.Black), Bdeğer0_Y, Bdeğer0_X - 20, string_yazdır)
                     End If
 
                     If Bİcraüst_X = 999 Then
-                        e.Graphics.DrawString("Ara Toplam :" & BToplam.Text, New Font(fontAdı, CType(boyut, Single), FontStyle.Regular), New SolidBrush(Color.Black), Bdeğer0_Y, Bdeğer0_X - 40, string_yazdır)
+                        e.Graphics.DrawString(BToplam.Text, New Font(fontAdı, CType(boyut, Single), FontStyle.Regular), New SolidBrush(Color.Black), Bdeğer0_Y, Bdeğer0_X - 40, string_yazdır)
                     End If
 
                     If Bİcraüst_X = 999 Then
-                        e.Graphics.DrawString("Net Toplam :", New Font(fontAdı, CType(boyut, Single), FontStyle.Regular), New SolidBrush(Color.Black), Bdeğer0_Y, Bdeğer0_X, string_yazdır)
+                        e.Graphics.DrawString("Net Toplam :", New Font(fontAdı, CType(boyut, Single), FontStyle.Regular), New SolidBrush(Color.Black), Bdeğer0_Y - e.Graphics.MeasureString(BNetToplam.Text, New Font(fontAdı, CType(boyut, Single), FontStyle.Regular)).Width, Bdeğer0_X, string_yazdır)
                     End If
 
                     If Bİcraüst_X = 999 Then
-                        e.Graphics.DrawString("İsk.Toplam :", New Font(fontAdı, CType(boyut, Single), FontStyle.Regular), New SolidBrush(Color.Black), Bdeğer0_Y, Bdeğer0_X - 20, string_yazdır)
+                        e.Graphics.DrawString("İsk.Toplam :", New Font(fontAdı, CType(boyut, Single), FontStyle.Regular), New SolidBrush(Color.Black), Bdeğer0_Y - e.Graphics.MeasureString(Bİskonto.Text, New Font(fontAdı, CType(boyut, Single), FontStyle.Regular)).Width, Bdeğer0_X - 20, string_yazdır)
                     End If
 
                     If Bİcraüst_X = 999 Then
-                        e.Graphics.DrawString("Ara Toplam :", New Font(fontAdı, CType(boyut, Single), FontStyle.Regular), New SolidBrush(Color.Black), Bdeğer0_Y, Bdeğer0_X - 40, string_yazdır)
+                        e.Graphics.DrawString("Ara Toplam :", New Font(fontAdı, CType(boyut, Single), FontStyle.Regular), New SolidBrush(Color.Black), Bdeğer0_Y - e.Graphics.MeasureString(BToplam.Text, New Font(fontAdı, CType(boyut, Single), FontStyle.Regular)).Width, Bdeğer0_X - 40, string_yazdır)
                     End If
 
                     If Btevkifat_X = 0 Then
@@ -840,12 +840,12 @@ Partial Public Class SfaturaEkle
             ElseIf C = 2 And kalemrows < 21 Then
                 C = 1
                 e.HasMorePages = False
-            ElseIf C = 2 Then
+            ElseIf C >= 2 Then
 
-                If kalemrows >= 40 Then
-                    dest = 40
+                If kalemrows >= C * 20 Then
+                    dest = C * 20
                 End If
-                If kalemrows < 40 Then
+                If kalemrows < C * 20 Then
                     dest = kalemrows
                 End If
 
@@ -859,8 +859,8 @@ Partial Public Class SfaturaEkle
                 e.Graphics.DrawString(nkle, New Font(fontAdı, CType(boyut, Single), FontStyle.Regular), New SolidBrush(Color.Black), BAçıklama2_Y, BAçıklama2_X - 20, string_yazdır)
 
 
-                '21'den 40 a kadar.
-                For i As Integer = 21 To dest
+                'Her sayfada 20 kalem.
+                For i As Integer = (C - 1) * 20 + 1 To dest
 
                     Dim newteXt As String = SfaturaTabla1.Rows(i - 1).ItemArray(1).ToString()
                     Dim miktar As String = SfaturaTabla1.Rows(i - 1).ItemArray(2).ToString()
@@ -912,10 +912,21 @@ Partial Public Class SfaturaEkle
 
                     End If
 
+                    onalttoplam = onalttoplam + Tutar
                     y = y + 20
                     bh_n = bh_n + i
 
                 Next
+
+                If dest < kalemrows Then
+                    e.Graphics.DrawString("Nakli Tutar", New Font(fontAdı, CType(boyut, Single), FontStyle.Regular), New SolidBrush(Color.Black), BPlasiyer_Y, BPlasiyer_X + y)
+                    str_küsut = onalttoplam
+                    nkle = str_küsut.ToString("N2")
+                    e.Graphics.DrawString(nkle, New Font(fontAdı, CType(boyut, Single), FontStyle.Regular), New SolidBrush(Color.Black), BAçıklama2_Y, BAçıklama2_X + y, string_yazdır)
+                    C = C + 1
+                    e.HasMorePages = True
+                    Exit Sub
+                End If
 
 
                 '****************************************************************************************************************************************
