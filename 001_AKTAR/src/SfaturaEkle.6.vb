@@ -8,12 +8,13 @@ Partial Public Class SfaturaEkle
     End Sub
 
     ''' <summary>
-    ''' Writing Text here re-enters this handler with the already formatted string. CSng throws on
-    ''' empty or non-numeric text. Single keeps about seven significant digits, so large totals are
-    ''' rounded before formatting.
+    ''' Writing Text here re-enters this handler with the already formatted string. Empty text is
+    ''' left as it is and CDec throws on non-numeric text. Decimal keeps every digit, so large
+    ''' totals are not rounded before formatting.
     ''' </summary>
     Private Sub BToplam_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BToplam.TextChanged
-        BToplam.Text = CSng(BToplam.Text).ToString("N2")
+        If BToplam.Text = "" Then Exit Sub
+        BToplam.Text = CDec(BToplam.Text).ToString("N2")
     End Sub
 
     ''' <summary>
@@ -35,14 +36,15 @@ Partial Public Class SfaturaEkle
         Dim strsayi As String
         strsayi = "0"
         If CDbl(x) = 0 Then strsayi = "0"
-        ' Only amounts below 1,000,000 are split. Negative amounts or amounts of 1,000,000 and
-        ' above leave both parts at "0".
+        ' Amounts below 1,000,000 are split by position, larger ones by their whole value.
+        ' Negative amounts leave both parts at "0".
         If CDbl(x) < 10 And CDbl(x) > 0 Then strsayi = Mid$(x, 1, 1)
         If CDbl(x) < 100 And CDbl(x) > 9.99 Then strsayi = Mid$(x, 1, 2)
         If CDbl(x) < 1000 And CDbl(x) > 99.99 Then strsayi = Mid$(x, 1, 3)
         If CDbl(x) < 10000 And CDbl(x) > 999.99 Then strsayi = Mid$(x, 1, 1) & Mid$(x, 3, 3)
         If CDbl(x) < 100000 And CDbl(x) > 9999.99 Then strsayi = Mid$(x, 1, 2) & Mid$(x, 4, 3)
         If CDbl(x) < 1000000 And CDbl(x) > 99999.99 Then strsayi = Mid$(x, 1, 3) & Mid$(x, 5, 3)
+        If CDbl(x) > 999999.99 Then strsayi = Fix(CDbl(x)).ToString("0")
 
 
         ' y holds the two decimal digits. With "05", çevir gives "Beş".
@@ -54,6 +56,7 @@ Partial Public Class SfaturaEkle
         If CDbl(x) < 10000 And CDbl(x) > 999.99 Then y = Mid$(x, 7, 2)
         If CDbl(x) < 100000 And CDbl(x) > 9999.99 Then y = Mid$(x, 8, 2)
         If CDbl(x) < 1000000 And CDbl(x) > 99999.99 Then y = Mid$(x, 9, 2)
+        If CDbl(x) > 999999.99 Then y = Mid$(x, Len(x) - 1, 2)
 
         yyekün.Text = çevir(strsayi) & "TL" & çevir(y) & "Kr"
 
@@ -104,7 +107,8 @@ Partial Public Class SfaturaEkle
     End Function
 
     Private Sub BKDV_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BKDV.TextChanged
-        BKDV.Text = CSng(BKDV.Text).ToString("N2")
+        If BKDV.Text = "" Then Exit Sub
+        BKDV.Text = CDec(BKDV.Text).ToString("N2")
     End Sub
 
     ''' <summary>
@@ -207,6 +211,9 @@ Partial Public Class SfaturaEkle
                     Dim tevkifat As Double
 
                     net = CDbl(BToplam.Text)
+                    kdv18 = CDbl(BKdv18.Text)
+                    kdv8 = CDbl(BKdv8.Text)
+                    kdv1 = CDbl(BKdv1.Text)
 
                     tevkifat = (kdv18 + kdv8 + kdv1) * 0.3
                     BTevkifat.Text = tevkifat
@@ -280,6 +287,9 @@ Partial Public Class SfaturaEkle
                     Dim tevkifat As Double
 
                     net = CDbl(BToplam.Text)
+                    kdv18 = CDbl(BKdv18.Text)
+                    kdv8 = CDbl(BKdv8.Text)
+                    kdv1 = CDbl(BKdv1.Text)
 
                     tevkifat = (kdv18 + kdv8 + kdv1) * 0.7
                     BTevkifat.Text = tevkifat
@@ -348,6 +358,9 @@ Partial Public Class SfaturaEkle
                     Dim tevkifat As Double
 
                     net = CDbl(BToplam.Text)
+                    kdv18 = CDbl(BKdv18.Text)
+                    kdv8 = CDbl(BKdv8.Text)
+                    kdv1 = CDbl(BKdv1.Text)
 
                     tevkifat = (kdv18 + kdv8 + kdv1) / 2
                     BTevkifat.Text = tevkifat
@@ -420,6 +433,9 @@ Partial Public Class SfaturaEkle
                     Dim tevkifat As Double
 
                     net = CDbl(BToplam.Text)
+                    kdv18 = CDbl(BKdv18.Text)
+                    kdv8 = CDbl(BKdv8.Text)
+                    kdv1 = CDbl(BKdv1.Text)
 
                     tevkifat = (kdv18 + kdv8 + kdv1) / 5
                     BTevkifat.Text = tevkifat
@@ -475,10 +491,10 @@ Partial Public Class SfaturaEkle
 
     ''' <summary>
     ''' Like the subtotal handler, this reformats to two decimals by re-entering with the formatted
-    ''' string. CSng throws on empty text.
+    ''' string. CDec throws on empty text.
     ''' </summary>
     Private Sub BTevkifat_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTevkifat.TextChanged
-        BTevkifat.Text = CSng(BTevkifat.Text).ToString("N2")
+        BTevkifat.Text = CDec(BTevkifat.Text).ToString("N2")
     End Sub
 
     Private Sub BCariKodu_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles BCariKodu.KeyPress
