@@ -23,7 +23,7 @@ Partial Public Class SfaturaEkle
         ' the decimal separator is a comma.
         IT.Text = CSng(IT.Text).ToString("N2")
 
-        If Bİskonto.Text = 0 Or Bİskonto.Text = "" Then
+        If Bİskonto.Text = "" OrElse Bİskonto.Text = 0 Then
             Bİskonto.Text = IT.Text
 
         Else
@@ -215,8 +215,11 @@ Partial Public Class SfaturaEkle
             komut.CommandText = "DELETE FROM SFATURAH WHERE HBelgeNo= ? and HSatırNo= ?"
             komut.Parameters.AddWithValue("@HBelgeNo", BBelgeNo.Text)
             komut.Parameters.AddWithValue("@HSatirNo", HHSatırno.Text)
-            komut.ExecuteNonQuery()
-            baglanti.Close()
+            Try
+                komut.ExecuteNonQuery()
+            Finally
+                baglanti.Close()
+            End Try
 
             Dim baglan0 As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
             Dim daBrand0 As OleDbDataAdapter = New OleDbDataAdapter("select * from SFATURAH where HBelgeNo=?", baglan0)
@@ -243,10 +246,16 @@ Partial Public Class SfaturaEkle
 
             Dim t As Double = dg1.Rows.Count
 
-            ' When no lines remain, this exits before the totals below run. BToplam, BYekün, BKDV
-            ' and the VAT buckets keep their previous values.
+            ' When no lines remain, BToplam, BYekün, BKDV and the VAT buckets are set to zero and
+            ' this exits before the totals below run.
             If t = 0 Or t = -1 Then
                 MsgBox("satır boş")
+                BToplam.Text = 0
+                BYekün.Text = 0
+                BKDV.Text = 0
+                BKdv1.Text = CSng(0).ToString("N2")
+                BKdv8.Text = CSng(0).ToString("N2")
+                BKdv18.Text = CSng(0).ToString("N2")
                 Exit Sub
             End If
 
@@ -412,6 +421,13 @@ Partial Public Class SfaturaEkle
             Hİsk1.Text = 0
         End If
 
+
+        If Hİsk2.Text = "" Then
+            Hİsk2.Text = 0
+        End If
+        If Hİsk3.Text = "" Then
+            Hİsk3.Text = 0
+        End If
 
         ' Percentages are whole numbers, since the key filters accept only digits.
         Dim İskonto1 As Integer = Hİsk1.Text
