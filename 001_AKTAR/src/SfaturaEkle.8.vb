@@ -22,19 +22,19 @@ Partial Public Class SfaturaEkle
             If yekünMetni < 10 And yekünMetni > 0 Then
                 asansör = Mid(yekünMetni, 1, 1)
             End If
-            If yekünMetni < 100 And yekünMetni > 9 Then
+            If yekünMetni < 100 And yekünMetni >= 10 Then
                 asansör = Mid(yekünMetni, 1, 2)
             End If
-            If yekünMetni < 1000 And yekünMetni > 99 Then
+            If yekünMetni < 1000 And yekünMetni >= 100 Then
                 asansör = Mid(yekünMetni, 1, 3)
             End If
-            If yekünMetni < 10000 And yekünMetni > 999 Then
+            If yekünMetni < 10000 And yekünMetni >= 1000 Then
                 ' N2 inserts a group separator, so the slices skip it. For example, "12,345.67"
                 ' gives Mid(1,2) + Mid(4,3) = "12345", and "1,234.56" gives "1234". A total of
                 ' 100000 or more matches no branch, so both parts stay "0".
                 asansör = Mid(yekünMetni, 1, 1) + Mid(yekünMetni, 3, 3)
             End If
-            If yekünMetni < 100000 And yekünMetni > 9999 Then
+            If yekünMetni < 100000 And yekünMetni >= 10000 Then
                 asansör = Mid(yekünMetni, 1, 2) + Mid(yekünMetni, 4, 3)
             End If
             '------------------------------------------------------------------
@@ -44,19 +44,19 @@ Partial Public Class SfaturaEkle
             If yekünMetni < 10 And yekünMetni > 0 Then
                 kuruş = Mid(yekünMetni, 3, 2)
             End If
-            If yekünMetni < 100 And yekünMetni > 9 Then
+            If yekünMetni < 100 And yekünMetni >= 10 Then
                 kuruş = Mid(yekünMetni, 4, 2)
             End If
-            If yekünMetni < 1000 And yekünMetni > 99 Then
+            If yekünMetni < 1000 And yekünMetni >= 100 Then
                 kuruş = Mid(yekünMetni, 5, 2)
             End If
-            If yekünMetni < 10000 And yekünMetni > 999 Then
+            If yekünMetni < 10000 And yekünMetni >= 1000 Then
                 ' The kopeck digits start right after the decimal point, whose position depends on
                 ' the integer width. For example, "1,234.56" gives Mid(7,2) = "56" and "5.25"
                 ' gives Mid(3,2) = "25".
                 kuruş = Mid(yekünMetni, 7, 2)
             End If
-            If yekünMetni < 100000 And yekünMetni > 9999 Then
+            If yekünMetni < 100000 And yekünMetni >= 10000 Then
                 kuruş = Mid(yekünMetni, 8, 2)
             End If
             '------------------------------------------------------------------
@@ -168,9 +168,9 @@ Partial Public Class SfaturaEkle
                     If BNetToplam.Text = 0 Then
 
                         Dim BH2Toplam As Double = BToplam.Text
-                        Dim OTV_Tutarı As Double = BH2Toplam * 0.067
+                        Dim OTV_Tutarı As Double = OTVTUTAR.Text
 
-                        BH2Toplam += OTV_Tutarı
+                        BH2Toplam -= OTV_Tutarı
                         BToplam.Text = BH2Toplam
                         OTVTUTAR.Text = OTV_Tutarı
 
@@ -220,8 +220,10 @@ Partial Public Class SfaturaEkle
         If BVadeGün.Text = "" Or BVadeGün.Text = "0" Then
             BVadeTarihi.Text = Today
         Else
-            ' Text that is not a whole number makes this conversion throw.
-            vade = BVadeGün.Text
+            ' Text that is not a whole number leaves the due date as it is.
+            If Not Integer.TryParse(BVadeGün.Text, vade) Then
+                Exit Sub
+            End If
             '------------------------------------------
             Dim sonuc As Date = DateAdd(DateInterval.Day, vade, Date.Now.Date)
             BVadeTarihi.Text = sonuc
