@@ -100,9 +100,13 @@ Namespace Global.System.Data.OleDb
             If _connection Is Nothing OrElse _connection.State <> ConnectionState.Open Then
                 Throw New InvalidOperationException(method & " requires an open and available Connection. The connection's current state is closed.")
             End If
+            If _connection.Pending IsNot Nothing AndAlso DbTransaction IsNot _connection.Pending Then
+                Throw New InvalidOperationException(method & " requires the command to have a transaction when the connection assigned to the command is in a pending local transaction.")
+            End If
             Dim st = JetSql.Translate(CommandText, _connection.Schema)
             If _parameters.Count < st.Targets.Count Then Throw New InvalidOperationException("No value given for one or more required parameters.")
             Dim c As New SqliteCommand(st.Text, _connection.Sqlite)
+            If _connection.Pending IsNot Nothing Then c.Transaction = _connection.Pending.Sqlite
             For i = 0 To st.Targets.Count - 1
                 c.Parameters.Add(New SqliteParameter("@p" & (i + 1), JetSql.ToStore(_parameters(i).Value, st.Targets(i))))
             Next

@@ -13,6 +13,7 @@ Namespace Global.System.Data.OleDb
         Private _state As ConnectionState = ConnectionState.Closed
         Friend Sqlite As SqliteConnection
         Friend Schema As JetSchema
+        Friend Pending As OleDbTransaction
 
         Shared Sub New()
             SqliteFunction.RegisterFunction(GetType(JetLike))
@@ -81,6 +82,7 @@ Namespace Global.System.Data.OleDb
         End Sub
 
         Public Overrides Sub Close()
+            If Pending IsNot Nothing Then Pending.Rollback()
             If Sqlite IsNot Nothing Then Sqlite.Dispose()
             Sqlite = Nothing
             _state = ConnectionState.Closed
@@ -96,7 +98,13 @@ Namespace Global.System.Data.OleDb
         End Function
 
         Protected Overrides Function BeginDbTransaction(ByVal isolationLevel As IsolationLevel) As DbTransaction
-            Throw New NotSupportedException()
+            If _state <> ConnectionState.Open Then Throw New InvalidOperationException("BeginTransaction requires an open and available Connection.")
+            Pending = New OleDbTransaction(Me)
+            Return Pending
+        End Function
+
+        Public Shadows Function BeginTransaction() As OleDbTransaction
+            Return CType(BeginDbTransaction(IsolationLevel.Unspecified), OleDbTransaction)
         End Function
 
         Public Overrides Sub ChangeDatabase(ByVal databaseName As String)
