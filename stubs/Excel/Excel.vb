@@ -1,6 +1,6 @@
 ' Stand-in for Microsoft Excel as the program drives it late bound through
 ' CreateObject("Excel.Application"): Workbooks.Add, Worksheets(1), Range(...).Value / .Font.Bold,
-' QueryTables.Add(connection, destination, sql).Refresh, SaveAs and Quit. Mono's CreateObject
+' QueryTables.Add(connection, destination, sql).Refresh, SaveAs, Close, DisplayAlerts and Quit. Mono's CreateObject
 ' makes the class whose ProgId fits. The sheet keeps the cells it is given; a query table runs
 ' its SQL through System.Data.OleDb; SaveAs writes the first sheet to the named file as plain
 ' text, one row a line, cells separated by tabs.
@@ -14,6 +14,8 @@ Namespace Global.Excel
     <ProgId("Excel.Application")>
     Public Class Application
         Public ReadOnly Property Workbooks As New Workbooks
+        ' No dialog is ever shown: SaveAs overwrites without asking.
+        Public Property DisplayAlerts As Boolean = True
 
         ' Nothing stays open: SaveAs has written and closed its file.
         Public Sub Quit()
@@ -35,6 +37,10 @@ Namespace Global.Excel
 
         Public Sub SaveAs(ByVal Filename As String)
             File.WriteAllText(Filename, Sayfalar(0).Metin(), Encoding.UTF8)
+        End Sub
+
+        ' Nothing is kept open between calls, so closing has nothing to write or release.
+        Public Sub Close(Optional ByVal SaveChanges As Object = Nothing)
         End Sub
     End Class
 
