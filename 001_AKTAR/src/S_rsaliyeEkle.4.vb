@@ -282,7 +282,7 @@ Partial Public Class SİrsaliyeEkle
                     fiyat = sorgu_sonuc1x.Rows(x - 1).ItemArray(6).ToString
                     tutar = sorgu_sonuc1x.Rows(x - 1).ItemArray(7).ToString
                     Dim fiyatX As Decimal = CType(fiyat, Decimal)
-                    ' Page one shows the unit price with four decimals; page two uses two.
+                    ' The unit price shows four decimals, the amount two.
                     fiyat = fiyatX.ToString("N4")
                     Dim tutarX As Decimal = CType(tutar, Decimal)
                     tutar = tutarX.ToString("N2")
@@ -405,7 +405,7 @@ Partial Public Class SİrsaliyeEkle
                             fiyat = sorgu_sonuc1x.Rows(y - 1).ItemArray(6).ToString
                             tutar = sorgu_sonuc1x.Rows(y - 1).ItemArray(7).ToString
                             Dim fiyatX As Decimal = CType(fiyat, Decimal)
-                            fiyat = fiyatX.ToString("N2")
+                            fiyat = fiyatX.ToString("N4")
                             Dim tutarX As Decimal = CType(tutar, Decimal)
                             tutar = tutarX.ToString("N2")
                             If no_sut_ = False Then
