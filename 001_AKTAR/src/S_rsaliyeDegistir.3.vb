@@ -9,7 +9,8 @@ Partial Public Class SİrsaliyeDegistir
     ''' <summary>
     ''' Runs once per printed page, and the Static myCounter and ama carry state from one call to
     ''' the next. Page one holds rows 1 to 20. If there are fewer than 20 rows, page one also holds
-    ''' the totals. Otherwise a second page holds rows 21 through sk5 (at most 40) and the totals.
+    ''' the totals. Otherwise each further page holds the next 20 rows, up to sk5, and the last
+    ''' page the totals.
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         Dim sk5, s3, is11, s4, is1 As Integer
@@ -427,27 +428,26 @@ Partial Public Class SİrsaliyeDegistir
 
             Else
 
-                ' The second page redraws the header fields above, then draws rows from index 21
-                ' onward.
-                If myCounter = 2 Then
+                ' A further page redraws the header fields above, then draws its 20 rows onward.
+                If myCounter >= 2 Then
                     'BU KISIM TOPLAM İÇİN
 
-                    If satırsayısı >= 40 Then
-                        sk5 = 40
+                    If satırsayısı >= myCounter * 20 Then
+                        sk5 = myCounter * 20
                     End If
-                    If satırsayısı < 40 Then
+                    If satırsayısı < myCounter * 20 Then
                         sk5 = satırsayısı
                     End If
 
                     ' The carried-forward amount goes one row above the first line position, at Y
-                    ' - 20, so row 21 can start at the layout's first row.
+                    ' - 20, so the page's first row can start at the layout's first row.
                     e.Graphics.DrawString("Nakli Tutar", New Font(yazitipi, yazitipib, FontStyle.Regular), New SolidBrush(Color.Black), sutun2X, sutun2Y - 20)
                     sayi = ama
                     değer = sayi.ToString("N2")
                     e.Graphics.DrawString(değer, New Font(yazitipi, yazitipib, FontStyle.Regular), New SolidBrush(Color.Black), sutun5X, sutun5Y - 20, sf)
-                    ' l counts data rows from 1, so Rows(l - 1) starts at the 21st row. s4 starts
-                    ' at 0, so row 21 prints at the layout's first-row Y.
-                    For l = 21 To sk5
+                    ' l counts data rows from 1, so on page two Rows(l - 1) starts at the 21st row. s4
+                    ' starts at 0, so that row prints at the layout's first-row Y.
+                    For l = (myCounter - 1) * 20 + 1 To sk5
 
                         carikodub = tablo.Rows(l - 1).ItemArray(1).ToString
                         adetb = tablo.Rows(l - 1).ItemArray(2).ToString
@@ -486,10 +486,21 @@ Partial Public Class SİrsaliyeDegistir
                         End If
 
 
+                        ama = ama + CDbl(turub)
                         s4 = s4 + 20 'satır aralığı
                         is1 = is1 + l
 
                     Next
+
+                    If satırsayısı > sk5 Then
+                        e.Graphics.DrawString("Nakli Tutar", New Font(yazitipi, yazitipib, FontStyle.Regular), New SolidBrush(Color.Black), sutun2X, sutun2Y + s4)
+                        sayi = ama
+                        değer = sayi.ToString("N2")
+                        e.Graphics.DrawString(değer, New Font(yazitipi, yazitipib, FontStyle.Regular), New SolidBrush(Color.Black), sutun5X, sutun5Y + s4, sf)
+                        myCounter = myCounter + 1
+                        e.HasMorePages = True
+                        Exit Sub
+                    End If
 
                     ' On this page the totals are stacked at fixed 20-unit steps below toplamY.
                     ' Their own layout positions and their Y = 0 checks are not used here. The
