@@ -29,6 +29,7 @@ Partial Public Class SİrsaliyeDegistir
             BVergiDairesi.Text = ""
             BVergiNumarası.Text = ""
             BUygulanacakFiyat.Text = ""
+            BVadeGün.Text = ""
             BCariKodu.Select()
         Else
             ' ItemArray positions follow the column order of CARI, because the query uses select
