@@ -61,20 +61,22 @@ Partial Public Class SİrsaliyeDegistir
         sondeger = BYekün.Text
         If sondeger = 0 Then yanyekun = "0"
         If sondeger < 10 And sondeger > 0 Then yanyekun = Mid(sondeger, 1, 1)
-        If sondeger < 100 And sondeger > 9 Then yanyekun = Mid(sondeger, 1, 2)
-        If sondeger < 1000 And sondeger > 99 Then yanyekun = Mid(sondeger, 1, 3)
+        If sondeger < 100 And sondeger >= 10 Then yanyekun = Mid(sondeger, 1, 2)
+        If sondeger < 1000 And sondeger >= 100 Then yanyekun = Mid(sondeger, 1, 3)
         ' Positions assume the N2 text has one group separator and a two-digit fraction. Under a
         ' Turkish culture 1234.5 becomes "1.234,50", which gives "1" + "234" = "1234" lira here
-        ' and "50" kuruş below. Totals of 100000 or more leave both parts at "0".
-        If sondeger < 10000 And sondeger > 999 Then yanyekun = Mid(sondeger, 1, 1) + Mid(sondeger, 3, 3)
-        If sondeger < 100000 And sondeger > 9999 Then yanyekun = Mid(sondeger, 1, 2) + Mid(sondeger, 4, 3)
+        ' and "50" kuruş below. Totals of 100000 or more take the whole-number part directly.
+        If sondeger < 10000 And sondeger >= 1000 Then yanyekun = Mid(sondeger, 1, 1) + Mid(sondeger, 3, 3)
+        If sondeger < 100000 And sondeger >= 10000 Then yanyekun = Mid(sondeger, 1, 2) + Mid(sondeger, 4, 3)
+        If sondeger >= 100000 Then yanyekun = Math.Floor(CDbl(sondeger)).ToString("0")
         yanyekun2 = "0"
         If sondeger = 0 Then yanyekun2 = "0"
         If sondeger < 10 And sondeger > 0 Then yanyekun2 = Mid(sondeger, 3, 2)
-        If sondeger < 100 And sondeger > 9 Then yanyekun2 = Mid(sondeger, 4, 2)
-        If sondeger < 1000 And sondeger > 99 Then yanyekun2 = Mid(sondeger, 5, 2)
-        If sondeger < 10000 And sondeger > 999 Then yanyekun2 = Mid(sondeger, 7, 2)
-        If sondeger < 100000 And sondeger > 9999 Then yanyekun2 = Mid(sondeger, 8, 2)
+        If sondeger < 100 And sondeger >= 10 Then yanyekun2 = Mid(sondeger, 4, 2)
+        If sondeger < 1000 And sondeger >= 100 Then yanyekun2 = Mid(sondeger, 5, 2)
+        If sondeger < 10000 And sondeger >= 1000 Then yanyekun2 = Mid(sondeger, 7, 2)
+        If sondeger < 100000 And sondeger >= 10000 Then yanyekun2 = Mid(sondeger, 8, 2)
+        If sondeger >= 100000 Then yanyekun2 = sondeger.Substring(sondeger.Length - 2)
         yyekün.Text = çevir(yanyekun) + "TL " + çevir(yanyekun2) + "Kr"
     End Sub
 
