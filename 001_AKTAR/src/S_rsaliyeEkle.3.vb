@@ -78,6 +78,7 @@ Partial Public Class SİrsaliyeEkle
 
         Dim oleDbConnection As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
         Dim oleDbCommand As New OleDbCommand
+        Try
         oleDbConnection.Open()
         oleDbCommand.Connection = oleDbConnection
         oleDbCommand.CommandText = "delete * from SIRSALIYEB where BBelgeNo=?"
@@ -104,6 +105,9 @@ Partial Public Class SİrsaliyeEkle
         oleDbCommand1.CommandText = "delete * from FIS_STOK where BelgeNo=? and BelgeTürü='SIRSALIYE'"
         oleDbCommand1.ExecuteNonQuery()
         oleDbConnection.Close()
+        Finally
+            oleDbConnection.Dispose()
+        End Try
 
         SİrsaliyeListe.Show()
         Me.Close()
