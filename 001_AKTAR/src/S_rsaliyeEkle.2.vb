@@ -183,7 +183,7 @@ Partial Public Class SİrsaliyeEkle
         BKdv1.Text = Kdv1
         ' VAT is net sum times rate, shown with two decimals. For example, 200 at '08' gives
         ' 16,00.
-        BKdv1.Text = CSng(BKdv1.Text).ToString("N2")
+        BKdv1.Text = CDbl(BKdv1.Text).ToString("N2")
         ''KDV %8
         Dim BaglanlKdv8 As OleDb.OleDbDataAdapter
         BaglanlKdv8 = New OleDb.OleDbDataAdapter("SELECT SUM (HTutar) FROM SIRSALIYEH where HBelgeNo=? and HKDVOranı='08' ", BaglanlH)
@@ -198,7 +198,7 @@ Partial Public Class SİrsaliyeEkle
             Kdv8 = CdataSetl8.Rows(0).ItemArray(0).ToString * 0.08
         End If
         BKdv8.Text = Kdv8
-        BKdv8.Text = CSng(BKdv8.Text).ToString("N2")
+        BKdv8.Text = CDbl(BKdv8.Text).ToString("N2")
         ''KDV %18
         Dim BaglanlKdv18 As OleDb.OleDbDataAdapter
         BaglanlKdv18 = New OleDb.OleDbDataAdapter("SELECT SUM (HTutar) FROM SIRSALIYEH where HBelgeNo=? and HKDVOranı='18' ", BaglanlH)
@@ -213,7 +213,7 @@ Partial Public Class SİrsaliyeEkle
             Kdv18 = CdataSetl18.Rows(0).ItemArray(0).ToString * 0.18
         End If
         BKdv18.Text = Kdv18
-        BKdv18.Text = CSng(BKdv18.Text).ToString("N2")
+        BKdv18.Text = CDbl(BKdv18.Text).ToString("N2")
         ''KDV Toplamı
         BKDV.Text = BYekün.Text - BToplam.Text
         ''Belge no ve Gün değiştirilemesin
@@ -376,7 +376,7 @@ say1:
             ksct = CDbl(HKdvOranı.Text)
             ksct = (ksct / 100) + 1
             HFiyat.Text = kdvornfyt / ksct
-            HFiyat.Text = CSng(HFiyat.Text).ToString("N2")
+            HFiyat.Text = CDbl(HFiyat.Text).ToString("N2")
             HFiyat.SelectAll()
         End If
     End Sub
@@ -397,8 +397,8 @@ say1:
         ' The amount is price times quantity. The price is shown with four decimals and the amount
         ' with two. For example, 3 × 12,5 gives 37,50.
         HTutar.Text = CDbl(HFiyat.Text) * CDbl(HMiktar.Text)
-        HFiyat.Text = CSng(HFiyat.Text).ToString("N4")
-        HTutar.Text = CSng(HTutar.Text).ToString("N2")
+        HFiyat.Text = CDbl(HFiyat.Text).ToString("N4")
+        HTutar.Text = CDbl(HTutar.Text).ToString("N2")
 Biten:
         Exit Sub
     End Sub
@@ -436,8 +436,8 @@ Biten:
         Else
             HTutar.Text = CDbl(HFiyat.Text) * CDbl(HMiktar.Text)
         End If
-        HFiyat.Text = CSng(HFiyat.Text).ToString("N4")
-        HTutar.Text = CSng(HTutar.Text).ToString("N2")
+        HFiyat.Text = CDbl(HFiyat.Text).ToString("N4")
+        HTutar.Text = CDbl(HTutar.Text).ToString("N2")
     End Sub
 
     Private Sub HMiktar_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles HMiktar.MouseClick
@@ -463,7 +463,7 @@ Biten:
             ksct = CDbl(HKdvOranı.Text)
             ksct = (ksct / 100) + 1
             HTutar.Text = kdvornfyt / ksct
-            HTutar.Text = CSng(HTutar.Text).ToString("N2")
+            HTutar.Text = CDbl(HTutar.Text).ToString("N2")
             HTutar.SelectAll()
         End If
     End Sub
@@ -479,7 +479,7 @@ Biten:
         ' If the typed amount differs from quantity times price, both formatted with two decimals,
         ' the unit price is back-calculated from it.
         Tutar = CDbl(HMiktar.Text) * CDbl(HFiyat.Text)
-        Tutar = CSng(Tutar).ToString("N2")
+        Tutar = CDbl(Tutar).ToString("N2")
         If Tutar = HTutar.Text Then
             GoTo Biten
         Else
@@ -489,8 +489,8 @@ Biten:
                 ' skips the division.
                 HFiyat.Text = CDbl(HTutar.Text) / CDbl(HMiktar.Text)
             End If
-            HFiyat.Text = CSng(HFiyat.Text).ToString("N4")
-            HTutar.Text = CSng(HTutar.Text).ToString("N2")
+            HFiyat.Text = CDbl(HFiyat.Text).ToString("N4")
+            HTutar.Text = CDbl(HTutar.Text).ToString("N2")
         End If
 Biten:
         Exit Sub
