@@ -10,7 +10,7 @@ Partial Public Class SİrsaliyeEkle
     ''' Reassigning the N2 form raises TextChanged again. The second pass reproduces the same text.
     ''' </summary>
     Private Sub BToplam_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BToplam.TextChanged
-        BToplam.Text = CSng(BToplam.Text).ToString("N2")
+        BToplam.Text = CDbl(BToplam.Text).ToString("N2")
     End Sub
 
     ''' <summary>
@@ -18,7 +18,7 @@ Partial Public Class SİrsaliyeEkle
     ''' text is normalised to N2 first so that the fixed character positions below line up.
     ''' </summary>
     Private Sub BYekün_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BYekün.TextChanged
-        BYekün.Text = CSng(BYekün.Text).ToString("N2")
+        BYekün.Text = CDbl(BYekün.Text).ToString("N2")
         Dim sOkunacak As String = BYekün.Text
         Dim TL, Kr As String
         TL = "0"
@@ -95,7 +95,7 @@ Partial Public Class SİrsaliyeEkle
     End Function
 
     Private Sub BKDV_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BKDV.TextChanged
-        BKDV.Text = CSng(BKDV.Text).ToString("N2")
+        BKDV.Text = CDbl(BKDV.Text).ToString("N2")
     End Sub
 
     Private Sub BCariKodu_Bul_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BCariKodu_Bul.KeyDown
@@ -407,10 +407,10 @@ Partial Public Class SİrsaliyeEkle
             yeni_ind_dah = indirimli + ikdv
             BKDV.Text = ikdv
             BYekün.Text = yeni_ind_dah
-            Me.BNetToplam.Text = CSng(BNetToplam.Text).ToString("N2")
+            Me.BNetToplam.Text = CDbl(BNetToplam.Text).ToString("N2")
             ' Reformatting Bİskonto fires this handler again. The second pass repeats the same
             ' calculation on the rounded value and writes back identical text.
-            Me.Bİskonto.Text = CSng(Bİskonto.Text).ToString("N2")
+            Me.Bİskonto.Text = CDbl(Bİskonto.Text).ToString("N2")
         Else : Me.Bİskonto.Text = 0
 
         End If
@@ -422,7 +422,7 @@ Partial Public Class SİrsaliyeEkle
     End Sub
 
     Private Sub BTevkifat_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTevkifat.TextChanged
-        BTevkifat.Text = CSng(BTevkifat.Text).ToString("N2")
+        BTevkifat.Text = CDbl(BTevkifat.Text).ToString("N2")
     End Sub
 
     Private Sub P_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles P.TextChanged
@@ -431,7 +431,7 @@ Partial Public Class SİrsaliyeEkle
 
     Private Sub PT_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PT.TextChanged
         If PT.Text = "" Then PT.Text = 0
-        PT.Text = CSng(PT.Text).ToString("N2")
+        PT.Text = CDbl(PT.Text).ToString("N2")
     End Sub
 
     Private Sub BCariKodu_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles BCariKodu.KeyPress
@@ -448,7 +448,7 @@ Partial Public Class SİrsaliyeEkle
 
     Private Sub ST_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ST.TextChanged
         If ST.Text = "" Then ST.Text = 0
-        ST.Text = CSng(ST.Text).ToString("N2")
+        ST.Text = CDbl(ST.Text).ToString("N2")
     End Sub
 
     Private Sub HKdvOranı_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles HKdvOranı.KeyPress
@@ -494,7 +494,7 @@ Partial Public Class SİrsaliyeEkle
 
             If Me.IT.Text = "" Then Me.IT.Text = 0
 
-            Me.IT.Text = CSng(Me.IT.Text).ToString("N2")
+            Me.IT.Text = CDbl(Me.IT.Text).ToString("N2")
             Me.Bİskonto.Text = Me.IT.Text
         End If
     End Sub
