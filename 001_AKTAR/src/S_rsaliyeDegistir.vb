@@ -99,9 +99,8 @@ Partial Public Class SİrsaliyeDegistir
                 Radeta1r = CDbl(Dorder.Rows(0).ItemArray(0).ToString) * 0.01
             End If
             BKdv1.Text = CStr(Radeta1r)
-            ' CSng keeps about seven significant digits, and "N2" formats with the current
-            ' culture's separators.
-            BKdv1.Text = CSng(BKdv1.Text).ToString("N2")
+            ' "N2" formats with the current culture's separators.
+            BKdv1.Text = CDbl(BKdv1.Text).ToString("N2")
 
             DaSaveInc2 = New System.Data.OleDb.OleDbDataAdapter("SELECT SUM (HTutar) FROM SIRSALIYEH where HBelgeNo=? and HKDVOranı='08' ", CnAra)
             DaSaveInc2.SelectCommand.Parameters.AddWithValue("@HBelgeNo", BBelgeNo.Text)
@@ -112,14 +111,14 @@ Partial Public Class SİrsaliyeDegistir
             DaSaveInc2.Fill(Dordery)
             CnAra.Close()
             ' Radeta8r and Radeta18r are strings, so the product goes through culture-dependent
-            ' text before CSng parses it back.
+            ' text before CDbl parses it back.
             Radeta8r = 0
             If Dordery.Rows(0).ItemArray(0).ToString = "" Then
             Else
                 Radeta8r = CDbl(Dordery.Rows(0).ItemArray(0).ToString) * 0.08
             End If
             BKdv8.Text = Radeta8r
-            BKdv8.Text = CSng(BKdv8.Text).ToString("N2")
+            BKdv8.Text = CDbl(BKdv8.Text).ToString("N2")
 
             DaSaveInc3 = New System.Data.OleDb.OleDbDataAdapter("SELECT SUM (HTutar) FROM SIRSALIYEH where HBelgeNo=? and HKDVOranı='18' ", CnAra)
             DaSaveInc3.SelectCommand.Parameters.AddWithValue("@HBelgeNo", BBelgeNo.Text)
@@ -135,7 +134,7 @@ Partial Public Class SİrsaliyeDegistir
                 Radeta18r = CDbl(Dorderz.Rows(0).ItemArray(0).ToString) * 0.18
             End If
             BKdv18.Text = Radeta18r
-            BKdv18.Text = CSng(BKdv18.Text).ToString("N2")
+            BKdv18.Text = CDbl(BKdv18.Text).ToString("N2")
 
             '****************************************************************************************
         End If
@@ -273,9 +272,9 @@ Partial Public Class SİrsaliyeDegistir
 
     Private Sub BToplam_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
-        ' Text that is empty or not a number makes CSng throw. Writing back the already formatted
+        ' Text that is empty or not a number makes CDbl throw. Writing back the already formatted
         ' text does not change it, so no further TextChanged follows.
-        BToplam.Text = CSng(BToplam.Text).ToString("N2")
+        BToplam.Text = CDbl(BToplam.Text).ToString("N2")
     End Sub
 
 
@@ -330,7 +329,7 @@ Partial Public Class SİrsaliyeDegistir
     End Function
 
     Private Sub BKDV_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        BKDV.Text = CSng(BKDV.Text).ToString("N2")
+        BKDV.Text = CDbl(BKDV.Text).ToString("N2")
     End Sub
 
     Private Sub Panel3_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs)
@@ -471,7 +470,7 @@ Partial Public Class SİrsaliyeDegistir
         Dim ToplamTablo As New DataTable
         Toplamlar.Fill(ToplamTablo)
         Baglanti.Close()
-        BToplam.Text = CSng(ToplamTablo.Rows(0).ItemArray(0).ToString).ToString("N2")
+        BToplam.Text = CDbl(ToplamTablo.Rows(0).ItemArray(0).ToString).ToString("N2")
         BYekün.Text = ToplamTablo.Rows(0).ItemArray(1).ToString
         For Each Oran As String In {"01", "08", "18"}
             Dim Kdv As New OleDb.OleDbDataAdapter("SELECT SUM (HTutar) FROM SIRSALIYEH where HBelgeNo=? and HKDVOranı=? ", Baglanti)
@@ -483,11 +482,11 @@ Partial Public Class SİrsaliyeDegistir
             Baglanti.Close()
             Dim KdvTutarı As Double = 0
             If KdvTablo.Rows(0).ItemArray(0).ToString <> "" Then KdvTutarı = CDbl(KdvTablo.Rows(0).ItemArray(0).ToString) * CDbl(Oran) / 100
-            If Oran = "01" Then BKdv1.Text = CSng(KdvTutarı).ToString("N2")
-            If Oran = "08" Then BKdv8.Text = CSng(KdvTutarı).ToString("N2")
-            If Oran = "18" Then BKdv18.Text = CSng(KdvTutarı).ToString("N2")
+            If Oran = "01" Then BKdv1.Text = CDbl(KdvTutarı).ToString("N2")
+            If Oran = "08" Then BKdv8.Text = CDbl(KdvTutarı).ToString("N2")
+            If Oran = "18" Then BKdv18.Text = CDbl(KdvTutarı).ToString("N2")
         Next
-        BKDV.Text = CSng(BYekün.Text - BToplam.Text).ToString("N2")
+        BKDV.Text = CDbl(BYekün.Text - BToplam.Text).ToString("N2")
 
         Dim KomutB As New OleDb.OleDbCommand
         Baglanti.Open()
@@ -591,15 +590,15 @@ Partial Public Class SİrsaliyeDegistir
         ' A price of "0" means none has been entered yet, so the amount is left as it is.
         If HFiyat.Text = "0" Then Exit Sub
         HTutar.Text = CDbl(HFiyat.Text) * CDbl(HMiktar.Text)
-        HFiyat.Text = CSng(HFiyat.Text).ToString("N4")
-        HTutar.Text = CSng(HTutar.Text).ToString("N2")
+        HFiyat.Text = CDbl(HFiyat.Text).ToString("N4")
+        HTutar.Text = CDbl(HTutar.Text).ToString("N2")
     End Sub
 
     Private Sub HMiktar_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles HMiktar.Leave
         ' A zero quantity leaves the amount alone; the amount is price times quantity.
         If HMiktar.Text <> 0 Then HTutar.Text = CDbl(HFiyat.Text) * CDbl(HMiktar.Text)
-        HFiyat.Text = CSng(HFiyat.Text).ToString("N4")
-        HTutar.Text = CSng(HTutar.Text).ToString("N2")
+        HFiyat.Text = CDbl(HFiyat.Text).ToString("N4")
+        HTutar.Text = CDbl(HTutar.Text).ToString("N2")
     End Sub
 
     ''' <summary>
