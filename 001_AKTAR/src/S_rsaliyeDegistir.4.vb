@@ -54,7 +54,7 @@ Partial Public Class SİrsaliyeDegistir
     ''' Reformats the total to two decimals and writes it in words as lira and kuruş.
     ''' </summary>
     Private Sub BYekün_TextChanged(sender As Object, e As EventArgs) Handles BYekün.TextChanged
-        BYekün.Text = CSng(BYekün.Text).ToString("N2")
+        BYekün.Text = CDbl(BYekün.Text).ToString("N2")
         Dim yanyekun As String = "0"
         Dim yanyekun2 As String
         Dim sondeger As String
