@@ -211,11 +211,10 @@ Partial Public Class SfaturaDegistir
             If Not IsDBNull(myTable1.Rows(0).ItemArray(0)) Then CreditsDATA = CDbl((myTable1.Rows(0).ItemArray(0).ToString()))
             ' For example, a BORÇ sum of 1500 and an ALACAK sum of 400 give Credits = 1100.
             Credits = DATA - CreditsDATA
-            ' CSng keeps about seven significant digits before N2 formatting. Balances in the tens
-            ' of millions lose their cents: 12345678.91 prints as "12.345.679,00" under Turkish
-            ' settings.
-            nablet = CSng(Credits).ToString("N2")
-            netablo = CSng(Credits - BYekün.Text).ToString("N2")
+            ' The balance is formatted as a Double, so 12345678.91 prints as "12.345.678,91" under
+            ' Turkish settings.
+            nablet = Credits.ToString("N2")
+            netablo = CDbl(Credits - BYekün.Text).ToString("N2")
 
         End If
 
@@ -776,7 +775,7 @@ Partial Public Class SfaturaDegistir
                     ' For example, 12.5 prints as "12,5000", or as "12,50" when column 98 is 2.
                     AKRABA6 = CSng(AKRABA6).ToString("N4")
                     If rsYÜKSEKLİKA5YATAY = 2 Then AKRABA6 = CSng(AKRABA6).ToString("N2")
-                    AKRABA7 = CSng(AKRABA7).ToString("N2")
+                    AKRABA7 = CDbl(AKRABA7).ToString("N2")
 
                     If rsYUKARISAGüstBELGENOTasarımHDAHK = 0 Then
                     Else
@@ -1223,7 +1222,7 @@ Partial Public Class SfaturaDegistir
                     ' "Nakli Tutar" and the formatted genel are drawn at the row offset reached
                     ' after the lines above, in the description and amount columns.
                     e.Graphics.DrawString("Nakli Tutar", New System.Drawing.Font(YaziTipi, BOYUT, FontStyle.Regular), New System.Drawing.SolidBrush(System.Drawing.Color.Black), rsYUKARISAGüstBELGETARIHÜstHDAHK, rsYUKARISAGüstBELGETARIHÜstTasarımHDAHK + aci1)
-                    teslim = CSng(genel).ToString("N2")
+                    teslim = genel.ToString("N2")
                     e.Graphics.DrawString(teslim, New System.Drawing.Font(YaziTipi, BOYUT, FontStyle.Regular), New System.Drawing.SolidBrush(System.Drawing.Color.Black), rsYUKARISAGüstBELGETÜRTemsilciHDAHK, rsYUKARISAGüstBELGETÜRTemsilciTasarımHDAHK + aci1, Yen)
                 End If
                 ' After the first page Sfatura is 2. With fewer than 21 lines the job ends and the
@@ -1251,7 +1250,7 @@ Partial Public Class SfaturaDegistir
                 ' The carried amount goes one row (20 units) above the first line slot, in the
                 ' description and amount columns.
                 e.Graphics.DrawString("Nakli Tutar", New System.Drawing.Font(YaziTipi, BOYUT, FontStyle.Regular), New System.Drawing.SolidBrush(System.Drawing.Color.Black), rsYUKARISAGüstBELGETARIHÜstHDAHK, rsYUKARISAGüstBELGETARIHÜstTasarımHDAHK - 20)
-                teslim = CSng(genel).ToString("N2")
+                teslim = genel.ToString("N2")
                 e.Graphics.DrawString(teslim, New System.Drawing.Font(YaziTipi, BOYUT, FontStyle.Regular), New System.Drawing.SolidBrush(System.Drawing.Color.Black), rsYUKARISAGüstBELGETÜRTemsilciHDAHK, rsYUKARISAGüstBELGETÜRTemsilciTasarımHDAHK - 20, Yen)
                 Dim g As Integer
                 Dim H As Integer
@@ -1272,7 +1271,7 @@ Partial Public Class SfaturaDegistir
                     ' stored, without MiktarDetayı and without the zero-quantity check. Rows print
                     ' only at the first copy's positions.
                     akraba6 = CSng(akraba6).ToString("N2")
-                    akraba7 = CSng(akraba7).ToString("N2")
+                    akraba7 = CDbl(akraba7).ToString("N2")
 
                     If rsYUKARISAGüstBELGENOTasarımHDAHK = 0 Then
                     Else
@@ -1297,7 +1296,7 @@ Partial Public Class SfaturaDegistir
                 Next
                 If count11 > SatırLabel Then
                     e.Graphics.DrawString("Nakli Tutar", New System.Drawing.Font(YaziTipi, BOYUT, FontStyle.Regular), New System.Drawing.SolidBrush(System.Drawing.Color.Black), rsYUKARISAGüstBELGETARIHÜstHDAHK, rsYUKARISAGüstBELGETARIHÜstTasarımHDAHK + g)
-                    teslim = CSng(genel).ToString("N2")
+                    teslim = genel.ToString("N2")
                     e.Graphics.DrawString(teslim, New System.Drawing.Font(YaziTipi, BOYUT, FontStyle.Regular), New System.Drawing.SolidBrush(System.Drawing.Color.Black), rsYUKARISAGüstBELGETÜRTemsilciHDAHK, rsYUKARISAGüstBELGETÜRTemsilciTasarımHDAHK + g, Yen)
                     Sfatura = Sfatura + 1
                     e.HasMorePages = True
