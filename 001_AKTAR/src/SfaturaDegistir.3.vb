@@ -194,9 +194,9 @@ Partial Public Class SfaturaDegistir
 
             BToplam.Text = sonuc2
 
-            ' Round-trips through Single only to format with N2; Single keeps about seven
-            ' significant digits, so a total like 12345678.9 displays as 12,345,680.00.
-            BToplam.Text = CType(BToplam.Text, Single).ToString("N2")
+            ' Round-trips through Double only to format with N2, so a total like 12345678.9
+            ' displays as 12,345,678.90.
+            BToplam.Text = CType(BToplam.Text, Double).ToString("N2")
 
             '############SEÇİLİ BELGE NO TOPLAMI ALMAK SON############
 
@@ -215,7 +215,7 @@ Partial Public Class SfaturaDegistir
 
 
             KISKTUTAR.Text = Toplam11
-            KISKTUTAR.Text = CType(KISKTUTAR.Text, Single).ToString("N2")
+            KISKTUTAR.Text = CType(KISKTUTAR.Text, Double).ToString("N2")
             Dim toplamkalemiskonto As Double
             Dim toplamfaturaiskonto As Double
             toplamkalemiskonto = KISKTUTAR.Text
@@ -224,10 +224,10 @@ Partial Public Class SfaturaDegistir
             ' Total discount is the sum of per-line discounts plus the invoice-level discount
             ' IT, e.g. 12.50 + 5 = 17.50.
             Bİskonto.Text = toplamkalemiskonto + toplamfaturaiskonto
-            Bİskonto.Text = CType(Bİskonto.Text, Single).ToString("N2")
+            Bİskonto.Text = CType(Bİskonto.Text, Double).ToString("N2")
             ' Net is gross minus total discount, e.g. 200 - 17.50 = 182.50.
             BNetToplam.Text = BToplam.Text - Bİskonto.Text
-            BNetToplam.Text = CType(BNetToplam.Text, Single).ToString("N2")
+            BNetToplam.Text = CType(BNetToplam.Text, Double).ToString("N2")
 
 
             '#############SEÇİLİ BELGE NO TOPLAM İNDİRİM ALMAK SON#############
@@ -252,9 +252,9 @@ Partial Public Class SfaturaDegistir
 
             Dim kdvtoplam1 As OleDbDataAdapter
             ' The rate is matched as two-digit text, so a line stored with "1" instead of "01"
-            ' falls outside every per-rate sum. The tax is computed on net HTutar, not on
-            ' HKdvliTutar.
-            kdvtoplam1 = New OleDbDataAdapter("SELECT SUM (HTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='01' ", baglanti)
+            ' falls outside every per-rate sum. The tax is computed on HTutar less the line
+            ' discount HİskTutar, not on HKdvliTutar.
+            kdvtoplam1 = New OleDbDataAdapter("SELECT SUM (HTutar - HİskTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='01' ", baglanti)
             kdvtoplam1.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
             baglanti.Open()
             Dim kdvsum1 As DataTable
@@ -278,7 +278,7 @@ Partial Public Class SfaturaDegistir
             '############SEÇİLİ BELGE NO kdvliTOPLAMı %08 TOPLAM ALMAK ############
 
             Dim kdvtoplam2 As OleDbDataAdapter
-            kdvtoplam2 = New OleDbDataAdapter("SELECT SUM (HTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='08' ", baglanti)
+            kdvtoplam2 = New OleDbDataAdapter("SELECT SUM (HTutar - HİskTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='08' ", baglanti)
             kdvtoplam2.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
             baglanti.Open()
             Dim kdvsum2 As DataTable
@@ -301,7 +301,7 @@ Partial Public Class SfaturaDegistir
             '############SEÇİLİ BELGE NO kdvliTOPLAMı %18 TOPLAM ALMAK ############
 
             Dim kdvtoplam3 As OleDbDataAdapter
-            kdvtoplam3 = New OleDbDataAdapter("SELECT SUM (HTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='18' ", baglanti)
+            kdvtoplam3 = New OleDbDataAdapter("SELECT SUM (HTutar - HİskTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='18' ", baglanti)
             kdvtoplam3.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
             baglanti.Open()
             Dim kdvsum3 As DataTable
@@ -584,7 +584,7 @@ Partial Public Class SfaturaDegistir
             '############SEÇİLİ BELGE NO kdvliTOPLAMı %01 TOPLAM ALMAK ############
 
             Dim kdvtoplam1 As OleDbDataAdapter
-            kdvtoplam1 = New OleDbDataAdapter("SELECT SUM (HTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='01' ", baglanti222)
+            kdvtoplam1 = New OleDbDataAdapter("SELECT SUM (HTutar - HİskTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='01' ", baglanti222)
             kdvtoplam1.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
             baglanti222.Open()
             Dim kdvsum1 As DataTable
@@ -606,7 +606,7 @@ Partial Public Class SfaturaDegistir
             '############SEÇİLİ BELGE NO kdvliTOPLAMı %08 TOPLAM ALMAK ############
 
             Dim kdvtoplam2 As OleDbDataAdapter
-            kdvtoplam2 = New OleDbDataAdapter("SELECT SUM (HTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='08' ", baglanti222)
+            kdvtoplam2 = New OleDbDataAdapter("SELECT SUM (HTutar - HİskTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='08' ", baglanti222)
             kdvtoplam2.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
             baglanti222.Open()
             Dim kdvsum2 As DataTable
@@ -628,7 +628,7 @@ Partial Public Class SfaturaDegistir
             '############SEÇİLİ BELGE NO kdvliTOPLAMı %18 TOPLAM ALMAK ############
 
             Dim kdvtoplam3 As OleDbDataAdapter
-            kdvtoplam3 = New OleDbDataAdapter("SELECT SUM (HTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='18' ", baglanti222)
+            kdvtoplam3 = New OleDbDataAdapter("SELECT SUM (HTutar - HİskTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='18' ", baglanti222)
             kdvtoplam3.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
             baglanti222.Open()
             Dim kdvsum3 As DataTable
