@@ -79,7 +79,7 @@ Partial Public Class SfaturaDegistir
         ' VAT per rate from the net line amounts, as EKLE and SİL compute it.
         Dim kdv1 As Double
         Dim kdv18, kdv8 As String
-        Dim dtr2 As New OleDbDataAdapter("SELECT SUM (HTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='01' ", bgnect)
+        Dim dtr2 As New OleDbDataAdapter("SELECT SUM (HTutar - HİskTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='01' ", bgnect)
         dtr2.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
         bgnect.Open()
         Dim dtb2 As New DataTable
@@ -93,7 +93,7 @@ Partial Public Class SfaturaDegistir
         BKdv1.Text = kdv1
         BKdv1.Text = CSng(BKdv1.Text).ToString("N2")
 
-        Dim dtr8 As New OleDbDataAdapter("SELECT SUM (HTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='08' ", bgnect)
+        Dim dtr8 As New OleDbDataAdapter("SELECT SUM (HTutar - HİskTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='08' ", bgnect)
         dtr8.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
         bgnect.Open()
         Dim dtb8 As New DataTable
@@ -107,7 +107,7 @@ Partial Public Class SfaturaDegistir
         BKdv8.Text = kdv8
         BKdv8.Text = CSng(BKdv8.Text).ToString("N2")
 
-        Dim dtr18 As New OleDbDataAdapter("SELECT SUM (HTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='18' ", bgnect)
+        Dim dtr18 As New OleDbDataAdapter("SELECT SUM (HTutar - HİskTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='18' ", bgnect)
         dtr18.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
         bgnect.Open()
         Dim dtb18 As New DataTable
