@@ -285,18 +285,18 @@ Partial Public Class SfaturaEkle
                         BIskontooo = 0
                         BIskontooo = dtiskontoo.Rows(0).ItemArray(0).ToString
                         KISKTUTAR.Text = BIskontooo
-                        KISKTUTAR.Text = CSng(KISKTUTAR.Text).ToString("N2")
+                        KISKTUTAR.Text = CDbl(KISKTUTAR.Text).ToString("N2")
                         BIskontooott = KISKTUTAR.Text
                         BIskonno = IT.Text
                         ' The total discount is the sum of the line discounts plus the
                         ' invoice-level amount in IT. Example: 12.50 from lines and 20 in IT gives
                         ' 32.50.
                         Bİskonto.Text = BIskontooott + BIskonno
-                        Bİskonto.Text = CSng(Bİskonto.Text).ToString("N2")
+                        Bİskonto.Text = CDbl(Bİskonto.Text).ToString("N2")
 
                         'Net Toplam
                         BNetToplam.Text = BToplam.Text - Bİskonto.Text
-                        BNetToplam.Text = CSng(BNetToplam.Text).ToString("N2")
+                        BNetToplam.Text = CDbl(BNetToplam.Text).ToString("N2")
 
                         ' Kdv li Toplam
                         Dim dakdvlitoplam As New OleDb.OleDbDataAdapter("SELECT SUM (HKdvliTutar) FROM SFATURAH where HBelgeNo=?  ", conH2)
@@ -316,7 +316,7 @@ Partial Public Class SfaturaEkle
 
                         ' Rates are matched as two-character text, so a line saved as '1' or '8'
                         ' is not counted here.
-                        Dim dad1 As New OleDb.OleDbDataAdapter("SELECT SUM (HTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='01' ", conH2)
+                        Dim dad1 As New OleDb.OleDbDataAdapter("SELECT SUM (HTutar - HİskTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='01' ", conH2)
                         dad1.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
                         conH2.Open()
                         Dim dt1 As New DataTable
@@ -338,7 +338,7 @@ Partial Public Class SfaturaEkle
 
                         BKdv1.Text = CSng(BKdv1.Text).ToString("N2")
 
-                        Dim dad8 As New OleDb.OleDbDataAdapter("SELECT SUM (HTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='08' ", conH2)
+                        Dim dad8 As New OleDb.OleDbDataAdapter("SELECT SUM (HTutar - HİskTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='08' ", conH2)
                         dad8.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
                         conH2.Open()
                         Dim dt8 As New DataTable
@@ -356,7 +356,7 @@ Partial Public Class SfaturaEkle
                         BKdv8.Text = toplamkdv8
                         BKdv8.Text = CSng(BKdv8.Text).ToString("N2")
 
-                        Dim dad18 As New OleDb.OleDbDataAdapter("SELECT SUM (HTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='18' ", conH2)
+                        Dim dad18 As New OleDb.OleDbDataAdapter("SELECT SUM (HTutar - HİskTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='18' ", conH2)
                         dad18.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
                         conH2.Open()
                         Dim dt18 As New DataTable
