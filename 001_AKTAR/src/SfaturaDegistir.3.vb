@@ -18,7 +18,7 @@ Partial Public Class SfaturaDegistir
         Dim hatasoruksicaksilsin As MsgBoxResult
 
 
-        If SatırSayısı.Text >= 20 Then
+        If SatırSayısı.Text >= 20 And EKLE.Text = "+ EKLE" Then
             MsgBox("Belge En fazla 20 Satırdan Oluşabilir")
             HStokKodu.Select()
             Exit Sub
