@@ -293,7 +293,7 @@ Partial Public Class SfaturaEkle
 
             ' HKDVOranı is compared as two-character text, so the rate filters must use the padded
             ' forms '01', '08' and '18'. The "00" reset above matches none of them.
-            Dim daComboBrand3 As New OleDbDataAdapter("SELECT SUM (HTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='01' ",
+            Dim daComboBrand3 As New OleDbDataAdapter("SELECT SUM (HTutar - HİskTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='01' ",
                 baglan0)
             daComboBrand3.SelectCommand.Parameters.AddWithValue("@HBelgeNo", BBelgeNo.Text)
 
@@ -317,7 +317,7 @@ Partial Public Class SfaturaEkle
             BKdv1.Text = toparası
             BKdv1.Text = CSng(BKdv1.Text).ToString("N2")
 
-            Dim daComboBrand4 As New OleDbDataAdapter("SELECT SUM (HTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='08' ",
+            Dim daComboBrand4 As New OleDbDataAdapter("SELECT SUM (HTutar - HİskTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='08' ",
             baglan0)
             daComboBrand4.SelectCommand.Parameters.AddWithValue("@HBelgeNo", BBelgeNo.Text)
 
@@ -341,7 +341,7 @@ Partial Public Class SfaturaEkle
             BKdv8.Text = toparası8
             BKdv8.Text = CSng(BKdv8.Text).ToString("N2")
 
-            Dim daComboBrand5 As New OleDbDataAdapter("SELECT SUM (HTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='18' ",
+            Dim daComboBrand5 As New OleDbDataAdapter("SELECT SUM (HTutar - HİskTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='18' ",
            baglan0)
             daComboBrand5.SelectCommand.Parameters.AddWithValue("@HBelgeNo", BBelgeNo.Text)
 
