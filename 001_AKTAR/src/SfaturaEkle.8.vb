@@ -10,7 +10,7 @@ Partial Public Class SfaturaEkle
         Else
             ' The slicing below depends on this two-decimal N2 text, so the reformat has to come
             ' before it.
-            BYekün.Text = CSng(BYekün.Text).ToString("N2")
+            BYekün.Text = CDec(BYekün.Text).ToString("N2")
             Dim yekünMetni As String = BYekün.Text
             '------------------------------------------------------------------
             Dim asansör As String = "0"
@@ -31,11 +31,14 @@ Partial Public Class SfaturaEkle
             If yekünMetni < 10000 And yekünMetni >= 1000 Then
                 ' N2 inserts a group separator, so the slices skip it. For example, "12,345.67"
                 ' gives Mid(1,2) + Mid(4,3) = "12345", and "1,234.56" gives "1234". A total of
-                ' 100000 or more matches no branch, so both parts stay "0".
+                ' 100000 or more is split by its whole value.
                 asansör = Mid(yekünMetni, 1, 1) + Mid(yekünMetni, 3, 3)
             End If
             If yekünMetni < 100000 And yekünMetni >= 10000 Then
                 asansör = Mid(yekünMetni, 1, 2) + Mid(yekünMetni, 4, 3)
+            End If
+            If yekünMetni >= 100000 Then
+                asansör = Fix(CDbl(yekünMetni)).ToString("0")
             End If
             '------------------------------------------------------------------
             If yekünMetni = 0 Then
@@ -58,6 +61,9 @@ Partial Public Class SfaturaEkle
             End If
             If yekünMetni < 100000 And yekünMetni >= 10000 Then
                 kuruş = Mid(yekünMetni, 8, 2)
+            End If
+            If yekünMetni >= 100000 Then
+                kuruş = Mid(yekünMetni, Len(yekünMetni) - 1, 2)
             End If
             '------------------------------------------------------------------
             yyekün.Text = çevir(asansör) + "TL" + çevir(kuruş) + "Kr"
