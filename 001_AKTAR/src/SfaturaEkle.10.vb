@@ -194,9 +194,9 @@ Partial Public Class SfaturaEkle
         xAlan.Close()
         ' SUM returns a single row. Its value becomes text and then an implicit Double, parsed
         ' under the current culture. A customer with no FIS_CARI rows gives a null SUM, which
-        ' arrives here as an empty string.
-        Dim xB As Double = Toplamborç.Rows(0).ItemArray(0).ToString
-        Dim xA As Double = ToplamAlacak.Rows(0).ItemArray(0).ToString
+        ' is read as 0.
+        Dim xB As Double = If(IsDBNull(Toplamborç.Rows(0).ItemArray(0)), "0", Toplamborç.Rows(0).ItemArray(0).ToString)
+        Dim xA As Double = If(IsDBNull(ToplamAlacak.Rows(0).ItemArray(0)), "0", ToplamAlacak.Rows(0).ItemArray(0).ToString)
         ' sonuç4 is printed as Şimdiki Bakiye. Önceki Bakiye is shown as sonuç4 minus BYekün.
         Dim sonuç4 As Double = xB - xA
 
