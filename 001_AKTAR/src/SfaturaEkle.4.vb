@@ -230,8 +230,11 @@ Partial Public Class SfaturaEkle
         MyCommand11.Parameters.AddWithValue("?", Me.KISKTUTAR.Text)
         MyCommand11.Parameters.AddWithValue("?", Me.Form.Text)
         MsgBox("Fatura kaydedildi.")
-        MyCommand11.ExecuteNonQuery()
-        Baglanti11.Close()
+        Try
+            MyCommand11.ExecuteNonQuery()
+        Finally
+            Baglanti11.Close()
+        End Try
 
         Dim İADE1 As String = ""
         ' An empty string unless the return box is ticked. The value becomes İşlemTipi on every
