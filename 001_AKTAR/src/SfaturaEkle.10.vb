@@ -1110,11 +1110,12 @@ Partial Public Class SfaturaEkle
                     Toplam42 = 1
                     e.HasMorePages = False
                 Else
-                    ' Page 2 prints items 22 through 40 at most, so item 41 and later are not
-                    ' drawn. Example: 52 items give rows 22–40, which is 19 lines on page 2.
-                    If Toplam42 = 2 Then
-                        If ST2 >= 40 Then st4 = 40
-                        If ST2 < 40 Then st4 = ST2
+                    ' Each later page prints 19 items: page 2 items 22 through 40, page 3 items
+                    ' 41 through 59, and so on. Example: 52 items give rows 22–40 on page 2 and
+                    ' 41–52 on page 3.
+                    If Toplam42 >= 2 Then
+                        If ST2 >= 21 + (Toplam42 - 1) * 19 Then st4 = 21 + (Toplam42 - 1) * 19
+                        If ST2 < 21 + (Toplam42 - 1) * 19 Then st4 = ST2
                         ' The carried total is drawn one row pitch (20) above the first item slot,
                         ' so page-2 items start at the layout's first row position.
                         e.Graphics.DrawString("Nakli Tutar", New Font(fonk, fonk2, FontStyle.Regular), New SolidBrush(Color.Black), xAlan2, yAlan2 - 20)
@@ -1125,7 +1126,7 @@ Partial Public Class SfaturaEkle
                         ' drawn, MiktarDetayı is not applied to quantity, price is always N2, zero
                         ' quantities are not hidden, and no currency symbols appear. Satır2 is a
                         ' plain local, so it starts at 0 on each call.
-                        For satırNo As Integer = 22 To st4
+                        For satırNo As Integer = 3 + (Toplam42 - 1) * 19 To st4
                             Dim alan1b As String = dt333.Rows(satırNo - 1).ItemArray(1).ToString
                             Dim alan2b As String = dt333.Rows(satırNo - 1).ItemArray(2).ToString
                             Dim alan3b As String = dt333.Rows(satırNo - 1).ItemArray(3).ToString
@@ -1155,9 +1156,19 @@ Partial Public Class SfaturaEkle
                             Else
                                 e.Graphics.DrawString(alan3b, New Font(fonk, fonk2, FontStyle.Regular), New SolidBrush(Color.Black), xAlan3, yAlan3 + Satır2)
                             End If
+                            Toplam4 += CDbl(alan7b)
                             Satır2 = Satır2 + 20
                             ekbakıye81 = ekbakıye81 + satırNo
                         Next
+                        If st4 < ST2 Then
+                            e.Graphics.DrawString("Nakli Tutar", New Font(fonk, fonk2, FontStyle.Regular), New SolidBrush(Color.Black), xAlan2, yAlan2 + Satır2)
+                            ara = Toplam4
+                            ekbakiye4 = ara.ToString("N2")
+                            e.Graphics.DrawString(ekbakiye4, New Font(fonk, fonk2, FontStyle.Regular), New SolidBrush(Color.Black), xAlan7, yAlan7 + Satır2, Fm134)
+                            Toplam42 = Toplam42 + 1
+                            e.HasMorePages = True
+                            Exit Sub
+                        End If
                         ' The page-2 totals ignore the zero-position rule and most layout
                         ' positions. They stack 20 units apart starting at yToplam, with fixed
                         ' labels 200 units left of xToplam. KISKTUTAR is drawn 400 units left of
