@@ -52,7 +52,7 @@ Partial Public Class SfaturaEkle
         If Bİskonto.Text = 0 Or Bİskonto.Text = "0,00" Then
 
             BNetToplam.Text = BToplam.Text - Bİskonto.Text
-            BNetToplam.Text = CSng(BNetToplam.Text).ToString("N2")
+            BNetToplam.Text = CDbl(BNetToplam.Text).ToString("N2")
 
             Dim baglanti1 As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
 
@@ -129,7 +129,7 @@ Partial Public Class SfaturaEkle
             BYekün.Text = top4
             BKDV.Text = BYekün.Text - BToplam.Text
             BNetToplam.Text = BToplam.Text - Bİskonto.Text
-            BNetToplam.Text = CSng(BNetToplam.Text).ToString("N2")
+            BNetToplam.Text = CDbl(BNetToplam.Text).ToString("N2")
 
             ' With no line discounts, VAT keeps its share of the subtotal. For example, subtotal
             ' 100, VAT 18 and discount 10 give net 90, ratio 0,18, VAT 16,2 and grand total 106,2.
@@ -143,7 +143,7 @@ Partial Public Class SfaturaEkle
                 Dim son As Double = Net + KDV
                 BKDV.Text = KDV
                 BYekün.Text = son
-                Bİskonto.Text = CSng(Bİskonto.Text).ToString("N2")
+                Bİskonto.Text = CDbl(Bİskonto.Text).ToString("N2")
             End If
 
             ' Here the ratio is taken against the net, so Net * oran equals the VAT already shown.
@@ -157,7 +157,7 @@ Partial Public Class SfaturaEkle
                 Dim son As Double = Net + KDV
                 BKDV.Text = KDV
                 BYekün.Text = son
-                Bİskonto.Text = CSng(Bİskonto.Text).ToString("N2")
+                Bİskonto.Text = CDbl(Bİskonto.Text).ToString("N2")
             End If
 
         End If
