@@ -124,7 +124,7 @@ Partial Public Class SfaturaEkle
                         '-----------------------------
                         BYekün.Text = BHNetToplam + BHKDV
                         '------------------------------------
-                        BNetToplam.Text = CSng(BNetToplam.Text).ToString("N2")
+                        BNetToplam.Text = CDbl(BNetToplam.Text).ToString("N2")
                         OTVTUTAR.Text = CSng(OTVTUTAR.Text).ToString("N2")
                     End If
                     ' This runs after the branch above has already made a positive net total
@@ -144,7 +144,7 @@ Partial Public Class SfaturaEkle
 
                         BYekün.Text = BHToplam + BHKDV
                         '--------------------------------------
-                        BNetToplam.Text = CSng(BNetToplam.Text).ToString("N2")
+                        BNetToplam.Text = CDbl(BNetToplam.Text).ToString("N2")
                         OTVTUTAR.Text = CSng(OTVTUTAR.Text).ToString("N2")
                     End If
                 End If
@@ -167,7 +167,7 @@ Partial Public Class SfaturaEkle
                         BKDV.Text = BKdv18.Text
                         BYekün.Text = BKdv18.Text + BH2NetToplam
                         '------------------------------------
-                        BNetToplam.Text = CSng(BNetToplam.Text).ToString("N2")
+                        BNetToplam.Text = CDbl(BNetToplam.Text).ToString("N2")
                         OTVTUTAR.Text = CSng(OTVTUTAR.Text).ToString("N2")
                     End If
                     '-----------------------------------------------
@@ -184,7 +184,7 @@ Partial Public Class SfaturaEkle
                         BKDV.Text = BKdv18.Text
                         BYekün.Text = BKdv18.Text + BH2Toplam
                         '--------------------------------------
-                        BNetToplam.Text = CSng(BNetToplam.Text).ToString("N2")
+                        BNetToplam.Text = CDbl(BNetToplam.Text).ToString("N2")
                         OTVTUTAR.Text = CSng(OTVTUTAR.Text).ToString("N2")
                     End If
                     '----------------------------------------------------------------------
