@@ -213,8 +213,7 @@ Partial Public Class SfaturaEkle
         Dim xb1 As Integer = "390"
         Dim xb2 As Integer = "775"
 
-        ' These three due-day notes carry no xb1/xb2 shift. All three print at the same point in
-        ' the first copy, 20 units below yVadeNotu.
+        ' The three due-day notes print 20 units below yVadeNotu, one in each copy.
         If yVadeNotu = 0 Then
         Else
             e.Graphics.DrawString("Bu faturanın ödeme vadesi " & BVadeGün.Text & " gündür.", New Font(fonk, fonk2, FontStyle.Bold), New SolidBrush(Color.Black), xVadeNotu, yVadeNotu + 20)
@@ -222,12 +221,12 @@ Partial Public Class SfaturaEkle
 
         If yVadeNotu = 0 Then
         Else
-            e.Graphics.DrawString("Bu faturanın ödeme vadesi " & BVadeGün.Text & " gündür.", New Font(fonk, fonk2, FontStyle.Bold), New SolidBrush(Color.Black), xVadeNotu, yVadeNotu + 20)
+            e.Graphics.DrawString("Bu faturanın ödeme vadesi " & BVadeGün.Text & " gündür.", New Font(fonk, fonk2, FontStyle.Bold), New SolidBrush(Color.Black), xVadeNotu + xb1, yVadeNotu + 20)
         End If
 
         If yVadeNotu = 0 Then
         Else
-            e.Graphics.DrawString("Bu faturanın ödeme vadesi " & BVadeGün.Text & " gündür.", New Font(fonk, fonk2, FontStyle.Bold), New SolidBrush(Color.Black), xVadeNotu, yVadeNotu + 20)
+            e.Graphics.DrawString("Bu faturanın ödeme vadesi " & BVadeGün.Text & " gündür.", New Font(fonk, fonk2, FontStyle.Bold), New SolidBrush(Color.Black), xVadeNotu + xb2, yVadeNotu + 20)
         End If
 
         If yCariKodu = 0 Then
