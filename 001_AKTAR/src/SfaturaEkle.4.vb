@@ -46,6 +46,7 @@ Partial Public Class SfaturaEkle
                 Me.BVergiNumarası.Text = ""
 
                 Me.BUygulanacakFiyat.Text = ""
+                Me.BVadeGün.Text = ""
 
                 Me.BCariKodu.Select()
             Else
