@@ -61,8 +61,9 @@ Partial Public Class SfaturaDegistir
         If YEKUN1 < 10000 And YEKUN1 > 999.99 Then yekun3 = Mid(YEKUN1, 1, 1) & Mid(YEKUN1, 3, 3)
         If YEKUN1 < 100000 And YEKUN1 > 9999.99 Then yekun3 = Mid(YEKUN1, 1, 2) & Mid(YEKUN1, 4, 3)
         If YEKUN1 < 1000000 And YEKUN1 > 99999.99 Then yekun3 = Mid(YEKUN1, 1, 3) & Mid(YEKUN1, 5, 3)
+        If YEKUN1 > 999999.99 Then yekun3 = Fix(CDbl(YEKUN1)).ToString("0")
         ' Decimals sit two characters after the separator, e.g. "12.345,67" gives Mid(8,2) = "67".
-        ' Totals of 1.000.000 or more match no range, so both parts stay "0".
+        ' Totals of 1.000.000 or more are split by their whole value.
         yekun4 = "0"
         If YEKUN1 = 0 Then yekun4 = "0"
         If YEKUN1 < 10 And YEKUN1 > 0 Then yekun4 = Mid(YEKUN1, 3, 2)
@@ -71,6 +72,7 @@ Partial Public Class SfaturaDegistir
         If YEKUN1 < 10000 And YEKUN1 > 999.99 Then yekun4 = Mid(YEKUN1, 7, 2)
         If YEKUN1 < 100000 And YEKUN1 > 9999.99 Then yekun4 = Mid(YEKUN1, 8, 2)
         If YEKUN1 < 1000000 And YEKUN1 > 99999.99 Then yekun4 = Mid(YEKUN1, 9, 2)
+        If YEKUN1 > 999999.99 Then yekun4 = Mid(YEKUN1, Len(YEKUN1) - 1, 2)
         ' Writes lira and kuruş in words from the two digit strings.
         yyekün.Text = AFisDegistir.çevir(yekun3) & "TL" & " " & AFisDegistir.çevir(yekun4) & "Kr"
     End Sub
