@@ -588,7 +588,8 @@ Partial Public Class SfaturaDegistir
 
                 ' The stacked block puts three rows right-aligned at _x3: "Ara Toplam" and BToplam
                 ' at _y2 − 40, "İsk.Toplam" and Bİskonto at _y2 − 20, and "Net Toplam" and
-                ' BNetToplam at _y2. With _y2 = 700, the rows fall at 660, 680 and 700.
+                ' BNetToplam at _y2. With _y2 = 700, the rows fall at 660, 680 and 700. Each label
+                ' ends where its value begins.
                 If _x18 = 999 Then
                     e.Graphics.DrawString(BNetToplam.Text, New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _x3, _y2, FormatStrim)
                 End If
@@ -602,15 +603,15 @@ Partial Public Class SfaturaDegistir
                 End If
 
                 If _x18 = 999 Then
-                    e.Graphics.DrawString("Net Toplam :", New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _x3, _y2, FormatStrim)
+                    e.Graphics.DrawString("Net Toplam :", New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _x3 - e.Graphics.MeasureString(BNetToplam.Text, New Font(_font, _fontsize, FontStyle.Regular)).Width, _y2, FormatStrim)
                 End If
 
                 If _x18 = 999 Then
-                    e.Graphics.DrawString("İsk.Toplam :", New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _x3, _y2 - 20, FormatStrim)
+                    e.Graphics.DrawString("İsk.Toplam :", New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _x3 - e.Graphics.MeasureString(Bİskonto.Text, New Font(_font, _fontsize, FontStyle.Regular)).Width, _y2 - 20, FormatStrim)
                 End If
 
                 If _x18 = 999 Then
-                    e.Graphics.DrawString("Ara Toplam :", New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _x3, _y2 - 40, FormatStrim)
+                    e.Graphics.DrawString("Ara Toplam :", New Font(_font, _fontsize, FontStyle.Regular), New SolidBrush(Color.Black), _x3 - e.Graphics.MeasureString(BToplam.Text, New Font(_font, _fontsize, FontStyle.Regular)).Width, _y2 - 40, FormatStrim)
                 End If
 
                 ' In _x18–_x23 the "x" value is the vertical position and the "y" value the
