@@ -93,9 +93,11 @@ Partial Public Class Rapor1
 
         baglanti.Open()
 
-        adapter.Fill(tablo)
-
-        baglanti.Close()
+        Try
+            adapter.Fill(tablo)
+        Finally
+            baglanti.Close()
+        End Try
 
 
         Dim kayitsayisi As Integer
