@@ -301,6 +301,8 @@ Public Class PHareket
         Dim syıl2 As String
         Dim sgün2 As String
         Dim ExcelApp = CreateObject("Excel.Application")
+        Try
+        ExcelApp.DisplayAlerts = False
         Dim wbk = ExcelApp.Workbooks.Add
         Dim ExcelSheet = wbk.Worksheets(1)
 
@@ -328,7 +330,9 @@ Public Class PHareket
         End With
         ' Both export buttons write this same fixed file, so each export replaces the last one.
         wbk.SaveAs("C:\MIBELIO\RAPOR\PERHAREKET.XLS")
-        ExcelApp.Quit()
+        Finally
+            ExcelApp.Quit()
+        End Try
         ' The hidden Excel instance has already quit; the saved file is reopened in a visible
         ' Excel.
         Process.Start("excel.exe", "C:\MIBELIO\RAPOR\PERHAREKET.XLS")
@@ -348,6 +352,8 @@ Public Class PHareket
         Dim syıl2 As String
         Dim sgün2 As String
         Dim ExcelApp = CreateObject("Excel.Application")
+        Try
+        ExcelApp.DisplayAlerts = False
         Dim wbk = ExcelApp.Workbooks.Add
         Dim ExcelSheet = wbk.Worksheets(1)
 
@@ -368,7 +374,9 @@ Public Class PHareket
             .Refresh(False)
         End With
         wbk.SaveAs("C:\MIBELIO\RAPOR\PERHAREKET.XLS")
-        ExcelApp.Quit()
+        Finally
+            ExcelApp.Quit()
+        End Try
         Process.Start("excel.exe", "C:\MIBELIO\RAPOR\PERHAREKET.XLS")
     End Sub
 End Class
