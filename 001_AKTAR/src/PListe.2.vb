@@ -139,6 +139,8 @@ Partial Public Class PListe
     End Sub
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim AppExcel As Object = CreateObject("Excel.Application")
+        Try
+        AppExcel.DisplayAlerts = False
         Dim DosyaAdı As Object = AppExcel.Workbooks.Add
         Dim xlSheet As Object = DosyaAdı.Worksheets(1)
         Dim veritabaniYolu As String = My.Application.Info.DirectoryPath.ToString + "\data.mdb"
@@ -153,7 +155,9 @@ Partial Public Class PListe
         ' Passing False refreshes synchronously, so the rows are on the sheet before SaveAs.
         sorgu.Refresh(False)
         DosyaAdı.SaveAs(My.Application.Info.DirectoryPath.ToString + "\RAPOR\PERSONEL_BAKIYE_OZET_RAPOR.XLS")
-        AppExcel.Quit()
+        Finally
+            AppExcel.Quit()
+        End Try
         ' The saved file is opened in a new Excel process after the automation instance has quit.
         System.Diagnostics.Process.Start("excel.exe", My.Application.Info.DirectoryPath.ToString + "\RAPOR\PERSONEL_BAKIYE_OZET_RAPOR.XLS")
     End Sub
