@@ -10,6 +10,8 @@ Partial Public Class Rapor1
         ' member calls are only resolved at run time.
         Dim oXL, oWB, oSheet, oQryTable As Object
         oXL = CreateObject("Excel.Application")
+        Try
+        oXL.DisplayAlerts = False
         oWB = oXL.Workbooks.Add
         oSheet = oWB.Worksheets(1)
         ' data.mdb must sit beside the executable. The Jet 4.0 provider is 32-bit only, so the
@@ -37,7 +39,9 @@ Partial Public Class Rapor1
         oQryTable.Refresh(False)
         ' The RAPOR folder must already exist. Every export writes to this same file name.
         oWB.SaveAs(My.Application.Info.DirectoryPath.ToString & "\RAPOR\CARI_BAKIYE_RAPORU.XLS")
-        oXL.Quit()
+        Finally
+            oXL.Quit()
+        End Try
         Process.Start("excel.exe", My.Application.Info.DirectoryPath.ToString & "\RAPOR\CARI_BAKIYE_RAPORU.XLS")
     End Sub
 
