@@ -132,6 +132,8 @@ Public Class Rapor6
         Dim Excel_Uyg, Excel_Cal As Object
         Dim Excel_Rap As Object
         Excel_Uyg = CreateObject("Excel.Application")
+        Try
+        Excel_Uyg.DisplayAlerts = False
         Excel_Cal = Excel_Uyg.Workbooks.Add
         Excel_Rap = Excel_Cal.Worksheets(1)
         Dim sütun As String = "ABCDEFGH"
@@ -151,7 +153,9 @@ Public Class Rapor6
         Excel_Rap.Range("G" & CStr(dt.Rows.Count + 5)).Value = BKDV.Text
         Excel_Rap.Range("H" & CStr(dt.Rows.Count + 5)).Value = BYekün.Text
         Excel_Cal.SaveAs(My.Application.Info.DirectoryPath.ToString & "\RAPOR" & "\GIDER_RAPORU.XLS")
-        Excel_Uyg.Quit()
+        Finally
+            Excel_Uyg.Quit()
+        End Try
         System.Diagnostics.Process.Start("excel.exe", My.Application.Info.DirectoryPath.ToString & "\RAPOR\GIDER_RAPORU.XLS")
     End Sub
 
