@@ -160,9 +160,9 @@ Public Class Rapor2FisDeg
                 Borç.Text = 0
                 Alacak.Select()
             Else
-                ' CSng keeps about seven significant digits. With a comma decimal separator,
+                ' CDec keeps the cents of any amount. With a comma decimal separator,
                 ' "1234,5" is shown as "1.234,50".
-                Borç.Text = CSng(Borç.Text).ToString("N2")
+                Borç.Text = CDec(Borç.Text).ToString("N2")
                 EKLE.Select()
             End If
         End If
@@ -591,12 +591,12 @@ Public Class Rapor2FisDeg
         ' The literal "0" is left as is so the title test above still matches on the next run.
         If Alacak.Text = "0" Then
         Else
-            Alacak.Text = CSng(Alacak.Text).ToString("N2")
+            Alacak.Text = CDec(Alacak.Text).ToString("N2")
         End If
 
         If Borç.Text = "0" Then
         Else
-            Borç.Text = CSng(Borç.Text).ToString("N2")
+            Borç.Text = CDec(Borç.Text).ToString("N2")
         End If
 
         e.Graphics.DrawString(Borç.Text, New Font(Yazıtipi, puntosayısı, FontStyle.Regular), New SolidBrush(Color.Black), 600, 240)
