@@ -159,6 +159,6 @@ Partial Public Class PListe
             AppExcel.Quit()
         End Try
         ' The saved file is opened in a new Excel process after the automation instance has quit.
-        System.Diagnostics.Process.Start("excel.exe", My.Application.Info.DirectoryPath.ToString + "\RAPOR\PERSONEL_BAKIYE_OZET_RAPOR.XLS")
+        System.Diagnostics.Process.Start("excel.exe", """" + My.Application.Info.DirectoryPath.ToString + "\RAPOR\PERSONEL_BAKIYE_OZET_RAPOR.XLS" + """")
     End Sub
 End Class
