@@ -42,7 +42,7 @@ Partial Public Class Rapor1
         Finally
             oXL.Quit()
         End Try
-        Process.Start("excel.exe", My.Application.Info.DirectoryPath.ToString & "\RAPOR\CARI_BAKIYE_RAPORU.XLS")
+        Process.Start("excel.exe", """" & My.Application.Info.DirectoryPath.ToString & "\RAPOR\CARI_BAKIYE_RAPORU.XLS" & """")
     End Sub
 
     Private Sub SIRALAMA_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SIRALAMA.SelectedIndexChanged
