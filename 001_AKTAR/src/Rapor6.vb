@@ -156,7 +156,7 @@ Public Class Rapor6
         Finally
             Excel_Uyg.Quit()
         End Try
-        System.Diagnostics.Process.Start("excel.exe", My.Application.Info.DirectoryPath.ToString & "\RAPOR\GIDER_RAPORU.XLS")
+        System.Diagnostics.Process.Start("excel.exe", """" & My.Application.Info.DirectoryPath.ToString & "\RAPOR\GIDER_RAPORU.XLS" & """")
     End Sub
 
     ''' <summary>
