@@ -62,8 +62,8 @@ Partial Public Class SFisDegistir
         Dim s1 As String
         Dim s2 As String
         s1 = "0"
-        ' Comparing s with numbers converts the text using the current culture. Amounts of 100000
-        ' or more, and negative amounts, match no branch and leave both parts at "0".
+        ' Comparing s with numbers converts the text using the current culture. Negative amounts
+        ' match no branch and leave both parts at "0". Amounts of 100000 or more take the whole part.
         If s = 0 Then s1 = "0"
         If s < 10 And s > 0 Then s1 = Mid(s, 1, 1)
         If s < 100 And s >= 10 Then s1 = Mid(s, 1, 2)
@@ -73,6 +73,7 @@ Partial Public Class SFisDegistir
         ' "12.345,67", giving s1 = "12" + "345" and s2 = "67" from position 8.
         If s < 10000 And s >= 1000 Then s1 = Mid(s, 1, 1) + Mid(s, 3, 3)
         If s < 100000 And s >= 10000 Then s1 = Mid(s, 1, 2) + Mid(s, 4, 3)
+        If s >= 100000 Then s1 = Math.Truncate(CDbl(s)).ToString("0")
         s2 = "0"
         If s = 0 Then s2 = "0"
         If s < 10 And s > 0 Then s2 = Mid(s, 3, 2)
@@ -80,6 +81,7 @@ Partial Public Class SFisDegistir
         If s < 1000 And s >= 100 Then s2 = Mid(s, 5, 2)
         If s < 10000 And s >= 1000 Then s2 = Mid(s, 7, 2)
         If s < 100000 And s >= 10000 Then s2 = Mid(s, 8, 2)
+        If s >= 100000 Then s2 = Mid(s, Len(s) - 1, 2)
         yyekün.Text = çevir(s1) + "TL " + çevir(s2) + "Kr"
     End Sub
 
