@@ -57,7 +57,7 @@ Partial Public Class SFisDegistir
 
         ' Assigning BYekün.Text here raises this handler again. The text stops changing on the
         ' second pass only because an N2 string reformats to itself.
-        BYekün.Text = CType(BYekün.Text, Single).ToString("N2")
+        BYekün.Text = CType(BYekün.Text, Decimal).ToString("N2")
         Dim s As String = BYekün.Text
         Dim s1 As String
         Dim s2 As String
