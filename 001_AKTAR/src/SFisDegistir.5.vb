@@ -135,7 +135,7 @@ Partial Public Class SFisDegistir
         ' empty result.
         stoktoplam12 = ds12.Rows(0).ItemArray(0).ToString
         BToplam.Text = stoktoplam12
-        BToplam.Text = CType(BToplam.Text, Single).ToString("N2")
+        BToplam.Text = CType(BToplam.Text, Decimal).ToString("N2")
 
         ''İSKONTO 
         Dim command22 As New OleDbDataAdapter("SELECT SUM (HİskTutar) FROM SFISH where HBelgeNo=?  ", connection32)
@@ -151,12 +151,12 @@ Partial Public Class SFisDegistir
         ' 12.50 + 5 gives 17.50.
         Dim bisbir As Double = IT.Text
         Bİskonto.Text = stoktoplam22 + bisbir
-        Bİskonto.Text = CType(Bİskonto.Text, Single).ToString("N2")
+        Bİskonto.Text = CType(Bİskonto.Text, Decimal).ToString("N2")
 
         ' The net amount is the total minus the discount. For example, 200.00 - 17.50 gives
         ' 182.50.
         BNetToplam.Text = BToplam.Text - Bİskonto.Text
-        BNetToplam.Text = CType(BNetToplam.Text, Single).ToString("N2")
+        BNetToplam.Text = CType(BNetToplam.Text, Decimal).ToString("N2")
 
         ''HKDVTUTAR SATIRKDV
 
@@ -189,7 +189,7 @@ Partial Public Class SFisDegistir
             stoktoplamkdv1 = ds22kdv1.Rows(0).ItemArray(0).ToString * 0.01
         End If
         BKdv1.Text = stoktoplamkdv1
-        BKdv1.Text = CType(BKdv1.Text, Single).ToString("N2")
+        BKdv1.Text = CType(BKdv1.Text, Decimal).ToString("N2")
 
         ''%8
         Dim command22kdv8 As New OleDbDataAdapter("SELECT SUM (HTutar) FROM SFISH where HBelgeNo=? and HKDVOranı='08' ", connection32)
@@ -206,7 +206,7 @@ Partial Public Class SFisDegistir
             stoktoplamkdv8 = ds22kdv8.Rows(0).ItemArray(0).ToString * 0.08
         End If
         BKdv8.Text = stoktoplamkdv8
-        BKdv8.Text = CType(BKdv8.Text, Single).ToString("N2")
+        BKdv8.Text = CType(BKdv8.Text, Decimal).ToString("N2")
 
         ''%18
         Dim command22kdv18 As New OleDbDataAdapter("SELECT SUM (HTutar) FROM SFISH where HBelgeNo=? and HKDVOranı='18' ", connection32)
@@ -222,7 +222,7 @@ Partial Public Class SFisDegistir
             stoktoplamkdv18 = ds22kdv18.Rows(0).ItemArray(0).ToString * 0.18
         End If
         BKdv18.Text = stoktoplamkdv18
-        BKdv18.Text = CType(BKdv18.Text, Single).ToString("N2")
+        BKdv18.Text = CType(BKdv18.Text, Decimal).ToString("N2")
 
         ' Bİskonto is already formatted as "0.00", so the Else branch runs for a zero discount
         ' too. Both branches agree in that case, because net equals total.
@@ -231,7 +231,7 @@ Partial Public Class SFisDegistir
             BKDV.Text = BYekün.Text - BToplam.Text
         Else : BKDV.Text = BYekün.Text - BNetToplam.Text
         End If
-        BKDV.Text = CType(BKDV.Text, Single).ToString("N2")
+        BKDV.Text = CType(BKDV.Text, Decimal).ToString("N2")
 
 
         ''tablo sfish ele alındı.
@@ -419,7 +419,7 @@ Partial Public Class SFisDegistir
             stoktoplamkdv1 = ds22kdv1.Rows(0).ItemArray(0).ToString * 0.01
         End If
         BKdv1.Text = stoktoplamkdv1
-        BKdv1.Text = CType(BKdv1.Text, Single).ToString("N2")
+        BKdv1.Text = CType(BKdv1.Text, Decimal).ToString("N2")
 
         ''%8
         Dim command22kdv8 As New OleDbDataAdapter("SELECT SUM (HTutar) FROM SFISH where HBelgeNo=? and HKDVOranı='08' ", connection12)
@@ -435,7 +435,7 @@ Partial Public Class SFisDegistir
             stoktoplamkdv8 = ds22kdv8.Rows(0).ItemArray(0).ToString * 0.08
         End If
         BKdv8.Text = stoktoplamkdv8
-        BKdv8.Text = CType(BKdv8.Text, Single).ToString("N2")
+        BKdv8.Text = CType(BKdv8.Text, Decimal).ToString("N2")
 
         ''%18
         Dim command22kdv18 As New OleDbDataAdapter("SELECT SUM (HTutar) FROM SFISH where HBelgeNo=? and HKDVOranı='18' ", connection12)
@@ -451,15 +451,15 @@ Partial Public Class SFisDegistir
             stoktoplamkdv18 = ds22kdv18.Rows(0).ItemArray(0).ToString * 0.18
         End If
         BKdv18.Text = stoktoplamkdv18
-        BKdv18.Text = CType(BKdv18.Text, Single).ToString("N2")
+        BKdv18.Text = CType(BKdv18.Text, Decimal).ToString("N2")
 
         ' Discount is not recomputed on delete: Bİskonto is saved with its current value and the
         ' net is the total minus it, as EKLE computes it. VAT is always the sum with VAT minus the
         ' total.
         BNetToplam.Text = BToplam.Text - Bİskonto.Text
-        BNetToplam.Text = CType(BNetToplam.Text, Single).ToString("N2")
+        BNetToplam.Text = CType(BNetToplam.Text, Decimal).ToString("N2")
         BKDV.Text = BYekün.Text - BToplam.Text
-        BKDV.Text = CType(BKDV.Text, Single).ToString("N2")
+        BKDV.Text = CType(BKDV.Text, Decimal).ToString("N2")
 
         Dim baglan55 As New OleDbCommand
         connection12.Open()
