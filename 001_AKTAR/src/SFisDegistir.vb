@@ -107,7 +107,7 @@ Partial Public Class SFisDegistir
         End If
         BKdv1.Text = kdv1
         ' Reformats to two decimals in current-culture style, so 45 is shown as "45.00".
-        BKdv1.Text = CSng(BKdv1.Text).ToString("N2")
+        BKdv1.Text = CDec(BKdv1.Text).ToString("N2")
 
         Dim dtr8 As OleDbDataAdapter = New OleDbDataAdapter("SELECT SUM (HTutar) FROM SFISH where HBelgeNo=? and HKDVOranı='08' ", bgnect)
         dtr8.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
@@ -115,7 +115,7 @@ Partial Public Class SFisDegistir
         Dim dtb8 As DataTable = New DataTable
         dtr8.Fill(dtb8)
         bgnect.Close()
-        ' kdv8 is a String, so 0 is stored as "0". The CSng below parses it back before
+        ' kdv8 is a String, so 0 is stored as "0". The CDec below parses it back before
         ' formatting.
         kdv8 = 0
         If dtb8.Rows(0).ItemArray(0).ToString = "" Then
@@ -123,7 +123,7 @@ Partial Public Class SFisDegistir
             kdv8 = dtb8.Rows(0).ItemArray(0).ToString * 0.08
         End If
         BKdv8.Text = kdv8
-        BKdv8.Text = CSng(BKdv8.Text).ToString("N2")
+        BKdv8.Text = CDec(BKdv8.Text).ToString("N2")
 
 
         Dim dtr18 As OleDbDataAdapter = New OleDbDataAdapter("SELECT SUM (HTutar) FROM SFISH where HBelgeNo=? and HKDVOranı='18' ", bgnect)
@@ -138,7 +138,7 @@ Partial Public Class SFisDegistir
             kdv18 = dtb18.Rows(0).ItemArray(0).ToString * 0.18
         End If
         BKdv18.Text = kdv18
-        BKdv18.Text = CSng(BKdv18.Text).ToString("N2")
+        BKdv18.Text = CDec(BKdv18.Text).ToString("N2")
 
 
     End Sub
