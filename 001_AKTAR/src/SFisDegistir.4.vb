@@ -35,6 +35,7 @@ Partial Public Class SFisDegistir
             BVergiDairesi.Text = ""
             BVergiNumarası.Text = ""
             BUygulanacakFiyat.Text = ""
+            BVadeGün.Text = ""
             BCariKodu.Select()
         Else
             ' Column positions follow the order of the CARI table returned by select *, so
