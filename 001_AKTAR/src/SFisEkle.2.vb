@@ -605,6 +605,7 @@ Partial Public Class SFisEkle
                 BVergiDairesi.Text = ""
                 BVergiNumarası.Text = ""
                 BUygulanacakFiyat.Text = ""
+                BVadeGün.Text = ""
                 BCariKodu.Select()
                 Exit Sub
             End If
