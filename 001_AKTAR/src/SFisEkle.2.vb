@@ -13,13 +13,13 @@ Partial Public Class SFisEkle
 
     Private Sub BToplam_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BToplam.TextChanged
         ' Setting Text here raises this handler again, now with the formatted value. Empty or
-        ' non-numeric text makes CSng throw.
-        BToplam.Text = CSng(BToplam.Text).ToString("N2")
+        ' non-numeric text makes CDec throw.
+        BToplam.Text = CDec(BToplam.Text).ToString("N2")
     End Sub
 
     Private Sub BYekün_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BYekün.TextChanged
         ' This is formatted first, because the digit slicing below expects N2 text.
-        BYekün.Text = CSng(BYekün.Text).ToString("N2")
+        BYekün.Text = CDec(BYekün.Text).ToString("N2")
 
         Dim TUTAR As String
         Dim LİRA, KURUŞ As String
@@ -136,7 +136,7 @@ Partial Public Class SFisEkle
     End Function
 
     Private Sub BKDV_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BKDV.TextChanged
-        BKDV.Text = CSng(BKDV.Text).ToString("N2")
+        BKDV.Text = CDec(BKDV.Text).ToString("N2")
     End Sub
 
 
@@ -239,7 +239,7 @@ Partial Public Class SFisEkle
     End Sub
 
     Private Sub BTevkifat_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BTevkifat.TextChanged
-        BTevkifat.Text = CSng(BTevkifat.Text).ToString("N2")
+        BTevkifat.Text = CDec(BTevkifat.Text).ToString("N2")
     End Sub
 
     Private Sub BCariKodu_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles BCariKodu.KeyPress
@@ -292,7 +292,7 @@ Partial Public Class SFisEkle
         If IT.Text = "" Then
             IT.Text = 0
         End If
-        IT.Text = CSng(IT.Text).ToString("N2")
+        IT.Text = CDec(IT.Text).ToString("N2")
         ' With no discount yet, the typed amount becomes the discount. Otherwise it is added to
         ' KISKTUTAR, so KISKTUTAR must hold a number.
         If Bİskonto.Text = "" OrElse Bİskonto.Text = 0 Then
@@ -315,7 +315,7 @@ Partial Public Class SFisEkle
             ' The net is taken from the on-screen total before the total is read again from the
             ' database.
             BNetToplam.Text = CDbl(BToplam.Text) - CDbl(Bİskonto.Text)
-            BNetToplam.Text = CSng(BNetToplam.Text).ToString("N2")
+            BNetToplam.Text = CDec(BNetToplam.Text).ToString("N2")
 
             Dim bagGun As OleDbConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
             ' Totals are summed from the saved lines of this document number. If no line matches,
@@ -376,7 +376,7 @@ Partial Public Class SFisEkle
             ' Here the total is read again before the discount is taken off, so the net uses the
             ' stored sum.
             BNetToplam.Text = CDbl(BToplam.Text) - CDbl(Bİskonto.Text)
-            BNetToplam.Text = CSng(BNetToplam.Text).ToString("N2")
+            BNetToplam.Text = CDec(BNetToplam.Text).ToString("N2")
             If CDbl(KISKTUTAR.Text) = 0 Then
                 Dim S_TUTAR, S_ISK, S_KDV, S_NETTOPLAM, ORAN, SMT As Double
 
@@ -393,7 +393,7 @@ Partial Public Class SFisEkle
                 SMT = S_NETTOPLAM + S_KDV
                 BKDV.Text = S_KDV
                 BYekün.Text = SMT
-                Bİskonto.Text = CSng(Bİskonto.Text).ToString("N2")
+                Bİskonto.Text = CDec(Bİskonto.Text).ToString("N2")
 
             End If
             If CDbl(KISKTUTAR.Text) > 0 Then
@@ -410,7 +410,7 @@ Partial Public Class SFisEkle
                 SMT = S_NETTOPLAM + S_KDV
                 BKDV.Text = S_KDV
                 BYekün.Text = SMT
-                Bİskonto.Text = CSng(Bİskonto.Text).ToString("N2")
+                Bİskonto.Text = CDec(Bİskonto.Text).ToString("N2")
             End If
 
         End If
@@ -824,7 +824,7 @@ Partial Public Class SFisEkle
             I.SelectAll()
         End If
         IT.Text = BToplam.Text / 100 * I.Text
-        IT.Text = CSng(IT.Text).ToString("N2")
+        IT.Text = CDec(IT.Text).ToString("N2")
     End Sub
 
     Private Sub KISKTUTAR_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KISKTUTAR.TextChanged
@@ -975,14 +975,14 @@ Partial Public Class SFisEkle
         command22.Fill(ds22)
         connection32.Close()
         Dim stoktoplam22 As Double = ds22.Rows(0).ItemArray(0).ToString
-        KISKTUTAR.Text = CType(stoktoplam22, Single).ToString("N2")
+        KISKTUTAR.Text = CType(stoktoplam22, Decimal).ToString("N2")
         ' The receipt discount is the line discounts plus the amount in IT.
         Dim bisbir As Double = IT.Text
         Bİskonto.Text = stoktoplam22 + bisbir
-        Bİskonto.Text = CType(Bİskonto.Text, Single).ToString("N2")
+        Bİskonto.Text = CType(Bİskonto.Text, Decimal).ToString("N2")
 
         BNetToplam.Text = BToplam.Text - Bİskonto.Text
-        BNetToplam.Text = CType(BNetToplam.Text, Single).ToString("N2")
+        BNetToplam.Text = CType(BNetToplam.Text, Decimal).ToString("N2")
 
         Dim command22kdvliTutar As New OleDbDataAdapter("SELECT SUM (HKdvliTutar) FROM SFISH where HBelgeNo=?  ", connection32)
         command22kdvliTutar.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
@@ -1002,7 +1002,7 @@ Partial Public Class SFisEkle
         connection32.Close()
         Dim stoktoplamkdv1 As Double = 0
         If ds22kdv1.Rows(0).ItemArray(0).ToString <> "" Then stoktoplamkdv1 = ds22kdv1.Rows(0).ItemArray(0).ToString * 0.01
-        BKdv1.Text = CType(stoktoplamkdv1, Single).ToString("N2")
+        BKdv1.Text = CType(stoktoplamkdv1, Decimal).ToString("N2")
 
         Dim command22kdv8 As New OleDbDataAdapter("SELECT SUM (HTutar) FROM SFISH where HBelgeNo=? and HKDVOranı='08' ", connection32)
         command22kdv8.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
@@ -1012,7 +1012,7 @@ Partial Public Class SFisEkle
         connection32.Close()
         Dim stoktoplamkdv8 As Double = 0
         If ds22kdv8.Rows(0).ItemArray(0).ToString <> "" Then stoktoplamkdv8 = ds22kdv8.Rows(0).ItemArray(0).ToString * 0.08
-        BKdv8.Text = CType(stoktoplamkdv8, Single).ToString("N2")
+        BKdv8.Text = CType(stoktoplamkdv8, Decimal).ToString("N2")
 
         Dim command22kdv18 As New OleDbDataAdapter("SELECT SUM (HTutar) FROM SFISH where HBelgeNo=? and HKDVOranı='18' ", connection32)
         command22kdv18.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
@@ -1022,7 +1022,7 @@ Partial Public Class SFisEkle
         connection32.Close()
         Dim stoktoplamkdv18 As Double = 0
         If ds22kdv18.Rows(0).ItemArray(0).ToString <> "" Then stoktoplamkdv18 = ds22kdv18.Rows(0).ItemArray(0).ToString * 0.18
-        BKdv18.Text = CType(stoktoplamkdv18, Single).ToString("N2")
+        BKdv18.Text = CType(stoktoplamkdv18, Decimal).ToString("N2")
 
         ' VAT is the sum with VAT less the net: 118 - 100 gives 18.
         If Bİskonto.Text = 0 Then
