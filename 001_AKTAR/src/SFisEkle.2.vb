@@ -715,8 +715,8 @@ Partial Public Class SFisEkle
         Else
             HTutar.Text = HFiyat.Text * HMiktar.Text
         End If
-        HFiyat.Text = CType(HFiyat.Text, Single).ToString("N4")
-        HTutar.Text = CType(HTutar.Text, Single).ToString("N2")
+        HFiyat.Text = CType(HFiyat.Text, Decimal).ToString("N4")
+        HTutar.Text = CType(HTutar.Text, Decimal).ToString("N2")
     End Sub
 
     Private Sub HMiktar_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles HMiktar.MouseClick
@@ -738,7 +738,7 @@ Partial Public Class SFisEkle
             Dim kdv As Double = HKdvOranı.Text
             kdv = kdv / 100 + 1
             HFiyat.Text = fiyat / kdv
-            HFiyat.Text = CType(HFiyat.Text, Single).ToString("N4")
+            HFiyat.Text = CType(HFiyat.Text, Decimal).ToString("N4")
             HFiyat.SelectAll()
         End If
     End Sub
@@ -752,8 +752,8 @@ Partial Public Class SFisEkle
     Private Sub HFiyat_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HFiyat.Leave
         If HFiyat.Text = "0" Then Exit Sub
         HTutar.Text = HFiyat.Text * HMiktar.Text
-        HFiyat.Text = CType(HFiyat.Text, Single).ToString("N4")
-        HTutar.Text = CType(HTutar.Text, Single).ToString("N2")
+        HFiyat.Text = CType(HFiyat.Text, Decimal).ToString("N4")
+        HTutar.Text = CType(HTutar.Text, Decimal).ToString("N2")
     End Sub
 
     Private Sub HFiyat_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles HFiyat.MouseClick
@@ -774,7 +774,7 @@ Partial Public Class SFisEkle
             Dim kdv As Double = HKdvOranı.Text
             kdv = kdv / 100 + 1
             HTutar.Text = tutar / kdv
-            HTutar.Text = CType(HTutar.Text, Single).ToString("N2")
+            HTutar.Text = CType(HTutar.Text, Decimal).ToString("N2")
             HTutar.SelectAll()
         End If
     End Sub
@@ -789,14 +789,14 @@ Partial Public Class SFisEkle
         ' A typed amount that differs from quantity × price gives the price back: 10 for 3 is
         ' 3,3333.
         Dim yon As String = HMiktar.Text * HFiyat.Text
-        yon = CType(yon, Single).ToString("N2")
+        yon = CType(yon, Decimal).ToString("N2")
         If yon = HTutar.Text Then Exit Sub
         If HMiktar.Text = "0" Then
         Else
             HFiyat.Text = HTutar.Text / HMiktar.Text
         End If
-        HFiyat.Text = CType(HFiyat.Text, Single).ToString("N4")
-        HTutar.Text = CType(HTutar.Text, Single).ToString("N2")
+        HFiyat.Text = CType(HFiyat.Text, Decimal).ToString("N4")
+        HTutar.Text = CType(HTutar.Text, Decimal).ToString("N2")
     End Sub
 
     Private Sub HTutar_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles HTutar.MouseClick
