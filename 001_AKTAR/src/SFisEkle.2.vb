@@ -707,6 +707,7 @@ Partial Public Class SFisEkle
         If Not Char.IsDigit(e.KeyChar) And Not e.KeyChar = ChrW(Keys.Back) And Not e.KeyChar = "," Then
             e.Handled = True
         End If
+        If e.KeyChar = "," And HMiktar.Text.Contains(",") And Not HMiktar.SelectedText.Contains(",") Then e.Handled = True
     End Sub
 
     Private Sub HMiktar_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HMiktar.Leave
@@ -747,6 +748,7 @@ Partial Public Class SFisEkle
         If Not Char.IsDigit(e.KeyChar) And Not e.KeyChar = ChrW(Keys.Back) And Not e.KeyChar = "," Then
             e.Handled = True
         End If
+        If e.KeyChar = "," And HFiyat.Text.Contains(",") And Not HFiyat.SelectedText.Contains(",") Then e.Handled = True
     End Sub
 
     Private Sub HFiyat_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HFiyat.Leave
@@ -783,6 +785,7 @@ Partial Public Class SFisEkle
         If Not Char.IsDigit(e.KeyChar) And Not e.KeyChar = ChrW(Keys.Back) And Not e.KeyChar = "," Then
             e.Handled = True
         End If
+        If e.KeyChar = "," And HTutar.Text.Contains(",") And Not HTutar.SelectedText.Contains(",") Then e.Handled = True
     End Sub
 
     Private Sub HTutar_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HTutar.Leave
