@@ -152,6 +152,7 @@ Partial Public Class SFisEkle
     Private Sub dg1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dg1.CellContentClick
         ' Columns 1 to 7 and 9 to 13 fill the line fields, and columns 0 and 8 are not copied. The
         ' add button then switches to change mode, and delete is shown.
+        If e.RowIndex < 0 Then Exit Sub
         HStokKodu.Text = dg1.Item(1, e.RowIndex).Value
         HStokAdı.Text = dg1.Item(2, e.RowIndex).Value
         HKdvOranı.Text = dg1.Item(3, e.RowIndex).Value
