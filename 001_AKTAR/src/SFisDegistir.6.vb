@@ -523,13 +523,13 @@ Partial Public Class SFisDegistir
                     ' Quantities print with four decimals unless the layout's digit setting is 2.
                     ' The second page always uses two. Example: 3.5 becomes "3,5000" or "3,50"
                     ' under a comma culture.
-                    miktar3 = CSng(miktar3).ToString("N4")
+                    miktar3 = CDbl(miktar3).ToString("N4")
 
                     If SMiktarBasamak = 2 Then
-                        miktar3 = CSng(miktar3).ToString("N2")
+                        miktar3 = CDbl(miktar3).ToString("N2")
                     End If
 
-                    yenifiyat = CSng(yenifiyat).ToString("N2")
+                    yenifiyat = CDbl(yenifiyat).ToString("N2")
 
 
                     If SSatırAçıklamaY = 0 Then
@@ -631,7 +631,7 @@ Partial Public Class SFisDegistir
                     e.Graphics.DrawString("Nakli Tutar", New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SStokX, SStokY + yaziyer4)
                     ' With 20 or more rows, the first page ends with the carried total under its
                     ' last row instead of the totals block.
-                    sonDeger7 = CSng(printedGeneralTotal3).ToString("N2")
+                    sonDeger7 = CDbl(printedGeneralTotal3).ToString("N2")
                     e.Graphics.DrawString(sonDeger7, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SFiyatX, SFiyatY + yaziyer4, sag)
 
                 End If
@@ -675,7 +675,7 @@ Partial Public Class SFisDegistir
                         ' On the second page the carried total prints 20 units above the first
                         ' row.
                         e.Graphics.DrawString("Nakli Tutar", New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SStokX, SStokY - 20)
-                        sonDeger7 = CSng(printedGeneralTotal3).ToString("N2")
+                        sonDeger7 = CDbl(printedGeneralTotal3).ToString("N2")
 
                         e.Graphics.DrawString(sonDeger7, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SFiyatX, SFiyatY - 20, sag)
 
@@ -692,8 +692,8 @@ Partial Public Class SFisDegistir
                             miktar3 = dsHesap.Rows(i - 1).ItemArray(6).ToString
                             yenifiyat = dsHesap.Rows(i - 1).ItemArray(7).ToString
 
-                            miktar3 = CSng(miktar3).ToString("N2")
-                            yenifiyat = CSng(yenifiyat).ToString("N2")
+                            miktar3 = CDbl(miktar3).ToString("N2")
+                            yenifiyat = CDbl(yenifiyat).ToString("N2")
 
                             If SSatırAçıklamaY = 0 Then
                             Else
