@@ -240,17 +240,17 @@ Partial Public Class SFisDegistir
         Dim borç, alacak As Double
 
         ' The string is parsed back to Double using the current culture's number format.
-        borç = dt2.Rows(0).ItemArray(0).ToString
-        alacak = dt3.Rows(0).ItemArray(0).ToString
+        borç = If(IsDBNull(dt2.Rows(0).ItemArray(0)), "0", dt2.Rows(0).ItemArray(0).ToString)
+        alacak = If(IsDBNull(dt3.Rows(0).ItemArray(0)), "0", dt3.Rows(0).ItemArray(0).ToString)
 
         Dim onkin As Double
         ' This is the balance after this receipt. For example, 1500 debit minus 400 credit gives
         ' 1100.
         onkin = borç - alacak
 
-        ' The value is rounded to two decimals by formatting and parsing it back. Single holds
-        ' about seven significant digits, so large balances can lose their cents here.
-        onkin = (CSng(onkin)).ToString("N2")
+        ' The value is rounded to two decimals by formatting and parsing it back, at Double
+        ' precision.
+        onkin = onkin.ToString("N2")
 
         Dim yazısekli As String = "Tahoma"
         Dim boytanım As Integer = ("10")
