@@ -476,12 +476,12 @@ Partial Public Class SFisDegistir
 
                 ' x6 gets four decimals unless layout column 98 equals 2, in which case it gets
                 ' two.
-                x6 = CSng(x6).ToString("N4")
+                x6 = CDbl(x6).ToString("N4")
                 If yatay2 = 2 Then
-                    x6 = CSng(x6).ToString("N2")
+                    x6 = CDbl(x6).ToString("N2")
 
                 End If
-                x7 = CSng(x7).ToString("N2")
+                x7 = CDbl(x7).ToString("N2")
 
                 If py15 <> 0 Then
                     e.Graphics.DrawString(x1, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), px15, py15 + G)
@@ -596,7 +596,7 @@ Partial Public Class SFisDegistir
 
                 ' The carried total is the sum of the first 20 amounts, each already rounded to
                 ' two decimals.
-                dtop = CSng(toplamTutar).ToString("N2")
+                dtop = CDbl(toplamTutar).ToString("N2")
 
                 e.Graphics.DrawString(dtop, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), px19, py19 + G, format)
 
@@ -635,7 +635,7 @@ Partial Public Class SFisDegistir
             ' The carried total sits 20 units above the first line of page two.
             e.Graphics.DrawString("Nakli Tutar", New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), px16, py16 - 20)
 
-            dtop = CSng(toplamTutar).ToString("N2")
+            dtop = CDbl(toplamTutar).ToString("N2")
 
             e.Graphics.DrawString(dtop, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), px19, py19 - 20, format)
 
@@ -651,8 +651,8 @@ Partial Public Class SFisDegistir
 
                 ' On page two x26 always gets two decimals whatever column 98 holds. Zero-amount
                 ' lines are not blanked.
-                x26 = CSng(x26).ToString("N2")
-                x27 = CSng(x27).ToString("N2")
+                x26 = CDbl(x26).ToString("N2")
+                x27 = CDbl(x27).ToString("N2")
 
                 If py15 <> 0 Then
                     e.Graphics.DrawString(x21, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), px15, py15 + YF)
