@@ -1083,12 +1083,15 @@ Partial Public Class SFisEkle
 
         Dim baglan As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
         baglan.Open()
-        For Each sql As String In {"delete * from SFISB where BBelgeNo=?", "delete * from SFISH where HBelgeNo=?", "delete * from FIS_CARI where BelgeNo=? and BelgeTürü='SFiS'"}
-            Dim command As New OleDbCommand(sql, baglan)
-            command.Parameters.AddWithValue("?", BBelgeNo.Text)
-            command.ExecuteNonQuery()
-        Next
-        baglan.Close()
+        Try
+            For Each sql As String In {"delete * from SFISB where BBelgeNo=?", "delete * from SFISH where HBelgeNo=?", "delete * from FIS_CARI where BelgeNo=? and BelgeTürü='SFiS'"}
+                Dim command As New OleDbCommand(sql, baglan)
+                command.Parameters.AddWithValue("?", BBelgeNo.Text)
+                command.ExecuteNonQuery()
+            Next
+        Finally
+            baglan.Close()
+        End Try
 
         SFisListe.Show()
         Me.Close()
