@@ -410,8 +410,8 @@ Public Class FStokWİn
     ''' </summary>
     Private Sub dgstok_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgstok.CellContentClick
         If e.RowIndex < 0 Then Exit Sub
-        FStokFisWin.StokKodu.Text = dgstok(0, e.RowIndex).Value
-        FStokFisWin.StokAdı.Text = dgstok(1, e.RowIndex).Value
+        FStokFisWin.StokKodu.Text = Convert.ToString(dgstok(0, e.RowIndex).Value)
+        FStokFisWin.StokAdı.Text = Convert.ToString(dgstok(1, e.RowIndex).Value)
     End Sub
 
     ''' <summary>
