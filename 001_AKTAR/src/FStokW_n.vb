@@ -32,7 +32,7 @@ Public Class FStokWİn
         Dim da As OleDbDataAdapter
         Dim dt As DataTable
         Dim StokKodu As String
-        Dim NewMiktar2 As Single
+        Dim NewMiktar2 As Double
         ' Double-clicking the header gives RowIndex -1.
         If e.RowIndex < 0 Then Exit Sub
         StokKodu = dgstok(0, e.RowIndex).Value
@@ -84,8 +84,6 @@ Public Class FStokWİn
                 b = SfaturaEkle.HKdvOranı.Text
                 b = b / 100 + 1
                 SfaturaEkle.HFiyat.Text = a / b
-                ' The value passes through a Single before N4 formatting, so only about seven
-                ' significant digits survive.
                 NewMiktar2 = SfaturaEkle.HFiyat.Text
                 SfaturaEkle.HFiyat.Text = NewMiktar2.ToString("N4")
                 SfaturaEkle.HFiyat.SelectAll()
@@ -163,7 +161,7 @@ Public Class FStokWİn
             afaturaEkle.HBirim.Text = dt.Rows(0).ItemArray(4).ToString
             afaturaEkle.HKdvOranı.Text = dt.Rows(0).ItemArray(5).ToString
             ' This screen receives all four prices rather than one chosen price. Each is
-            ' reformatted to N4, so every price text must convert to Single.
+            ' reformatted to N4, so every price text must convert to a number.
             afaturaEkle.Fiyat1.Text = dt.Rows(0).ItemArray(7).ToString
             afaturaEkle.Fiyat2.Text = dt.Rows(0).ItemArray(8).ToString
             afaturaEkle.Fiyat3.Text = dt.Rows(0).ItemArray(9).ToString
@@ -233,7 +231,7 @@ Public Class FStokWİn
         Dim da As OleDbDataAdapter
         Dim dt As DataTable
         Dim StokKodu As String
-        Dim NewMiktar2 As Single
+        Dim NewMiktar2 As Double
 
 
         If e.KeyValue = 13 Then
@@ -293,7 +291,7 @@ Public Class FStokWİn
         Dim da As OleDbDataAdapter
         Dim dt As DataTable
         Dim StokKodu As String
-        Dim NewMiktar2 As Single
+        Dim NewMiktar2 As Double
         If e.KeyValue = 13 Then
             If dgstok.CurrentRow Is Nothing Then Exit Sub
             StokKodu = SeçilenEnter.Text
