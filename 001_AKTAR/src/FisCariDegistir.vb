@@ -60,16 +60,16 @@ Public Class FisCariDegistir
             a = alacakTablo.Rows(0).ItemArray(0).ToString
         End If
 
-        ToplamBorç.Text = CSng(b).ToString("N2")
-        ToplamAlacak.Text = CSng(a).ToString("N2")
+        ToplamBorç.Text = CDbl(b).ToString("N2")
+        ToplamAlacak.Text = CDbl(a).ToString("N2")
         ' Only one side of the balance is non-zero.
         If b - a >= 0 Then
-            GenelBorç.Text = CSng(b - a).ToString("N2")
+            GenelBorç.Text = CDbl(b - a).ToString("N2")
         Else
             GenelBorç.Text = "0,00"
         End If
         If a - b >= 0 Then
-            GenelAlacak.Text = CSng(a - b).ToString("N2")
+            GenelAlacak.Text = CDbl(a - b).ToString("N2")
         Else
             GenelAlacak.Text = "0,00"
         End If
@@ -97,6 +97,7 @@ Public Class FisCariDegistir
         Dim baglanti As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
         Dim komut As New OleDbCommand
         baglanti.Open()
+        Try
         komut.Connection = baglanti
 
         ' OleDb binds the ? marks by position, so the values follow the column order.
@@ -124,7 +125,9 @@ Public Class FisCariDegistir
             komut.ExecuteNonQuery()
         End If
 
+        Finally
         baglanti.Close()
+        End Try
         MsgBox("Değiştirme işlemi yapıldı.")
         Me.Close()
         FisCariListe.Close()
