@@ -67,11 +67,11 @@ Public Class StokAnaliz
         If girenTutarTablo.Rows(0).ItemArray(0).ToString <> "" Then girenToplam = girenTutarTablo.Rows(0).ItemArray(0).ToString
         If çıkanTutarTablo.Rows(0).ItemArray(0).ToString <> "" Then çıkanToplam = çıkanTutarTablo.Rows(0).ItemArray(0).ToString
 
-        ToplamGiren.Text = CSng(giren).ToString("N2")
-        ToplamÇıkan.Text = CSng(çıkan).ToString("N2")
-        Kalan.Text = CSng(giren - çıkan).ToString("N2")
-        GirenTutar.Text = CSng(girenToplam).ToString("N2")
-        ÇıkanTutar.Text = CSng(çıkanToplam).ToString("N2")
+        ToplamGiren.Text = giren.ToString("N2")
+        ToplamÇıkan.Text = çıkan.ToString("N2")
+        Kalan.Text = (giren - çıkan).ToString("N2")
+        GirenTutar.Text = girenToplam.ToString("N2")
+        ÇıkanTutar.Text = çıkanToplam.ToString("N2")
     End Sub
 
 End Class
