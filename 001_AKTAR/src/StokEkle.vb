@@ -450,22 +450,20 @@ Public Class StokEkle
 
     Private Sub Fiyat1_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Fiyat1.Leave
 
-        ' An empty field becomes "0" and is left unformatted. Anything else goes through Single
+        ' An empty field becomes "0" and is left unformatted. Anything else goes through Double
         ' and N4 in the current culture, so under a comma-decimal culture "12,5" becomes "12,5000"
         ' and "1234,5" becomes "1.234,5000".
         If Fiyat1.Text = "" Then
             Fiyat1.Text = "0"
         End If
 
-        Dim sonuc As Single
+        Dim sonuc As Double
 
         If Fiyat1.Text = "0" Then
             Exit Sub
         End If
 
-        ' Single keeps about seven significant digits, so "123456,789" comes back as
-        ' "123.456,8000".
-        sonuc = CSng(Fiyat1.Text)
+        sonuc = CDbl(Fiyat1.Text)
         Fiyat1.Text = sonuc.ToString("N4")
 
     End Sub
@@ -486,13 +484,13 @@ Public Class StokEkle
             Fiyat2.Text = "0"
         End If
 
-        Dim sonuc As Single
+        Dim sonuc As Double
 
         If Fiyat2.Text = "0" Then
             Exit Sub
         End If
 
-        sonuc = CSng(Fiyat2.Text)
+        sonuc = CDbl(Fiyat2.Text)
         Fiyat2.Text = sonuc.ToString("N4")
     End Sub
 
@@ -509,13 +507,13 @@ Public Class StokEkle
             Fiyat3.Text = "0"
         End If
 
-        Dim sonuc As Single
+        Dim sonuc As Double
 
         If Fiyat3.Text = "0" Then
             Exit Sub
         End If
 
-        sonuc = CSng(Fiyat3.Text)
+        sonuc = CDbl(Fiyat3.Text)
         Fiyat3.Text = sonuc.ToString("N4")
     End Sub
 
@@ -532,13 +530,13 @@ Public Class StokEkle
             Fiyat4.Text = "0"
         End If
 
-        Dim sonuc As Single
+        Dim sonuc As Double
 
         If Fiyat4.Text = "0" Then
             Exit Sub
         End If
 
-        sonuc = CSng(Fiyat4.Text)
+        sonuc = CDbl(Fiyat4.Text)
         Fiyat4.Text = sonuc.ToString("N4")
     End Sub
 
