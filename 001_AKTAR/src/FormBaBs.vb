@@ -150,6 +150,8 @@ Public Class FormBaBs
             ' Excel is late bound through Object, so no Excel reference is needed at build time.
             ' Excel must still be installed.
             xlapp = CreateObject("Excel.Application") 'exceli çalıştırdık
+            xlapp.DisplayAlerts = False
+            Try
             xlbelge = xlapp.Workbooks.Add
             xlsayfa = xlbelge.Worksheets(1)
             Dim yol As String
@@ -175,7 +177,9 @@ Public Class FormBaBs
             xlbelge.SaveAs(My.Application.Info.DirectoryPath.ToString + "\" + "RAPOR\FORMBS.XLS")
             ' The RAPOR folder under the program directory must already exist for SaveAs. Excel is
             ' closed here and the saved file is reopened below.
+            Finally
             xlapp.Quit() 'exceli kapattık
+            End Try
             ' The path is wrapped in quotes so a program folder containing spaces reaches Excel as
             ' one argument.
             System.Diagnostics.Process.Start("excel.exe", """" + My.Application.Info.DirectoryPath.ToString + "\" + "RAPOR\FORMBS.XLS" + """")
@@ -186,6 +190,8 @@ Public Class FormBaBs
             Dim xlsorgu As Object
             Dim xlapp As Object
             xlapp = CreateObject("Excel.Application") 'exceli çalıştırdık
+            xlapp.DisplayAlerts = False
+            Try
             xlbelge = xlapp.Workbooks.Add
             xlsayfa = xlbelge.Worksheets(1)
             Dim yol As String
@@ -201,7 +207,9 @@ Public Class FormBaBs
             xlsorgu.Refresh(False)
             'daha sonra kaydet deyince kaydetsin
             xlbelge.SaveAs(My.Application.Info.DirectoryPath.ToString + "\" + "RAPOR\FORMBA.XLS")
+            Finally
             xlapp.Quit() 'exceli kapattık
+            End Try
             System.Diagnostics.Process.Start("excel.exe", """" + My.Application.Info.DirectoryPath.ToString + "\" + "RAPOR\FORMBA.XLS" + """")
         End If
 
