@@ -281,6 +281,8 @@ Public Class StokListe
         Dim SORGU, wsname As Object
         Dim NEREDE As String
         ExcelApp = CreateObject("Excel.Application")
+        ExcelApp.DisplayAlerts = False
+        Try
         ExcelBook = ExcelApp.Workbooks.Add
         wsname = ExcelBook.Worksheets(1)
         NEREDE = My.Application.Info.DirectoryPath.ToString & "\" & "data.mdb"
@@ -294,7 +296,9 @@ Public Class StokListe
         SORGU.Refresh(False)
         ' The RAPOR folder must already exist under the program folder.
         ExcelBook.SaveAs(My.Application.Info.DirectoryPath.ToString & "\" & "RAPOR\STOK.XLS")
+        Finally
         ExcelApp.Quit()
+        End Try
         ' The saved file is reopened in a new Excel process after the automation instance has
         ' quit.
         System.Diagnostics.Process.Start("excel.exe", My.Application.Info.DirectoryPath.ToString & "\" & "RAPOR\STOK.XLS")
