@@ -21,11 +21,11 @@ Partial Public Class Sayım
         If e.KeyValue = 13 Then BBelgeNo.Select()
     End Sub
     Private Sub BToplam_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BToplam.TextChanged
-        BToplam.Text = CSng(BToplam.Text).ToString("N2")
+        BToplam.Text = CDbl(BToplam.Text).ToString("N2")
     End Sub
 
     Private Sub BYekün_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BYekün.TextChanged
-        BYekün.Text = CSng(BYekün.Text).ToString("N2")
+        BYekün.Text = CDbl(BYekün.Text).ToString("N2")
 
         Dim aralık As String
         Dim TL As String
@@ -102,7 +102,7 @@ Partial Public Class Sayım
     End Function
 
     Private Sub BKDV_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BKDV.TextChanged
-        BKDV.Text = CSng(BKDV.Text).ToString("N2")
+        BKDV.Text = CDbl(BKDV.Text).ToString("N2")
     End Sub
 
     Private Sub BCariKodu_Bul_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
