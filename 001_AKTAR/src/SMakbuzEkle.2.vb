@@ -265,19 +265,19 @@ Partial Public Class SMakbuzEkle
     End Sub
 
     Private Sub BToplam_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BToplam.TextChanged
-        BToplam.Text = CSng(BToplam.Text).ToString("N2")
+        BToplam.Text = CDbl(BToplam.Text).ToString("N2")
     End Sub
 
     Private Sub BStopaj_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BStopaj.TextChanged
-        BStopaj.Text = CSng(BStopaj.Text).ToString("N2")
+        BStopaj.Text = CDbl(BStopaj.Text).ToString("N2")
     End Sub
 
     Private Sub BNetToplam_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BNetToplam.TextChanged
-        BNetToplam.Text = CSng(BNetToplam.Text).ToString("N2")
+        BNetToplam.Text = CDbl(BNetToplam.Text).ToString("N2")
     End Sub
 
     Private Sub BKDV_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BKDV.TextChanged
-        BKDV.Text = CSng(BKDV.Text).ToString("N2")
+        BKDV.Text = CDbl(BKDV.Text).ToString("N2")
     End Sub
 
     ''' <summary>
@@ -285,7 +285,7 @@ Partial Public Class SMakbuzEkle
     ''' gives "DokuzYüzSeksenTL SıfırKr".
     ''' </summary>
     Private Sub BYekün_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BYekün.TextChanged
-        BYekün.Text = CType(BYekün.Text, Single).ToString("N2")
+        BYekün.Text = CType(BYekün.Text, Double).ToString("N2")
         Dim s As String = BYekün.Text
         Dim s1 As String
         Dim s2 As String
