@@ -27,7 +27,7 @@ Partial Public Class SMakbuzEkle
     Private Sub HTutar_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles HTutar.Leave
         ' Reformats with two decimals using the current culture's separators. Under a
         ' comma-decimal culture, "1234,5" becomes "1.234,50".
-        HTutar.Text = CSng(HTutar.Text).ToString("N2")
+        HTutar.Text = CDbl(HTutar.Text).ToString("N2")
     End Sub
 
     Private Sub HTutar_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles HTutar.MouseClick
