@@ -380,7 +380,7 @@ Partial Public Class SMakbuzEkle
         For Each satır As DataRow In Satırlar.Rows
             e.Graphics.DrawString(satır("HStokAdı").ToString, yazı, fırça, adx, ady + kayma)
             If kdy <> 0 Then e.Graphics.DrawString(satır("HKdvOranı").ToString, yazı, fırça, kdx, kdy + kayma)
-            If tuy <> 0 Then e.Graphics.DrawString(CType(satır("HTutar"), Single).ToString("N2"), yazı, fırça, tux, tuy + kayma, sagaYasla)
+            If tuy <> 0 Then e.Graphics.DrawString(CType(satır("HTutar"), Double).ToString("N2"), yazı, fırça, tux, tuy + kayma, sagaYasla)
             kayma = kayma + 15
         Next
 
