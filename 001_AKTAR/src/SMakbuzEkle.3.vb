@@ -68,7 +68,7 @@ Partial Public Class SMakbuzEkle
 
     Private Sub BGün_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles BGün.Leave
         Dim BBGün As Integer
-        BBGün = BGün.Text
+        BBGün = Val(BGün.Text)
         ' Pads to two digits, so 5 becomes "05". The stored date and the month comparisons rely on
         ' this width.
         BGün.Text = Format(BBGün, "00")
@@ -103,7 +103,7 @@ Partial Public Class SMakbuzEkle
         Dim BBAy As Integer
         ' The month is padded to two digits before the demo check below, so a typed "2" becomes
         ' "02" and matches the blocked-month list.
-        BBAy = BAy.Text
+        BBAy = Val(BAy.Text)
         BAy.Text = Format(BBAy, "00")
         Dim Mod1 As String
         ' If the file is missing, the form closes. If its whole content is not exactly "157100",
