@@ -70,7 +70,7 @@ Partial Public Class AfaturaDegistir
             If tablek.Rows(0).ItemArray(0).ToString <> "" Then
                 kdv = CDbl(tablek.Rows(0).ItemArray(0).ToString) * CInt(oranlar(k)) / 100
             End If
-            kutular(k).Text = CSng(kdv).ToString("N2")
+            kutular(k).Text = CDbl(kdv).ToString("N2")
         Next
     End Sub
 
@@ -117,7 +117,7 @@ Partial Public Class AfaturaDegistir
         ' Reformatting first fixes the character positions that the Mid calls below rely on. When
         ' this runs as the TextChanged handler, this write raises the event again, but that pass
         ' finds the text already in N2 form and sets the same value, so it does not repeat.
-        BYekün.Text = CType(BYekün.Text, Single).ToString("N2")
+        BYekün.Text = CType(BYekün.Text, Double).ToString("N2")
         'yyekün'ü yazıya çevir
         Dim dd As String = BYekün.Text
         Dim dTLxxxx As String
@@ -280,9 +280,7 @@ Partial Public Class AfaturaDegistir
                             Dim d As Double = 0
                             d = veritable1.Rows(0).ItemArray(0).ToString
                             BToplam.Text = d
-                            ' Single keeps about seven significant digits, so the N2 text is exact
-                            ' only while totals stay within that range.
-                            BToplam.Text = CType(BToplam.Text, Single).ToString("N2")
+                            BToplam.Text = CType(BToplam.Text, Double).ToString("N2")
                             ' İsk Toplamını bulalım..
                             Dim ver5 As OleDbDataAdapter : Dim veritable5 As DataTable
                             ver5 = New OleDbDataAdapter("SELECT SUM (HİskTutar) FROM AFATURAH where HBelgeNo=?  ", bak1)
@@ -293,10 +291,10 @@ Partial Public Class AfaturaDegistir
                             bak1.Close()
                             Dim d1 As Double = 0
                             d1 = veritable5.Rows(0).ItemArray(0).ToString
-                            Bİskonto.Text = CType(Bİskonto.Text, Single).ToString("N2")
+                            Bİskonto.Text = CType(Bİskonto.Text, Double).ToString("N2")
                             ' Net Toplamını bulalım..
                             BNetToplam.Text = BToplam.Text - Bİskonto.Text
-                            BNetToplam.Text = CType(BNetToplam.Text, Single).ToString("N2")
+                            BNetToplam.Text = CType(BNetToplam.Text, Double).ToString("N2")
                             'kdvli toplamı bulalım : BYEKÜN .
                             Dim ver7 As OleDbDataAdapter : Dim veritable7 As DataTable
                             ver7 = New OleDbDataAdapter("SELECT SUM (HKdvliTutar) FROM AFATURAH where HBelgeNo=?  ", bak1)
@@ -330,7 +328,7 @@ Partial Public Class AfaturaDegistir
                             Else : d1x = veritable2.Rows(0).ItemArray(0).ToString * 0.01
                             End If
                             BKdv1.Text = d1x
-                            BKdv1.Text = CType(BKdv1.Text, Single).ToString("N2")
+                            BKdv1.Text = CType(BKdv1.Text, Double).ToString("N2")
                             ' KDV 8 .
                             Dim ver42 As OleDbDataAdapter : Dim veritable42 As DataTable
                             ' VAT at 8 percent of the matching net amounts. For example, a sum of
@@ -346,7 +344,7 @@ Partial Public Class AfaturaDegistir
                             Else : d42 = veritable42.Rows(0).ItemArray(0).ToString * 0.08
                             End If
                             BKdv8.Text = d42
-                            BKdv8.Text = CType(BKdv8.Text, Single).ToString("N2")
+                            BKdv8.Text = CType(BKdv8.Text, Double).ToString("N2")
                             ' KDV 18 .
                             Dim ver43 As OleDbDataAdapter : Dim veritable43 As DataTable
                             ' VAT at 18 percent. For example, a sum of 1000 gives 180.
@@ -361,14 +359,14 @@ Partial Public Class AfaturaDegistir
                             Else : d43 = veritable43.Rows(0).ItemArray(0).ToString * 0.18
                             End If
                             BKdv18.Text = d43
-                            BKdv18.Text = CType(BKdv18.Text, Single).ToString("N2")
+                            BKdv18.Text = CType(BKdv18.Text, Double).ToString("N2")
                             'kdv
                             If Bİskonto.Text = "" Or Bİskonto.Text = "0" Then
                                 BKDV.Text = BYekün.Text - BToplam.Text
                             Else
                                 BKDV.Text = BYekün.Text - BNetToplam.Text
                             End If
-                            BKDV.Text = CType(BKDV.Text, Single).ToString("N2")
+                            BKDV.Text = CType(BKDV.Text, Double).ToString("N2")
                             'B Tablosunu güncelle.
                             Dim bak4 As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
                             Dim komutb As New OleDbCommand
@@ -392,10 +390,15 @@ Partial Public Class AfaturaDegistir
                             ' command.
                             bak4.Open()
                             komut9.Connection = bak4
-                            ' The whole grand total is written as Alacak and Borç is forced to '0'
-                            ' on the account ledger row of this purchase invoice.
-                            komut9.CommandText = "UPDATE FIS_CARI SET [Alacak]=?, [Borç]='0' WHERE [BelgeTürü]='AFATURA' and [BelgeNo]=?"
+                            ' Credit rows of this invoice get the VAT-inclusive total as credit,
+                            ' and debit rows get it as debit.
+                            komut9.CommandText = "UPDATE FIS_CARI SET [Alacak]=?, [Borç]='0' WHERE [BelgeTürü]='AFATURA' and [BelgeNo]=? and [Borç]=0"
                             komut9.Parameters.AddWithValue("@Alacak", BYekün.Text)
+                            komut9.Parameters.AddWithValue("@BelgeNo", BBelgeNo.Text)
+                            komut9.ExecuteNonQuery()
+                            komut9.Parameters.Clear()
+                            komut9.CommandText = "UPDATE FIS_CARI SET [Borç]=? WHERE [BelgeTürü]='AFATURA' and [BelgeNo]=? and [Borç]<>0"
+                            komut9.Parameters.AddWithValue("@Borc", BYekün.Text)
                             komut9.Parameters.AddWithValue("@BelgeNo", BBelgeNo.Text)
                             komut9.ExecuteNonQuery()
                             bak4.Close()
