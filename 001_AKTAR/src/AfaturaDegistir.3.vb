@@ -89,9 +89,11 @@ Partial Public Class AfaturaDegistir
         ver.Fill(veritable1)
         bak1.Close()
         Satır = veritable1.Rows.Count
-        ' When no account matches, the header fields are cleared and focus returns to the code box
-        ' so a new code can be typed.
-        If Satır = 0 Or Satır = -1 Then : MsgBox(BCariKodu.Text & " Kodlu cari kart bulunamadı.")
+        ' When no account matches while the code box has focus, nothing happens, so a code can be
+        ' typed. Otherwise the header fields are cleared and focus returns to the code box.
+        If Satır = 0 Or Satır = -1 Then
+            If BCariKodu.Focused Then Exit Sub
+            MsgBox(BCariKodu.Text & " Kodlu cari kart bulunamadı.")
             BCariKodu.Text = "" : BÜnvan1.Text = "" : Bünvan2.Text = "" : BAdres1.Text = "" : BAdres2.Text = ""
             Bİlçe.Text = "" : Bİl.Text = "" : BVergiDairesi.Text = "" : BVergiNumarası.Text = "" : BUygulanacakFiyat.Text = ""
             BCariKodu.Select()
