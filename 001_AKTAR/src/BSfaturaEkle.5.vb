@@ -11,13 +11,13 @@ Partial Public Class BSfaturaEkle
 
   
     Private Sub BToplam_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BToplam.TextChanged
-        BToplam.Text = CSng(BToplam.Text).ToString("N2")
+        BToplam.Text = CDbl(BToplam.Text).ToString("N2")
     End Sub
 
     Private Sub BYekün_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BYekün.TextChanged
         ' Writing Text inside its own TextChanged raises the event once more. The second pass
         ' produces the same N2 text, so it stops there.
-        BYekün.Text = CSng(BYekün.Text).ToString("N2")
+        BYekün.Text = CDbl(BYekün.Text).ToString("N2")
         Dim sayi As String = BYekün.Text
         Dim tamkisim As String
         Dim ondalikkisim As String
@@ -89,7 +89,7 @@ Partial Public Class BSfaturaEkle
 
 
     Private Sub BKDV_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
-        BKDV.Text = CSng(BKDV.Text).ToString("N2")
+        BKDV.Text = CDbl(BKDV.Text).ToString("N2")
     End Sub
 
     Private Sub BCariKodu_Bul_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BCariKodu_Bul.KeyDown
@@ -230,7 +230,7 @@ Partial Public Class BSfaturaEkle
 
                 End If
                 BKdv1.Text = XXX1
-                BKdv1.Text = CSng(BKdv1.Text).ToString("N2")
+                BKdv1.Text = CDbl(BKdv1.Text).ToString("N2")
 
                 Dim da4 As OleDbDataAdapter
                 da4 = New OleDbDataAdapter("SELECT SUM (HTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='08' ", bag)
@@ -249,7 +249,7 @@ Partial Public Class BSfaturaEkle
 
                 End If
                 BKdv8.Text = XXX2
-                BKdv8.Text = CSng(BKdv8.Text).ToString("N2")
+                BKdv8.Text = CDbl(BKdv8.Text).ToString("N2")
                 Dim da5 As OleDbDataAdapter
                 da5 = New OleDbDataAdapter("SELECT SUM (HTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='18' ", bag)
                 da5.SelectCommand.Parameters.AddWithValue("@HBelgeNo", BBelgeNo.Text)
@@ -266,7 +266,7 @@ Partial Public Class BSfaturaEkle
 
                 End If
                 BKdv18.Text = XXX3
-                BKdv18.Text = CSng(BKdv18.Text).ToString("N2")
+                BKdv18.Text = CDbl(BKdv18.Text).ToString("N2")
 
                 ' Total VAT is the VAT-inclusive sum minus the net sum, for example 118 − 100 =
                 ' 18. BToplam and BYekün must be filled before this line.
@@ -284,8 +284,8 @@ Partial Public Class BSfaturaEkle
                 ' 12,3456 × 2,5 = 30,864 is shown as "30,86", while the price keeps four decimals.
                 HTutar.Text = CDbl(HFiyat.Text) * CDbl(HMiktar.Text)
             End If
-            HFiyat.Text = CSng(HFiyat.Text).ToString("N4")
-            HTutar.Text = CSng(HTutar.Text).ToString("N2")
+            HFiyat.Text = CDbl(HFiyat.Text).ToString("N4")
+            HTutar.Text = CDbl(HTutar.Text).ToString("N2")
             EKLE.Select()
         End If
     End Sub
@@ -310,8 +310,8 @@ Partial Public Class BSfaturaEkle
         Else
             HTutar.Text = CDbl(HFiyat.Text) * CDbl(HMiktar.Text)
         End If
-        HFiyat.Text = CSng(HFiyat.Text).ToString("N4")
-        HTutar.Text = CSng(HTutar.Text).ToString("N2")
+        HFiyat.Text = CDbl(HFiyat.Text).ToString("N4")
+        HTutar.Text = CDbl(HTutar.Text).ToString("N2")
     End Sub
 
     Private Sub HMiktar_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles HMiktar.TextChanged
