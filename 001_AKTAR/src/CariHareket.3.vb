@@ -108,6 +108,8 @@ Partial Public Class CariHareket
             MsgBox("Hereketi yok.")
             Exit Sub
         End If
+        Dim satirFont As New Font(fontFamilyName, fontSize, FontStyle.Regular)
+        Dim satirFirca As New SolidBrush(Color.Black)
 
 
         ' Initialised only on the first call. It selects the branch below: page 1 prints rows 1 to
@@ -127,11 +129,11 @@ Partial Public Class CariHareket
 
 
             e.Graphics.DrawString(Firma123 + " " + Firma1223, New Font("Tahoma", 10, FontStyle.Regular),
-            New SolidBrush(Color.Black), 50, 10)
+            satirFirca, 50, 10)
             e.Graphics.DrawString(firma3 + " " + firma4, New Font("Tahoma", 10, FontStyle.Regular),
-            New SolidBrush(Color.Black), 50, 30)
+            satirFirca, 50, 30)
             e.Graphics.DrawString(girisyapan + " / " + birim, New Font("Tahoma", 10, FontStyle.Regular),
-               New SolidBrush(Color.Black), 50, 50)
+               satirFirca, 50, 50)
 
 
 
@@ -141,41 +143,41 @@ Partial Public Class CariHareket
             e.Graphics.DrawString(Now, New Font("Tahoma", 12, FontStyle.Regular),
            New SolidBrush(Color.Red), 600, 80)
             e.Graphics.DrawString(CariKodu.Text + "     " + Cariİsmi.Text, New Font("Tahoma", 10, FontStyle.Bold),
-           New SolidBrush(Color.Black), 50, 120)
-            e.Graphics.DrawString("Tarih", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                          New SolidBrush(Color.Black), 50, 150)
+           satirFirca, 50, 120)
+            e.Graphics.DrawString("Tarih", satirFont,
+                                          satirFirca, 50, 150)
 
-            e.Graphics.DrawString("Açıklama", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                 New SolidBrush(Color.Black), 120, 150)
+            e.Graphics.DrawString("Açıklama", satirFont,
+                 satirFirca, 120, 150)
 
-            e.Graphics.DrawString("Vade", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                          New SolidBrush(Color.Black), 520, 150, strAlignment)
+            e.Graphics.DrawString("Vade", satirFont,
+                                          satirFirca, 520, 150, strAlignment)
 
-            e.Graphics.DrawString("Borç", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                          New SolidBrush(Color.Black), 600, 150, strAlignment)
+            e.Graphics.DrawString("Borç", satirFont,
+                                          satirFirca, 600, 150, strAlignment)
 
-            e.Graphics.DrawString("Alacak", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                          New SolidBrush(Color.Black), 680, 150, strAlignment)
-            e.Graphics.DrawString("Bakiye", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 780, 150, strAlignment)
+            e.Graphics.DrawString("Alacak", satirFont,
+                                          satirFirca, 680, 150, strAlignment)
+            e.Graphics.DrawString("Bakiye", satirFont,
+                                         satirFirca, 780, 150, strAlignment)
 
 
-            e.Graphics.DrawString("-----------", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                          New SolidBrush(Color.Black), 50, 160)
+            e.Graphics.DrawString("-----------", satirFont,
+                                          satirFirca, 50, 160)
 
-            e.Graphics.DrawString("------------------------------------------------", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                          New SolidBrush(Color.Black), 120, 160)
+            e.Graphics.DrawString("------------------------------------------------", satirFont,
+                                          satirFirca, 120, 160)
 
-            e.Graphics.DrawString("-----------", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                          New SolidBrush(Color.Black), 520, 160, strAlignment)
+            e.Graphics.DrawString("-----------", satirFont,
+                                          satirFirca, 520, 160, strAlignment)
 
-            e.Graphics.DrawString("-----------", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                          New SolidBrush(Color.Black), 600, 160, strAlignment)
+            e.Graphics.DrawString("-----------", satirFont,
+                                          satirFirca, 600, 160, strAlignment)
 
-            e.Graphics.DrawString("-----------", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                          New SolidBrush(Color.Black), 680, 160, strAlignment)
-            e.Graphics.DrawString("-----------", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 780, 160, strAlignment)
+            e.Graphics.DrawString("-----------", satirFont,
+                                          satirFirca, 680, 160, strAlignment)
+            e.Graphics.DrawString("-----------", satirFont,
+                                         satirFirca, 780, 160, strAlignment)
 
 
             Static Borç1 As Double = 0
@@ -244,14 +246,14 @@ Partial Public Class CariHareket
             ' Option Strict Off converts the string sum to Double here. For example, debits 1500
             ' and credits 400 give a carried balance of 1,100.00.
             Borç1 = FirmaTelefonNO1 - FirmaTelefonNO12
-            e.Graphics.DrawString("Nakli Yekün", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                       New SolidBrush(Color.Black), 120, 170)
+            e.Graphics.DrawString("Nakli Yekün", satirFont,
+                                       satirFirca, 120, 170)
 
             Dim format11 As String
             format11 = CSng(Borç1).ToString("N2")
 
-            e.Graphics.DrawString(format11, New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                        New SolidBrush(Color.Black), 780, 170, strAlignment)
+            e.Graphics.DrawString(format11, satirFont,
+                                        satirFirca, 780, 170, strAlignment)
 
 
             '' FIS_DETAY ürün ve toplam kısmı
@@ -326,22 +328,22 @@ Partial Public Class CariHareket
                 ' holds the last balance for the totals line.
                 bakiye12 = CSng(alacak).ToString("N2")
 
-                e.Graphics.DrawString(tarih1, New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                        New SolidBrush(Color.Black), 50, 185 + ßdegerr)
+                e.Graphics.DrawString(tarih1, satirFont,
+                                        satirFirca, 50, 185 + ßdegerr)
 
-                e.Graphics.DrawString(aciklama, New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                              New SolidBrush(Color.Black), 120, 185 + ßdegerr)
-                e.Graphics.DrawString(vademiz, New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                             New SolidBrush(Color.Black), 520, 185 + ßdegerr, strAlignment)
+                e.Graphics.DrawString(aciklama, satirFont,
+                                              satirFirca, 120, 185 + ßdegerr)
+                e.Graphics.DrawString(vademiz, satirFont,
+                                             satirFirca, 520, 185 + ßdegerr, strAlignment)
 
-                e.Graphics.DrawString(borc12, New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                           New SolidBrush(Color.Black), 600, 185 + ßdegerr, strAlignment)
+                e.Graphics.DrawString(borc12, satirFont,
+                                           satirFirca, 600, 185 + ßdegerr, strAlignment)
 
-                e.Graphics.DrawString(alacak12, New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                             New SolidBrush(Color.Black), 680, 185 + ßdegerr, strAlignment)
+                e.Graphics.DrawString(alacak12, satirFont,
+                                             satirFirca, 680, 185 + ßdegerr, strAlignment)
 
-                e.Graphics.DrawString(bakiye12, New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 780, 185 + ßdegerr, strAlignment)
+                e.Graphics.DrawString(bakiye12, satirFont,
+                                         satirFirca, 780, 185 + ßdegerr, strAlignment)
 
 
                 ßdegerr = ßdegerr + 15
@@ -351,48 +353,48 @@ Partial Public Class CariHareket
 
             ' The totals block sits 20 units below the last row. Its y value comes from the row
             ' offset left by the loop.
-            e.Graphics.DrawString("-----------", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                        New SolidBrush(Color.Black), 600, 185 + ßdegerr, strAlignment)
+            e.Graphics.DrawString("-----------", satirFont,
+                                        satirFirca, 600, 185 + ßdegerr, strAlignment)
 
-            e.Graphics.DrawString("-----------", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                     New SolidBrush(Color.Black), 680, 185 + ßdegerr, strAlignment)
+            e.Graphics.DrawString("-----------", satirFont,
+                                     satirFirca, 680, 185 + ßdegerr, strAlignment)
 
-            e.Graphics.DrawString("-----------", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 780, 185 + ßdegerr, strAlignment)
+            e.Graphics.DrawString("-----------", satirFont,
+                                         satirFirca, 780, 185 + ßdegerr, strAlignment)
 
 
             ' Shows the debit total for the range only; the carried balance is not included.
             bakiye = CSng(toplamborc).ToString("N2")
 
-            e.Graphics.DrawString(bakiye, New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                       New SolidBrush(Color.Black), 600, 205 + ßdegerr, strAlignment)
+            e.Graphics.DrawString(bakiye, satirFont,
+                                       satirFirca, 600, 205 + ßdegerr, strAlignment)
 
             ' Shows the credit total for the range only.
             Format211 = CSng(borc).ToString("N2")
 
-            e.Graphics.DrawString(Format211, New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 680, 205 + ßdegerr, strAlignment)
+            e.Graphics.DrawString(Format211, satirFont,
+                                         satirFirca, 680, 205 + ßdegerr, strAlignment)
 
             ' The last running balance again, printed under the balance column as the closing
             ' figure.
-            e.Graphics.DrawString(bakiye12, New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                     New SolidBrush(Color.Black), 780, 205 + ßdegerr, strAlignment)
+            e.Graphics.DrawString(bakiye12, satirFont,
+                                     satirFirca, 780, 205 + ßdegerr, strAlignment)
 
 
             ' The debt sentence appears only when the final balance is above zero. ÖzelKodu must
             ' be empty (TL), "EURO" or "USD"; any other code prints no sentence.
             If alacak > 0 And ÖzelKodu.Text = "" Then
-                e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + bakiye12 + " TL Borçludur", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 100, 215 + ßdegerr)
+                e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + bakiye12 + " TL Borçludur", satirFont,
+                                         satirFirca, 100, 215 + ßdegerr)
             End If
 
             If alacak > 0 And ÖzelKodu.Text = "EURO" Then
-                e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + bakiye12 + " EURO Borçludur", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 100, 215 + ßdegerr)
+                e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + bakiye12 + " EURO Borçludur", satirFont,
+                                         satirFirca, 100, 215 + ßdegerr)
             End If
             If alacak > 0 And ÖzelKodu.Text = "USD" Then
-                e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + bakiye12 + " USD Borçludur", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 100, 215 + ßdegerr)
+                e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + bakiye12 + " USD Borçludur", satirFont,
+                                         satirFirca, 100, 215 + ßdegerr)
             End If
 
             ' These values seed the next page. Without them, the carried balance and the totals
@@ -423,38 +425,38 @@ Partial Public Class CariHareket
         ElseIf (sayfa = 2) Then
 
 
-            e.Graphics.DrawString("Tarih", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                       New SolidBrush(Color.Black), 50, 10)
+            e.Graphics.DrawString("Tarih", satirFont,
+                                       satirFirca, 50, 10)
 
-            e.Graphics.DrawString("Açıklama", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                 New SolidBrush(Color.Black), 120, 10)
-
-
-            e.Graphics.DrawString("Borç", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 600, 10, strAlignment)
-
-            e.Graphics.DrawString("Alacak", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 680, 10, strAlignment)
-
-            e.Graphics.DrawString("Bakiye", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                        New SolidBrush(Color.Black), 780, 10, strAlignment)
+            e.Graphics.DrawString("Açıklama", satirFont,
+                 satirFirca, 120, 10)
 
 
-            e.Graphics.DrawString("-----------", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                          New SolidBrush(Color.Black), 50, 20)
+            e.Graphics.DrawString("Borç", satirFont,
+                                         satirFirca, 600, 10, strAlignment)
 
-            e.Graphics.DrawString("------------------------------------------------", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 120, 20)
+            e.Graphics.DrawString("Alacak", satirFont,
+                                         satirFirca, 680, 10, strAlignment)
+
+            e.Graphics.DrawString("Bakiye", satirFont,
+                                        satirFirca, 780, 10, strAlignment)
 
 
-            e.Graphics.DrawString("-----------", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 600, 20, strAlignment)
+            e.Graphics.DrawString("-----------", satirFont,
+                                          satirFirca, 50, 20)
 
-            e.Graphics.DrawString("-----------", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 680, 20, strAlignment)
+            e.Graphics.DrawString("------------------------------------------------", satirFont,
+                                         satirFirca, 120, 20)
 
-            e.Graphics.DrawString("-----------", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                        New SolidBrush(Color.Black), 780, 20, strAlignment)
+
+            e.Graphics.DrawString("-----------", satirFont,
+                                         satirFirca, 600, 20, strAlignment)
+
+            e.Graphics.DrawString("-----------", satirFont,
+                                         satirFirca, 680, 20, strAlignment)
+
+            e.Graphics.DrawString("-----------", satirFont,
+                                        satirFirca, 780, 20, strAlignment)
 
             ' The later pages share one layout: headings at y 10, rules at y 20, the carried
             ' balance at y 30 and rows from y 45.
@@ -464,11 +466,11 @@ Partial Public Class CariHareket
             ' previous page.
             format12 = CSng(eskitoplam).ToString("N2")
 
-            e.Graphics.DrawString("Nakli Yekün", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                       New SolidBrush(Color.Black), 170, 30)
+            e.Graphics.DrawString("Nakli Yekün", satirFont,
+                                       satirFirca, 170, 30)
 
-            e.Graphics.DrawString(format12, New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 780, 30, strAlignment)
+            e.Graphics.DrawString(format12, satirFont,
+                                         satirFirca, 780, 30, strAlignment)
 
 
             Dim bakiye12 As String = CStr(0)
@@ -529,55 +531,55 @@ Partial Public Class CariHareket
                 ' the carried balance in the database.
                 bakiye12 = CSng(alacak).ToString("N2")
 
-                e.Graphics.DrawString(tarih1, New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 50, 45 + derece)
+                e.Graphics.DrawString(tarih1, satirFont,
+                                         satirFirca, 50, 45 + derece)
 
-                e.Graphics.DrawString(aciklama, New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                              New SolidBrush(Color.Black), 120, 45 + derece)
+                e.Graphics.DrawString(aciklama, satirFont,
+                                              satirFirca, 120, 45 + derece)
 
-                e.Graphics.DrawString(borc12, New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                           New SolidBrush(Color.Black), 600, 45 + derece, strAlignment)
+                e.Graphics.DrawString(borc12, satirFont,
+                                           satirFirca, 600, 45 + derece, strAlignment)
 
-                e.Graphics.DrawString(alacak12, New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                             New SolidBrush(Color.Black), 680, 45 + derece, strAlignment)
+                e.Graphics.DrawString(alacak12, satirFont,
+                                             satirFirca, 680, 45 + derece, strAlignment)
 
-                e.Graphics.DrawString(bakiye12, New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 780, 45 + derece, strAlignment)
+                e.Graphics.DrawString(bakiye12, satirFont,
+                                         satirFirca, 780, 45 + derece, strAlignment)
 
 
                 derece = derece + 15
                 derece1 = derece1 + sira
             Next
 
-            e.Graphics.DrawString("-----------", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                      New SolidBrush(Color.Black), 600, 50 + derece, strAlignment)
+            e.Graphics.DrawString("-----------", satirFont,
+                                      satirFirca, 600, 50 + derece, strAlignment)
 
-            e.Graphics.DrawString("-----------", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                               New SolidBrush(Color.Black), 680, 50 + derece, strAlignment)
+            e.Graphics.DrawString("-----------", satirFont,
+                               satirFirca, 680, 50 + derece, strAlignment)
 
-            e.Graphics.DrawString("-----------", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 780, 50 + derece, strAlignment)
+            e.Graphics.DrawString("-----------", satirFont,
+                                         satirFirca, 780, 50 + derece, strAlignment)
 
 
             ' These totals include every earlier page, because they start from eski and eskiborc1.
             bakiye = CSng(toplamborc).ToString("N2")
 
-            e.Graphics.DrawString(bakiye, New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                   New SolidBrush(Color.Black), 600, 60 + derece, strAlignment)
+            e.Graphics.DrawString(bakiye, satirFont,
+                                   satirFirca, 600, 60 + derece, strAlignment)
 
             Format211 = CSng(borc).ToString("N2")
 
-            e.Graphics.DrawString(Format211, New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 680, 60 + derece, strAlignment)
+            e.Graphics.DrawString(Format211, satirFont,
+                                         satirFirca, 680, 60 + derece, strAlignment)
 
-            e.Graphics.DrawString(bakiye12, New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 780, 60 + derece, strAlignment)
+            e.Graphics.DrawString(bakiye12, satirFont,
+                                         satirFirca, 780, 60 + derece, strAlignment)
 
             ' Only a balance above zero gets the debt sentence; a zero or credit balance prints
             ' none.
             If alacak > 0 Then
-                e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + bakiye12 + " TL Borçludur", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                        New SolidBrush(Color.Black), 100, 75 + derece)
+                e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + bakiye12 + " TL Borçludur", satirFont,
+                                        satirFirca, 100, 75 + derece)
             End If
 
             ' Saves this page's closing state for page 3.
@@ -605,48 +607,48 @@ Partial Public Class CariHareket
         ElseIf (sayfa = 3) Then
 
 
-            e.Graphics.DrawString("Tarih", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                       New SolidBrush(Color.Black), 50, 10)
+            e.Graphics.DrawString("Tarih", satirFont,
+                                       satirFirca, 50, 10)
 
-            e.Graphics.DrawString("Açıklama", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                New SolidBrush(Color.Black), 120, 10)
-
-
-            e.Graphics.DrawString("Borç", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 600, 10, strAlignment)
-
-            e.Graphics.DrawString("Alacak", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 680, 10, strAlignment)
-
-            e.Graphics.DrawString("Bakiye", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                        New SolidBrush(Color.Black), 780, 10, strAlignment)
+            e.Graphics.DrawString("Açıklama", satirFont,
+                satirFirca, 120, 10)
 
 
-            e.Graphics.DrawString("-----------", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                          New SolidBrush(Color.Black), 50, 20)
+            e.Graphics.DrawString("Borç", satirFont,
+                                         satirFirca, 600, 10, strAlignment)
 
-            e.Graphics.DrawString("------------------------------------------------", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 120, 20)
+            e.Graphics.DrawString("Alacak", satirFont,
+                                         satirFirca, 680, 10, strAlignment)
+
+            e.Graphics.DrawString("Bakiye", satirFont,
+                                        satirFirca, 780, 10, strAlignment)
 
 
-            e.Graphics.DrawString("-----------", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 600, 20, strAlignment)
+            e.Graphics.DrawString("-----------", satirFont,
+                                          satirFirca, 50, 20)
 
-            e.Graphics.DrawString("-----------", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 680, 20, strAlignment)
+            e.Graphics.DrawString("------------------------------------------------", satirFont,
+                                         satirFirca, 120, 20)
 
-            e.Graphics.DrawString("-----------", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                        New SolidBrush(Color.Black), 780, 20, strAlignment)
+
+            e.Graphics.DrawString("-----------", satirFont,
+                                         satirFirca, 600, 20, strAlignment)
+
+            e.Graphics.DrawString("-----------", satirFont,
+                                         satirFirca, 680, 20, strAlignment)
+
+            e.Graphics.DrawString("-----------", satirFont,
+                                        satirFirca, 780, 20, strAlignment)
 
             Dim format12 As String = CStr(0)
 
             format12 = CSng(eskitoplam).ToString("N2")
 
-            e.Graphics.DrawString("Nakli Yekün", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                       New SolidBrush(Color.Black), 170, 30)
+            e.Graphics.DrawString("Nakli Yekün", satirFont,
+                                       satirFirca, 170, 30)
 
-            e.Graphics.DrawString(format12, New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 780, 30, strAlignment)
+            e.Graphics.DrawString(format12, satirFont,
+                                         satirFirca, 780, 30, strAlignment)
 
 
             Dim bakiye12 As String = CStr(0)
@@ -698,64 +700,64 @@ Partial Public Class CariHareket
                 alacak12 = CSng(alacak1).ToString("N2")
                 bakiye12 = CSng(alacak).ToString("N2")
 
-                e.Graphics.DrawString(tarih1, New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 50, 45 + derece5)
+                e.Graphics.DrawString(tarih1, satirFont,
+                                         satirFirca, 50, 45 + derece5)
 
-                e.Graphics.DrawString(aciklama, New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                              New SolidBrush(Color.Black), 120, 45 + derece5)
+                e.Graphics.DrawString(aciklama, satirFont,
+                                              satirFirca, 120, 45 + derece5)
 
-                e.Graphics.DrawString(borc12, New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                           New SolidBrush(Color.Black), 600, 45 + derece5, strAlignment)
+                e.Graphics.DrawString(borc12, satirFont,
+                                           satirFirca, 600, 45 + derece5, strAlignment)
 
-                e.Graphics.DrawString(alacak12, New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                             New SolidBrush(Color.Black), 680, 45 + derece5, strAlignment)
+                e.Graphics.DrawString(alacak12, satirFont,
+                                             satirFirca, 680, 45 + derece5, strAlignment)
 
-                e.Graphics.DrawString(bakiye12, New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 780, 45 + derece5, strAlignment)
+                e.Graphics.DrawString(bakiye12, satirFont,
+                                         satirFirca, 780, 45 + derece5, strAlignment)
 
 
                 derece5 = derece5 + 15
                 derece51 = derece51 + sira
             Next
 
-            e.Graphics.DrawString("-----------", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                      New SolidBrush(Color.Black), 600, 50 + derece5, strAlignment)
+            e.Graphics.DrawString("-----------", satirFont,
+                                      satirFirca, 600, 50 + derece5, strAlignment)
 
-            e.Graphics.DrawString("-----------", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                      New SolidBrush(Color.Black), 680, 50 + derece5, strAlignment)
+            e.Graphics.DrawString("-----------", satirFont,
+                                      satirFirca, 680, 50 + derece5, strAlignment)
 
-            e.Graphics.DrawString("-----------", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 780, 50 + derece5, strAlignment)
+            e.Graphics.DrawString("-----------", satirFont,
+                                         satirFirca, 780, 50 + derece5, strAlignment)
 
 
             ' The totals on this page and the later ones pass Double straight to DrawString, so
             ' they take the default number format rather than N2.
-            e.Graphics.DrawString(toplamborc, New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                       New SolidBrush(Color.Black), 600, 60 + derece5, strAlignment)
+            e.Graphics.DrawString(toplamborc, satirFont,
+                                       satirFirca, 600, 60 + derece5, strAlignment)
 
 
-            e.Graphics.DrawString(borc, New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 680, 60 + derece5, strAlignment)
+            e.Graphics.DrawString(borc, satirFont,
+                                         satirFirca, 680, 60 + derece5, strAlignment)
 
-            e.Graphics.DrawString(bakiye12, New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 780, 60 + derece5, strAlignment)
+            e.Graphics.DrawString(bakiye12, satirFont,
+                                         satirFirca, 780, 60 + derece5, strAlignment)
 
 
             ' The sentence appears only for a positive balance and an ÖzelKodu of empty, "EURO" or
             ' "USD".
             If alacak > 0 And ÖzelKodu.Text = "" Then
-                e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + bakiye12 + " TL Borçludur", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 100, 215 + derece5)
+                e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + bakiye12 + " TL Borçludur", satirFont,
+                                         satirFirca, 100, 215 + derece5)
             End If
 
             If alacak > 0 And ÖzelKodu.Text = "EURO" Then
-                e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + bakiye12 + " EURO Borçludur", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 100, 215 + derece5)
+                e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + bakiye12 + " EURO Borçludur", satirFont,
+                                         satirFirca, 100, 215 + derece5)
             End If
 
             If alacak > 0 And ÖzelKodu.Text = "USD" Then
-                e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + bakiye12 + " USD Borçludur", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 100, 215 + derece5)
+                e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + bakiye12 + " USD Borçludur", satirFont,
+                                         satirFirca, 100, 215 + derece5)
             End If
 
 
@@ -782,48 +784,48 @@ Partial Public Class CariHareket
         ElseIf (sayfa = 4) Then
 
 
-            e.Graphics.DrawString("Tarih", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                       New SolidBrush(Color.Black), 50, 10)
+            e.Graphics.DrawString("Tarih", satirFont,
+                                       satirFirca, 50, 10)
 
-            e.Graphics.DrawString("Açıklama", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                New SolidBrush(Color.Black), 120, 10)
-
-
-            e.Graphics.DrawString("Borç", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 600, 10, strAlignment)
-
-            e.Graphics.DrawString("Alacak", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 680, 10, strAlignment)
-
-            e.Graphics.DrawString("Bakiye", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                        New SolidBrush(Color.Black), 780, 10, strAlignment)
+            e.Graphics.DrawString("Açıklama", satirFont,
+                satirFirca, 120, 10)
 
 
-            e.Graphics.DrawString("-----------", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                          New SolidBrush(Color.Black), 50, 20)
+            e.Graphics.DrawString("Borç", satirFont,
+                                         satirFirca, 600, 10, strAlignment)
 
-            e.Graphics.DrawString("------------------------------------------------", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 120, 20)
+            e.Graphics.DrawString("Alacak", satirFont,
+                                         satirFirca, 680, 10, strAlignment)
+
+            e.Graphics.DrawString("Bakiye", satirFont,
+                                        satirFirca, 780, 10, strAlignment)
 
 
-            e.Graphics.DrawString("-----------", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 600, 20, strAlignment)
+            e.Graphics.DrawString("-----------", satirFont,
+                                          satirFirca, 50, 20)
 
-            e.Graphics.DrawString("-----------", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 680, 20, strAlignment)
+            e.Graphics.DrawString("------------------------------------------------", satirFont,
+                                         satirFirca, 120, 20)
 
-            e.Graphics.DrawString("-----------", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                        New SolidBrush(Color.Black), 780, 20, strAlignment)
+
+            e.Graphics.DrawString("-----------", satirFont,
+                                         satirFirca, 600, 20, strAlignment)
+
+            e.Graphics.DrawString("-----------", satirFont,
+                                         satirFirca, 680, 20, strAlignment)
+
+            e.Graphics.DrawString("-----------", satirFont,
+                                        satirFirca, 780, 20, strAlignment)
 
             Dim format12 As String = CStr(0)
 
             format12 = CSng(eskitoplam).ToString("N2")
 
-            e.Graphics.DrawString("Nakli Yekün", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                       New SolidBrush(Color.Black), 170, 30)
+            e.Graphics.DrawString("Nakli Yekün", satirFont,
+                                       satirFirca, 170, 30)
 
-            e.Graphics.DrawString(format12, New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 780, 30, strAlignment)
+            e.Graphics.DrawString(format12, satirFont,
+                                         satirFirca, 780, 30, strAlignment)
 
 
             Dim bakiye12 As String = CStr(0)
@@ -875,59 +877,59 @@ Partial Public Class CariHareket
                 alacak12 = CSng(alacak1).ToString("N2")
                 bakiye12 = CSng(alacak).ToString("N2")
 
-                e.Graphics.DrawString(tarih1, New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 50, 45 + derece10)
+                e.Graphics.DrawString(tarih1, satirFont,
+                                         satirFirca, 50, 45 + derece10)
 
-                e.Graphics.DrawString(aciklama, New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                              New SolidBrush(Color.Black), 120, 45 + derece10)
+                e.Graphics.DrawString(aciklama, satirFont,
+                                              satirFirca, 120, 45 + derece10)
 
-                e.Graphics.DrawString(borc12, New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                           New SolidBrush(Color.Black), 600, 45 + derece10, strAlignment)
+                e.Graphics.DrawString(borc12, satirFont,
+                                           satirFirca, 600, 45 + derece10, strAlignment)
 
-                e.Graphics.DrawString(alacak12, New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                             New SolidBrush(Color.Black), 680, 45 + derece10, strAlignment)
+                e.Graphics.DrawString(alacak12, satirFont,
+                                             satirFirca, 680, 45 + derece10, strAlignment)
 
-                e.Graphics.DrawString(bakiye12, New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 780, 45 + derece10, strAlignment)
+                e.Graphics.DrawString(bakiye12, satirFont,
+                                         satirFirca, 780, 45 + derece10, strAlignment)
 
 
                 derece10 = derece10 + 15
                 derece105 = derece105 + sira
             Next
 
-            e.Graphics.DrawString("-----------", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                      New SolidBrush(Color.Black), 600, 50 + derece10, strAlignment)
+            e.Graphics.DrawString("-----------", satirFont,
+                                      satirFirca, 600, 50 + derece10, strAlignment)
 
-            e.Graphics.DrawString("-----------", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                     New SolidBrush(Color.Black), 680, 50 + derece10, strAlignment)
+            e.Graphics.DrawString("-----------", satirFont,
+                                     satirFirca, 680, 50 + derece10, strAlignment)
 
-            e.Graphics.DrawString("-----------", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 780, 50 + derece10, strAlignment)
-
-
-            e.Graphics.DrawString(toplamborc, New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                       New SolidBrush(Color.Black), 600, 60 + derece10, strAlignment)
+            e.Graphics.DrawString("-----------", satirFont,
+                                         satirFirca, 780, 50 + derece10, strAlignment)
 
 
-            e.Graphics.DrawString(borc, New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 680, 60 + derece10, strAlignment)
+            e.Graphics.DrawString(toplamborc, satirFont,
+                                       satirFirca, 600, 60 + derece10, strAlignment)
 
-            e.Graphics.DrawString(bakiye12, New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 780, 60 + derece10, strAlignment)
+
+            e.Graphics.DrawString(borc, satirFont,
+                                         satirFirca, 680, 60 + derece10, strAlignment)
+
+            e.Graphics.DrawString(bakiye12, satirFont,
+                                         satirFirca, 780, 60 + derece10, strAlignment)
 
             If alacak > 0 And ÖzelKodu.Text = "" Then
-                e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + bakiye12 + " TL Borçludur", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                        New SolidBrush(Color.Black), 100, 215 + derece10)
+                e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + bakiye12 + " TL Borçludur", satirFont,
+                                        satirFirca, 100, 215 + derece10)
             End If
 
             If alacak > 0 And ÖzelKodu.Text = "EURO" Then
-                e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + bakiye12 + " EURO Borçludur", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 100, 215 + derece10)
+                e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + bakiye12 + " EURO Borçludur", satirFont,
+                                         satirFirca, 100, 215 + derece10)
             End If
 
             If alacak > 0 And ÖzelKodu.Text = "USD" Then
-                e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + bakiye12 + " USD Borçludur", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 100, 215 + derece10)
+                e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + bakiye12 + " USD Borçludur", satirFont,
+                                         satirFirca, 100, 215 + derece10)
             End If
 
 
@@ -955,48 +957,48 @@ Partial Public Class CariHareket
         ElseIf (sayfa = 5) Then
 
 
-            e.Graphics.DrawString("Tarih", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                       New SolidBrush(Color.Black), 50, 10)
+            e.Graphics.DrawString("Tarih", satirFont,
+                                       satirFirca, 50, 10)
 
-            e.Graphics.DrawString("Açıklama", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                 New SolidBrush(Color.Black), 120, 10)
-
-
-            e.Graphics.DrawString("Borç", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 600, 10, strAlignment)
-
-            e.Graphics.DrawString("Alacak", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 680, 10, strAlignment)
-
-            e.Graphics.DrawString("Bakiye", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                        New SolidBrush(Color.Black), 780, 10, strAlignment)
+            e.Graphics.DrawString("Açıklama", satirFont,
+                 satirFirca, 120, 10)
 
 
-            e.Graphics.DrawString("-----------", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                          New SolidBrush(Color.Black), 50, 20)
+            e.Graphics.DrawString("Borç", satirFont,
+                                         satirFirca, 600, 10, strAlignment)
 
-            e.Graphics.DrawString("------------------------------------------------", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 120, 20)
+            e.Graphics.DrawString("Alacak", satirFont,
+                                         satirFirca, 680, 10, strAlignment)
+
+            e.Graphics.DrawString("Bakiye", satirFont,
+                                        satirFirca, 780, 10, strAlignment)
 
 
-            e.Graphics.DrawString("-----------", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 600, 20, strAlignment)
+            e.Graphics.DrawString("-----------", satirFont,
+                                          satirFirca, 50, 20)
 
-            e.Graphics.DrawString("-----------", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 680, 20, strAlignment)
+            e.Graphics.DrawString("------------------------------------------------", satirFont,
+                                         satirFirca, 120, 20)
 
-            e.Graphics.DrawString("-----------", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                        New SolidBrush(Color.Black), 780, 20, strAlignment)
+
+            e.Graphics.DrawString("-----------", satirFont,
+                                         satirFirca, 600, 20, strAlignment)
+
+            e.Graphics.DrawString("-----------", satirFont,
+                                         satirFirca, 680, 20, strAlignment)
+
+            e.Graphics.DrawString("-----------", satirFont,
+                                        satirFirca, 780, 20, strAlignment)
 
             Dim format12 As String = CStr(0)
 
             format12 = CSng(eskitoplam).ToString("N2")
 
-            e.Graphics.DrawString("Nakli Yekün", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                       New SolidBrush(Color.Black), 170, 30)
+            e.Graphics.DrawString("Nakli Yekün", satirFont,
+                                       satirFirca, 170, 30)
 
-            e.Graphics.DrawString(format12, New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 780, 30, strAlignment)
+            e.Graphics.DrawString(format12, satirFont,
+                                         satirFirca, 780, 30, strAlignment)
 
 
             Dim bakiye12 As String = CStr(0)
@@ -1048,59 +1050,59 @@ Partial Public Class CariHareket
                 alacak12 = CSng(alacak1).ToString("N2")
                 bakiye12 = CSng(alacak).ToString("N2")
 
-                e.Graphics.DrawString(tarih1, New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 50, 45 + derece7)
+                e.Graphics.DrawString(tarih1, satirFont,
+                                         satirFirca, 50, 45 + derece7)
 
-                e.Graphics.DrawString(aciklama, New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                    New SolidBrush(Color.Black), 120, 45 + derece7)
+                e.Graphics.DrawString(aciklama, satirFont,
+                    satirFirca, 120, 45 + derece7)
 
-                e.Graphics.DrawString(borc12, New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                           New SolidBrush(Color.Black), 600, 45 + derece7, strAlignment)
+                e.Graphics.DrawString(borc12, satirFont,
+                                           satirFirca, 600, 45 + derece7, strAlignment)
 
-                e.Graphics.DrawString(alacak12, New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                             New SolidBrush(Color.Black), 680, 45 + derece7, strAlignment)
+                e.Graphics.DrawString(alacak12, satirFont,
+                                             satirFirca, 680, 45 + derece7, strAlignment)
 
-                e.Graphics.DrawString(bakiye12, New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 780, 45 + derece7, strAlignment)
+                e.Graphics.DrawString(bakiye12, satirFont,
+                                         satirFirca, 780, 45 + derece7, strAlignment)
 
 
                 derece7 = derece7 + 15
                 derece71 = derece71 + sira
             Next
 
-            e.Graphics.DrawString("-----------", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                      New SolidBrush(Color.Black), 600, 50 + derece7, strAlignment)
+            e.Graphics.DrawString("-----------", satirFont,
+                                      satirFirca, 600, 50 + derece7, strAlignment)
 
-            e.Graphics.DrawString("-----------", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                     New SolidBrush(Color.Black), 680, 50 + derece7, strAlignment)
+            e.Graphics.DrawString("-----------", satirFont,
+                                     satirFirca, 680, 50 + derece7, strAlignment)
 
-            e.Graphics.DrawString("-----------", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 780, 50 + derece7, strAlignment)
-
-
-            e.Graphics.DrawString(toplamborc, New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                       New SolidBrush(Color.Black), 600, 60 + derece7, strAlignment)
+            e.Graphics.DrawString("-----------", satirFont,
+                                         satirFirca, 780, 50 + derece7, strAlignment)
 
 
-            e.Graphics.DrawString(borc, New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 680, 60 + derece7, strAlignment)
+            e.Graphics.DrawString(toplamborc, satirFont,
+                                       satirFirca, 600, 60 + derece7, strAlignment)
 
-            e.Graphics.DrawString(bakiye12, New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 780, 60 + derece7, strAlignment)
+
+            e.Graphics.DrawString(borc, satirFont,
+                                         satirFirca, 680, 60 + derece7, strAlignment)
+
+            e.Graphics.DrawString(bakiye12, satirFont,
+                                         satirFirca, 780, 60 + derece7, strAlignment)
 
             If alacak > 0 And ÖzelKodu.Text = "" Then
-                e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + bakiye12 + " TL Borçludur", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                        New SolidBrush(Color.Black), 100, 215 + derece7)
+                e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + bakiye12 + " TL Borçludur", satirFont,
+                                        satirFirca, 100, 215 + derece7)
             End If
 
             If alacak > 0 And ÖzelKodu.Text = "EURO" Then
-                e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + bakiye12 + " EURO Borçludur", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 100, 215 + derece7)
+                e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + bakiye12 + " EURO Borçludur", satirFont,
+                                         satirFirca, 100, 215 + derece7)
             End If
 
             If alacak > 0 And ÖzelKodu.Text = "USD" Then
-                e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + bakiye12 + " USD Borçludur", New Font(fontFamilyName, fontSize, FontStyle.Regular),
-                                         New SolidBrush(Color.Black), 100, 215 + derece7)
+                e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + bakiye12 + " USD Borçludur", satirFont,
+                                         satirFirca, 100, 215 + derece7)
             End If
 
 
@@ -1114,5 +1116,7 @@ Partial Public Class CariHareket
             e.HasMorePages = False
 
         End If
+        satirFont.Dispose()
+        satirFirca.Dispose()
     End Sub
 End Class
