@@ -267,6 +267,7 @@ Partial Public Class BSfaturaEkle
         ' (1 + rate/100). For example, 118 at rate 18 gives 100,00.
         If e.KeyValue = 68 Then 'KDV düşürme 24/08/2012
             Dim Fiyat1, Kdv As Double
+            If HKdvOranı.Text = "" Then Exit Sub
             Fiyat1 = CDbl(HFiyat.Text)
             Kdv = CDbl(HKdvOranı.Text)
             Kdv = Kdv / 100 + 1
