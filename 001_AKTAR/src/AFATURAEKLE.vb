@@ -171,17 +171,17 @@ Partial Public Class afaturaEkle
         Dim iskontox As Double = 0
         iskontox = tablo234561x.Rows(0).ItemArray(0).ToString
         KISKTUTAR.Text = iskontox
-        KISKTUTAR.Text = CSng(KISKTUTAR.Text).ToString("N2")
+        KISKTUTAR.Text = CDbl(KISKTUTAR.Text).ToString("N2")
 
         Dim topla As Double
         ' Total discount is the sum of line discounts plus the amount in IT.
         topla = CDbl(KISKTUTAR.Text) + CDbl(IT.Text)
         Bİskonto.Text = topla
-        Bİskonto.Text = CSng(Bİskonto.Text).ToString("N2")
+        Bİskonto.Text = CDbl(Bİskonto.Text).ToString("N2")
 
         ' Net = gross minus discount. For example, 1.000,00 - 50,00 = 950,00.
         BNetToplam.Text = BToplam.Text - Bİskonto.Text
-        BNetToplam.Text = CSng(BNetToplam.Text).ToString("N2")
+        BNetToplam.Text = CDbl(BNetToplam.Text).ToString("N2")
 
         Dim baglanti234567 As New OleDb.OleDbDataAdapter("SELECT SUM (HKdvliTutar) FROM AFATURAH where HBelgeNo=?  ", baglanti)
         baglanti234567.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
@@ -209,7 +209,7 @@ Partial Public Class afaturaEkle
             kdv1 = tablo2345612.Rows(0).ItemArray(0).ToString * 0.01
         End If
         BKdv1.Text = kdv1
-        BKdv1.Text = CSng(BKdv1.Text).ToString("N2")
+        BKdv1.Text = CDbl(BKdv1.Text).ToString("N2")
 
         Dim baglanti2345622 As New OleDb.OleDbDataAdapter("SELECT SUM (HTutar) FROM AFATURAH where HBelgeNo=? and HKDVOranı='08' ", baglanti)
         baglanti2345622.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
@@ -224,7 +224,7 @@ Partial Public Class afaturaEkle
             kdv8 = tablo23456122.Rows(0).ItemArray(0).ToString * 0.08
         End If
         BKdv8.Text = kdv8
-        BKdv8.Text = CSng(BKdv8.Text).ToString("N2")
+        BKdv8.Text = CDbl(BKdv8.Text).ToString("N2")
 
         Dim baglanti2345622x As New OleDb.OleDbDataAdapter("SELECT SUM (HTutar) FROM AFATURAH where HBelgeNo=? and HKDVOranı='18' ", baglanti)
         baglanti2345622x.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
@@ -239,7 +239,7 @@ Partial Public Class afaturaEkle
             kdv18x = tablo23456122x.Rows(0).ItemArray(0).ToString * 0.18
         End If
         BKdv18.Text = kdv18x
-        BKdv18.Text = CSng(BKdv18.Text).ToString("N2")
+        BKdv18.Text = CDbl(BKdv18.Text).ToString("N2")
 
         ' Total VAT comes from the stored VAT-inclusive amounts, so it also covers rates outside
         ' 1, 8 and 18. For example, 118 - 100 = 18.
@@ -421,7 +421,7 @@ Partial Public Class afaturaEkle
             b = HKdvOranı.Text
             b = (b / 100) + 1
             HFiyat.Text = a / b
-            HFiyat.Text = CSng(HFiyat.Text).ToString("N2")
+            HFiyat.Text = CDbl(HFiyat.Text).ToString("N2")
             HFiyat.SelectAll()
         End If
 
@@ -442,8 +442,8 @@ Partial Public Class afaturaEkle
         ' total to 2.
         HTutar.Text = HFiyat.Text * HMiktar.Text
 
-        HFiyat.Text = CSng(HFiyat.Text).ToString("N4")
-        HTutar.Text = CSng(HTutar.Text).ToString("N2")
+        HFiyat.Text = CDbl(HFiyat.Text).ToString("N4")
+        HTutar.Text = CDbl(HTutar.Text).ToString("N2")
     End Sub
     Private Sub HFiyat_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles HFiyat.MouseClick
         HFiyat.SelectAll()
@@ -475,8 +475,8 @@ Partial Public Class afaturaEkle
         ' A zero quantity keeps the current total.
         If HMiktar.Text <> 0 Then HTutar.Text = HFiyat.Text * HMiktar.Text
 
-        HFiyat.Text = CSng(HFiyat.Text).ToString("N4")
-        HTutar.Text = CSng(HTutar.Text).ToString("N2")
+        HFiyat.Text = CDbl(HFiyat.Text).ToString("N4")
+        HTutar.Text = CDbl(HTutar.Text).ToString("N2")
     End Sub
     Private Sub HMiktar_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles HMiktar.MouseClick
         HMiktar.SelectAll()
@@ -504,7 +504,7 @@ Partial Public Class afaturaEkle
             b = HKdvOranı.Text
             b = (b / 100) + 1
             HTutar.Text = a / b
-            HTutar.Text = CSng(HTutar.Text).ToString("N2")
+            HTutar.Text = CDbl(HTutar.Text).ToString("N2")
             HTutar.SelectAll()
         End If
 
@@ -518,13 +518,13 @@ Partial Public Class afaturaEkle
     Private Sub HTutar_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles HTutar.Leave
         ' If the typed total equals price × quantity rounded to 2 decimals, nothing changes.
         Dim a As String = HMiktar.Text * HFiyat.Text
-        a = CSng(a).ToString("N2")
+        a = CDbl(a).ToString("N2")
         If a = HTutar.Text Then Exit Sub
         ' Otherwise the price is back-calculated from the total, for example 100 / 3 = 33,3333.
         ' The zero-quantity check avoids dividing by zero.
         If HMiktar.Text <> "0" Then HFiyat.Text = HTutar.Text / HMiktar.Text
-        HFiyat.Text = CSng(HFiyat.Text).ToString("N4")
-        HTutar.Text = CSng(HTutar.Text).ToString("N2")
+        HFiyat.Text = CDbl(HFiyat.Text).ToString("N4")
+        HTutar.Text = CDbl(HTutar.Text).ToString("N2")
     End Sub
     Private Sub HTutar_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles HTutar.MouseClick
         HTutar.SelectAll()
