@@ -587,6 +587,6 @@ Partial Public Class afaturaEkle
     Private Sub BToplam_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BToplam.TextChanged
         ' Writing Text re-enters this handler; an already formatted value formats to the same
         ' text, which ends the loop. With comma grouping, 1234.5 becomes "1,234.50".
-        BToplam.Text = CSng(BToplam.Text).ToString("N2")
+        BToplam.Text = CDbl(BToplam.Text).ToString("N2")
     End Sub
 End Class
