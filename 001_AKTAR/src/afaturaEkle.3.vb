@@ -12,7 +12,7 @@ Partial Public Class afaturaEkle
         Dim kurus As String
 
         'Ondalık kısmı ayırma
-        BYekün.Text = CSng(BYekün.Text).ToString("N2")
+        BYekün.Text = CDbl(BYekün.Text).ToString("N2")
         Dim Dstr, LeftD, RightD As String
         ' The Mid offsets below assume the N2 text uses one-character group and decimal
         ' separators. For example, 1234.56 shown as "1.234,56" gives LeftD "1234" and RightD "56".
@@ -96,7 +96,7 @@ Partial Public Class afaturaEkle
     ''' Uses the same reformat pattern as BYekün, so the text must parse as a number.
     ''' </summary>
     Private Sub BKDV_TextChanged(sender As Object, e As EventArgs) Handles BKDV.TextChanged
-        BKDV.Text = CSng(BKDV.Text).ToString("N2")
+        BKDV.Text = CDbl(BKDV.Text).ToString("N2")
     End Sub
 
     ''' <summary>
@@ -466,10 +466,10 @@ Partial Public Class afaturaEkle
             BKDV.Text = YENİKDV
             BYekün.Text = YeniYekün
 
-            BNetToplam.Text = CSng(BNetToplam.Text).ToString("N2")
+            BNetToplam.Text = CDbl(BNetToplam.Text).ToString("N2")
             ' Reformatting Bİskonto raises this handler again. That pass repeats the queries with
             ' the same value and, since the text is then unchanged, ends there.
-            Bİskonto.Text = CSng(Bİskonto.Text).ToString("N2")
+            Bİskonto.Text = CDbl(Bİskonto.Text).ToString("N2")
         Else
             ' Zero and negative discounts also land here. If the text changes, this handler runs
             ' again and takes the zero branch.
@@ -485,7 +485,7 @@ Partial Public Class afaturaEkle
     End Sub
 
     Private Sub BTevkifat_TextChanged(sender As Object, e As EventArgs) Handles BTevkifat.TextChanged
-        BTevkifat.Text = CSng(BTevkifat.Text).ToString("N2")
+        BTevkifat.Text = CDbl(BTevkifat.Text).ToString("N2")
     End Sub
 
     Private Sub P_TextChanged(sender As Object, e As EventArgs) Handles P.TextChanged
@@ -494,11 +494,11 @@ Partial Public Class afaturaEkle
 
     Private Sub PT_TextChanged(sender As Object, e As EventArgs) Handles PT.TextChanged
 
-        ' Empty text becomes 0 first, because CSng cannot read an empty string. Each assignment
+        ' Empty text becomes 0 first, because CDbl cannot read an empty string. Each assignment
         ' re-enters this handler until the text is already in N2 form.
         If PT.Text = "" Then PT.Text = 0
 
-        PT.Text = CSng(PT.Text).ToString("N2")
+        PT.Text = CDbl(PT.Text).ToString("N2")
 
     End Sub
 
@@ -520,7 +520,7 @@ Partial Public Class afaturaEkle
             ST.Text = 0
         End If
 
-        ST.Text = CSng(ST.Text).ToString("N2")
+        ST.Text = CDbl(ST.Text).ToString("N2")
 
     End Sub
 
@@ -580,7 +580,7 @@ Partial Public Class afaturaEkle
             I.SelectAll()
         End If
         IT.Text = BToplam.Text / 100 * I.Text
-        IT.Text = CSng(IT.Text).ToString("N2")
+        IT.Text = CDbl(IT.Text).ToString("N2")
     End Sub
 
     Private Sub I_KeyDown(sender As Object, e As KeyEventArgs) Handles I.KeyDown
@@ -621,7 +621,7 @@ Partial Public Class afaturaEkle
         If IT.Text = "" Then
             IT.Text = 0
         End If
-        IT.Text = CSng(IT.Text).ToString("N2")
+        IT.Text = CDbl(IT.Text).ToString("N2")
         Dim d As Double = KISKTUTAR.Text
         Dim t As Double = IT.Text
         Bİskonto.Text = d + t
@@ -664,7 +664,7 @@ Partial Public Class afaturaEkle
                 Dim kdv As Double = BKDV.Text
                 BYekün.Text = net + kdv - tevkifatt - ilk
             End If
-            BStopaj.Text = CSng(BStopaj.Text).ToString("N2")
+            BStopaj.Text = CDbl(BStopaj.Text).ToString("N2")
         End If
     End Sub
 
@@ -749,7 +749,7 @@ Partial Public Class afaturaEkle
             kutu.Text = "0"
         End If
         If kutu.Text = "0" Then Exit Sub
-        kutu.Text = CSng(kutu.Text).ToString("N4")
+        kutu.Text = CDbl(kutu.Text).ToString("N4")
     End Sub
 
     Private Sub Fiyat1_MouseClick(sender As Object, e As MouseEventArgs) Handles Fiyat1.MouseClick, Fiyat2.MouseClick, Fiyat3.MouseClick
