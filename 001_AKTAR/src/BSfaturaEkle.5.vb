@@ -26,12 +26,12 @@ Partial Public Class BSfaturaEkle
         ' parts.
         If sayi = 0 Then tamkisim = "0"
         If sayi < 10 And sayi > 0 Then tamkisim = Mid(sayi, 1, 1)
-        If sayi < 100 And sayi > 9 Then tamkisim = Mid(sayi, 1, 2)
-        If sayi < 1000 And sayi > 99 Then tamkisim = Mid(sayi, 1, 3)
+        If sayi < 100 And sayi >= 10 Then tamkisim = Mid(sayi, 1, 2)
+        If sayi < 1000 And sayi >= 100 Then tamkisim = Mid(sayi, 1, 3)
         ' The N2 text puts a group separator after the leading thousands digits, so "1.234,56" is
         ' read as "1" + "234" = "1234". These offsets fit only "." grouping with a "," decimal.
-        If sayi < 10000 And sayi > 999 Then tamkisim = Mid(sayi, 1, 1) + Mid(sayi, 3, 3)
-        If sayi < 100000 And sayi > 9999 Then tamkisim = Mid(sayi, 1, 2) + Mid(sayi, 4, 3)
+        If sayi < 10000 And sayi >= 1000 Then tamkisim = Mid(sayi, 1, 1) + Mid(sayi, 3, 3)
+        If sayi < 100000 And sayi >= 10000 Then tamkisim = Mid(sayi, 1, 2) + Mid(sayi, 4, 3)
 
         ondalikkisim = "0"
 
@@ -39,10 +39,10 @@ Partial Public Class BSfaturaEkle
         ' Kuruş is the two characters after the decimal comma, and that position moves with the
         ' integer width. For example "12.345,67" yields "67" from position 8.
         If sayi < 10 And sayi > 0 Then ondalikkisim = Mid(sayi, 3, 2)
-        If sayi < 100 And sayi > 9 Then ondalikkisim = Mid(sayi, 4, 2)
-        If sayi < 1000 And sayi > 99 Then ondalikkisim = Mid(sayi, 5, 2)
-        If sayi < 10000 And sayi > 999 Then ondalikkisim = Mid(sayi, 7, 2)
-        If sayi < 100000 And sayi > 9999 Then ondalikkisim = Mid(sayi, 8, 2)
+        If sayi < 100 And sayi >= 10 Then ondalikkisim = Mid(sayi, 4, 2)
+        If sayi < 1000 And sayi >= 100 Then ondalikkisim = Mid(sayi, 5, 2)
+        If sayi < 10000 And sayi >= 1000 Then ondalikkisim = Mid(sayi, 7, 2)
+        If sayi < 100000 And sayi >= 10000 Then ondalikkisim = Mid(sayi, 8, 2)
         yyekün.Text = çevir(tamkisim) + "TL" + çevir(ondalikkisim) + "Kr"
     End Sub
     Public Function çevir(ByVal sayi As String) As String
