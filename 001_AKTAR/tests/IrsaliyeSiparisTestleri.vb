@@ -124,6 +124,23 @@ Public Class IrsaliyeSiparisTestleri
     End Sub
 
     <Fact>
+    Public Sub Irsaliye_yekunu_dokuz_ile_on_arasinda_ve_yuz_binden_buyukte_yaziyla_okunur()
+        Ortam.Calis(Sub()
+                        Veri()
+                        Dim f = YeniIrsaliye()
+                        f.BCariKodu.Text = "C001" : Tus(f.BCariKodu, Keys.Enter)
+                        Satir(f, "S1", "0,65")
+                        Assert.Equal("9,59", f.BYekün.Text)
+                        Assert.Equal("DokuzTLElliDokuzKr", f.yyekün.Text)
+                        Satir(f, "S2", "2500")
+                        Assert.Equal("108.009,59", f.BYekün.Text)
+                        Assert.Equal("YüzSekizBinDokuzTLElliDokuzKr", f.yyekün.Text)
+                        f.KAYDET.PerformClick()
+                        Assert.Equal("YüzSekizBinDokuzTL ElliDokuzKr", IrsaliyeAc("100001").yyekün.Text)
+                    End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Irsaliye_girisi_lisans_dosyasi_olmadan_kapanir()
         Ortam.Calis(Sub()
                         Dim liste = MyProject.Forms.SİrsaliyeListe
@@ -159,6 +176,21 @@ Public Class IrsaliyeSiparisTestleri
                         Assert.Equal("145,00", f.BToplam.Text)
                         Assert.Equal("4,50", f.BKdv18.Text)
                         Assert.Equal("+ EKLE", f.EKLE.Text)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Irsaliye_bos_birakilan_iskonto_yuzdeleri_sifir_sayilir()
+        Ortam.Calis(Sub()
+                        Veri()
+                        Dim f = YeniIrsaliye()
+                        f.BCariKodu.Text = "C001" : Tus(f.BCariKodu, Keys.Enter)
+                        f.P.Text = "" : Ayril(f.P)
+                        Assert.Equal("0", f.P.Text)
+                        Satir(f, "S1", "4")
+                        f.S.Text = "" : Ayril(f.S)
+                        Assert.Equal("0", f.S.Text)
+                        Assert.Equal("59,00", f.BYekün.Text)
                     End Sub)
     End Sub
 
@@ -381,6 +413,28 @@ Public Class IrsaliyeSiparisTestleri
                         Assert.True(Murekkep(p, 60, 280, 40, 15))
                         Assert.False(Murekkep(p, 60, 300, 700, 15))
                         Assert.True(Murekkep(p, 700, 920, 60, 15))
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Irsaliye_kirk_satirdan_uzunu_her_satiriyla_basilir()
+        Ortam.Calis(Sub()
+                        Veri()
+                        Dim satirlar = Function(no As Integer, ilk As Integer) "insert into SIRSALIYEH (HBelgeNo, HStokKodu, HStokAdı, HKdvOranı, HBirim, HMiktar, HFiyat, HTutar, HKdvliTutar, HSatırNo) values " &
+                                           String.Join(",", Enumerable.Range(ilk, 46 - ilk).Select(Function(i) $"({no},'S1','VİDA','18','ADET',1,12.5,12.5,14.75,{i})"))
+                        Dim sayfalar = Function(d As PrintDocument)
+                                           Dim pc As New PreviewPrintController()
+                                           d.PrintController = pc
+                                           d.Print()
+                                           Return pc.GetPreviewPageInfo().Length
+                                       End Function
+                        ' 45 lines: 20 on page one, 20 on page two, 5 with the totals on page three.
+                        IrsaliyeKaydet()
+                        Ortam.Sorgu(satirlar(100001, 3))
+                        Assert.Equal(3, sayfalar(IrsaliyeAc("100001").PrintDocument1))
+                        Dim f = YeniIrsaliye()
+                        Ortam.Sorgu(satirlar(100002, 1))
+                        Assert.Equal(3, sayfalar(f.PrintDocument1))
                     End Sub)
     End Sub
 
