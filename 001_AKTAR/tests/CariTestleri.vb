@@ -502,6 +502,24 @@ Public Class CariTestleri
     End Sub
 
     <Fact>
+    Public Sub Cari_bakiye_raporu_tek_sayfada_biter_borclular_excele_yalniz_borcluyu_yazar()
+        Calis(Sub()
+                  Hesaplar()
+                  Dim r = Fm.Rapor1
+                  r.Show()
+                  r.Tarih1.Value = New Date(2025, 1, 1) : r.Tarih2.Value = New Date(2025, 12, 31)
+                  r.CariKodu1.Text = "C0001" : r.CariKodu2.Text = "C0003"
+                  r.BakiyeTipi.Text = "Borçlular"
+                  Assert.Equal(1, Sayfalar(r.PrintDocument2))
+                  r.EXCEL.PerformClick()
+                  Dim xls = Dosya("CARI_BAKIYE_RAPORU.XLS")
+                  Assert.Contains("C0001" & vbTab, xls)
+                  Assert.DoesNotContain("C0002", xls)
+                  Assert.DoesNotContain("C0003", xls)
+              End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Bakiye_raporu_hareketsiz_aralikta_bulunamadi_der()
         Calis(Sub()
                   Hesaplar()
@@ -607,6 +625,35 @@ Public Class CariTestleri
                                           End Sub)
                   r.CARİFİŞEKLE.PerformClick()
                   Assert.Equal("00006 C0001", no)
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Rapor2_milyonluk_toplami_kurusuyla_gosterir()
+        Calis(Sub()
+                  Hesaplar()
+                  Ortam.Sorgu("update FIS_CARI set Borç=1234567.89 where FişNo=1")
+                  Dim r = Fm.Rapor2
+                  r.CariKodu.Text = "C0001" : r.Cariİsmi.Text = "AYDIN YAPI"
+                  r.Show()
+                  Assert.Equal("1.234.767,89", r.ToplamBorç.Text)
+                  Assert.Equal("1.234.367,39", r.GenelBorç.Text)
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Rapor2_bos_defterde_ilk_fisi_gosterilen_cariye_acar()
+        Calis(Sub()
+                  Dim r = Fm.Rapor2
+                  r.CariKodu.Text = "C0001" : r.Cariİsmi.Text = "AYDIN YAPI"
+                  r.Show()
+                  Dim fis = ""
+                  Modal(Of Rapor2FisEkle)(Sub(fe)
+                                              fis = fe.FişNo.Text & " " & fe.CariKodu.Text & " " & fe.İsim1.Text
+                                              fe.KAPAT.PerformClick()
+                                          End Sub)
+                  r.CARİFİŞEKLE.PerformClick()
+                  Assert.Equal("00001 C0001 AYDIN YAPI", fis)
               End Sub)
     End Sub
 
