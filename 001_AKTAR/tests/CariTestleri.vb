@@ -607,6 +607,24 @@ Public Class CariTestleri
     End Sub
 
     <Fact>
+    Public Sub Fis_degisikliginde_milyonluk_tutar_kurusuyla_kaydedilir()
+        Calis(Sub()
+                  Hesaplar()
+                  Dim h = Fm.CariHareket
+                  h.CariKodu.Text = "C0001" : h.Cariİsmi.Text = "AYDIN YAPI"
+                  h.Show()
+                  Modal(Of Rapor2FisDeg)(Sub(d)
+                                             d.Borç.Text = "1234567,89"
+                                             Cagir(d, "Borç_KeyDown", d.Borç, New KeyEventArgs(Keys.Enter))
+                                             d.EKLE.PerformClick()
+                                         End Sub)
+                  Cagir(h, "dgcarilist_CellContentDoubleClick", h.dgcarilist, New DataGridViewCellEventArgs(1, Satir(h.dgcarilist, 1, "1")))
+                  Ortam.Bekle(200)
+                  Assert.Equal(1234567.89, Deger("select Borç from FIS_CARI where FişNo=1"))
+              End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Rapor2_hesap_toplamlarini_gosterir_ve_yeni_fis_numarasi_verir()
         Calis(Sub()
                   Hesaplar()
