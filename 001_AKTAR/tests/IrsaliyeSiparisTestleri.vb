@@ -725,6 +725,27 @@ Public Class IrsaliyeSiparisTestleri
     End Sub
 
     <Fact>
+    Public Sub Siparis_teslimi_durumunun_tarihini_loga_yazar_ve_yeni_numaraya_baslik_ekler()
+        Ortam.Calis(Sub()
+                        Veri()
+                        Siparis()
+                        Dim liste = MyProject.Forms.SSiparisListe
+                        liste.Show()
+                        liste.dgssiparislist.CurrentCell = liste.dgssiparislist(0, 0)
+                        liste.TESLİM.PerformClick()
+                        Dim t = MyProject.Forms.SSiparisTeslim
+                        t.BTipi.Text = "Hazır"
+                        t.KAYDET.PerformClick()
+                        Assert.StartsWith(Today.ToString("dd.MM.yyyy"), CStr(Ortam.Sorgu("select BHazırlanmaTarihi from SSIPARISB_LOG").Rows(0)(0)))
+                        t = MyProject.Forms.SSiparisTeslim
+                        t.Show()
+                        t.BBelgeNo.Text = "5002"
+                        t.EKLE.PerformClick()
+                        Assert.Equal(1, Sayi("select * from SSIPARISB where BBelgeNo=5002"))
+                    End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Siparis_kismen_teslim_edilir_fazlasi_reddedilir()
         Ortam.Calis(Sub()
                         Veri()

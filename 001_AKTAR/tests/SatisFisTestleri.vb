@@ -128,6 +128,24 @@ Public Class SatisFisTestleri
     End Sub
 
     <Fact>
+    Public Sub Satis_fisi_milyonluk_tutari_kurusuyla_kaydeder_ve_yaziyla_yazar()
+        Ortam.Calis(Sub()
+                        Dim f = YeniFis()
+                        f.HStokKodu.Text = "S01"
+                        Tus(f.HStokKodu, Keys.Enter)
+                        Yaz(f.HMiktar, "1")
+                        Yaz(f.HFiyat, "1234567,89")
+                        Tikla(f.EKLE)
+                        Assert.Equal(1234567.89, Sayi("select HTutar from SFISH"))
+                        Assert.Equal("1.234.567,89", f.BToplam.Text)
+                        f.BYekün.Text = "9,50"
+                        Assert.Equal("DokuzTLElliKr", f.yyekün.Text)
+                        f.BYekün.Text = "123456,78"
+                        Assert.Equal("YüzYirmiÜçBinDörtYüzElliAltıTLYetmişSekizKr", f.yyekün.Text)
+                    End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Satis_fisi_satiri_degistirilince_toplamlar_cari_ve_stok_guncellenir()
         Ortam.Calis(Sub()
                         Dim d = KayitliFis()
@@ -299,6 +317,22 @@ Public Class SatisFisTestleri
                         Assert.Equal("130,00", f.IT.Text)
                         Olay(f.IT, "OnLeave", EventArgs.Empty)
                         Assert.Equal({"130,00", "1.170,00", "138,60", "1.308,60"}, {f.Bİskonto.Text, f.BNetToplam.Text, f.BKDV.Text, f.BYekün.Text})
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Satis_fisi_satir_iskontosu_varken_eklenen_iskonto_kdv_yi_dusurur()
+        Ortam.Calis(Sub()
+                        Dim f = YeniFis()
+                        f.HStokKodu.Text = "S01"
+                        Tus(f.HStokKodu, Keys.Enter)
+                        Yaz(f.HMiktar, "40")
+                        f.HİskTutar.Text = "50"
+                        Tikla(f.EKLE)
+                        f.IT.Text = "50"
+                        Olay(f.IT, "OnLeave", EventArgs.Empty)
+                        ' 500 less 50 on the line and 50 more: net 400, 18 % VAT 72.
+                        Assert.Equal({"100,00", "400,00", "72,00", "472,00"}, {f.Bİskonto.Text, f.BNetToplam.Text, f.BKDV.Text, f.BYekün.Text})
                     End Sub)
     End Sub
 
