@@ -401,6 +401,22 @@ Public Class CariTestleri
     End Sub
 
     <Fact>
+    Public Sub Cari_fisinde_milyonluk_tutar_yuvarlanmadan_kaydedilir()
+        Calis(Sub()
+                  Ortam.Sorgu("insert into CARI (CariKodu,İsim1) values ('C0001','AYDIN YAPI')")
+                  Dim fe = Fm.FisCariEkle
+                  fe.Show()
+                  fe.FişNo.Text = "00005" : fe.CariKodu.Text = "C0001" : fe.İsim1.Text = "AYDIN YAPI"
+                  fe.Tarih.Text = "05.01.2025" : fe.İşlemTipi.Text = "Devir" : fe.Borç.Text = "1234567,89"
+                  Cagir(fe, "Borç_Leave", fe.Borç, EventArgs.Empty)
+                  Assert.Equal("1.234.567,89", fe.Borç.Text)
+                  fe.EKLE.PerformClick()
+                  Assert.Equal(1234567.89, Deger("select Borç from FIS_CARI where FişNo=5"))
+                  Assert.Equal("1.234.567,89", fe.ToplamBorç.Text)
+              End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Nakit_fis_kasaya_ters_kayit_atar_degisiklik_kasaya_da_gecer()
         Calis(Sub()
                   Ortam.Sorgu("insert into CARI (CariKodu,İsim1) values ('C0001','AYDIN YAPI')")
@@ -466,6 +482,18 @@ Public Class CariTestleri
                   Assert.Equal("C0002", fe.CariKodu.Text)
                   Assert.Equal("BEYAZ GIDA", fe.İsim1.Text)
                   Assert.Equal("999,00", fe.GenelAlacak.Text)
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Fis_secicisi_adi_bos_cariyi_de_fise_yazar()
+        Calis(Sub()
+                  Ortam.Sorgu("insert into CARI (CariKodu) values ('C0009')")
+                  Dim fe = Fm.FisCariEkle
+                  fe.Show()
+                  Modal(Of FisCariWin)(Sub(w) Cagir(w, "dgcari_CellMouseDoubleClick", w.dgcari, New DataGridViewCellMouseEventArgs(0, Satir(w.dgcari, 0, "C0009"), 1, 1, New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0))))
+                  fe.BCariKodu_Bul.PerformClick()
+                  Assert.Equal({"C0009", ""}, {fe.CariKodu.Text, fe.İsim1.Text})
               End Sub)
     End Sub
 

@@ -493,6 +493,21 @@ Public Class StokTestleri
                     End Sub)
     End Sub
 
+    <Fact>
+    Public Sub Fiyat_gor_milyonluk_fiyati_tam_bos_fiyati_bos_gosterir()
+        Ortam.Calis(Sub()
+                        Calistir("insert into STOK values ('S0003','-','-','VİTRİN','Ad','18','Dahil',0,0,12345678.5,0,''), ('S0004','-','-','RAF','Ad','18','Dahil',0,0,null,0,'')")
+                        Dim f = AKTAR.My.MyProject.Forms.Fiyatgor
+                        f.Show()
+                        f.HStokKodu.Text = "S0003"
+                        Enter(f.HStokKodu)
+                        Assert.Equal("12.345.678,5000", f.HFiyat1.Text)
+                        f.HStokKodu.Text = "S0004"
+                        Enter(f.HStokKodu)
+                        Assert.Equal({"RAF", ""}, {f.HStokAdı.Text, f.HFiyat1.Text})
+                    End Sub)
+    End Sub
+
     ' ---- rules and error paths ------------------------------------------------------------------
 
     <Fact>
