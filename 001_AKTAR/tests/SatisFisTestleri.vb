@@ -445,6 +445,21 @@ Public Class SatisFisTestleri
     End Sub
 
     <Fact>
+    Public Sub Makbuz_on_satirdan_fazlasinda_toplamlar_tum_satirlardan_hesaplanir()
+        Ortam.Calis(Sub()
+                        Dim m = YeniMakbuz()
+                        For i = 1 To 9
+                            m.HStokAdı.Text = "Ek hizmet"
+                            Yaz(m.HTutar, "100")
+                            Tikla(m.EKLE)
+                        Next
+                        Assert.Equal({"2.400,00", "480,00", "1.920,00", "432,00", "2.352,00"}, {m.BToplam.Text, m.BStopaj.Text, m.BNetToplam.Text, m.BKDV.Text, m.BYekün.Text})
+                        m.Svar.Checked = True
+                        Assert.Equal({"0,00", "2.400,00", "2.832,00"}, {m.BStopaj.Text, m.BNetToplam.Text, m.BYekün.Text})
+                    End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Makbuz_yazdir_kaydet_FIS_DIZAYNI_yerlesimiyle_basar()
         Ortam.Calis(Sub()
                         Dim m = YeniMakbuz()

@@ -375,6 +375,49 @@ Public Class StokTestleri
                     End Sub)
     End Sub
 
+    <Fact>
+    Public Sub Sayimda_buyuk_fiyat_ve_tutar_kurusuyla_yazilir()
+        Ortam.Calis(Sub()
+                        IkiKart()
+                        Dim s = Sayim("70001")
+                        s.HStokKodu.Text = "S0001"
+                        Enter(s.HStokKodu)
+                        s.HMiktar.Text = "10"
+                        s.HFiyat.Text = "123456,78"
+                        Olay(s.HFiyat, "OnLeave", EventArgs.Empty)
+                        Olay(s.HTutar, "OnLeave", EventArgs.Empty)
+                        Olay(s.EKLE, "OnClick", EventArgs.Empty)
+                        Assert.Equal(New Object() {123456.78, 1234567.8}, Ortam.Sorgu("select HFiyat, HTutar from AFATURAH where HBelgeNo=70001").Rows(0).ItemArray)
+                        Assert.Equal("1.234.567,80", s.BToplam.Text)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Sayimda_dokuz_ile_on_arasi_yekun_yaziyla_yazilir()
+        Ortam.Calis(Sub()
+                        IkiKart()
+                        Dim s = Sayim("70001")
+                        s.HStokKodu.Text = "S0001"
+                        Enter(s.HStokKodu)
+                        s.HKdvOranı.Text = "00"
+                        s.HMiktar.Text = "1"
+                        s.HFiyat.Text = "9,5"
+                        Olay(s.HFiyat, "OnLeave", EventArgs.Empty)
+                        Olay(s.EKLE, "OnClick", EventArgs.Empty)
+                        Assert.Equal("DokuzTLElliKr", s.yyekün.Text)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Sayim_iptal_edilince_stok_hareketleri_de_silinir()
+        Ortam.Calis(Sub()
+                        Calistir("insert into AFATURAB (BBelgeNo, BTipi) values (70001, 'Alış Faturası')")
+                        Calistir("insert into FIS_STOK (FişNo, StokKodu, BelgeTürü, BelgeNo, Giren) values (70001, 'S0001', 'AFATURA', '70001', 12)")
+                        Olay(Sayim("70001").İPTALET, "OnClick", EventArgs.Empty)
+                        Assert.Equal(0, Ortam.Sorgu("select * from FIS_STOK").Rows.Count)
+                    End Sub)
+    End Sub
+
     ' ---- job 6: stock reports -------------------------------------------------------------------
 
     <Fact>
