@@ -182,6 +182,39 @@ Public Class AlisTestleri
     End Sub
 
     <Fact>
+    Public Sub Alis_faturasi_nakit_odendikten_sonra_satiri_degisir_ve_silinir_cari_kapali_kalir()
+        Ortam.Calis(Sub()
+                        Veri()
+                        Dim d = KayitliFatura()
+                        d.BÖdeme.Text = "NAKİT"
+                        d.ODEME_KAYDET.PerformClick()
+                        Olay(d.dg1, "OnCellContentClick", New DataGridViewCellEventArgs(1, 1))
+                        Yaz(d.HMiktar, "6")
+                        d.EKLE.PerformClick()
+                        Assert.Equal(0.0, Deger("select sum(Alacak)-sum(Borç) from FIS_CARI where CariKodu='T001'"))
+                        Olay(d.dg1, "OnCellContentClick", New DataGridViewCellEventArgs(1, 0))
+                        d.SİL.PerformClick()
+                        Assert.Equal(48.6, Deger("select sum(Borç) from FIS_CARI where CariKodu='T001'"))
+                        Assert.Equal(0.0, Deger("select sum(Alacak)-sum(Borç) from FIS_CARI where CariKodu='T001'"))
+                        Assert.Equal(48.6, Deger("select Alacak from FIS_CARI where CariKodu='00000'"))
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Alis_faturasi_milyonluk_satir_tutari_kurusuyla_kaydedilir()
+        Ortam.Calis(Sub()
+                        Veri()
+                        Dim d = KayitliFatura()
+                        Olay(d.dg1, "OnCellContentClick", New DataGridViewCellEventArgs(1, 1))
+                        Yaz(d.HMiktar, "1")
+                        Yaz(d.HFiyat, "1234567,89")
+                        d.EKLE.PerformClick()
+                        Assert.Equal(1234567.89, Deger("select HTutar from AFATURAH where HStokKodu='S002'"))
+                        Assert.Equal(1234617.89, Deger("select BToplam from AFATURAB"))
+                    End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Alis_faturasi_degistirde_eklenen_satir_sona_numaralanir_ve_stok_hareketi_yazar()
         Ortam.Calis(Sub()
                         Veri()
