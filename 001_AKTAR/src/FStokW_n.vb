@@ -32,7 +32,7 @@ Public Class FStokWİn
         Dim da As OleDbDataAdapter
         Dim dt As DataTable
         Dim StokKodu As String
-        Dim NewMiktar2 As Single
+        Dim NewMiktar2 As Double
         ' Double-clicking the header gives RowIndex -1.
         If e.RowIndex < 0 Then Exit Sub
         StokKodu = dgstok(0, e.RowIndex).Value
@@ -51,6 +51,7 @@ Public Class FStokWİn
         dt = New DataTable
         da.Fill(dt)
         baglan.Close()
+        If dt.Rows.Count = 0 Then Exit Sub
 
 
         ' İşlem is filled by the opening screen and names the form to receive the item. Matching
@@ -83,8 +84,6 @@ Public Class FStokWİn
                 b = SfaturaEkle.HKdvOranı.Text
                 b = b / 100 + 1
                 SfaturaEkle.HFiyat.Text = a / b
-                ' The value passes through a Single before N4 formatting, so only about seven
-                ' significant digits survive.
                 NewMiktar2 = SfaturaEkle.HFiyat.Text
                 SfaturaEkle.HFiyat.Text = NewMiktar2.ToString("N4")
                 SfaturaEkle.HFiyat.SelectAll()
@@ -162,7 +161,7 @@ Public Class FStokWİn
             afaturaEkle.HBirim.Text = dt.Rows(0).ItemArray(4).ToString
             afaturaEkle.HKdvOranı.Text = dt.Rows(0).ItemArray(5).ToString
             ' This screen receives all four prices rather than one chosen price. Each is
-            ' reformatted to N4, so every price text must convert to Single.
+            ' reformatted to N4, so every price text must convert to a number.
             afaturaEkle.Fiyat1.Text = dt.Rows(0).ItemArray(7).ToString
             afaturaEkle.Fiyat2.Text = dt.Rows(0).ItemArray(8).ToString
             afaturaEkle.Fiyat3.Text = dt.Rows(0).ItemArray(9).ToString
@@ -232,13 +231,14 @@ Public Class FStokWİn
         Dim da As OleDbDataAdapter
         Dim dt As DataTable
         Dim StokKodu As String
-        Dim NewMiktar2 As Single
+        Dim NewMiktar2 As Double
 
 
         If e.KeyValue = 13 Then
 
             ' Enter uses the code that RowEnter last stored, not the current cell, so it needs a
             ' row to have been entered. Only SFATURA is served from the keyboard.
+            If dgstok.CurrentRow Is Nothing Then Exit Sub
             StokKodu = SeçilenEnter.Text
 
             Dim baglan As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
@@ -291,8 +291,9 @@ Public Class FStokWİn
         Dim da As OleDbDataAdapter
         Dim dt As DataTable
         Dim StokKodu As String
-        Dim NewMiktar2 As Single
+        Dim NewMiktar2 As Double
         If e.KeyValue = 13 Then
+            If dgstok.CurrentRow Is Nothing Then Exit Sub
             StokKodu = SeçilenEnter.Text
 
             Dim baglan As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
@@ -406,8 +407,9 @@ Public Class FStokWİn
     ''' Feeds the history window opened by GHareketler with the clicked row's code and name.
     ''' </summary>
     Private Sub dgstok_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgstok.CellContentClick
-        FStokFisWin.StokKodu.Text = dgstok(0, e.RowIndex).Value
-        FStokFisWin.StokAdı.Text = dgstok(1, e.RowIndex).Value
+        If e.RowIndex < 0 Then Exit Sub
+        FStokFisWin.StokKodu.Text = Convert.ToString(dgstok(0, e.RowIndex).Value)
+        FStokFisWin.StokAdı.Text = Convert.ToString(dgstok(1, e.RowIndex).Value)
     End Sub
 
     ''' <summary>

@@ -26,10 +26,13 @@ Public Class FormBaBs
             da.SelectCommand.Parameters.AddWithValue("?", Convert.ToString(dgsfaturalist.Item(1, e.RowIndex).Value))
             da.SelectCommand.Parameters.AddWithValue("?", AYLIK.Text)
             cn.Open()
-            dt = New DataTable
-            da.Fill(dt)
-            hareketliste.DataSource = dt
-            cn.Close()
+            Try
+                dt = New DataTable
+                da.Fill(dt)
+                hareketliste.DataSource = dt
+            Finally
+                cn.Close()
+            End Try
         End If
         ' ComboBox1 can be typed into. Text that matches neither option leaves both grids
         ' unchanged.
@@ -39,10 +42,13 @@ Public Class FormBaBs
             da.SelectCommand.Parameters.AddWithValue("?", Convert.ToString(dgsfaturalist.Item(1, e.RowIndex).Value))
             da.SelectCommand.Parameters.AddWithValue("?", AYLIK.Text)
             cn.Open()
-            dt = New DataTable
-            da.Fill(dt)
-            hareketliste.DataSource = dt
-            cn.Close()
+            Try
+                dt = New DataTable
+                da.Fill(dt)
+                hareketliste.DataSource = dt
+            Finally
+                cn.Close()
+            End Try
         End If
     End Sub
 
@@ -75,7 +81,7 @@ Public Class FormBaBs
             daCAGRI2.Fill(dtCAGRI2)
             cnCAGRI.Close()
             Dim bulundu1 As Double
-            bulundu1 = dtCAGRI2.Rows.Count
+            bulundu1 = dtCAGRI.Rows.Count
             If bulundu1 = 0 Or bulundu1 = -1 Then
                 MsgBox("Veri Yok.")
                 Exit Sub
@@ -107,7 +113,7 @@ Public Class FormBaBs
             daCAGRI2.Fill(dtCAGRI2)
             cnCAGRI.Close()
             Dim bulundu1 As Double
-            bulundu1 = dtCAGRI2.Rows.Count
+            bulundu1 = dtCAGRI.Rows.Count
             If bulundu1 = 0 Or bulundu1 = -1 Then
                 MsgBox("Veri Yok.")
                 Exit Sub
@@ -144,6 +150,8 @@ Public Class FormBaBs
             ' Excel is late bound through Object, so no Excel reference is needed at build time.
             ' Excel must still be installed.
             xlapp = CreateObject("Excel.Application") 'exceli çalıştırdık
+            xlapp.DisplayAlerts = False
+            Try
             xlbelge = xlapp.Workbooks.Add
             xlsayfa = xlbelge.Worksheets(1)
             Dim yol As String
@@ -169,7 +177,9 @@ Public Class FormBaBs
             xlbelge.SaveAs(My.Application.Info.DirectoryPath.ToString + "\" + "RAPOR\FORMBS.XLS")
             ' The RAPOR folder under the program directory must already exist for SaveAs. Excel is
             ' closed here and the saved file is reopened below.
+            Finally
             xlapp.Quit() 'exceli kapattık
+            End Try
             ' The path is wrapped in quotes so a program folder containing spaces reaches Excel as
             ' one argument.
             System.Diagnostics.Process.Start("excel.exe", """" + My.Application.Info.DirectoryPath.ToString + "\" + "RAPOR\FORMBS.XLS" + """")
@@ -180,6 +190,8 @@ Public Class FormBaBs
             Dim xlsorgu As Object
             Dim xlapp As Object
             xlapp = CreateObject("Excel.Application") 'exceli çalıştırdık
+            xlapp.DisplayAlerts = False
+            Try
             xlbelge = xlapp.Workbooks.Add
             xlsayfa = xlbelge.Worksheets(1)
             Dim yol As String
@@ -195,7 +207,9 @@ Public Class FormBaBs
             xlsorgu.Refresh(False)
             'daha sonra kaydet deyince kaydetsin
             xlbelge.SaveAs(My.Application.Info.DirectoryPath.ToString + "\" + "RAPOR\FORMBA.XLS")
+            Finally
             xlapp.Quit() 'exceli kapattık
+            End Try
             System.Diagnostics.Process.Start("excel.exe", """" + My.Application.Info.DirectoryPath.ToString + "\" + "RAPOR\FORMBA.XLS" + """")
         End If
 

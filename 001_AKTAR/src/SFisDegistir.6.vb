@@ -263,15 +263,15 @@ Partial Public Class SFisDegistir
         Dim sonDeger2 As Double
 
         ' Each sum is converted to Double through its string form, using the current culture.
-        SBorç = Tablo3.Rows(0).ItemArray(0).ToString
-        SAlacak = Tablo4.Rows(0).ItemArray(0).ToString
+        SBorç = If(IsDBNull(Tablo3.Rows(0).ItemArray(0)), "0", Tablo3.Rows(0).ItemArray(0).ToString)
+        SAlacak = If(IsDBNull(Tablo4.Rows(0).ItemArray(0)), "0", Tablo4.Rows(0).ItemArray(0).ToString)
 
         ' Debit minus credit over all FIS_CARI entries for this customer code gives the current
         ' balance.
         sonDeger2 = SBorç - SAlacak
-        ' The value round-trips through an N2 string so it keeps two decimals. CSng holds about
-        ' seven significant digits, so balances in the millions can no longer carry exact cents.
-        sonDeger2 = CSng(sonDeger2).ToString("N2")
+        ' The value round-trips through an N2 string so it keeps two decimals. The rounding is
+        ' done at Double precision.
+        sonDeger2 = sonDeger2.ToString("N2")
 
         Dim Begin7 As String = "Tahoma"
         ' The string converts to the integer 10, the point size used for all body text.
@@ -498,6 +498,7 @@ Partial Public Class SFisDegistir
 
 
             If SatırNo3 = 1 Then
+                printedGeneralTotal3 = 0
 
                 ' The first page holds at most 20 rows, so Pages ends up as the smaller of the row
                 ' count and 20.
@@ -522,13 +523,13 @@ Partial Public Class SFisDegistir
                     ' Quantities print with four decimals unless the layout's digit setting is 2.
                     ' The second page always uses two. Example: 3.5 becomes "3,5000" or "3,50"
                     ' under a comma culture.
-                    miktar3 = CSng(miktar3).ToString("N4")
+                    miktar3 = CDbl(miktar3).ToString("N4")
 
                     If SMiktarBasamak = 2 Then
-                        miktar3 = CSng(miktar3).ToString("N2")
+                        miktar3 = CDbl(miktar3).ToString("N2")
                     End If
 
-                    yenifiyat = CSng(yenifiyat).ToString("N2")
+                    yenifiyat = CDbl(yenifiyat).ToString("N2")
 
 
                     If SSatırAçıklamaY = 0 Then
@@ -630,7 +631,7 @@ Partial Public Class SFisDegistir
                     e.Graphics.DrawString("Nakli Tutar", New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SStokX, SStokY + yaziyer4)
                     ' With 20 or more rows, the first page ends with the carried total under its
                     ' last row instead of the totals block.
-                    sonDeger7 = CSng(printedGeneralTotal3).ToString("N2")
+                    sonDeger7 = CDbl(printedGeneralTotal3).ToString("N2")
                     e.Graphics.DrawString(sonDeger7, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SFiyatX, SFiyatY + yaziyer4, sag)
 
                 End If
@@ -674,7 +675,7 @@ Partial Public Class SFisDegistir
                         ' On the second page the carried total prints 20 units above the first
                         ' row.
                         e.Graphics.DrawString("Nakli Tutar", New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SStokX, SStokY - 20)
-                        sonDeger7 = CSng(printedGeneralTotal3).ToString("N2")
+                        sonDeger7 = CDbl(printedGeneralTotal3).ToString("N2")
 
                         e.Graphics.DrawString(sonDeger7, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SFiyatX, SFiyatY - 20, sag)
 
@@ -691,8 +692,8 @@ Partial Public Class SFisDegistir
                             miktar3 = dsHesap.Rows(i - 1).ItemArray(6).ToString
                             yenifiyat = dsHesap.Rows(i - 1).ItemArray(7).ToString
 
-                            miktar3 = CSng(miktar3).ToString("N2")
-                            yenifiyat = CSng(yenifiyat).ToString("N2")
+                            miktar3 = CDbl(miktar3).ToString("N2")
+                            yenifiyat = CDbl(yenifiyat).ToString("N2")
 
                             If SSatırAçıklamaY = 0 Then
                             Else

@@ -13,13 +13,13 @@ Partial Public Class SFisEkle
 
     Private Sub BToplam_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BToplam.TextChanged
         ' Setting Text here raises this handler again, now with the formatted value. Empty or
-        ' non-numeric text makes CSng throw.
-        BToplam.Text = CSng(BToplam.Text).ToString("N2")
+        ' non-numeric text makes CDec throw.
+        BToplam.Text = CDec(BToplam.Text).ToString("N2")
     End Sub
 
     Private Sub BYekün_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BYekün.TextChanged
         ' This is formatted first, because the digit slicing below expects N2 text.
-        BYekün.Text = CSng(BYekün.Text).ToString("N2")
+        BYekün.Text = CDec(BYekün.Text).ToString("N2")
 
         Dim TUTAR As String
         Dim LİRA, KURUŞ As String
@@ -30,24 +30,26 @@ Partial Public Class SFisEkle
             LİRA = "0"
         End If
         ' Lira digits are cut out of the N2 text by position, so this relies on two decimals and
-        ' one separator character. Values of 100000 or more match no branch, and their lira and
-        ' kuruş stay "0".
+        ' one separator character. Values of 100000 or more take the whole part of the number.
         If TUTAR < 10 And TUTAR > 0 Then
             LİRA = Mid(TUTAR, 1, 1)
         End If
-        If TUTAR < 100 And TUTAR > 9 Then
+        If TUTAR < 100 And TUTAR >= 10 Then
             LİRA = Mid(TUTAR, 1, 2)
         End If
-        If TUTAR < 1000 And TUTAR > 99 Then
+        If TUTAR < 1000 And TUTAR >= 100 Then
             LİRA = Mid(TUTAR, 1, 3)
         End If
-        If TUTAR < 10000 And TUTAR > 999 Then
+        If TUTAR < 10000 And TUTAR >= 1000 Then
             ' In the N2 text a thousands separator sits at position 2 or 3, so it is skipped. For
             ' example, "1.234,56" gives "1" and "234", which makes "1234".
             LİRA = Mid(TUTAR, 1, 1) & Mid(TUTAR, 3, 3)
         End If
-        If TUTAR < 100000 And TUTAR > 9999 Then
+        If TUTAR < 100000 And TUTAR >= 10000 Then
             LİRA = Mid(TUTAR, 1, 2) & Mid(TUTAR, 4, 3)
+        End If
+        If TUTAR >= 100000 Then
+            LİRA = Math.Truncate(CDbl(TUTAR)).ToString("0")
         End If
 
         KURUŞ = "0"
@@ -59,17 +61,20 @@ Partial Public Class SFisEkle
             ' gives "25" and "12.345,67" gives "67".
             KURUŞ = Mid(TUTAR, 3, 2)
         End If
-        If TUTAR < 100 And TUTAR > 9 Then
+        If TUTAR < 100 And TUTAR >= 10 Then
             KURUŞ = Mid(TUTAR, 4, 2)
         End If
-        If TUTAR < 1000 And TUTAR > 99 Then
+        If TUTAR < 1000 And TUTAR >= 100 Then
             KURUŞ = Mid(TUTAR, 5, 2)
         End If
-        If TUTAR < 10000 And TUTAR > 999 Then
+        If TUTAR < 10000 And TUTAR >= 1000 Then
             KURUŞ = Mid(TUTAR, 7, 2)
         End If
-        If TUTAR < 100000 And TUTAR > 9999 Then
+        If TUTAR < 100000 And TUTAR >= 10000 Then
             KURUŞ = Mid(TUTAR, 8, 2)
+        End If
+        If TUTAR >= 100000 Then
+            KURUŞ = Mid(TUTAR, Len(TUTAR) - 1, 2)
         End If
         yyekün.Text = çevir(LİRA) & "TL" & çevir(KURUŞ) & "Kr"
     End Sub
@@ -131,7 +136,7 @@ Partial Public Class SFisEkle
     End Function
 
     Private Sub BKDV_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BKDV.TextChanged
-        BKDV.Text = CSng(BKDV.Text).ToString("N2")
+        BKDV.Text = CDec(BKDV.Text).ToString("N2")
     End Sub
 
 
@@ -147,6 +152,7 @@ Partial Public Class SFisEkle
     Private Sub dg1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dg1.CellContentClick
         ' Columns 1 to 7 and 9 to 13 fill the line fields, and columns 0 and 8 are not copied. The
         ' add button then switches to change mode, and delete is shown.
+        If e.RowIndex < 0 Then Exit Sub
         HStokKodu.Text = dg1.Item(1, e.RowIndex).Value
         HStokAdı.Text = dg1.Item(2, e.RowIndex).Value
         HKdvOranı.Text = dg1.Item(3, e.RowIndex).Value
@@ -234,7 +240,7 @@ Partial Public Class SFisEkle
     End Sub
 
     Private Sub BTevkifat_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BTevkifat.TextChanged
-        BTevkifat.Text = CSng(BTevkifat.Text).ToString("N2")
+        BTevkifat.Text = CDec(BTevkifat.Text).ToString("N2")
     End Sub
 
     Private Sub BCariKodu_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles BCariKodu.KeyPress
@@ -287,7 +293,7 @@ Partial Public Class SFisEkle
         If IT.Text = "" Then
             IT.Text = 0
         End If
-        IT.Text = CSng(IT.Text).ToString("N2")
+        IT.Text = CDec(IT.Text).ToString("N2")
         ' With no discount yet, the typed amount becomes the discount. Otherwise it is added to
         ' KISKTUTAR, so KISKTUTAR must hold a number.
         If Bİskonto.Text = "" OrElse Bİskonto.Text = 0 Then
@@ -310,7 +316,7 @@ Partial Public Class SFisEkle
             ' The net is taken from the on-screen total before the total is read again from the
             ' database.
             BNetToplam.Text = CDbl(BToplam.Text) - CDbl(Bİskonto.Text)
-            BNetToplam.Text = CSng(BNetToplam.Text).ToString("N2")
+            BNetToplam.Text = CDec(BNetToplam.Text).ToString("N2")
 
             Dim bagGun As OleDbConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
             ' Totals are summed from the saved lines of this document number. If no line matches,
@@ -371,7 +377,7 @@ Partial Public Class SFisEkle
             ' Here the total is read again before the discount is taken off, so the net uses the
             ' stored sum.
             BNetToplam.Text = CDbl(BToplam.Text) - CDbl(Bİskonto.Text)
-            BNetToplam.Text = CSng(BNetToplam.Text).ToString("N2")
+            BNetToplam.Text = CDec(BNetToplam.Text).ToString("N2")
             If CDbl(KISKTUTAR.Text) = 0 Then
                 Dim S_TUTAR, S_ISK, S_KDV, S_NETTOPLAM, ORAN, SMT As Double
 
@@ -388,7 +394,7 @@ Partial Public Class SFisEkle
                 SMT = S_NETTOPLAM + S_KDV
                 BKDV.Text = S_KDV
                 BYekün.Text = SMT
-                Bİskonto.Text = CSng(Bİskonto.Text).ToString("N2")
+                Bİskonto.Text = CDec(Bİskonto.Text).ToString("N2")
 
             End If
             If CDbl(KISKTUTAR.Text) > 0 Then
@@ -398,12 +404,14 @@ Partial Public Class SFisEkle
                 S_KDV = CDbl(BKDV.Text)
                 S_NETTOPLAM = CDbl(BNetToplam.Text)
 
-                ORAN = (S_KDV / S_NETTOPLAM)
+                ' BKDV here is BYekün - BToplam, and BYekün already holds the line discounts, so
+                ' the rate is the VAT over the total net of the line discounts.
+                ORAN = ((S_KDV + CDbl(KISKTUTAR.Text)) / (CDbl(BToplam.Text) - CDbl(KISKTUTAR.Text)))
                 S_KDV = S_NETTOPLAM * ORAN
                 SMT = S_NETTOPLAM + S_KDV
                 BKDV.Text = S_KDV
                 BYekün.Text = SMT
-                Bİskonto.Text = CSng(Bİskonto.Text).ToString("N2")
+                Bİskonto.Text = CDec(Bİskonto.Text).ToString("N2")
             End If
 
         End If
@@ -598,6 +606,7 @@ Partial Public Class SFisEkle
                 BVergiDairesi.Text = ""
                 BVergiNumarası.Text = ""
                 BUygulanacakFiyat.Text = ""
+                BVadeGün.Text = ""
                 BCariKodu.Select()
                 Exit Sub
             End If
@@ -699,6 +708,7 @@ Partial Public Class SFisEkle
         If Not Char.IsDigit(e.KeyChar) And Not e.KeyChar = ChrW(Keys.Back) And Not e.KeyChar = "," Then
             e.Handled = True
         End If
+        If e.KeyChar = "," And HMiktar.Text.Contains(",") And Not HMiktar.SelectedText.Contains(",") Then e.Handled = True
     End Sub
 
     Private Sub HMiktar_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HMiktar.Leave
@@ -707,8 +717,8 @@ Partial Public Class SFisEkle
         Else
             HTutar.Text = HFiyat.Text * HMiktar.Text
         End If
-        HFiyat.Text = CType(HFiyat.Text, Single).ToString("N4")
-        HTutar.Text = CType(HTutar.Text, Single).ToString("N2")
+        HFiyat.Text = CType(HFiyat.Text, Decimal).ToString("N4")
+        HTutar.Text = CType(HTutar.Text, Decimal).ToString("N2")
     End Sub
 
     Private Sub HMiktar_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles HMiktar.MouseClick
@@ -730,7 +740,7 @@ Partial Public Class SFisEkle
             Dim kdv As Double = HKdvOranı.Text
             kdv = kdv / 100 + 1
             HFiyat.Text = fiyat / kdv
-            HFiyat.Text = CType(HFiyat.Text, Single).ToString("N4")
+            HFiyat.Text = CType(HFiyat.Text, Decimal).ToString("N4")
             HFiyat.SelectAll()
         End If
     End Sub
@@ -739,13 +749,14 @@ Partial Public Class SFisEkle
         If Not Char.IsDigit(e.KeyChar) And Not e.KeyChar = ChrW(Keys.Back) And Not e.KeyChar = "," Then
             e.Handled = True
         End If
+        If e.KeyChar = "," And HFiyat.Text.Contains(",") And Not HFiyat.SelectedText.Contains(",") Then e.Handled = True
     End Sub
 
     Private Sub HFiyat_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HFiyat.Leave
         If HFiyat.Text = "0" Then Exit Sub
         HTutar.Text = HFiyat.Text * HMiktar.Text
-        HFiyat.Text = CType(HFiyat.Text, Single).ToString("N4")
-        HTutar.Text = CType(HTutar.Text, Single).ToString("N2")
+        HFiyat.Text = CType(HFiyat.Text, Decimal).ToString("N4")
+        HTutar.Text = CType(HTutar.Text, Decimal).ToString("N2")
     End Sub
 
     Private Sub HFiyat_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles HFiyat.MouseClick
@@ -766,7 +777,7 @@ Partial Public Class SFisEkle
             Dim kdv As Double = HKdvOranı.Text
             kdv = kdv / 100 + 1
             HTutar.Text = tutar / kdv
-            HTutar.Text = CType(HTutar.Text, Single).ToString("N2")
+            HTutar.Text = CType(HTutar.Text, Decimal).ToString("N2")
             HTutar.SelectAll()
         End If
     End Sub
@@ -775,20 +786,21 @@ Partial Public Class SFisEkle
         If Not Char.IsDigit(e.KeyChar) And Not e.KeyChar = ChrW(Keys.Back) And Not e.KeyChar = "," Then
             e.Handled = True
         End If
+        If e.KeyChar = "," And HTutar.Text.Contains(",") And Not HTutar.SelectedText.Contains(",") Then e.Handled = True
     End Sub
 
     Private Sub HTutar_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HTutar.Leave
         ' A typed amount that differs from quantity × price gives the price back: 10 for 3 is
         ' 3,3333.
         Dim yon As String = HMiktar.Text * HFiyat.Text
-        yon = CType(yon, Single).ToString("N2")
+        yon = CType(yon, Decimal).ToString("N2")
         If yon = HTutar.Text Then Exit Sub
         If HMiktar.Text = "0" Then
         Else
             HFiyat.Text = HTutar.Text / HMiktar.Text
         End If
-        HFiyat.Text = CType(HFiyat.Text, Single).ToString("N4")
-        HTutar.Text = CType(HTutar.Text, Single).ToString("N2")
+        HFiyat.Text = CType(HFiyat.Text, Decimal).ToString("N4")
+        HTutar.Text = CType(HTutar.Text, Decimal).ToString("N2")
     End Sub
 
     Private Sub HTutar_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles HTutar.MouseClick
@@ -816,7 +828,7 @@ Partial Public Class SFisEkle
             I.SelectAll()
         End If
         IT.Text = BToplam.Text / 100 * I.Text
-        IT.Text = CSng(IT.Text).ToString("N2")
+        IT.Text = CDec(IT.Text).ToString("N2")
     End Sub
 
     Private Sub KISKTUTAR_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KISKTUTAR.TextChanged
@@ -967,14 +979,14 @@ Partial Public Class SFisEkle
         command22.Fill(ds22)
         connection32.Close()
         Dim stoktoplam22 As Double = ds22.Rows(0).ItemArray(0).ToString
-        KISKTUTAR.Text = CType(stoktoplam22, Single).ToString("N2")
+        KISKTUTAR.Text = CType(stoktoplam22, Decimal).ToString("N2")
         ' The receipt discount is the line discounts plus the amount in IT.
         Dim bisbir As Double = IT.Text
         Bİskonto.Text = stoktoplam22 + bisbir
-        Bİskonto.Text = CType(Bİskonto.Text, Single).ToString("N2")
+        Bİskonto.Text = CType(Bİskonto.Text, Decimal).ToString("N2")
 
         BNetToplam.Text = BToplam.Text - Bİskonto.Text
-        BNetToplam.Text = CType(BNetToplam.Text, Single).ToString("N2")
+        BNetToplam.Text = CType(BNetToplam.Text, Decimal).ToString("N2")
 
         Dim command22kdvliTutar As New OleDbDataAdapter("SELECT SUM (HKdvliTutar) FROM SFISH where HBelgeNo=?  ", connection32)
         command22kdvliTutar.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
@@ -994,7 +1006,7 @@ Partial Public Class SFisEkle
         connection32.Close()
         Dim stoktoplamkdv1 As Double = 0
         If ds22kdv1.Rows(0).ItemArray(0).ToString <> "" Then stoktoplamkdv1 = ds22kdv1.Rows(0).ItemArray(0).ToString * 0.01
-        BKdv1.Text = CType(stoktoplamkdv1, Single).ToString("N2")
+        BKdv1.Text = CType(stoktoplamkdv1, Decimal).ToString("N2")
 
         Dim command22kdv8 As New OleDbDataAdapter("SELECT SUM (HTutar) FROM SFISH where HBelgeNo=? and HKDVOranı='08' ", connection32)
         command22kdv8.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
@@ -1004,7 +1016,7 @@ Partial Public Class SFisEkle
         connection32.Close()
         Dim stoktoplamkdv8 As Double = 0
         If ds22kdv8.Rows(0).ItemArray(0).ToString <> "" Then stoktoplamkdv8 = ds22kdv8.Rows(0).ItemArray(0).ToString * 0.08
-        BKdv8.Text = CType(stoktoplamkdv8, Single).ToString("N2")
+        BKdv8.Text = CType(stoktoplamkdv8, Decimal).ToString("N2")
 
         Dim command22kdv18 As New OleDbDataAdapter("SELECT SUM (HTutar) FROM SFISH where HBelgeNo=? and HKDVOranı='18' ", connection32)
         command22kdv18.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
@@ -1014,7 +1026,7 @@ Partial Public Class SFisEkle
         connection32.Close()
         Dim stoktoplamkdv18 As Double = 0
         If ds22kdv18.Rows(0).ItemArray(0).ToString <> "" Then stoktoplamkdv18 = ds22kdv18.Rows(0).ItemArray(0).ToString * 0.18
-        BKdv18.Text = CType(stoktoplamkdv18, Single).ToString("N2")
+        BKdv18.Text = CType(stoktoplamkdv18, Decimal).ToString("N2")
 
         ' VAT is the sum with VAT less the net: 118 - 100 gives 18.
         If Bİskonto.Text = 0 Then
@@ -1071,12 +1083,15 @@ Partial Public Class SFisEkle
 
         Dim baglan As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
         baglan.Open()
-        For Each sql As String In {"delete * from SFISB where BBelgeNo=?", "delete * from SFISH where HBelgeNo=?", "delete * from FIS_CARI where BelgeNo=? and BelgeTürü='SFiS'"}
-            Dim command As New OleDbCommand(sql, baglan)
-            command.Parameters.AddWithValue("?", BBelgeNo.Text)
-            command.ExecuteNonQuery()
-        Next
-        baglan.Close()
+        Try
+            For Each sql As String In {"delete * from SFISB where BBelgeNo=?", "delete * from SFISH where HBelgeNo=?", "delete * from FIS_CARI where BelgeNo=? and BelgeTürü='SFiS'"}
+                Dim command As New OleDbCommand(sql, baglan)
+                command.Parameters.AddWithValue("?", BBelgeNo.Text)
+                command.ExecuteNonQuery()
+            Next
+        Finally
+            baglan.Close()
+        End Try
 
         SFisListe.Show()
         Me.Close()

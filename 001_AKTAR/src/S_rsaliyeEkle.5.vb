@@ -10,7 +10,7 @@ Partial Public Class SİrsaliyeEkle
     ''' Reassigning the N2 form raises TextChanged again. The second pass reproduces the same text.
     ''' </summary>
     Private Sub BToplam_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BToplam.TextChanged
-        BToplam.Text = CSng(BToplam.Text).ToString("N2")
+        BToplam.Text = CDbl(BToplam.Text).ToString("N2")
     End Sub
 
     ''' <summary>
@@ -18,28 +18,30 @@ Partial Public Class SİrsaliyeEkle
     ''' text is normalised to N2 first so that the fixed character positions below line up.
     ''' </summary>
     Private Sub BYekün_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BYekün.TextChanged
-        BYekün.Text = CSng(BYekün.Text).ToString("N2")
+        BYekün.Text = CDbl(BYekün.Text).ToString("N2")
         Dim sOkunacak As String = BYekün.Text
         Dim TL, Kr As String
         TL = "0"
         If sOkunacak = 0 Then TL = "0"
         If sOkunacak < 10 And sOkunacak > 0 Then TL = Mid(sOkunacak, 1, 1)
-        If sOkunacak < 100 And sOkunacak > 9 Then TL = Mid(sOkunacak, 1, 2)
-        If sOkunacak < 1000 And sOkunacak > 99 Then TL = Mid(sOkunacak, 1, 3)
+        If sOkunacak < 100 And sOkunacak >= 10 Then TL = Mid(sOkunacak, 1, 2)
+        If sOkunacak < 1000 And sOkunacak >= 100 Then TL = Mid(sOkunacak, 1, 3)
         ' The slicing assumes an N2 string with one-character group and decimal separators. For
         ' example, 1234.56 shown as "1.234,56" gives TL = "1" & "234" = "1234", and below gives Kr
-        ' "56". Amounts of 100000 or more match no range and leave TL at "0".
-        If sOkunacak < 10000 And sOkunacak > 999 Then TL = Mid(sOkunacak, 1, 1) & Mid(sOkunacak, 3, 3)
-        If sOkunacak < 100000 And sOkunacak > 9999 Then TL = Mid(sOkunacak, 1, 2) & Mid(sOkunacak, 4, 3)
+        ' "56". Amounts of 100000 or more take the whole-number part directly.
+        If sOkunacak < 10000 And sOkunacak >= 1000 Then TL = Mid(sOkunacak, 1, 1) & Mid(sOkunacak, 3, 3)
+        If sOkunacak < 100000 And sOkunacak >= 10000 Then TL = Mid(sOkunacak, 1, 2) & Mid(sOkunacak, 4, 3)
+        If sOkunacak >= 100000 Then TL = Math.Floor(CDbl(sOkunacak)).ToString("0")
         Kr = "0"
         If sOkunacak = 0 Then Kr = "0"
         ' Kr is always the two digits after the decimal separator, so "5,07" gives Kr "07", which
         ' is spelled as "Yedi".
         If sOkunacak < 10 And sOkunacak > 0 Then Kr = Mid(sOkunacak, 3, 2)
-        If sOkunacak < 100 And sOkunacak > 9 Then Kr = Mid(sOkunacak, 4, 2)
-        If sOkunacak < 1000 And sOkunacak > 99 Then Kr = Mid(sOkunacak, 5, 2)
-        If sOkunacak < 10000 And sOkunacak > 999 Then Kr = Mid(sOkunacak, 7, 2)
-        If sOkunacak < 100000 And sOkunacak > 9999 Then Kr = Mid(sOkunacak, 8, 2)
+        If sOkunacak < 100 And sOkunacak >= 10 Then Kr = Mid(sOkunacak, 4, 2)
+        If sOkunacak < 1000 And sOkunacak >= 100 Then Kr = Mid(sOkunacak, 5, 2)
+        If sOkunacak < 10000 And sOkunacak >= 1000 Then Kr = Mid(sOkunacak, 7, 2)
+        If sOkunacak < 100000 And sOkunacak >= 10000 Then Kr = Mid(sOkunacak, 8, 2)
+        If sOkunacak >= 100000 Then Kr = sOkunacak.Substring(sOkunacak.Length - 2)
         yyekün.Text = (çevir(TL) & "TL" & çevir(Kr) & "Kr")
     End Sub
 
@@ -93,7 +95,7 @@ Partial Public Class SİrsaliyeEkle
     End Function
 
     Private Sub BKDV_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BKDV.TextChanged
-        BKDV.Text = CSng(BKDV.Text).ToString("N2")
+        BKDV.Text = CDbl(BKDV.Text).ToString("N2")
     End Sub
 
     Private Sub BCariKodu_Bul_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BCariKodu_Bul.KeyDown
@@ -104,6 +106,7 @@ Partial Public Class SİrsaliyeEkle
     ''' the line number.
     ''' </summary>
     Private Sub dg1_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dg1.CellContentClick
+        If e.RowIndex < 0 Then Exit Sub
 
         Me.HStokKodu.Text = Me.dg1.Item(1, e.RowIndex).Value
         Me.HStokAdı.Text = Me.dg1.Item(2, e.RowIndex).Value
@@ -200,6 +203,7 @@ Partial Public Class SİrsaliyeEkle
     ''' PT receives the amount, and Bİskonto receives PT plus ST.
     ''' </summary>
     Private Sub p_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles P.Leave
+        If P.Text = "" Then P.Text = 0
         If P.Text = 0 Then
             Dim sTutar As Double = 0
             Dim ts As Double = ST.Text
@@ -263,6 +267,7 @@ Partial Public Class SİrsaliyeEkle
     ''' Works like p_Leave, but for stock codes starting with "S", with ST holding the amount.
     ''' </summary>
     Private Sub S_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles S.Leave
+        If S.Text = "" Then S.Text = 0
         If S.Text = 0 Then
             Dim pTutar As Double = PT.Text
             Dim sTutar As Double = 0
@@ -326,7 +331,7 @@ Partial Public Class SİrsaliyeEkle
             conn.Close()
 
             Dim j As Double = 0
-            j = ds.Rows(0).ItemArray(0).ToString
+            If Not IsDBNull(ds.Rows(0).ItemArray(0)) Then j = ds.Rows(0).ItemArray(0).ToString
             BToplam.Text = j
 
 
@@ -340,7 +345,7 @@ Partial Public Class SİrsaliyeEkle
             conn.Close()
 
             Dim h As Double = 0
-            h = ds2.Rows(0).ItemArray(0).ToString
+            If Not IsDBNull(ds2.Rows(0).ItemArray(0)) Then h = ds2.Rows(0).ItemArray(0).ToString
             BYekün.Text = h
 
             ' VAT is derived as the difference between the VAT-inclusive sum and the plain sum.
@@ -363,7 +368,7 @@ Partial Public Class SİrsaliyeEkle
             conn.Close()
 
             Dim j As Double = 0
-            j = ds.Rows(0).ItemArray(0).ToString
+            If Not IsDBNull(ds.Rows(0).ItemArray(0)) Then j = ds.Rows(0).ItemArray(0).ToString
             BToplam.Text = j
 
 
@@ -377,7 +382,7 @@ Partial Public Class SİrsaliyeEkle
             conn.Close()
 
             Dim h As Double = 0
-            h = ds2.Rows(0).ItemArray(0).ToString
+            If Not IsDBNull(ds2.Rows(0).ItemArray(0)) Then h = ds2.Rows(0).ItemArray(0).ToString
             BYekün.Text = h
 
             BKDV.Text = BYekün.Text - BToplam.Text
@@ -402,10 +407,10 @@ Partial Public Class SİrsaliyeEkle
             yeni_ind_dah = indirimli + ikdv
             BKDV.Text = ikdv
             BYekün.Text = yeni_ind_dah
-            Me.BNetToplam.Text = CSng(BNetToplam.Text).ToString("N2")
+            Me.BNetToplam.Text = CDbl(BNetToplam.Text).ToString("N2")
             ' Reformatting Bİskonto fires this handler again. The second pass repeats the same
             ' calculation on the rounded value and writes back identical text.
-            Me.Bİskonto.Text = CSng(Bİskonto.Text).ToString("N2")
+            Me.Bİskonto.Text = CDbl(Bİskonto.Text).ToString("N2")
         Else : Me.Bİskonto.Text = 0
 
         End If
@@ -417,7 +422,7 @@ Partial Public Class SİrsaliyeEkle
     End Sub
 
     Private Sub BTevkifat_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTevkifat.TextChanged
-        BTevkifat.Text = CSng(BTevkifat.Text).ToString("N2")
+        BTevkifat.Text = CDbl(BTevkifat.Text).ToString("N2")
     End Sub
 
     Private Sub P_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles P.TextChanged
@@ -426,7 +431,7 @@ Partial Public Class SİrsaliyeEkle
 
     Private Sub PT_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PT.TextChanged
         If PT.Text = "" Then PT.Text = 0
-        PT.Text = CSng(PT.Text).ToString("N2")
+        PT.Text = CDbl(PT.Text).ToString("N2")
     End Sub
 
     Private Sub BCariKodu_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles BCariKodu.KeyPress
@@ -443,7 +448,7 @@ Partial Public Class SİrsaliyeEkle
 
     Private Sub ST_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ST.TextChanged
         If ST.Text = "" Then ST.Text = 0
-        ST.Text = CSng(ST.Text).ToString("N2")
+        ST.Text = CDbl(ST.Text).ToString("N2")
     End Sub
 
     Private Sub HKdvOranı_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles HKdvOranı.KeyPress
@@ -489,7 +494,7 @@ Partial Public Class SİrsaliyeEkle
 
             If Me.IT.Text = "" Then Me.IT.Text = 0
 
-            Me.IT.Text = CSng(Me.IT.Text).ToString("N2")
+            Me.IT.Text = CDbl(Me.IT.Text).ToString("N2")
             Me.Bİskonto.Text = Me.IT.Text
         End If
     End Sub

@@ -163,14 +163,19 @@ Partial Public Class SfaturaEkle
 
                     webpanelmiktartekrar = WebMiktar.Text
                     webtutartekrar = webtutarkdvsiz
+                    If CDbl(webpanelmiktartekrar) = 0 Then
+                        MsgBox("Miktar sıfır olamaz.")
+                        WebMiktar.Select()
+                        Exit Sub
+                    End If
 
                     ' Unit price of the product line is that remainder spread over the same
-                    ' quantity, so 764 / 2 = 382. A WebMiktar of 0 makes this division non-finite.
+                    ' quantity, so 764 / 2 = 382. A WebMiktar of 0 is stopped above this division.
                     webpanelişçilikbrm = webtutartekrar / webpanelmiktartekrar
 
                     ' SatırSayısı is text, so VB converts it to a number before adding the two new
                     ' lines.
-                    SatırSayısı.Text = SatırSayısı.Text + CDbl(2)
+                    If EKLE.Text = "+ EKLE" Then SatırSayısı.Text = SatırSayısı.Text + CDbl(2)
 
                     Dim conH As OleDb.OleDbConnection
                     conH = New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
@@ -178,6 +183,7 @@ Partial Public Class SfaturaEkle
                     Dim komH As OleDb.OleDbCommand
                     komH = New OleDb.OleDbCommand
 
+                    Try
                     conH.Open()
                     komH.Connection = conH
                     ' OLE DB parameters are positional, so this first value binds to HBelgeNo, the
@@ -193,9 +199,9 @@ Partial Public Class SfaturaEkle
                         komH.Parameters.AddWithValue("?", webpanelişçilikbrm)
                         komH.Parameters.AddWithValue("?", webtutartekrar)
                         komH.Parameters.AddWithValue("?", webtutartekrar)
+                        komH.ExecuteNonQuery()
                     End If
 
-                    komH.ExecuteNonQuery()
                     If EKLE.Text = "+ EKLE" Then
                         ' The labour line is stored at rate '18' with its VAT-inclusive total, so
                         ' it is the one that shows up in BKdv18 and in the gap between BYekün and
@@ -209,10 +215,11 @@ Partial Public Class SfaturaEkle
                         komH.Parameters.AddWithValue("?", Webİşçilik.Text)
                         komH.Parameters.AddWithValue("?", webtutar)
                         komH.Parameters.AddWithValue("?", webtutarkdvli)
+                        komH.ExecuteNonQuery()
                     End If
-                    komH.ExecuteNonQuery()
-
-                    conH.Close()
+                    Finally
+                        conH.Close()
+                    End Try
 
                     Dim conH2 As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
                     Dim daH As New OleDb.OleDbDataAdapter("select * from SFATURAH where HBelgeNo=?", conH2)
@@ -278,18 +285,18 @@ Partial Public Class SfaturaEkle
                         BIskontooo = 0
                         BIskontooo = dtiskontoo.Rows(0).ItemArray(0).ToString
                         KISKTUTAR.Text = BIskontooo
-                        KISKTUTAR.Text = CSng(KISKTUTAR.Text).ToString("N2")
+                        KISKTUTAR.Text = CDbl(KISKTUTAR.Text).ToString("N2")
                         BIskontooott = KISKTUTAR.Text
                         BIskonno = IT.Text
                         ' The total discount is the sum of the line discounts plus the
                         ' invoice-level amount in IT. Example: 12.50 from lines and 20 in IT gives
                         ' 32.50.
                         Bİskonto.Text = BIskontooott + BIskonno
-                        Bİskonto.Text = CSng(Bİskonto.Text).ToString("N2")
+                        Bİskonto.Text = CDbl(Bİskonto.Text).ToString("N2")
 
                         'Net Toplam
                         BNetToplam.Text = BToplam.Text - Bİskonto.Text
-                        BNetToplam.Text = CSng(BNetToplam.Text).ToString("N2")
+                        BNetToplam.Text = CDbl(BNetToplam.Text).ToString("N2")
 
                         ' Kdv li Toplam
                         Dim dakdvlitoplam As New OleDb.OleDbDataAdapter("SELECT SUM (HKdvliTutar) FROM SFATURAH where HBelgeNo=?  ", conH2)
@@ -309,7 +316,7 @@ Partial Public Class SfaturaEkle
 
                         ' Rates are matched as two-character text, so a line saved as '1' or '8'
                         ' is not counted here.
-                        Dim dad1 As New OleDb.OleDbDataAdapter("SELECT SUM (HTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='01' ", conH2)
+                        Dim dad1 As New OleDb.OleDbDataAdapter("SELECT SUM (HTutar - HİskTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='01' ", conH2)
                         dad1.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
                         conH2.Open()
                         Dim dt1 As New DataTable
@@ -331,7 +338,7 @@ Partial Public Class SfaturaEkle
 
                         BKdv1.Text = CSng(BKdv1.Text).ToString("N2")
 
-                        Dim dad8 As New OleDb.OleDbDataAdapter("SELECT SUM (HTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='08' ", conH2)
+                        Dim dad8 As New OleDb.OleDbDataAdapter("SELECT SUM (HTutar - HİskTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='08' ", conH2)
                         dad8.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
                         conH2.Open()
                         Dim dt8 As New DataTable
@@ -349,7 +356,7 @@ Partial Public Class SfaturaEkle
                         BKdv8.Text = toplamkdv8
                         BKdv8.Text = CSng(BKdv8.Text).ToString("N2")
 
-                        Dim dad18 As New OleDb.OleDbDataAdapter("SELECT SUM (HTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='18' ", conH2)
+                        Dim dad18 As New OleDb.OleDbDataAdapter("SELECT SUM (HTutar - HİskTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='18' ", conH2)
                         dad18.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
                         conH2.Open()
                         Dim dt18 As New DataTable

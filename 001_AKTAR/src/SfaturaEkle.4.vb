@@ -46,6 +46,7 @@ Partial Public Class SfaturaEkle
                 Me.BVergiNumarası.Text = ""
 
                 Me.BUygulanacakFiyat.Text = ""
+                Me.BVadeGün.Text = ""
 
                 Me.BCariKodu.Select()
             Else
@@ -128,6 +129,7 @@ Partial Public Class SfaturaEkle
             If BBelgeNo.Text = "" Or BBelgeNo.Text = " " Or BBelgeNo.Text = "  " Or BBelgeNo.Text = "   " Then
                 MsgBox("Belge numarası boş olamaz.")
                 BBelgeNo.Select()
+                Baglanti2.Close()
                 Exit Sub
             End If
 
@@ -146,6 +148,7 @@ Partial Public Class SfaturaEkle
             Dim sayı As Double = t.Rows.Count
             '-----------{MÜKERRER KONTROL}
             If sayı > 0 Then
+                Baglanti2.Close()
                 Me.Close()
                 SFaturaListe.Close()
                 SFaturaListe.Show()
@@ -228,8 +231,11 @@ Partial Public Class SfaturaEkle
         MyCommand11.Parameters.AddWithValue("?", Me.KISKTUTAR.Text)
         MyCommand11.Parameters.AddWithValue("?", Me.Form.Text)
         MsgBox("Fatura kaydedildi.")
-        MyCommand11.ExecuteNonQuery()
-        Baglanti11.Close()
+        Try
+            MyCommand11.ExecuteNonQuery()
+        Finally
+            Baglanti11.Close()
+        End Try
 
         Dim İADE1 As String = ""
         ' An empty string unless the return box is ticked. The value becomes İşlemTipi on every

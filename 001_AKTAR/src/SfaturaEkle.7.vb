@@ -23,7 +23,7 @@ Partial Public Class SfaturaEkle
         ' the decimal separator is a comma.
         IT.Text = CSng(IT.Text).ToString("N2")
 
-        If Bİskonto.Text = 0 Or Bİskonto.Text = "" Then
+        If Bİskonto.Text = "" OrElse Bİskonto.Text = 0 Then
             Bİskonto.Text = IT.Text
 
         Else
@@ -52,7 +52,7 @@ Partial Public Class SfaturaEkle
         If Bİskonto.Text = 0 Or Bİskonto.Text = "0,00" Then
 
             BNetToplam.Text = BToplam.Text - Bİskonto.Text
-            BNetToplam.Text = CSng(BNetToplam.Text).ToString("N2")
+            BNetToplam.Text = CDbl(BNetToplam.Text).ToString("N2")
 
             Dim baglanti1 As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
 
@@ -129,7 +129,7 @@ Partial Public Class SfaturaEkle
             BYekün.Text = top4
             BKDV.Text = BYekün.Text - BToplam.Text
             BNetToplam.Text = BToplam.Text - Bİskonto.Text
-            BNetToplam.Text = CSng(BNetToplam.Text).ToString("N2")
+            BNetToplam.Text = CDbl(BNetToplam.Text).ToString("N2")
 
             ' With no line discounts, VAT keeps its share of the subtotal. For example, subtotal
             ' 100, VAT 18 and discount 10 give net 90, ratio 0,18, VAT 16,2 and grand total 106,2.
@@ -143,7 +143,7 @@ Partial Public Class SfaturaEkle
                 Dim son As Double = Net + KDV
                 BKDV.Text = KDV
                 BYekün.Text = son
-                Bİskonto.Text = CSng(Bİskonto.Text).ToString("N2")
+                Bİskonto.Text = CDbl(Bİskonto.Text).ToString("N2")
             End If
 
             ' Here the ratio is taken against the net, so Net * oran equals the VAT already shown.
@@ -157,7 +157,7 @@ Partial Public Class SfaturaEkle
                 Dim son As Double = Net + KDV
                 BKDV.Text = KDV
                 BYekün.Text = son
-                Bİskonto.Text = CSng(Bİskonto.Text).ToString("N2")
+                Bİskonto.Text = CDbl(Bİskonto.Text).ToString("N2")
             End If
 
         End If
@@ -215,8 +215,11 @@ Partial Public Class SfaturaEkle
             komut.CommandText = "DELETE FROM SFATURAH WHERE HBelgeNo= ? and HSatırNo= ?"
             komut.Parameters.AddWithValue("@HBelgeNo", BBelgeNo.Text)
             komut.Parameters.AddWithValue("@HSatirNo", HHSatırno.Text)
-            komut.ExecuteNonQuery()
-            baglanti.Close()
+            Try
+                komut.ExecuteNonQuery()
+            Finally
+                baglanti.Close()
+            End Try
 
             Dim baglan0 As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
             Dim daBrand0 As OleDbDataAdapter = New OleDbDataAdapter("select * from SFATURAH where HBelgeNo=?", baglan0)
@@ -243,10 +246,16 @@ Partial Public Class SfaturaEkle
 
             Dim t As Double = dg1.Rows.Count
 
-            ' When no lines remain, this exits before the totals below run. BToplam, BYekün, BKDV
-            ' and the VAT buckets keep their previous values.
+            ' When no lines remain, BToplam, BYekün, BKDV and the VAT buckets are set to zero and
+            ' this exits before the totals below run.
             If t = 0 Or t = -1 Then
                 MsgBox("satır boş")
+                BToplam.Text = 0
+                BYekün.Text = 0
+                BKDV.Text = 0
+                BKdv1.Text = CSng(0).ToString("N2")
+                BKdv8.Text = CSng(0).ToString("N2")
+                BKdv18.Text = CSng(0).ToString("N2")
                 Exit Sub
             End If
 
@@ -284,7 +293,7 @@ Partial Public Class SfaturaEkle
 
             ' HKDVOranı is compared as two-character text, so the rate filters must use the padded
             ' forms '01', '08' and '18'. The "00" reset above matches none of them.
-            Dim daComboBrand3 As New OleDbDataAdapter("SELECT SUM (HTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='01' ",
+            Dim daComboBrand3 As New OleDbDataAdapter("SELECT SUM (HTutar - HİskTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='01' ",
                 baglan0)
             daComboBrand3.SelectCommand.Parameters.AddWithValue("@HBelgeNo", BBelgeNo.Text)
 
@@ -308,7 +317,7 @@ Partial Public Class SfaturaEkle
             BKdv1.Text = toparası
             BKdv1.Text = CSng(BKdv1.Text).ToString("N2")
 
-            Dim daComboBrand4 As New OleDbDataAdapter("SELECT SUM (HTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='08' ",
+            Dim daComboBrand4 As New OleDbDataAdapter("SELECT SUM (HTutar - HİskTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='08' ",
             baglan0)
             daComboBrand4.SelectCommand.Parameters.AddWithValue("@HBelgeNo", BBelgeNo.Text)
 
@@ -332,7 +341,7 @@ Partial Public Class SfaturaEkle
             BKdv8.Text = toparası8
             BKdv8.Text = CSng(BKdv8.Text).ToString("N2")
 
-            Dim daComboBrand5 As New OleDbDataAdapter("SELECT SUM (HTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='18' ",
+            Dim daComboBrand5 As New OleDbDataAdapter("SELECT SUM (HTutar - HİskTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='18' ",
            baglan0)
             daComboBrand5.SelectCommand.Parameters.AddWithValue("@HBelgeNo", BBelgeNo.Text)
 
@@ -412,6 +421,13 @@ Partial Public Class SfaturaEkle
             Hİsk1.Text = 0
         End If
 
+
+        If Hİsk2.Text = "" Then
+            Hİsk2.Text = 0
+        End If
+        If Hİsk3.Text = "" Then
+            Hİsk3.Text = 0
+        End If
 
         ' Percentages are whole numbers, since the key filters accept only digits.
         Dim İskonto1 As Integer = Hİsk1.Text

@@ -401,6 +401,22 @@ Public Class CariTestleri
     End Sub
 
     <Fact>
+    Public Sub Cari_fisinde_milyonluk_tutar_yuvarlanmadan_kaydedilir()
+        Calis(Sub()
+                  Ortam.Sorgu("insert into CARI (CariKodu,İsim1) values ('C0001','AYDIN YAPI')")
+                  Dim fe = Fm.FisCariEkle
+                  fe.Show()
+                  fe.FişNo.Text = "00005" : fe.CariKodu.Text = "C0001" : fe.İsim1.Text = "AYDIN YAPI"
+                  fe.Tarih.Text = "05.01.2025" : fe.İşlemTipi.Text = "Devir" : fe.Borç.Text = "1234567,89"
+                  Cagir(fe, "Borç_Leave", fe.Borç, EventArgs.Empty)
+                  Assert.Equal("1.234.567,89", fe.Borç.Text)
+                  fe.EKLE.PerformClick()
+                  Assert.Equal(1234567.89, Deger("select Borç from FIS_CARI where FişNo=5"))
+                  Assert.Equal("1.234.567,89", fe.ToplamBorç.Text)
+              End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Nakit_fis_kasaya_ters_kayit_atar_degisiklik_kasaya_da_gecer()
         Calis(Sub()
                   Ortam.Sorgu("insert into CARI (CariKodu,İsim1) values ('C0001','AYDIN YAPI')")
@@ -469,6 +485,18 @@ Public Class CariTestleri
               End Sub)
     End Sub
 
+    <Fact>
+    Public Sub Fis_secicisi_adi_bos_cariyi_de_fise_yazar()
+        Calis(Sub()
+                  Ortam.Sorgu("insert into CARI (CariKodu) values ('C0009')")
+                  Dim fe = Fm.FisCariEkle
+                  fe.Show()
+                  Modal(Of FisCariWin)(Sub(w) Cagir(w, "dgcari_CellMouseDoubleClick", w.dgcari, New DataGridViewCellMouseEventArgs(0, Satir(w.dgcari, 0, "C0009"), 1, 1, New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0))))
+                  fe.BCariKodu_Bul.PerformClick()
+                  Assert.Equal({"C0009", ""}, {fe.CariKodu.Text, fe.İsim1.Text})
+              End Sub)
+    End Sub
+
     ' ---- 4. Balance report ----
 
     <Fact>
@@ -498,6 +526,24 @@ Public Class CariTestleri
                   Dim xls = Dosya("CARI_BAKIYE_RAPORU.XLS")
                   Assert.Contains("C0001" & vbTab & "AYDIN YAPI" & vbTab & "1700" & vbTab & "400,5", xls)
                   Assert.Contains("C0002" & vbTab & "BEYAZ GIDA" & vbTab & "0" & vbTab & "999", xls)
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Cari_bakiye_raporu_tek_sayfada_biter_borclular_excele_yalniz_borcluyu_yazar()
+        Calis(Sub()
+                  Hesaplar()
+                  Dim r = Fm.Rapor1
+                  r.Show()
+                  r.Tarih1.Value = New Date(2025, 1, 1) : r.Tarih2.Value = New Date(2025, 12, 31)
+                  r.CariKodu1.Text = "C0001" : r.CariKodu2.Text = "C0003"
+                  r.BakiyeTipi.Text = "Borçlular"
+                  Assert.Equal(1, Sayfalar(r.PrintDocument2))
+                  r.EXCEL.PerformClick()
+                  Dim xls = Dosya("CARI_BAKIYE_RAPORU.XLS")
+                  Assert.Contains("C0001" & vbTab, xls)
+                  Assert.DoesNotContain("C0002", xls)
+                  Assert.DoesNotContain("C0003", xls)
               End Sub)
     End Sub
 
@@ -589,6 +635,24 @@ Public Class CariTestleri
     End Sub
 
     <Fact>
+    Public Sub Fis_degisikliginde_milyonluk_tutar_kurusuyla_kaydedilir()
+        Calis(Sub()
+                  Hesaplar()
+                  Dim h = Fm.CariHareket
+                  h.CariKodu.Text = "C0001" : h.Cariİsmi.Text = "AYDIN YAPI"
+                  h.Show()
+                  Modal(Of Rapor2FisDeg)(Sub(d)
+                                             d.Borç.Text = "1234567,89"
+                                             Cagir(d, "Borç_KeyDown", d.Borç, New KeyEventArgs(Keys.Enter))
+                                             d.EKLE.PerformClick()
+                                         End Sub)
+                  Cagir(h, "dgcarilist_CellContentDoubleClick", h.dgcarilist, New DataGridViewCellEventArgs(1, Satir(h.dgcarilist, 1, "1")))
+                  Ortam.Bekle(200)
+                  Assert.Equal(1234567.89, Deger("select Borç from FIS_CARI where FişNo=1"))
+              End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Rapor2_hesap_toplamlarini_gosterir_ve_yeni_fis_numarasi_verir()
         Calis(Sub()
                   Hesaplar()
@@ -607,6 +671,35 @@ Public Class CariTestleri
                                           End Sub)
                   r.CARİFİŞEKLE.PerformClick()
                   Assert.Equal("00006 C0001", no)
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Rapor2_milyonluk_toplami_kurusuyla_gosterir()
+        Calis(Sub()
+                  Hesaplar()
+                  Ortam.Sorgu("update FIS_CARI set Borç=1234567.89 where FişNo=1")
+                  Dim r = Fm.Rapor2
+                  r.CariKodu.Text = "C0001" : r.Cariİsmi.Text = "AYDIN YAPI"
+                  r.Show()
+                  Assert.Equal("1.234.767,89", r.ToplamBorç.Text)
+                  Assert.Equal("1.234.367,39", r.GenelBorç.Text)
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Rapor2_bos_defterde_ilk_fisi_gosterilen_cariye_acar()
+        Calis(Sub()
+                  Dim r = Fm.Rapor2
+                  r.CariKodu.Text = "C0001" : r.Cariİsmi.Text = "AYDIN YAPI"
+                  r.Show()
+                  Dim fis = ""
+                  Modal(Of Rapor2FisEkle)(Sub(fe)
+                                              fis = fe.FişNo.Text & " " & fe.CariKodu.Text & " " & fe.İsim1.Text
+                                              fe.KAPAT.PerformClick()
+                                          End Sub)
+                  r.CARİFİŞEKLE.PerformClick()
+                  Assert.Equal("00001 C0001 AYDIN YAPI", fis)
               End Sub)
     End Sub
 

@@ -128,6 +128,24 @@ Public Class SatisFisTestleri
     End Sub
 
     <Fact>
+    Public Sub Satis_fisi_milyonluk_tutari_kurusuyla_kaydeder_ve_yaziyla_yazar()
+        Ortam.Calis(Sub()
+                        Dim f = YeniFis()
+                        f.HStokKodu.Text = "S01"
+                        Tus(f.HStokKodu, Keys.Enter)
+                        Yaz(f.HMiktar, "1")
+                        Yaz(f.HFiyat, "1234567,89")
+                        Tikla(f.EKLE)
+                        Assert.Equal(1234567.89, Sayi("select HTutar from SFISH"))
+                        Assert.Equal("1.234.567,89", f.BToplam.Text)
+                        f.BYekün.Text = "9,50"
+                        Assert.Equal("DokuzTLElliKr", f.yyekün.Text)
+                        f.BYekün.Text = "123456,78"
+                        Assert.Equal("YüzYirmiÜçBinDörtYüzElliAltıTLYetmişSekizKr", f.yyekün.Text)
+                    End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Satis_fisi_satiri_degistirilince_toplamlar_cari_ve_stok_guncellenir()
         Ortam.Calis(Sub()
                         Dim d = KayitliFis()
@@ -303,6 +321,22 @@ Public Class SatisFisTestleri
     End Sub
 
     <Fact>
+    Public Sub Satis_fisi_satir_iskontosu_varken_eklenen_iskonto_kdv_yi_dusurur()
+        Ortam.Calis(Sub()
+                        Dim f = YeniFis()
+                        f.HStokKodu.Text = "S01"
+                        Tus(f.HStokKodu, Keys.Enter)
+                        Yaz(f.HMiktar, "40")
+                        f.HİskTutar.Text = "50"
+                        Tikla(f.EKLE)
+                        f.IT.Text = "50"
+                        Olay(f.IT, "OnLeave", EventArgs.Empty)
+                        ' 500 less 50 on the line and 50 more: net 400, 18 % VAT 72.
+                        Assert.Equal({"100,00", "400,00", "72,00", "472,00"}, {f.Bİskonto.Text, f.BNetToplam.Text, f.BKDV.Text, f.BYekün.Text})
+                    End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Satis_fisi_kaydedilmeden_kapatilinca_satirlari_silinir()
         Ortam.Calis(Sub()
                         Dim f = YeniFis()
@@ -407,6 +441,21 @@ Public Class SatisFisTestleri
                         Assert.Equal(2.0, Sayi("select count(*) from SMAKBUZH where HBelgeNo=501"))
                         Assert.Equal(1470.0, Sayi("select Borç from FIS_CARI where BelgeTürü='SMakbuz' and CariKodu='C001'"))
                         Assert.Equal("1", AKTAR.My.MyProject.Forms.SMakbuzListe.KayıtSayısı.Text)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Makbuz_on_satirdan_fazlasinda_toplamlar_tum_satirlardan_hesaplanir()
+        Ortam.Calis(Sub()
+                        Dim m = YeniMakbuz()
+                        For i = 1 To 9
+                            m.HStokAdı.Text = "Ek hizmet"
+                            Yaz(m.HTutar, "100")
+                            Tikla(m.EKLE)
+                        Next
+                        Assert.Equal({"2.400,00", "480,00", "1.920,00", "432,00", "2.352,00"}, {m.BToplam.Text, m.BStopaj.Text, m.BNetToplam.Text, m.BKDV.Text, m.BYekün.Text})
+                        m.Svar.Checked = True
+                        Assert.Equal({"0,00", "2.400,00", "2.832,00"}, {m.BStopaj.Text, m.BNetToplam.Text, m.BYekün.Text})
                     End Sub)
     End Sub
 

@@ -375,6 +375,49 @@ Public Class StokTestleri
                     End Sub)
     End Sub
 
+    <Fact>
+    Public Sub Sayimda_buyuk_fiyat_ve_tutar_kurusuyla_yazilir()
+        Ortam.Calis(Sub()
+                        IkiKart()
+                        Dim s = Sayim("70001")
+                        s.HStokKodu.Text = "S0001"
+                        Enter(s.HStokKodu)
+                        s.HMiktar.Text = "10"
+                        s.HFiyat.Text = "123456,78"
+                        Olay(s.HFiyat, "OnLeave", EventArgs.Empty)
+                        Olay(s.HTutar, "OnLeave", EventArgs.Empty)
+                        Olay(s.EKLE, "OnClick", EventArgs.Empty)
+                        Assert.Equal(New Object() {123456.78, 1234567.8}, Ortam.Sorgu("select HFiyat, HTutar from AFATURAH where HBelgeNo=70001").Rows(0).ItemArray)
+                        Assert.Equal("1.234.567,80", s.BToplam.Text)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Sayimda_dokuz_ile_on_arasi_yekun_yaziyla_yazilir()
+        Ortam.Calis(Sub()
+                        IkiKart()
+                        Dim s = Sayim("70001")
+                        s.HStokKodu.Text = "S0001"
+                        Enter(s.HStokKodu)
+                        s.HKdvOranı.Text = "00"
+                        s.HMiktar.Text = "1"
+                        s.HFiyat.Text = "9,5"
+                        Olay(s.HFiyat, "OnLeave", EventArgs.Empty)
+                        Olay(s.EKLE, "OnClick", EventArgs.Empty)
+                        Assert.Equal("DokuzTLElliKr", s.yyekün.Text)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Sayim_iptal_edilince_stok_hareketleri_de_silinir()
+        Ortam.Calis(Sub()
+                        Calistir("insert into AFATURAB (BBelgeNo, BTipi) values (70001, 'Alış Faturası')")
+                        Calistir("insert into FIS_STOK (FişNo, StokKodu, BelgeTürü, BelgeNo, Giren) values (70001, 'S0001', 'AFATURA', '70001', 12)")
+                        Olay(Sayim("70001").İPTALET, "OnClick", EventArgs.Empty)
+                        Assert.Equal(0, Ortam.Sorgu("select * from FIS_STOK").Rows.Count)
+                    End Sub)
+    End Sub
+
     ' ---- job 6: stock reports -------------------------------------------------------------------
 
     <Fact>
@@ -490,6 +533,21 @@ Public Class StokTestleri
                         Assert.Equal("S0001", f.HStokKodu.Text)
                         Enter(f.HStokKodu)
                         Assert.Equal({"KALEM", "15,0000"}, {f.HStokAdı.Text, f.HFiyat1.Text})
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Fiyat_gor_milyonluk_fiyati_tam_bos_fiyati_bos_gosterir()
+        Ortam.Calis(Sub()
+                        Calistir("insert into STOK values ('S0003','-','-','VİTRİN','Ad','18','Dahil',0,0,12345678.5,0,''), ('S0004','-','-','RAF','Ad','18','Dahil',0,0,null,0,'')")
+                        Dim f = AKTAR.My.MyProject.Forms.Fiyatgor
+                        f.Show()
+                        f.HStokKodu.Text = "S0003"
+                        Enter(f.HStokKodu)
+                        Assert.Equal("12.345.678,5000", f.HFiyat1.Text)
+                        f.HStokKodu.Text = "S0004"
+                        Enter(f.HStokKodu)
+                        Assert.Equal({"RAF", ""}, {f.HStokAdı.Text, f.HFiyat1.Text})
                     End Sub)
     End Sub
 
