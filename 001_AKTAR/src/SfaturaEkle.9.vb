@@ -6,8 +6,9 @@ Partial Public Class SfaturaEkle
     ''' <summary>
     ''' This is called once per printed page. Every call reloads the layout and the balance and
     ''' redraws the header block. Page 1 draws up to 21 lines, and with 21 or more lines it asks for
-    ''' one more page, which gets rows 21 to 40 and the totals. For example, 30 lines give page 1
-    ''' with rows 1–21 plus a carried amount, and page 2 with rows 21–30 plus totals.
+    ''' further pages of up to 20 rows each, starting at row 22; the last one gets the totals. For
+    ''' example, 30 lines give page 1 with rows 1–21 plus a carried amount, and page 2 with rows
+    ''' 22–30 plus totals.
     ''' </summary>
     Private Sub PrintDocument2_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument2.PrintPage
 
@@ -438,11 +439,12 @@ Partial Public Class SfaturaEkle
         End If
 
         ' satir and Toplamtoplam_ are Static, so they keep their values between PrintPage calls on
-        ' this form. satir = 1 means page 1 is being drawn and 2 means the continuation page.
+        ' this form. satir = 1 means page 1 is being drawn and 2 or more means a continuation page.
         ' satir is set back to 1 only where HasMorePages is set to False.
         Static satir As Integer = 1
 
-        ' This is the running total of the line amounts drawn on page 1, printed as the carried
+        ' This is the running total of the line amounts drawn so far in this print run, starting
+        ' from 0 on page 1, printed as the carried
         ' amount ("Nakli Tutar"). Each row adds its Bedel after N2 formatting, so it sums rounded
         ' values: 10.004 and 5.004 add up to 15.00, not 15.01.
         Static Toplamtoplam_ As Double = 0
@@ -451,6 +453,7 @@ Partial Public Class SfaturaEkle
         Dim YB, B, YB2, B2 As Integer
 
         If satir = 1 Then
+            Toplamtoplam_ = 0
             Dim s As Integer
             ' Page 1 holds at most 21 lines; with fewer, all of them are drawn.
             If cntr >= 21 Then
@@ -466,6 +469,7 @@ Partial Public Class SfaturaEkle
                 Dim Ürün As String = dtt.Rows(x - 1).ItemArray(3).ToString()
                 Dim Miktar1 As String = dtt.Rows(x - 1).ItemArray(4).ToString()
                 Dim Miktar As String = dtt.Rows(x - 1).ItemArray(5).ToString()
+                Dim MiktarSifir As Boolean = (Miktar = "0")
                 ' MiktarDetayı gives the number of decimal places for the quantity: "3" prints
                 ' 12.5 as "12.500". When it is empty, the database text is printed as is.
                 If MiktarDetayı.Text = "" Then
@@ -501,22 +505,21 @@ Partial Public Class SfaturaEkle
 
                 e.Graphics.DrawString(Kod, New Font(Fontname, Fontsize, FontStyle.Regular), New SolidBrush(Color.Black), mÜnvan1, mİl + (YB))
 
-                ' The comparison is with the formatted text. When MiktarDetayı is set, a zero
-                ' quantity reads "0.00" or "0,00", so its quantity, price and amount are still
-                ' drawn.
-                If Miktar = "0" Then
+                ' The comparison is with the quantity text as read, before formatting, so a zero
+                ' quantity hides its quantity, price and amount.
+                If MiktarSifir Then
                 Else
                     e.Graphics.DrawString(Miktar, New Font(Fontname, Fontsize, FontStyle.Regular), New SolidBrush(Color.Black), mÜnvan3, mÜnvan2 + (YB), StringFormat)
 
                 End If
-                If Miktar = "0" Then
+                If MiktarSifir Then
                 Else
                     e.Graphics.DrawString(Birim, New Font(Fontname, Fontsize, FontStyle.Regular), New SolidBrush(Color.Black), mAdres2, mAdres1 + (YB), StringFormat)
 
                 End If
 
 
-                If Miktar = "0" Then
+                If MiktarSifir Then
                 Else
                     e.Graphics.DrawString(Bedel, New Font(Fontname, Fontsize, FontStyle.Regular), New SolidBrush(Color.Black), mAdres4, mAdres3 + (YB), StringFormat)
 
@@ -580,7 +583,7 @@ Partial Public Class SfaturaEkle
 
 
             ' Totals go on page 1 only when all lines fit. With 21 or more lines, page 1 ends with
-            ' the carried amount and the totals move to page 2.
+            ' the carried amount and the totals move to the last page.
             If cntr < 21 Then
 
                 If mAdres5 = 0 Then
@@ -708,7 +711,7 @@ Partial Public Class SfaturaEkle
             satir += 1
 
             ' With fewer than 21 rows everything fits on one page, so satir is reset and the job
-            ' ends. Otherwise one more call follows with satir = 2.
+            ' ends. Otherwise the next call comes with satir = 2.
             If satir = 2 And cntr < 21 Then
 
                 satir = 1
@@ -729,14 +732,16 @@ Partial Public Class SfaturaEkle
                 satir = 1
                 e.HasMorePages = False
             Else
-                If satir = 2 Then
+                If satir >= 2 Then
                     Dim s As Integer
-                    ' The continuation page goes no further than the 40th row.
-                    If cntr >= 40 Then
-                        s = 40
+                    ' Each continuation page holds at most 20 rows: page 2 has rows 22 to 41,
+                    ' page 3 rows 42 to 61, and so on.
+                    Dim ilk As Integer = 20 * satir - 18
+                    If cntr >= ilk + 19 Then
+                        s = ilk + 19
                     End If
 
-                    If cntr < 40 Then
+                    If cntr < ilk + 19 Then
                         s = cntr
                     End If
 
@@ -749,9 +754,9 @@ Partial Public Class SfaturaEkle
                     bolunen = ToPlamToplam.ToString("N2")
 
                     e.Graphics.DrawString(bolunen, New Font(Fontname, Fontsize, FontStyle.Regular), New SolidBrush(Color.Black), mAdres4, mAdres3 - 20, StringFormat)
-                    ' The loop starts at row 21, which is also the last row drawn on page 1, and
-                    ' ends at s. Rows past the 40th are never drawn.
-                    For y = 21 To s
+                    ' The loop starts right after the last row drawn on the previous page and
+                    ' ends at s.
+                    For y = ilk To s
                         Dim Sıra As String = dtt.Rows(y - 1).ItemArray(1).ToString()
                         Dim Kod As String = dtt.Rows(y - 1).ItemArray(2).ToString()
                         Dim Ürün As String = dtt.Rows(y - 1).ItemArray(3).ToString()
@@ -796,11 +801,22 @@ Partial Public Class SfaturaEkle
                         End If
 
 
+                        Toplamtoplam_ += Bedel
                         YB2 += 20
                         B2 += y
 
                     Next
-                    ' Page 2 totals are placed in fixed 20-unit steps below mAdres5, with their
+                    If s < cntr Then
+                        ' Rows remain, so this page ends with the carried amount below its last line.
+                        e.Graphics.DrawString("Nakli Tutar", New Font(Fontname, Fontsize, FontStyle.Regular), New SolidBrush(Color.Black), mÜnvan1, mİl + (YB2))
+                        ToPlamToplam = Toplamtoplam_
+                        bolunen = ToPlamToplam.ToString("N2")
+                        e.Graphics.DrawString(bolunen, New Font(Fontname, Fontsize, FontStyle.Regular), New SolidBrush(Color.Black), mAdres4, mAdres3 + (YB2), StringFormat)
+                        satir += 1
+                        e.HasMorePages = True
+                        Exit Sub
+                    End If
+                    ' Last-page totals are placed in fixed 20-unit steps below mAdres5, with their
                     ' labels 200 units to the left, instead of at their own layout positions. They
                     ' are drawn without the zero checks used on page 1.
                     e.Graphics.DrawString(BToplam.Text, New Font(Fontname, Fontsize, FontStyle.Regular), New SolidBrush(Color.Black), mAdres6, mAdres5, StringFormat)
