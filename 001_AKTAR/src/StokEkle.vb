@@ -61,6 +61,7 @@ Public Class StokEkle
 
             MsgBox("Stok kodunu değiştiriniz.", vbOKOnly)
             StokKodu.Select()
+            vbConnection1.Close()
             Exit Sub
 
         End If
@@ -214,6 +215,7 @@ Public Class StokEkle
             slctCMND.Connection = vbConnection1
 
             count = dt.Rows.Count
+            vbConnection1.Close()
             If count > 0 Then
 
                 MsgBox("Bu Stok kodu daha önce kullanılmıştır.", vbOKOnly)
@@ -636,7 +638,7 @@ Public Class StokEkle
             genisligi = Mid(etdeger, 1, 3)
             yuksekligi = Mid(etdeger, 5, 3)
 
-            PrintDocument1.PrinterSettings.DefaultPageSettings.PaperSize = New System.Drawing.Printing.PaperSize("Custom", genisligi, yuksekligi)
+            PrintDocument1.DefaultPageSettings.PaperSize = New System.Drawing.Printing.PaperSize("Custom", genisligi, yuksekligi)
 
 
         End If
