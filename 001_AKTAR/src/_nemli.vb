@@ -69,7 +69,7 @@ Public Class Önemli
             ' SUM over no rows gives a null, which becomes an empty string, so it is replaced with
             ' 0 before conversion.
             If sciro.Text = "" Then sciro.Text = 0
-            sciro.Text = CType(sciro.Text, Single).ToString("N2")
+            sciro.Text = CType(sciro.Text, Decimal).ToString("N2")
         End If
 
         Dim adtr0 As New OleDbDataAdapter("SELECT Sum(BYekün) AS ToplamYekün FROM AFATURAB ", baglan)
@@ -84,7 +84,7 @@ Public Class Önemli
         Else
             aciro.Text = t1.Rows(0).ItemArray(0).ToString
             If aciro.Text = "" Then aciro.Text = 0
-            aciro.Text = CType(aciro.Text, Single).ToString("N2")
+            aciro.Text = CType(aciro.Text, Decimal).ToString("N2")
         End If
         ' CARİ KASA HESABI
         Dim adtr5 As New OleDbDataAdapter("SELECT SUM (BORÇ) FROM FIS_CARI where CariKodu ='00000'  ", baglan)
@@ -114,7 +114,7 @@ Public Class Önemli
         nnetstr = adegernet - degernet
 
         If annetstr >= 0 Then
-            kasamevcut.Text = CType(annetstr, Single).ToString("N2")
+            kasamevcut.Text = CType(annetstr, Double).ToString("N2")
         Else
             kasamevcut.Text = "0,00"
         End If
@@ -146,7 +146,7 @@ Public Class Önemli
         nnetstrkk = adegernetkk - degernetkk
 
         If annetstrkk >= 0 Then
-            kkmevcut.Text = CType(annetstrkk, Single).ToString("N2")
+            kkmevcut.Text = CType(annetstrkk, Double).ToString("N2")
         Else
             kkmevcut.Text = "0,00"
         End If
