@@ -58,7 +58,7 @@ Partial Public Class afaturaEkle
             If BAy.Text = "" Then BAy.Text = "0"
             If BAy.Text >= 13 Or BAy.Text <= 0 Then
                 MsgBox("Ay en fazla 12 olabilir")
-                BGün.Select()
+                BAy.Select()
             Else
                 BCariKodu.Select()
             End If
@@ -297,8 +297,8 @@ Partial Public Class afaturaEkle
         YeniKayitKomutu.Parameters.AddWithValue("@PT", PT.Text)
         YeniKayitKomutu.Parameters.AddWithValue("@S", S.Text)
         YeniKayitKomutu.Parameters.AddWithValue("@ST", ST.Text)
-        MsgBox("Fatura kaydedildi.")
         YeniKayitKomutu.ExecuteNonQuery()
+        MsgBox("Fatura kaydedildi.")
         BaglantiNesnesi.Close()
         'HAGİRLIK GÜNCELLEME
         If BPartNo.Text = "" Then
@@ -548,6 +548,7 @@ Partial Public Class afaturaEkle
         If BBelgeNo.Text = "" Or BBelgeNo.Text = " " Or BBelgeNo.Text = "  " Or BBelgeNo.Text = "   " Then
             MsgBox("Belge numarası boş olamaz.")
             BBelgeNo.Select()
+            BCBaglanti.Close()
             Exit Sub
 
         End If
@@ -563,6 +564,7 @@ Partial Public Class afaturaEkle
         ' A header means the invoice was saved, so its lines are kept.
         If kayıtsayısı > 0 Then
 
+            BCBaglanti.Close()
             Me.Close()
             AFaturaListe.Close()
             AFaturaListe.Show()
