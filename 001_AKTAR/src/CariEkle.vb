@@ -30,7 +30,7 @@ Public Class CariEkle
         plaka = dt.Rows.Count
         ' An existing row with the same code blocks the insert and sends the user back to the code
         ' field.
-        If plaka > 0 Then MsgBox("Cari kodunu değiştiriniz.") : CariKodu.Select() : Exit Sub
+        If plaka > 0 Then MsgBox("Cari kodunu değiştiriniz.") : CariKodu.Select() : baglanti.Close() : Exit Sub
 
         ' OLE DB matches ? placeholders by position and ignores parameter names, so the
         ' AddWithValue calls below must follow this column list exactly.
