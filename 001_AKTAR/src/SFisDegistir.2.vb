@@ -237,7 +237,7 @@ Partial Public Class SFisDegistir
             Dim Width As String = Mid(strdosya, 1, 3)
             Dim Height As String = Mid(strdosya, 5, 3)
 
-            PrintDocument1.PrinterSettings.DefaultPageSettings.PaperSize = New System.Drawing.Printing.PaperSize("Custom", Width, Height)
+            PrintDocument1.DefaultPageSettings.PaperSize = New System.Drawing.Printing.PaperSize("Custom", Width, Height)
         End If
 
 
@@ -245,7 +245,7 @@ Partial Public Class SFisDegistir
 
             PrintPreviewDialog1.Document = PrintDocument3
             PrintDialog1.PrinterSettings = PrintDocument3.PrinterSettings
-            PrintDocument3.PrinterSettings.DefaultPageSettings.PaperSize = New PaperSize("A5 (210 x 148 mm)", 842, 642)
+            PrintDocument3.DefaultPageSettings.PaperSize = New PaperSize("A5 (210 x 148 mm)", 842, 642)
         Else
             PrintPreviewDialog1.Document = PrintDocument1
             PrintDialog1.PrinterSettings = PrintDocument1.PrinterSettings
