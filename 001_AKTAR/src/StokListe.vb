@@ -207,7 +207,7 @@ Public Class StokListe
                 DEGER1son = FİYAT_soncas.ToString("N2")
                 e.Graphics.DrawString(DEGER1, New Font(FONT_ADI, 14, FontStyle.Regular), New SolidBrush(Color.Black), 5, 70 + MAL_ROW)
                 e.Graphics.DrawString(DEGER2, New Font(FONT_ADI, 14, FontStyle.Regular), New SolidBrush(Color.Black), 5, 90 + MAL_ROW)
-                e.Graphics.DrawString(FİYAT & " TL.", New Font(FONT_ADI, 20, FontStyle.Regular), New SolidBrush(Color.Black), 65, 110 + MAL_ROW)
+                e.Graphics.DrawString(DEGER1son & " TL.", New Font(FONT_ADI, 20, FontStyle.Regular), New SolidBrush(Color.Black), 65, 110 + MAL_ROW)
                 e.Graphics.DrawString("Renrenia Tar.Koop.", New Font(FONT_ADI, 8, FontStyle.Italic), New SolidBrush(Color.Black), 125, 50 + MAL_ROW)
                 MAL_ROW += 150
                 BASLIK_ROW += i
@@ -238,7 +238,7 @@ Public Class StokListe
                     DEGER1son = FİYAT_soncas.ToString("N2")
                     e.Graphics.DrawString(DEGER1, New Font(FONT_ADI, 14, FontStyle.Regular), New SolidBrush(Color.Black), 270, 70 + MAL_ROW)
                     e.Graphics.DrawString(DEGER2, New Font(FONT_ADI, 14, FontStyle.Regular), New SolidBrush(Color.Black), 270, 90 + MAL_ROW)
-                    e.Graphics.DrawString(FİYAT & " TL.", New Font(FONT_ADI, 20, FontStyle.Regular), New SolidBrush(Color.Black), 330, 110 + MAL_ROW)
+                    e.Graphics.DrawString(DEGER1son & " TL.", New Font(FONT_ADI, 20, FontStyle.Regular), New SolidBrush(Color.Black), 330, 110 + MAL_ROW)
                     e.Graphics.DrawString("Renrenia Tar.Koop.", New Font(FONT_ADI, 8, FontStyle.Italic), New SolidBrush(Color.Black), 390, 50 + MAL_ROW)
                     MAL_ROW += 150
                     BASLIK_ROW += i
@@ -267,7 +267,7 @@ Public Class StokListe
                     DEGER1son = FİYAT_soncas.ToString("N2")
                     e.Graphics.DrawString(DEGER1, New Font(FONT_ADI, 14, FontStyle.Regular), New SolidBrush(Color.Black), 540, 70 + MAL_ROW)
                     e.Graphics.DrawString(DEGER2, New Font(FONT_ADI, 14, FontStyle.Regular), New SolidBrush(Color.Black), 540, 90 + MAL_ROW)
-                    e.Graphics.DrawString(FİYAT & " TL.", New Font(FONT_ADI, 20, FontStyle.Regular), New SolidBrush(Color.Black), 600, 110 + MAL_ROW)
+                    e.Graphics.DrawString(DEGER1son & " TL.", New Font(FONT_ADI, 20, FontStyle.Regular), New SolidBrush(Color.Black), 600, 110 + MAL_ROW)
                     e.Graphics.DrawString("Renrenia Tar.Koop.", New Font(FONT_ADI, 8, FontStyle.Italic), New SolidBrush(Color.Black), 660, 50 + MAL_ROW)
                     MAL_ROW += 150
                     BASLIK_ROW += i
