@@ -555,7 +555,7 @@ Partial Public Class SFisEkle
             If BAy.Text = "" Then BAy.Text = "0"
             If BAy.Text >= 13 Or BAy.Text <= 0 Then
                 MsgBox("Ay en fazla 12 olabilir")
-                BGün.Select()
+                BAy.Select()
             Else
                 BCariKodu.Select()
             End If

@@ -170,10 +170,10 @@ Partial Public Class SfaturaEkle
             If BAy.Text = "" Then
                 BAy.Text = "0"
             End If
-            ' Only months 1 to 12 are accepted; on an error focus goes back to the day box.
+            ' Only months 1 to 12 are accepted; on an error focus stays on the month box.
             If BAy.Text >= 13 Or BAy.Text <= 0 Then
                 MsgBox("Ay en fazla 12 olabilir")
-                BGün.Select()
+                BAy.Select()
             Else
                 BCariKodu.Select()
             End If
