@@ -244,8 +244,8 @@ Partial Public Class SMakbuzEkle
         ekle.Parameters.AddWithValue("?", BNetToplam.Text)
         ekle.Parameters.AddWithValue("?", yyekün.Text)
         ekle.Parameters.AddWithValue("?", BTevkifat.Text)
-        MsgBox("Makbuz kaydedildi.")
         ekle.ExecuteNonQuery()
+        MsgBox("Makbuz kaydedildi.")
         baglan.Close()
 
         Dim baglan2 As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=DATA.mdb")
