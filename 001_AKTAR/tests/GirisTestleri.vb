@@ -302,6 +302,25 @@ Public Class GirisTestleri
     End Sub
 
     <Fact>
+    Public Sub Genel_durum_analizi_milyonluk_tutarlari_kurusuyla_gosterir()
+        Calis(Sub()
+                        Ortam.Sorgu("insert into SFATURAB (BBelgeNo, BYekün) values (1, 1234567.89)")
+                        Ortam.Sorgu("insert into AFATURAB (BBelgeNo, BYekün) values (7, 2345678.91)")
+                        Ortam.Sorgu("insert into FIS_CARI (FişNo, CariKodu, BelgeTürü, Açıklama, Borç, Alacak) values " &
+                                    "(1, '00000', 'KASA', 'tahsilat', 1234567.89, 0), (2, '00001', 'KASA', 'kart', 3456789.12, 0)")
+                        Dim giris = GirisAc()
+                        Dim sonuc = ""
+                        Ortam.Diyalog = Sub(f)
+                                            Dim o = DirectCast(f, AKTAR.Önemli)
+                                            sonuc = String.Join("|", o.sciro.Text, o.aciro.Text, o.kasamevcut.Text, o.kkmevcut.Text)
+                                            f.Close()
+                                        End Sub
+                        giris.HATIRLATMA.PerformClick()
+                        Assert.Equal("1.234.567,89|2.345.678,91|1.234.567,89|3.456.789,12", sonuc)
+                    End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Fiyat_gor_stok_fiyatini_kod_ve_barkodla_gosterir()
         Calis(Sub()
                         Ortam.Sorgu("insert into STOK (StokKodu, Stokİsmi, Birim, KDVOranı, Fiyat1, Fiyat2, Fiyat3, Barkodu) values " &
