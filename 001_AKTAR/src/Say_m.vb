@@ -186,12 +186,12 @@ Partial Public Class Sayım
         Komut.Parameters.AddWithValue("?", PT.Text)
         Komut.Parameters.AddWithValue("?", S.Text)
         Komut.Parameters.AddWithValue("?", ST.Text)
-        MsgBox("Fatura kaydedildi.")
         Try
             Komut.ExecuteNonQuery()
         Finally
             SQLCon.Close()
         End Try
+        MsgBox("Fatura kaydedildi.")
 
         Dim ab As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
         Dim ba As New OleDb.OleDbCommand
@@ -415,12 +415,12 @@ Partial Public Class Sayım
         Komut.Parameters.AddWithValue("?", PT.Text)
         Komut.Parameters.AddWithValue("?", S.Text)
         Komut.Parameters.AddWithValue("?", ST.Text)
-        MsgBox("Fatura kaydedildi.")
         Try
             Komut.ExecuteNonQuery()
         Finally
             SQLCon.Close()
         End Try
+        MsgBox("Fatura kaydedildi.")
 
         Dim ab As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
         Dim ba As New OleDb.OleDbCommand

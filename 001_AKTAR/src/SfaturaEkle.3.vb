@@ -406,12 +406,12 @@ Partial Public Class SfaturaEkle
         command2.Parameters.AddWithValue("?", OTVTUTAR.Text)
         command2.Parameters.AddWithValue("?", KISKTUTAR.Text)
         command2.Parameters.AddWithValue("?", Form.Text)
-        MsgBox("Fatura kaydedildi.")
         Try
             command2.ExecuteNonQuery()
         Finally
             baglan2.Close()
         End Try
+        MsgBox("Fatura kaydedildi.")
 
         Dim DURUM As String
         DURUM = ""

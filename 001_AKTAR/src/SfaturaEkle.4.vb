@@ -230,12 +230,12 @@ Partial Public Class SfaturaEkle
         MyCommand11.Parameters.AddWithValue("?", Me.OTVTUTAR.Text)
         MyCommand11.Parameters.AddWithValue("?", Me.KISKTUTAR.Text)
         MyCommand11.Parameters.AddWithValue("?", Me.Form.Text)
-        MsgBox("Fatura kaydedildi.")
         Try
             MyCommand11.ExecuteNonQuery()
         Finally
             Baglanti11.Close()
         End Try
+        MsgBox("Fatura kaydedildi.")
 
         Dim İADE1 As String = ""
         ' An empty string unless the return box is ticked. The value becomes İşlemTipi on every
