@@ -443,12 +443,12 @@ Partial Public Class SFisDegistir
         End If
 
         ' Static locals survive between PrintPage calls on this form. This carries the page number
-        ' from page one to page two, and across later print jobs. Every path that ends a job
+        ' from page to page, and across later print jobs. Every path that ends a job
         ' resets it to 1.
         Static sayfa As Integer = 1
 
-        ' The total of page one's amounts is kept here so page two can print it as the
-        ' carried-over figure.
+        ' The running total of the amounts printed so far is kept here so each further page can
+        ' print it as the carried-over figure.
         Static toplamTutar As Double = 0
 
         Dim dtop As String = ""
@@ -620,19 +620,19 @@ Partial Public Class SFisDegistir
             sayfa = 1
             e.HasMorePages = False
 
-        ElseIf sayfa = 2 Then
+        ElseIf sayfa >= 2 Then
 
             Dim deg1 As Integer
-            ' Page two prints rows 21 to 40, so no more than 40 lines are printed in all. Rows
-            ' from 41 onward are not drawn.
-            If satırsayısı >= 40 Then
-                deg1 = 40
+            ' Each further page prints the next 20 rows, so page two prints rows 21 to 40 and
+            ' later pages continue from there.
+            If satırsayısı >= sayfa * 20 Then
+                deg1 = sayfa * 20
             End If
-            If satırsayısı < 40 Then
+            If satırsayısı < sayfa * 20 Then
                 deg1 = satırsayısı
             End If
 
-            ' The carried total sits 20 units above the first line of page two.
+            ' The carried total sits 20 units above the first line of the page.
             e.Graphics.DrawString("Nakli Tutar", New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), px16, py16 - 20)
 
             dtop = CDbl(toplamTutar).ToString("N2")
@@ -640,7 +640,7 @@ Partial Public Class SFisDegistir
             e.Graphics.DrawString(dtop, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), px19, py19 - 20, format)
 
             ' YF restarts at 0, so row 21 prints at the same top position as row 1.
-            For d As Integer = 21 To deg1
+            For d As Integer = (sayfa - 1) * 20 + 1 To deg1
                 Dim x21 As String = ds2.Rows(d - 1).ItemArray(1).ToString
                 Dim x22 As String = ds2.Rows(d - 1).ItemArray(2).ToString
                 Dim x24 As String = ds2.Rows(d - 1).ItemArray(3).ToString
@@ -676,12 +676,23 @@ Partial Public Class SFisDegistir
 
                 End If
 
+                toplamTutar = toplamTutar + x27
+
                 ' Page two lines are 20 units apart, wider than the 15 used on page one.
                 YF = YF + 20
                 K = K + d
             Next
 
-            ' The page two totals are stacked at fixed 20-unit steps below py20. They ignore the
+            If satırsayısı > sayfa * 20 Then
+                e.Graphics.DrawString("Nakli Tutar", New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), px16, py16 + YF)
+                dtop = CDbl(toplamTutar).ToString("N2")
+                e.Graphics.DrawString(dtop, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), px19, py19 + YF, format)
+                sayfa = sayfa + 1
+                e.HasMorePages = True
+                Exit Sub
+            End If
+
+            ' The last page's totals are stacked at fixed 20-unit steps below py20. They ignore the
             ' separate positions and zero checks that page one uses for each total.
             e.Graphics.DrawString(BToplam.Text, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), px20, py20, format)
             e.Graphics.DrawString(Bİskonto.Text, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), px20, py20 + 20, format)
