@@ -5,7 +5,7 @@ Partial Public Class SFisEkle
 
     ''' <summary>
     ''' Handles one printed page per call. The Static page counter below selects page 1 (rows 1 to
-    ''' 20) or page 2 (rows 21 to 40), so an invoice prints at most 40 line items. Every drawing
+    ''' 20) or a later page (the next 20 rows each: page 2 rows 21 to 40, and so on). Every drawing
     ''' position comes from the layout row, in the Graphics default unit of hundredths of an inch.
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
@@ -444,7 +444,7 @@ Partial Public Class SFisEkle
                 End If
 
                 ' The running total adds the amounts after rounding to two decimals. It is the
-                ' figure carried to page 2.
+                ' figure carried to the next page.
                 toplam += CType(gray, Double)
                 ' Page 1 rows are 15 units apart. Page 2 rows are 20 units apart.
                 satırKayması = satırKayması + 15
@@ -523,15 +523,15 @@ Partial Public Class SFisEkle
         End If
 
 
-        ' Page 2 prints rows 21 to min(row count, 40), starting at the same layout positions as
-        ' page 1.
-        If satırsayısı = 2 Then
+        ' Each later page prints the next 20 rows (page 2 rows 21 to min(row count, 40), and so
+        ' on), starting at the same layout positions as page 1.
+        If satırsayısı >= 2 Then
 
             Dim ra As Integer
-            If RaporSatırSayısı >= 40 Then
-                ra = 40
+            If RaporSatırSayısı >= satırsayısı * 20 Then
+                ra = satırsayısı * 20
             End If
-            If RaporSatırSayısı < 40 Then
+            If RaporSatırSayısı < satırsayısı * 20 Then
                 ra = RaporSatırSayısı
             End If
 
@@ -542,7 +542,7 @@ Partial Public Class SFisEkle
 
             Dim satırKayması2 As Integer
             Dim sıraToplamı2 As Integer
-            For i As Integer = 21 To ra
+            For i As Integer = (satırsayısı - 1) * 20 + 1 To ra
 
                 Dim green As String = DT3.Rows(i - 1).ItemArray(1).ToString
                 Dim orange As String = DT3.Rows(i - 1).ItemArray(2).ToString
@@ -573,11 +573,20 @@ Partial Public Class SFisEkle
                 Else : e.Graphics.DrawString(ORANGE2, New Font(fontt, CType(fonts, Single), FontStyle.Regular), New SolidBrush(Color.Black), kx, ky + satırKayması2)
                 End If
 
+                toplam += CType(gray, Double)
                 satırKayması2 = satırKayması2 + 20
                 sıraToplamı2 = sıraToplamı2 + i
             Next
-            ' On page 2 the totals do not use their own layout positions. They stack in 20-unit
-            ' steps below (strx, stry); only KDV and withholding use the sox column, and the
+            If RaporSatırSayısı > satırsayısı * 20 Then
+                e.Graphics.DrawString("Nakli Tutar", New Font(fontt, CType(fonts, Single), FontStyle.Regular), New SolidBrush(Color.Black), c2x, c2y + satırKayması2)
+                unitvalue = CType(toplam, Double).ToString("N2")
+                e.Graphics.DrawString(unitvalue, New Font(fontt, CType(fonts, Single), FontStyle.Regular), New SolidBrush(Color.Black), brx, bry + satırKayması2, sagaYasla)
+                satırsayısı = satırsayısı + 1
+                e.HasMorePages = True
+                Exit Sub
+            End If
+            ' On the last page the totals do not use their own layout positions. They stack in
+            ' 20-unit steps below (strx, stry); only KDV and withholding use the sox column, and the
             ' invoice total uses stx.
             e.Graphics.DrawString(BToplam.Text, New Font(fontt, CType(fonts, Single), FontStyle.Regular), New SolidBrush(Color.Black), strx, stry, sagaYasla)
             e.Graphics.DrawString(Bİskonto.Text, New Font(fontt, CType(fonts, Single), FontStyle.Regular), New SolidBrush(Color.Black), strx, stry + 20, sagaYasla)
