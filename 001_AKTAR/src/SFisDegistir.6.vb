@@ -489,8 +489,8 @@ Partial Public Class SFisDegistir
             ' means the first page is due, 2 the second. It is set back to 1 whenever the job
             ' ends, so the next print starts again at page one.
             Static SatırNo3 As Integer = 1
-            ' Also Static, so the first page can add up its row prices here and the second page
-            ' can print them as the carried total ("Nakli Tutar").
+            ' Also Static, so each page can add up its row prices here and the next page can
+            ' print them as the carried total ("Nakli Tutar").
             Static printedGeneralTotal3 As Double = 0
 
             sonDeger7 = ""
@@ -663,26 +663,26 @@ Partial Public Class SFisDegistir
                     e.HasMorePages = False
                 Else
 
-                    If SatırNo3 = 2 Then
-                        If sonMiktar >= 40 Then
-                            Pages = 40
+                    If SatırNo3 >= 2 Then
+                        If sonMiktar >= SatırNo3 * 20 Then
+                            Pages = SatırNo3 * 20
                         End If
-                        If sonMiktar < 40 Then
+                        If sonMiktar < SatırNo3 * 20 Then
                             Pages = sonMiktar
                         End If
 
 
-                        ' On the second page the carried total prints 20 units above the first
+                        ' On each later page the carried total prints 20 units above the first
                         ' row.
                         e.Graphics.DrawString("Nakli Tutar", New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SStokX, SStokY - 20)
                         sonDeger7 = CDbl(printedGeneralTotal3).ToString("N2")
 
                         e.Graphics.DrawString(sonDeger7, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SFiyatX, SFiyatY - 20, sag)
 
-                        ' The second page continues at row 21 and stops at row 40 or the last row,
-                        ' whichever comes first. Example: with 35 rows, page one shows rows 1 to
-                        ' 20 and this page shows rows 21 to 35.
-                        For i As Integer = 21 To Pages
+                        ' Each later page shows the next 20 rows, up to the last row. Example: with
+                        ' 45 rows, page one shows rows 1 to 20, page two rows 21 to 40 and page
+                        ' three rows 41 to 45.
+                        For i As Integer = (SatırNo3 - 1) * 20 + 1 To Pages
                             Dim sonaciklama, başaçıklama, birim47, artiurunno, yenifiyat, miktar3, stok As String
                             başaçıklama = dsHesap.Rows(i - 1).ItemArray(1).ToString
                             stok = dsHesap.Rows(i - 1).ItemArray(2).ToString
@@ -718,12 +718,22 @@ Partial Public Class SFisDegistir
                                 e.Graphics.DrawString(sonaciklama, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SSonAçıklamaX, SSonAçıklamaY + SatırNo4)
                             End If
 
+                            printedGeneralTotal3 = printedGeneralTotal3 + yenifiyat
                             SatırNo4 = SatırNo4 + 20
                             printedPages4 = printedPages4 + i
 
                         Next i
 
-                        ' On the second page the totals stack at fixed 20-unit steps below the
+                        If sonMiktar > SatırNo3 * 20 Then
+                            e.Graphics.DrawString("Nakli Tutar", New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SStokX, SStokY + SatırNo4)
+                            sonDeger7 = CDbl(printedGeneralTotal3).ToString("N2")
+                            e.Graphics.DrawString(sonDeger7, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SFiyatX, SFiyatY + SatırNo4, sag)
+                            SatırNo3 = SatırNo3 + 1
+                            e.HasMorePages = True
+                            Exit Sub
+                        End If
+
+                        ' On the last page the totals stack at fixed 20-unit steps below the
                         ' Toplam position and print without the Y = 0 checks. Their labels sit 200
                         ' units to the left.
                         e.Graphics.DrawString(BToplam.Text, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SToplamX, SToplamY, sag)
