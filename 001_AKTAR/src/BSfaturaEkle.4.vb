@@ -293,13 +293,13 @@ Partial Public Class BSfaturaEkle
             If sayac = 2 And bvno < 20 Then
                 sayac = 1 : e.HasMorePages = False
             Else
-                If sayac = 2 Then
-                    sayac = 1
-                    ' Page two prints rows 21 through 40 at most.
-                    If bvno >= 40 Then yh = 40
-                    If bvno < 40 Then yh = bvno
-                    ' The carried total from page one is printed one 20-unit line above the first
-                    ' row position of page two.
+                If sayac >= 2 Then
+                    ' Each later page prints the next 20 rows: page two rows 21 through 40, page
+                    ' three rows 41 through 60, and so on.
+                    If bvno >= sayac * 20 Then yh = sayac * 20
+                    If bvno < sayac * 20 Then yh = bvno
+                    ' The carried total of the earlier pages is printed one 20-unit line above the
+                    ' first row position of the page.
                     e.Graphics.DrawString("Nakli Tutar", rsatirfont, rsatirfirca, urunaciklamax, urunaciklamay - 20)
                     bvy = genelt
                     bvms = bvy.ToString("N2")
@@ -307,7 +307,7 @@ Partial Public Class BSfaturaEkle
 
                     ' yatay is a local, so it starts at 0 on this call, and row 21 prints at the
                     ' layout's first-row position.
-                    For yh2 = 21 To yh
+                    For yh2 = (sayac - 1) * 20 + 1 To yh
 
                         bvstokkod = bvdt.Rows(yh2 - 1).ItemArray(1).ToString
                         bvstokadi = bvdt.Rows(yh2 - 1).ItemArray(2).ToString()
@@ -339,10 +339,19 @@ Partial Public Class BSfaturaEkle
                         If capay = 0 Then
                         Else : e.Graphics.DrawString(bvstok, rsatirfont, rsatirfirca, capax, capay + yatay)
                         End If
+                        genelt += d
                         yatay = yatay + 20
                         kayit = kayit + yh2
                     Next
-                    ' Page two uses fixed offsets from toplamy instead of the layout's kdvy and
+                    If bvno > sayac * 20 Then
+                        e.Graphics.DrawString("Nakli Tutar", rsatirfont, rsatirfirca, urunaciklamax, urunaciklamay + yatay)
+                        bvy = genelt
+                        bvms = bvy.ToString("N2")
+                        e.Graphics.DrawString(bvms, rsatirfont, rsatirfirca, tutarx, tutary + yatay, pStringdorme)
+                        sayac = sayac + 1 : e.HasMorePages = True
+                        Exit Sub
+                    End If
+                    ' The last page uses fixed offsets from toplamy instead of the layout's kdvy and
                     ' yekuny. Labels go 200 units left of toplamx, 20 units apart. The per-rate
                     ' KDV fields are not printed on this page.
                     e.Graphics.DrawString(BToplam.Text, rsatirfont, rsatirfirca, toplamx, toplamy, pStringdorme)
