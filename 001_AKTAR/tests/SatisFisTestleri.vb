@@ -232,6 +232,41 @@ Public Class SatisFisTestleri
     End Sub
 
     <Fact>
+    Public Sub Kirk_satirdan_uzun_satis_fisi_ucuncu_sayfada_biter()
+        Ortam.Calis(Sub()
+                        Dim f = YeniFis()
+                        Satir(f, "S01", "1")
+                        For n = 2 To 45
+                            Ortam.Sorgu("insert into SFISH (HBelgeNo, HStokKodu, HStokAdı, HKdvOranı, HBirim, HMiktar, HFiyat, HTutar, HKdvliTutar, HSatırNo) values (100001,'S02','DEFTER','08','ADET',1,40,40,43.2,?)", n)
+                        Next
+                        f.BÖdeme.Text = "CARİ HESABA"
+                        Dim sayfalar As New List(Of Integer)
+                        Dim say = Sub(doc As PrintDocument)
+                                      Dim pc As New PreviewPrintController()
+                                      doc.PrintController = pc
+                                      doc.Print()
+                                      sayfalar.Add(pc.GetPreviewPageInfo().Length)
+                                  End Sub
+                        Ortam.Diyalog = Sub(w)
+                                            If TypeOf w Is PrintPreviewDialog Then
+                                                say(CType(w, PrintPreviewDialog).Document)
+                                                w.Close()
+                                            Else
+                                                w.DialogResult = DialogResult.OK
+                                            End If
+                                        End Sub
+                        ' New receipt's YAZDIR - KAYDET, the change screen's preview, its custom design.
+                        Tikla(f.ÖNİZLEME)
+                        Olay(AKTAR.My.MyProject.Forms.SFisListe.dgsfislist, "OnCellDoubleClick", New DataGridViewCellEventArgs(0, 0))
+                        Dim d = AKTAR.My.MyProject.Forms.SFisDegistir
+                        Tikla(d.ÖNİZLEME)
+                        say(d.PrintDocument3)
+                        ' 20 lines a page: 45 lines take 3 pages.
+                        Assert.Equal({3, 3, 3}, sayfalar)
+                    End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Satis_fisi_yazdir_kaydet_odemesiz_reddedilir_ve_onizlemez()
         Ortam.Calis(Sub()
                         Dim f = YeniFis()
