@@ -676,8 +676,8 @@ Partial Public Class SfaturaEkle
                     Dim alan5 As String = dt333.Rows(xU3 - 1).ItemArray(5).ToString
                     ' A non-empty MiktarDetayı is the decimal count for quantity and must form a
                     ' valid "N" format. Example: "3" turns 12.5 into "12,500" under a
-                    ' comma-decimal culture.
-                    If MiktarDetayı.Text = "" Then
+                    ' comma-decimal culture. A zero quantity is left as read.
+                    If MiktarDetayı.Text = "" Or alan5 = "0" Then
                     Else
                         ara = CSng(alan5)
                         alan5 = ara.ToString("N" & MiktarDetayı.Text)
@@ -706,9 +706,8 @@ Partial Public Class SfaturaEkle
                     alan2 = Mid(alan2, 1, 40)
                     e.Graphics.DrawString(alan2, New Font(fonk, fonk2, FontStyle.Regular), New SolidBrush(Color.Black), xAlan2, yAlan2 + yiciklama)
 
-                    ' Only the exact text "0" hides quantity, price and amount together. Once
-                    ' MiktarDetayı formats the quantity, a zero becomes text such as "0,000" and
-                    ' no longer matches, so that row's values are drawn.
+                    ' Only the exact text "0" hides quantity, price and amount together. A zero
+                    ' quantity is left unformatted above, so it matches whatever MiktarDetayı is.
                     If alan5 = "0" Then
                     Else
                         e.Graphics.DrawString(alan5, New Font(fonk, fonk2, FontStyle.Regular), New SolidBrush(Color.Black), xAlan5, yAlan5 + yiciklama, Fm134)

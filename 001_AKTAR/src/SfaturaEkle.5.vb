@@ -516,9 +516,9 @@ Partial Public Class SfaturaEkle
                     Dim iskonto As String = SfaturaTabla1.Rows(i - 1).ItemArray(5).ToString()
 
                     ' MiktarDetayı holds the number of decimals for the discount column; empty
-                    ' leaves the text as read. Example: 2.5 with "3" becomes 2.500 in the current
-                    ' culture's separators.
-                    If MiktarDetayı.Text = "" Then
+                    ' leaves the text as read, and so does a zero. Example: 2.5 with "3" becomes
+                    ' 2.500 in the current culture's separators.
+                    If MiktarDetayı.Text = "" Or iskonto = "0" Then
                     Else
                         Dim singleValue0 As New Single
                         singleValue0 = iskonto
@@ -559,8 +559,8 @@ Partial Public Class SfaturaEkle
                     e.Graphics.DrawString(miktar, New Font(fontAdı, CType(boyut, Single), FontStyle.Regular), New SolidBrush(Color.Black), BPlasiyer_Y, BPlasiyer_X + satiryaz)
 
                     ' A discount text of exactly "0" hides the discount, unit price and amount for
-                    ' the line. After MiktarDetayı formatting, only zero decimals give "0". With
-                    ' "2", a zero reads as two decimals and the line prints in full.
+                    ' the line. A zero is left unformatted above, so this holds whatever
+                    ' MiktarDetayı is.
                     If iskonto = "0" Then
                     Else
                         e.Graphics.DrawString(iskonto, New Font(fontAdı, CType(boyut, Single), FontStyle.Regular), New SolidBrush(Color.Black), BSaat_Y, BSaat_X + satiryaz, string_yazdır)
