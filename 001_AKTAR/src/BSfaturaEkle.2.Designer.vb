@@ -1,4 +1,0 @@
-Partial Class BSfaturaEkle
-    Inherits System.Windows.Forms.Form
-
-End Class

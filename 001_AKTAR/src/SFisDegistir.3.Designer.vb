@@ -1,4 +1,0 @@
-Partial Class SFisDegistir
-    Inherits System.Windows.Forms.Form
-
-End Class

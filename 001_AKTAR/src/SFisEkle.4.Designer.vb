@@ -1,4 +1,0 @@
-Partial Class SFisEkle
-    Inherits System.Windows.Forms.Form
-
-End Class

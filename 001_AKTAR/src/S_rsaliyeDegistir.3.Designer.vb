@@ -1,4 +1,0 @@
-Partial Class SİrsaliyeDegistir
-    Inherits System.Windows.Forms.Form
-
-End Class

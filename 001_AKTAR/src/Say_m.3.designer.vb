@@ -1,4 +1,0 @@
-Partial Class Sayım
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class SfaturaEkle
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class afaturaEkle
-    Inherits System.Windows.Forms.Form
-
-End Class
