@@ -243,7 +243,7 @@ Partial Public Class Sayım
         FStokWİn.Show()
     End Sub
 
-    Private Sub AFATURA_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Sayım_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         'LİSANS TARİH KONTROL--------------------------------------------
         Dim LİSSYS As String
