@@ -61,7 +61,7 @@ Partial Public Class Sayım
         Dim donguDeger As Object = 18
         Dim basamakDegerleri() As Object = {"", "Bir", "İki", "Üç", "Dört", "Beş", "Altı", "Yedi", "Sekiz", "Dokuz"}
         Dim onlukDegerleri() As Object = {"", "On", "Yirmi", "Otuz", "Kırk", "Elli", "Altmış", "Yetmiş", "Seksen", "Doksan"}
-        Dim BūyūkHane() As Object = {"Katrilyon", "Trilyon", "Milyar", "Milyon", "Bin", ""}
+        Dim BüyükHane() As Object = {"Katrilyon", "Trilyon", "Milyar", "Milyon", "Bin", ""}
 
         Dim hane(3) As Integer
         Dim i, uzunluk As Integer
@@ -69,7 +69,7 @@ Partial Public Class Sayım
 
         uzunluk = Len(sayi)
         ' The number is padded to 18 digits so it reads as six groups of three. Each group i takes
-        ' the scale word BūyūkHane(i), from Katrilyon (i=0) down to none (i=5). Any non-digit
+        ' the scale word BüyükHane(i), from Katrilyon (i=0) down to none (i=5). Any non-digit
         ' character makes CInt throw.
         sayi = sayi.PadLeft(donguDeger, "0"c)
         For i = 0 To donguDeger / 3 - 1  'Binlik Dereceler
@@ -88,7 +88,7 @@ Partial Public Class Sayım
             yaz1 = yaz1 + onlukDegerleri(hane(2)) + basamakDegerleri(hane(3))
 
 
-            If yaz1 <> "" Then yaz1 = yaz1 + BūyūkHane(i)
+            If yaz1 <> "" Then yaz1 = yaz1 + BüyükHane(i)
             ' Turkish says "Bin", not "Bir Bin", for one thousand. Example: "1234" gives group 4
             ' "001" as "BirBin", reduced to "Bin", then group 5 "İkiYüzOtuzDört".
             If i > 1 And yaz1 = "BirBin" Then yaz1 = "Bin"
