@@ -440,7 +440,7 @@ Public Class AFisDegistir
     ''' Runs whenever BYekün changes, including when Load fills it. It reformats the text to N2 and
     ''' then splits that text into lira and kuruş digits by fixed positions. The positions assume
     ''' the current culture's N2 layout, with a one-character group separator and two decimals. For
-    ''' example, 1234.56 shown as "1.234,56" gives guncay "1" &amp; "234" = "1234" and blegeno "56".
+    ''' example, 1234.56 shown as "1.234,56" gives lira "1" &amp; "234" = "1234" and kurus "56".
     ''' A total of zero, a negative total or one of 100000 or more matches no branch, so both parts
     ''' stay "0".
     ''' </summary>
@@ -449,25 +449,25 @@ Public Class AFisDegistir
         BYekün.Text = CSng(BYekün.Text).ToString("N2")
         Dim toplam = BYekün.Text
 
-        Dim guncay, blegeno As String
+        Dim lira, kurus As String
 
-        guncay = "0" : If CDbl(toplam) = 0 Then guncay = "0"
-        If CDbl(toplam) < 10 And CDbl(toplam) > 0 Then guncay = Mid(toplam, 1, 1)
-        If CDbl(toplam) < 100 And CDbl(toplam) >= 10 Then guncay = Mid(toplam, 1, 2)
-        If CDbl(toplam) < 1000 And CDbl(toplam) >= 100 Then guncay = Mid(toplam, 1, 3)
-        If CDbl(toplam) < 10000 And CDbl(toplam) >= 1000 Then guncay = Mid(toplam, 1, 1) & Mid(toplam, 3, 3)
-        If CDbl(toplam) < 100000 And CDbl(toplam) >= 10000 Then guncay = Mid(toplam, 1, 2) & Mid(toplam, 4, 3)
+        lira = "0" : If CDbl(toplam) = 0 Then lira = "0"
+        If CDbl(toplam) < 10 And CDbl(toplam) > 0 Then lira = Mid(toplam, 1, 1)
+        If CDbl(toplam) < 100 And CDbl(toplam) >= 10 Then lira = Mid(toplam, 1, 2)
+        If CDbl(toplam) < 1000 And CDbl(toplam) >= 100 Then lira = Mid(toplam, 1, 3)
+        If CDbl(toplam) < 10000 And CDbl(toplam) >= 1000 Then lira = Mid(toplam, 1, 1) & Mid(toplam, 3, 3)
+        If CDbl(toplam) < 100000 And CDbl(toplam) >= 10000 Then lira = Mid(toplam, 1, 2) & Mid(toplam, 4, 3)
 
-        blegeno = "0" : If CDbl(toplam) = 0 Then blegeno = "0"
-        If CDbl(toplam) < 10 And CDbl(toplam) > 0 Then blegeno = Mid(toplam, 3, 2)
-        If CDbl(toplam) < 100 And CDbl(toplam) >= 10 Then blegeno = Mid(toplam, 4, 2)
-        If CDbl(toplam) < 1000 And CDbl(toplam) >= 100 Then blegeno = Mid(toplam, 5, 2)
-        If CDbl(toplam) < 10000 And CDbl(toplam) >= 1000 Then blegeno = Mid(toplam, 7, 2)
-        If CDbl(toplam) < 100000 And CDbl(toplam) >= 10000 Then blegeno = Mid(toplam, 8, 2)
+        kurus = "0" : If CDbl(toplam) = 0 Then kurus = "0"
+        If CDbl(toplam) < 10 And CDbl(toplam) > 0 Then kurus = Mid(toplam, 3, 2)
+        If CDbl(toplam) < 100 And CDbl(toplam) >= 10 Then kurus = Mid(toplam, 4, 2)
+        If CDbl(toplam) < 1000 And CDbl(toplam) >= 100 Then kurus = Mid(toplam, 5, 2)
+        If CDbl(toplam) < 10000 And CDbl(toplam) >= 1000 Then kurus = Mid(toplam, 7, 2)
+        If CDbl(toplam) < 100000 And CDbl(toplam) >= 10000 Then kurus = Mid(toplam, 8, 2)
 
         ' Each part goes through çevir, so both must be digits only. For example, 5,07 gives "Beş"
         ' + "TL " + "Yedi" + "Kr".
-        yyekün.Text = (çevir(guncay) + "TL " + çevir(blegeno) + "Kr")
+        yyekün.Text = (çevir(lira) + "TL " + çevir(kurus) + "Kr")
     End Sub
     Private Sub ZARF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ZARF.Click
         ' The preview opens only after the print dialog returns OK. The dialog works on the
