@@ -70,7 +70,7 @@ Partial Public Class AfaturaDegistir
             If tablek.Rows(0).ItemArray(0).ToString <> "" Then
                 kdv = CDbl(tablek.Rows(0).ItemArray(0).ToString) * CInt(oranlar(k)) / 100
             End If
-            kutular(k).Text = CDbl(kdv).ToString("N2")
+            kutular(k).Text = kdv.ToString("N2")
         Next
     End Sub
 

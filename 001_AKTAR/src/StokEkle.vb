@@ -615,7 +615,7 @@ Public Class StokEkle
         End If
         ' Integer.Parse throws when barkodboyut is not a whole number; the designer keeps that box
         ' hidden with the text "50".
-        Dim oImage As Image = GenCode128.Code128Rendering.MakeBarcodeImage(Barkodu.Text.ToString(), Integer.Parse(barkodboyut.Text.ToString()), False)
+        Dim oImage As Image = GenCode128.Code128Rendering.MakeBarcodeImage(Barkodu.Text, Integer.Parse(barkodboyut.Text), False)
         barkodgoster.Image = oImage
 
         ' PrintPage draws from pbImage2, so the image must be set here before any preview or
