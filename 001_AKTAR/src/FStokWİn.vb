@@ -32,7 +32,7 @@ Public Class FStokWİn
         Dim da As OleDbDataAdapter
         Dim dt As DataTable
         Dim StokKodu As String
-        Dim NewMiktar2 As Double
+        Dim yeniFiyat As Double
         ' Double-clicking the header gives RowIndex -1.
         If e.RowIndex < 0 Then Exit Sub
         StokKodu = dgstok(0, e.RowIndex).Value
@@ -84,8 +84,8 @@ Public Class FStokWİn
                 b = SfaturaEkle.HKdvOranı.Text
                 b = b / 100 + 1
                 SfaturaEkle.HFiyat.Text = a / b
-                NewMiktar2 = SfaturaEkle.HFiyat.Text
-                SfaturaEkle.HFiyat.Text = NewMiktar2.ToString("N4")
+                yeniFiyat = SfaturaEkle.HFiyat.Text
+                SfaturaEkle.HFiyat.Text = yeniFiyat.ToString("N4")
                 SfaturaEkle.HFiyat.SelectAll()
             End If
             ' The target form's quantity field gets focus only after this window closes.
@@ -166,14 +166,14 @@ Public Class FStokWİn
             afaturaEkle.Fiyat2.Text = dt.Rows(0).ItemArray(8).ToString
             afaturaEkle.Fiyat3.Text = dt.Rows(0).ItemArray(9).ToString
             afaturaEkle.Fiyat4.Text = dt.Rows(0).ItemArray(10).ToString
-            NewMiktar2 = afaturaEkle.Fiyat1.Text
-            afaturaEkle.Fiyat1.Text = NewMiktar2.ToString("N4")
-            NewMiktar2 = afaturaEkle.Fiyat2.Text
-            afaturaEkle.Fiyat2.Text = NewMiktar2.ToString("N4")
-            NewMiktar2 = afaturaEkle.Fiyat3.Text
-            afaturaEkle.Fiyat3.Text = NewMiktar2.ToString("N4")
-            NewMiktar2 = afaturaEkle.Fiyat4.Text
-            afaturaEkle.Fiyat4.Text = NewMiktar2.ToString("N4")
+            yeniFiyat = afaturaEkle.Fiyat1.Text
+            afaturaEkle.Fiyat1.Text = yeniFiyat.ToString("N4")
+            yeniFiyat = afaturaEkle.Fiyat2.Text
+            afaturaEkle.Fiyat2.Text = yeniFiyat.ToString("N4")
+            yeniFiyat = afaturaEkle.Fiyat3.Text
+            afaturaEkle.Fiyat3.Text = yeniFiyat.ToString("N4")
+            yeniFiyat = afaturaEkle.Fiyat4.Text
+            afaturaEkle.Fiyat4.Text = yeniFiyat.ToString("N4")
 
 
 
@@ -231,7 +231,7 @@ Public Class FStokWİn
         Dim da As OleDbDataAdapter
         Dim dt As DataTable
         Dim StokKodu As String
-        Dim NewMiktar2 As Double
+        Dim yeniFiyat As Double
 
 
         If e.KeyValue = 13 Then
@@ -266,8 +266,8 @@ Public Class FStokWİn
                     b = SfaturaEkle.HKdvOranı.Text
                     b = b / 100 + 1
                     SfaturaEkle.HFiyat.Text = a / b
-                    NewMiktar2 = SfaturaEkle.HFiyat.Text
-                    SfaturaEkle.HFiyat.Text = NewMiktar2.ToString("N4")
+                    yeniFiyat = SfaturaEkle.HFiyat.Text
+                    SfaturaEkle.HFiyat.Text = yeniFiyat.ToString("N4")
                     SfaturaEkle.HFiyat.SelectAll()
                 End If
                 Me.Close()
@@ -291,7 +291,7 @@ Public Class FStokWİn
         Dim da As OleDbDataAdapter
         Dim dt As DataTable
         Dim StokKodu As String
-        Dim NewMiktar2 As Double
+        Dim yeniFiyat As Double
         If e.KeyValue = 13 Then
             If dgstok.CurrentRow Is Nothing Then Exit Sub
             StokKodu = SeçilenEnter.Text
@@ -323,8 +323,8 @@ Public Class FStokWİn
                     b = SfaturaEkle.HKdvOranı.Text
                     b = b / 100 + 1
                     SfaturaEkle.HFiyat.Text = a / b
-                    NewMiktar2 = SfaturaEkle.HFiyat.Text
-                    SfaturaEkle.HFiyat.Text = NewMiktar2.ToString("N4")
+                    yeniFiyat = SfaturaEkle.HFiyat.Text
+                    SfaturaEkle.HFiyat.Text = yeniFiyat.ToString("N4")
                     SfaturaEkle.HFiyat.SelectAll()
                 End If
 
@@ -422,7 +422,7 @@ Public Class FStokWİn
         Dim daids As OleDbDataAdapter
         Dim dt As DataTable
         Dim dt1 As DataTable
-        Dim mstokkodu As Double
+        Dim stokSayisi As Double
         baglan = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
         ' Max on a text column compares as text, so it picks the largest code in string order.
         daids = New OleDbDataAdapter("select max (stokkodu) from STOK ", baglan)
@@ -436,9 +436,9 @@ Public Class FStokWİn
         baglan.Close()
 
         ' The row count is used only to detect an empty STOK table.
-        mstokkodu = dt1.Rows.Count
+        stokSayisi = dt1.Rows.Count
 
-        If mstokkodu = 0 Then
+        If stokSayisi = 0 Then
             StokEkle.İşlem.Text = "SFatura"
             StokEkle.StokKodu.Text = "S0001"
             StokEkle.Stokİsmi.Text = ""
