@@ -110,33 +110,33 @@ Partial Public Class AfaturaDegistir
     Dim GIDAX As Integer = dt.Rows(0).ItemArray(93)
 
 
-    Dim Şxlfont As String = "Tahoma"
-    Dim Şxlsize As Integer = CInt("10")
+    Dim fontAdı As String = "Tahoma"
+    Dim boyut As Integer = CInt("10")
     ' A Y value of 0 in the layout turns a field off, and the field is then not drawn at all. This
     ' rule is used for every optional field below.
     If MLY = 0 Then
 
     Else
 
-      e.Graphics.DrawString(BCariKodu.Text, New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), MLX, MLY)
+      e.Graphics.DrawString(BCariKodu.Text, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), MLX, MLY)
     End If
 
 
     ' The header fields come before the page logic, so they are drawn on every page of the
     ' invoice.
-    e.Graphics.DrawString(BÜnvan1.Text, New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), ÜST1X, ÜST1Y)
-    e.Graphics.DrawString(Bünvan2.Text, New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), ÜST2X, ÜST2Y)
+    e.Graphics.DrawString(BÜnvan1.Text, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), ÜST1X, ÜST1Y)
+    e.Graphics.DrawString(Bünvan2.Text, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), ÜST2X, ÜST2Y)
 
-    e.Graphics.DrawString(BAdres1.Text, New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), ADRES1X, ADRES1Y)
-    e.Graphics.DrawString(BAdres2.Text, New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), ADRES2X, ADRES2Y)
-    e.Graphics.DrawString(Bİlçe.Text, New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), ILCEX, ILCEY)
-    e.Graphics.DrawString(Bİl.Text, New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), ILX, ILY)
+    e.Graphics.DrawString(BAdres1.Text, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), ADRES1X, ADRES1Y)
+    e.Graphics.DrawString(BAdres2.Text, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), ADRES2X, ADRES2Y)
+    e.Graphics.DrawString(Bİlçe.Text, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), ILCEX, ILCEY)
+    e.Graphics.DrawString(Bİl.Text, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), ILX, ILY)
 
     If VERGIDY = 0 Then
 
     Else
 
-      e.Graphics.DrawString(BVergiDairesi.Text, New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), VERGIDX, VERGIDY)
+      e.Graphics.DrawString(BVergiDairesi.Text, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), VERGIDX, VERGIDY)
     End If
 
 
@@ -144,94 +144,94 @@ Partial Public Class AfaturaDegistir
 
     Else
 
-      e.Graphics.DrawString(BVergiNumarası.Text, New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), VERGINX, VERGINY)
+      e.Graphics.DrawString(BVergiNumarası.Text, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), VERGINX, VERGINY)
     End If
     If BELGENOY = 0 Then
 
     Else
-      e.Graphics.DrawString(BBelgeNo.Text, New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), BELGENOX, BELGENOY)
+      e.Graphics.DrawString(BBelgeNo.Text, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), BELGENOX, BELGENOY)
     End If
 
-    e.Graphics.DrawString(BGün.Text, New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), SAATX, SAATY)
-    e.Graphics.DrawString(BAy.Text, New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), GÜNX, GÜNY)
-    e.Graphics.DrawString("2013", New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), AYX, AYY)
+    e.Graphics.DrawString(BGün.Text, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), SAATX, SAATY)
+    e.Graphics.DrawString(BAy.Text, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), GÜNX, GÜNY)
+    e.Graphics.DrawString("2013", New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), AYX, AYY)
 
     If TARIHY = 0 Then
 
     Else
-      e.Graphics.DrawString("Tarih", New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), TARIHX, TARIHY)
+      e.Graphics.DrawString("Tarih", New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), TARIHX, TARIHY)
     End If
     If KDV18Y = 0 Then
 
     Else
-      e.Graphics.DrawString(BGün.Text, New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), KDV18X, KDV18Y)
+      e.Graphics.DrawString(BGün.Text, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), KDV18X, KDV18Y)
     End If
 
     If TEVKIFAT510Y = 0 Then
 
     Else
-      e.Graphics.DrawString(BAy.Text, New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), TEVKIFAT510X, TEVKIFAT510Y)
+      e.Graphics.DrawString(BAy.Text, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), TEVKIFAT510X, TEVKIFAT510Y)
     End If
 
     If YEKÜNY = 0 Then
 
     Else
-      e.Graphics.DrawString("2013", New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), YEKÜNX, YEKÜNY)
+      e.Graphics.DrawString("2013", New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), YEKÜNX, YEKÜNY)
     End If
 
     If yYEKÜNY = 0 Then
 
     Else
-      e.Graphics.DrawString(BSaat.Text, New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), yYEKÜNX, yYEKÜNY)
+      e.Graphics.DrawString(BSaat.Text, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), yYEKÜNX, yYEKÜNY)
     End If
 
     If İSKONTOY = 0 Then
 
     Else
-      e.Graphics.DrawString(BAçıklama1.Text, New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), İSKONTOX, İSKONTOY)
+      e.Graphics.DrawString(BAçıklama1.Text, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), İSKONTOX, İSKONTOY)
     End If
 
     If DN1Y = 0 Then
 
     Else
 
-      e.Graphics.DrawString(BAçıklama2.Text, New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), DN1X, DN1Y)
+      e.Graphics.DrawString(BAçıklama2.Text, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), DN1X, DN1Y)
     End If
 
     If DN2Y = 0 Then
 
     Else
-      e.Graphics.DrawString(DN1, New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), DN2X, DN2Y)
+      e.Graphics.DrawString(DN1, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), DN2X, DN2Y)
     End If
     If DN3Y = 0 Then
 
     Else
 
-      e.Graphics.DrawString(DN2, New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), DN3X, DN3Y)
+      e.Graphics.DrawString(DN2, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), DN3X, DN3Y)
     End If
     If DN4Y = 0 Then
 
     Else
-      e.Graphics.DrawString(DN3, New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), DN4X, DN4Y)
+      e.Graphics.DrawString(DN3, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), DN4X, DN4Y)
     End If
 
     If DMIKTAR12Y = 0 Then
 
     Else
-      e.Graphics.DrawString(BARKODY, New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), DMIKTAR12X, DMIKTAR12Y)
+      e.Graphics.DrawString(BARKODY, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), DMIKTAR12X, DMIKTAR12Y)
     End If
 
     If DMIKTAR22Y = 0 Then
 
     Else
-      e.Graphics.DrawString(BARKODX, New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), DMIKTAR22X, DMIKTAR22Y)
+      e.Graphics.DrawString(BARKODX, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), DMIKTAR22X, DMIKTAR22Y)
     End If
 
     If DTUTAR12Y = 0 Then
 
     Else
 
-      e.Graphics.DrawString(KISIT11, New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), DTUTAR12X, DTUTAR12Y)
+      e.Graphics.DrawString(KISIT11, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), DTUTAR12X, DTUTAR12Y)
     End If
 
 
@@ -309,28 +309,28 @@ Partial Public Class AfaturaDegistir
 
           Else
 
-            e.Graphics.DrawString(bkodu, New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), ACIKLAMA1X, ACIKLAMA1Y + namaz)
+            e.Graphics.DrawString(bkodu, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), ACIKLAMA1X, ACIKLAMA1Y + namaz)
           End If
-          e.Graphics.DrawString(bcinsi, New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), ACIKLAMA2X, ACIKLAMA2Y + namaz)
+          e.Graphics.DrawString(bcinsi, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), ACIKLAMA2X, ACIKLAMA2Y + namaz)
 
 
-          e.Graphics.DrawString(bstoplam, New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), ACIKLAMA3X, ACIKLAMA3Y + namaz, drawFormat)
+          e.Graphics.DrawString(bstoplam, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), ACIKLAMA3X, ACIKLAMA3Y + namaz, drawFormat)
 
-          e.Graphics.DrawString(kadet, New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), ACIKLAMA4X, ACIKLAMA4Y + namaz, drawFormat)
+          e.Graphics.DrawString(kadet, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), ACIKLAMA4X, ACIKLAMA4Y + namaz, drawFormat)
 
 
-          e.Graphics.DrawString(kadet8, New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), ACIKLAMA5X, ACIKLAMA5Y + namaz, drawFormat)
+          e.Graphics.DrawString(kadet8, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), ACIKLAMA5X, ACIKLAMA5Y + namaz, drawFormat)
           If DMIKTAR11Y = 0 Then
 
           Else
 
-            e.Graphics.DrawString(bfiyat, New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), DMIKTAR11X, DMIKTAR11Y + namaz)
+            e.Graphics.DrawString(bfiyat, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), DMIKTAR11X, DMIKTAR11Y + namaz)
           End If
           If DMIKTAR21Y = 0 Then
 
           Else
 
-            e.Graphics.DrawString(bnevi, New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), DMIKTAR21X, DMIKTAR21Y + namaz)
+            e.Graphics.DrawString(bnevi, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), DMIKTAR21X, DMIKTAR21Y + namaz)
           End If
 
 
@@ -352,26 +352,26 @@ Partial Public Class AfaturaDegistir
         If satirsayisi < 20 Then
 
 
-          e.Graphics.DrawString(BToplam.Text, New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), TOPLAMX, TOPLAMY, drawFormat)
+          e.Graphics.DrawString(BToplam.Text, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), TOPLAMX, TOPLAMY, drawFormat)
 
           If VERGITUTARY = 0 Then
 
           Else
 
-            e.Graphics.DrawString(Bİskonto.Text, New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), VERGITUTARX, VERGITUTARY, drawFormat)
+            e.Graphics.DrawString(Bİskonto.Text, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), VERGITUTARX, VERGITUTARY, drawFormat)
           End If
 
           If BTOPLAMY = 0 Then
 
           Else
 
-            e.Graphics.DrawString(BNetToplam.Text, New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), BTOPLAMX, BTOPLAMY, drawFormat)
+            e.Graphics.DrawString(BNetToplam.Text, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), BTOPLAMX, BTOPLAMY, drawFormat)
           End If
           If NETTOPLAMY = 0 Then
 
           Else
 
-            e.Graphics.DrawString(BKDV.Text, New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), NETTOPLAMX, NETTOPLAMY, drawFormat)
+            e.Graphics.DrawString(BKDV.Text, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), NETTOPLAMX, NETTOPLAMY, drawFormat)
           End If
 
 
@@ -379,40 +379,40 @@ Partial Public Class AfaturaDegistir
 
           Else
 
-            e.Graphics.DrawString(BKdv1.Text, New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), TAKVİYEX, TAKVİYEY, drawFormat)
+            e.Graphics.DrawString(BKdv1.Text, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), TAKVİYEX, TAKVİYEY, drawFormat)
           End If
           If KILMETETİRY = 0 Then
 
           Else
 
-            e.Graphics.DrawString(BKdv8.Text, New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), KILMETETİRX, KILMETETİRY, drawFormat)
+            e.Graphics.DrawString(BKdv8.Text, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), KILMETETİRX, KILMETETİRY, drawFormat)
           End If
           If GIDAY = 0 Then
 
           Else
 
-            e.Graphics.DrawString(BKdv18.Text, New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), GIDAX, GIDAY, drawFormat)
+            e.Graphics.DrawString(BKdv18.Text, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), GIDAX, GIDAY, drawFormat)
           End If
 
           If BDY = 0 Then
 
           Else
 
-            e.Graphics.DrawString(BTevkifat.Text, New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), BDX, BDY, drawFormat)
+            e.Graphics.DrawString(BTevkifat.Text, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), BDX, BDY, drawFormat)
           End If
 
-          e.Graphics.DrawString(BYekün.Text, New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), KDV1X, KDV1Y, drawFormat)
+          e.Graphics.DrawString(BYekün.Text, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), KDV1X, KDV1Y, drawFormat)
 
 
-          e.Graphics.DrawString(yyekün.Text, New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), KDV8X, KDV8Y)
+          e.Graphics.DrawString(yyekün.Text, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), KDV8X, KDV8Y)
         Else
 
           ' After the loop, namaz equals 20 times the row count, so with 20 rows this line lands
           ' at base Y + 400, one row below the last item.
-          e.Graphics.DrawString("Nakli Tutar", New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), ACIKLAMA2X, ACIKLAMA2Y + namaz)
+          e.Graphics.DrawString("Nakli Tutar", New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), ACIKLAMA2X, ACIKLAMA2Y + namaz)
           tutar = CSng(toplamm)
           knevi = tutar.ToString("N2")
-          e.Graphics.DrawString(knevi, New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), ACIKLAMA5X, ACIKLAMA5Y + namaz, drawFormat)
+          e.Graphics.DrawString(knevi, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), ACIKLAMA5X, ACIKLAMA5Y + namaz, drawFormat)
 
         End If
 
@@ -445,11 +445,11 @@ Partial Public Class AfaturaDegistir
 
             ' On page two the carried total sits one row above the first item row, at base Y - 20.
             ' namaz2 starts at 0, so row 21 prints at the base Y.
-            e.Graphics.DrawString("Nakli Tutar", New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), ACIKLAMA2X, ACIKLAMA2Y - 20)
+            e.Graphics.DrawString("Nakli Tutar", New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), ACIKLAMA2X, ACIKLAMA2Y - 20)
 
             tutar = CSng(toplamm)
             knevi = tutar.ToString("N2")
-            e.Graphics.DrawString(knevi, New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), ACIKLAMA5X, ACIKLAMA5Y - 20, drawFormat)
+            e.Graphics.DrawString(knevi, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), ACIKLAMA5X, ACIKLAMA5Y - 20, drawFormat)
 
             ' Rows are 1-based here and 0-based in dt1, hence the i - 1 when reading each row.
             For i = 21 To haneler
@@ -473,22 +473,22 @@ Partial Public Class AfaturaDegistir
               Else
 
 
-                e.Graphics.DrawString(bkodu, New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), ACIKLAMA1X, ACIKLAMA1Y + namaz2)
+                e.Graphics.DrawString(bkodu, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), ACIKLAMA1X, ACIKLAMA1Y + namaz2)
               End If
-              e.Graphics.DrawString(bcinsi, New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), ACIKLAMA2X, ACIKLAMA2Y + namaz2)
+              e.Graphics.DrawString(bcinsi, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), ACIKLAMA2X, ACIKLAMA2Y + namaz2)
 
 
-              e.Graphics.DrawString(bstoplam, New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), ACIKLAMA3X, ACIKLAMA3Y + namaz2, drawFormat)
+              e.Graphics.DrawString(bstoplam, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), ACIKLAMA3X, ACIKLAMA3Y + namaz2, drawFormat)
 
-              e.Graphics.DrawString(kadet, New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), ACIKLAMA4X, ACIKLAMA4Y + namaz2, drawFormat)
+              e.Graphics.DrawString(kadet, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), ACIKLAMA4X, ACIKLAMA4Y + namaz2, drawFormat)
 
 
-              e.Graphics.DrawString(kadet8, New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), ACIKLAMA5X, ACIKLAMA5Y + namaz2, drawFormat)
+              e.Graphics.DrawString(kadet8, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), ACIKLAMA5X, ACIKLAMA5Y + namaz2, drawFormat)
               If DMIKTAR11Y = 0 Then
 
               Else
 
-                e.Graphics.DrawString(bfiyat, New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), DMIKTAR11X, DMIKTAR11Y + namaz2)
+                e.Graphics.DrawString(bfiyat, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), DMIKTAR11X, DMIKTAR11Y + namaz2)
 
               End If
 
@@ -496,7 +496,7 @@ Partial Public Class AfaturaDegistir
 
               Else
 
-                e.Graphics.DrawString(bnevi, New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), DMIKTAR21X, DMIKTAR21Y + namaz2)
+                e.Graphics.DrawString(bnevi, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), DMIKTAR21X, DMIKTAR21Y + namaz2)
               End If
 
               namaz2 = namaz2 + 20
@@ -508,36 +508,36 @@ Partial Public Class AfaturaDegistir
             ' Page two stacks the totals every 20 units below TOPLAMY rather than using each
             ' field's own layout position. For example, İskonto goes at TOPLAMY + 20 and Yekün at
             ' TOPLAMY + 100.
-            e.Graphics.DrawString(BToplam.Text, New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), TOPLAMX, TOPLAMY, drawFormat)
+            e.Graphics.DrawString(BToplam.Text, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), TOPLAMX, TOPLAMY, drawFormat)
 
-            e.Graphics.DrawString(Bİskonto.Text, New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), TOPLAMX, TOPLAMY + 20, drawFormat)
-
-
-            e.Graphics.DrawString(BNetToplam.Text, New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), TOPLAMX, TOPLAMY + 40, drawFormat)
+            e.Graphics.DrawString(Bİskonto.Text, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), TOPLAMX, TOPLAMY + 20, drawFormat)
 
 
-            e.Graphics.DrawString(BKDV.Text, New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), NETTOPLAMX, TOPLAMY + 60, drawFormat)
+            e.Graphics.DrawString(BNetToplam.Text, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), TOPLAMX, TOPLAMY + 40, drawFormat)
 
-            e.Graphics.DrawString(BTevkifat.Text, New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), NETTOPLAMX, TOPLAMY + 80, drawFormat)
 
-            e.Graphics.DrawString(BYekün.Text, New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), KDV1X, TOPLAMY + 100, drawFormat)
+            e.Graphics.DrawString(BKDV.Text, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), NETTOPLAMX, TOPLAMY + 60, drawFormat)
 
-            e.Graphics.DrawString(yyekün.Text, New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), KDV8X, KDV8Y)
+            e.Graphics.DrawString(BTevkifat.Text, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), NETTOPLAMX, TOPLAMY + 80, drawFormat)
+
+            e.Graphics.DrawString(BYekün.Text, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), KDV1X, TOPLAMY + 100, drawFormat)
+
+            e.Graphics.DrawString(yyekün.Text, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), KDV8X, KDV8Y)
 
 
             ' The captions are drawn 200 units left of the right-aligned amounts, on the same
             ' rows.
-            e.Graphics.DrawString("Toplam", New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), TOPLAMX - 200, TOPLAMY)
+            e.Graphics.DrawString("Toplam", New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), TOPLAMX - 200, TOPLAMY)
 
-            e.Graphics.DrawString("İskonto", New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), TOPLAMX - 200, TOPLAMY + 20)
+            e.Graphics.DrawString("İskonto", New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), TOPLAMX - 200, TOPLAMY + 20)
 
-            e.Graphics.DrawString("NetToplam", New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), TOPLAMX - 200, TOPLAMY + 40)
+            e.Graphics.DrawString("NetToplam", New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), TOPLAMX - 200, TOPLAMY + 40)
 
-            e.Graphics.DrawString("Kdv % 18", New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), TOPLAMX - 200, TOPLAMY + 60)
+            e.Graphics.DrawString("Kdv % 18", New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), TOPLAMX - 200, TOPLAMY + 60)
 
-            e.Graphics.DrawString("Tevkifat 5/10", New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), TOPLAMX - 200, TOPLAMY + 80)
+            e.Graphics.DrawString("Tevkifat 5/10", New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), TOPLAMX - 200, TOPLAMY + 80)
 
-            e.Graphics.DrawString("Yekün", New Font(Şxlfont, Şxlsize, FontStyle.Regular), New SolidBrush(Color.Black), TOPLAMX - 200, TOPLAMY + 100)
+            e.Graphics.DrawString("Yekün", New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), TOPLAMX - 200, TOPLAMY + 100)
 
             ' Reset after the last page so the next print starts again on page one.
             sayfasayisi = 1
