@@ -248,13 +248,13 @@ Partial Public Class BSfaturaEkle
     '***********************
     Private Sub BCariKodu_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BCariKodu.KeyDown
 
-        ' 114 is F3, which opens the stock window without blocking this form.
-        If e.KeyValue = 114 Then
+        ' F3 opens the stock window without blocking this form.
+        If e.KeyValue = Keys.F3 Then
             'f3 BASARAK STOKTAN ÇEKMELER GETİRİLECEK
             FStokFisWin.Show()
 
         End If
-        If e.KeyValue = 112 Then
+        If e.KeyValue = Keys.F1 Then
             ' İşlem is set before ShowDialog so the value is already in place when the customer
             ' picker opens modally.
             FCariWin.İşlem.Text = "SFATURA"
@@ -262,9 +262,9 @@ Partial Public Class BSfaturaEkle
         End If
 
 
-        ' 13 is Enter, which looks the typed code up in CARI by exact match and uses the first row
+        ' Enter looks the typed code up in CARI by exact match and uses the first row
         ' found.
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
 
             Dim barkodcaribaglan26 As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
             Dim barkodstokCariGetir26 As New OleDbDataAdapter("select * from CARI where CariKOdu=? ", barkodcaribaglan26)

@@ -162,7 +162,7 @@ Partial Public Class BSfaturaEkle
 
     End Sub
     Private Sub BBelgeNo_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BBelgeNo.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             ' Only empty text and texts of up to three spaces are caught here.
             If BBelgeNo.Text = "" Or BBelgeNo.Text = " " Or BBelgeNo.Text = "  " Or BBelgeNo.Text = "   " Then MsgBox("Belge numarası boş olamaz.") : BBelgeNo.Select() : Exit Sub
             Dim sql As OleDbConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
@@ -262,10 +262,10 @@ Partial Public Class BSfaturaEkle
 
     Private Sub HFiyat_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles HFiyat.KeyDown
         ' Enter moves on to the amount field.
-        If e.KeyValue = 13 Then HTutar.Select()
-        ' KeyValue 68 is the D key. It turns a tax-inclusive price into a net price by dividing by
+        If e.KeyValue = Keys.Enter Then HTutar.Select()
+        ' The D key turns a tax-inclusive price into a net price by dividing by
         ' (1 + rate/100). For example, 118 at rate 18 gives 100,00.
-        If e.KeyValue = 68 Then 'KDV düşürme 24/08/2012
+        If e.KeyValue = Keys.D Then 'KDV düşürme 24/08/2012
             Dim Fiyat1, Kdv As Double
             If HKdvOranı.Text = "" Then Exit Sub
             Fiyat1 = CDbl(HFiyat.Text)

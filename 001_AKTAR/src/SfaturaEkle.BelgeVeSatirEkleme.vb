@@ -421,8 +421,7 @@ Partial Public Class SfaturaEkle
     End Sub
 
     Private Sub BBelgeNo_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BBelgeNo.KeyDown
-        ' Key value 13 is Enter.
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
 
 
             ' Only an empty value and values of one to three spaces are rejected here.
@@ -579,10 +578,10 @@ Partial Public Class SfaturaEkle
     End Sub
 
     Private Sub HFiyat_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles HFiyat.KeyDown
-        If e.KeyValue = 13 Then HTutar.Select()
-        ' Key value 68 is the D key. It turns a VAT-inclusive price into a net price. Example: 118
+        If e.KeyValue = Keys.Enter Then HTutar.Select()
+        ' The D key turns a VAT-inclusive price into a net price. Example: 118
         ' at rate 18 gives 118 / 1.18 = 100.0000.
-        If e.KeyValue = 68 Then
+        If e.KeyValue = Keys.D Then
             Dim fyt As Double
             Dim kdv As Double
 
@@ -641,7 +640,7 @@ Partial Public Class SfaturaEkle
     End Sub
 
     Private Sub HMiktar_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles HMiktar.KeyDown
-        If e.KeyValue = 13 Then HFiyat.Select()
+        If e.KeyValue = Keys.Enter Then HFiyat.Select()
     End Sub
 
     Private Sub HMiktar_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles HMiktar.KeyPress

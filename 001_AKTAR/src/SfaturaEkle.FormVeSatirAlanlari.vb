@@ -195,8 +195,8 @@ Partial Public Class SfaturaEkle
     End Sub
 
     Private Sub HStokAdı_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles HStokAdı.KeyDown
-        ' Key code 13 is Enter, which moves focus to the VAT rate field.
-        If e.KeyValue = 13 Then
+        ' Enter moves focus to the VAT rate field.
+        If e.KeyValue = Keys.Enter Then
             HKdvOranı.Select()
         End If
     End Sub
@@ -211,7 +211,7 @@ Partial Public Class SfaturaEkle
 
     Private Sub HBirim_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles HBirim.KeyDown
         ' Enter moves focus on to the quantity field.
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             HMiktar.Select()
         End If
     End Sub

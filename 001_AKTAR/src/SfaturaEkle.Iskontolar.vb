@@ -169,8 +169,8 @@ Partial Public Class SfaturaEkle
         IT.SelectAll()
     End Sub
     Private Sub I_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles I.KeyDown
-        ' KeyValue 13 is Enter. It moves focus to the discount amount field.
-        If e.KeyValue = 13 Then
+        ' Enter moves focus to the discount amount field.
+        If e.KeyValue = Keys.Enter Then
             IT.Select()
         End If
     End Sub
@@ -186,7 +186,7 @@ Partial Public Class SfaturaEkle
         I.SelectAll()
     End Sub
     Private Sub BAçıklama1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BAçıklama1.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             BAçıklama2.Select()
         End If
     End Sub
@@ -389,7 +389,7 @@ Partial Public Class SfaturaEkle
 
     End Sub
     Private Sub Hİsk1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Hİsk1.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             Hİsk2.Select()
         End If
     End Sub
@@ -486,7 +486,7 @@ Partial Public Class SfaturaEkle
 
     End Sub
     Private Sub Hİsk2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Hİsk2.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             Hİsk3.Select()
         End If
     End Sub
@@ -566,7 +566,7 @@ Partial Public Class SfaturaEkle
 
     End Sub
     Private Sub Hİsk3_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Hİsk3.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             ' Enter on the last discount field moves to the discount total, and Enter there moves
             ' on to EKLE.
             HİskTutar.Select()
@@ -645,7 +645,7 @@ Partial Public Class SfaturaEkle
 
     End Sub
     Private Sub HİskTutar_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles HİskTutar.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             EKLE.Select()
         End If
     End Sub

@@ -9,10 +9,10 @@ Partial Public Class SfaturaEkle
     Inherits System.Windows.Forms.Form
 
     Private Sub BCariKodu_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BCariKodu.KeyDown
-        ' Key value 114 is F3 and 112 is F1. 13 (Enter) looks the typed code up in CARI.
-        If e.KeyValue = 114 Then FStokFisWin.Show()
+        ' Enter looks the typed code up in CARI.
+        If e.KeyValue = Keys.F3 Then FStokFisWin.Show()
 
-        If e.KeyValue = 112 Then
+        If e.KeyValue = Keys.F1 Then
             ' Set before ShowDialog so the value is already in place while the modal customer
             ' window runs.
             FCariWin.İşlem.Text = "SFATURA"
@@ -20,7 +20,7 @@ Partial Public Class SfaturaEkle
             FCariWin.ShowDialog()
         End If
 
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
 
             Dim Baglanti As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
 

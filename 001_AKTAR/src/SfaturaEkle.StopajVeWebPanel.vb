@@ -4,7 +4,7 @@ Partial Public Class SfaturaEkle
     Inherits System.Windows.Forms.Form
 
     Private Sub BStopaj_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BStopaj.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             BYekün.Select()
         End If
     End Sub
