@@ -14,7 +14,7 @@ Public Class EFaturaYönetimi
         Tarih11.Text = "01.01." + Giris.e5.Text
         Tarih22.Text = "31.12." + Giris.e5.Text
         ' Like the export, this path is built from the application folder.
-        Dim baglan As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & My.Application.Info.DirectoryPath.ToString & "\DATA.mdb")
+        Dim baglan As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & My.Application.Info.DirectoryPath & "\DATA.mdb")
         ' The LEFT JOINs give one row per invoice line. An invoice with no lines still shows, with
         ' empty line columns, and an unknown customer code leaves the customer columns empty. The
         ' query must stay identical to the export query so the grid matches the file.
@@ -44,14 +44,14 @@ Public Class EFaturaYönetimi
         Try
         wbook = app.Workbooks.Add
         wsheet = wbook.Worksheets(1)
-        ConnStr = My.Application.Info.DirectoryPath.ToString & "\data.mdb"
+        ConnStr = My.Application.Info.DirectoryPath & "\data.mdb"
         xlQryTbl = wsheet.QueryTables.Add("OLEDB;" & _
         "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & _
         ConnStr & ";", wsheet.Range("A1"), "SELECT SFATURAB.BBelgeNo AS [FATURA NO], SFATURAB.BCariKodu AS [CARI KODU], CARI.VergiNumarası AS [VKN/TCKNO], SFATURAB.BÜnvan AS ÜNVAN, CARI.VergiDairesi AS [VERGİ DAİRESİ], CARI.Adres1 AS ADRES, 'EARSIVFATURA' AS [FATURA SENARYOSU], 'SATIS' AS [FATURA TİPİ], SFATURAB.BTarih AS [FATURA TARİHİ], '00:00:00' AS [FATURA SAATİ], 'TRY' AS [PARA BİRİMİ], '' AS KUR, '' AS [İRSALİYE NUMARASI], '' AS [İRSALİYE TARIHI], '' AS [SİPARIS NUMARASI], '' AS [SİPARIS TARIHI], SFATURAH.HStokKodu AS [STOK KODU], SFATURAH.HStokAdı AS [MAL/HIZMET], SFATURAH.HMiktar AS MİKTAR, 'C62' AS [BİRİM KODU], SFATURAH.HFiyat AS [BİRİM FIYAT], SFATURAH.Hİsk1 AS [İSKONTO ORANI], SFATURAH.HKdvOranı AS [KDV ORANI], '' AS [OIV ORANI], SFATURAB.BAçıklama1 AS [NOT], '' AS [VERGİ MUAFİYET SEBEBİ], 'KAGIT' AS [GONDERIM SEKLI], 'NORMAL' AS [E-ARSIV TIPI], 'test@izibiz.com.tr' AS EMAIL, '' AS [ODEME SEKLİ] FROM (SFATURAB LEFT JOIN SFATURAH ON SFATURAB.BBelgeNo = SFATURAH.HBelgeNo) LEFT JOIN CARI ON SFATURAB.BCariKodu = CARI.CARIKODU;")
         ' False makes the refresh synchronous, so the rows are in the sheet before saving.
         xlQryTbl.Refresh(False)
         ' The RAPOR folder must already exist under the application folder.
-        wbook.SaveAs(My.Application.Info.DirectoryPath.ToString & "\RAPOR\EFATURA.XLS")
+        wbook.SaveAs(My.Application.Info.DirectoryPath & "\RAPOR\EFATURA.XLS")
         Finally
             app.Quit()
             If xlQryTbl IsNot Nothing AndAlso Marshal.IsComObject(xlQryTbl) Then Marshal.ReleaseComObject(xlQryTbl)
