@@ -13,32 +13,32 @@ Partial Public Class SfaturaEkle
             BYekün.Text = CDec(BYekün.Text).ToString("N2")
             Dim yekünMetni As String = BYekün.Text
             '------------------------------------------------------------------
-            Dim asansör As String = "0"
+            Dim lira As String = "0"
             Dim kuruş As String = "0"
             '------------------------------------------------------------------
             If yekünMetni = 0 Then
-                asansör = "0"
+                lira = "0"
             End If
             If yekünMetni < 10 And yekünMetni > 0 Then
-                asansör = Mid(yekünMetni, 1, 1)
+                lira = Mid(yekünMetni, 1, 1)
             End If
             If yekünMetni < 100 And yekünMetni >= 10 Then
-                asansör = Mid(yekünMetni, 1, 2)
+                lira = Mid(yekünMetni, 1, 2)
             End If
             If yekünMetni < 1000 And yekünMetni >= 100 Then
-                asansör = Mid(yekünMetni, 1, 3)
+                lira = Mid(yekünMetni, 1, 3)
             End If
             If yekünMetni < 10000 And yekünMetni >= 1000 Then
                 ' N2 inserts a group separator, so the slices skip it. For example, "12,345.67"
                 ' gives Mid(1,2) + Mid(4,3) = "12345", and "1,234.56" gives "1234". A total of
                 ' 100000 or more is split by its whole value.
-                asansör = Mid(yekünMetni, 1, 1) + Mid(yekünMetni, 3, 3)
+                lira = Mid(yekünMetni, 1, 1) + Mid(yekünMetni, 3, 3)
             End If
             If yekünMetni < 100000 And yekünMetni >= 10000 Then
-                asansör = Mid(yekünMetni, 1, 2) + Mid(yekünMetni, 4, 3)
+                lira = Mid(yekünMetni, 1, 2) + Mid(yekünMetni, 4, 3)
             End If
             If yekünMetni >= 100000 Then
-                asansör = Fix(CDbl(yekünMetni)).ToString("0")
+                lira = Fix(CDbl(yekünMetni)).ToString("0")
             End If
             '------------------------------------------------------------------
             If yekünMetni = 0 Then
@@ -66,14 +66,14 @@ Partial Public Class SfaturaEkle
                 kuruş = Mid(yekünMetni, Len(yekünMetni) - 1, 2)
             End If
             '------------------------------------------------------------------
-            yyekün.Text = çevir(asansör) + "TL" + çevir(kuruş) + "Kr"
+            yyekün.Text = çevir(lira) + "TL" + çevir(kuruş) + "Kr"
             ' The currency wording needs an exact match on the combo text. Any other text keeps
             ' the TL/Kr wording.
             If Form.Text = "1 - DOVİZLİ(USD)" Then
-                yyekün.Text = çevir(asansör) + "USD" + çevir(kuruş) + "Cent"
+                yyekün.Text = çevir(lira) + "USD" + çevir(kuruş) + "Cent"
             End If
             If Form.Text = "2 - DOVİZLİ(EURO)" Then
-                yyekün.Text = çevir(asansör) + "EURO" + çevir(kuruş) + "Cent"
+                yyekün.Text = çevir(lira) + "EURO" + çevir(kuruş) + "Cent"
             End If
         End If
         '------------------------------------------------------------------------------
