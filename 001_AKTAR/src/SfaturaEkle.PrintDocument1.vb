@@ -507,22 +507,22 @@ Partial Public Class SfaturaEkle
 
                 'kalem sayısı kadar kalem bastıracağız.
                 For i As Integer = 1 To dest
-                    ' Line columns are read by position: 1 text, 2 quantity, 3 nakliyat, 4 birim,
-                    ' 5 iskonto, 6 unit price, 7 amount. Column 0 is not printed.
-                    Dim newteXt As String = SfaturaTabla1.Rows(i - 1).ItemArray(1).ToString()
-                    Dim miktar As String = SfaturaTabla1.Rows(i - 1).ItemArray(2).ToString()
-                    Dim nakliyat As String = SfaturaTabla1.Rows(i - 1).ItemArray(3).ToString()
+                    ' Line columns are read by position: 1 stock code, 2 stock name, 3 VAT rate, 4 unit,
+                    ' 5 quantity, 6 unit price, 7 amount. Column 0 is not printed.
+                    Dim stokKodu As String = SfaturaTabla1.Rows(i - 1).ItemArray(1).ToString()
+                    Dim stokAdı As String = SfaturaTabla1.Rows(i - 1).ItemArray(2).ToString()
+                    Dim kdvOranı As String = SfaturaTabla1.Rows(i - 1).ItemArray(3).ToString()
                     Dim birim As String = SfaturaTabla1.Rows(i - 1).ItemArray(4).ToString()
-                    Dim iskonto As String = SfaturaTabla1.Rows(i - 1).ItemArray(5).ToString()
+                    Dim miktar As String = SfaturaTabla1.Rows(i - 1).ItemArray(5).ToString()
 
-                    ' MiktarDetayı holds the number of decimals for the discount column; empty
+                    ' MiktarDetayı holds the number of decimals for the quantity column; empty
                     ' leaves the text as read, and so does a zero. Example: 2.5 with "3" becomes
                     ' 2.500 in the current culture's separators.
-                    If MiktarDetayı.Text = "" Or iskonto = "0" Then
+                    If MiktarDetayı.Text = "" Or miktar = "0" Then
                     Else
                         Dim singleValue0 As New Single
-                        singleValue0 = iskonto
-                        iskonto = singleValue0.ToString("N" & MiktarDetayı.Text)
+                        singleValue0 = miktar
+                        miktar = singleValue0.ToString("N" & MiktarDetayı.Text)
                     End If
 
                     Dim birim_fiyatı As String = SfaturaTabla1.Rows(i - 1).ItemArray(6).ToString()
@@ -547,31 +547,31 @@ Partial Public Class SfaturaEkle
                     singleValue2 = Tutar
                     Tutar = singleValue2.ToString("N2")
 
-                    ' Header slots are reused for the line grid: BÖdeme for the text, BPlasiyer
-                    ' for quantity, BSaat for discount, BAçıklama1 for unit price, BAçıklama2 for
-                    ' amount, Önemli for birim and Bİcraalt for nakliyat.
+                    ' Header slots are reused for the line grid: BÖdeme for the stock code, BPlasiyer
+                    ' for the stock name, BSaat for quantity, BAçıklama1 for unit price, BAçıklama2 for
+                    ' amount, Önemli for the unit and Bİcraalt for the VAT rate.
                     If BÖdeme_X = 0 Then
                     Else
-                        e.Graphics.DrawString(newteXt, New Font(fontAdı, CType(boyut, Single), FontStyle.Regular), New SolidBrush(Color.Black), BÖdeme_Y, BÖdeme_X + satiryaz)
+                        e.Graphics.DrawString(stokKodu, New Font(fontAdı, CType(boyut, Single), FontStyle.Regular), New SolidBrush(Color.Black), BÖdeme_Y, BÖdeme_X + satiryaz)
 
                     End If
 
-                    e.Graphics.DrawString(miktar, New Font(fontAdı, CType(boyut, Single), FontStyle.Regular), New SolidBrush(Color.Black), BPlasiyer_Y, BPlasiyer_X + satiryaz)
+                    e.Graphics.DrawString(stokAdı, New Font(fontAdı, CType(boyut, Single), FontStyle.Regular), New SolidBrush(Color.Black), BPlasiyer_Y, BPlasiyer_X + satiryaz)
 
-                    ' A discount text of exactly "0" hides the discount, unit price and amount for
+                    ' A quantity text of exactly "0" hides the quantity, unit price and amount for
                     ' the line. A zero is left unformatted above, so this holds whatever
                     ' MiktarDetayı is.
-                    If iskonto = "0" Then
+                    If miktar = "0" Then
                     Else
-                        e.Graphics.DrawString(iskonto, New Font(fontAdı, CType(boyut, Single), FontStyle.Regular), New SolidBrush(Color.Black), BSaat_Y, BSaat_X + satiryaz, string_yazdır)
+                        e.Graphics.DrawString(miktar, New Font(fontAdı, CType(boyut, Single), FontStyle.Regular), New SolidBrush(Color.Black), BSaat_Y, BSaat_X + satiryaz, string_yazdır)
                     End If
 
-                    If iskonto = "0" Then
+                    If miktar = "0" Then
                     Else
                         e.Graphics.DrawString(birim_fiyatı, New Font(fontAdı, CType(boyut, Single), FontStyle.Regular), New SolidBrush(Color.Black), BAçıklama1_Y, BAçıklama1_X + satiryaz, string_yazdır)
                     End If
 
-                    If iskonto = "0" Then
+                    If miktar = "0" Then
                     Else
                         e.Graphics.DrawString(Tutar, New Font(fontAdı, CType(boyut, Single), FontStyle.Regular), New SolidBrush(Color.Black), BAçıklama2_Y, BAçıklama2_X + satiryaz, string_yazdır)
 
@@ -623,7 +623,7 @@ Partial Public Class SfaturaEkle
                     If Bİcraalt_X = 0 Then
                         'boş ise yazdırmıyoruz
                     Else
-                        e.Graphics.DrawString(nakliyat, New Font(fontAdı, CType(boyut, Single), FontStyle.Regular), New SolidBrush(Color.Black), Bİcraalt_Y, Bİcraalt_X + satiryaz)
+                        e.Graphics.DrawString(kdvOranı, New Font(fontAdı, CType(boyut, Single), FontStyle.Regular), New SolidBrush(Color.Black), Bİcraalt_Y, Bİcraalt_X + satiryaz)
 
                     End If
 
@@ -862,16 +862,16 @@ Partial Public Class SfaturaEkle
                 'Her sayfada 20 kalem.
                 For i As Integer = (C - 1) * 20 + 1 To dest
 
-                    Dim newteXt As String = SfaturaTabla1.Rows(i - 1).ItemArray(1).ToString()
-                    Dim miktar As String = SfaturaTabla1.Rows(i - 1).ItemArray(2).ToString()
-                    Dim nakliyat As String = SfaturaTabla1.Rows(i - 1).ItemArray(3).ToString()
+                    Dim stokKodu As String = SfaturaTabla1.Rows(i - 1).ItemArray(1).ToString()
+                    Dim stokAdı As String = SfaturaTabla1.Rows(i - 1).ItemArray(2).ToString()
+                    Dim kdvOranı As String = SfaturaTabla1.Rows(i - 1).ItemArray(3).ToString()
                     Dim birim As String = SfaturaTabla1.Rows(i - 1).ItemArray(4).ToString()
-                    Dim iskonto As String = SfaturaTabla1.Rows(i - 1).ItemArray(5).ToString()
+                    Dim miktar As String = SfaturaTabla1.Rows(i - 1).ItemArray(5).ToString()
                     Dim birim_fiyatı As String = SfaturaTabla1.Rows(i - 1).ItemArray(6).ToString()
                     Dim Tutar As String = SfaturaTabla1.Rows(i - 1).ItemArray(7).ToString()
 
 
-                    ' On page two the unit price always has two decimals and the discount column
+                    ' On page two the unit price always has two decimals and the quantity column
                     ' is printed as read, whatever BFiyatHane and MiktarDetayı hold. No currency
                     ' signs are drawn here.
                     Dim singleValue As New Single
@@ -885,13 +885,13 @@ Partial Public Class SfaturaEkle
                     If BÖdeme_X = 0 Then
                         'boş ise yazdırmıyoruz
                     Else
-                        e.Graphics.DrawString(newteXt, New Font(fontAdı, CType(boyut, Single), FontStyle.Regular), New SolidBrush(Color.Black), BÖdeme_Y, BÖdeme_X + y)
+                        e.Graphics.DrawString(stokKodu, New Font(fontAdı, CType(boyut, Single), FontStyle.Regular), New SolidBrush(Color.Black), BÖdeme_Y, BÖdeme_X + y)
                     End If
 
 
-                    e.Graphics.DrawString(miktar, New Font(fontAdı, CType(boyut, Single), FontStyle.Regular), New SolidBrush(Color.Black), BPlasiyer_Y, BPlasiyer_X + y)
+                    e.Graphics.DrawString(stokAdı, New Font(fontAdı, CType(boyut, Single), FontStyle.Regular), New SolidBrush(Color.Black), BPlasiyer_Y, BPlasiyer_X + y)
 
-                    e.Graphics.DrawString(iskonto, New Font(fontAdı, CType(boyut, Single), FontStyle.Regular), New SolidBrush(Color.Black), BSaat_Y, BSaat_X + y, string_yazdır)
+                    e.Graphics.DrawString(miktar, New Font(fontAdı, CType(boyut, Single), FontStyle.Regular), New SolidBrush(Color.Black), BSaat_Y, BSaat_X + y, string_yazdır)
 
                     e.Graphics.DrawString(birim_fiyatı, New Font(fontAdı, CType(boyut, Single), FontStyle.Regular), New SolidBrush(Color.Black), BAçıklama1_Y, BAçıklama1_X + y, string_yazdır)
 
@@ -908,7 +908,7 @@ Partial Public Class SfaturaEkle
                     If Bİcraalt_X = 0 Then
                         'boş ise yazdırmıyoruz
                     Else
-                        e.Graphics.DrawString(nakliyat, New Font(fontAdı, CType(boyut, Single), FontStyle.Regular), New SolidBrush(Color.Black), Bİcraalt_Y, Bİcraalt_X + y)
+                        e.Graphics.DrawString(kdvOranı, New Font(fontAdı, CType(boyut, Single), FontStyle.Regular), New SolidBrush(Color.Black), Bİcraalt_Y, Bİcraalt_X + y)
 
                     End If
 
