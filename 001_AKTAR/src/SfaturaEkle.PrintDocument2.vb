@@ -464,10 +464,10 @@ Partial Public Class SfaturaEkle
                 s = cntr
             End If
             For x = 1 To s
-                Dim Sıra As String = dtt.Rows(x - 1).ItemArray(1).ToString()
-                Dim Kod As String = dtt.Rows(x - 1).ItemArray(2).ToString()
-                Dim Ürün As String = dtt.Rows(x - 1).ItemArray(3).ToString()
-                Dim Miktar1 As String = dtt.Rows(x - 1).ItemArray(4).ToString()
+                Dim StokKodu As String = dtt.Rows(x - 1).ItemArray(1).ToString()
+                Dim StokAdı As String = dtt.Rows(x - 1).ItemArray(2).ToString()
+                Dim KdvOranı As String = dtt.Rows(x - 1).ItemArray(3).ToString()
+                Dim Birim As String = dtt.Rows(x - 1).ItemArray(4).ToString()
                 Dim Miktar As String = dtt.Rows(x - 1).ItemArray(5).ToString()
                 Dim MiktarSifir As Boolean = (Miktar = "0")
                 ' MiktarDetayı gives the number of decimal places for the quantity: "3" prints
@@ -479,19 +479,19 @@ Partial Public Class SfaturaEkle
                     Miktar = yMiktar.ToString("N" + MiktarDetayı.Text)
                 End If
 
-                Dim Birim As String = dtt.Rows(x - 1).ItemArray(6).ToString()
+                Dim BirimFiyat As String = dtt.Rows(x - 1).ItemArray(6).ToString()
                 Dim Bedel As String = dtt.Rows(x - 1).ItemArray(7).ToString()
-                Dim yBirim, yBedel As Single
+                Dim yBirimFiyat, yBedel As Single
 
                 ' The unit price is formatted to four decimals, or to two when mToplamRef is 2, in
                 ' which case the formatted text is parsed again: 3.14159 becomes "3.1416" and then
                 ' "3.14".
-                yBirim = Birim
-                Birim = yBirim.ToString("N4")
+                yBirimFiyat = BirimFiyat
+                BirimFiyat = yBirimFiyat.ToString("N4")
 
                 If mToplamRef = 2 Then
-                    yBirim = Birim
-                    Birim = yBirim.ToString("N2")
+                    yBirimFiyat = BirimFiyat
+                    BirimFiyat = yBirimFiyat.ToString("N2")
                 End If
 
                 yBedel = Bedel
@@ -500,10 +500,10 @@ Partial Public Class SfaturaEkle
 
                 If mCariKodu = 0 Then
                 Else
-                    e.Graphics.DrawString(Sıra, New Font(Fontname, Fontsize, FontStyle.Regular), New SolidBrush(Color.Black), mBelegeNo, mCariKodu + (YB))
+                    e.Graphics.DrawString(StokKodu, New Font(Fontname, Fontsize, FontStyle.Regular), New SolidBrush(Color.Black), mBelegeNo, mCariKodu + (YB))
                 End If
 
-                e.Graphics.DrawString(Kod, New Font(Fontname, Fontsize, FontStyle.Regular), New SolidBrush(Color.Black), mÜnvan1, mİl + (YB))
+                e.Graphics.DrawString(StokAdı, New Font(Fontname, Fontsize, FontStyle.Regular), New SolidBrush(Color.Black), mÜnvan1, mİl + (YB))
 
                 ' The comparison is with the quantity text as read, before formatting, so a zero
                 ' quantity hides its quantity, price and amount.
@@ -514,7 +514,7 @@ Partial Public Class SfaturaEkle
                 End If
                 If MiktarSifir Then
                 Else
-                    e.Graphics.DrawString(Birim, New Font(Fontname, Fontsize, FontStyle.Regular), New SolidBrush(Color.Black), mAdres2, mAdres1 + (YB), StringFormat)
+                    e.Graphics.DrawString(BirimFiyat, New Font(Fontname, Fontsize, FontStyle.Regular), New SolidBrush(Color.Black), mAdres2, mAdres1 + (YB), StringFormat)
 
                 End If
 
@@ -562,13 +562,13 @@ Partial Public Class SfaturaEkle
 
                 If mBtyFaturaVadesi = 0 Then
                 Else
-                    e.Graphics.DrawString(Miktar1, New Font(Fontname, Fontsize, FontStyle.Regular), New SolidBrush(Color.Black), mBtyÖdeme, mBtyFaturaVadesi + (YB))
+                    e.Graphics.DrawString(Birim, New Font(Fontname, Fontsize, FontStyle.Regular), New SolidBrush(Color.Black), mBtyÖdeme, mBtyFaturaVadesi + (YB))
 
                 End If
 
                 If mCariKod = 0 Then
                 Else
-                    e.Graphics.DrawString(Ürün, New Font(Fontname, Fontsize, FontStyle.Regular), New SolidBrush(Color.Black), myCariKodu, mCariKod + (YB))
+                    e.Graphics.DrawString(KdvOranı, New Font(Fontname, Fontsize, FontStyle.Regular), New SolidBrush(Color.Black), myCariKodu, mCariKod + (YB))
 
                 End If
 
@@ -757,20 +757,20 @@ Partial Public Class SfaturaEkle
                     ' The loop starts right after the last row drawn on the previous page and
                     ' ends at s.
                     For y = ilk To s
-                        Dim Sıra As String = dtt.Rows(y - 1).ItemArray(1).ToString()
-                        Dim Kod As String = dtt.Rows(y - 1).ItemArray(2).ToString()
-                        Dim Ürün As String = dtt.Rows(y - 1).ItemArray(3).ToString()
-                        Dim Miktar1 As String = dtt.Rows(y - 1).ItemArray(4).ToString()
+                        Dim StokKodu As String = dtt.Rows(y - 1).ItemArray(1).ToString()
+                        Dim StokAdı As String = dtt.Rows(y - 1).ItemArray(2).ToString()
+                        Dim KdvOranı As String = dtt.Rows(y - 1).ItemArray(3).ToString()
+                        Dim Birim As String = dtt.Rows(y - 1).ItemArray(4).ToString()
                         Dim Miktar As String = dtt.Rows(y - 1).ItemArray(5).ToString()
-                        Dim Birim As String = dtt.Rows(y - 1).ItemArray(6).ToString()
+                        Dim BirimFiyat As String = dtt.Rows(y - 1).ItemArray(6).ToString()
                         Dim Bedel As String = dtt.Rows(y - 1).ItemArray(7).ToString()
-                        Dim yBirim, yBedel As Single
+                        Dim yBirimFiyat, yBedel As Single
 
 
-                        yBirim = Birim
+                        yBirimFiyat = BirimFiyat
                         ' Page 2 always formats the unit price with two decimals and does not
                         ' apply MiktarDetayı or the zero-quantity rule.
-                        Birim = yBirim.ToString("N2")
+                        BirimFiyat = yBirimFiyat.ToString("N2")
 
 
                         yBedel = Bedel
@@ -779,24 +779,24 @@ Partial Public Class SfaturaEkle
 
                         If mCariKodu = 0 Then
                         Else
-                            e.Graphics.DrawString(Sıra, New Font(Fontname, Fontsize, FontStyle.Regular), New SolidBrush(Color.Black), mBelegeNo, mCariKodu + (YB2))
+                            e.Graphics.DrawString(StokKodu, New Font(Fontname, Fontsize, FontStyle.Regular), New SolidBrush(Color.Black), mBelegeNo, mCariKodu + (YB2))
                         End If
 
-                        e.Graphics.DrawString(Kod, New Font(Fontname, Fontsize, FontStyle.Regular), New SolidBrush(Color.Black), mÜnvan1, mİl + (YB2))
+                        e.Graphics.DrawString(StokAdı, New Font(Fontname, Fontsize, FontStyle.Regular), New SolidBrush(Color.Black), mÜnvan1, mİl + (YB2))
 
                         e.Graphics.DrawString(Miktar, New Font(Fontname, Fontsize, FontStyle.Regular), New SolidBrush(Color.Black), mÜnvan3, mÜnvan2 + (YB2), StringFormat)
-                        e.Graphics.DrawString(Birim, New Font(Fontname, Fontsize, FontStyle.Regular), New SolidBrush(Color.Black), mAdres2, mAdres1 + (YB2), StringFormat)
+                        e.Graphics.DrawString(BirimFiyat, New Font(Fontname, Fontsize, FontStyle.Regular), New SolidBrush(Color.Black), mAdres2, mAdres1 + (YB2), StringFormat)
                         e.Graphics.DrawString(Bedel, New Font(Fontname, Fontsize, FontStyle.Regular), New SolidBrush(Color.Black), mAdres4, mAdres3 + (YB2), StringFormat)
 
                         If mBtyFaturaVadesi = 0 Then
                         Else
-                            e.Graphics.DrawString(Miktar1, New Font(Fontname, Fontsize, FontStyle.Regular), New SolidBrush(Color.Black), mBtyÖdeme, mBtyFaturaVadesi + (YB2))
+                            e.Graphics.DrawString(Birim, New Font(Fontname, Fontsize, FontStyle.Regular), New SolidBrush(Color.Black), mBtyÖdeme, mBtyFaturaVadesi + (YB2))
 
                         End If
 
                         If mCariKod = 0 Then
                         Else
-                            e.Graphics.DrawString(Ürün, New Font(Fontname, Fontsize, FontStyle.Regular), New SolidBrush(Color.Black), myCariKodu, mCariKod + (YB2))
+                            e.Graphics.DrawString(KdvOranı, New Font(Fontname, Fontsize, FontStyle.Regular), New SolidBrush(Color.Black), myCariKodu, mCariKod + (YB2))
 
                         End If
 
