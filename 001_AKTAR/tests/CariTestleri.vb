@@ -1,4 +1,4 @@
-' Customer accounts (issue 6): account cards, account movements and statement, account slips,
+' Customer accounts: account cards, account movements and statement, account slips,
 ' balance and detail reports, the slip screens reached from them, and the CRM jobs.
 Imports System.Globalization
 Imports System.IO

@@ -1,7 +1,7 @@
 Imports System.IO
 Imports System.Reflection
 
-' Main window, login, parameters and the program's start (issue 5). The licence check in
+' Main window, login, parameters and the program's start. The licence check in
 ' Login.OK_Click finds no licence file here: it shows its message, closes Login and Giris, and the
 ' code goes on behind it, so the login branches are tested as they run after that message.
 Public Class GirisTestleri

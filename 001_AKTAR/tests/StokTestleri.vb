@@ -1,4 +1,4 @@
-' Issue 7: stock cards, barcode, stock picture, stock slips, stock count (Sayım) and the stock
+' Stock cards, barcode, stock picture, stock slips, stock count (Sayım) and the stock
 ' reports (rapor3, StokAnaliz, GelirTablosu, Fiyatgor), driven through the program's own forms.
 Imports System.IO
 Imports System.Reflection
