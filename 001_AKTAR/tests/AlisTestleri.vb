@@ -464,7 +464,7 @@ Public Class AlisTestleri
                     End Sub)
     End Sub
 
-    ' ==== g3: AFisEkle KAPAT / İPTAL ET, AFisDegistir EKLE / KAYDET ====
+    ' ---- AFisEkle KAPAT / İPTAL ET, AFisDegistir EKLE / KAYDET
 
     <Fact>
     Public Sub Alis_fisi_girisi_iptal_edilince_ya_da_kapatilinca_satirlari_silinir()
@@ -524,5 +524,4 @@ Public Class AlisTestleri
                         Assert.True(MyProject.Forms.AFisListe.Visible)
                     End Sub)
     End Sub
-    ' ==== end g3
 End Class

@@ -118,7 +118,7 @@ Public Class CariTestleri
                     "(5,'2025-04-01 00:00:00','C0003','CEVIZ LTD','Cari Fiş','Devir','devir',50,50,null)")
     End Sub
 
-    ' ---- 1. Account cards ----
+    ' ---- Account cards ----
 
     <Fact>
     Public Sub Cari_kartlar_eklenir_aranir_ve_excele_aktarilir()
@@ -245,7 +245,7 @@ Public Class CariTestleri
               End Sub)
     End Sub
 
-    ' ---- 2. Account movements and statement ----
+    ' ---- Account movements and statement ----
 
     <Fact>
     Public Sub Cari_hareket_tarih_araligi_toplamlar_onizleme_ve_excel()
@@ -336,7 +336,7 @@ Public Class CariTestleri
               End Sub)
     End Sub
 
-    ' ---- 3. Account slips ----
+    ' ---- Account slips ----
 
     <Fact>
     Public Sub Cari_fisler_eklenir_suzulur_degisir_silinir_ve_excele_aktarilir()
@@ -497,7 +497,7 @@ Public Class CariTestleri
               End Sub)
     End Sub
 
-    ' ---- 4. Balance report ----
+    ' ---- Balance report ----
 
     <Fact>
     Public Sub Cari_bakiye_raporu_onizlenir_ve_excele_aktarilir()
@@ -560,7 +560,7 @@ Public Class CariTestleri
               End Sub)
     End Sub
 
-    ' ---- 5. Account detail report, Rapor2 and its slip screens ----
+    ' ---- Account detail report, Rapor2 and its slip screens ----
 
     <Fact>
     Public Sub Hesap_detay_raporu_secilen_cari_icin_onizlenir()
@@ -703,7 +703,7 @@ Public Class CariTestleri
               End Sub)
     End Sub
 
-    ' ---- 6. CRM jobs ----
+    ' ---- CRM jobs ----
 
     <Fact>
     Public Sub Crm_isleri_eklenir_degisir_biter_ve_silinir()

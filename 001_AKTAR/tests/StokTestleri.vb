@@ -81,7 +81,7 @@ Public Class StokTestleri
         Return Path.Combine({Ortam.Klasor}.Concat(yol).ToArray())
     End Function
 
-    ' ---- job 1: stock cards ---------------------------------------------------------------------
+    ' ---- stock cards ----------------------------------------------------------------------------
 
     <Fact>
     Public Sub Stok_kartlari_listeden_eklenir_ve_ad_kod_barkodla_aranir()
@@ -179,7 +179,7 @@ Public Class StokTestleri
                     End Sub)
     End Sub
 
-    ' ---- job 2: barcode -------------------------------------------------------------------------
+    ' ---- barcode --------------------------------------------------------------------------------
 
     <Fact>
     Public Sub Barkod_Code128_olarak_cizilir_ve_etiketi_onizlenir()
@@ -206,7 +206,7 @@ Public Class StokTestleri
                     End Sub)
     End Sub
 
-    ' ---- job 3: stock picture -------------------------------------------------------------------
+    ' ---- stock picture --------------------------------------------------------------------------
 
     <Fact>
     Public Sub Taranan_resim_RESIM_klasorune_yazilir_buyutulur_ve_kartta_gorunur()
@@ -239,7 +239,7 @@ Public Class StokTestleri
                     End Sub)
     End Sub
 
-    ' ---- job 4: stock slips ---------------------------------------------------------------------
+    ' ---- stock slips ----------------------------------------------------------------------------
 
     <Fact>
     Public Sub Stok_fisleri_secilen_stokla_eklenir_suzulur_ve_Excele_aktarilir()
@@ -315,7 +315,7 @@ Public Class StokTestleri
                     End Sub)
     End Sub
 
-    ' ---- job 5: stock count (Sayım) -------------------------------------------------------------
+    ' ---- stock count (Sayım) --------------------------------------------------------------------
 
     ''' Sayım's Load closes the form without the licence file (the check stays as written), so its
     ''' controls are driven unshown, with the start values its Load gives them.
@@ -418,7 +418,7 @@ Public Class StokTestleri
                     End Sub)
     End Sub
 
-    ' ---- job 6: stock reports -------------------------------------------------------------------
+    ' ---- stock reports --------------------------------------------------------------------------
 
     <Fact>
     Public Sub Stok_miktar_raporu_Giris_menusunden_acilir_ve_secilen_stok_ile_cariye_suzulur()
