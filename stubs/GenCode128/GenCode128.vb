@@ -1,5 +1,5 @@
 ' Stand-in for GenCode128, the Code 128 barcode library the program imports (StokEkle draws a
-' barcode with Code128Rendering.MakeBarcodeImage; SFisDegistir.4 imports Code128Content).
+' barcode with Code128Rendering.MakeBarcodeImage; SFisDegistir.ZarfVeSatirlar imports Code128Content).
 ' No registry serves it, so ZXing.Net (NuGet) encodes the text and draws the bars.
 Imports ZXing
 Imports ZXing.Common
