@@ -347,7 +347,7 @@ Public Class GirisTestleri
 
     ' Giris hands BSfaturaEkle its number; that form's own licence check then closes it on Load
     ' (Mono: Show throws ObjectDisposedException), which is BSfaturaEkle's, not Giris's.
-    Private Shared Function PerakendeNo(giris As AKTAR.Giris) As AKTAR.BSfaturaEkle
+    Private Shared Function PerakendeAc(giris As AKTAR.Giris) As AKTAR.BSfaturaEkle
         Dim bs = AKTAR.My.MyProject.Forms.BSfaturaEkle
         Try
             giris.Button1.PerformClick()
@@ -360,16 +360,16 @@ Public Class GirisTestleri
     Public Sub Perakende_satis_sonraki_barkodlu_numarayla_acilir()
         Calis(Sub()
                         Dim giris = GirisAc()
-                        Dim bs = PerakendeNo(giris)
+                        Dim bs = PerakendeAc(giris)
                         Assert.Equal("2000001", bs.BBelgeNo.Text)
                         Assert.Equal("0PEREKENDE", bs.BCariKodu.Text)
                         Assert.Equal("Fiyat3", bs.BUygulanacakFiyat.Text)
 
                         ' Other invoices do not count; the largest Barkodlu number does.
                         Ortam.Sorgu("insert into SFATURAB (BBelgeNo, BTipi) values (5, 'Açık'), (9000000, 'Kapalı')")
-                        Assert.Equal("2000001", PerakendeNo(giris).BBelgeNo.Text)
+                        Assert.Equal("2000001", PerakendeAc(giris).BBelgeNo.Text)
                         Ortam.Sorgu("insert into SFATURAB (BBelgeNo, BTipi) values (2000041, 'Barkodlu'), (2000007, 'Barkodlu')")
-                        Assert.Equal("2000042", PerakendeNo(giris).BBelgeNo.Text)
+                        Assert.Equal("2000042", PerakendeAc(giris).BBelgeNo.Text)
                     End Sub)
     End Sub
 
