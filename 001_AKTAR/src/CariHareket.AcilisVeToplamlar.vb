@@ -85,22 +85,22 @@ Partial Public Class CariHareket
         genelfark0 = toplamala - toplambor
 
         If toplambor >= 0 Then
-            ToplamBorç.Text = CType(toplambor, Double).ToString("N2")
+            ToplamBorç.Text = toplambor.ToString("N2")
         Else
             ToplamBorç.Text = "0,00"
         End If
         If toplamala >= 0 Then
-            ToplamAlacak.Text = CType(toplamala, Double).ToString("N2")
+            ToplamAlacak.Text = toplamala.ToString("N2")
         Else
             ToplamAlacak.Text = "0,00"
         End If
         If genelfark >= 0 Then
-            GenelBorç.Text = CType(genelfark, Double).ToString("N2")
+            GenelBorç.Text = genelfark.ToString("N2")
         Else
             GenelBorç.Text = "0,00"
         End If
         If genelfark0 >= 0 Then
-            GenelAlacak.Text = CType(genelfark0, Double).ToString("N2")
+            GenelAlacak.Text = genelfark0.ToString("N2")
         Else
             GenelAlacak.Text = "0,00"
         End If

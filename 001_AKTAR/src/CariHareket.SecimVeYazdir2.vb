@@ -290,7 +290,7 @@ Partial Public Class CariHareket
         Borç4 = Borç - Alacak
         Borç5 = Alacak - Borç
         If Borç >= 0 Then
-            ToplamBorç.Text = CDbl(Borç).ToString("N2")
+            ToplamBorç.Text = Borç.ToString("N2")
         Else
             ' This literal always uses a comma, while N2 follows the current culture's separator.
             ToplamBorç.Text = "0,00"
@@ -298,20 +298,20 @@ Partial Public Class CariHareket
 
 
         If Alacak >= 0 Then
-            ToplamAlacak.Text = CDbl(Alacak).ToString("N2")
+            ToplamAlacak.Text = Alacak.ToString("N2")
         Else
             ToplamAlacak.Text = "0,00"
         End If
 
 
         If Borç4 >= 0 Then
-            GenelBorç.Text = CDbl(Borç4).ToString("N2")
+            GenelBorç.Text = Borç4.ToString("N2")
         Else
             GenelBorç.Text = "0,00"
         End If
 
         If Borç5 >= 0 Then
-            GenelAlacak.Text = CDbl(Borç5).ToString("N2")
+            GenelAlacak.Text = Borç5.ToString("N2")
         Else
             GenelAlacak.Text = "0,00"
         End If

@@ -60,16 +60,16 @@ Public Class FisCariDegistir
             a = alacakTablo.Rows(0).ItemArray(0).ToString
         End If
 
-        ToplamBorç.Text = CDbl(b).ToString("N2")
-        ToplamAlacak.Text = CDbl(a).ToString("N2")
+        ToplamBorç.Text = b.ToString("N2")
+        ToplamAlacak.Text = a.ToString("N2")
         ' Only one side of the balance is non-zero.
         If b - a >= 0 Then
-            GenelBorç.Text = CDbl(b - a).ToString("N2")
+            GenelBorç.Text = (b - a).ToString("N2")
         Else
             GenelBorç.Text = "0,00"
         End If
         If a - b >= 0 Then
-            GenelAlacak.Text = CDbl(a - b).ToString("N2")
+            GenelAlacak.Text = (a - b).ToString("N2")
         Else
             GenelAlacak.Text = "0,00"
         End If

@@ -182,13 +182,13 @@ Public Class FisCariEkle
             cevap2 = a - b
 
             If b >= 0 Then
-                ToplamBorç.Text = CDbl(b).ToString("N2")
+                ToplamBorç.Text = b.ToString("N2")
             Else
                 ToplamBorç.Text = "0,00"
             End If
 
             If a >= 0 Then
-                ToplamAlacak.Text = CDbl(a).ToString("N2")
+                ToplamAlacak.Text = a.ToString("N2")
             Else
                 ToplamAlacak.Text = "0,00"
             End If
@@ -196,13 +196,13 @@ Public Class FisCariEkle
             ' Negative balances are clamped to 0,00. The "0,00" literals assume a culture whose
             ' decimal separator is a comma.
             If cevap >= 0 Then
-                GenelBorç.Text = CDbl(cevap).ToString("N2")
+                GenelBorç.Text = cevap.ToString("N2")
             Else
                 GenelBorç.Text = "0,00"
             End If
 
             If cevap2 >= 0 Then
-                GenelAlacak.Text = CDbl(cevap2).ToString("N2")
+                GenelAlacak.Text = cevap2.ToString("N2")
             Else
                 GenelAlacak.Text = "0,00"
             End If
@@ -254,13 +254,13 @@ Public Class FisCariEkle
 
         ' A negative difference is shown as 0, so each box shows only its own side of the balance.
         If cevap >= 0 Then
-            GenelBorç.Text = CDbl(cevap).ToString("N2")
+            GenelBorç.Text = cevap.ToString("N2")
         Else
             GenelBorç.Text = 0
         End If
 
         If cevap2 >= 0 Then
-            GenelAlacak.Text = CDbl(cevap2).ToString("N2")
+            GenelAlacak.Text = cevap2.ToString("N2")
         Else
             GenelAlacak.Text = 0
         End If
@@ -582,13 +582,13 @@ Public Class FisCariEkle
         cevap2 = a - b
 
         If cevap >= 0 Then
-            GenelBorç.Text = CDbl(cevap).ToString("N2")
+            GenelBorç.Text = cevap.ToString("N2")
         Else
             GenelBorç.Text = 0
         End If
 
         If cevap2 >= 0 Then
-            GenelAlacak.Text = CDbl(cevap2).ToString("N2")
+            GenelAlacak.Text = cevap2.ToString("N2")
         Else
             GenelAlacak.Text = 0
         End If

@@ -114,7 +114,7 @@ Public Class Önemli
         nnetstr = adegernet - degernet
 
         If annetstr >= 0 Then
-            kasamevcut.Text = CType(annetstr, Double).ToString("N2")
+            kasamevcut.Text = annetstr.ToString("N2")
         Else
             kasamevcut.Text = "0,00"
         End If
@@ -146,7 +146,7 @@ Public Class Önemli
         nnetstrkk = adegernetkk - degernetkk
 
         If annetstrkk >= 0 Then
-            kkmevcut.Text = CType(annetstrkk, Double).ToString("N2")
+            kkmevcut.Text = annetstrkk.ToString("N2")
         Else
             kkmevcut.Text = "0,00"
         End If
