@@ -22,7 +22,7 @@ Public Class Rapor2FisDeg
     ''' <summary>
     ''' Focus starts on Tarih because FişNo, CariKodu and İsim1 are read-only.
     ''' </summary>
-    Private Sub FisCariEkle_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Rapor2FisDeg_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Tarih.Select()
     End Sub
 
