@@ -112,7 +112,7 @@ Public Class BankaFisEkle
     Private Sub Tarih_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Tarih.KeyDown
         'ENTER TUŞU ALTTA
 
-        If e.KeyValue = 13 Then Banka.Select()
+        If e.KeyValue = Keys.Enter Then Banka.Select()
     End Sub
 
     Private Sub Tarih_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Tarih.KeyPress

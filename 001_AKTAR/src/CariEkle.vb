@@ -180,12 +180,12 @@ Public Class CariEkle
 
     ''' <summary>
     ''' Enter moves focus along the field chain: code, İsim1, İsim2, Adres1, Adres2, PostaKodu,
-    ''' İlçe, İl, VergiDairesi, VergiNumarası, Telefon, Fax, c. F3 (key value 114) suggests the next
+    ''' İlçe, İl, VergiDairesi, VergiNumarası, Telefon, Fax, c. F3 suggests the next
     ''' code.
     ''' </summary>
     Private Sub cariKodu_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles CariKodu.KeyDown
-        If e.KeyValue = 13 Then İsim1.Select()
-        If e.KeyValue = 114 Then
+        If e.KeyValue = Keys.Enter Then İsim1.Select()
+        If e.KeyValue = Keys.F3 Then
             Dim x As String = ""
             Dim s As String = Mid(CariKodu.Text, 1, 1)
             ' The code is read as one prefix character followed by digits. An empty field or a
@@ -203,47 +203,47 @@ Public Class CariEkle
     End Sub
 
     Private Sub isim1_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles İsim1.KeyDown
-        If e.KeyValue = 13 Then İsim2.Select()
+        If e.KeyValue = Keys.Enter Then İsim2.Select()
     End Sub
 
     Private Sub isim2_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles İsim2.KeyDown
-        If e.KeyValue = 13 Then Adres1.Select()
+        If e.KeyValue = Keys.Enter Then Adres1.Select()
     End Sub
 
     Private Sub adres1_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Adres1.KeyDown
-        If e.KeyValue = 13 Then Adres2.Select()
+        If e.KeyValue = Keys.Enter Then Adres2.Select()
     End Sub
 
     Private Sub adres2_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Adres2.KeyDown
-        If e.KeyValue = 13 Then PostaKodu.Select()
+        If e.KeyValue = Keys.Enter Then PostaKodu.Select()
     End Sub
 
     Private Sub postakodu_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles PostaKodu.KeyDown
-        If e.KeyValue = 13 Then İlçe.Select()
+        If e.KeyValue = Keys.Enter Then İlçe.Select()
     End Sub
 
     Private Sub ilçe_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles İlçe.KeyDown
-        If e.KeyValue = 13 Then İl.Select()
+        If e.KeyValue = Keys.Enter Then İl.Select()
     End Sub
 
     Private Sub il_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles İl.KeyDown
-        If e.KeyValue = 13 Then VergiDairesi.Select()
+        If e.KeyValue = Keys.Enter Then VergiDairesi.Select()
     End Sub
 
     Private Sub telefon_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Telefon.KeyDown
-        If e.KeyValue = 13 Then Fax.Select()
+        If e.KeyValue = Keys.Enter Then Fax.Select()
     End Sub
 
     Private Sub fax_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Fax.KeyDown
-        If e.KeyValue = 13 Then c.Select()
+        If e.KeyValue = Keys.Enter Then c.Select()
     End Sub
 
     Private Sub vergidairesi_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles VergiDairesi.KeyDown
-        If e.KeyValue = 13 Then VergiNumarası.Select()
+        If e.KeyValue = Keys.Enter Then VergiNumarası.Select()
     End Sub
 
     Private Sub verginumarası_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles VergiNumarası.KeyDown
-        If e.KeyValue = 13 Then Telefon.Select()
+        If e.KeyValue = Keys.Enter Then Telefon.Select()
     End Sub
 
     Private Sub CariEkle_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load

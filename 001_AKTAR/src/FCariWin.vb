@@ -177,14 +177,14 @@ Public Class FCariWin
 
     Private Sub dgcari_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dgcari.KeyDown
         ' Escape and Enter both close the window without copying a row.
-        If e.KeyValue = 27 Then
+        If e.KeyValue = Keys.Escape Then
             Me.Close()
         End If
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             Me.Close()
         End If
-        ' The B key (KeyValue 66) moves focus to the filter box.
-        If e.KeyValue = 66 Then
+        ' The B key moves focus to the filter box.
+        If e.KeyValue = Keys.B Then
             BulText.Select()
 
         End If
@@ -195,7 +195,7 @@ Public Class FCariWin
     ''' Enter in the filter box closes the window without copying.
     ''' </summary>
     Private Sub BulText_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BulText.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             Me.Close()
         End If
     End Sub

@@ -45,10 +45,10 @@ Public Class FisCariWin
     End Sub
 
     Private Sub dgcari_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dgcari.KeyDown
-        ' 27 is Escape and 13 is Enter. Either one keeps the account the last entered row already
+        ' Escape and Enter both keep the account the last entered row already
         ' copied.
-        If e.KeyValue = 27 Then Close()
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Escape Then Close()
+        If e.KeyValue = Keys.Enter Then
             Close()
             FisCariEkle.Tarih.Select()
         End If
@@ -65,7 +65,7 @@ Public Class FisCariWin
     End Sub
 
     Private Sub BulText_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BulText.KeyDown
-        If e.KeyValue = 13 Then Close()
+        If e.KeyValue = Keys.Enter Then Close()
     End Sub
 
     Private Sub BulText_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BulText.TextChanged

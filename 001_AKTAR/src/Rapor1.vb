@@ -45,8 +45,7 @@ Partial Public Class Rapor1
     End Sub
 
     Private Sub dgcarilist_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
-        ' 75 is the key code of K.
-        If (e.KeyValue = 75) Then
+        If (e.KeyValue = Keys.K) Then
             Giris.Show()
             Me.Close()
         End If

@@ -31,10 +31,9 @@ Public Class Rapor2FisDeg
     End Sub
 
     Private Sub CariKodu_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles CariKodu.KeyDown
-        ' Key code 112 is F1 and 13 is Enter.
-        If e.KeyValue = 112 Then FisCariWin.ShowDialog()
+        If e.KeyValue = Keys.F1 Then FisCariWin.ShowDialog()
 
-        If (e.KeyValue = 13) Then
+        If (e.KeyValue = Keys.Enter) Then
 
             ' The relative DATA.mdb is resolved against the current working directory. The Jet 4.0
             ' provider is available only to 32-bit processes.
@@ -153,7 +152,7 @@ Public Class Rapor2FisDeg
     End Sub
 
     Private Sub Borç_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Borç.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             ' OrElse stops at an empty string, so the numeric comparison with 0 never sees "".
             ' Assigning 0 stores the text "0".
             If Borç.Text = "" OrElse Borç.Text = 0 Then
@@ -191,7 +190,7 @@ Public Class Rapor2FisDeg
     End Sub
 
     Private Sub Alacak_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Alacak.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             EKLE.Select()
         End If
     End Sub
@@ -225,7 +224,7 @@ Public Class Rapor2FisDeg
     End Sub
 
     Private Sub FişNo_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles FişNo.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             If FişNo.Text = "" Or FişNo.Text = " " Or FişNo.Text = "  " Or FişNo.Text = "   " Then
                 MsgBox("Belge numarası boş olamaz.")
                 FişNo.SelectAll()
@@ -269,7 +268,7 @@ Public Class Rapor2FisDeg
     End Sub
 
     Private Sub Tarih_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Tarih.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             İşlemTipi.Select()
         End If
     End Sub
@@ -288,7 +287,7 @@ Public Class Rapor2FisDeg
     End Sub
 
     Private Sub İşlemTipi_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles İşlemTipi.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             Açıklama.Select()
         End If
     End Sub
@@ -412,7 +411,7 @@ Public Class Rapor2FisDeg
 
 
     Private Sub Açıklama_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Açıklama.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             Borç.Select()
         End If
 
