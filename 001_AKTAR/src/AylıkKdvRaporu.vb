@@ -35,7 +35,7 @@ Public Class AylıkKdvRaporu
         conn.Close()
         ' Reads the text boxes of the default Giris instance, so they must still hold the session
         ' values.
-        Mesaj1.Text = Giris.e5.Text & " - " & Giris.e1.Text & " / " & "Program Yolu: " & My.Application.Info.DirectoryPath.ToString
+        Mesaj1.Text = Giris.e5.Text & " - " & Giris.e1.Text & " / " & "Program Yolu: " & My.Application.Info.DirectoryPath
     End Sub
 
     Private Sub KAPAT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KAPAT.Click

@@ -11,7 +11,7 @@ Partial Public Class CariHareket
         Try
         Dim book As Object = xlapp.Workbooks.Add
         Dim worksheet As Object = book.Worksheets(1)
-        Dim baglan As String = My.Application.Info.DirectoryPath.ToString & "\data.mdb"
+        Dim baglan As String = My.Application.Info.DirectoryPath & "\data.mdb"
         ' Assigning the Date to a String uses the current culture. The Mid slices assume a
         ' dd?MM?yyyy short date with two-digit day and month; e.g. "05.03.2024" gives day 05,
         ' month 03, year 2024.
@@ -37,12 +37,12 @@ Partial Public Class CariHareket
         sorgu.Refresh(False)
 
         ' SaveAs needs the RAPOR folder to exist under the application directory.
-        book.SaveAs(My.Application.Info.DirectoryPath.ToString & "\RAPOR\CARIHAREKET.XLS")
+        book.SaveAs(My.Application.Info.DirectoryPath & "\RAPOR\CARIHAREKET.XLS")
         Finally
             xlapp.Quit()
         End Try
         ' The report is reopened in a new Excel process after the automation instance has quit.
-        Process.Start("excel.exe", My.Application.Info.DirectoryPath.ToString & "\RAPOR\CARIHAREKET.XLS")
+        Process.Start("excel.exe", My.Application.Info.DirectoryPath & "\RAPOR\CARIHAREKET.XLS")
     End Sub
 
     ''' <summary>
@@ -98,9 +98,9 @@ Partial Public Class CariHareket
             Gonderen = "mail.sender.example"
             Port = "587"
             Password = "SMTP_PASSWORD_PLACEHOLDER"
-            If System.IO.File.Exists(My.Application.Info.DirectoryPath.ToString & "\CONFIG.mdb") = True Then
+            If System.IO.File.Exists(My.Application.Info.DirectoryPath & "\CONFIG.mdb") = True Then
                 ' Data Source points to the same folder checked above.
-                Dim oleBaglanti As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & My.Application.Info.DirectoryPath.ToString & "\CONFIG.mdb")
+                Dim oleBaglanti As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & My.Application.Info.DirectoryPath & "\CONFIG.mdb")
                 Dim oleDataAdapter As New System.Data.OleDb.OleDbDataAdapter("select * from EMAIL WHERE ID='1' ", oleBaglanti)
                 oleBaglanti.Open()
                 Dim dt As New DataTable()
@@ -254,8 +254,8 @@ Partial Public Class CariHareket
             Gonderen = "mail.sender.example"
             Port = "587"
             Password = "SMTP_PASSWORD_PLACEHOLDER"
-            If System.IO.File.Exists(My.Application.Info.DirectoryPath.ToString & "\CONFIG.mdb") = True Then
-                Dim oleBaglanti As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & My.Application.Info.DirectoryPath.ToString & "\CONFIG.mdb")
+            If System.IO.File.Exists(My.Application.Info.DirectoryPath & "\CONFIG.mdb") = True Then
+                Dim oleBaglanti As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & My.Application.Info.DirectoryPath & "\CONFIG.mdb")
                 Dim oleDataAdapter As New System.Data.OleDb.OleDbDataAdapter("select * from EMAIL WHERE ID='1' ", oleBaglanti)
                 oleBaglanti.Open()
                 Dim dt As New DataTable()

@@ -16,7 +16,7 @@ Public Class CariListe
         KayıtSayısı.Text = dgcarilist.Rows.Count
         Cariİsmi.Select()
 
-        Mesaj1.Text = Giris.e5.Text & " - " & Giris.e1.Text & " / Program Yolu: " & My.Application.Info.DirectoryPath.ToString
+        Mesaj1.Text = Giris.e5.Text & " - " & Giris.e1.Text & " / Program Yolu: " & My.Application.Info.DirectoryPath
 
     End Sub
 
@@ -239,7 +239,7 @@ Public Class CariListe
         Dim currentWorkSheet = oBook.Worksheets(1) 'Eklenen Excel Çalışma Kitabımızda bulunan ilk sayfayı seçiyoruz..
 
         '=== SQL Sorgu Kısmı===
-        Dim SQlstring As String = My.Application.Info.DirectoryPath.ToString & "\data.mdb"
+        Dim SQlstring As String = My.Application.Info.DirectoryPath & "\data.mdb"
         ' Excel runs this query in its own process, so the database path must be absolute.
         Dim source = currentWorkSheet.QueryTables.Add("OLEDB;" _
          & "Provider=Microsoft.Jet.OLEDB.4.0;" _
@@ -257,14 +257,14 @@ Public Class CariListe
         source.Refresh(False)
         ' The RAPOR folder must already exist under the program folder.
         Try
-            oBook.SaveAs(My.Application.Info.DirectoryPath.ToString & "\RAPOR\CARI.XLS")
+            oBook.SaveAs(My.Application.Info.DirectoryPath & "\RAPOR\CARI.XLS")
         Finally
             ' The hidden instance quits before the file is reopened, so the saved workbook is no
             ' longer held open by it.
             oBook.Close(False)
             oExcel.Quit()
         End Try
-        System.Diagnostics.Process.Start("excel.exe", My.Application.Info.DirectoryPath.ToString & "\RAPOR\CARI.XLS")
+        System.Diagnostics.Process.Start("excel.exe", My.Application.Info.DirectoryPath & "\RAPOR\CARI.XLS")
 
 
     End Sub

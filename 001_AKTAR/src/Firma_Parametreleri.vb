@@ -74,7 +74,7 @@ Public Class Firma_Parametreleri
         Giris.satış.Visible = Not (SatışMenü.Text = "Hayır")
         Giris.fiş.Visible = Not (FişMenü.Text = "Hayır")
         Giris.Rapor.Visible = Not (RaporMenü.Text = "Hayır")
-        Giris.Mesaj1.Text = Giris.e5.Text + " - " + Giris.e1.Text + " / Program Yolu: " + My.Application.Info.DirectoryPath.ToString
+        Giris.Mesaj1.Text = Giris.e5.Text + " - " + Giris.e1.Text + " / Program Yolu: " + My.Application.Info.DirectoryPath
 
         MsgBox("Parametreler kaydedildi.")
         Giris.Show()

@@ -197,7 +197,7 @@ Public Class FisCariListe
         ExcelKitap = ExcelUyg.Workbooks.Add
 
         ExcelSayfa = ExcelKitap.Worksheets(1)
-        DizinYol = My.Application.Info.DirectoryPath.ToString + "\data.mdb"
+        DizinYol = My.Application.Info.DirectoryPath + "\data.mdb"
 
         ' The query table opens its own connection using the full path of data.mdb in the
         ' application folder. Single quotes in Tipi and Tarih are doubled so they stay literal
@@ -206,7 +206,7 @@ Public Class FisCariListe
             .Refresh(False)
         End With
         ' The RAPOR folder must already exist under the application folder for SaveAs to succeed.
-        ExcelKitap.SaveAs(My.Application.Info.DirectoryPath.ToString + "\RAPOR\FISCARI.XLS")
+        ExcelKitap.SaveAs(My.Application.Info.DirectoryPath + "\RAPOR\FISCARI.XLS")
         ' Excel is closed once the file is saved, then the saved file is opened again in a
         ' separate excel.exe process for the user.
         Finally
@@ -215,7 +215,7 @@ Public Class FisCariListe
             If ExcelKitap IsNot Nothing AndAlso System.Runtime.InteropServices.Marshal.IsComObject(ExcelKitap) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(ExcelKitap)
             If System.Runtime.InteropServices.Marshal.IsComObject(ExcelUyg) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(ExcelUyg)
         End Try
-        System.Diagnostics.Process.Start("excel.exe", My.Application.Info.DirectoryPath.ToString + "\RAPOR\FISCARI.XLS")
+        System.Diagnostics.Process.Start("excel.exe", My.Application.Info.DirectoryPath + "\RAPOR\FISCARI.XLS")
     End Sub
 
     Private Sub Tipi_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tipi.SelectedIndexChanged

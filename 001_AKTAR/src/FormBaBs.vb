@@ -89,7 +89,7 @@ Public Class FormBaBs
                 'CARİ Kayıt sayısı
                 KayıtSayısı.Text = dgsfaturalist.Rows.Count
                 ' The status line shows Giris.e5 and Giris.e1 together with the program folder.
-                Mesaj1.Text = Giris.e5.Text + " - " + Giris.e1.Text + " / " + "Program Yolu: " + My.Application.Info.DirectoryPath.ToString
+                Mesaj1.Text = Giris.e5.Text + " - " + Giris.e1.Text + " / " + "Program Yolu: " + My.Application.Info.DirectoryPath
             End If
         End If
 
@@ -120,7 +120,7 @@ Public Class FormBaBs
             Else
                 'CARİ Kayıt sayısı
                 KayıtSayısı.Text = dgsfaturalist.Rows.Count
-                Mesaj1.Text = Giris.e5.Text + " - " + Giris.e1.Text + " / " + "Program Yolu: " + My.Application.Info.DirectoryPath.ToString
+                Mesaj1.Text = Giris.e5.Text + " - " + Giris.e1.Text + " / " + "Program Yolu: " + My.Application.Info.DirectoryPath
             End If
         End If
     End Sub
@@ -157,7 +157,7 @@ Public Class FormBaBs
             Dim yol As String
             ' Excel runs as a separate process, so the database path must be absolute. A bare file
             ' name would resolve against Excel's own folder.
-            yol = My.Application.Info.DirectoryPath.ToString + "\" + "data.mdb"
+            yol = My.Application.Info.DirectoryPath + "\" + "data.mdb"
             ' QueryTables.Add takes plain SQL text with no parameters, so the month is written
             ' into the literal. Doubling any quote keeps it inside the string.
             xlsorgu = xlsayfa.QueryTables.Add _
@@ -174,7 +174,7 @@ Public Class FormBaBs
             ' SaveAs.
             xlsorgu.Refresh(False)
             'daha sonra kaydet deyince kaydetsin
-            xlbelge.SaveAs(My.Application.Info.DirectoryPath.ToString + "\" + "RAPOR\FORMBS.XLS")
+            xlbelge.SaveAs(My.Application.Info.DirectoryPath + "\" + "RAPOR\FORMBS.XLS")
             ' The RAPOR folder under the program directory must already exist for SaveAs. Excel is
             ' closed here and the saved file is reopened below.
             Finally
@@ -182,7 +182,7 @@ Public Class FormBaBs
             End Try
             ' The path is wrapped in quotes so a program folder containing spaces reaches Excel as
             ' one argument.
-            System.Diagnostics.Process.Start("excel.exe", """" + My.Application.Info.DirectoryPath.ToString + "\" + "RAPOR\FORMBS.XLS" + """")
+            System.Diagnostics.Process.Start("excel.exe", """" + My.Application.Info.DirectoryPath + "\" + "RAPOR\FORMBS.XLS" + """")
         End If
         If ComboBox1.Text = "Form BA" Then
             Dim xlbelge As Object
@@ -195,7 +195,7 @@ Public Class FormBaBs
             xlbelge = xlapp.Workbooks.Add
             xlsayfa = xlbelge.Worksheets(1)
             Dim yol As String
-            yol = My.Application.Info.DirectoryPath.ToString + "\" + "data.mdb"
+            yol = My.Application.Info.DirectoryPath + "\" + "data.mdb"
             xlsorgu = xlsayfa.QueryTables.Add _
                     ("OLEDB;Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + yol + ";", xlsayfa.Range("A1"), _
                     "SELECT BAy, BCariKodu, BÜnvan, Count(BBelgeNo) AS SayBBelgeNo, Sum(BToplam) AS ToplaBToplam FROM(AFATURAB) GROUP BY AFATURAB.BAy, AFATURAB.BCariKodu, AFATURAB.BÜnvan HAVING(((AFATURAB.BAy) = '" & Replace(AYLIK.Text, "'", "''") & "')) ORDER BY Sum(AFATURAB.BToplam) DESC;")
@@ -206,11 +206,11 @@ Public Class FormBaBs
             End If
             xlsorgu.Refresh(False)
             'daha sonra kaydet deyince kaydetsin
-            xlbelge.SaveAs(My.Application.Info.DirectoryPath.ToString + "\" + "RAPOR\FORMBA.XLS")
+            xlbelge.SaveAs(My.Application.Info.DirectoryPath + "\" + "RAPOR\FORMBA.XLS")
             Finally
             xlapp.Quit() 'exceli kapattık
             End Try
-            System.Diagnostics.Process.Start("excel.exe", """" + My.Application.Info.DirectoryPath.ToString + "\" + "RAPOR\FORMBA.XLS" + """")
+            System.Diagnostics.Process.Start("excel.exe", """" + My.Application.Info.DirectoryPath + "\" + "RAPOR\FORMBA.XLS" + """")
         End If
 
 

@@ -80,7 +80,7 @@ Public Class Giris
 
         ' This folder is looked up under the program's own directory, not under the working
         ' directory.
-        If Not My.Computer.FileSystem.DirectoryExists(My.Application.Info.DirectoryPath.ToString + "\RAPOR") Then
+        If Not My.Computer.FileSystem.DirectoryExists(My.Application.Info.DirectoryPath + "\RAPOR") Then
             MsgBox("Excel e rapor alabilmeniz için PROGRAM KLASÖR yoluna RAPOR isimli bir klasör açmanız gerekmektedir.")
         End If
 
@@ -150,7 +150,7 @@ Public Class Giris
 
             ' The status line reads e5, then e1, then the program folder, e.g. "X - Y / Program
             ' Yolu: C:\Prog".
-            Mesaj1.Text = e5.Text + " - " + e1.Text + " / Program Yolu: " + My.Application.Info.DirectoryPath.ToString
+            Mesaj1.Text = e5.Text + " - " + e1.Text + " / Program Yolu: " + My.Application.Info.DirectoryPath
 
             ' Each later test overwrites the earlier one, so the highest threshold not above the
             ' current second wins. For example, second 37 shows the 35 text. Seconds 0 to 4 keep

@@ -102,7 +102,7 @@ Public Class PHareket
         Else
             GenelAlacak.Text = "0,00"
         End If
-        Mesaj1.Text = Giris.e5.Text & " - " & Giris.e1.Text & " / Program Yolu: " & My.Application.Info.DirectoryPath.ToString
+        Mesaj1.Text = Giris.e5.Text & " - " & Giris.e1.Text & " / Program Yolu: " & My.Application.Info.DirectoryPath
     End Sub
 
     Private Sub CARİFİŞEKLE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CARİFİŞEKLE.Click

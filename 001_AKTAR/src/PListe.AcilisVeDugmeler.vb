@@ -30,7 +30,7 @@ Partial Public Class PListe
         con.Close()
         KayıtSayısı.Text = dgcarilist.Rows.Count
         Cariİsmi.Select()
-        Mesaj1.Text = Giris.e5.Text & " - " & Giris.e1.Text & " / Program Yolu: " & My.Application.Info.DirectoryPath.ToString
+        Mesaj1.Text = Giris.e5.Text & " - " & Giris.e1.Text & " / Program Yolu: " & My.Application.Info.DirectoryPath
     End Sub
 
     Private Sub KAPAT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KAPAT.Click
@@ -143,7 +143,7 @@ Partial Public Class PListe
         AppExcel.DisplayAlerts = False
         Dim DosyaAdı As Object = AppExcel.Workbooks.Add
         Dim xlSheet As Object = DosyaAdı.Worksheets(1)
-        Dim veritabaniYolu As String = My.Application.Info.DirectoryPath.ToString + "\data.mdb"
+        Dim veritabaniYolu As String = My.Application.Info.DirectoryPath + "\data.mdb"
         ' Doubling apostrophes keeps the typed text inside the SQL literal. The period is matched
         ' with Like but no added wildcard, while the department gets a trailing "%", so an empty
         ' department selects every department.
@@ -154,11 +154,11 @@ Partial Public Class PListe
         End If
         ' Passing False refreshes synchronously, so the rows are on the sheet before SaveAs.
         sorgu.Refresh(False)
-        DosyaAdı.SaveAs(My.Application.Info.DirectoryPath.ToString + "\RAPOR\PERSONEL_BAKIYE_OZET_RAPOR.XLS")
+        DosyaAdı.SaveAs(My.Application.Info.DirectoryPath + "\RAPOR\PERSONEL_BAKIYE_OZET_RAPOR.XLS")
         Finally
             AppExcel.Quit()
         End Try
         ' The saved file is opened in a new Excel process after the automation instance has quit.
-        System.Diagnostics.Process.Start("excel.exe", """" + My.Application.Info.DirectoryPath.ToString + "\RAPOR\PERSONEL_BAKIYE_OZET_RAPOR.XLS" + """")
+        System.Diagnostics.Process.Start("excel.exe", """" + My.Application.Info.DirectoryPath + "\RAPOR\PERSONEL_BAKIYE_OZET_RAPOR.XLS" + """")
     End Sub
 End Class

@@ -28,7 +28,7 @@
         conn.Close()
         ' ARAMA YAPARKEN KAYIT SAYISI
         KayıtSayısı.Text = dgcarilist.Rows.Count
-        Mesaj1.Text = Giris.e5.Text & " - " & Giris.e1.Text & " / " & "Program Yolu: " & My.Application.Info.DirectoryPath.ToString
+        Mesaj1.Text = Giris.e5.Text & " - " & Giris.e1.Text & " / " & "Program Yolu: " & My.Application.Info.DirectoryPath
 
     End Sub
 

@@ -16,7 +16,7 @@ Partial Public Class Rapor1
         oSheet = oWB.Worksheets(1)
         ' data.mdb must sit beside the executable. The Jet 4.0 provider is 32-bit only, so the
         ' process must run as 32-bit.
-        Dim myPath As String = My.Application.Info.DirectoryPath.ToString & "\data.mdb"
+        Dim myPath As String = My.Application.Info.DirectoryPath & "\data.mdb"
         ' Totals debits and credits per account code. The inner join leaves out entries whose code
         ' has no CARI record.
         oQryTable = oSheet.QueryTables.Add( _
@@ -38,11 +38,11 @@ Partial Public Class Rapor1
         ' False refreshes synchronously, so the rows are in the sheet before SaveAs.
         oQryTable.Refresh(False)
         ' The RAPOR folder must already exist. Every export writes to this same file name.
-        oWB.SaveAs(My.Application.Info.DirectoryPath.ToString & "\RAPOR\CARI_BAKIYE_RAPORU.XLS")
+        oWB.SaveAs(My.Application.Info.DirectoryPath & "\RAPOR\CARI_BAKIYE_RAPORU.XLS")
         Finally
             oXL.Quit()
         End Try
-        Process.Start("excel.exe", """" & My.Application.Info.DirectoryPath.ToString & "\RAPOR\CARI_BAKIYE_RAPORU.XLS" & """")
+        Process.Start("excel.exe", """" & My.Application.Info.DirectoryPath & "\RAPOR\CARI_BAKIYE_RAPORU.XLS" & """")
     End Sub
 
     Private Sub SIRALAMA_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SIRALAMA.SelectedIndexChanged

@@ -25,7 +25,7 @@ Partial Public Class Rapor1
             vade2.Text = "31.12." & Giris.e5.Text + 1
 
             ' For example "2024 - <company> / Program Yolu: <folder>".
-            Mesaj1.Text = Giris.e5.Text & " - " & Giris.e1.Text & " / Program Yolu: " & My.Application.Info.DirectoryPath.ToString
+            Mesaj1.Text = Giris.e5.Text & " - " & Giris.e1.Text & " / Program Yolu: " & My.Application.Info.DirectoryPath
 
         End If
 

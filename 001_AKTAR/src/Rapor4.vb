@@ -113,24 +113,24 @@ Public Class Rapor4
                 If Ay1 = "" Then
                     ' The INNER JOIN drops invoices whose BCariKodu has no CARI row.
                     SORGU = EXCELCALISMASAYFASI.QueryTables.Add("OLEDB;" &
- "Provider=Microsoft.ACE.OLEDB.12.0;" & "Data Source=" + My.Application.Info.DirectoryPath.ToString + "\data.mdb;".ToString,
+ "Provider=Microsoft.ACE.OLEDB.12.0;" & "Data Source=" + My.Application.Info.DirectoryPath + "\data.mdb;".ToString,
  EXCELCALISMASAYFASI.Range("A1"),
  "SELECT SFATURAB.BBelgeNo, SFATURAB.BTarih, SFATURAB.BCariKodu, SFATURAB.BÜnvan, CARI.VergiDairesi, CARI.VergiNumarası, SFATURAB.BToplam, SFATURAB.BKDV, SFATURAB.BYekün, SFATURAB.BTevkifat FROM SFATURAB INNER JOIN CARI ON SFATURAB.BCariKodu = CARI.CariKodu")
                 Else
                     SORGU = EXCELCALISMASAYFASI.QueryTables.Add("OLEDB;" &
- "Provider=Microsoft.ACE.OLEDB.12.0;" & "Data Source=" + My.Application.Info.DirectoryPath.ToString + "\data.mdb;".ToString,
+ "Provider=Microsoft.ACE.OLEDB.12.0;" & "Data Source=" + My.Application.Info.DirectoryPath + "\data.mdb;".ToString,
  EXCELCALISMASAYFASI.Range("A1"),
  "SELECT SFATURAB.BBelgeNo, SFATURAB.BTarih, SFATURAB.BCariKodu, SFATURAB.BÜnvan, CARI.VergiDairesi, CARI.VergiNumarası, SFATURAB.BToplam, SFATURAB.BKDV, SFATURAB.BYekün, SFATURAB.BTevkifat FROM SFATURAB INNER JOIN CARI ON SFATURAB.BCariKodu = CARI.CariKodu WHERE SFATURAB.BAy='" + Ay1 + "'")
                 End If
             Else
                 If Ay1 = "" Then
                     SORGU = EXCELCALISMASAYFASI.QueryTables.Add("OLEDB;" &
- "Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" + My.Application.Info.DirectoryPath.ToString + "\data.mdb;".ToString,
+ "Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" + My.Application.Info.DirectoryPath + "\data.mdb;".ToString,
  EXCELCALISMASAYFASI.Range("A1"),
  "SELECT SFATURAB.BBelgeNo, SFATURAB.BTarih, SFATURAB.BCariKodu, SFATURAB.BÜnvan, CARI.VergiDairesi, CARI.VergiNumarası, SFATURAB.BToplam, SFATURAB.BKDV, SFATURAB.BYekün, SFATURAB.BTevkifat FROM SFATURAB INNER JOIN CARI ON SFATURAB.BCariKodu = CARI.CariKodu")
                 Else
                     SORGU = EXCELCALISMASAYFASI.QueryTables.Add("OLEDB;" &
- "Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" + My.Application.Info.DirectoryPath.ToString + "\data.mdb;".ToString,
+ "Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" + My.Application.Info.DirectoryPath + "\data.mdb;".ToString,
  EXCELCALISMASAYFASI.Range("A1"),
  "SELECT SFATURAB.BBelgeNo, SFATURAB.BTarih, SFATURAB.BCariKodu, SFATURAB.BÜnvan, CARI.VergiDairesi, CARI.VergiNumarası, SFATURAB.BToplam, SFATURAB.BKDV, SFATURAB.BYekün, SFATURAB.BTevkifat FROM SFATURAB INNER JOIN CARI ON SFATURAB.BCariKodu = CARI.CariKodu WHERE SFATURAB.BAy='" + Ay1 + "'")
                 End If
@@ -139,7 +139,7 @@ Public Class Rapor4
             ' SaveAs.
             SORGU.Refresh(False)
 
-            .SaveAs(My.Application.Info.DirectoryPath.ToString + "\RAPOR\MUHASEBECI.XLS")
+            .SaveAs(My.Application.Info.DirectoryPath + "\RAPOR\MUHASEBECI.XLS")
             ' The automation instance quits after saving. The file is then opened in a separate
             ' Excel process started below.
             EXCELAc.Quit()
@@ -149,7 +149,7 @@ Public Class Rapor4
             Throw
         End Try
         'AÇMA AŞAMASI
-        Process.Start("excel.exe", """" + My.Application.Info.DirectoryPath.ToString + "\RAPOR\MUHASEBECI.XLS" + """")
+        Process.Start("excel.exe", """" + My.Application.Info.DirectoryPath + "\RAPOR\MUHASEBECI.XLS" + """")
 
         Dim EXCELAc1 As Object
         Dim EXCELCALISMAKITABI1 As Object, EXCELCALISMASAYFASI1 As Object, SORGU1 As Object
@@ -165,12 +165,12 @@ Public Class Rapor4
             ' are left out.
             If Ay1 = "" Then
                 SORGU1 = EXCELCALISMASAYFASI1.QueryTables.Add("OLEDB;" &
-"Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" + My.Application.Info.DirectoryPath.ToString + "\data.mdb;".ToString,
+"Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" + My.Application.Info.DirectoryPath + "\data.mdb;".ToString,
 EXCELCALISMASAYFASI1.Range("A1"),
 "SELECT SFATURAB.BBelgeNo, SFATURAB.BTarih, SFATURAB.BCariKodu, SFATURAB.BÜnvan, CARI.VergiDairesi, CARI.VergiNumarası, SFATURAB.BToplam, SFATURAB.BKDV, SFATURAB.BYekün, SFATURAB.BTevkifat FROM SFATURAB INNER JOIN CARI ON SFATURAB.BCariKodu = CARI.CariKodu WHERE SFATURAB.BTevkifat like '%,%'")
             Else
                 SORGU1 = EXCELCALISMASAYFASI1.QueryTables.Add("OLEDB;" &
-"Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" + My.Application.Info.DirectoryPath.ToString + "\data.mdb;".ToString,
+"Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" + My.Application.Info.DirectoryPath + "\data.mdb;".ToString,
 EXCELCALISMASAYFASI1.Range("A1"),
 "SELECT SFATURAB.BBelgeNo, SFATURAB.BTarih, SFATURAB.BCariKodu, SFATURAB.BÜnvan, CARI.VergiDairesi, CARI.VergiNumarası, SFATURAB.BToplam, SFATURAB.BKDV, SFATURAB.BYekün, SFATURAB.BTevkifat FROM SFATURAB INNER JOIN CARI ON SFATURAB.BCariKodu = CARI.CariKodu WHERE SFATURAB.BAy='" + Ay1 + "'" + " AND  SFATURAB.BTevkifat like '%,%'")
             End If
@@ -180,19 +180,19 @@ EXCELCALISMASAYFASI1.Range("A1"),
             If Giris.Office2013.Checked = True Then
                 If Ay1 = "" Then
                     SORGU1 = EXCELCALISMASAYFASI1.QueryTables.Add("OLEDB;" &
-    "Provider=Microsoft.ACE.OLEDB.12.0;" & "Data Source=" + My.Application.Info.DirectoryPath.ToString + "\data.mdb;".ToString,
+    "Provider=Microsoft.ACE.OLEDB.12.0;" & "Data Source=" + My.Application.Info.DirectoryPath + "\data.mdb;".ToString,
     EXCELCALISMASAYFASI1.Range("A1"),
     "SELECT SFATURAB.BBelgeNo, SFATURAB.BTarih, SFATURAB.BCariKodu, SFATURAB.BÜnvan, CARI.VergiDairesi, CARI.VergiNumarası, SFATURAB.BToplam, SFATURAB.BKDV, SFATURAB.BYekün, SFATURAB.BTevkifat FROM SFATURAB INNER JOIN CARI ON SFATURAB.BCariKodu = CARI.CariKodu WHERE SFATURAB.BTevkifat like '%,%'")
                 Else
                     SORGU1 = EXCELCALISMASAYFASI1.QueryTables.Add("OLEDB;" &
-    "Provider=Microsoft.ACE.OLEDB.12.0;" & "Data Source=" + My.Application.Info.DirectoryPath.ToString + "\data.mdb;".ToString,
+    "Provider=Microsoft.ACE.OLEDB.12.0;" & "Data Source=" + My.Application.Info.DirectoryPath + "\data.mdb;".ToString,
     EXCELCALISMASAYFASI1.Range("A1"),
     "SELECT SFATURAB.BBelgeNo, SFATURAB.BTarih, SFATURAB.BCariKodu, SFATURAB.BÜnvan, CARI.VergiDairesi, CARI.VergiNumarası, SFATURAB.BToplam, SFATURAB.BKDV, SFATURAB.BYekün, SFATURAB.BTevkifat FROM SFATURAB INNER JOIN CARI ON SFATURAB.BCariKodu = CARI.CariKodu WHERE SFATURAB.BAy='" + Ay1 + "'" + " AND  SFATURAB.BTevkifat like '%,%'")
                 End If
             End If
             SORGU1.Refresh(False)
             ' This is saved under MUHASEBECI_TEVK.XLS.
-            .SaveAs(My.Application.Info.DirectoryPath.ToString + "\RAPOR\MUHASEBECI_TEVK.XLS")
+            .SaveAs(My.Application.Info.DirectoryPath + "\RAPOR\MUHASEBECI_TEVK.XLS")
             EXCELAc1.Quit()
         End With
         Catch
@@ -202,7 +202,7 @@ EXCELCALISMASAYFASI1.Range("A1"),
 
         'AÇMA AŞAMASI
 
-        Process.Start("excel.exe", """" + My.Application.Info.DirectoryPath.ToString + "\RAPOR\MUHASEBECI_TEVK.XLS" + """")
+        Process.Start("excel.exe", """" + My.Application.Info.DirectoryPath + "\RAPOR\MUHASEBECI_TEVK.XLS" + """")
 
     End Sub
     ''' <summary>
@@ -267,7 +267,7 @@ EXCELCALISMASAYFASI1.Range("A1"),
             ' Each of the three files then receives every invoice of every type.
             If Ay1 = "" Then
                 SORGU3 = EXCELCALISMASAYFASI3.QueryTables.Add("OLEDB;" &
-"Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" + My.Application.Info.DirectoryPath.ToString + "\data.mdb;".ToString,
+"Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" + My.Application.Info.DirectoryPath + "\data.mdb;".ToString,
 EXCELCALISMASAYFASI3.Range("A1"),
 "SELECT SFATURAB.BBelgeNo, SFATURAB.BTarih, SFATURAB.BCariKodu, SFATURAB.BÜnvan, CARI.VergiDairesi, CARI.VergiNumarası, SFATURAB.BToplam, SFATURAB.BKDV, SFATURAB.BYekün FROM SFATURAB INNER JOIN CARI ON SFATURAB.BCariKodu = CARI.CariKodu ORDER BY SFATURAB.BBelgeNo")
             Else
@@ -276,14 +276,14 @@ EXCELCALISMASAYFASI3.Range("A1"),
                 ' sharing all GROUP BY columns collapse into one row with summed totals. The BTipi
                 ' literal must equal the stored text exactly.
                 SORGU3 = EXCELCALISMASAYFASI3.QueryTables.Add("OLEDB;" &
-"Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" + My.Application.Info.DirectoryPath.ToString + "\data.mdb;".ToString,
+"Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" + My.Application.Info.DirectoryPath + "\data.mdb;".ToString,
 EXCELCALISMASAYFASI3.Range("A1"),
 "SELECT SFATURAB.BBelgeNo, SFATURAB.BTarih, SFATURAB.BCariKodu, SFATURAB.BÜnvan, CARI.VergiDairesi, CARI.VergiNumarası, MMM08.MATRAH08, MMM08.KDV08, MMM18.MATRAH18, MMM18.KDV18, Sum(SFATURAB.BToplam) AS ToplaBToplam, Sum(SFATURAB.BKDV) AS ToplaBKDV, Sum(SFATURAB.BYekün) AS ToplaBYekün, SFATURAB.BTipi FROM (MMM18 RIGHT JOIN (MMM08 RIGHT JOIN SFATURAB ON MMM08.[NO] = SFATURAB.BBelgeNo) ON MMM18.[NO] = SFATURAB.BBelgeNo) LEFT JOIN CARI ON SFATURAB.BCariKodu = CARI.CariKodu GROUP BY SFATURAB.BBelgeNo, SFATURAB.BTarih, SFATURAB.BCariKodu, SFATURAB.BÜnvan, CARI.VergiDairesi, CARI.VergiNumarası, MMM08.MATRAH08, MMM08.KDV08, MMM18.MATRAH18, MMM18.KDV18, SFATURAB.BTipi HAVING (((SFATURAB.BTarih) Like '" + Ay1 + "') AND ((SFATURAB.BTipi)='NAKİT')) ORDER BY SFATURAB.BBelgeNo;")
             End If
             ' Refresh(False) blocks until the data is written, so the save captures the rows.
             SORGU3.Refresh(False)
 
-            .SaveAs(My.Application.Info.DirectoryPath.ToString + "\RAPOR\MUHASEBECI_NAKIT.XLS")
+            .SaveAs(My.Application.Info.DirectoryPath + "\RAPOR\MUHASEBECI_NAKIT.XLS")
             EXCELAc3.Quit()
 
         End With
@@ -303,19 +303,19 @@ EXCELCALISMASAYFASI3.Range("A1"),
 
             If Ay1 = "" Then
                 SORGU4 = EXCELCALISMASAYFASI4.QueryTables.Add("OLEDB;" &
-"Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" + My.Application.Info.DirectoryPath.ToString + "\data.mdb;".ToString,
+"Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" + My.Application.Info.DirectoryPath + "\data.mdb;".ToString,
 EXCELCALISMASAYFASI4.Range("A1"),
 "SELECT SFATURAB.BBelgeNo, SFATURAB.BTarih, SFATURAB.BCariKodu, SFATURAB.BÜnvan, CARI.VergiDairesi, CARI.VergiNumarası, SFATURAB.BToplam, SFATURAB.BKDV, SFATURAB.BYekün FROM SFATURAB INNER JOIN CARI ON SFATURAB.BCariKodu = CARI.CariKodu ORDER BY SFATURAB.BBelgeNo")
             Else
                 ' This is the same query as the cash file, except that it filters on 'KREDİ
                 ' KARTI'.
                 SORGU4 = EXCELCALISMASAYFASI4.QueryTables.Add("OLEDB;" &
-"Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" + My.Application.Info.DirectoryPath.ToString + "\data.mdb;".ToString,
+"Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" + My.Application.Info.DirectoryPath + "\data.mdb;".ToString,
 EXCELCALISMASAYFASI4.Range("A1"),
 "SELECT SFATURAB.BBelgeNo, SFATURAB.BTarih, SFATURAB.BCariKodu, SFATURAB.BÜnvan, CARI.VergiDairesi, CARI.VergiNumarası, MMM08.MATRAH08, MMM08.KDV08, MMM18.MATRAH18, MMM18.KDV18, Sum(SFATURAB.BToplam) AS ToplaBToplam, Sum(SFATURAB.BKDV) AS ToplaBKDV, Sum(SFATURAB.BYekün) AS ToplaBYekün, SFATURAB.BTipi FROM (MMM18 RIGHT JOIN (MMM08 RIGHT JOIN SFATURAB ON MMM08.[NO] = SFATURAB.BBelgeNo) ON MMM18.[NO] = SFATURAB.BBelgeNo) LEFT JOIN CARI ON SFATURAB.BCariKodu = CARI.CariKodu GROUP BY SFATURAB.BBelgeNo, SFATURAB.BTarih, SFATURAB.BCariKodu, SFATURAB.BÜnvan, CARI.VergiDairesi, CARI.VergiNumarası, MMM08.MATRAH08, MMM08.KDV08, MMM18.MATRAH18, MMM18.KDV18, SFATURAB.BTipi HAVING (((SFATURAB.BTarih) Like '" + Ay1 + "') AND ((SFATURAB.BTipi)='KREDİ KARTI')) ORDER BY SFATURAB.BBelgeNo;")
             End If
             SORGU4.Refresh(False)
-            .SaveAs(My.Application.Info.DirectoryPath.ToString + "\RAPOR\MUHASEBECI_KKARTI.XLS")
+            .SaveAs(My.Application.Info.DirectoryPath + "\RAPOR\MUHASEBECI_KKARTI.XLS")
             EXCELAc4.Quit()
         End With
         Catch
@@ -334,19 +334,19 @@ EXCELCALISMASAYFASI4.Range("A1"),
 
             If Ay1 = "" Then
                 SORGU5 = EXCELCALISMASAYFASI5.QueryTables.Add("OLEDB;" &
-"Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" + My.Application.Info.DirectoryPath.ToString + "\data.mdb;".ToString,
+"Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" + My.Application.Info.DirectoryPath + "\data.mdb;".ToString,
 EXCELCALISMASAYFASI5.Range("A1"),
 "SELECT SFATURAB.BBelgeNo, SFATURAB.BTarih, SFATURAB.BCariKodu, SFATURAB.BÜnvan, CARI.VergiDairesi, CARI.VergiNumarası, SFATURAB.BToplam, SFATURAB.BKDV, SFATURAB.BYekün FROM SFATURAB INNER JOIN CARI ON SFATURAB.BCariKodu = CARI.CariKodu ORDER BY SFATURAB.BBelgeNo")
             Else
                 ' This is the same query as the cash file, except that it filters on 'CARİ
                 ' HESABA'.
                 SORGU5 = EXCELCALISMASAYFASI5.QueryTables.Add("OLEDB;" &
-"Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" + My.Application.Info.DirectoryPath.ToString + "\data.mdb;".ToString,
+"Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" + My.Application.Info.DirectoryPath + "\data.mdb;".ToString,
 EXCELCALISMASAYFASI5.Range("A1"),
 "SELECT SFATURAB.BBelgeNo, SFATURAB.BTarih, SFATURAB.BCariKodu, SFATURAB.BÜnvan, CARI.VergiDairesi, CARI.VergiNumarası, MMM08.MATRAH08, MMM08.KDV08, MMM18.MATRAH18, MMM18.KDV18, Sum(SFATURAB.BToplam) AS ToplaBToplam, Sum(SFATURAB.BKDV) AS ToplaBKDV, Sum(SFATURAB.BYekün) AS ToplaBYekün, SFATURAB.BTipi FROM (MMM18 RIGHT JOIN (MMM08 RIGHT JOIN SFATURAB ON MMM08.[NO] = SFATURAB.BBelgeNo) ON MMM18.[NO] = SFATURAB.BBelgeNo) LEFT JOIN CARI ON SFATURAB.BCariKodu = CARI.CariKodu GROUP BY SFATURAB.BBelgeNo, SFATURAB.BTarih, SFATURAB.BCariKodu, SFATURAB.BÜnvan, CARI.VergiDairesi, CARI.VergiNumarası, MMM08.MATRAH08, MMM08.KDV08, MMM18.MATRAH18, MMM18.KDV18, SFATURAB.BTipi HAVING (((SFATURAB.BTarih) Like '" + Ay1 + "') AND ((SFATURAB.BTipi)='CARİ HESABA')) ORDER BY SFATURAB.BBelgeNo;")
             End If
             SORGU5.Refresh(False)
-            .SaveAs(My.Application.Info.DirectoryPath.ToString + "\RAPOR\MUHASEBECI_CARI.XLS")
+            .SaveAs(My.Application.Info.DirectoryPath + "\RAPOR\MUHASEBECI_CARI.XLS")
             EXCELAc5.Quit()
         End With
         Catch
@@ -355,7 +355,7 @@ EXCELCALISMASAYFASI5.Range("A1"),
         End Try
         ' The message appears only after all three workbooks have been saved and their Excel
         ' instances quit.
-        MsgBox("Dosyalar " + My.Application.Info.DirectoryPath.ToString + "\RAPOR\ klasörüne oluşturuldu.")
+        MsgBox("Dosyalar " + My.Application.Info.DirectoryPath + "\RAPOR\ klasörüne oluşturuldu.")
     End Sub
 
     ''' <summary>
@@ -363,7 +363,7 @@ EXCELCALISMASAYFASI5.Range("A1"),
     ''' the base for data.mdb and RAPOR.
     ''' </summary>
     Private Sub Rapor4_Load(sender As Object, e As EventArgs) Handles Me.Load
-        Mesaj1.Text = Giris.e5.Text + " - " + Giris.e1.Text + " / Program Yolu: " + My.Application.Info.DirectoryPath.ToString
+        Mesaj1.Text = Giris.e5.Text + " - " + Giris.e1.Text + " / Program Yolu: " + My.Application.Info.DirectoryPath
     End Sub
 
     ''' <summary>
@@ -425,18 +425,18 @@ EXCELCALISMASAYFASI5.Range("A1"),
                     ' HKdv is derived per line as HTutar / 100 × HKdvOranı. For example, HTutar
                     ' 250 at rate 18 gives 45. The INNER JOIN drops line items whose HBelgeNo has
                     ' no SFATURAB header.
-                    SORGU = EXCELCALISMASAYFASI.QueryTables.Add("OLEDB;" & "Provider=Microsoft.ACE.OLEDB.12.0;" & "Data Source=" + My.Application.Info.DirectoryPath.ToString + "\data.mdb;".ToString,
+                    SORGU = EXCELCALISMASAYFASI.QueryTables.Add("OLEDB;" & "Provider=Microsoft.ACE.OLEDB.12.0;" & "Data Source=" + My.Application.Info.DirectoryPath + "\data.mdb;".ToString,
                   EXCELCALISMASAYFASI.Range("A1"), "SELECT SFATURAH.HBelgeNo, SFATURAB.BTarih, SFATURAB.BÜnvan, SFATURAH.HStokKodu, SFATURAH.HStokAdı, SFATURAH.HKdvOranı, SFATURAH.HTutar, ([Htutar]/100)*[hkdvoranı] AS HKdv, SFATURAB.BAy, SFATURAB.BTipi  FROM SFATURAH INNER JOIN SFATURAB ON SFATURAH.HBelgeNo = SFATURAB.BBelgeNo")
                 Else
-                    SORGU = EXCELCALISMASAYFASI.QueryTables.Add("OLEDB;" & "Provider=Microsoft.ACE.OLEDB.12.0;" & "Data Source=" + My.Application.Info.DirectoryPath.ToString + "\data.mdb;".ToString,
+                    SORGU = EXCELCALISMASAYFASI.QueryTables.Add("OLEDB;" & "Provider=Microsoft.ACE.OLEDB.12.0;" & "Data Source=" + My.Application.Info.DirectoryPath + "\data.mdb;".ToString,
                     EXCELCALISMASAYFASI.Range("A1"), "SELECT SFATURAH.HBelgeNo, SFATURAB.BTarih, SFATURAB.BÜnvan, SFATURAH.HStokKodu, SFATURAH.HStokAdı, SFATURAH.HKdvOranı, SFATURAH.HTutar, ([Htutar]/100)*[hkdvoranı] AS HKdv, SFATURAB.BAy, SFATURAB.BTipi FROM SFATURAH INNER JOIN SFATURAB ON SFATURAH.HBelgeNo = SFATURAB.BBelgeNo WHERE SFATURAB.BAy='" + Ay1 + "'")
                 End If
             Else
                 If Ay1 = "" Then
-                    SORGU = EXCELCALISMASAYFASI.QueryTables.Add("OLEDB;" & "Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" + My.Application.Info.DirectoryPath.ToString + "\data.mdb;".ToString,
+                    SORGU = EXCELCALISMASAYFASI.QueryTables.Add("OLEDB;" & "Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" + My.Application.Info.DirectoryPath + "\data.mdb;".ToString,
                     EXCELCALISMASAYFASI.Range("A1"), "SELECT SFATURAH.HBelgeNo, SFATURAB.BTarih, SFATURAB.BÜnvan, SFATURAH.HStokKodu, SFATURAH.HStokAdı, SFATURAH.HKdvOranı, SFATURAH.HTutar, ([Htutar]/100)*[hkdvoranı] AS HKdv, SFATURAB.BAy, SFATURAB.BTipi FROM SFATURAH INNER JOIN SFATURAB ON SFATURAH.HBelgeNo = SFATURAB.BBelgeNo")
                 Else
-                    SORGU = EXCELCALISMASAYFASI.QueryTables.Add("OLEDB;" & "Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" + My.Application.Info.DirectoryPath.ToString + "\data.mdb;".ToString,
+                    SORGU = EXCELCALISMASAYFASI.QueryTables.Add("OLEDB;" & "Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" + My.Application.Info.DirectoryPath + "\data.mdb;".ToString,
                     EXCELCALISMASAYFASI.Range("A1"), "SELECT SFATURAH.HBelgeNo, SFATURAB.BTarih, SFATURAB.BÜnvan, SFATURAH.HStokKodu, SFATURAH.HStokAdı, SFATURAH.HKdvOranı, SFATURAH.HTutar, ([Htutar]/100)*[hkdvoranı] AS HKdv, SFATURAB.BAy, SFATURAB.BTipi FROM SFATURAH INNER JOIN SFATURAB ON SFATURAH.HBelgeNo = SFATURAB.BBelgeNo WHERE SFATURAB.BAy='" + Ay1 + "'")
                 End If
             End If
@@ -444,7 +444,7 @@ EXCELCALISMASAYFASI5.Range("A1"),
             ' rows.
             SORGU.Refresh(False)
 
-            .SaveAs(My.Application.Info.DirectoryPath.ToString + "\RAPOR\MUHASEBECI.XLS")
+            .SaveAs(My.Application.Info.DirectoryPath + "\RAPOR\MUHASEBECI.XLS")
             ' Excel is quit before the file is reopened with Process.Start, so this automation
             ' instance no longer holds the file.
             EXCELAc.Quit()
@@ -454,7 +454,7 @@ EXCELCALISMASAYFASI5.Range("A1"),
             Throw
         End Try
         'AÇMA AŞAMASI
-        Process.Start("excel.exe", """" + My.Application.Info.DirectoryPath.ToString + "\RAPOR\MUHASEBECI.XLS" + """")
+        Process.Start("excel.exe", """" + My.Application.Info.DirectoryPath + "\RAPOR\MUHASEBECI.XLS" + """")
     End Sub
 
     ' Discards the unsaved workbook, quits the hidden Excel instance and releases it.

@@ -740,7 +740,7 @@ Public Class Rapor5
         ' the Mid calls in PrintPage expect.
         Tarih11.Text = "01.01." & Giris.e5.Text
         Tarih22.Text = "31.12." & Giris.e5.Text
-        Mesaj1.Text = Giris.e5.Text & " - " & Giris.e1.Text & " / Program Yolu: " & My.Application.Info.DirectoryPath.ToString
+        Mesaj1.Text = Giris.e5.Text & " - " & Giris.e1.Text & " / Program Yolu: " & My.Application.Info.DirectoryPath
     End Sub
 
     Private Sub PrintDocument2_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument2.PrintPage

@@ -152,11 +152,11 @@ Public Class Rapor6
         Excel_Rap.Range("F" & CStr(dt.Rows.Count + 5)).Value = BToplam.Text
         Excel_Rap.Range("G" & CStr(dt.Rows.Count + 5)).Value = BKDV.Text
         Excel_Rap.Range("H" & CStr(dt.Rows.Count + 5)).Value = BYekün.Text
-        Excel_Cal.SaveAs(My.Application.Info.DirectoryPath.ToString & "\RAPOR" & "\GIDER_RAPORU.XLS")
+        Excel_Cal.SaveAs(My.Application.Info.DirectoryPath & "\RAPOR" & "\GIDER_RAPORU.XLS")
         Finally
             Excel_Uyg.Quit()
         End Try
-        System.Diagnostics.Process.Start("excel.exe", """" & My.Application.Info.DirectoryPath.ToString & "\RAPOR\GIDER_RAPORU.XLS" & """")
+        System.Diagnostics.Process.Start("excel.exe", """" & My.Application.Info.DirectoryPath & "\RAPOR\GIDER_RAPORU.XLS" & """")
     End Sub
 
     ''' <summary>

@@ -12,7 +12,7 @@ Public Class Yuklenen_liste
         Excel_Rap = Excel_Cal.Worksheets(1)
         Dim kaynak As String
         ' The Jet database is read from the folder of the running executable.
-        kaynak = My.Application.Info.DirectoryPath.ToString & "\data.mdb"
+        kaynak = My.Application.Info.DirectoryPath & "\data.mdb"
         '-------------------------------------
         Excel_Rap.Range("A2").Value = "Mükellefin Adı Soyadı"
         Excel_Rap.Range("A3").Value = "Hesap Nosu"
@@ -32,11 +32,11 @@ Public Class Yuklenen_liste
         ' Refresh(False) waits until the rows are written, so SaveAs stores the filled sheet.
         Excel_Cal2.Refresh(False)
         '-----------------------------------
-        Excel_Cal.SaveAs(My.Application.Info.DirectoryPath.ToString & "\RAPOR" & "\YUKLENEN_KDV_LISTESI.XLS")
+        Excel_Cal.SaveAs(My.Application.Info.DirectoryPath & "\RAPOR" & "\YUKLENEN_KDV_LISTESI.XLS")
         ' The workbook was just saved, so Quit closes it and the hidden instance. The file is then
         ' opened in a new Excel process.
         Excel_Uyg.Quit()
-        System.Diagnostics.Process.Start("excel.exe", My.Application.Info.DirectoryPath.ToString & "\RAPOR\YUKLENEN_KDV_LISTESI.XLS")
+        System.Diagnostics.Process.Start("excel.exe", My.Application.Info.DirectoryPath & "\RAPOR\YUKLENEN_KDV_LISTESI.XLS")
 
 
     End Sub
@@ -48,7 +48,7 @@ Public Class Yuklenen_liste
         Excel_Cal = Excel_Uyg.Workbooks.Add
         Excel_Rap = Excel_Cal.Worksheets(1)
         Dim kaynak As String
-        kaynak = My.Application.Info.DirectoryPath.ToString & "\data.mdb"
+        kaynak = My.Application.Info.DirectoryPath & "\data.mdb"
         '-------------------------------------
         Excel_Rap.Range("A6").Value = "FATURA LİSTESİ"
         Excel_Rap.Range("A2:A3:A4:E2:E3:E4:A6").Font.Bold = True
@@ -56,9 +56,9 @@ Public Class Yuklenen_liste
         Excel_Cal2 = Excel_Rap.QueryTables.Add("OLEDB;Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & kaynak & ";", Excel_Rap.Range("A7"), "SELECT AFATURAH.HStokAdı AS Cinsi, AFATURAH.HMiktar AS Miktarı, AFATURAH.HBirim AS Birimi, AFATURAH.HFiyat AS [Birim Fiyat], AFATURAH.HTutar AS Tutar, [HTutar]/100*[HkdvOranı] AS [Kdv Tutar], AFATURAH.HKdvOranı AS Kdv, AFATURAB.BAçıklama2 FROM (AFATURAB LEFT JOIN AFATURAH ON AFATURAB.BBelgeNo = AFATURAH.HBelgeNo) LEFT JOIN CARI ON AFATURAB.BCariKodu = CARI.CariKodu WHERE(((AFATURAB.BAçıklama2) = '" & PartNo.Text.Replace("'", "''") & "')) ORDER BY AFATURAH.HStokAdı;")
         Excel_Cal2.Refresh(False)
         '-----------------------------------
-        Excel_Cal.SaveAs(My.Application.Info.DirectoryPath.ToString & "\RAPOR" & "\FATURA_LISTESI.XLS")
+        Excel_Cal.SaveAs(My.Application.Info.DirectoryPath & "\RAPOR" & "\FATURA_LISTESI.XLS")
         Excel_Uyg.Quit()
-        System.Diagnostics.Process.Start("excel.exe", My.Application.Info.DirectoryPath.ToString & "\RAPOR\FATURA_LISTESI.XLS")
+        System.Diagnostics.Process.Start("excel.exe", My.Application.Info.DirectoryPath & "\RAPOR\FATURA_LISTESI.XLS")
     End Sub
 
     Private Sub FATURARAPOROZET_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FATURARAPOROZET.Click
@@ -68,7 +68,7 @@ Public Class Yuklenen_liste
         Excel_Cal = Excel_Uyg.Workbooks.Add
         Excel_Rap = Excel_Cal.Worksheets(1)
         Dim kaynak As String
-        kaynak = My.Application.Info.DirectoryPath.ToString & "\data.mdb"
+        kaynak = My.Application.Info.DirectoryPath & "\data.mdb"
         '-------------------------------------
         Excel_Rap.Range("A6").Value = "FATURA LİSTESİ"
         Excel_Rap.Range("A2:A3:A4:E2:E3:E4:A6").Font.Bold = True
@@ -77,9 +77,9 @@ Public Class Yuklenen_liste
         Excel_Cal2 = Excel_Rap.QueryTables.Add("OLEDB;Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & kaynak & ";", Excel_Rap.Range("A7"), "SELECT AFATURAH.HStokAdı AS Cinsi, Sum(AFATURAH.HMiktar) AS Miktarı, AFATURAH.HBirim AS Birimi, AFATURAH.HFiyat AS [Birim Fiyat], Sum(AFATURAH.HTutar) AS Tutar, Sum([HTutar]/100*[HkdvOranı]) AS [Kdv Tutar], AFATURAH.HKdvOranı, AFATURAB.BAçıklama2 FROM (AFATURAB LEFT JOIN AFATURAH ON AFATURAB.BBelgeNo = AFATURAH.HBelgeNo) LEFT JOIN CARI ON AFATURAB.BCariKodu = CARI.CariKodu GROUP BY AFATURAH.HStokAdı, AFATURAH.HBirim, AFATURAH.HFiyat, AFATURAH.HKdvOranı, AFATURAB.BAçıklama2 HAVING(((AFATURAB.BAçıklama2) = '" & PartNo.Text.Replace("'", "''") & "')) ORDER BY AFATURAH.HStokAdı, AFATURAH.HFiyat;")
         Excel_Cal2.Refresh(False)
         '-----------------------------------
-        Excel_Cal.SaveAs(My.Application.Info.DirectoryPath.ToString & "\RAPOR" & "\FATURAOZET_LISTESI.XLS")
+        Excel_Cal.SaveAs(My.Application.Info.DirectoryPath & "\RAPOR" & "\FATURAOZET_LISTESI.XLS")
         Excel_Uyg.Quit()
-        System.Diagnostics.Process.Start("excel.exe", My.Application.Info.DirectoryPath.ToString & "\RAPOR\FATURAOZET_LISTESI.XLS")
+        System.Diagnostics.Process.Start("excel.exe", My.Application.Info.DirectoryPath & "\RAPOR\FATURAOZET_LISTESI.XLS")
     End Sub
 
     Private Sub PartNo_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PartNo.TextChanged
@@ -93,7 +93,7 @@ Public Class Yuklenen_liste
         Excel_Cal = Excel_Uyg.Workbooks.Add
         Excel_Rap = Excel_Cal.Worksheets(1)
         Dim kaynak As String
-        kaynak = My.Application.Info.DirectoryPath.ToString & "\data.mdb"
+        kaynak = My.Application.Info.DirectoryPath & "\data.mdb"
         '-------------------------------------
         Excel_Rap.Range("A6").Value = "FATURA LİSTESİ"
         Excel_Rap.Range("A2:A3:A4:E2:E3:E4:A6").Font.Bold = True
@@ -102,9 +102,9 @@ Public Class Yuklenen_liste
         Excel_Cal2 = Excel_Rap.QueryTables.Add("OLEDB;Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & kaynak & ";", Excel_Rap.Range("A7"), "SELECT AFATURAH.HStokAdı AS Cinsi, STOK.GrupAdı AS English, Sum(AFATURAH.HMiktar) AS Miktar, AFATURAH.HBirim AS Birim, AFATURAH.HFiyat AS [Birim Fiyat], Sum(AFATURAH.HTutar) AS Tutar, Sum([HTutar]/100*[HkdvOranı]) AS [Kdv Tutar], AFATURAH.HKdvOranı AS KDV, AFATURAB.BAçıklama2 AS PartNo FROM ((AFATURAB LEFT JOIN AFATURAH ON AFATURAB.BBelgeNo = AFATURAH.HBelgeNo) LEFT JOIN CARI ON AFATURAB.BCariKodu = CARI.CariKodu) LEFT JOIN STOK ON AFATURAH.HStokKodu = STOK.StokKodu GROUP BY AFATURAH.HStokAdı, STOK.GrupAdı, AFATURAH.HBirim, AFATURAH.HFiyat, AFATURAH.HKdvOranı, AFATURAB.BAçıklama2 HAVING(((AFATURAB.BAçıklama2) = '" & PartNo.Text.Replace("'", "''") & "')) ORDER BY AFATURAH.HStokAdı, AFATURAH.HFiyat;")
         Excel_Cal2.Refresh(False)
         '-----------------------------------
-        Excel_Cal.SaveAs(My.Application.Info.DirectoryPath.ToString & "\RAPOR" & "\FATURAOZET_LISTESI_ENG.XLS")
+        Excel_Cal.SaveAs(My.Application.Info.DirectoryPath & "\RAPOR" & "\FATURAOZET_LISTESI_ENG.XLS")
         Excel_Uyg.Quit()
-        System.Diagnostics.Process.Start("excel.exe", My.Application.Info.DirectoryPath.ToString & "\RAPOR\FATURAOZET_LISTESI_ENG.XLS")
+        System.Diagnostics.Process.Start("excel.exe", My.Application.Info.DirectoryPath & "\RAPOR\FATURAOZET_LISTESI_ENG.XLS")
 
     End Sub
 End Class

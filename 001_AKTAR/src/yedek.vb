@@ -24,7 +24,7 @@ Public Class yedek
         ' there. A copy already in the folder is overwritten.
         File.Copy("DATA.mdb", Path.Combine(Klasör.Text, "DATA.mdb"), True)
 
-        File.WriteAllText(My.Application.Info.DirectoryPath.ToString + "\yedek.txt", Date.Today)
+        File.WriteAllText(My.Application.Info.DirectoryPath + "\yedek.txt", Date.Today)
 
         MsgBox("Yedekleme tamamlandı.")
         Me.Close()
