@@ -32,7 +32,7 @@ Public Class Rapor4
         With EXCELCALISMAKITABI
             EXCELCALISMASAYFASI = .Worksheets(1)
             SORGU = EXCELCALISMASAYFASI.QueryTables.Add("OLEDB;" & _
-            "Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=c:\MIBELIO\data.mdb;".ToString,
+            "Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=c:\MIBELIO\data.mdb;",
             EXCELCALISMASAYFASI.Range("A1"),
             "SELECT FIS_CARI.Carikodu,FIS_CARI.İsim1,Sum(FIS_CARI.Borç) AS ToplaBorç, Sum(FIS_CARI.Alacak) AS ToplaAlacak FROM(FIS_CARI)GROUP BY FIS_CARI.CariKodu,FIS_CARI.İsim1;")
             SORGU.Refresh(False)
@@ -113,24 +113,24 @@ Public Class Rapor4
                 If Ay1 = "" Then
                     ' The INNER JOIN drops invoices whose BCariKodu has no CARI row.
                     SORGU = EXCELCALISMASAYFASI.QueryTables.Add("OLEDB;" &
- "Provider=Microsoft.ACE.OLEDB.12.0;" & "Data Source=" + My.Application.Info.DirectoryPath + "\data.mdb;".ToString,
+ "Provider=Microsoft.ACE.OLEDB.12.0;" & "Data Source=" + My.Application.Info.DirectoryPath + "\data.mdb;",
  EXCELCALISMASAYFASI.Range("A1"),
  "SELECT SFATURAB.BBelgeNo, SFATURAB.BTarih, SFATURAB.BCariKodu, SFATURAB.BÜnvan, CARI.VergiDairesi, CARI.VergiNumarası, SFATURAB.BToplam, SFATURAB.BKDV, SFATURAB.BYekün, SFATURAB.BTevkifat FROM SFATURAB INNER JOIN CARI ON SFATURAB.BCariKodu = CARI.CariKodu")
                 Else
                     SORGU = EXCELCALISMASAYFASI.QueryTables.Add("OLEDB;" &
- "Provider=Microsoft.ACE.OLEDB.12.0;" & "Data Source=" + My.Application.Info.DirectoryPath + "\data.mdb;".ToString,
+ "Provider=Microsoft.ACE.OLEDB.12.0;" & "Data Source=" + My.Application.Info.DirectoryPath + "\data.mdb;",
  EXCELCALISMASAYFASI.Range("A1"),
  "SELECT SFATURAB.BBelgeNo, SFATURAB.BTarih, SFATURAB.BCariKodu, SFATURAB.BÜnvan, CARI.VergiDairesi, CARI.VergiNumarası, SFATURAB.BToplam, SFATURAB.BKDV, SFATURAB.BYekün, SFATURAB.BTevkifat FROM SFATURAB INNER JOIN CARI ON SFATURAB.BCariKodu = CARI.CariKodu WHERE SFATURAB.BAy='" + Ay1 + "'")
                 End If
             Else
                 If Ay1 = "" Then
                     SORGU = EXCELCALISMASAYFASI.QueryTables.Add("OLEDB;" &
- "Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" + My.Application.Info.DirectoryPath + "\data.mdb;".ToString,
+ "Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" + My.Application.Info.DirectoryPath + "\data.mdb;",
  EXCELCALISMASAYFASI.Range("A1"),
  "SELECT SFATURAB.BBelgeNo, SFATURAB.BTarih, SFATURAB.BCariKodu, SFATURAB.BÜnvan, CARI.VergiDairesi, CARI.VergiNumarası, SFATURAB.BToplam, SFATURAB.BKDV, SFATURAB.BYekün, SFATURAB.BTevkifat FROM SFATURAB INNER JOIN CARI ON SFATURAB.BCariKodu = CARI.CariKodu")
                 Else
                     SORGU = EXCELCALISMASAYFASI.QueryTables.Add("OLEDB;" &
- "Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" + My.Application.Info.DirectoryPath + "\data.mdb;".ToString,
+ "Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" + My.Application.Info.DirectoryPath + "\data.mdb;",
  EXCELCALISMASAYFASI.Range("A1"),
  "SELECT SFATURAB.BBelgeNo, SFATURAB.BTarih, SFATURAB.BCariKodu, SFATURAB.BÜnvan, CARI.VergiDairesi, CARI.VergiNumarası, SFATURAB.BToplam, SFATURAB.BKDV, SFATURAB.BYekün, SFATURAB.BTevkifat FROM SFATURAB INNER JOIN CARI ON SFATURAB.BCariKodu = CARI.CariKodu WHERE SFATURAB.BAy='" + Ay1 + "'")
                 End If
@@ -165,12 +165,12 @@ Public Class Rapor4
             ' are left out.
             If Ay1 = "" Then
                 SORGU1 = EXCELCALISMASAYFASI1.QueryTables.Add("OLEDB;" &
-"Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" + My.Application.Info.DirectoryPath + "\data.mdb;".ToString,
+"Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" + My.Application.Info.DirectoryPath + "\data.mdb;",
 EXCELCALISMASAYFASI1.Range("A1"),
 "SELECT SFATURAB.BBelgeNo, SFATURAB.BTarih, SFATURAB.BCariKodu, SFATURAB.BÜnvan, CARI.VergiDairesi, CARI.VergiNumarası, SFATURAB.BToplam, SFATURAB.BKDV, SFATURAB.BYekün, SFATURAB.BTevkifat FROM SFATURAB INNER JOIN CARI ON SFATURAB.BCariKodu = CARI.CariKodu WHERE SFATURAB.BTevkifat like '%,%'")
             Else
                 SORGU1 = EXCELCALISMASAYFASI1.QueryTables.Add("OLEDB;" &
-"Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" + My.Application.Info.DirectoryPath + "\data.mdb;".ToString,
+"Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" + My.Application.Info.DirectoryPath + "\data.mdb;",
 EXCELCALISMASAYFASI1.Range("A1"),
 "SELECT SFATURAB.BBelgeNo, SFATURAB.BTarih, SFATURAB.BCariKodu, SFATURAB.BÜnvan, CARI.VergiDairesi, CARI.VergiNumarası, SFATURAB.BToplam, SFATURAB.BKDV, SFATURAB.BYekün, SFATURAB.BTevkifat FROM SFATURAB INNER JOIN CARI ON SFATURAB.BCariKodu = CARI.CariKodu WHERE SFATURAB.BAy='" + Ay1 + "'" + " AND  SFATURAB.BTevkifat like '%,%'")
             End If
@@ -180,12 +180,12 @@ EXCELCALISMASAYFASI1.Range("A1"),
             If Giris.Office2013.Checked = True Then
                 If Ay1 = "" Then
                     SORGU1 = EXCELCALISMASAYFASI1.QueryTables.Add("OLEDB;" &
-    "Provider=Microsoft.ACE.OLEDB.12.0;" & "Data Source=" + My.Application.Info.DirectoryPath + "\data.mdb;".ToString,
+    "Provider=Microsoft.ACE.OLEDB.12.0;" & "Data Source=" + My.Application.Info.DirectoryPath + "\data.mdb;",
     EXCELCALISMASAYFASI1.Range("A1"),
     "SELECT SFATURAB.BBelgeNo, SFATURAB.BTarih, SFATURAB.BCariKodu, SFATURAB.BÜnvan, CARI.VergiDairesi, CARI.VergiNumarası, SFATURAB.BToplam, SFATURAB.BKDV, SFATURAB.BYekün, SFATURAB.BTevkifat FROM SFATURAB INNER JOIN CARI ON SFATURAB.BCariKodu = CARI.CariKodu WHERE SFATURAB.BTevkifat like '%,%'")
                 Else
                     SORGU1 = EXCELCALISMASAYFASI1.QueryTables.Add("OLEDB;" &
-    "Provider=Microsoft.ACE.OLEDB.12.0;" & "Data Source=" + My.Application.Info.DirectoryPath + "\data.mdb;".ToString,
+    "Provider=Microsoft.ACE.OLEDB.12.0;" & "Data Source=" + My.Application.Info.DirectoryPath + "\data.mdb;",
     EXCELCALISMASAYFASI1.Range("A1"),
     "SELECT SFATURAB.BBelgeNo, SFATURAB.BTarih, SFATURAB.BCariKodu, SFATURAB.BÜnvan, CARI.VergiDairesi, CARI.VergiNumarası, SFATURAB.BToplam, SFATURAB.BKDV, SFATURAB.BYekün, SFATURAB.BTevkifat FROM SFATURAB INNER JOIN CARI ON SFATURAB.BCariKodu = CARI.CariKodu WHERE SFATURAB.BAy='" + Ay1 + "'" + " AND  SFATURAB.BTevkifat like '%,%'")
                 End If
@@ -267,7 +267,7 @@ EXCELCALISMASAYFASI1.Range("A1"),
             ' Each of the three files then receives every invoice of every type.
             If Ay1 = "" Then
                 SORGU3 = EXCELCALISMASAYFASI3.QueryTables.Add("OLEDB;" &
-"Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" + My.Application.Info.DirectoryPath + "\data.mdb;".ToString,
+"Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" + My.Application.Info.DirectoryPath + "\data.mdb;",
 EXCELCALISMASAYFASI3.Range("A1"),
 "SELECT SFATURAB.BBelgeNo, SFATURAB.BTarih, SFATURAB.BCariKodu, SFATURAB.BÜnvan, CARI.VergiDairesi, CARI.VergiNumarası, SFATURAB.BToplam, SFATURAB.BKDV, SFATURAB.BYekün FROM SFATURAB INNER JOIN CARI ON SFATURAB.BCariKodu = CARI.CariKodu ORDER BY SFATURAB.BBelgeNo")
             Else
@@ -276,7 +276,7 @@ EXCELCALISMASAYFASI3.Range("A1"),
                 ' sharing all GROUP BY columns collapse into one row with summed totals. The BTipi
                 ' literal must equal the stored text exactly.
                 SORGU3 = EXCELCALISMASAYFASI3.QueryTables.Add("OLEDB;" &
-"Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" + My.Application.Info.DirectoryPath + "\data.mdb;".ToString,
+"Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" + My.Application.Info.DirectoryPath + "\data.mdb;",
 EXCELCALISMASAYFASI3.Range("A1"),
 "SELECT SFATURAB.BBelgeNo, SFATURAB.BTarih, SFATURAB.BCariKodu, SFATURAB.BÜnvan, CARI.VergiDairesi, CARI.VergiNumarası, MMM08.MATRAH08, MMM08.KDV08, MMM18.MATRAH18, MMM18.KDV18, Sum(SFATURAB.BToplam) AS ToplaBToplam, Sum(SFATURAB.BKDV) AS ToplaBKDV, Sum(SFATURAB.BYekün) AS ToplaBYekün, SFATURAB.BTipi FROM (MMM18 RIGHT JOIN (MMM08 RIGHT JOIN SFATURAB ON MMM08.[NO] = SFATURAB.BBelgeNo) ON MMM18.[NO] = SFATURAB.BBelgeNo) LEFT JOIN CARI ON SFATURAB.BCariKodu = CARI.CariKodu GROUP BY SFATURAB.BBelgeNo, SFATURAB.BTarih, SFATURAB.BCariKodu, SFATURAB.BÜnvan, CARI.VergiDairesi, CARI.VergiNumarası, MMM08.MATRAH08, MMM08.KDV08, MMM18.MATRAH18, MMM18.KDV18, SFATURAB.BTipi HAVING (((SFATURAB.BTarih) Like '" + Ay1 + "') AND ((SFATURAB.BTipi)='NAKİT')) ORDER BY SFATURAB.BBelgeNo;")
             End If
@@ -303,14 +303,14 @@ EXCELCALISMASAYFASI3.Range("A1"),
 
             If Ay1 = "" Then
                 SORGU4 = EXCELCALISMASAYFASI4.QueryTables.Add("OLEDB;" &
-"Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" + My.Application.Info.DirectoryPath + "\data.mdb;".ToString,
+"Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" + My.Application.Info.DirectoryPath + "\data.mdb;",
 EXCELCALISMASAYFASI4.Range("A1"),
 "SELECT SFATURAB.BBelgeNo, SFATURAB.BTarih, SFATURAB.BCariKodu, SFATURAB.BÜnvan, CARI.VergiDairesi, CARI.VergiNumarası, SFATURAB.BToplam, SFATURAB.BKDV, SFATURAB.BYekün FROM SFATURAB INNER JOIN CARI ON SFATURAB.BCariKodu = CARI.CariKodu ORDER BY SFATURAB.BBelgeNo")
             Else
                 ' This is the same query as the cash file, except that it filters on 'KREDİ
                 ' KARTI'.
                 SORGU4 = EXCELCALISMASAYFASI4.QueryTables.Add("OLEDB;" &
-"Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" + My.Application.Info.DirectoryPath + "\data.mdb;".ToString,
+"Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" + My.Application.Info.DirectoryPath + "\data.mdb;",
 EXCELCALISMASAYFASI4.Range("A1"),
 "SELECT SFATURAB.BBelgeNo, SFATURAB.BTarih, SFATURAB.BCariKodu, SFATURAB.BÜnvan, CARI.VergiDairesi, CARI.VergiNumarası, MMM08.MATRAH08, MMM08.KDV08, MMM18.MATRAH18, MMM18.KDV18, Sum(SFATURAB.BToplam) AS ToplaBToplam, Sum(SFATURAB.BKDV) AS ToplaBKDV, Sum(SFATURAB.BYekün) AS ToplaBYekün, SFATURAB.BTipi FROM (MMM18 RIGHT JOIN (MMM08 RIGHT JOIN SFATURAB ON MMM08.[NO] = SFATURAB.BBelgeNo) ON MMM18.[NO] = SFATURAB.BBelgeNo) LEFT JOIN CARI ON SFATURAB.BCariKodu = CARI.CariKodu GROUP BY SFATURAB.BBelgeNo, SFATURAB.BTarih, SFATURAB.BCariKodu, SFATURAB.BÜnvan, CARI.VergiDairesi, CARI.VergiNumarası, MMM08.MATRAH08, MMM08.KDV08, MMM18.MATRAH18, MMM18.KDV18, SFATURAB.BTipi HAVING (((SFATURAB.BTarih) Like '" + Ay1 + "') AND ((SFATURAB.BTipi)='KREDİ KARTI')) ORDER BY SFATURAB.BBelgeNo;")
             End If
@@ -334,14 +334,14 @@ EXCELCALISMASAYFASI4.Range("A1"),
 
             If Ay1 = "" Then
                 SORGU5 = EXCELCALISMASAYFASI5.QueryTables.Add("OLEDB;" &
-"Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" + My.Application.Info.DirectoryPath + "\data.mdb;".ToString,
+"Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" + My.Application.Info.DirectoryPath + "\data.mdb;",
 EXCELCALISMASAYFASI5.Range("A1"),
 "SELECT SFATURAB.BBelgeNo, SFATURAB.BTarih, SFATURAB.BCariKodu, SFATURAB.BÜnvan, CARI.VergiDairesi, CARI.VergiNumarası, SFATURAB.BToplam, SFATURAB.BKDV, SFATURAB.BYekün FROM SFATURAB INNER JOIN CARI ON SFATURAB.BCariKodu = CARI.CariKodu ORDER BY SFATURAB.BBelgeNo")
             Else
                 ' This is the same query as the cash file, except that it filters on 'CARİ
                 ' HESABA'.
                 SORGU5 = EXCELCALISMASAYFASI5.QueryTables.Add("OLEDB;" &
-"Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" + My.Application.Info.DirectoryPath + "\data.mdb;".ToString,
+"Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" + My.Application.Info.DirectoryPath + "\data.mdb;",
 EXCELCALISMASAYFASI5.Range("A1"),
 "SELECT SFATURAB.BBelgeNo, SFATURAB.BTarih, SFATURAB.BCariKodu, SFATURAB.BÜnvan, CARI.VergiDairesi, CARI.VergiNumarası, MMM08.MATRAH08, MMM08.KDV08, MMM18.MATRAH18, MMM18.KDV18, Sum(SFATURAB.BToplam) AS ToplaBToplam, Sum(SFATURAB.BKDV) AS ToplaBKDV, Sum(SFATURAB.BYekün) AS ToplaBYekün, SFATURAB.BTipi FROM (MMM18 RIGHT JOIN (MMM08 RIGHT JOIN SFATURAB ON MMM08.[NO] = SFATURAB.BBelgeNo) ON MMM18.[NO] = SFATURAB.BBelgeNo) LEFT JOIN CARI ON SFATURAB.BCariKodu = CARI.CariKodu GROUP BY SFATURAB.BBelgeNo, SFATURAB.BTarih, SFATURAB.BCariKodu, SFATURAB.BÜnvan, CARI.VergiDairesi, CARI.VergiNumarası, MMM08.MATRAH08, MMM08.KDV08, MMM18.MATRAH18, MMM18.KDV18, SFATURAB.BTipi HAVING (((SFATURAB.BTarih) Like '" + Ay1 + "') AND ((SFATURAB.BTipi)='CARİ HESABA')) ORDER BY SFATURAB.BBelgeNo;")
             End If
@@ -425,18 +425,18 @@ EXCELCALISMASAYFASI5.Range("A1"),
                     ' HKdv is derived per line as HTutar / 100 × HKdvOranı. For example, HTutar
                     ' 250 at rate 18 gives 45. The INNER JOIN drops line items whose HBelgeNo has
                     ' no SFATURAB header.
-                    SORGU = EXCELCALISMASAYFASI.QueryTables.Add("OLEDB;" & "Provider=Microsoft.ACE.OLEDB.12.0;" & "Data Source=" + My.Application.Info.DirectoryPath + "\data.mdb;".ToString,
+                    SORGU = EXCELCALISMASAYFASI.QueryTables.Add("OLEDB;" & "Provider=Microsoft.ACE.OLEDB.12.0;" & "Data Source=" + My.Application.Info.DirectoryPath + "\data.mdb;",
                   EXCELCALISMASAYFASI.Range("A1"), "SELECT SFATURAH.HBelgeNo, SFATURAB.BTarih, SFATURAB.BÜnvan, SFATURAH.HStokKodu, SFATURAH.HStokAdı, SFATURAH.HKdvOranı, SFATURAH.HTutar, ([Htutar]/100)*[hkdvoranı] AS HKdv, SFATURAB.BAy, SFATURAB.BTipi  FROM SFATURAH INNER JOIN SFATURAB ON SFATURAH.HBelgeNo = SFATURAB.BBelgeNo")
                 Else
-                    SORGU = EXCELCALISMASAYFASI.QueryTables.Add("OLEDB;" & "Provider=Microsoft.ACE.OLEDB.12.0;" & "Data Source=" + My.Application.Info.DirectoryPath + "\data.mdb;".ToString,
+                    SORGU = EXCELCALISMASAYFASI.QueryTables.Add("OLEDB;" & "Provider=Microsoft.ACE.OLEDB.12.0;" & "Data Source=" + My.Application.Info.DirectoryPath + "\data.mdb;",
                     EXCELCALISMASAYFASI.Range("A1"), "SELECT SFATURAH.HBelgeNo, SFATURAB.BTarih, SFATURAB.BÜnvan, SFATURAH.HStokKodu, SFATURAH.HStokAdı, SFATURAH.HKdvOranı, SFATURAH.HTutar, ([Htutar]/100)*[hkdvoranı] AS HKdv, SFATURAB.BAy, SFATURAB.BTipi FROM SFATURAH INNER JOIN SFATURAB ON SFATURAH.HBelgeNo = SFATURAB.BBelgeNo WHERE SFATURAB.BAy='" + Ay1 + "'")
                 End If
             Else
                 If Ay1 = "" Then
-                    SORGU = EXCELCALISMASAYFASI.QueryTables.Add("OLEDB;" & "Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" + My.Application.Info.DirectoryPath + "\data.mdb;".ToString,
+                    SORGU = EXCELCALISMASAYFASI.QueryTables.Add("OLEDB;" & "Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" + My.Application.Info.DirectoryPath + "\data.mdb;",
                     EXCELCALISMASAYFASI.Range("A1"), "SELECT SFATURAH.HBelgeNo, SFATURAB.BTarih, SFATURAB.BÜnvan, SFATURAH.HStokKodu, SFATURAH.HStokAdı, SFATURAH.HKdvOranı, SFATURAH.HTutar, ([Htutar]/100)*[hkdvoranı] AS HKdv, SFATURAB.BAy, SFATURAB.BTipi FROM SFATURAH INNER JOIN SFATURAB ON SFATURAH.HBelgeNo = SFATURAB.BBelgeNo")
                 Else
-                    SORGU = EXCELCALISMASAYFASI.QueryTables.Add("OLEDB;" & "Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" + My.Application.Info.DirectoryPath + "\data.mdb;".ToString,
+                    SORGU = EXCELCALISMASAYFASI.QueryTables.Add("OLEDB;" & "Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" + My.Application.Info.DirectoryPath + "\data.mdb;",
                     EXCELCALISMASAYFASI.Range("A1"), "SELECT SFATURAH.HBelgeNo, SFATURAB.BTarih, SFATURAB.BÜnvan, SFATURAH.HStokKodu, SFATURAH.HStokAdı, SFATURAH.HKdvOranı, SFATURAH.HTutar, ([Htutar]/100)*[hkdvoranı] AS HKdv, SFATURAB.BAy, SFATURAB.BTipi FROM SFATURAH INNER JOIN SFATURAB ON SFATURAH.HBelgeNo = SFATURAB.BBelgeNo WHERE SFATURAB.BAy='" + Ay1 + "'")
                 End If
             End If
