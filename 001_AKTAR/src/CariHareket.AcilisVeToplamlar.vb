@@ -42,10 +42,10 @@ Partial Public Class CariHareket
         Dim dtcariB2 As New DataTable
         AdaptercariB.Fill(dtcariB2)
         baglanti.Close()
-        Dim stokkayded As Double
-        stokkayded = dtcariB2.Rows.Count
+        Dim carikayitsayisi As Double
+        carikayitsayisi = dtcariB2.Rows.Count
         ' Stops when the account is missing from CARI, leaving the totals untouched.
-        If stokkayded = 0 Or stokkayded = -1 Then Exit Sub
+        If carikayitsayisi = 0 Or carikayitsayisi = -1 Then Exit Sub
         ÖzelKodu.Text = dtcariB2.Rows(0).ItemArray(2).ToString
         Dim Adaptercari0 As New OleDbDataAdapter("SELECT FIS_CARI.CariKodu, FIS_CARI.İsim1, Sum(FIS_CARI.Borç) AS ToplaBorç, Sum(FIS_CARI.Alacak) AS ToplaAlacak FROM(FIS_CARI)GROUP BY FIS_CARI.CariKodu, FIS_CARI.İsim1 HAVING (((FIS_CARI.CariKodu)=?));", baglanti)
         Adaptercari0.SelectCommand.Parameters.AddWithValue("@CariKodu", CariKodu.Text)
@@ -53,11 +53,11 @@ Partial Public Class CariHareket
         Dim dtcari0 As New DataTable
         Adaptercari0.Fill(dtcari0)
         baglanti.Close()
-        Dim stokkayded0 As Double
-        stokkayded0 = dtcari0.Rows.Count
+        Dim fiskayitsayisi As Double
+        fiskayitsayisi = dtcari0.Rows.Count
         ' With no vouchers for this account there is no group row, so the totals stay as they
         ' were.
-        If stokkayded0 = 0 Or stokkayded0 = -1 Then Exit Sub
+        If fiskayitsayisi = 0 Or fiskayitsayisi = -1 Then Exit Sub
         'TOPLAMLAR
         Dim Adaptersonborc As New OleDbDataAdapter("SELECT SUM (BORÇ) FROM FIS_CARI where CariKodu = ?  ", baglanti)
         Adaptersonborc.SelectCommand.Parameters.AddWithValue("@CariKodu", CariKodu.Text)
