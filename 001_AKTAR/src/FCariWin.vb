@@ -14,9 +14,9 @@ Public Class FCariWin
         Baglan = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
         Dim dasbisi As New OleDbDataAdapter("select CariKodu,İsim1,İsim2,VergiDairesi,VergiNumarası,İlçe,İl from CARI ORDER BY İsim1", Baglan)
         Baglan.Open()
-        Dim odabilgileribilgi As New DataTable
-        dasbisi.Fill(odabilgileribilgi)
-        dgcari.DataSource = odabilgileribilgi
+        Dim caribilgi As New DataTable
+        dasbisi.Fill(caribilgi)
+        dgcari.DataSource = caribilgi
         Baglan.Close()
         ' Focus passes through the grid and ends in BulText, so the user can type a filter at
         ' once.
@@ -49,125 +49,125 @@ Public Class FCariWin
         Dim dasbisi As New OleDbDataAdapter("select * from CARI where CariKodu=?", Baglan)
         dasbisi.SelectCommand.Parameters.AddWithValue("@CariKodu", strokey)
         Baglan.Open()
-        Dim odabilgileribilgi As New DataTable
-        dasbisi.Fill(odabilgileribilgi)
+        Dim caribilgi As New DataTable
+        dasbisi.Fill(caribilgi)
         Baglan.Close()
         ' The ItemArray indexes below are positions in "select * from CARI", so they follow the
         ' table's physical column order. Reordering or inserting columns in CARI shifts every
         ' mapping. Rows(0) throws if the code no longer exists in the table.
         If İşlem.Text = "SFATURA" Then
-            SfaturaEkle.BCariKodu.Text = (odabilgileribilgi.Rows(0).ItemArray(0).ToString)
-            SfaturaEkle.BÜnvan1.Text = (odabilgileribilgi.Rows(0).ItemArray(1).ToString)
-            SfaturaEkle.Bünvan2.Text = (odabilgileribilgi.Rows(0).ItemArray(2).ToString)
-            SfaturaEkle.BAdres1.Text = (odabilgileribilgi.Rows(0).ItemArray(3).ToString)
-            SfaturaEkle.BAdres2.Text = (odabilgileribilgi.Rows(0).ItemArray(4).ToString)
-            SfaturaEkle.Bİlçe.Text = (odabilgileribilgi.Rows(0).ItemArray(6).ToString)
-            SfaturaEkle.Bİl.Text = (odabilgileribilgi.Rows(0).ItemArray(7).ToString)
-            SfaturaEkle.BVergiDairesi.Text = (odabilgileribilgi.Rows(0).ItemArray(10).ToString)
-            SfaturaEkle.BVergiNumarası.Text = (odabilgileribilgi.Rows(0).ItemArray(11).ToString)
-            SfaturaEkle.BUygulanacakFiyat.Text = (odabilgileribilgi.Rows(0).ItemArray(12).ToString)
-            SfaturaEkle.BVadeGün.Text = (odabilgileribilgi.Rows(0).ItemArray(16).ToString)
-            SfaturaEkle.BSabitİsk.Text = (odabilgileribilgi.Rows(0).ItemArray(15).ToString)
+            SfaturaEkle.BCariKodu.Text = (caribilgi.Rows(0).ItemArray(0).ToString)
+            SfaturaEkle.BÜnvan1.Text = (caribilgi.Rows(0).ItemArray(1).ToString)
+            SfaturaEkle.Bünvan2.Text = (caribilgi.Rows(0).ItemArray(2).ToString)
+            SfaturaEkle.BAdres1.Text = (caribilgi.Rows(0).ItemArray(3).ToString)
+            SfaturaEkle.BAdres2.Text = (caribilgi.Rows(0).ItemArray(4).ToString)
+            SfaturaEkle.Bİlçe.Text = (caribilgi.Rows(0).ItemArray(6).ToString)
+            SfaturaEkle.Bİl.Text = (caribilgi.Rows(0).ItemArray(7).ToString)
+            SfaturaEkle.BVergiDairesi.Text = (caribilgi.Rows(0).ItemArray(10).ToString)
+            SfaturaEkle.BVergiNumarası.Text = (caribilgi.Rows(0).ItemArray(11).ToString)
+            SfaturaEkle.BUygulanacakFiyat.Text = (caribilgi.Rows(0).ItemArray(12).ToString)
+            SfaturaEkle.BVadeGün.Text = (caribilgi.Rows(0).ItemArray(16).ToString)
+            SfaturaEkle.BSabitİsk.Text = (caribilgi.Rows(0).ItemArray(15).ToString)
             ' An empty or DBNull field gives "", which is replaced by 0 (shown as "0") so the
             ' target box never stays blank.
-            If odabilgileribilgi.Rows(0).ItemArray(16).ToString = "" Then
+            If caribilgi.Rows(0).ItemArray(16).ToString = "" Then
                 SfaturaEkle.BVadeGün.Text = 0
             End If
-            If odabilgileribilgi.Rows(0).ItemArray(15).ToString = "" Then
+            If caribilgi.Rows(0).ItemArray(15).ToString = "" Then
                 SfaturaEkle.BSabitİsk.Text = 0
             End If
 
         End If
         If İşlem.Text = "SFIS" Then
-            SFisEkle.BCariKodu.Text = (odabilgileribilgi.Rows(0).ItemArray(0).ToString)
-            SFisEkle.BÜnvan1.Text = (odabilgileribilgi.Rows(0).ItemArray(1).ToString)
-            SFisEkle.Bünvan2.Text = (odabilgileribilgi.Rows(0).ItemArray(2).ToString)
-            SFisEkle.BAdres1.Text = (odabilgileribilgi.Rows(0).ItemArray(3).ToString)
-            SFisEkle.BAdres2.Text = (odabilgileribilgi.Rows(0).ItemArray(4).ToString)
-            SFisEkle.Bİlçe.Text = (odabilgileribilgi.Rows(0).ItemArray(6).ToString)
-            SFisEkle.Bİl.Text = (odabilgileribilgi.Rows(0).ItemArray(7).ToString)
-            SFisEkle.BVergiDairesi.Text = (odabilgileribilgi.Rows(0).ItemArray(10).ToString)
-            SFisEkle.BVergiNumarası.Text = (odabilgileribilgi.Rows(0).ItemArray(11).ToString)
-            SFisEkle.BUygulanacakFiyat.Text = (odabilgileribilgi.Rows(0).ItemArray(12).ToString)
-            SFisEkle.BVadeGün.Text = (odabilgileribilgi.Rows(0).ItemArray(16).ToString)
-            If odabilgileribilgi.Rows(0).ItemArray(16).ToString = "" Then
+            SFisEkle.BCariKodu.Text = (caribilgi.Rows(0).ItemArray(0).ToString)
+            SFisEkle.BÜnvan1.Text = (caribilgi.Rows(0).ItemArray(1).ToString)
+            SFisEkle.Bünvan2.Text = (caribilgi.Rows(0).ItemArray(2).ToString)
+            SFisEkle.BAdres1.Text = (caribilgi.Rows(0).ItemArray(3).ToString)
+            SFisEkle.BAdres2.Text = (caribilgi.Rows(0).ItemArray(4).ToString)
+            SFisEkle.Bİlçe.Text = (caribilgi.Rows(0).ItemArray(6).ToString)
+            SFisEkle.Bİl.Text = (caribilgi.Rows(0).ItemArray(7).ToString)
+            SFisEkle.BVergiDairesi.Text = (caribilgi.Rows(0).ItemArray(10).ToString)
+            SFisEkle.BVergiNumarası.Text = (caribilgi.Rows(0).ItemArray(11).ToString)
+            SFisEkle.BUygulanacakFiyat.Text = (caribilgi.Rows(0).ItemArray(12).ToString)
+            SFisEkle.BVadeGün.Text = (caribilgi.Rows(0).ItemArray(16).ToString)
+            If caribilgi.Rows(0).ItemArray(16).ToString = "" Then
                 SFisEkle.BVadeGün.Text = 0
             End If
         End If
         If İşlem.Text = "AFIS" Then
-            AFisEkle.BCariKodu.Text = (odabilgileribilgi.Rows(0).ItemArray(0).ToString)
-            AFisEkle.BÜnvan1.Text = (odabilgileribilgi.Rows(0).ItemArray(1).ToString)
-            AFisEkle.Bünvan2.Text = (odabilgileribilgi.Rows(0).ItemArray(2).ToString)
-            AFisEkle.BAdres1.Text = (odabilgileribilgi.Rows(0).ItemArray(3).ToString)
-            AFisEkle.BAdres2.Text = (odabilgileribilgi.Rows(0).ItemArray(4).ToString)
-            AFisEkle.Bİlçe.Text = (odabilgileribilgi.Rows(0).ItemArray(6).ToString)
-            AFisEkle.Bİl.Text = (odabilgileribilgi.Rows(0).ItemArray(7).ToString)
-            AFisEkle.BVergiDairesi.Text = (odabilgileribilgi.Rows(0).ItemArray(10).ToString)
-            AFisEkle.BVergiNumarası.Text = (odabilgileribilgi.Rows(0).ItemArray(11).ToString)
-            AFisEkle.BUygulanacakFiyat.Text = (odabilgileribilgi.Rows(0).ItemArray(12).ToString)
-            AFisEkle.BVadeGün.Text = (odabilgileribilgi.Rows(0).ItemArray(16).ToString)
-            If odabilgileribilgi.Rows(0).ItemArray(16).ToString = "" Then
+            AFisEkle.BCariKodu.Text = (caribilgi.Rows(0).ItemArray(0).ToString)
+            AFisEkle.BÜnvan1.Text = (caribilgi.Rows(0).ItemArray(1).ToString)
+            AFisEkle.Bünvan2.Text = (caribilgi.Rows(0).ItemArray(2).ToString)
+            AFisEkle.BAdres1.Text = (caribilgi.Rows(0).ItemArray(3).ToString)
+            AFisEkle.BAdres2.Text = (caribilgi.Rows(0).ItemArray(4).ToString)
+            AFisEkle.Bİlçe.Text = (caribilgi.Rows(0).ItemArray(6).ToString)
+            AFisEkle.Bİl.Text = (caribilgi.Rows(0).ItemArray(7).ToString)
+            AFisEkle.BVergiDairesi.Text = (caribilgi.Rows(0).ItemArray(10).ToString)
+            AFisEkle.BVergiNumarası.Text = (caribilgi.Rows(0).ItemArray(11).ToString)
+            AFisEkle.BUygulanacakFiyat.Text = (caribilgi.Rows(0).ItemArray(12).ToString)
+            AFisEkle.BVadeGün.Text = (caribilgi.Rows(0).ItemArray(16).ToString)
+            If caribilgi.Rows(0).ItemArray(16).ToString = "" Then
                 AFisEkle.BVadeGün.Text = 0
             End If
         End If
         ' This target receives only the code, both names and the price field.
         If İşlem.Text = "BSFATURA" Then
-            BSfaturaEkle.BCariKodu.Text = (odabilgileribilgi.Rows(0).ItemArray(0).ToString)
-            BSfaturaEkle.BÜnvan1.Text = (odabilgileribilgi.Rows(0).ItemArray(1).ToString)
-            BSfaturaEkle.Bünvan2.Text = (odabilgileribilgi.Rows(0).ItemArray(2).ToString)
-            BSfaturaEkle.BUygulanacakFiyat.Text = (odabilgileribilgi.Rows(0).ItemArray(12).ToString)
+            BSfaturaEkle.BCariKodu.Text = (caribilgi.Rows(0).ItemArray(0).ToString)
+            BSfaturaEkle.BÜnvan1.Text = (caribilgi.Rows(0).ItemArray(1).ToString)
+            BSfaturaEkle.Bünvan2.Text = (caribilgi.Rows(0).ItemArray(2).ToString)
+            BSfaturaEkle.BUygulanacakFiyat.Text = (caribilgi.Rows(0).ItemArray(12).ToString)
         End If
         ' Unlike the other targets, an empty VadeGün is left blank here.
         If İşlem.Text = "SIRSALIYE" Then
-            SİrsaliyeEkle.BCariKodu.Text = (odabilgileribilgi.Rows(0).ItemArray(0).ToString)
-            SİrsaliyeEkle.BÜnvan1.Text = (odabilgileribilgi.Rows(0).ItemArray(1).ToString)
-            SİrsaliyeEkle.Bünvan2.Text = (odabilgileribilgi.Rows(0).ItemArray(2).ToString)
-            SİrsaliyeEkle.BAdres1.Text = (odabilgileribilgi.Rows(0).ItemArray(3).ToString)
-            SİrsaliyeEkle.BAdres2.Text = (odabilgileribilgi.Rows(0).ItemArray(4).ToString)
-            SİrsaliyeEkle.Bİlçe.Text = (odabilgileribilgi.Rows(0).ItemArray(6).ToString)
-            SİrsaliyeEkle.Bİl.Text = (odabilgileribilgi.Rows(0).ItemArray(7).ToString)
-            SİrsaliyeEkle.BVergiDairesi.Text = (odabilgileribilgi.Rows(0).ItemArray(10).ToString)
-            SİrsaliyeEkle.BVergiNumarası.Text = (odabilgileribilgi.Rows(0).ItemArray(11).ToString)
-            SİrsaliyeEkle.BUygulanacakFiyat.Text = (odabilgileribilgi.Rows(0).ItemArray(12).ToString)
-            SİrsaliyeEkle.BVadeGün.Text = (odabilgileribilgi.Rows(0).ItemArray(16).ToString)
+            SİrsaliyeEkle.BCariKodu.Text = (caribilgi.Rows(0).ItemArray(0).ToString)
+            SİrsaliyeEkle.BÜnvan1.Text = (caribilgi.Rows(0).ItemArray(1).ToString)
+            SİrsaliyeEkle.Bünvan2.Text = (caribilgi.Rows(0).ItemArray(2).ToString)
+            SİrsaliyeEkle.BAdres1.Text = (caribilgi.Rows(0).ItemArray(3).ToString)
+            SİrsaliyeEkle.BAdres2.Text = (caribilgi.Rows(0).ItemArray(4).ToString)
+            SİrsaliyeEkle.Bİlçe.Text = (caribilgi.Rows(0).ItemArray(6).ToString)
+            SİrsaliyeEkle.Bİl.Text = (caribilgi.Rows(0).ItemArray(7).ToString)
+            SİrsaliyeEkle.BVergiDairesi.Text = (caribilgi.Rows(0).ItemArray(10).ToString)
+            SİrsaliyeEkle.BVergiNumarası.Text = (caribilgi.Rows(0).ItemArray(11).ToString)
+            SİrsaliyeEkle.BUygulanacakFiyat.Text = (caribilgi.Rows(0).ItemArray(12).ToString)
+            SİrsaliyeEkle.BVadeGün.Text = (caribilgi.Rows(0).ItemArray(16).ToString)
         End If
-        If İşlem.Text = "SSIPARIS" Then SSiparisEkle.BCariKodu.Text = (odabilgileribilgi.Rows(0).ItemArray(0).ToString)
+        If İşlem.Text = "SSIPARIS" Then SSiparisEkle.BCariKodu.Text = (caribilgi.Rows(0).ItemArray(0).ToString)
         If İşlem.Text = "AFATURA" Then
-            afaturaEkle.BCariKodu.Text = (odabilgileribilgi.Rows(0).ItemArray(0).ToString)
-            afaturaEkle.BÜnvan1.Text = (odabilgileribilgi.Rows(0).ItemArray(1).ToString)
-            afaturaEkle.Bünvan2.Text = (odabilgileribilgi.Rows(0).ItemArray(2).ToString)
-            afaturaEkle.BAdres1.Text = (odabilgileribilgi.Rows(0).ItemArray(3).ToString)
-            afaturaEkle.BAdres2.Text = (odabilgileribilgi.Rows(0).ItemArray(4).ToString)
-            afaturaEkle.Bİlçe.Text = (odabilgileribilgi.Rows(0).ItemArray(6).ToString)
-            afaturaEkle.Bİl.Text = (odabilgileribilgi.Rows(0).ItemArray(7).ToString)
-            afaturaEkle.BVergiDairesi.Text = (odabilgileribilgi.Rows(0).ItemArray(10).ToString)
-            afaturaEkle.BVergiNumarası.Text = (odabilgileribilgi.Rows(0).ItemArray(11).ToString)
-            afaturaEkle.BUygulanacakFiyat.Text = (odabilgileribilgi.Rows(0).ItemArray(12).ToString)
-            afaturaEkle.BVadeGün.Text = (odabilgileribilgi.Rows(0).ItemArray(16).ToString)
-            If odabilgileribilgi.Rows(0).ItemArray(16).ToString = "" Then
+            afaturaEkle.BCariKodu.Text = (caribilgi.Rows(0).ItemArray(0).ToString)
+            afaturaEkle.BÜnvan1.Text = (caribilgi.Rows(0).ItemArray(1).ToString)
+            afaturaEkle.Bünvan2.Text = (caribilgi.Rows(0).ItemArray(2).ToString)
+            afaturaEkle.BAdres1.Text = (caribilgi.Rows(0).ItemArray(3).ToString)
+            afaturaEkle.BAdres2.Text = (caribilgi.Rows(0).ItemArray(4).ToString)
+            afaturaEkle.Bİlçe.Text = (caribilgi.Rows(0).ItemArray(6).ToString)
+            afaturaEkle.Bİl.Text = (caribilgi.Rows(0).ItemArray(7).ToString)
+            afaturaEkle.BVergiDairesi.Text = (caribilgi.Rows(0).ItemArray(10).ToString)
+            afaturaEkle.BVergiNumarası.Text = (caribilgi.Rows(0).ItemArray(11).ToString)
+            afaturaEkle.BUygulanacakFiyat.Text = (caribilgi.Rows(0).ItemArray(12).ToString)
+            afaturaEkle.BVadeGün.Text = (caribilgi.Rows(0).ItemArray(16).ToString)
+            If caribilgi.Rows(0).ItemArray(16).ToString = "" Then
                 afaturaEkle.BVadeGün.Text = 0
             End If
         End If
         ' From here on, targets use the unprefixed control names of their own forms.
         If İşlem.Text = "KAYITIS" Then
-            KayıtIsIslem.CariKodu.Text = (odabilgileribilgi.Rows(0).ItemArray(0).ToString)
-            KayıtIsIslem.Ünvan1.Text = (odabilgileribilgi.Rows(0).ItemArray(1).ToString)
-            KayıtIsIslem.Ünvan2.Text = (odabilgileribilgi.Rows(0).ItemArray(2).ToString)
+            KayıtIsIslem.CariKodu.Text = (caribilgi.Rows(0).ItemArray(0).ToString)
+            KayıtIsIslem.Ünvan1.Text = (caribilgi.Rows(0).ItemArray(1).ToString)
+            KayıtIsIslem.Ünvan2.Text = (caribilgi.Rows(0).ItemArray(2).ToString)
         End If
 
         If İşlem.Text = "Rapor3" Then
-            rapor3.CariKodu.Text = (odabilgileribilgi.Rows(0).ItemArray(0).ToString)
+            rapor3.CariKodu.Text = (caribilgi.Rows(0).ItemArray(0).ToString)
         End If
         If İşlem.Text = "Rapor5" Then
-            Rapor5.CariKodu.Text = (odabilgileribilgi.Rows(0).ItemArray(0).ToString)
-            Rapor5.Cariİsmi.Text = (odabilgileribilgi.Rows(0).ItemArray(1).ToString)
+            Rapor5.CariKodu.Text = (caribilgi.Rows(0).ItemArray(0).ToString)
+            Rapor5.Cariİsmi.Text = (caribilgi.Rows(0).ItemArray(1).ToString)
         End If
         ' Rapor1 has two code boxes, and the suffix of İşlem picks which one is filled.
         If İşlem.Text = "Rapor1Seç1" Then
-            Rapor1.CariKodu1.Text = (odabilgileribilgi.Rows(0).ItemArray(0).ToString)
+            Rapor1.CariKodu1.Text = (caribilgi.Rows(0).ItemArray(0).ToString)
         End If
         If İşlem.Text = "Rapor1Seç2" Then
-            Rapor1.CariKodu2.Text = (odabilgileribilgi.Rows(0).ItemArray(0).ToString)
+            Rapor1.CariKodu2.Text = (caribilgi.Rows(0).ItemArray(0).ToString)
         End If
         ' The comparisons above are exact and case-sensitive. Any İşlem value that matches none of
         ' them closes the window without copying anything.
@@ -211,9 +211,9 @@ Public Class FCariWin
         Dim dasbisi As New OleDbDataAdapter("select CariKodu,İsim1,İsim2,VergiDairesi,VergiNumarası,İlçe,İl from CARI WHERE isim1 like ? ORDER BY İsim1", Baglan)
         dasbisi.SelectCommand.Parameters.AddWithValue("@isim1", BulText.Text & "%")
         Baglan.Open()
-        Dim odabilgileribilgi As New DataTable
-        dasbisi.Fill(odabilgileribilgi)
-        dgcari.DataSource = odabilgileribilgi
+        Dim caribilgi As New DataTable
+        dasbisi.Fill(caribilgi)
+        dgcari.DataSource = caribilgi
         Baglan.Close()
     End Sub
 
@@ -237,15 +237,15 @@ Public Class FCariWin
         ' All rows are loaded only to count them.
         Dim dasbisi2 As New OleDbDataAdapter("select * from CARI ", Baglan)
         Baglan.Open()
-        Dim odabilgileribilgi As New DataTable
-        Dim odabilgileribilgi2 As New DataTable
-        dasbisi.Fill(odabilgileribilgi)
-        dasbisi2.Fill(odabilgileribilgi2)
+        Dim caribilgi As New DataTable
+        Dim caribilgi2 As New DataTable
+        dasbisi.Fill(caribilgi)
+        dasbisi2.Fill(caribilgi2)
         Baglan.Close()
-        Dim Asistemden As Double
-        Asistemden = (odabilgileribilgi2.Rows.Count)
+        Dim carisayisi As Double
+        carisayisi = (caribilgi2.Rows.Count)
         ' An empty CARI table starts the codes at C0001.
-        If Asistemden = 0 Then
+        If carisayisi = 0 Then
             CariEkle.İşlem.Text = ("SFatura")
             CariEkle.CariKodu.Text = ("C0001")
             CariEkle.İsim1.Text = ("")
@@ -271,7 +271,7 @@ Public Class FCariWin
             CariEkle.İşlem.Text = ("SFatura")
             ' MAX on a text column compares strings, which works for zero-padded codes: "C0010"
             ' sorts after "C0009". An unpadded "C10" would sort before "C9".
-            CariEkle.CariKodu.Text = (odabilgileribilgi.Rows(0).ItemArray(0).ToString)
+            CariEkle.CariKodu.Text = (caribilgi.Rows(0).ItemArray(0).ToString)
             CariEkle.İsim1.Text = ("")
             CariEkle.İsim2.Text = ("")
             CariEkle.Adres1.Text = ("")
