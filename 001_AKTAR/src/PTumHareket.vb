@@ -20,11 +20,11 @@
         Tarih22.Text = "31.12." & Giris.e5.Text
 
         Dim conn As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
-        Dim daphoneTYPE As New System.Data.OleDb.OleDbDataAdapter("select * from FIS_PER ORDER BY Tarih,fişno", conn)
-        Dim dtphoneTYPE As New DataTable
+        Dim daFisPer As New System.Data.OleDb.OleDbDataAdapter("select * from FIS_PER ORDER BY Tarih,fişno", conn)
+        Dim dtFisPer As New DataTable
         conn.Open()
-        daphoneTYPE.Fill(dtphoneTYPE)
-        Me.dgcarilist.DataSource = dtphoneTYPE
+        daFisPer.Fill(dtFisPer)
+        Me.dgcarilist.DataSource = dtFisPer
         conn.Close()
         ' ARAMA YAPARKEN KAYIT SAYISI
         KayıtSayısı.Text = dgcarilist.Rows.Count
@@ -37,15 +37,15 @@
 
 
         Dim conn As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
-        Dim daphoneTYPE As New System.Data.OleDb.OleDbDataAdapter("select * from FIS_PER where ÇlşBölüm like ? ORDER BY Tarih,fişno", conn)
+        Dim daFisPer As New System.Data.OleDb.OleDbDataAdapter("select * from FIS_PER where ÇlşBölüm like ? ORDER BY Tarih,fişno", conn)
         ' The trailing % makes this a prefix match. Empty text matches every row whose department
         ' is not null.
-        daphoneTYPE.SelectCommand.Parameters.AddWithValue("?", Bölüm.Text & "%")
+        daFisPer.SelectCommand.Parameters.AddWithValue("?", Bölüm.Text & "%")
 
-        Dim dtphoneTYPE As New DataTable
+        Dim dtFisPer As New DataTable
         conn.Open()
-        daphoneTYPE.Fill(dtphoneTYPE)
-        Me.dgcarilist.DataSource = dtphoneTYPE
+        daFisPer.Fill(dtFisPer)
+        Me.dgcarilist.DataSource = dtFisPer
         conn.Close()
         ' Rows.Count equals the data row count because the grid allows no new-row placeholder.
         KayıtSayısı.Text = dgcarilist.Rows.Count
@@ -55,13 +55,13 @@
     Private Sub CariKodu_TextChanged(sender As Object, e As EventArgs) Handles CariKodu.TextChanged
 
         Dim conn As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
-        Dim daphoneTYPE As New System.Data.OleDb.OleDbDataAdapter("select * from FIS_PER where PersonelKodu like ? ORDER BY Tarih,fişno", conn)
-        daphoneTYPE.SelectCommand.Parameters.AddWithValue("?", CariKodu.Text & "%")
+        Dim daFisPer As New System.Data.OleDb.OleDbDataAdapter("select * from FIS_PER where PersonelKodu like ? ORDER BY Tarih,fişno", conn)
+        daFisPer.SelectCommand.Parameters.AddWithValue("?", CariKodu.Text & "%")
 
-        Dim dtphoneTYPE As New DataTable
+        Dim dtFisPer As New DataTable
         conn.Open()
-        daphoneTYPE.Fill(dtphoneTYPE)
-        Me.dgcarilist.DataSource = dtphoneTYPE
+        daFisPer.Fill(dtFisPer)
+        Me.dgcarilist.DataSource = dtFisPer
         conn.Close()
         KayıtSayısı.Text = dgcarilist.Rows.Count
 
@@ -70,13 +70,13 @@
     Private Sub Cariİsmi_TextChanged(sender As Object, e As EventArgs) Handles Cariİsmi.TextChanged
 
         Dim conn As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
-        Dim daphoneTYPE As New System.Data.OleDb.OleDbDataAdapter("select * from FIS_PER where Adı like ? ORDER BY Tarih,fişno", conn)
-        daphoneTYPE.SelectCommand.Parameters.AddWithValue("?", Cariİsmi.Text & "%")
+        Dim daFisPer As New System.Data.OleDb.OleDbDataAdapter("select * from FIS_PER where Adı like ? ORDER BY Tarih,fişno", conn)
+        daFisPer.SelectCommand.Parameters.AddWithValue("?", Cariİsmi.Text & "%")
 
-        Dim dtphoneTYPE As New DataTable
+        Dim dtFisPer As New DataTable
         conn.Open()
-        daphoneTYPE.Fill(dtphoneTYPE)
-        Me.dgcarilist.DataSource = dtphoneTYPE
+        daFisPer.Fill(dtFisPer)
+        Me.dgcarilist.DataSource = dtFisPer
         conn.Close()
         KayıtSayısı.Text = dgcarilist.Rows.Count
 
@@ -89,7 +89,7 @@
 
         Dim AyBas, YılBas, GünBas, GünSon, YılSon, AySon As String
 
-        Dim GundemTakvimTarihi4 As String
+        Dim tarihMetni As String
         Dim SabitVt As String
         ' The export reads this fixed file, while the grid queries open DATA.mdb relative to the
         ' current directory.
@@ -105,15 +105,15 @@
 
         ' Converts the picker date to text in the current culture. The Mid offsets assume
         ' dd.MM.yyyy, so "05.03.2016 00:00:00" gives day 05, month 03 and year 2016.
-        GundemTakvimTarihi4 = Tarih11.Value()
-        GünBas = Mid(GundemTakvimTarihi4, 1, 2)
-        AyBas = Mid(GundemTakvimTarihi4, 4, 2)
-        YılBas = Mid(GundemTakvimTarihi4, 7, 4)
+        tarihMetni = Tarih11.Value()
+        GünBas = Mid(tarihMetni, 1, 2)
+        AyBas = Mid(tarihMetni, 4, 2)
+        YılBas = Mid(tarihMetni, 7, 4)
 
-        GundemTakvimTarihi4 = Tarih22.Value()
-        GünSon = Mid(GundemTakvimTarihi4, 1, 2)
-        AySon = Mid(GundemTakvimTarihi4, 4, 2)
-        YılSon = Mid(GundemTakvimTarihi4, 7, 4)
+        tarihMetni = Tarih22.Value()
+        GünSon = Mid(tarihMetni, 1, 2)
+        AySon = Mid(tarihMetni, 4, 2)
+        YılSon = Mid(tarihMetni, 7, 4)
 
         ' Jet date literals read month/day/year, so that date becomes #03/05/2016#. Doubled
         ' apostrophes keep a department name inside its quoted literal.
