@@ -64,18 +64,18 @@ Public Class FisCariEkle
         Dim cevap As Double
         Dim a As Double
         Dim b As Double
-        Dim Ldaptablonnob As New OleDb.OleDbDataAdapter("SELECT SUM (BORÇ) FROM FIS_CARI where CariKodu = ?", myConnection1)
-        Ldaptablonnob.SelectCommand.Parameters.AddWithValue("@CariKodu", CariKodu.Text)
-        Dim Fdaptablonnoa As New OleDb.OleDbDataAdapter("SELECT SUM (ALACAK) FROM FIS_CARI where CariKodu = ?", myConnection1)
-        Fdaptablonnoa.SelectCommand.Parameters.AddWithValue("@CariKodu", CariKodu.Text)
+        Dim borcAdaptor As New OleDb.OleDbDataAdapter("SELECT SUM (BORÇ) FROM FIS_CARI where CariKodu = ?", myConnection1)
+        borcAdaptor.SelectCommand.Parameters.AddWithValue("@CariKodu", CariKodu.Text)
+        Dim alacakAdaptor As New OleDb.OleDbDataAdapter("SELECT SUM (ALACAK) FROM FIS_CARI where CariKodu = ?", myConnection1)
+        alacakAdaptor.SelectCommand.Parameters.AddWithValue("@CariKodu", CariKodu.Text)
         myConnection1.Open()
-        Dim datatable1b As New DataTable
-        Dim datatable1a As New DataTable
-        Ldaptablonnob.Fill(datatable1b)
-        Fdaptablonnoa.Fill(datatable1a)
+        Dim borcTablo As New DataTable
+        Dim alacakTablo As New DataTable
+        borcAdaptor.Fill(borcTablo)
+        alacakAdaptor.Fill(alacakTablo)
         myConnection1.Close()
-        ToplamBorç.Text = datatable1b.Rows(0).ItemArray(0).ToString
-        ToplamAlacak.Text = datatable1a.Rows(0).ItemArray(0).ToString
+        ToplamBorç.Text = borcTablo.Rows(0).ItemArray(0).ToString
+        ToplamAlacak.Text = alacakTablo.Rows(0).ItemArray(0).ToString
         MsgBox(ToplamBorç.Text)
         b = ToplamBorç.Text
         a = ToplamAlacak.Text
@@ -146,20 +146,20 @@ Public Class FisCariEkle
 
             '/////////// CARİ BAKİYE KISMI  ///////////////
 
-            Dim Ldaptablonnob As New OleDb.OleDbDataAdapter("SELECT SUM (BORÇ) FROM FIS_CARI where CariKodu = ?", myConnection1)
-            Ldaptablonnob.SelectCommand.Parameters.AddWithValue("@CariKodu", CariKodu.Text)
-            Dim Fdaptablonnoa As New OleDb.OleDbDataAdapter("SELECT SUM (ALACAK) FROM FIS_CARI where CariKodu = ?", myConnection1)
-            Fdaptablonnoa.SelectCommand.Parameters.AddWithValue("@CariKodu", CariKodu.Text)
+            Dim borcAdaptor As New OleDb.OleDbDataAdapter("SELECT SUM (BORÇ) FROM FIS_CARI where CariKodu = ?", myConnection1)
+            borcAdaptor.SelectCommand.Parameters.AddWithValue("@CariKodu", CariKodu.Text)
+            Dim alacakAdaptor As New OleDb.OleDbDataAdapter("SELECT SUM (ALACAK) FROM FIS_CARI where CariKodu = ?", myConnection1)
+            alacakAdaptor.SelectCommand.Parameters.AddWithValue("@CariKodu", CariKodu.Text)
 
             myConnection1.Open()
-            Dim datatable1b As New DataTable
-            Dim datatable1a As New DataTable
-            Ldaptablonnob.Fill(datatable1b)
-            Fdaptablonnoa.Fill(datatable1a)
+            Dim borcTablo As New DataTable
+            Dim alacakTablo As New DataTable
+            borcAdaptor.Fill(borcTablo)
+            alacakAdaptor.Fill(alacakTablo)
             myConnection1.Close()
 
-            ToplamBorç.Text = datatable1b.Rows(0).ItemArray(0).ToString
-            ToplamAlacak.Text = datatable1a.Rows(0).ItemArray(0).ToString
+            ToplamBorç.Text = borcTablo.Rows(0).ItemArray(0).ToString
+            ToplamAlacak.Text = alacakTablo.Rows(0).ItemArray(0).ToString
 
             If ToplamBorç.Text = "" Then
                 ToplamBorç.Text = 0
@@ -215,20 +215,20 @@ Public Class FisCariEkle
        ("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
         ' This runs on every keystroke. CariKodu must match exactly, so partial codes usually give
         ' empty sums.
-        Dim Ldaptablonnob As New OleDb.OleDbDataAdapter("SELECT SUM (BORÇ) FROM FIS_CARI where CariKodu = ?", myConnection1)
-        Ldaptablonnob.SelectCommand.Parameters.AddWithValue("@CariKodu", CariKodu.Text)
-        Dim Fdaptablonnoa As New OleDb.OleDbDataAdapter("SELECT SUM (ALACAK) FROM FIS_CARI where CariKodu = ?", myConnection1)
-        Fdaptablonnoa.SelectCommand.Parameters.AddWithValue("@CariKodu", CariKodu.Text)
+        Dim borcAdaptor As New OleDb.OleDbDataAdapter("SELECT SUM (BORÇ) FROM FIS_CARI where CariKodu = ?", myConnection1)
+        borcAdaptor.SelectCommand.Parameters.AddWithValue("@CariKodu", CariKodu.Text)
+        Dim alacakAdaptor As New OleDb.OleDbDataAdapter("SELECT SUM (ALACAK) FROM FIS_CARI where CariKodu = ?", myConnection1)
+        alacakAdaptor.SelectCommand.Parameters.AddWithValue("@CariKodu", CariKodu.Text)
 
         myConnection1.Open()
-        Dim datatable1b As New DataTable
-        Dim datatable1a As New DataTable
-        Ldaptablonnob.Fill(datatable1b)
-        Fdaptablonnoa.Fill(datatable1a)
+        Dim borcTablo As New DataTable
+        Dim alacakTablo As New DataTable
+        borcAdaptor.Fill(borcTablo)
+        alacakAdaptor.Fill(alacakTablo)
         myConnection1.Close()
 
-        ToplamBorç.Text = datatable1b.Rows(0).ItemArray(0).ToString
-        ToplamAlacak.Text = datatable1a.Rows(0).ItemArray(0).ToString
+        ToplamBorç.Text = borcTablo.Rows(0).ItemArray(0).ToString
+        ToplamAlacak.Text = alacakTablo.Rows(0).ItemArray(0).ToString
 
         Dim cevap As Double
         Dim cevap2 As Double
@@ -555,20 +555,20 @@ Public Class FisCariEkle
 
         '/////////// CARİ BAKİYE KISMI  ///////////////
 
-        Dim Ldaptablonnob As New OleDb.OleDbDataAdapter("SELECT SUM (BORÇ) FROM FIS_CARI where CariKodu = ?", myConnection1)
-        Ldaptablonnob.SelectCommand.Parameters.AddWithValue("@CariKodu", CariKodu.Text)
-        Dim Fdaptablonnoa As New OleDb.OleDbDataAdapter("SELECT SUM (ALACAK) FROM FIS_CARI where CariKodu = ?", myConnection1)
-        Fdaptablonnoa.SelectCommand.Parameters.AddWithValue("@CariKodu", CariKodu.Text)
+        Dim borcAdaptor As New OleDb.OleDbDataAdapter("SELECT SUM (BORÇ) FROM FIS_CARI where CariKodu = ?", myConnection1)
+        borcAdaptor.SelectCommand.Parameters.AddWithValue("@CariKodu", CariKodu.Text)
+        Dim alacakAdaptor As New OleDb.OleDbDataAdapter("SELECT SUM (ALACAK) FROM FIS_CARI where CariKodu = ?", myConnection1)
+        alacakAdaptor.SelectCommand.Parameters.AddWithValue("@CariKodu", CariKodu.Text)
 
         myConnection1.Open()
-        Dim datatable1b As New DataTable
-        Dim datatable1a As New DataTable
-        Ldaptablonnob.Fill(datatable1b)
-        Fdaptablonnoa.Fill(datatable1a)
+        Dim borcTablo As New DataTable
+        Dim alacakTablo As New DataTable
+        borcAdaptor.Fill(borcTablo)
+        alacakAdaptor.Fill(alacakTablo)
         myConnection1.Close()
 
-        ToplamBorç.Text = datatable1b.Rows(0).ItemArray(0).ToString
-        ToplamAlacak.Text = datatable1a.Rows(0).ItemArray(0).ToString
+        ToplamBorç.Text = borcTablo.Rows(0).ItemArray(0).ToString
+        ToplamAlacak.Text = alacakTablo.Rows(0).ItemArray(0).ToString
 
         ' The account has at least one row after the insert, so neither SUM is null here. Setting
         ' ToplamAlacak.Text fires its TextChanged handler, which reformats it to N2 before it is
