@@ -47,14 +47,14 @@ Public Class Rapor5
         Static istenensatir As Integer = 1
         Static gidecekmiktar1, gidecekiskonto As Double
         Dim gidecekkdv, gidecekkdv1, gidecekiskonto1 As String
-        Dim FaturaTarih, YanFaturaTarih, YanCariIsim As String
+        Dim ilkTarih, sonTarih, ilkYıl As String
         Dim fatadiz, stokisim, kodu, miktar, fiyat, toplamtutar, mvz, mvz1, kdv1, kdv As String
         Dim Tarih00 As Date
         Dim sonhareket, stokhareket As Integer
         Dim newsntr, NYeniStokK, NYeniStokT, NYeniStokS As String
         Dim NYeniStokD, sntr, satirsayisi As Integer
         Dim FaturaSırtoplam As Integer
-        Dim Yanfmd, Yan1fmd, fmdsyfsrdnjlf, fmdFtrTip, fmdHspTip, YanEk, YanMik, YanTop As String
+        Dim ilkGun, sonGun, fmdsyfsrdnjlf, fmdFtrTip, fmdHspTip, sonAy, ilkAy, sonYıl As String
         Dim ilktablo, baglanti000 As OleDbConnection
         Dim adaptor, adaptor000, YanDoldur01 As OleDbDataAdapter
         Dim Yantablo, tablo000, personeltablosu As DataTable
@@ -97,23 +97,23 @@ Public Class Rapor5
         sf.Alignment = StringAlignment.Far
 
         baglanti000 = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=DATA.mdb")
-        FaturaTarih = Tarih11.Value
+        ilkTarih = Tarih11.Value
         ' Tarih11.Value becomes text in the current culture's short date form, and these Mid calls
         ' expect dd.MM.yyyy. Characters 1-2 are the day, 4-5 the month and 7-10 the year. A Jet
         ' date literal between # signs reads the month first, so the query puts the month before
         ' the day: 05.03.yyyy becomes #03/05/yyyy#.
-        Yanfmd = Mid(FaturaTarih, 1, 2)
-        YanMik = Mid(FaturaTarih, 4, 2)
-        YanCariIsim = Mid(FaturaTarih, 7, 4)
-        YanFaturaTarih = Tarih22.Value
-        Yan1fmd = Mid(YanFaturaTarih, 1, 2)
-        YanEk = Mid(YanFaturaTarih, 4, 2)
-        YanTop = Mid(YanFaturaTarih, 7, 4)
+        ilkGun = Mid(ilkTarih, 1, 2)
+        ilkAy = Mid(ilkTarih, 4, 2)
+        ilkYıl = Mid(ilkTarih, 7, 4)
+        sonTarih = Tarih22.Value
+        sonGun = Mid(sonTarih, 1, 2)
+        sonAy = Mid(sonTarih, 4, 2)
+        sonYıl = Mid(sonTarih, 7, 4)
         ' Only carikodu is passed as a parameter; the two dates are written into the SQL text.
         ' This query runs again on every page, so FhrktoplamSıraNo finds the right row only while
         ' the rows come back in the same order each time. ORDER BY Tarih, fişno fixes that order,
         ' and it also makes the running balance follow the dates.
-        adaptor000 = New OleDbDataAdapter("select * from FIS_CARI where carikodu=? and (((FIS_CARI.Tarih)>=#" & YanMik & "/" & Yanfmd & "/" & YanCariIsim & "#)) and  (((FIS_CARI.Tarih)<=#" & YanEk & "/" & Yan1fmd & "/" & YanTop & "#)) ORDER BY Tarih,fişno", baglanti000)
+        adaptor000 = New OleDbDataAdapter("select * from FIS_CARI where carikodu=? and (((FIS_CARI.Tarih)>=#" & ilkAy & "/" & ilkGun & "/" & ilkYıl & "#)) and  (((FIS_CARI.Tarih)<=#" & sonAy & "/" & sonGun & "/" & sonYıl & "#)) ORDER BY Tarih,fişno", baglanti000)
         ' OleDb binds parameters by position and ignores their names, so the AddWithValue calls
         ' must follow the order of the ? marks.
         adaptor000.SelectCommand.Parameters.AddWithValue("?", CariKodu.Text)
