@@ -88,7 +88,7 @@ Public Class Rapor5
         mvz1 = Yantablo.Rows(0).ItemArray(8).ToString
         fmdHspTip = Yantablo.Rows(0).ItemArray(9).ToString
         fmdFtrTip = Yantablo.Rows(0).ItemArray(10).ToString
-        Dim baglantiTxt As String = "Tahoma"
+        Dim raporfont As String = "Tahoma"
         ' The size is in points; stock lines use one point less.
         Dim yaziBoyutu As Integer = "8"
         Dim sf As New StringFormat()
@@ -148,21 +148,21 @@ Public Class Rapor5
         e.Graphics.DrawString("CARİ HESAP HAREKET RAPORU ", New Font("Tahoma", 20, FontStyle.Regular), New SolidBrush(Color.Red), 50, 5)
         e.Graphics.DrawString(Now, New Font("Tahoma", 10, FontStyle.Regular), New SolidBrush(Color.Red), 600, 20)
         e.Graphics.DrawString(CariKodu.Text + "   " + Cariİsmi.Text, New Font("Tahoma", 10, FontStyle.Bold), New SolidBrush(Color.Black), 50, 40)
-        e.Graphics.DrawString("Tarih", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 30, 60)
-        e.Graphics.DrawString("Açıklama", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 120, 60)
-        e.Graphics.DrawString("Borç", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 60, sf)
-        e.Graphics.DrawString("Alacak", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 60, sf)
-        e.Graphics.DrawString("Bakiye", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 60, sf)
-        e.Graphics.DrawString("-----------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 30, 70)
-        e.Graphics.DrawString("------------------------------------------------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 120, 70)
-        e.Graphics.DrawString("-----------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 70, sf)
-        e.Graphics.DrawString("-----------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 70, sf)
-        e.Graphics.DrawString("-----------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 70, sf)
+        e.Graphics.DrawString("Tarih", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 30, 60)
+        e.Graphics.DrawString("Açıklama", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 120, 60)
+        e.Graphics.DrawString("Borç", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 60, sf)
+        e.Graphics.DrawString("Alacak", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 60, sf)
+        e.Graphics.DrawString("Bakiye", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 60, sf)
+        e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 30, 70)
+        e.Graphics.DrawString("------------------------------------------------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 120, 70)
+        e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 70, sf)
+        e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 70, sf)
+        e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 70, sf)
         ' The carry-forward line sits at y 80, just above the first entry at 100.
-        e.Graphics.DrawString("Nakli Yekün", New Font(baglantiTxt, yaziBoyutu, FontStyle.Bold), New SolidBrush(Color.Black), 120, 80 + FaturaSırtoplam)
-        e.Graphics.DrawString(gidecekkdv1, New Font(baglantiTxt, yaziBoyutu, FontStyle.Bold), New SolidBrush(Color.Black), 580, 80 + FaturaSırtoplam, sf)
-        e.Graphics.DrawString(gidecekiskonto1, New Font(baglantiTxt, yaziBoyutu, FontStyle.Bold), New SolidBrush(Color.Black), 680, 80 + FaturaSırtoplam, sf)
-        e.Graphics.DrawString(gidecekkdv, New Font(baglantiTxt, yaziBoyutu, FontStyle.Bold), New SolidBrush(Color.Black), 780, 80 + FaturaSırtoplam, sf)
+        e.Graphics.DrawString("Nakli Yekün", New Font(raporfont, yaziBoyutu, FontStyle.Bold), New SolidBrush(Color.Black), 120, 80 + FaturaSırtoplam)
+        e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Bold), New SolidBrush(Color.Black), 580, 80 + FaturaSırtoplam, sf)
+        e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Bold), New SolidBrush(Color.Black), 680, 80 + FaturaSırtoplam, sf)
+        e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Bold), New SolidBrush(Color.Black), 780, 80 + FaturaSırtoplam, sf)
 
         sonhareket = satirsayisi
         If CariSıraNo = istenensatir Then
@@ -175,17 +175,17 @@ Public Class Rapor5
                 ' an entry with 10 stock lines leaves 66 lines on page 1. Page 2 then breaks after
                 ' 121 lines in all, so it holds about 55. Pages from 15 on share the last break branch.
                 If CariSıraNo = 1 And Fhsayisi > 60 Then
-                    e.Graphics.DrawString("-----------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
-                    e.Graphics.DrawString("-----------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
-                    e.Graphics.DrawString("-----------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
                     gidecekkdv1 = CSng(gidecekmiktar1).ToString("N2")
-                    e.Graphics.DrawString(gidecekkdv1, New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
                     gidecekiskonto1 = CSng(gidecekiskonto).ToString("N2")
-                    e.Graphics.DrawString(gidecekiskonto1, New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
-                    e.Graphics.DrawString(gidecekkdv, New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
                     If gidecekmiktar > 0 Then
-                        e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + gidecekkdv + " TL Borçludur", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 100, 140 + FaturaSırtoplam)
+                        e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + gidecekkdv + " TL Borçludur", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 100, 140 + FaturaSırtoplam)
                     End If
                     ' The page number goes up before HasMorePages is set. The next PrintPage call
                     ' then resumes at FhrktoplamSıraNo, with the totals just printed as its
@@ -195,238 +195,238 @@ Public Class Rapor5
                     e.HasMorePages = True
                     Exit Sub
                 ElseIf CariSıraNo = 2 And Fhsayisi > 120 Then
-                    e.Graphics.DrawString("-----------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
-                    e.Graphics.DrawString("-----------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
-                    e.Graphics.DrawString("-----------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
                     gidecekkdv1 = CSng(gidecekmiktar1).ToString("N2")
-                    e.Graphics.DrawString(gidecekkdv1, New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
                     gidecekiskonto1 = CSng(gidecekiskonto).ToString("N2")
-                    e.Graphics.DrawString(gidecekiskonto1, New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
-                    e.Graphics.DrawString(gidecekkdv, New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
                     If gidecekmiktar > 0 Then
-                        e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + gidecekkdv + " TL Borçludur", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 100, 140 + FaturaSırtoplam)
+                        e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + gidecekkdv + " TL Borçludur", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 100, 140 + FaturaSırtoplam)
                     End If
                     CariSıraNo += 1
                     istenensatir += 1
                     e.HasMorePages = True
                     Exit Sub
                 ElseIf CariSıraNo = 3 And Fhsayisi > 180 Then
-                    e.Graphics.DrawString("-----------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
-                    e.Graphics.DrawString("-----------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
-                    e.Graphics.DrawString("-----------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
                     gidecekkdv1 = CSng(gidecekmiktar1).ToString("N2")
-                    e.Graphics.DrawString(gidecekkdv1, New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
                     gidecekiskonto1 = CSng(gidecekiskonto).ToString("N2")
-                    e.Graphics.DrawString(gidecekiskonto1, New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
-                    e.Graphics.DrawString(gidecekkdv, New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
                     If gidecekmiktar > 0 Then
-                        e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + gidecekkdv + " TL Borçludur", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 100, 140 + FaturaSırtoplam)
+                        e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + gidecekkdv + " TL Borçludur", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 100, 140 + FaturaSırtoplam)
                     End If
                     CariSıraNo += 1
                     istenensatir += 1
                     e.HasMorePages = True
                     Exit Sub
                 ElseIf CariSıraNo = 4 And Fhsayisi > 240 Then
-                    e.Graphics.DrawString("-----------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
-                    e.Graphics.DrawString("-----------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
-                    e.Graphics.DrawString("-----------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
                     gidecekkdv1 = CSng(gidecekmiktar1).ToString("N2")
-                    e.Graphics.DrawString(gidecekkdv1, New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
                     gidecekiskonto1 = CSng(gidecekiskonto).ToString("N2")
-                    e.Graphics.DrawString(gidecekiskonto1, New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
-                    e.Graphics.DrawString(gidecekkdv, New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
                     If gidecekmiktar > 0 Then
-                        e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + gidecekkdv + " TL Borçludur", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 100, 140 + FaturaSırtoplam)
+                        e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + gidecekkdv + " TL Borçludur", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 100, 140 + FaturaSırtoplam)
                     End If
                     CariSıraNo += 1
                     istenensatir += 1
                     e.HasMorePages = True
                     Exit Sub
                 ElseIf CariSıraNo = 5 And Fhsayisi > 300 Then
-                    e.Graphics.DrawString("-----------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
-                    e.Graphics.DrawString("-----------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
-                    e.Graphics.DrawString("-----------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
                     gidecekkdv1 = CSng(gidecekmiktar1).ToString("N2")
-                    e.Graphics.DrawString(gidecekkdv1, New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
                     gidecekiskonto1 = CSng(gidecekiskonto).ToString("N2")
-                    e.Graphics.DrawString(gidecekiskonto1, New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
-                    e.Graphics.DrawString(gidecekkdv, New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
                     If gidecekmiktar > 0 Then
-                        e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + gidecekkdv + " TL Borçludur", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 100, 140 + FaturaSırtoplam)
+                        e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + gidecekkdv + " TL Borçludur", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 100, 140 + FaturaSırtoplam)
                     End If
                     CariSıraNo += 1
                     istenensatir += 1
                     e.HasMorePages = True
                     Exit Sub
                 ElseIf CariSıraNo = 6 And Fhsayisi > 360 Then
-                    e.Graphics.DrawString("-----------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
-                    e.Graphics.DrawString("-----------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
-                    e.Graphics.DrawString("-----------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
                     gidecekkdv1 = CSng(gidecekmiktar1).ToString("N2")
-                    e.Graphics.DrawString(gidecekkdv1, New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
                     gidecekiskonto1 = CSng(gidecekiskonto).ToString("N2")
-                    e.Graphics.DrawString(gidecekiskonto1, New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
-                    e.Graphics.DrawString(gidecekkdv, New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
                     If gidecekmiktar > 0 Then
-                        e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + gidecekkdv + " TL Borçludur", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 100, 140 + FaturaSırtoplam)
+                        e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + gidecekkdv + " TL Borçludur", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 100, 140 + FaturaSırtoplam)
                     End If
                     CariSıraNo += 1
                     istenensatir += 1
                     e.HasMorePages = True
                     Exit Sub
                 ElseIf CariSıraNo = 7 And Fhsayisi > 420 Then
-                    e.Graphics.DrawString("-----------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
-                    e.Graphics.DrawString("-----------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
-                    e.Graphics.DrawString("-----------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
                     gidecekkdv1 = CSng(gidecekmiktar1).ToString("N2")
-                    e.Graphics.DrawString(gidecekkdv1, New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
                     gidecekiskonto1 = CSng(gidecekiskonto).ToString("N2")
-                    e.Graphics.DrawString(gidecekiskonto1, New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
-                    e.Graphics.DrawString(gidecekkdv, New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
                     If gidecekmiktar > 0 Then
-                        e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + gidecekkdv + " TL Borçludur", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 100, 140 + FaturaSırtoplam)
+                        e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + gidecekkdv + " TL Borçludur", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 100, 140 + FaturaSırtoplam)
                     End If
                     CariSıraNo += 1
                     istenensatir += 1
                     e.HasMorePages = True
                     Exit Sub
                 ElseIf CariSıraNo = 8 And Fhsayisi > 480 Then
-                    e.Graphics.DrawString("-----------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
-                    e.Graphics.DrawString("-----------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
-                    e.Graphics.DrawString("-----------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
                     gidecekkdv1 = CSng(gidecekmiktar1).ToString("N2")
-                    e.Graphics.DrawString(gidecekkdv1, New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
                     gidecekiskonto1 = CSng(gidecekiskonto).ToString("N2")
-                    e.Graphics.DrawString(gidecekiskonto1, New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
-                    e.Graphics.DrawString(gidecekkdv, New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
                     If gidecekmiktar > 0 Then
-                        e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + gidecekkdv + " TL Borçludur", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 100, 140 + FaturaSırtoplam)
+                        e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + gidecekkdv + " TL Borçludur", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 100, 140 + FaturaSırtoplam)
                     End If
                     CariSıraNo += 1
                     istenensatir += 1
                     e.HasMorePages = True
                     Exit Sub
                 ElseIf CariSıraNo = 9 And Fhsayisi > 540 Then
-                    e.Graphics.DrawString("-----------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
-                    e.Graphics.DrawString("-----------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
-                    e.Graphics.DrawString("-----------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
                     gidecekkdv1 = CSng(gidecekmiktar1).ToString("N2")
-                    e.Graphics.DrawString(gidecekkdv1, New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
                     gidecekiskonto1 = CSng(gidecekiskonto).ToString("N2")
-                    e.Graphics.DrawString(gidecekiskonto1, New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
-                    e.Graphics.DrawString(gidecekkdv, New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
                     If gidecekmiktar > 0 Then
-                        e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + gidecekkdv + " TL Borçludur", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 100, 140 + FaturaSırtoplam)
+                        e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + gidecekkdv + " TL Borçludur", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 100, 140 + FaturaSırtoplam)
                     End If
                     CariSıraNo += 1
                     istenensatir += 1
                     e.HasMorePages = True
                     Exit Sub
                 ElseIf CariSıraNo = 10 And Fhsayisi > 600 Then
-                    e.Graphics.DrawString("-----------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
-                    e.Graphics.DrawString("-----------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
-                    e.Graphics.DrawString("-----------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
                     gidecekkdv1 = CSng(gidecekmiktar1).ToString("N2")
-                    e.Graphics.DrawString(gidecekkdv1, New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
                     gidecekiskonto1 = CSng(gidecekiskonto).ToString("N2")
-                    e.Graphics.DrawString(gidecekiskonto1, New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
-                    e.Graphics.DrawString(gidecekkdv, New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
                     If gidecekmiktar > 0 Then
-                        e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + gidecekkdv + " TL Borçludur", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 100, 140 + FaturaSırtoplam)
+                        e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + gidecekkdv + " TL Borçludur", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 100, 140 + FaturaSırtoplam)
                     End If
                     CariSıraNo += 1
                     istenensatir += 1
                     e.HasMorePages = True
                     Exit Sub
                 ElseIf CariSıraNo = 11 And Fhsayisi > 660 Then
-                    e.Graphics.DrawString("-----------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
-                    e.Graphics.DrawString("-----------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
-                    e.Graphics.DrawString("-----------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
                     gidecekkdv1 = CSng(gidecekmiktar1).ToString("N2")
-                    e.Graphics.DrawString(gidecekkdv1, New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
                     gidecekiskonto1 = CSng(gidecekiskonto).ToString("N2")
-                    e.Graphics.DrawString(gidecekiskonto1, New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
-                    e.Graphics.DrawString(gidecekkdv, New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
                     If gidecekmiktar > 0 Then
-                        e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + gidecekkdv + " TL Borçludur", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 100, 140 + FaturaSırtoplam)
+                        e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + gidecekkdv + " TL Borçludur", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 100, 140 + FaturaSırtoplam)
                     End If
                     CariSıraNo += 1
                     istenensatir += 1
                     e.HasMorePages = True
                     Exit Sub
                 ElseIf CariSıraNo = 12 And Fhsayisi > 720 Then
-                    e.Graphics.DrawString("-----------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
-                    e.Graphics.DrawString("-----------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
-                    e.Graphics.DrawString("-----------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
                     gidecekkdv1 = CSng(gidecekmiktar1).ToString("N2")
-                    e.Graphics.DrawString(gidecekkdv1, New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
                     gidecekiskonto1 = CSng(gidecekiskonto).ToString("N2")
-                    e.Graphics.DrawString(gidecekiskonto1, New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
-                    e.Graphics.DrawString(gidecekkdv, New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
                     If gidecekmiktar > 0 Then
-                        e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + gidecekkdv + " TL Borçludur", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 100, 140 + FaturaSırtoplam)
+                        e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + gidecekkdv + " TL Borçludur", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 100, 140 + FaturaSırtoplam)
                     End If
                     CariSıraNo += 1
                     istenensatir += 1
                     e.HasMorePages = True
                     Exit Sub
                 ElseIf CariSıraNo = 13 And Fhsayisi > 780 Then
-                    e.Graphics.DrawString("-----------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
-                    e.Graphics.DrawString("-----------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
-                    e.Graphics.DrawString("-----------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
                     gidecekkdv1 = CSng(gidecekmiktar1).ToString("N2")
-                    e.Graphics.DrawString(gidecekkdv1, New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
                     gidecekiskonto1 = CSng(gidecekiskonto).ToString("N2")
-                    e.Graphics.DrawString(gidecekiskonto1, New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
-                    e.Graphics.DrawString(gidecekkdv, New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
                     If gidecekmiktar > 0 Then
-                        e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + gidecekkdv + " TL Borçludur", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 100, 140 + FaturaSırtoplam)
+                        e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + gidecekkdv + " TL Borçludur", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 100, 140 + FaturaSırtoplam)
                     End If
                     CariSıraNo += 1
                     istenensatir += 1
                     e.HasMorePages = True
                     Exit Sub
                 ElseIf CariSıraNo = 14 And Fhsayisi > 840 Then
-                    e.Graphics.DrawString("-----------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
-                    e.Graphics.DrawString("-----------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
-                    e.Graphics.DrawString("-----------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
                     gidecekkdv1 = CSng(gidecekmiktar1).ToString("N2")
-                    e.Graphics.DrawString(gidecekkdv1, New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
                     gidecekiskonto1 = CSng(gidecekiskonto).ToString("N2")
-                    e.Graphics.DrawString(gidecekiskonto1, New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
-                    e.Graphics.DrawString(gidecekkdv, New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
                     If gidecekmiktar > 0 Then
-                        e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + gidecekkdv + " TL Borçludur", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 100, 140 + FaturaSırtoplam)
+                        e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + gidecekkdv + " TL Borçludur", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 100, 140 + FaturaSırtoplam)
                     End If
                     CariSıraNo += 1
                     istenensatir += 1
                     e.HasMorePages = True
                     Exit Sub
                 ElseIf CariSıraNo >= 15 And Fhsayisi > 60 * CariSıraNo Then
-                    e.Graphics.DrawString("-----------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
-                    e.Graphics.DrawString("-----------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
-                    e.Graphics.DrawString("-----------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
                     gidecekkdv1 = CSng(gidecekmiktar1).ToString("N2")
-                    e.Graphics.DrawString(gidecekkdv1, New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
                     gidecekiskonto1 = CSng(gidecekiskonto).ToString("N2")
-                    e.Graphics.DrawString(gidecekiskonto1, New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
-                    e.Graphics.DrawString(gidecekkdv, New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
+                    e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
                     If gidecekmiktar > 0 Then
-                        e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + gidecekkdv + " TL Borçludur", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 100, 140 + FaturaSırtoplam)
+                        e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + gidecekkdv + " TL Borçludur", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 100, 140 + FaturaSırtoplam)
                     End If
                     CariSıraNo += 1
                     istenensatir += 1
@@ -463,11 +463,11 @@ Public Class Rapor5
                 ' The entry counts as one line here; each stock line adds one more below.
                 Fhsayisi += 1
 
-                e.Graphics.DrawString(Tarih00, New Font(baglantiTxt, yaziBoyutu, FontStyle.Bold), New SolidBrush(Color.Black), 30, 100 + FaturaSırtoplam)
-                e.Graphics.DrawString(kodu, New Font(baglantiTxt, yaziBoyutu, FontStyle.Bold), New SolidBrush(Color.Black), 120, 100 + FaturaSırtoplam)
-                e.Graphics.DrawString(mvz, New Font(baglantiTxt, yaziBoyutu, FontStyle.Bold), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
-                e.Graphics.DrawString(mvz1, New Font(baglantiTxt, yaziBoyutu, FontStyle.Bold), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
-                e.Graphics.DrawString(gidecekkdv, New Font(baglantiTxt, yaziBoyutu, FontStyle.Bold), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
+                e.Graphics.DrawString(Tarih00, New Font(raporfont, yaziBoyutu, FontStyle.Bold), New SolidBrush(Color.Black), 30, 100 + FaturaSırtoplam)
+                e.Graphics.DrawString(kodu, New Font(raporfont, yaziBoyutu, FontStyle.Bold), New SolidBrush(Color.Black), 120, 100 + FaturaSırtoplam)
+                e.Graphics.DrawString(mvz, New Font(raporfont, yaziBoyutu, FontStyle.Bold), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
+                e.Graphics.DrawString(mvz1, New Font(raporfont, yaziBoyutu, FontStyle.Bold), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
+                e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Bold), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
 
                 ' Each printed line moves the next one down by 15 units. The page Graphics uses
                 ' hundredths of an inch by default, so lines sit 0.15 inch apart. FaturaSırtoplam
@@ -517,10 +517,10 @@ Public Class Rapor5
                         ' with the current culture's separators.
                         NYeniStokS = CSng(NYeniStokS).ToString("N4")
                         NYeniStokT = CSng(NYeniStokT).ToString("N2")
-                        e.Graphics.DrawString(stokisim, New Font(baglantiTxt, yaziBoyutu - 1, FontStyle.Regular), New SolidBrush(Color.Black), 130, 100 + FaturaSırtoplam)
-                        e.Graphics.DrawString(newsntr + "  " + NYeniStokK, New Font(baglantiTxt, yaziBoyutu - 1, FontStyle.Regular), New SolidBrush(Color.Black), 400, 100 + FaturaSırtoplam, sf)
-                        e.Graphics.DrawString(NYeniStokS, New Font(baglantiTxt, yaziBoyutu - 1, FontStyle.Regular), New SolidBrush(Color.Black), 470, 100 + FaturaSırtoplam, sf)
-                        e.Graphics.DrawString(NYeniStokT, New Font(baglantiTxt, yaziBoyutu - 1, FontStyle.Regular), New SolidBrush(Color.Black), 540, 100 + FaturaSırtoplam, sf)
+                        e.Graphics.DrawString(stokisim, New Font(raporfont, yaziBoyutu - 1, FontStyle.Regular), New SolidBrush(Color.Black), 130, 100 + FaturaSırtoplam)
+                        e.Graphics.DrawString(newsntr + "  " + NYeniStokK, New Font(raporfont, yaziBoyutu - 1, FontStyle.Regular), New SolidBrush(Color.Black), 400, 100 + FaturaSırtoplam, sf)
+                        e.Graphics.DrawString(NYeniStokS, New Font(raporfont, yaziBoyutu - 1, FontStyle.Regular), New SolidBrush(Color.Black), 470, 100 + FaturaSırtoplam, sf)
+                        e.Graphics.DrawString(NYeniStokT, New Font(raporfont, yaziBoyutu - 1, FontStyle.Regular), New SolidBrush(Color.Black), 540, 100 + FaturaSırtoplam, sf)
 
                         FaturaSırtoplam += 15
                         Fhsayisi += 1
@@ -531,17 +531,17 @@ Public Class Rapor5
             ' This block closes the report: separators, then the debit total, credit total and
             ' balance. The "Borçludur" note is added only when the balance is above zero. The
             ' break branches above draw the same block at the foot of each page they end.
-            e.Graphics.DrawString("-----------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
-            e.Graphics.DrawString("-----------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
-            e.Graphics.DrawString("-----------", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
+            e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
+            e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
+            e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
             gidecekkdv1 = CSng(gidecekmiktar1).ToString("N2")
-            e.Graphics.DrawString(gidecekkdv1, New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
+            e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
             gidecekiskonto1 = CSng(gidecekiskonto).ToString("N2")
-            e.Graphics.DrawString(gidecekiskonto1, New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
-            e.Graphics.DrawString(gidecekkdv, New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
+            e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
+            e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
             If gidecekmiktar > 0 Then
-                e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + gidecekkdv + " TL Borçludur", New Font(baglantiTxt, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 100, 140 + FaturaSırtoplam)
+                e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + gidecekkdv + " TL Borçludur", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 100, 140 + FaturaSırtoplam)
             End If
             FhSırtoplam = gidecekmiktar
             ' Reaching here means every entry has been printed. Resetting the statics lets the
