@@ -55,20 +55,20 @@ Public Class Rapor5
         Dim NYeniStokD, sntr, satirsayisi As Integer
         Dim FaturaSırtoplam As Integer
         Dim ilkGun, sonGun, fmdsyfsrdnjlf, fmdFtrTip, fmdHspTip, sonAy, ilkAy, sonYıl As String
-        Dim ilktablo, baglanti000 As OleDbConnection
+        Dim baglanti, baglanti000 As OleDbConnection
         Dim adaptor, adaptor000, YanDoldur01 As OleDbDataAdapter
-        Dim Yantablo, tablo000, personeltablosu As DataTable
+        Dim parametreler, tablo000, personeltablosu As DataTable
         Dim satirSayi00 As Double
 
         ' Data Source is a relative path, so DATA.mdb is looked up from the process's current
         ' directory. That directory is not necessarily the program folder shown in the status bar.
-        ilktablo = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=DATA.mdb")
-        adaptor = New OleDbDataAdapter("select * from  PARAMETRELER ", ilktablo)
-        ilktablo.Open()
-        Yantablo = New DataTable
-        adaptor.Fill(Yantablo)
-        ilktablo.Close()
-        satirSayi00 = Yantablo.Rows.Count
+        baglanti = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=DATA.mdb")
+        adaptor = New OleDbDataAdapter("select * from  PARAMETRELER ", baglanti)
+        baglanti.Open()
+        parametreler = New DataTable
+        adaptor.Fill(parametreler)
+        baglanti.Close()
+        satirSayi00 = parametreler.Rows.Count
 
         ' Without a PARAMETRELER row, nothing is drawn and HasMorePages stays False, which ends
         ' the job.
@@ -78,16 +78,16 @@ Public Class Rapor5
         End If
         ' Columns 1 and 2 of the first PARAMETRELER row appear in the page header. This row is
         ' read again on every page.
-        fatadiz = Yantablo.Rows(0).ItemArray(1).ToString
-        fmdsyfsrdnjlf = Yantablo.Rows(0).ItemArray(2).ToString
-        mvz = Yantablo.Rows(0).ItemArray(3).ToString
-        fiyat = Yantablo.Rows(0).ItemArray(4).ToString
-        toplamtutar = Yantablo.Rows(0).ItemArray(5).ToString
-        kdv = Yantablo.Rows(0).ItemArray(6).ToString
-        kdv1 = Yantablo.Rows(0).ItemArray(7).ToString
-        mvz1 = Yantablo.Rows(0).ItemArray(8).ToString
-        fmdHspTip = Yantablo.Rows(0).ItemArray(9).ToString
-        fmdFtrTip = Yantablo.Rows(0).ItemArray(10).ToString
+        fatadiz = parametreler.Rows(0).ItemArray(1).ToString
+        fmdsyfsrdnjlf = parametreler.Rows(0).ItemArray(2).ToString
+        mvz = parametreler.Rows(0).ItemArray(3).ToString
+        fiyat = parametreler.Rows(0).ItemArray(4).ToString
+        toplamtutar = parametreler.Rows(0).ItemArray(5).ToString
+        kdv = parametreler.Rows(0).ItemArray(6).ToString
+        kdv1 = parametreler.Rows(0).ItemArray(7).ToString
+        mvz1 = parametreler.Rows(0).ItemArray(8).ToString
+        fmdHspTip = parametreler.Rows(0).ItemArray(9).ToString
+        fmdFtrTip = parametreler.Rows(0).ItemArray(10).ToString
         Dim raporfont As String = "Tahoma"
         ' The size is in points; stock lines use one point less.
         Dim yaziBoyutu As Integer = "8"
