@@ -56,8 +56,8 @@ Public Class Rapor5
         Dim FaturaSırtoplam As Integer
         Dim ilkGun, sonGun, fmdsyfsrdnjlf, fmdFtrTip, fmdHspTip, sonAy, ilkAy, sonYıl As String
         Dim baglanti, baglanti000 As OleDbConnection
-        Dim adaptor, adaptor000, YanDoldur01 As OleDbDataAdapter
-        Dim parametreler, tablo000, personeltablosu As DataTable
+        Dim adaptor, adaptor000, stokAdaptor As OleDbDataAdapter
+        Dim parametreler, tablo000, stoktablosu As DataTable
         Dim satirSayi00 As Double
 
         ' Data Source is a relative path, so DATA.mdb is looked up from the process's current
@@ -475,26 +475,26 @@ Public Class Rapor5
                 FaturaSırtoplam += 15
                 sntr += SRNO
                 FhrktoplamSıraNo += 1
-                YanDoldur01 = New OleDbDataAdapter("select * from FIS_STOK where carikodu=? and BelgeNo=?", baglanti000)
-                YanDoldur01.SelectCommand.Parameters.AddWithValue("?", CariKodu.Text)
+                stokAdaptor = New OleDbDataAdapter("select * from FIS_STOK where carikodu=? and BelgeNo=?", baglanti000)
+                stokAdaptor.SelectCommand.Parameters.AddWithValue("?", CariKodu.Text)
                 ' These are bound in the order of the ? marks: carikodu first, then BelgeNo.
                 ' BelgeNo is matched against column 5 of the current FIS_CARI row, which is held
                 ' in miktar.
-                YanDoldur01.SelectCommand.Parameters.AddWithValue("?", miktar)
+                stokAdaptor.SelectCommand.Parameters.AddWithValue("?", miktar)
                 baglanti000.Open()
-                personeltablosu = New DataTable
-                YanDoldur01.Fill(personeltablosu)
+                stoktablosu = New DataTable
+                stokAdaptor.Fill(stoktablosu)
                 baglanti000.Close()
 
                 ' An entry with no stock lines prints nothing beneath it.
-                stokhareket = personeltablosu.Rows.Count
+                stokhareket = stoktablosu.Rows.Count
                 If stokhareket = 0 Or stokhareket = -1 Then
                 Else
                     For NYeniStokD = 1 To stokhareket
-                        stokisim = personeltablosu.Rows(NYeniStokD - 1).ItemArray(3).ToString
-                        newsntr = personeltablosu.Rows(NYeniStokD - 1).ItemArray(9).ToString
-                        NYeniStokK = personeltablosu.Rows(NYeniStokD - 1).ItemArray(10).ToString
-                        NYeniStokT = personeltablosu.Rows(NYeniStokD - 1).ItemArray(13).ToString
+                        stokisim = stoktablosu.Rows(NYeniStokD - 1).ItemArray(3).ToString
+                        newsntr = stoktablosu.Rows(NYeniStokD - 1).ItemArray(9).ToString
+                        NYeniStokK = stoktablosu.Rows(NYeniStokD - 1).ItemArray(10).ToString
+                        NYeniStokT = stoktablosu.Rows(NYeniStokD - 1).ItemArray(13).ToString
                         ' The unit price is the line total (column 13) divided by column 9, or by
                         ' column 10 when column 9 is 0. Example: a total of 150 with column 9 = 0
                         ' and column 10 = 3 gives 50.0000. The operands are strings, so / converts
