@@ -596,7 +596,7 @@ Partial Public Class SFisDegistir
 
                 ' The carried total is the sum of the first 20 amounts, each already rounded to
                 ' two decimals.
-                dtop = CDbl(toplamTutar).ToString("N2")
+                dtop = toplamTutar.ToString("N2")
 
                 e.Graphics.DrawString(dtop, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), px19, py19 + G, format)
 
@@ -635,7 +635,7 @@ Partial Public Class SFisDegistir
             ' The carried total sits 20 units above the first line of the page.
             e.Graphics.DrawString("Nakli Tutar", New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), px16, py16 - 20)
 
-            dtop = CDbl(toplamTutar).ToString("N2")
+            dtop = toplamTutar.ToString("N2")
 
             e.Graphics.DrawString(dtop, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), px19, py19 - 20, format)
 
@@ -685,7 +685,7 @@ Partial Public Class SFisDegistir
 
             If satırsayısı > sayfa * 20 Then
                 e.Graphics.DrawString("Nakli Tutar", New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), px16, py16 + YF)
-                dtop = CDbl(toplamTutar).ToString("N2")
+                dtop = toplamTutar.ToString("N2")
                 e.Graphics.DrawString(dtop, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), px19, py19 + YF, format)
                 sayfa = sayfa + 1
                 e.HasMorePages = True

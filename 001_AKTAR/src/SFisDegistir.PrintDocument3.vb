@@ -631,7 +631,7 @@ Partial Public Class SFisDegistir
                     e.Graphics.DrawString("Nakli Tutar", New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SStokX, SStokY + yaziyer4)
                     ' With 20 or more rows, the first page ends with the carried total under its
                     ' last row instead of the totals block.
-                    sonDeger7 = CDbl(printedGeneralTotal3).ToString("N2")
+                    sonDeger7 = printedGeneralTotal3.ToString("N2")
                     e.Graphics.DrawString(sonDeger7, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SFiyatX, SFiyatY + yaziyer4, sag)
 
                 End If
@@ -675,7 +675,7 @@ Partial Public Class SFisDegistir
                         ' On each later page the carried total prints 20 units above the first
                         ' row.
                         e.Graphics.DrawString("Nakli Tutar", New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SStokX, SStokY - 20)
-                        sonDeger7 = CDbl(printedGeneralTotal3).ToString("N2")
+                        sonDeger7 = printedGeneralTotal3.ToString("N2")
 
                         e.Graphics.DrawString(sonDeger7, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SFiyatX, SFiyatY - 20, sag)
 
@@ -726,7 +726,7 @@ Partial Public Class SFisDegistir
 
                         If sonMiktar > SatırNo3 * 20 Then
                             e.Graphics.DrawString("Nakli Tutar", New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SStokX, SStokY + SatırNo4)
-                            sonDeger7 = CDbl(printedGeneralTotal3).ToString("N2")
+                            sonDeger7 = printedGeneralTotal3.ToString("N2")
                             e.Graphics.DrawString(sonDeger7, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SFiyatX, SFiyatY + SatırNo4, sag)
                             SatırNo3 = SatırNo3 + 1
                             e.HasMorePages = True

@@ -188,7 +188,7 @@ Partial Public Class SFisEkle
         ' Example: debit 1500 and credit 400 give a balance of 1100.
         Dim cari As Double = y - x
         ' Rounds the balance to two decimals by way of a formatted string.
-        cari = CType(cari, Double).ToString("N2")
+        cari = cari.ToString("N2")
 
 
         ' Throughout, a y position of 0 in the layout turns that field off. Fields without such a
@@ -499,7 +499,7 @@ Partial Public Class SFisEkle
                 ' The carried-forward line sits one step below the last row. After 20 rows that is
                 ' c2y + 300.
                 e.Graphics.DrawString("Nakli Tutar", New Font(fontt, CType(fonts, Single), FontStyle.Regular), New SolidBrush(Color.Black), c2x, c2y + satırKayması)
-                unitvalue = CType(toplam, Double).ToString("N2")
+                unitvalue = toplam.ToString("N2")
                 e.Graphics.DrawString(unitvalue, New Font(fontt, CType(fonts, Single), FontStyle.Regular), New SolidBrush(Color.Black), brx, bry + satırKayması, sagaYasla)
             End If
 
@@ -537,7 +537,7 @@ Partial Public Class SFisEkle
 
             ' The carried-forward total repeats 20 units above the first row position.
             e.Graphics.DrawString("Nakli Tutar", New Font(fontt, CType(fonts, Single), FontStyle.Regular), New SolidBrush(Color.Black), c2x, c2y - 20)
-            unitvalue = CType(toplam, Double).ToString("N2")
+            unitvalue = toplam.ToString("N2")
             e.Graphics.DrawString(unitvalue, New Font(fontt, CType(fonts, Single), FontStyle.Regular), New SolidBrush(Color.Black), brx, bry - 20, sagaYasla)
 
             Dim satırKayması2 As Integer
@@ -579,7 +579,7 @@ Partial Public Class SFisEkle
             Next
             If RaporSatırSayısı > satırsayısı * 20 Then
                 e.Graphics.DrawString("Nakli Tutar", New Font(fontt, CType(fonts, Single), FontStyle.Regular), New SolidBrush(Color.Black), c2x, c2y + satırKayması2)
-                unitvalue = CType(toplam, Double).ToString("N2")
+                unitvalue = toplam.ToString("N2")
                 e.Graphics.DrawString(unitvalue, New Font(fontt, CType(fonts, Single), FontStyle.Regular), New SolidBrush(Color.Black), brx, bry + satırKayması2, sagaYasla)
                 satırsayısı = satırsayısı + 1
                 e.HasMorePages = True

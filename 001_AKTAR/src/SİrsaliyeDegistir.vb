@@ -482,9 +482,9 @@ Partial Public Class SİrsaliyeDegistir
             Baglanti.Close()
             Dim KdvTutarı As Double = 0
             If KdvTablo.Rows(0).ItemArray(0).ToString <> "" Then KdvTutarı = CDbl(KdvTablo.Rows(0).ItemArray(0).ToString) * CDbl(Oran) / 100
-            If Oran = "01" Then BKdv1.Text = CDbl(KdvTutarı).ToString("N2")
-            If Oran = "08" Then BKdv8.Text = CDbl(KdvTutarı).ToString("N2")
-            If Oran = "18" Then BKdv18.Text = CDbl(KdvTutarı).ToString("N2")
+            If Oran = "01" Then BKdv1.Text = KdvTutarı.ToString("N2")
+            If Oran = "08" Then BKdv8.Text = KdvTutarı.ToString("N2")
+            If Oran = "18" Then BKdv18.Text = KdvTutarı.ToString("N2")
         Next
         BKDV.Text = CDbl(BYekün.Text - BToplam.Text).ToString("N2")
 
