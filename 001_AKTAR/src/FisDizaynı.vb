@@ -21,7 +21,7 @@ Partial Public Class FisDizaynı
         Me.Close()
     End Sub
 
-    Private Sub FaturaDizaynı_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FisDizaynı_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' "DATA.mdb" has no folder, so it is resolved against the process's current directory, not
         ' necessarily the executable's folder.
         Dim BAGLAN As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
