@@ -381,7 +381,7 @@ Partial Public Class SFisEkle
         Static satırsayısı As Integer = 1
         Static toplam As Double = 0
 
-        Dim unitvalue As String = ""
+        Dim nakliTutar As String = ""
         ' Page 1 resets the running total, then prints up to 20 rows.
         If satırsayısı = 1 Then
             toplam = 0
@@ -398,54 +398,54 @@ Partial Public Class SFisEkle
             Dim sıraToplamı As Integer
             For i As Integer = 1 To ra
                 ' SFISH columns 1 to 7 are used by position; column 0 is skipped.
-                Dim green As String = DT3.Rows(i - 1).ItemArray(1).ToString
-                Dim orange As String = DT3.Rows(i - 1).ItemArray(2).ToString
-                Dim ORANGE2 As String = DT3.Rows(i - 1).ItemArray(3).ToString
-                Dim yellow As String = DT3.Rows(i - 1).ItemArray(4).ToString
-                Dim purple As String = DT3.Rows(i - 1).ItemArray(5).ToString
-                Dim black As String = DT3.Rows(i - 1).ItemArray(6).ToString
-                Dim gray As String = DT3.Rows(i - 1).ItemArray(7).ToString
+                Dim stokKodu As String = DT3.Rows(i - 1).ItemArray(1).ToString
+                Dim stokAdı As String = DT3.Rows(i - 1).ItemArray(2).ToString
+                Dim kdvOranı As String = DT3.Rows(i - 1).ItemArray(3).ToString
+                Dim birim As String = DT3.Rows(i - 1).ItemArray(4).ToString
+                Dim miktar As String = DT3.Rows(i - 1).ItemArray(5).ToString
+                Dim fiyat As String = DT3.Rows(i - 1).ItemArray(6).ToString
+                Dim tutar As String = DT3.Rows(i - 1).ItemArray(7).ToString
 
                 ' Column 6 is shown with four decimals, or with two when sfrw = 2.
-                black = CType(black, Double).ToString("N4")
+                fiyat = CType(fiyat, Double).ToString("N4")
 
                 If sfrw = 2 Then
-                    black = CType(black, Double).ToString("N2")
+                    fiyat = CType(fiyat, Double).ToString("N2")
                 End If
 
-                gray = CType(gray, Double).ToString("N2")
+                tutar = CType(tutar, Double).ToString("N2")
 
                 If c1y = 0 Then
-                Else : e.Graphics.DrawString(green, New Font(fontt, CType(fonts, Single), FontStyle.Regular), New SolidBrush(Color.Black), c1x, c1y + satırKayması)
+                Else : e.Graphics.DrawString(stokKodu, New Font(fontt, CType(fonts, Single), FontStyle.Regular), New SolidBrush(Color.Black), c1x, c1y + satırKayması)
                 End If
-                e.Graphics.DrawString(orange, New Font(fontt, CType(fonts, Single), FontStyle.Regular), New SolidBrush(Color.Black), c2x, c2y + satırKayması)
+                e.Graphics.DrawString(stokAdı, New Font(fontt, CType(fonts, Single), FontStyle.Regular), New SolidBrush(Color.Black), c2x, c2y + satırKayması)
 
                 ' "0,00" matches only where the decimal separator is a comma. Rows whose amount
-                ' rounds to zero print no values in the purple, black or amount columns.
-                If gray = "0,00" Then
-                Else : e.Graphics.DrawString(purple, New Font(fontt, CType(fonts, Single), FontStyle.Regular), New SolidBrush(Color.Black), pbx, pby + satırKayması, sagaYasla)
+                ' rounds to zero print no values in the quantity, price or amount columns.
+                If tutar = "0,00" Then
+                Else : e.Graphics.DrawString(miktar, New Font(fontt, CType(fonts, Single), FontStyle.Regular), New SolidBrush(Color.Black), pbx, pby + satırKayması, sagaYasla)
                 End If
 
-                If ody = 0 Or gray = "0,00" Then
-                Else : e.Graphics.DrawString(black, New Font(fontt, CType(fonts, Single), FontStyle.Regular), New SolidBrush(Color.Black), odx, ody + satırKayması, sagaYasla)
+                If ody = 0 Or tutar = "0,00" Then
+                Else : e.Graphics.DrawString(fiyat, New Font(fontt, CType(fonts, Single), FontStyle.Regular), New SolidBrush(Color.Black), odx, ody + satırKayması, sagaYasla)
                 End If
 
-                If bry = 0 Or gray = "0,00" Then
-                Else : e.Graphics.DrawString(gray, New Font(fontt, CType(fonts, Single), FontStyle.Regular), New SolidBrush(Color.Black), brx, bry + satırKayması, sagaYasla)
+                If bry = 0 Or tutar = "0,00" Then
+                Else : e.Graphics.DrawString(tutar, New Font(fontt, CType(fonts, Single), FontStyle.Regular), New SolidBrush(Color.Black), brx, bry + satırKayması, sagaYasla)
                 End If
 
                 If sly = 0 Then
-                Else : e.Graphics.DrawString(yellow, New Font(fontt, CType(fonts, Single), FontStyle.Regular), New SolidBrush(Color.Black), slx, sly + satırKayması)
+                Else : e.Graphics.DrawString(birim, New Font(fontt, CType(fonts, Single), FontStyle.Regular), New SolidBrush(Color.Black), slx, sly + satırKayması)
                 End If
 
 
                 If ky = 0 Then
-                Else : e.Graphics.DrawString(ORANGE2, New Font(fontt, CType(fonts, Single), FontStyle.Regular), New SolidBrush(Color.Black), kx, ky + satırKayması)
+                Else : e.Graphics.DrawString(kdvOranı, New Font(fontt, CType(fonts, Single), FontStyle.Regular), New SolidBrush(Color.Black), kx, ky + satırKayması)
                 End If
 
                 ' The running total adds the amounts after rounding to two decimals. It is the
                 ' figure carried to the next page.
-                toplam += CType(gray, Double)
+                toplam += CType(tutar, Double)
                 ' Page 1 rows are 15 units apart. Page 2 rows are 20 units apart.
                 satırKayması = satırKayması + 15
                 sıraToplamı = sıraToplamı + i
@@ -499,8 +499,8 @@ Partial Public Class SFisEkle
                 ' The carried-forward line sits one step below the last row. After 20 rows that is
                 ' c2y + 300.
                 e.Graphics.DrawString("Nakli Tutar", New Font(fontt, CType(fonts, Single), FontStyle.Regular), New SolidBrush(Color.Black), c2x, c2y + satırKayması)
-                unitvalue = toplam.ToString("N2")
-                e.Graphics.DrawString(unitvalue, New Font(fontt, CType(fonts, Single), FontStyle.Regular), New SolidBrush(Color.Black), brx, bry + satırKayması, sagaYasla)
+                nakliTutar = toplam.ToString("N2")
+                e.Graphics.DrawString(nakliTutar, New Font(fontt, CType(fonts, Single), FontStyle.Regular), New SolidBrush(Color.Black), brx, bry + satırKayması, sagaYasla)
             End If
 
             ' satırsayısı becomes 2 after page 1. The check below stops the job when all rows fit
@@ -537,50 +537,50 @@ Partial Public Class SFisEkle
 
             ' The carried-forward total repeats 20 units above the first row position.
             e.Graphics.DrawString("Nakli Tutar", New Font(fontt, CType(fonts, Single), FontStyle.Regular), New SolidBrush(Color.Black), c2x, c2y - 20)
-            unitvalue = toplam.ToString("N2")
-            e.Graphics.DrawString(unitvalue, New Font(fontt, CType(fonts, Single), FontStyle.Regular), New SolidBrush(Color.Black), brx, bry - 20, sagaYasla)
+            nakliTutar = toplam.ToString("N2")
+            e.Graphics.DrawString(nakliTutar, New Font(fontt, CType(fonts, Single), FontStyle.Regular), New SolidBrush(Color.Black), brx, bry - 20, sagaYasla)
 
             Dim satırKayması2 As Integer
             Dim sıraToplamı2 As Integer
             For i As Integer = (satırsayısı - 1) * 20 + 1 To ra
 
-                Dim green As String = DT3.Rows(i - 1).ItemArray(1).ToString
-                Dim orange As String = DT3.Rows(i - 1).ItemArray(2).ToString
-                Dim ORANGE2 As String = DT3.Rows(i - 1).ItemArray(3).ToString
-                Dim yellow As String = DT3.Rows(i - 1).ItemArray(4).ToString
-                Dim purple As String = DT3.Rows(i - 1).ItemArray(5).ToString
-                Dim black As String = DT3.Rows(i - 1).ItemArray(6).ToString
-                Dim gray As String = DT3.Rows(i - 1).ItemArray(7).ToString
+                Dim stokKodu As String = DT3.Rows(i - 1).ItemArray(1).ToString
+                Dim stokAdı As String = DT3.Rows(i - 1).ItemArray(2).ToString
+                Dim kdvOranı As String = DT3.Rows(i - 1).ItemArray(3).ToString
+                Dim birim As String = DT3.Rows(i - 1).ItemArray(4).ToString
+                Dim miktar As String = DT3.Rows(i - 1).ItemArray(5).ToString
+                Dim fiyat As String = DT3.Rows(i - 1).ItemArray(6).ToString
+                Dim tutar As String = DT3.Rows(i - 1).ItemArray(7).ToString
 
 
-                ' Page 2 always uses two decimals here and ignores sfrw. It draws the purple,
-                ' black and amount columns without the zero checks used on page 1.
-                black = CType(black, Double).ToString("N2")
-                gray = CType(gray, Double).ToString("N2")
+                ' Page 2 always uses two decimals here and ignores sfrw. It draws the quantity,
+                ' price and amount columns without the zero checks used on page 1.
+                fiyat = CType(fiyat, Double).ToString("N2")
+                tutar = CType(tutar, Double).ToString("N2")
 
                 If c1y = 0 Then
-                Else : e.Graphics.DrawString(green, New Font(fontt, CType(fonts, Single), FontStyle.Regular), New SolidBrush(Color.Black), c1x, c1y + satırKayması2)
+                Else : e.Graphics.DrawString(stokKodu, New Font(fontt, CType(fonts, Single), FontStyle.Regular), New SolidBrush(Color.Black), c1x, c1y + satırKayması2)
                 End If
-                e.Graphics.DrawString(orange, New Font(fontt, CType(fonts, Single), FontStyle.Regular), New SolidBrush(Color.Black), c2x, c2y + satırKayması2)
-                e.Graphics.DrawString(purple, New Font(fontt, CType(fonts, Single), FontStyle.Regular), New SolidBrush(Color.Black), pbx, pby + satırKayması2, sagaYasla)
-                e.Graphics.DrawString(black, New Font(fontt, CType(fonts, Single), FontStyle.Regular), New SolidBrush(Color.Black), odx, ody + satırKayması2, sagaYasla)
-                e.Graphics.DrawString(gray, New Font(fontt, CType(fonts, Single), FontStyle.Regular), New SolidBrush(Color.Black), brx, bry + satırKayması2, sagaYasla)
+                e.Graphics.DrawString(stokAdı, New Font(fontt, CType(fonts, Single), FontStyle.Regular), New SolidBrush(Color.Black), c2x, c2y + satırKayması2)
+                e.Graphics.DrawString(miktar, New Font(fontt, CType(fonts, Single), FontStyle.Regular), New SolidBrush(Color.Black), pbx, pby + satırKayması2, sagaYasla)
+                e.Graphics.DrawString(fiyat, New Font(fontt, CType(fonts, Single), FontStyle.Regular), New SolidBrush(Color.Black), odx, ody + satırKayması2, sagaYasla)
+                e.Graphics.DrawString(tutar, New Font(fontt, CType(fonts, Single), FontStyle.Regular), New SolidBrush(Color.Black), brx, bry + satırKayması2, sagaYasla)
 
                 If sly = 0 Then
-                Else : e.Graphics.DrawString(yellow, New Font(fontt, CType(fonts, Single), FontStyle.Regular), New SolidBrush(Color.Black), slx, sly + satırKayması2)
+                Else : e.Graphics.DrawString(birim, New Font(fontt, CType(fonts, Single), FontStyle.Regular), New SolidBrush(Color.Black), slx, sly + satırKayması2)
                 End If
                 If ky = 0 Then
-                Else : e.Graphics.DrawString(ORANGE2, New Font(fontt, CType(fonts, Single), FontStyle.Regular), New SolidBrush(Color.Black), kx, ky + satırKayması2)
+                Else : e.Graphics.DrawString(kdvOranı, New Font(fontt, CType(fonts, Single), FontStyle.Regular), New SolidBrush(Color.Black), kx, ky + satırKayması2)
                 End If
 
-                toplam += CType(gray, Double)
+                toplam += CType(tutar, Double)
                 satırKayması2 = satırKayması2 + 20
                 sıraToplamı2 = sıraToplamı2 + i
             Next
             If RaporSatırSayısı > satırsayısı * 20 Then
                 e.Graphics.DrawString("Nakli Tutar", New Font(fontt, CType(fonts, Single), FontStyle.Regular), New SolidBrush(Color.Black), c2x, c2y + satırKayması2)
-                unitvalue = toplam.ToString("N2")
-                e.Graphics.DrawString(unitvalue, New Font(fontt, CType(fonts, Single), FontStyle.Regular), New SolidBrush(Color.Black), brx, bry + satırKayması2, sagaYasla)
+                nakliTutar = toplam.ToString("N2")
+                e.Graphics.DrawString(nakliTutar, New Font(fontt, CType(fonts, Single), FontStyle.Regular), New SolidBrush(Color.Black), brx, bry + satırKayması2, sagaYasla)
                 satırsayısı = satırsayısı + 1
                 e.HasMorePages = True
                 Exit Sub
