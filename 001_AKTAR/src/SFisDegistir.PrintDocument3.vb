@@ -11,97 +11,97 @@ Partial Public Class SFisDegistir
 
         ' These locals start at 0 on every call, so row offsets begin at the layout Y on each
         ' page.
-        Dim Pages, yaziyer4, printedPages3, SatırNo4, printedPages4 As Integer
+        Dim sonSatır, yaziyer4, sıraToplamı, SatırNo4, sıraToplamı2 As Integer
 
-        Dim Kurus = e.Graphics
+        Dim Grafik = e.Graphics
         Dim KlmKalem As New Pen(Color.Gray, 2)
         ' The frame is drawn on every page, including the second. The default unit for print
         ' Graphics is a hundredth of an inch, so this box is 3 by 1.5 inches at the top left.
-        Dim Kultur As New Rectangle(30, 30, 300, 150)
-        Kurus.DrawRectangle(KlmKalem, Kultur)
+        Dim Dörtgen As New Rectangle(30, 30, 300, 150)
+        Grafik.DrawRectangle(KlmKalem, Dörtgen)
         'BİRİNCİ REC
 
 
-        Dim Kurus1 = e.Graphics
+        Dim Grafik1 = e.Graphics
         Dim KlmKalem1 As New Pen(Color.Gray, 2)
-        Dim Kultur1 As New Rectangle(650, 110, 120, 70)
-        Kurus1.DrawRectangle(KlmKalem1, Kultur1)
+        Dim Dörtgen1 As New Rectangle(650, 110, 120, 70)
+        Grafik1.DrawRectangle(KlmKalem1, Dörtgen1)
         'BİRİNCİ DÖRTGEN
-        Dim Kurus2 = e.Graphics
+        Dim Grafik2 = e.Graphics
         Dim KlmKalem2 As New Pen(Color.Gray, 2)
         ' This is the header band at Y 190 to 220. Its column edges at X 30, 430, 530, 650 and 770
         ' match the header labels drawn at 50, 450, 550 and 670.
-        Dim Kultur2 As New Rectangle(30, 190, 400, 30)
-        Kurus2.DrawRectangle(KlmKalem2, Kultur2)
+        Dim Dörtgen2 As New Rectangle(30, 190, 400, 30)
+        Grafik2.DrawRectangle(KlmKalem2, Dörtgen2)
         'İKİNCİ DÖRTGEN AÇIKLAMA
 
-        Dim Kurus3 = e.Graphics
+        Dim Grafik3 = e.Graphics
         Dim KlmKalem3 As New Pen(Color.Gray, 2)
-        Dim Kultur3 As New Rectangle(430, 190, 100, 30)
-        Kurus3.DrawRectangle(KlmKalem3, Kultur3)
+        Dim Dörtgen3 As New Rectangle(430, 190, 100, 30)
+        Grafik3.DrawRectangle(KlmKalem3, Dörtgen3)
         'MİKTAR
 
-        Dim Kurus4 = e.Graphics
+        Dim Grafik4 = e.Graphics
         Dim KlmKalem4 As New Pen(Color.Gray, 2)
-        Dim Kultur4 As New Rectangle(530, 190, 120, 30)
-        Kurus4.DrawRectangle(KlmKalem4, Kultur4)
+        Dim Dörtgen4 As New Rectangle(530, 190, 120, 30)
+        Grafik4.DrawRectangle(KlmKalem4, Dörtgen4)
         'fiyat
 
-        Dim Kurus5 = e.Graphics
+        Dim Grafik5 = e.Graphics
         Dim KlmKalem5 As New Pen(Color.Gray, 2)
-        Dim Kultur5 As New Rectangle(650, 190, 120, 30)
-        Kurus5.DrawRectangle(KlmKalem5, Kultur5)
+        Dim Dörtgen5 As New Rectangle(650, 190, 120, 30)
+        Grafik5.DrawRectangle(KlmKalem5, Dörtgen5)
         'Tutar
 
-        Dim Kurus6 = e.Graphics
+        Dim Grafik6 = e.Graphics
         Dim KlmKalem6 As New Pen(Color.Gray, 2)
         ' This is the item area below the header band, Y 220 to 510, with one box per column.
-        Dim Kultur6 As New Rectangle(30, 220, 400, 290)
-        Kurus6.DrawRectangle(KlmKalem6, Kultur6)
+        Dim Dörtgen6 As New Rectangle(30, 220, 400, 290)
+        Grafik6.DrawRectangle(KlmKalem6, Dörtgen6)
         'FATURA İKİNCİ DÖRTGEN
 
-        Dim Kurus7 = e.Graphics
+        Dim Grafik7 = e.Graphics
         Dim KlmKalem7 As New Pen(Color.Gray, 2)
-        Dim Kultur7 As New Rectangle(430, 220, 100, 290)
-        Kurus7.DrawRectangle(KlmKalem7, Kultur7)
+        Dim Dörtgen7 As New Rectangle(430, 220, 100, 290)
+        Grafik7.DrawRectangle(KlmKalem7, Dörtgen7)
         'MİKTAR
 
-        Dim Kurus8 = e.Graphics
+        Dim Grafik8 = e.Graphics
         Dim KlmKalem8 As New Pen(Color.Gray, 2)
-        Dim Kultur8 As New Rectangle(530, 220, 120, 290)
-        Kurus8.DrawRectangle(KlmKalem8, Kultur8)
+        Dim Dörtgen8 As New Rectangle(530, 220, 120, 290)
+        Grafik8.DrawRectangle(KlmKalem8, Dörtgen8)
         'ÜRÜN BİRİM FİYATI
 
-        Dim Kurus9 = e.Graphics
+        Dim Grafik9 = e.Graphics
         Dim KlmKalem9 As New Pen(Color.Gray, 2)
-        Dim Kultur9 As New Rectangle(650, 220, 120, 290)
-        Kurus9.DrawRectangle(KlmKalem9, Kultur9)
+        Dim Dörtgen9 As New Rectangle(650, 220, 120, 290)
+        Grafik9.DrawRectangle(KlmKalem9, Dörtgen9)
         'TUTAR
 
-        Dim Kurus10 = e.Graphics
+        Dim Grafik10 = e.Graphics
         Dim KlmKalem10 As New Pen(Color.Gray, 2)
-        Dim Kultur10 As New Rectangle(30, 520, 500, 30)
-        Kurus10.DrawRectangle(KlmKalem10, Kultur10)
+        Dim Dörtgen10 As New Rectangle(30, 520, 500, 30)
+        Grafik10.DrawRectangle(KlmKalem10, Dörtgen10)
         'ÜÇÜNCÜ DÖRTGEN
 
-        Dim Kurus11 = e.Graphics
+        Dim Grafik11 = e.Graphics
         Dim KlmKalem11 As New Pen(Color.Gray, 2)
         ' Together with the next box, this splits the band from Y 520 to 605 into the two
         ' signature areas labelled at X 110 and 370.
-        Dim Kultur11 As New Rectangle(30, 520, 250, 85)
-        Kurus11.DrawRectangle(KlmKalem11, Kultur11)
+        Dim Dörtgen11 As New Rectangle(30, 520, 250, 85)
+        Grafik11.DrawRectangle(KlmKalem11, Dörtgen11)
         'ÜÇÜNCÜ DÖRTGEN
 
-        Dim Kurus12 = e.Graphics
+        Dim Grafik12 = e.Graphics
         Dim KlmKalem12 As New Pen(Color.Gray, 2)
-        Dim Kultur12 As New Rectangle(280, 520, 250, 85)
-        Kurus12.DrawRectangle(KlmKalem12, Kultur12)
+        Dim Dörtgen12 As New Rectangle(280, 520, 250, 85)
+        Grafik12.DrawRectangle(KlmKalem12, Dörtgen12)
         'ÜÇÜNCÜ DÖRTGEN
 
-        Dim Kurus13 = e.Graphics
+        Dim Grafik13 = e.Graphics
         Dim KlmKalem13 As New Pen(Color.Gray, 2)
-        Dim Kultur13 As New Rectangle(530, 520, 240, 115)
-        Kurus13.DrawRectangle(KlmKalem13, Kultur13)
+        Dim Dörtgen13 As New Rectangle(530, 520, 240, 115)
+        Grafik13.DrawRectangle(KlmKalem13, Dörtgen13)
         'ÜÇÜNCÜ DÖRTGEN
 
 
@@ -273,143 +273,143 @@ Partial Public Class SFisDegistir
         ' done at Double precision.
         sonDeger2 = sonDeger2.ToString("N2")
 
-        Dim Begin7 As String = "Tahoma"
+        Dim yazısekli As String = "Tahoma"
         ' The string converts to the integer 10, the point size used for all body text.
-        Dim F7 As Integer = "10"
+        Dim boytanım As Integer = "10"
 
-        e.Graphics.DrawString("BİLGİ FİŞİ", New Font(Begin7, 25, FontStyle.Regular), New SolidBrush(Color.Black), 600, 30)
-        e.Graphics.DrawString("Açıklama", New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), 50, 195)
-        e.Graphics.DrawString("Miktar", New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), 450, 195)
-        e.Graphics.DrawString("B.Fiyat", New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), 550, 195)
-        e.Graphics.DrawString("Tutar", New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), 670, 195)
+        e.Graphics.DrawString("BİLGİ FİŞİ", New Font(yazısekli, 25, FontStyle.Regular), New SolidBrush(Color.Black), 600, 30)
+        e.Graphics.DrawString("Açıklama", New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), 50, 195)
+        e.Graphics.DrawString("Miktar", New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), 450, 195)
+        e.Graphics.DrawString("B.Fiyat", New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), 550, 195)
+        e.Graphics.DrawString("Tutar", New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), 670, 195)
 
 
-        e.Graphics.DrawString("Teslim Eden", New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), 110, 525)
-        e.Graphics.DrawString("Teslim Alan", New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), 370, 525)
+        e.Graphics.DrawString("Teslim Eden", New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), 110, 525)
+        e.Graphics.DrawString("Teslim Alan", New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), 370, 525)
 
         If SVadeY = 0 Then
         Else
             ' The payment-term sentence prints 20 units below its layout Y.
-            e.Graphics.DrawString("Bu fişin ödeme vadesi " + BVadeGün.Text + " gündür.", New Font(Begin7, F7, FontStyle.Bold), New SolidBrush(Color.Black), SVadeX, SVadeY + 20)
+            e.Graphics.DrawString("Bu fişin ödeme vadesi " + BVadeGün.Text + " gündür.", New Font(yazısekli, boytanım, FontStyle.Bold), New SolidBrush(Color.Black), SVadeX, SVadeY + 20)
         End If
 
         If SCariKoduY = 0 Then
         Else
-            e.Graphics.DrawString(BCariKodu.Text, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SCariKoduX, SCariKoduY)
+            e.Graphics.DrawString(BCariKodu.Text, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SCariKoduX, SCariKoduY)
         End If
 
 
-        e.Graphics.DrawString(BÜnvan1.Text, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SÜnvan1X, SÜnvan1Y)
+        e.Graphics.DrawString(BÜnvan1.Text, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SÜnvan1X, SÜnvan1Y)
 
-        e.Graphics.DrawString(Bünvan2.Text, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SÜnvan2X, SÜnvan2Y)
+        e.Graphics.DrawString(Bünvan2.Text, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SÜnvan2X, SÜnvan2Y)
 
         If SAdres1Y = 0 Then
         Else
-            e.Graphics.DrawString(BAdres1.Text, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SAdres1X, SAdres1Y)
+            e.Graphics.DrawString(BAdres1.Text, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SAdres1X, SAdres1Y)
         End If
 
         If SAdres2Y = 0 Then
         Else
-            e.Graphics.DrawString(BAdres2.Text, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SAdres2X, SAdres2Y)
+            e.Graphics.DrawString(BAdres2.Text, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SAdres2X, SAdres2Y)
         End If
 
 
-        e.Graphics.DrawString(Bİlçe.Text, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SİlçeX, SİlçeY)
-        e.Graphics.DrawString(Bİl.Text, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SİlX, SİlY)
+        e.Graphics.DrawString(Bİlçe.Text, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SİlçeX, SİlçeY)
+        e.Graphics.DrawString(Bİl.Text, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SİlX, SİlY)
 
         If SVergiDairesiY = 0 Then
         Else
-            e.Graphics.DrawString(BVergiDairesi.Text, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SVergiDairesiX, SVergiDairesiY)
+            e.Graphics.DrawString(BVergiDairesi.Text, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SVergiDairesiX, SVergiDairesiY)
         End If
 
         If SVergiNoY = 0 Then
         Else
-            e.Graphics.DrawString(BVergiNumarası.Text, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SVergiNoX, SVergiNoY)
+            e.Graphics.DrawString(BVergiNumarası.Text, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SVergiNoX, SVergiNoY)
         End If
 
         If SBelgeNoY = 0 Then
         Else
-            e.Graphics.DrawString(BBelgeNo.Text, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SBelgeNoX, SBelgeNoY)
+            e.Graphics.DrawString(BBelgeNo.Text, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SBelgeNoX, SBelgeNoY)
         End If
 
-        e.Graphics.DrawString(BGün.Text, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SGünX, SGünY)
-        e.Graphics.DrawString(BAy.Text, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SAyX, SAyY)
+        e.Graphics.DrawString(BGün.Text, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SGünX, SGünY)
+        e.Graphics.DrawString(BAy.Text, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SAyX, SAyY)
 
 
         ' The year comes from Giris.e5, not from a control on this form.
-        e.Graphics.DrawString(Giris.e5.Text, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SYılX, SYılY)
+        e.Graphics.DrawString(Giris.e5.Text, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SYılX, SYılY)
 
         If STarihY = 0 Then
         Else
-            e.Graphics.DrawString("Tarih", New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), STarihX, STarihY)
+            e.Graphics.DrawString("Tarih", New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), STarihX, STarihY)
         End If
 
         If SGün2Y = 0 Then
         Else
-            e.Graphics.DrawString(BGün.Text, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SGün2X, SGün2Y)
+            e.Graphics.DrawString(BGün.Text, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SGün2X, SGün2Y)
         End If
 
         If SAy2Y = 0 Then
         Else
-            e.Graphics.DrawString(BAy.Text, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SAy2X, SAy2Y)
+            e.Graphics.DrawString(BAy.Text, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SAy2X, SAy2Y)
         End If
 
 
         If SYıl2Y = 0 Then
         Else
-            e.Graphics.DrawString(Giris.e5.Text, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SYıl2X, SYıl2Y)
+            e.Graphics.DrawString(Giris.e5.Text, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SYıl2X, SYıl2Y)
         End If
 
         If SSaatY = 0 Then
         Else
-            e.Graphics.DrawString(BSaat.Text, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SSaatX, SSaatY)
+            e.Graphics.DrawString(BSaat.Text, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SSaatX, SSaatY)
         End If
 
 
         If SAçıklama1Y = 0 Then
         Else
-            e.Graphics.DrawString(BAçıklama1.Text, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SAçıklama1X, SAçıklama1Y)
+            e.Graphics.DrawString(BAçıklama1.Text, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SAçıklama1X, SAçıklama1Y)
         End If
 
         If SAçıklama2Y = 0 Then
         Else
-            e.Graphics.DrawString(BAçıklama2.Text, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SAçıklama2X, SAçıklama2Y)
+            e.Graphics.DrawString(BAçıklama2.Text, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SAçıklama2X, SAçıklama2Y)
         End If
 
 
         If SMetin1Y = 0 Then
         Else
-            e.Graphics.DrawString(SMetin1, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SMetin1X, SMetin1Y)
+            e.Graphics.DrawString(SMetin1, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SMetin1X, SMetin1Y)
         End If
 
         If SMetin2Y = 0 Then
         Else
-            e.Graphics.DrawString(SMetin2, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SMetin2X, SMetin2Y)
+            e.Graphics.DrawString(SMetin2, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SMetin2X, SMetin2Y)
         End If
 
         If SMetin3Y = 0 Then
         Else
-            e.Graphics.DrawString(SMetin3, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SMetin3X, SMetin3Y)
+            e.Graphics.DrawString(SMetin3, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SMetin3X, SMetin3Y)
         End If
 
         If SMetin4Y = 0 Then
         Else
-            e.Graphics.DrawString(SMetin4, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SMetin4X, SMetin4Y)
+            e.Graphics.DrawString(SMetin4, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SMetin4X, SMetin4Y)
         End If
 
         If SMetin5Y = 0 Then
         Else
-            e.Graphics.DrawString(SMetin5, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SMetin5X, SMetin5Y)
+            e.Graphics.DrawString(SMetin5, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SMetin5X, SMetin5Y)
         End If
 
         If SMetin6Y = 0 Then
         Else
-            e.Graphics.DrawString(SMetin6, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SMetin6X, SMetin6Y)
+            e.Graphics.DrawString(SMetin6, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SMetin6X, SMetin6Y)
         End If
 
         If SÖdemeY = 0 Then
         Else
-            e.Graphics.DrawString(BÖdeme.Text, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SÖdemeX, SÖdemeY)
+            e.Graphics.DrawString(BÖdeme.Text, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SÖdemeX, SÖdemeY)
         End If
 
         If SÖncekiBakiyeY = 0 Then
@@ -417,49 +417,49 @@ Partial Public Class SFisDegistir
             ' The balance summed from FIS_CARI already includes this document, so subtracting the
             ' document total gives the balance before it. Example: a balance of 1500 and a total
             ' of 300 print 1200.
-            e.Graphics.DrawString("Önceki Bakiye :   " & sonDeger2 - BYekün.Text, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SÖncekiBakiyeX, SÖncekiBakiyeY)
+            e.Graphics.DrawString("Önceki Bakiye :   " & sonDeger2 - BYekün.Text, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SÖncekiBakiyeX, SÖncekiBakiyeY)
         End If
 
         If SFişYekünüY = 0 Then
         Else
-            e.Graphics.DrawString("Fiş Yekünü :   " & BYekün.Text, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SFişYekünüX, SFişYekünüY)
+            e.Graphics.DrawString("Fiş Yekünü :   " & BYekün.Text, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SFişYekünüX, SFişYekünüY)
         End If
 
         If SŞimdikiBakiyeY = 0 Then
         Else
-            e.Graphics.DrawString("Şimdiki Bakiye :   " & sonDeger2, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SŞimdikiBakiyeX, SŞimdikiBakiyeY)
+            e.Graphics.DrawString("Şimdiki Bakiye :   " & sonDeger2, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SŞimdikiBakiyeX, SŞimdikiBakiyeY)
         End If
 
 
         If SMetin7Y = 0 Then
         Else
-            e.Graphics.DrawString(SMetin7, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SMetin7X, SMetin7Y)
+            e.Graphics.DrawString(SMetin7, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SMetin7X, SMetin7Y)
         End If
 
         If SMetin8Y = 0 Then
         Else
-            e.Graphics.DrawString(SMetin8, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SMetin8X, SMetin8Y)
+            e.Graphics.DrawString(SMetin8, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SMetin8X, SMetin8Y)
         End If
 
         If SMetin9Y = 0 Then
         Else
-            e.Graphics.DrawString(SMetin9, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SMetin9X, SMetin9Y)
+            e.Graphics.DrawString(SMetin9, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SMetin9X, SMetin9Y)
         End If
 
         If SMetin10Y = 0 Then
         Else
-            e.Graphics.DrawString(SMetin10, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SMetin10X, SMetin10Y)
+            e.Graphics.DrawString(SMetin10, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SMetin10X, SMetin10Y)
         End If
 
         If SMetin11Y = 0 Then
         Else
-            e.Graphics.DrawString(SMetin11, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SMetin11X, SMetin11Y)
+            e.Graphics.DrawString(SMetin11, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SMetin11X, SMetin11Y)
 
         End If
 
         If SMetin12Y = 0 Then
         Else
-            e.Graphics.DrawString(SMetin12, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SMetin12X, SMetin12Y)
+            e.Graphics.DrawString(SMetin12, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SMetin12X, SMetin12Y)
         End If
 
         ' With Far alignment, DrawString ends the text at the given X, so the layout X values for
@@ -475,14 +475,14 @@ Partial Public Class SFisDegistir
         komut2.Fill(dsHesap)
         conn4.Close()
 
-        Dim sonMiktar As Integer
-        sonMiktar = dsHesap.Rows.Count
+        Dim hareketSayısı As Integer
+        hareketSayısı = dsHesap.Rows.Count
 
         Dim sonDeger7 As String
 
         ' With no movement rows a message is shown and HasMorePages keeps its default False, so
         ' only the frame and the header fields print.
-        If sonMiktar = 0 Or sonMiktar = -1 Then
+        If hareketSayısı = 0 Or hareketSayısı = -1 Then
             MsgBox(BBelgeNo.Text + " Nolu belgenin hareketleri bulunamadı.")
         Else
             ' SatırNo3 is Static, so it keeps its value between PrintPage calls of one job: 1
@@ -500,17 +500,17 @@ Partial Public Class SFisDegistir
             If SatırNo3 = 1 Then
                 printedGeneralTotal3 = 0
 
-                ' The first page holds at most 20 rows, so Pages ends up as the smaller of the row
+                ' The first page holds at most 20 rows, so sonSatır ends up as the smaller of the row
                 ' count and 20.
-                If sonMiktar >= 20 Then
-                    Pages = 20
+                If hareketSayısı >= 20 Then
+                    sonSatır = 20
                 End If
 
-                If sonMiktar < 20 Then
-                    Pages = sonMiktar
+                If hareketSayısı < 20 Then
+                    sonSatır = hareketSayısı
                 End If
 
-                For i As Integer = 1 To Pages
+                For i As Integer = 1 To sonSatır
                     Dim sonaciklama, başaçıklama, birim47, artiurunno, yenifiyat, miktar3, stok As String
                     başaçıklama = dsHesap.Rows(i - 1).ItemArray(1).ToString
                     stok = dsHesap.Rows(i - 1).ItemArray(2).ToString
@@ -534,10 +534,10 @@ Partial Public Class SFisDegistir
 
                     If SSatırAçıklamaY = 0 Then
                     Else
-                        e.Graphics.DrawString(başaçıklama, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SSatırAçıklamaX, SSatırAçıklamaY + yaziyer4)
+                        e.Graphics.DrawString(başaçıklama, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SSatırAçıklamaX, SSatırAçıklamaY + yaziyer4)
                     End If
 
-                    e.Graphics.DrawString(stok, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SStokX, SStokY + yaziyer4)
+                    e.Graphics.DrawString(stok, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SStokX, SStokY + yaziyer4)
 
                     ' This compares against text formatted by the current culture, so it matches
                     ' only where the decimal separator is a comma. Rows whose price formats as
@@ -545,28 +545,28 @@ Partial Public Class SFisDegistir
                     ' page draws those columns for every row.
                     If yenifiyat = "0,00" Then
                     Else
-                        e.Graphics.DrawString(birim47, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SBirimX, SBirimY + yaziyer4, sag)
+                        e.Graphics.DrawString(birim47, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SBirimX, SBirimY + yaziyer4, sag)
                     End If
 
                     If SMiktarY = 0 Or yenifiyat = "0,00" Then
                     Else
-                        e.Graphics.DrawString(miktar3, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SMiktarX, SMiktarY + yaziyer4, sag)
+                        e.Graphics.DrawString(miktar3, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SMiktarX, SMiktarY + yaziyer4, sag)
                     End If
 
                     If SFiyatY = 0 Or yenifiyat = "0,00" Then
                     Else
-                        e.Graphics.DrawString(yenifiyat, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SFiyatX, SFiyatY + yaziyer4, sag)
+                        e.Graphics.DrawString(yenifiyat, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SFiyatX, SFiyatY + yaziyer4, sag)
                     End If
 
 
                     If SÜrünNoY = 0 Then
                     Else
-                        e.Graphics.DrawString(artiurunno, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SÜrünNoX, SÜrünNoY + yaziyer4)
+                        e.Graphics.DrawString(artiurunno, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SÜrünNoX, SÜrünNoY + yaziyer4)
                     End If
 
                     If SSonAçıklamaY = 0 Then
                     Else
-                        e.Graphics.DrawString(sonaciklama, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SSonAçıklamaX, SSonAçıklamaY + yaziyer4)
+                        e.Graphics.DrawString(sonaciklama, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SSonAçıklamaX, SSonAçıklamaY + yaziyer4)
                     End If
 
                     ' The N2 string is converted back to Double, so the carried total adds up
@@ -575,64 +575,64 @@ Partial Public Class SFisDegistir
                     ' First-page rows are 15 units apart, starting at each column's layout Y.
                     ' Second-page rows step by 20 units through SatırNo4.
                     yaziyer4 = yaziyer4 + 15
-                    printedPages3 = printedPages3 + i
+                    sıraToplamı = sıraToplamı + i
                 Next i
 
                 ' The totals block prints on the first page only when all rows fit on it.
-                If sonMiktar < 20 Then
+                If hareketSayısı < 20 Then
 
 
-                    e.Graphics.DrawString(BToplam.Text, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SToplamX, SToplamY, sag)
+                    e.Graphics.DrawString(BToplam.Text, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SToplamX, SToplamY, sag)
 
                     If SİskontoY = 0 Then
                     Else
-                        e.Graphics.DrawString(Bİskonto.Text, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SİskontoX, SİskontoY, sag)
+                        e.Graphics.DrawString(Bİskonto.Text, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SİskontoX, SİskontoY, sag)
                     End If
 
                     If SNetToplamY = 0 Then
                     Else
-                        e.Graphics.DrawString(BNetToplam.Text, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SNetToplamX, SNetToplamY, sag)
+                        e.Graphics.DrawString(BNetToplam.Text, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SNetToplamX, SNetToplamY, sag)
                     End If
 
                     If SKDVY = 0 Then
                     Else
-                        e.Graphics.DrawString(BKDV.Text, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SKDVX, SKDVY, sag)
+                        e.Graphics.DrawString(BKDV.Text, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SKDVX, SKDVY, sag)
                     End If
 
                     If SKdv1Y = 0 Then
                     Else
-                        e.Graphics.DrawString(BKdv1.Text, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SKdv1X, SKdv1Y, sag)
+                        e.Graphics.DrawString(BKdv1.Text, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SKdv1X, SKdv1Y, sag)
                     End If
 
 
                     If SKdv8Y = 0 Then
                     Else
-                        e.Graphics.DrawString(BKdv8.Text, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SKdv8X, SKdv8Y, sag)
+                        e.Graphics.DrawString(BKdv8.Text, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SKdv8X, SKdv8Y, sag)
                     End If
 
                     If SKdv18Y = 0 Then
                     Else
-                        e.Graphics.DrawString(BKdv18.Text, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SKdv18X, SKdv18Y, sag)
+                        e.Graphics.DrawString(BKdv18.Text, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SKdv18X, SKdv18Y, sag)
                     End If
 
                     If STevkifatY = 0 Then
                     Else
-                        e.Graphics.DrawString(BTevkifat.Text, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), STevkifatX, STevkifatY, sag)
+                        e.Graphics.DrawString(BTevkifat.Text, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), STevkifatX, STevkifatY, sag)
                     End If
 
-                    e.Graphics.DrawString(BYekün.Text, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SYekünX, SYekünY, sag)
+                    e.Graphics.DrawString(BYekün.Text, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SYekünX, SYekünY, sag)
 
                     If SYazıYekünY = 0 Then
                     Else
-                        e.Graphics.DrawString(yyekün.Text, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SYazıYekünX, SYazıYekünY)
+                        e.Graphics.DrawString(yyekün.Text, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SYazıYekünX, SYazıYekünY)
                     End If
 
                 Else
-                    e.Graphics.DrawString("Nakli Tutar", New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SStokX, SStokY + yaziyer4)
+                    e.Graphics.DrawString("Nakli Tutar", New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SStokX, SStokY + yaziyer4)
                     ' With 20 or more rows, the first page ends with the carried total under its
                     ' last row instead of the totals block.
                     sonDeger7 = printedGeneralTotal3.ToString("N2")
-                    e.Graphics.DrawString(sonDeger7, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SFiyatX, SFiyatY + yaziyer4, sag)
+                    e.Graphics.DrawString(sonDeger7, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SFiyatX, SFiyatY + yaziyer4, sag)
 
                 End If
 
@@ -644,7 +644,7 @@ Partial Public Class SFisDegistir
                 ' the counter is reset and the job stops. With 20 or more rows a second page is
                 ' requested. With exactly 20 rows, that second page holds no rows, only the
                 ' carried total and the totals block.
-                If SatırNo3 = 2 And sonMiktar < 20 Then
+                If SatırNo3 = 2 And hareketSayısı < 20 Then
                     SatırNo3 = 1
                     e.HasMorePages = False
                 Else
@@ -658,31 +658,31 @@ Partial Public Class SFisDegistir
                 ' Rows are read again on every call, so the count here can differ from the count
                 ' on the first page. If it has dropped under 20, the job ends without drawing more
                 ' rows.
-                If SatırNo3 = 2 And sonMiktar < 20 Then
+                If SatırNo3 = 2 And hareketSayısı < 20 Then
                     SatırNo3 = 1
                     e.HasMorePages = False
                 Else
 
                     If SatırNo3 >= 2 Then
-                        If sonMiktar >= SatırNo3 * 20 Then
-                            Pages = SatırNo3 * 20
+                        If hareketSayısı >= SatırNo3 * 20 Then
+                            sonSatır = SatırNo3 * 20
                         End If
-                        If sonMiktar < SatırNo3 * 20 Then
-                            Pages = sonMiktar
+                        If hareketSayısı < SatırNo3 * 20 Then
+                            sonSatır = hareketSayısı
                         End If
 
 
                         ' On each later page the carried total prints 20 units above the first
                         ' row.
-                        e.Graphics.DrawString("Nakli Tutar", New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SStokX, SStokY - 20)
+                        e.Graphics.DrawString("Nakli Tutar", New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SStokX, SStokY - 20)
                         sonDeger7 = printedGeneralTotal3.ToString("N2")
 
-                        e.Graphics.DrawString(sonDeger7, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SFiyatX, SFiyatY - 20, sag)
+                        e.Graphics.DrawString(sonDeger7, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SFiyatX, SFiyatY - 20, sag)
 
                         ' Each later page shows the next 20 rows, up to the last row. Example: with
                         ' 45 rows, page one shows rows 1 to 20, page two rows 21 to 40 and page
                         ' three rows 41 to 45.
-                        For i As Integer = (SatırNo3 - 1) * 20 + 1 To Pages
+                        For i As Integer = (SatırNo3 - 1) * 20 + 1 To sonSatır
                             Dim sonaciklama, başaçıklama, birim47, artiurunno, yenifiyat, miktar3, stok As String
                             başaçıklama = dsHesap.Rows(i - 1).ItemArray(1).ToString
                             stok = dsHesap.Rows(i - 1).ItemArray(2).ToString
@@ -697,37 +697,37 @@ Partial Public Class SFisDegistir
 
                             If SSatırAçıklamaY = 0 Then
                             Else
-                                e.Graphics.DrawString(başaçıklama, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SSatırAçıklamaX, SSatırAçıklamaY + SatırNo4)
+                                e.Graphics.DrawString(başaçıklama, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SSatırAçıklamaX, SSatırAçıklamaY + SatırNo4)
                             End If
 
-                            e.Graphics.DrawString(stok, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SStokX, SStokY + SatırNo4)
+                            e.Graphics.DrawString(stok, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SStokX, SStokY + SatırNo4)
 
-                            e.Graphics.DrawString(birim47, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SBirimX, SBirimY + SatırNo4, sag)
+                            e.Graphics.DrawString(birim47, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SBirimX, SBirimY + SatırNo4, sag)
 
-                            e.Graphics.DrawString(miktar3, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SMiktarX, SMiktarY + SatırNo4, sag)
+                            e.Graphics.DrawString(miktar3, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SMiktarX, SMiktarY + SatırNo4, sag)
 
-                            e.Graphics.DrawString(yenifiyat, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SFiyatX, SFiyatY + SatırNo4, sag)
+                            e.Graphics.DrawString(yenifiyat, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SFiyatX, SFiyatY + SatırNo4, sag)
 
                             If SÜrünNoY = 0 Then
                             Else
-                                e.Graphics.DrawString(artiurunno, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SÜrünNoX, SÜrünNoY + SatırNo4)
+                                e.Graphics.DrawString(artiurunno, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SÜrünNoX, SÜrünNoY + SatırNo4)
                             End If
 
                             If SSonAçıklamaY = 0 Then
                             Else
-                                e.Graphics.DrawString(sonaciklama, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SSonAçıklamaX, SSonAçıklamaY + SatırNo4)
+                                e.Graphics.DrawString(sonaciklama, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SSonAçıklamaX, SSonAçıklamaY + SatırNo4)
                             End If
 
                             printedGeneralTotal3 = printedGeneralTotal3 + yenifiyat
                             SatırNo4 = SatırNo4 + 20
-                            printedPages4 = printedPages4 + i
+                            sıraToplamı2 = sıraToplamı2 + i
 
                         Next i
 
-                        If sonMiktar > SatırNo3 * 20 Then
-                            e.Graphics.DrawString("Nakli Tutar", New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SStokX, SStokY + SatırNo4)
+                        If hareketSayısı > SatırNo3 * 20 Then
+                            e.Graphics.DrawString("Nakli Tutar", New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SStokX, SStokY + SatırNo4)
                             sonDeger7 = printedGeneralTotal3.ToString("N2")
-                            e.Graphics.DrawString(sonDeger7, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SFiyatX, SFiyatY + SatırNo4, sag)
+                            e.Graphics.DrawString(sonDeger7, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SFiyatX, SFiyatY + SatırNo4, sag)
                             SatırNo3 = SatırNo3 + 1
                             e.HasMorePages = True
                             Exit Sub
@@ -736,35 +736,35 @@ Partial Public Class SFisDegistir
                         ' On the last page the totals stack at fixed 20-unit steps below the
                         ' Toplam position and print without the Y = 0 checks. Their labels sit 200
                         ' units to the left.
-                        e.Graphics.DrawString(BToplam.Text, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SToplamX, SToplamY, sag)
+                        e.Graphics.DrawString(BToplam.Text, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SToplamX, SToplamY, sag)
 
-                        e.Graphics.DrawString(Bİskonto.Text, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SToplamX, SToplamY + 20, sag)
+                        e.Graphics.DrawString(Bİskonto.Text, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SToplamX, SToplamY + 20, sag)
 
-                        e.Graphics.DrawString(BNetToplam.Text, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SToplamX, SToplamY + 40, sag)
+                        e.Graphics.DrawString(BNetToplam.Text, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SToplamX, SToplamY + 40, sag)
 
-                        e.Graphics.DrawString(BKDV.Text, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SKDVX, SToplamY + 60, sag)
+                        e.Graphics.DrawString(BKDV.Text, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SKDVX, SToplamY + 60, sag)
 
-                        e.Graphics.DrawString(BTevkifat.Text, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SKDVX, SToplamY + 80, sag)
+                        e.Graphics.DrawString(BTevkifat.Text, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SKDVX, SToplamY + 80, sag)
 
-                        e.Graphics.DrawString(BYekün.Text, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SYekünX, SToplamY + 100, sag)
+                        e.Graphics.DrawString(BYekün.Text, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SYekünX, SToplamY + 100, sag)
 
-                        e.Graphics.DrawString(yyekün.Text, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SYazıYekünX, SYazıYekünY)
+                        e.Graphics.DrawString(yyekün.Text, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SYazıYekünX, SYazıYekünY)
 
-                        e.Graphics.DrawString("Toplam", New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SToplamX - 200, SToplamY)
-                        e.Graphics.DrawString("İskonto", New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SToplamX - 200, SToplamY + 20)
-                        e.Graphics.DrawString("NetToplam", New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SToplamX - 200, SToplamY + 40)
-                        e.Graphics.DrawString("Kdv % 18", New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SToplamX - 200, SToplamY + 60)
-                        e.Graphics.DrawString("Tevkifat 5/10", New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SToplamX - 200, SToplamY + 80)
-                        e.Graphics.DrawString("Yekün", New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SToplamX - 200, SToplamY + 100)
+                        e.Graphics.DrawString("Toplam", New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SToplamX - 200, SToplamY)
+                        e.Graphics.DrawString("İskonto", New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SToplamX - 200, SToplamY + 20)
+                        e.Graphics.DrawString("NetToplam", New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SToplamX - 200, SToplamY + 40)
+                        e.Graphics.DrawString("Kdv % 18", New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SToplamX - 200, SToplamY + 60)
+                        e.Graphics.DrawString("Tevkifat 5/10", New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SToplamX - 200, SToplamY + 80)
+                        e.Graphics.DrawString("Yekün", New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SToplamX - 200, SToplamY + 100)
 
-                        e.Graphics.DrawString("Parça İskonto", New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SToplamX - 650, SToplamY)
-                        e.Graphics.DrawString("Servis İskonto", New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SToplamX - 650, SToplamY + 20)
+                        e.Graphics.DrawString("Parça İskonto", New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SToplamX - 650, SToplamY)
+                        e.Graphics.DrawString("Servis İskonto", New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SToplamX - 650, SToplamY + 20)
 
-                        e.Graphics.DrawString("% " & P.Text, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SToplamX - 490, SToplamY, sag)
-                        e.Graphics.DrawString("% " & S.Text, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SToplamX - 490, SToplamY + 20, sag)
+                        e.Graphics.DrawString("% " & P.Text, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SToplamX - 490, SToplamY, sag)
+                        e.Graphics.DrawString("% " & S.Text, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SToplamX - 490, SToplamY + 20, sag)
 
-                        e.Graphics.DrawString(PT.Text, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SToplamX - 400, SToplamY, sag)
-                        e.Graphics.DrawString(ST.Text, New Font(Begin7, F7, FontStyle.Regular), New SolidBrush(Color.Black), SToplamX - 400, SToplamY + 20, sag)
+                        e.Graphics.DrawString(PT.Text, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SToplamX - 400, SToplamY, sag)
+                        e.Graphics.DrawString(ST.Text, New Font(yazısekli, boytanım, FontStyle.Regular), New SolidBrush(Color.Black), SToplamX - 400, SToplamY + 20, sag)
 
                         SatırNo3 = 1
                         e.HasMorePages = False
