@@ -376,14 +376,14 @@ Partial Public Class SFisEkle
         End If
 
         ' Static locals keep their values across PrintPage calls and across print jobs.
-        ' satırsayısı must be set back to 1 when a job ends, or the next job starts on the page-2
+        ' sayfa must be set back to 1 when a job ends, or the next job starts on the page-2
         ' branch.
-        Static satırsayısı As Integer = 1
+        Static sayfa As Integer = 1
         Static toplam As Double = 0
 
         Dim nakliTutar As String = ""
         ' Page 1 resets the running total, then prints up to 20 rows.
-        If satırsayısı = 1 Then
+        If sayfa = 1 Then
             toplam = 0
             Dim ra As Integer
             ' ra = min(row count, 20).
@@ -503,11 +503,11 @@ Partial Public Class SFisEkle
                 e.Graphics.DrawString(nakliTutar, New Font(fontt, CType(fonts, Single), FontStyle.Regular), New SolidBrush(Color.Black), brx, bry + satırKayması, sagaYasla)
             End If
 
-            ' satırsayısı becomes 2 after page 1. The check below stops the job when all rows fit
+            ' sayfa becomes 2 after page 1. The check below stops the job when all rows fit
             ' on page 1; otherwise a second page is requested.
-            satırsayısı = satırsayısı + 1
-            If satırsayısı = 2 And RaporSatırSayısı < 20 Then
-                satırsayısı = 1
+            sayfa = sayfa + 1
+            If sayfa = 2 And RaporSatırSayısı < 20 Then
+                sayfa = 1
                 e.HasMorePages = False
             Else
                 e.HasMorePages = True
@@ -515,8 +515,8 @@ Partial Public Class SFisEkle
             Exit Sub
         End If
 
-        If satırsayısı = 2 And RaporSatırSayısı < 20 Then
-            satırsayısı = 1
+        If sayfa = 2 And RaporSatırSayısı < 20 Then
+            sayfa = 1
             e.HasMorePages = False
             Exit Sub
 
@@ -525,13 +525,13 @@ Partial Public Class SFisEkle
 
         ' Each later page prints the next 20 rows (page 2 rows 21 to min(row count, 40), and so
         ' on), starting at the same layout positions as page 1.
-        If satırsayısı >= 2 Then
+        If sayfa >= 2 Then
 
             Dim ra As Integer
-            If RaporSatırSayısı >= satırsayısı * 20 Then
-                ra = satırsayısı * 20
+            If RaporSatırSayısı >= sayfa * 20 Then
+                ra = sayfa * 20
             End If
-            If RaporSatırSayısı < satırsayısı * 20 Then
+            If RaporSatırSayısı < sayfa * 20 Then
                 ra = RaporSatırSayısı
             End If
 
@@ -542,7 +542,7 @@ Partial Public Class SFisEkle
 
             Dim satırKayması2 As Integer
             Dim sıraToplamı2 As Integer
-            For i As Integer = (satırsayısı - 1) * 20 + 1 To ra
+            For i As Integer = (sayfa - 1) * 20 + 1 To ra
 
                 Dim stokKodu As String = DT3.Rows(i - 1).ItemArray(1).ToString
                 Dim stokAdı As String = DT3.Rows(i - 1).ItemArray(2).ToString
@@ -577,11 +577,11 @@ Partial Public Class SFisEkle
                 satırKayması2 = satırKayması2 + 20
                 sıraToplamı2 = sıraToplamı2 + i
             Next
-            If RaporSatırSayısı > satırsayısı * 20 Then
+            If RaporSatırSayısı > sayfa * 20 Then
                 e.Graphics.DrawString("Nakli Tutar", New Font(fontt, CType(fonts, Single), FontStyle.Regular), New SolidBrush(Color.Black), c2x, c2y + satırKayması2)
                 nakliTutar = toplam.ToString("N2")
                 e.Graphics.DrawString(nakliTutar, New Font(fontt, CType(fonts, Single), FontStyle.Regular), New SolidBrush(Color.Black), brx, bry + satırKayması2, sagaYasla)
-                satırsayısı = satırsayısı + 1
+                sayfa = sayfa + 1
                 e.HasMorePages = True
                 Exit Sub
             End If
@@ -610,7 +610,7 @@ Partial Public Class SFisEkle
 
 
             ' Resets the counter so the next print job starts on page 1.
-            satırsayısı = 1
+            sayfa = 1
             e.HasMorePages = False
             Exit Sub
 
