@@ -39,7 +39,7 @@ Partial Public Class AFisEkle
     ''' Enter refuses an empty number and one that AFISB already holds (the number becomes "0").
     ''' </summary>
     Private Sub BBelgeNo_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BBelgeNo.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             If Trim(BBelgeNo.Text) = "" Then
                 MsgBox("Belge numarası boş olamaz.")
                 BBelgeNo.Select()
@@ -115,7 +115,7 @@ Partial Public Class AFisEkle
     End Sub
 
     Private Sub BAçıklama1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BAçıklama1.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             BAçıklama2.Select()
         End If
     End Sub
@@ -286,7 +286,7 @@ Partial Public Class AFisEkle
     End Sub
 
     Private Sub HMiktar_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles HMiktar.KeyDown
-        If e.KeyValue = 13 Then HFiyat.Select()
+        If e.KeyValue = Keys.Enter Then HFiyat.Select()
     End Sub
 
     ''' <summary>
@@ -324,8 +324,8 @@ Partial Public Class AFisEkle
     ''' Enter moves on; D takes the VAT out of the price at the line's rate, e.g. 118 at 18 gives 100.
     ''' </summary>
     Private Sub HFiyat_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles HFiyat.KeyDown
-        If e.KeyValue = 13 Then HTutar.Select()
-        If e.KeyValue = 68 Then
+        If e.KeyValue = Keys.Enter Then HTutar.Select()
+        If e.KeyValue = Keys.D Then
             Dim a As Double = HFiyat.Text
             Dim b As Double = HKdvOranı.Text
             HFiyat.Text = a / ((b / 100) + 1)
@@ -346,8 +346,8 @@ Partial Public Class AFisEkle
     End Sub
 
     Private Sub HTutar_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles HTutar.KeyDown
-        If e.KeyValue = 13 Then EKLE.Select()
-        If e.KeyValue = 68 Then
+        If e.KeyValue = Keys.Enter Then EKLE.Select()
+        If e.KeyValue = Keys.D Then
             Dim a As Double = HTutar.Text
             Dim b As Double = HKdvOranı.Text
             HTutar.Text = a / ((b / 100) + 1)

@@ -45,11 +45,11 @@ Public Class FStokFisWin
     End Sub
 
     Private Sub dgStokfis_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dgstokfis.KeyDown
-        ' Key code 27 is Escape and 75 is K; either one closes the form.
-        If e.KeyValue = 27 Then
+        ' Escape or K closes the form.
+        If e.KeyValue = Keys.Escape Then
             Me.Close()
         End If
-        If e.KeyValue = 75 Then
+        If e.KeyValue = Keys.K Then
             Me.Close()
         End If
     End Sub

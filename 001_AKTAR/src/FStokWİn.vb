@@ -234,7 +234,7 @@ Public Class FStokWİn
         Dim yeniFiyat As Double
 
 
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
 
             ' Enter uses the code that RowEnter last stored, not the current cell, so it needs a
             ' row to have been entered. Only SFATURA is served from the keyboard.
@@ -274,9 +274,8 @@ Public Class FStokWİn
                 SfaturaEkle.HMiktar.Select()
             End If
         End If
-        If e.KeyValue = 27 Then Me.Close()
-        ' KeyValue 66 is the B key.
-        If e.KeyValue = 66 Then BulText.Select()
+        If e.KeyValue = Keys.Escape Then Me.Close()
+        If e.KeyValue = Keys.B Then BulText.Select()
     End Sub
 
     Private Sub KAPAT_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KAPAT.Click
@@ -292,7 +291,7 @@ Public Class FStokWİn
         Dim dt As DataTable
         Dim StokKodu As String
         Dim yeniFiyat As Double
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             If dgstok.CurrentRow Is Nothing Then Exit Sub
             StokKodu = SeçilenEnter.Text
 

@@ -122,10 +122,10 @@ Public Class Login
     End Sub
 
     Private Sub Login_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
-        If e.KeyValue = 112 Then
+        If e.KeyValue = Keys.F1 Then
             Lisans.Show()
         End If
-        If e.KeyValue = 115 Then
+        If e.KeyValue = Keys.F4 Then
             Giris.Close()
         End If
 
@@ -156,10 +156,10 @@ Public Class Login
     End Sub
 
     Private Sub KullanıcıAdı_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles KullanıcıAdı.KeyDown
-        If e.KeyValue = 112 Then
+        If e.KeyValue = Keys.F1 Then
             Lisans.ShowDialog()
         End If
-        If e.KeyValue = 115 Then
+        If e.KeyValue = Keys.F4 Then
             Giris.Close()
         End If
 
@@ -170,7 +170,7 @@ Public Class Login
     End Sub
 
     Private Sub Şifre_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Şifre.KeyDown
-        If e.KeyValue = 115 Then
+        If e.KeyValue = Keys.F4 Then
             Giris.Close()
         End If
 

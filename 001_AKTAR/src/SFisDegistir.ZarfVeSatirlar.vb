@@ -175,7 +175,7 @@ Partial Public Class SFisDegistir
 
     Private Sub HMiktar_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles HMiktar.KeyDown
         ' Enter moves from quantity to price, then to amount, then to the add button.
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             HFiyat.Select()
         End If
     End Sub
@@ -216,11 +216,11 @@ Partial Public Class SFisDegistir
         End If
     End Sub
     Private Sub HFiyat_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles HFiyat.KeyDown
-        If e.KeyValue = 13 Then HTutar.Select()
-        ' Key 68 is the D key. It divides the price by 1 + VAT rate, so a price of 118 at rate 18
+        If e.KeyValue = Keys.Enter Then HTutar.Select()
+        ' The D key divides the price by 1 + VAT rate, so a price of 118 at rate 18
         ' becomes 118 / 1,18 = 100,00. The letter never reaches the box because KeyPress rejects
         ' it. The result is rounded to two places, although the other handlers keep four.
-        If e.KeyValue = 68 Then
+        If e.KeyValue = Keys.D Then
             Dim fiyat As Double = HFiyat.Text
             Dim kdv As Double = HKdvOranı.Text
             kdv = kdv / 100 + 1
@@ -264,10 +264,10 @@ Partial Public Class SFisDegistir
     End Sub
 
     Private Sub HTutar_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles HTutar.KeyDown
-        If e.KeyValue = 13 Then EKLE.Select()
+        If e.KeyValue = Keys.Enter Then EKLE.Select()
         ' This removes VAT from the amount in the same way as from the price. The price is not
         ' recalculated here.
-        If e.KeyValue = 68 Then
+        If e.KeyValue = Keys.D Then
             Dim fiyat As Double = HTutar.Text
             Dim kdv As Double = HKdvOranı.Text
             kdv = kdv / 100 + 1

@@ -155,7 +155,7 @@ Partial Public Class SFisDegistir
     ''' Enter moves focus to the customer code box.
     ''' </summary>
     Private Sub BAy_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             BCariKodu.Select()
         End If
     End Sub
@@ -165,14 +165,14 @@ Partial Public Class SFisDegistir
     End Sub
 
     ''' <summary>
-    ''' F1 (112) opens the customer window. Enter (13) looks up the typed code in CARI.
+    ''' F1 opens the customer window. Enter looks up the typed code in CARI.
     ''' </summary>
     Private Sub BCariKodu_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
 
-        If e.KeyValue = 112 Then
+        If e.KeyValue = Keys.F1 Then
             FCariWin.Show()
         End If
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             Dim bgnect As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
             Dim bgndat As OleDbDataAdapter
             Dim bgndtb As DataTable

@@ -4,8 +4,8 @@ Partial Public Class SFisEkle
     Inherits System.Windows.Forms.Form
 
     Private Sub BTipi_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
-        ' Key value 13 is Enter, which moves focus to the next field.
-        If e.KeyValue = 13 Then
+        ' Enter moves focus to the next field.
+        If e.KeyValue = Keys.Enter Then
             BBelgeNo.Select()
 
         End If
@@ -141,8 +141,8 @@ Partial Public Class SFisEkle
 
 
     Private Sub BCariKodu_Bul_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BCariKodu_Bul.KeyDown
-        ' Key value 114 is F3, which opens the picker form.
-        If e.KeyValue = 114 Then
+        ' F3 opens the picker form.
+        If e.KeyValue = Keys.F3 Then
             FStokFisWin.Show()
         End If
 
@@ -272,7 +272,7 @@ Partial Public Class SFisEkle
 
 
     Private Sub IT_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles IT.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             BAçıklama1.Select()
         End If
 
@@ -422,7 +422,7 @@ Partial Public Class SFisEkle
     End Sub
 
     Private Sub I_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles I.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             IT.Select()
         End If
 
@@ -442,7 +442,7 @@ Partial Public Class SFisEkle
     End Sub
 
     Private Sub BAçıklama1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BAçıklama1.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             BAçıklama2.Select()
         End If
     End Sub
@@ -485,7 +485,7 @@ Partial Public Class SFisEkle
     End Sub
 
     Private Sub BBelgeNo_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BBelgeNo.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             If BBelgeNo.Text = "" Or BBelgeNo.Text = " " Or BBelgeNo.Text = "  " Or BBelgeNo.Text = "   " Then
                 MsgBox("Belge numarası boş olamaz.")
                 BBelgeNo.Select()
@@ -523,7 +523,7 @@ Partial Public Class SFisEkle
     End Sub
 
     Private Sub BGün_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BGün.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             If BGün.Text = "" Then BGün.Text = "0"
             If BGün.Text >= 32 Or BGün.Text <= 0 Then
                 MsgBox("Gün en fazla 31 olabilir")
@@ -551,7 +551,7 @@ Partial Public Class SFisEkle
     End Sub
 
     Private Sub BAy_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BAy.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             If BAy.Text = "" Then BAy.Text = "0"
             If BAy.Text >= 13 Or BAy.Text <= 0 Then
                 MsgBox("Ay en fazla 12 olabilir")
@@ -582,11 +582,11 @@ Partial Public Class SFisEkle
     ''' F1 opens the account picker, Enter looks the typed code up in CARI.
     ''' </summary>
     Private Sub BCariKodu_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BCariKodu.KeyDown
-        If e.KeyValue = 112 Then
+        If e.KeyValue = Keys.F1 Then
             FCariWin.İşlem.Text = "SFIS"
             FCariWin.ShowDialog()
         End If
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             Dim bgnect As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
             Dim bgndat As New OleDbDataAdapter("select * from CARI where CariKOdu=? ", bgnect)
             bgndat.SelectCommand.Parameters.AddWithValue("?", BCariKodu.Text)
@@ -701,7 +701,7 @@ Partial Public Class SFisEkle
     End Sub
 
     Private Sub HMiktar_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles HMiktar.KeyDown
-        If e.KeyValue = 13 Then HFiyat.Select()
+        If e.KeyValue = Keys.Enter Then HFiyat.Select()
     End Sub
 
     Private Sub HMiktar_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles HMiktar.KeyPress
@@ -733,9 +733,9 @@ Partial Public Class SFisEkle
     End Sub
 
     Private Sub HFiyat_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles HFiyat.KeyDown
-        If e.KeyValue = 13 Then HTutar.Select()
+        If e.KeyValue = Keys.Enter Then HTutar.Select()
         ' D takes the VAT out of the price: 118 at rate 18 gives 100,0000.
-        If e.KeyValue = 68 Then
+        If e.KeyValue = Keys.D Then
             Dim fiyat As Double = HFiyat.Text
             Dim kdv As Double = HKdvOranı.Text
             kdv = kdv / 100 + 1
@@ -771,8 +771,8 @@ Partial Public Class SFisEkle
     End Sub
 
     Private Sub HTutar_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles HTutar.KeyDown
-        If e.KeyValue = 13 Then EKLE.Select()
-        If e.KeyValue = 68 Then
+        If e.KeyValue = Keys.Enter Then EKLE.Select()
+        If e.KeyValue = Keys.D Then
             Dim tutar As Double = HTutar.Text
             Dim kdv As Double = HKdvOranı.Text
             kdv = kdv / 100 + 1

@@ -146,9 +146,9 @@ Partial Public Class SMakbuzEkle
     End Sub
 
     Private Sub BBelgeNo_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BBelgeNo.KeyDown
-        ' Key value 13 is Enter. The receipt number is checked for blanks and for an existing
+        ' On Enter the receipt number is checked for blanks and for an existing
         ' header before focus moves to the day field.
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
 
             ' This catches only empty text or one to three spaces.
             If BBelgeNo.Text = "" Or BBelgeNo.Text = " " Or BBelgeNo.Text = "  " Or BBelgeNo.Text = "   " Then
@@ -259,7 +259,7 @@ Partial Public Class SMakbuzEkle
     End Sub
 
     Private Sub HFiyat_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             HTutar.Select()
         End If
     End Sub
@@ -308,15 +308,15 @@ Partial Public Class SMakbuzEkle
     End Sub
 
     Private Sub Button1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Button1.KeyDown
-        ' F3 (114) opens the earlier-sales window.
-        If e.KeyValue = 114 Then
+        ' F3 opens the earlier-sales window.
+        If e.KeyValue = Keys.F3 Then
             FStokFisWin.Show()
         End If
     End Sub
 
     Private Sub HStokAdı_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles HStokAdı.KeyDown
         ' Enter moves on to the VAT rate.
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             HKdvOranı.Select()
         End If
     End Sub

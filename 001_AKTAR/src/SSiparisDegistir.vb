@@ -116,7 +116,7 @@ Public Class SSiparisDegistir
         HStokKodu.Select()
     End Sub
     Private Sub BBelgeNo_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BBelgeNo.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             Dim baglanti As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
             Dim k As New OleDb.OleDbDataAdapter("select * from SSIPARISB where bbelgeno=?", baglanti)
             k.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
@@ -189,7 +189,7 @@ Public Class SSiparisDegistir
         BAçıklama.Text = "S.Sip. " + BBelgeNo.Text + " - " + BÜnvan1.Text + " / " + BTarih.Text
     End Sub
     Private Sub HFiyat_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles HFiyat.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             HTutar.Select()
         End If
     End Sub
@@ -221,7 +221,7 @@ Public Class SSiparisDegistir
         End If
     End Sub
     Private Sub HMiktar_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles HMiktar.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             HFiyat.Select()
         End If
     End Sub
@@ -252,7 +252,7 @@ Public Class SSiparisDegistir
         End If
     End Sub
     Private Sub HTutar_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles HTutar.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             EKLE.Select()
 
         End If
@@ -282,7 +282,7 @@ Public Class SSiparisDegistir
         End If
     End Sub
     Private Sub BTarih_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             BCariKodu.Select()
             Exit Sub
         End If
@@ -291,13 +291,13 @@ Public Class SSiparisDegistir
         BAçıklama.Text = "S.Sip. " + BBelgeNo.Text + " - " + BÜnvan1.Text + " / " + BTarih.Text
     End Sub
     Private Sub HStokKodu_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles HStokKodu.KeyDown
-        ' Key 112 is F1 and shows FStokWİn. Key 113 is F2 and jumps to KAYDET.
-        If e.KeyValue = 112 Then
+        ' F1 shows FStokWİn. F2 jumps to KAYDET.
+        If e.KeyValue = Keys.F1 Then
             FStokWİn.Show()
         End If
         ' Enter looks up the stock code. On a match, the code, name, VAT rate, unit and price are
         ' filled from STOK by column position.
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             Dim baglanti As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
             Dim k As New OleDb.OleDbDataAdapter("select * from STOK where StokKodu=? ", baglanti)
             k.SelectCommand.Parameters.AddWithValue("?", HStokKodu.Text)
@@ -332,10 +332,10 @@ Public Class SSiparisDegistir
                 HMiktar.Select()
             End If
         End If
-        If e.KeyValue = 9 Then
+        If e.KeyValue = Keys.Tab Then
             HStokAdı.Select()
         End If
-        If e.KeyValue = 113 Then
+        If e.KeyValue = Keys.F2 Then
             KAYDET.Select()
         End If
     End Sub
@@ -432,10 +432,10 @@ Public Class SSiparisDegistir
     Private Sub BCariKodu_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BCariKodu.KeyDown
         ' F1 shows FCariWin. Enter looks the customer up in CARI and fills the read-only customer
         ' fields by column position.
-        If e.KeyValue = 112 Then
+        If e.KeyValue = Keys.F1 Then
             FCariWin.Show()
         End If
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             Dim baglanti As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
             Dim k As New OleDb.OleDbDataAdapter("select * from CARI where CariKOdu=? ", baglanti)
             k.SelectCommand.Parameters.AddWithValue("?", BCariKodu.Text)
@@ -547,7 +547,7 @@ Public Class SSiparisDegistir
         e.Graphics.DrawString(BYekün.Text, New Font("Tahoma", 10, FontStyle.Regular), New SolidBrush(Color.Black), 550, 960)
     End Sub
     Private Sub BTipi_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BTipi.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             BBelgeNo.Select()
         End If
     End Sub

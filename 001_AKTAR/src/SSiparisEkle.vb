@@ -98,7 +98,7 @@ Public Class SSiparisEkle
         HStokKodu.Select()
     End Sub
     Private Sub BBelgeNo_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BBelgeNo.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             Dim baglanti As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
             Dim k As New OleDb.OleDbDataAdapter("select * from SSIPARISB where bbelgeno=?", baglanti)
             k.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
@@ -118,12 +118,12 @@ Public Class SSiparisEkle
         BAçıklama.Text = "S.Sip. " + BBelgeNo.Text + " - " + BÜnvan1.Text + " / " + BTarih.Text
     End Sub
     Private Sub BTarih_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BTarih.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             BCariKodu.Select()
         End If
     End Sub
     Private Sub BTipi_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BTipi.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             BBelgeNo.Select()
         End If
     End Sub
@@ -139,10 +139,10 @@ Public Class SSiparisEkle
     Private Sub BCariKodu_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BCariKodu.KeyDown
         ' F1 opens the account picker. Enter looks the customer up in CARI and fills the read-only
         ' customer fields by column position.
-        If e.KeyValue = 112 Then
+        If e.KeyValue = Keys.F1 Then
             BCariKodu_Bul_Click(BCariKodu_Bul, EventArgs.Empty)
         End If
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             Dim baglanti As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
             Dim k As New OleDb.OleDbDataAdapter("select * from CARI where CariKOdu=? ", baglanti)
             k.SelectCommand.Parameters.AddWithValue("?", BCariKodu.Text)
@@ -196,11 +196,11 @@ Public Class SSiparisEkle
         End If
     End Sub
     Private Sub HStokKodu_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles HStokKodu.KeyDown
-        ' Key 112 is F1 and opens the stock picker. Key 113 is F2 and jumps to KAYDET.
-        If e.KeyValue = 112 Then
+        ' F1 opens the stock picker. F2 jumps to KAYDET.
+        If e.KeyValue = Keys.F1 Then
             HStokKodu_Bul_Click(HStokKodu_Bul, EventArgs.Empty)
         End If
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             Dim baglanti As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
             Dim k As New OleDb.OleDbDataAdapter("select * from STOK where StokKodu=? ", baglanti)
             k.SelectCommand.Parameters.AddWithValue("?", HStokKodu.Text)
@@ -231,15 +231,15 @@ Public Class SSiparisEkle
                 HMiktar.Select()
             End If
         End If
-        If e.KeyValue = 9 Then
+        If e.KeyValue = Keys.Tab Then
             HStokAdı.Select()
         End If
-        If e.KeyValue = 113 Then
+        If e.KeyValue = Keys.F2 Then
             KAYDET.Select()
         End If
     End Sub
     Private Sub HFiyat_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles HFiyat.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             HTutar.Select()
         End If
     End Sub
@@ -265,7 +265,7 @@ Public Class SSiparisEkle
         End If
     End Sub
     Private Sub HMiktar_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles HMiktar.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             HFiyat.Select()
         End If
     End Sub
@@ -290,7 +290,7 @@ Public Class SSiparisEkle
         End If
     End Sub
     Private Sub HTutar_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles HTutar.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             EKLE.Select()
         End If
     End Sub

@@ -62,8 +62,7 @@ Public Class SSiparisTeslim
     ''' the date.
     ''' </summary>
     Private Sub BBelgeNo_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BBelgeNo.KeyDown
-        ' KeyValue 13 is Enter.
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             Dim baglanti As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
             Dim komutbilgi As New OleDb.OleDbDataAdapter("select * from SSIPARISB where bbelgeno=?", baglanti)
             komutbilgi.SelectCommand.Parameters.AddWithValue("bbelgeno", BBelgeNo.Text)
@@ -153,7 +152,7 @@ Public Class SSiparisTeslim
 
     End Sub
     Private Sub HTutar_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             EKLE.Select()
         End If
     End Sub
@@ -165,7 +164,7 @@ Public Class SSiparisTeslim
         BAçıklama.Text = "S.Sip. " & BBelgeNo.Text & " - " & BÜnvan1.Text & " / " & BTarih.Text
     End Sub
     Private Sub BAy_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             BCariKodu.Select()
         End If
     End Sub
@@ -307,13 +306,13 @@ Public Class SSiparisTeslim
     End Sub
    
     Private Sub BCariKodu_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BCariKodu.KeyDown
-        ' KeyValue 112 is F1, which opens the customer search window like the "..." button. Enter
+        ' F1 opens the customer search window like the "..." button. Enter
         ' then loads the customer by code.
-        If e.KeyValue = 112 Then
+        If e.KeyValue = Keys.F1 Then
             FCariWin.Show()
         End If
 
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             Dim baglanti As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
             Dim komutbilgi As New OleDb.OleDbDataAdapter("select * from CARI where CariKOdu=? ", baglanti)
             komutbilgi.SelectCommand.Parameters.AddWithValue("CariKOdu", BCariKodu.Text)
@@ -436,7 +435,7 @@ Public Class SSiparisTeslim
         End Using
     End Sub
     Private Sub BTipi_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BTipi.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             BBelgeNo.Select()
         End If
     End Sub

@@ -196,9 +196,9 @@ Partial Public Class Sayım
     End Sub
 
     Private Sub BBelgeNo_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BBelgeNo.KeyDown
-        ' Key value 13 is Enter. The document number is checked against the header table only
+        ' On Enter the document number is checked against the header table only
         ' when Enter is pressed.
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             ' Blank values of up to three spaces are rejected here.
             If BBelgeNo.Text = "" Or BBelgeNo.Text = " " Or BBelgeNo.Text = "  " Or BBelgeNo.Text = "   " Then MsgBox("Belge numarası boş olamaz.") : BBelgeNo.Select() : Exit Sub
 
@@ -312,11 +312,11 @@ Partial Public Class Sayım
     End Sub
 
     Private Sub HFiyat_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles HFiyat.KeyDown
-        If e.KeyValue = 13 Then HTutar.Select()
-        ' Key value 68 is the D key. It converts a VAT-inclusive price to net, for example 118
+        If e.KeyValue = Keys.Enter Then HTutar.Select()
+        ' The D key converts a VAT-inclusive price to net, for example 118
         ' at rate 18 gives 118 / 1.18 = 100. KeyPress discards the letter itself, so only the
         ' conversion happens.
-        If e.KeyValue = 68 Then
+        If e.KeyValue = Keys.D Then
             Dim KDVSİZ As Double
             Dim KDVİLE As Double
             Dim KDVORAN As Double
@@ -363,7 +363,7 @@ Partial Public Class Sayım
     End Sub
 
     Private Sub HMiktar_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles HMiktar.KeyDown
-        If e.KeyValue = 13 Then HFiyat.Select()
+        If e.KeyValue = Keys.Enter Then HFiyat.Select()
     End Sub
 
     Private Sub HMiktar_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles HMiktar.KeyPress
@@ -397,8 +397,8 @@ Partial Public Class Sayım
     ''' Same D-key conversion as the price field, applied to the line amount.
     ''' </summary>
     Private Sub HTutar_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles HTutar.KeyDown
-        If e.KeyValue = 13 Then EKLE.Select()
-        If e.KeyValue = 68 Then
+        If e.KeyValue = Keys.Enter Then EKLE.Select()
+        If e.KeyValue = Keys.D Then
             Dim sdk As Double
             Dim sds As Double
             Dim sdo As Double
@@ -450,7 +450,7 @@ Partial Public Class Sayım
     End Sub
 
     Private Sub BGün_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BGün.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             ' The day is checked only against 1–31, and only when Enter is pressed.
             If BGün.Text >= 32 Or BGün.Text <= 0 Then
                 MsgBox("Gün en fazla 31 olabilir")
@@ -476,7 +476,7 @@ Partial Public Class Sayım
     End Sub
 
     Private Sub BAy_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BAy.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             ' The month must be 1–12, checked only when Enter is pressed.
             If BAy.Text >= 13 Or BAy.Text <= 0 Then
                 MsgBox("Ay en fazla 12 olabilir")

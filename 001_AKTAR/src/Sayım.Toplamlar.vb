@@ -17,8 +17,8 @@ Partial Public Class Sayım
 
     Private Sub BTipi_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
 
-        ' KeyValue 13 is Enter, which moves the focus to the next entry field.
-        If e.KeyValue = 13 Then BBelgeNo.Select()
+        ' Enter moves the focus to the next entry field.
+        If e.KeyValue = Keys.Enter Then BBelgeNo.Select()
     End Sub
     Private Sub BToplam_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BToplam.TextChanged
         BToplam.Text = CDbl(BToplam.Text).ToString("N2")
@@ -106,8 +106,7 @@ Partial Public Class Sayım
     End Sub
 
     Private Sub BCariKodu_Bul_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
-        ' KeyValue 114 is F3.
-        If e.KeyValue = 114 Then FStokFisWin.Show()
+        If e.KeyValue = Keys.F3 Then FStokFisWin.Show()
     End Sub
 
     Private Sub dg1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dg1.CellContentClick
@@ -195,7 +194,7 @@ Partial Public Class Sayım
 
     Private Sub P_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles P.KeyDown
 
-        If e.KeyValue = 13 Then S.Select()
+        If e.KeyValue = Keys.Enter Then S.Select()
     End Sub
 
     Private Sub P_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles P.KeyPress
@@ -211,7 +210,7 @@ Partial Public Class Sayım
 
     Private Sub S_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles S.KeyDown
 
-        If e.KeyValue = 13 Then BAçıklama1.Select()
+        If e.KeyValue = Keys.Enter Then BAçıklama1.Select()
     End Sub
 
     Private Sub S_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles S.KeyPress
@@ -361,7 +360,7 @@ Partial Public Class Sayım
 
     Private Sub IT_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles IT.KeyDown
 
-        If e.KeyValue = 13 Then BAçıklama1.Select()
+        If e.KeyValue = Keys.Enter Then BAçıklama1.Select()
     End Sub
 
     Private Sub IT_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles IT.KeyPress
@@ -390,7 +389,7 @@ Partial Public Class Sayım
     End Sub
 
     Private Sub I_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles I.KeyDown
-        If e.KeyValue = 13 Then IT.Select()
+        If e.KeyValue = Keys.Enter Then IT.Select()
     End Sub
 
     Private Sub I_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles I.Leave
@@ -402,7 +401,7 @@ Partial Public Class Sayım
 
 
     Private Sub BAçıklama1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BAçıklama1.KeyDown
-        If e.KeyValue = 13 Then BAçıklama2.Select()
+        If e.KeyValue = Keys.Enter Then BAçıklama2.Select()
     End Sub
 
 

@@ -199,9 +199,9 @@ Public Class StokEkle
     End Sub
     Private Sub StokKodu_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles StokKodu.KeyDown
 
-        ' KeyValue 13 is Enter. It checks the typed code against STOK, and a red background means
+        ' Enter checks the typed code against STOK, and a red background means
         ' the code is already used. Focus moves to Stokİsmi either way.
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
 
 
             Dim vbConnection1 As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
@@ -234,7 +234,7 @@ Public Class StokEkle
     ''' Fiyat4, then Barkodu.
     ''' </summary>
     Private Sub Stokismi_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Stokİsmi.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             GrupKodu.Select()
 
         End If
@@ -242,52 +242,52 @@ Public Class StokEkle
 
 
     Private Sub grupkodu_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             GrupAdı.Select()
 
         End If
     End Sub
 
     Private Sub grupadi_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             Birim.Select()
         End If
     End Sub
 
     Private Sub Birim_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Birim.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             KDVOranı.Select()
         End If
     End Sub
 
     Private Sub kdvoranı_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles KDVOranı.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             KDVTipi.Select()
         End If
     End Sub
 
     Private Sub kdvtipi_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles KDVTipi.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             Fiyat1.Select()
         End If
     End Sub
     Private Sub fiyat1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Fiyat1.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             Fiyat2.Select()
         End If
     End Sub
     Private Sub fiyat2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Fiyat2.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             Fiyat3.Select()
         End If
     End Sub
     Private Sub fiyat3_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Fiyat3.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             Fiyat4.Select()
         End If
     End Sub
     Private Sub fiyat4_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Fiyat4.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             Barkodu.Select()
         End If
     End Sub
@@ -582,7 +582,7 @@ Public Class StokEkle
     ''' From GrupKodu, Enter skips GrupAdı and goes straight to Birim.
     ''' </summary>
     Private Sub GrupKodu_KeyDown1(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles GrupKodu.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             Birim.Select()
         End If
     End Sub
@@ -702,7 +702,7 @@ Public Class StokEkle
 
     Private Sub MiktarEkle_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MiktarEkle.KeyDown
         ' Enter only moves focus to the button; it does not record the quantity.
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
 
             KolayMiktarEkle.Select()
         End If

@@ -235,8 +235,8 @@ Biten:
     End Sub
 
     Private Sub BBelgeNo_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BBelgeNo.KeyDown
-        ' 13 is the Enter key. Enter moves focus on only after the number passes both checks.
-        If e.KeyValue = 13 Then
+        ' Enter moves focus on only after the number passes both checks.
+        If e.KeyValue = Keys.Enter Then
             ' KeyPress lets only digits and backspace through, so typed spaces never reach this
             ' field.
             If BBelgeNo.Text = "" Or BBelgeNo.Text = " " Or BBelgeNo.Text = "  " Or BBelgeNo.Text = "   " Then
@@ -365,13 +365,13 @@ say1:
     Private Sub HFiyat_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles HFiyat.KeyDown
         Dim ksct As Double
         Dim kdvornfyt As Double
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             HTutar.Select()
         End If
-        ' 68 is the D key. It turns a VAT-inclusive price into a net price: price / (1 +
+        ' The D key turns a VAT-inclusive price into a net price: price / (1 +
         ' rate/100). For example, 118 at rate 18 gives 100,00. KeyPress then keeps the letter out
         ' of the box.
-        If e.KeyValue = 68 Then
+        If e.KeyValue = Keys.D Then
             kdvornfyt = CDbl(HFiyat.Text)
             ksct = CDbl(HKdvOranı.Text)
             ksct = (ksct / 100) + 1
@@ -418,7 +418,7 @@ Biten:
     End Sub
 
     Private Sub HMiktar_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles HMiktar.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             HFiyat.Select()
         End If
     End Sub
@@ -455,10 +455,10 @@ Biten:
     Private Sub HTutar_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles HTutar.KeyDown
         Dim ksct As Double
         Dim kdvornfyt As Double
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             EKLE.Select()
         End If
-        If e.KeyValue = 68 Then
+        If e.KeyValue = Keys.D Then
             kdvornfyt = CDbl(HTutar.Text)
             ksct = CDbl(HKdvOranı.Text)
             ksct = (ksct / 100) + 1
@@ -509,7 +509,7 @@ Biten:
     End Sub
 
     Private Sub BGün_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BGün.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             ' The day is only checked to lie within 1–31, not against the chosen month.
             If CDbl(BGün.Text) >= 32 Or CDbl(BGün.Text) <= 0 Then
                 MsgBox("Gün en fazla 31 olabilir")
@@ -540,7 +540,7 @@ Biten:
     End Sub
 
     Private Sub BAy_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BAy.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             If CDbl(BAy.Text) >= 13 Or CDbl(BAy.Text) <= 0 Then
                 MsgBox("Ay en fazla 12 olabilir")
                 BAy.Select()

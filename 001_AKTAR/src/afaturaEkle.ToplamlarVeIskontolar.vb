@@ -560,7 +560,7 @@ Partial Public Class afaturaEkle
     End Sub
 
     Private Sub BAçıklama1_KeyDown(sender As Object, e As KeyEventArgs) Handles BAçıklama1.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             BAçıklama2.Select()
         End If
     End Sub
@@ -584,7 +584,7 @@ Partial Public Class afaturaEkle
     End Sub
 
     Private Sub I_KeyDown(sender As Object, e As KeyEventArgs) Handles I.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             IT.Select()
         End If
     End Sub
@@ -635,7 +635,7 @@ Partial Public Class afaturaEkle
     End Sub
 
     Private Sub BStopaj_KeyDown(sender As Object, e As KeyEventArgs) Handles BStopaj.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             BYekün.Select()
         End If
     End Sub

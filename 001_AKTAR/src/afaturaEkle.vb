@@ -260,8 +260,7 @@ Partial Public Class afaturaEkle
     Private Sub BBelgeNo_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles BBelgeNo.Enter
     End Sub
     Private Sub BBelgeNo_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BBelgeNo.KeyDown
-        ' Key code 13 is Enter.
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             ' Only empty text or up to three spaces counts as blank.
             If BBelgeNo.Text = "" Or BBelgeNo.Text = " " Or BBelgeNo.Text = "  " Or BBelgeNo.Text = "   " Then
                 MsgBox("Belge numarası boş olamaz.")
@@ -411,10 +410,10 @@ Partial Public Class afaturaEkle
         BAçıklama.Text = "A.Ft. " & BBelgeNo.Text & " - " & BÜnvan1.Text
     End Sub
     Private Sub HFiyat_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles HFiyat.KeyDown
-        If e.KeyValue = 13 Then HTutar.Select()
-        ' Key code 68 (D) strips VAT from the price at the line's rate. For example, 118 at rate
+        If e.KeyValue = Keys.Enter Then HTutar.Select()
+        ' The D key strips VAT from the price at the line's rate. For example, 118 at rate
         ' 18 gives 118 / 1,18 = 100,00.
-        If e.KeyValue = 68 Then
+        If e.KeyValue = Keys.D Then
             Dim a As Double
             a = HFiyat.Text
             Dim b As Double
@@ -462,7 +461,7 @@ Partial Public Class afaturaEkle
     End Sub
 
     Private Sub HMiktar_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles HMiktar.KeyDown
-        If e.KeyValue = 13 Then HFiyat.Select()
+        If e.KeyValue = Keys.Enter Then HFiyat.Select()
     End Sub
 
     Private Sub HMiktar_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles HMiktar.KeyPress
@@ -492,12 +491,12 @@ Partial Public Class afaturaEkle
 
     End Sub
     Private Sub HTutar_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles HTutar.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
 
             EKLE.Select()
         End If
         ' D strips VAT from the total the same way as for the price.
-        If e.KeyValue = 68 Then
+        If e.KeyValue = Keys.D Then
             Dim a As Double
             a = HTutar.Text
             Dim b As Double
