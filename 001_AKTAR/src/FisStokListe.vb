@@ -229,19 +229,19 @@ Public Class FisStokListe
         XlSheet = XlBook.Worksheets(1)
         ' Excel opens the database in its own process, so the path is built from the application
         ' folder instead of the relative "DATA.mdb" used elsewhere.
-        veritabani = My.Application.Info.DirectoryPath.ToString + "\data.mdb"
+        veritabani = My.Application.Info.DirectoryPath + "\data.mdb"
         ' This re-runs the name and type filters only. The date, slip number and stock code boxes
         ' do not affect the export. Quotes are doubled because the text is pasted into the SQL, so
         ' a'b becomes a''b.
         With XlSheet.QueryTables.Add("OLEDB;Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + veritabani + ";", XlSheet.Range("A1"), "Select * from FIS_STOK where StokAdı like '" + Replace(Stokİsmi.Text, "'", "''") + "%' and belgetürü like '" + Replace(TURU.Text, "'", "''") + "%' ")
             ' Refresh(False) fills the sheet synchronously, so the data is there before SaveAs.
             ' The RAPOR folder must already exist.
-            .Refresh(False) : XlBook.SaveAs(My.Application.Info.DirectoryPath.ToString + "\RAPOR\FIS_STOK.XLS")
+            .Refresh(False) : XlBook.SaveAs(My.Application.Info.DirectoryPath + "\RAPOR\FIS_STOK.XLS")
         End With
         Finally
             XlObj.Quit()
         End Try
-        System.Diagnostics.Process.Start("excel.exe", My.Application.Info.DirectoryPath.ToString + "\RAPOR\FIS_STOK.XLS")
+        System.Diagnostics.Process.Start("excel.exe", My.Application.Info.DirectoryPath + "\RAPOR\FIS_STOK.XLS")
     End Sub
 
     

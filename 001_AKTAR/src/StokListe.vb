@@ -18,7 +18,7 @@ Public Class StokListe
         ' handlers do not update this box.
         KayıtSayısı.Text = dgstoklist.Rows.Count
         Stokİsmi.Select()
-        Mesaj1.Text = Giris.e5.Text & " - " & Giris.e1.Text & " / Program Yolu: " & My.Application.Info.DirectoryPath.ToString
+        Mesaj1.Text = Giris.e5.Text & " - " & Giris.e1.Text & " / Program Yolu: " & My.Application.Info.DirectoryPath
     End Sub
     Private Sub KAPAT_Click(sender As Object, e As EventArgs) Handles KAPAT.Click
         Giris.Show()
@@ -285,7 +285,7 @@ Public Class StokListe
         Try
         ExcelBook = ExcelApp.Workbooks.Add
         wsname = ExcelBook.Worksheets(1)
-        NEREDE = My.Application.Info.DirectoryPath.ToString & "\" & "data.mdb"
+        NEREDE = My.Application.Info.DirectoryPath & "\" & "data.mdb"
         ' The Jet table is always added. When Office2013 is checked, a second ACE-based table is
         ' added at A1, and only that last one is refreshed.
         SORGU = wsname.QueryTables.Add("OLEDB;Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & NEREDE & ";", wsname.Range("A1"), "SELECT STOK.StokKodu, STOK.Stokİsmi, STOK.Birim, STOK.KDVOranı, STOK.Fiyat1, STOK.Fiyat2, STOK.Fiyat3, STOK.Fiyat4, Sum([Giren]-[Çıkan]) AS Kalan FROM FIS_STOK RIGHT JOIN STOK ON FIS_STOK.StokKodu = STOK.StokKodu GROUP BY STOK.StokKodu, STOK.Stokİsmi, STOK.Birim, STOK.KDVOranı, STOK.Fiyat1, STOK.Fiyat2, STOK.Fiyat3, STOK.Fiyat4 ORDER BY Stok.Stokkodu DESC;")
@@ -295,13 +295,13 @@ Public Class StokListe
         ' Passing False makes the refresh synchronous, so the rows are in the sheet before SaveAs.
         SORGU.Refresh(False)
         ' The RAPOR folder must already exist under the program folder.
-        ExcelBook.SaveAs(My.Application.Info.DirectoryPath.ToString & "\" & "RAPOR\STOK.XLS")
+        ExcelBook.SaveAs(My.Application.Info.DirectoryPath & "\" & "RAPOR\STOK.XLS")
         Finally
         ExcelApp.Quit()
         End Try
         ' The saved file is reopened in a new Excel process after the automation instance has
         ' quit.
-        System.Diagnostics.Process.Start("excel.exe", My.Application.Info.DirectoryPath.ToString & "\" & "RAPOR\STOK.XLS")
+        System.Diagnostics.Process.Start("excel.exe", My.Application.Info.DirectoryPath & "\" & "RAPOR\STOK.XLS")
     End Sub
     Private Sub Barkodu_TextChanged(sender As Object, e As EventArgs) Handles Barkodu.TextChanged
         Dim baglanti_data As New Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
