@@ -4,9 +4,9 @@
 set -e
 cd "$(dirname "$0")"
 ROOT=$PWD
-dotnet build 002_DEVIR/src/DEVIR.vbproj -nologo -v q
-dotnet build 001_AKTAR/tests/AKTAR.Tests.vbproj -nologo -v q
-OUT=$ROOT/001_AKTAR/tests/bin/Debug/net48
+dotnet build DEVIR/src/DEVIR.vbproj -nologo -v q
+dotnet build AKTAR/tests/AKTAR.Tests.vbproj -nologo -v q
+OUT=$ROOT/AKTAR/tests/bin/Debug/net48
 source stubs/ortam.sh "$OUT"
 # The runner sits beside the tests and runs them in its own AppDomain, so that the program finds
 # its folder (My.Application.Info.DirectoryPath) and no domain unload waits on the forms.

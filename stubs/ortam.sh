@@ -12,7 +12,7 @@ for d in C: c:; do mkdir -p "$OUT/$d"; [ -e "$OUT/$d/MIBELIO" ] || ln -s .. "$OU
 # One mail server, saving into this output folder. The one that this checkout's earlier start or
 # test run started (its id kept in posta.pid in that output folder) is ended first; servers that
 # other runs on this machine started are left alone.
-for p in "$(dirname "${BASH_SOURCE[0]}")"/../001_AKTAR/*/bin/Debug/net48/posta.pid; do
+for p in "$(dirname "${BASH_SOURCE[0]}")"/../AKTAR/*/bin/Debug/net48/posta.pid; do
   eski=$(cat "$p" 2>/dev/null || true)
   [ -n "$eski" ] && ps -p "$eski" -o args= | grep -q aiosmtpd && kill "$eski" && sleep 1
 done
