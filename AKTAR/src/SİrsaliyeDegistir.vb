@@ -86,54 +86,54 @@ Partial Public Class SİrsaliyeDegistir
             DaSaveInc1 = New System.Data.OleDb.OleDbDataAdapter("SELECT SUM (HTutar) FROM SIRSALIYEH where HBelgeNo=? and HKDVOranı='01' ", CnAra)
             DaSaveInc1.SelectCommand.Parameters.AddWithValue("@HBelgeNo", BBelgeNo.Text)
 
-            Dim Radeta1r As Double
+            Dim kdv1 As Double
             CnAra.Open()
-            Dim Dorder As System.Data.DataTable = New System.Data.DataTable
-            DaSaveInc1.Fill(Dorder)
+            Dim tutar1Tablo As System.Data.DataTable = New System.Data.DataTable
+            DaSaveInc1.Fill(tutar1Tablo)
             CnAra.Close()
-            Radeta1r = 0
-            If Dorder.Rows(0).ItemArray(0).ToString = "" Then
+            kdv1 = 0
+            If tutar1Tablo.Rows(0).ItemArray(0).ToString = "" Then
             Else
                 ' VAT is the line total times the rate. For example, lines summing to 250 at '08'
                 ' give 20.00.
-                Radeta1r = CDbl(Dorder.Rows(0).ItemArray(0).ToString) * 0.01
+                kdv1 = CDbl(tutar1Tablo.Rows(0).ItemArray(0).ToString) * 0.01
             End If
-            BKdv1.Text = CStr(Radeta1r)
+            BKdv1.Text = CStr(kdv1)
             ' "N2" formats with the current culture's separators.
             BKdv1.Text = CDbl(BKdv1.Text).ToString("N2")
 
             DaSaveInc2 = New System.Data.OleDb.OleDbDataAdapter("SELECT SUM (HTutar) FROM SIRSALIYEH where HBelgeNo=? and HKDVOranı='08' ", CnAra)
             DaSaveInc2.SelectCommand.Parameters.AddWithValue("@HBelgeNo", BBelgeNo.Text)
 
-            Dim Radeta8r As String
+            Dim kdv8 As String
             CnAra.Open()
-            Dim Dordery As System.Data.DataTable = New System.Data.DataTable
-            DaSaveInc2.Fill(Dordery)
+            Dim tutar8Tablo As System.Data.DataTable = New System.Data.DataTable
+            DaSaveInc2.Fill(tutar8Tablo)
             CnAra.Close()
-            ' Radeta8r and Radeta18r are strings, so the product goes through culture-dependent
+            ' kdv8 and kdv18 are strings, so the product goes through culture-dependent
             ' text before CDbl parses it back.
-            Radeta8r = 0
-            If Dordery.Rows(0).ItemArray(0).ToString = "" Then
+            kdv8 = 0
+            If tutar8Tablo.Rows(0).ItemArray(0).ToString = "" Then
             Else
-                Radeta8r = CDbl(Dordery.Rows(0).ItemArray(0).ToString) * 0.08
+                kdv8 = CDbl(tutar8Tablo.Rows(0).ItemArray(0).ToString) * 0.08
             End If
-            BKdv8.Text = Radeta8r
+            BKdv8.Text = kdv8
             BKdv8.Text = CDbl(BKdv8.Text).ToString("N2")
 
             DaSaveInc3 = New System.Data.OleDb.OleDbDataAdapter("SELECT SUM (HTutar) FROM SIRSALIYEH where HBelgeNo=? and HKDVOranı='18' ", CnAra)
             DaSaveInc3.SelectCommand.Parameters.AddWithValue("@HBelgeNo", BBelgeNo.Text)
 
-            Dim Radeta18r As String
+            Dim kdv18 As String
             CnAra.Open()
-            Dim Dorderz As System.Data.DataTable = New System.Data.DataTable
-            DaSaveInc3.Fill(Dorderz)
+            Dim tutar18Tablo As System.Data.DataTable = New System.Data.DataTable
+            DaSaveInc3.Fill(tutar18Tablo)
             CnAra.Close()
-            Radeta18r = 0
-            If Dorderz.Rows(0).ItemArray(0).ToString = "" Then
+            kdv18 = 0
+            If tutar18Tablo.Rows(0).ItemArray(0).ToString = "" Then
             Else
-                Radeta18r = CDbl(Dorderz.Rows(0).ItemArray(0).ToString) * 0.18
+                kdv18 = CDbl(tutar18Tablo.Rows(0).ItemArray(0).ToString) * 0.18
             End If
-            BKdv18.Text = Radeta18r
+            BKdv18.Text = kdv18
             BKdv18.Text = CDbl(BKdv18.Text).ToString("N2")
 
             '****************************************************************************************
@@ -285,10 +285,10 @@ Partial Public Class SİrsaliyeDegistir
     Public Function çevir(ByVal sayi As String) As String
 
         Dim sonuc As String
-        Dim Ndizi As Object() = {"", "Bir", "İki", "Üç", "Dört", "Beş", "Altı", "Yedi", "Sekiz", "Dokuz"}
-        Dim Ndizi1 As Object() = {"", "On", "Yirmi", "Otuz", "Kırk", "Elli", "Altmış", "Yetmiş", "Seksen", "Doksan"}
-        Dim Ndizi2 As Object() = {"Katrilyon", "Trilyon", "Milyar", "Milyon", "Bin", ""}
-        Dim Ndizi3(3) As Integer
+        Dim birler As Object() = {"", "Bir", "İki", "Üç", "Dört", "Beş", "Altı", "Yedi", "Sekiz", "Dokuz"}
+        Dim onlar As Object() = {"", "On", "Yirmi", "Otuz", "Kırk", "Elli", "Altmış", "Yetmiş", "Seksen", "Doksan"}
+        Dim binler As Object() = {"Katrilyon", "Trilyon", "Milyar", "Milyon", "Bin", ""}
+        Dim xbas(3) As Integer
         çevir = ""
         Dim say As Integer
         say = Len(sayi)
@@ -297,24 +297,24 @@ Partial Public Class SİrsaliyeDegistir
         ' input loses its trailing digits.
         sayi = sayi.PadLeft(basamak_kontrol, "0")
         ' 18 / 3 - 1 = 5, giving six three-digit groups that line up with the six entries of
-        ' Ndizi2.
+        ' binler.
         For s As Integer = 0 To basamak_kontrol / 3 - 1
             ' Each character is converted to Integer, so a sign, separator or space in the input
             ' throws.
-            Ndizi3(1) = Mid(sayi, s * 3 + 1, 1)
-            Ndizi3(2) = Mid(sayi, s * 3 + 2, 1)
-            Ndizi3(3) = Mid(sayi, s * 3 + 3, 1)
+            xbas(1) = Mid(sayi, s * 3 + 1, 1)
+            xbas(2) = Mid(sayi, s * 3 + 2, 1)
+            xbas(3) = Mid(sayi, s * 3 + 3, 1)
 
-            If Ndizi3(1) = 0 Then
+            If xbas(1) = 0 Then
                 sonuc = ""
-            ElseIf Ndizi3(1) = 1 Then
+            ElseIf xbas(1) = 1 Then
                 sonuc = "Yüz"
             Else
-                sonuc = Ndizi(Ndizi3(1)) & "Yüz"
+                sonuc = birler(xbas(1)) & "Yüz"
             End If
-            sonuc = sonuc & Ndizi1(Ndizi3(2)) & Ndizi(Ndizi3(3))
+            sonuc = sonuc & onlar(xbas(2)) & birler(xbas(3))
             If sonuc <> "" Then
-                sonuc = sonuc & Ndizi2(s)
+                sonuc = sonuc & binler(s)
             End If
             ' One thousand is written "Bin". Higher groups keep "Bir", as in "BirMilyon".
             If s > 1 And sonuc = "BirBin" Then
