@@ -1168,20 +1168,20 @@ Partial Public Class SFisEkle
 
         ' The next account slip number is the highest FişNo plus one, "00001" for the first.
         Dim bağlantı7 As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
-        Dim LİSTELE7 As New OleDbDataAdapter("select max (FişNo) from FIS_CARI ", bağlantı7)
+        Dim enbuyuk As New OleDbDataAdapter("select max (FişNo) from FIS_CARI ", bağlantı7)
         bağlantı7.Open()
         Dim TABLO7 As New DataTable
-        LİSTELE7.Fill(TABLO7)
+        enbuyuk.Fill(TABLO7)
         bağlantı7.Close()
         Dim FişNoCari As Integer = 1
         If Not IsDBNull(TABLO7.Rows(0).ItemArray(0)) Then FişNoCari = TABLO7.Rows(0).ItemArray(0) + 1
-        Dim SAYIM777 As String = Format(FişNoCari, "00000")
+        Dim fno As String = Format(FişNoCari, "00000")
 
         baglan2.Open()
         Dim commandCari As New OleDbCommand
         commandCari.Connection = baglan2
         commandCari.CommandText = "insert into FIS_CARI ( [FişNo], [Tarih], [Carikodu], [İsim1], [BelgeTürü], [BelgeNo], [İşlemTipi], [Açıklama], [Borç], [Alacak],[Vade]) VALUES (?,?,?,?,'SFiS',?,'nakit',?,?,'0',? )"
-        commandCari.Parameters.AddWithValue("?", SAYIM777)
+        commandCari.Parameters.AddWithValue("?", fno)
         commandCari.Parameters.AddWithValue("?", SONGÜN)
         commandCari.Parameters.AddWithValue("?", BCariKodu.Text)
         commandCari.Parameters.AddWithValue("?", BÜnvan1.Text)
@@ -1207,7 +1207,7 @@ Partial Public Class SFisEkle
             Dim commandCari5 As New OleDbCommand
             commandCari5.Connection = baglan2
             commandCari5.CommandText = "insert into FIS_CARI ( [FişNo], [Tarih], [Carikodu], [İsim1], [BelgeTürü], [BelgeNo], [İşlemTipi], [Açıklama], [Borç], [Alacak]) VALUES (?,?,?,?,'SFiS',?,?,?,'0',? )"
-            commandCari5.Parameters.AddWithValue("?", SAYIM777)
+            commandCari5.Parameters.AddWithValue("?", fno)
             commandCari5.Parameters.AddWithValue("?", SONGÜN)
             commandCari5.Parameters.AddWithValue("?", BCariKodu.Text)
             commandCari5.Parameters.AddWithValue("?", BÜnvan1.Text)
@@ -1219,7 +1219,7 @@ Partial Public Class SFisEkle
             Dim commandCari6 As New OleDbCommand
             commandCari6.Connection = baglan2
             commandCari6.CommandText = "insert into FIS_CARI ( [FişNo], [Tarih], [Carikodu], [İsim1], [BelgeTürü], [BelgeNo], [İşlemTipi], [Açıklama], [Borç], [Alacak]) VALUES (?,?,?,?,'SFiS',?,?,?,?,'0' )"
-            commandCari6.Parameters.AddWithValue("?", SAYIM777)
+            commandCari6.Parameters.AddWithValue("?", fno)
             commandCari6.Parameters.AddWithValue("?", SONGÜN)
             commandCari6.Parameters.AddWithValue("?", hesap)
             commandCari6.Parameters.AddWithValue("?", hesapadı)
