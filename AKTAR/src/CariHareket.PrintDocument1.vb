@@ -281,8 +281,8 @@ Partial Public Class CariHareket
                 sayfada = kayitsayisi
             End If
 
-            Dim ßdegerr As Integer
-            Dim ßdegeraa As Integer
+            Dim derece As Integer
+            Dim derece1 As Integer
 
             ' Rows are zero-based, so sira 1 reads Rows(0).
             For sira = 1 To sayfada
@@ -329,72 +329,72 @@ Partial Public Class CariHareket
                 bakiye12 = CSng(alacak).ToString("N2")
 
                 e.Graphics.DrawString(tarih1, satirFont,
-                                        satirFirca, 50, 185 + ßdegerr)
+                                        satirFirca, 50, 185 + derece)
 
                 e.Graphics.DrawString(aciklama, satirFont,
-                                              satirFirca, 120, 185 + ßdegerr)
+                                              satirFirca, 120, 185 + derece)
                 e.Graphics.DrawString(vademiz, satirFont,
-                                             satirFirca, 520, 185 + ßdegerr, strAlignment)
+                                             satirFirca, 520, 185 + derece, strAlignment)
 
                 e.Graphics.DrawString(borc12, satirFont,
-                                           satirFirca, 600, 185 + ßdegerr, strAlignment)
+                                           satirFirca, 600, 185 + derece, strAlignment)
 
                 e.Graphics.DrawString(alacak12, satirFont,
-                                             satirFirca, 680, 185 + ßdegerr, strAlignment)
+                                             satirFirca, 680, 185 + derece, strAlignment)
 
                 e.Graphics.DrawString(bakiye12, satirFont,
-                                         satirFirca, 780, 185 + ßdegerr, strAlignment)
+                                         satirFirca, 780, 185 + derece, strAlignment)
 
 
-                ßdegerr = ßdegerr + 15
-                ßdegeraa = ßdegeraa + sira
+                derece = derece + 15
+                derece1 = derece1 + sira
             Next
 
 
             ' The totals block sits 20 units below the last row. Its y value comes from the row
             ' offset left by the loop.
             e.Graphics.DrawString("-----------", satirFont,
-                                        satirFirca, 600, 185 + ßdegerr, strAlignment)
+                                        satirFirca, 600, 185 + derece, strAlignment)
 
             e.Graphics.DrawString("-----------", satirFont,
-                                     satirFirca, 680, 185 + ßdegerr, strAlignment)
+                                     satirFirca, 680, 185 + derece, strAlignment)
 
             e.Graphics.DrawString("-----------", satirFont,
-                                         satirFirca, 780, 185 + ßdegerr, strAlignment)
+                                         satirFirca, 780, 185 + derece, strAlignment)
 
 
             ' Shows the debit total for the range only; the carried balance is not included.
             bakiye = CSng(toplamborc).ToString("N2")
 
             e.Graphics.DrawString(bakiye, satirFont,
-                                       satirFirca, 600, 205 + ßdegerr, strAlignment)
+                                       satirFirca, 600, 205 + derece, strAlignment)
 
             ' Shows the credit total for the range only.
             Format211 = CSng(borc).ToString("N2")
 
             e.Graphics.DrawString(Format211, satirFont,
-                                         satirFirca, 680, 205 + ßdegerr, strAlignment)
+                                         satirFirca, 680, 205 + derece, strAlignment)
 
             ' The last running balance again, printed under the balance column as the closing
             ' figure.
             e.Graphics.DrawString(bakiye12, satirFont,
-                                     satirFirca, 780, 205 + ßdegerr, strAlignment)
+                                     satirFirca, 780, 205 + derece, strAlignment)
 
 
             ' The debt sentence appears only when the final balance is above zero. ÖzelKodu must
             ' be empty (TL), "EURO" or "USD"; any other code prints no sentence.
             If alacak > 0 And ÖzelKodu.Text = "" Then
                 e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + bakiye12 + " TL Borçludur", satirFont,
-                                         satirFirca, 100, 215 + ßdegerr)
+                                         satirFirca, 100, 215 + derece)
             End If
 
             If alacak > 0 And ÖzelKodu.Text = "EURO" Then
                 e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + bakiye12 + " EURO Borçludur", satirFont,
-                                         satirFirca, 100, 215 + ßdegerr)
+                                         satirFirca, 100, 215 + derece)
             End If
             If alacak > 0 And ÖzelKodu.Text = "USD" Then
                 e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + bakiye12 + " USD Borçludur", satirFont,
-                                         satirFirca, 100, 215 + ßdegerr)
+                                         satirFirca, 100, 215 + derece)
             End If
 
             ' These values seed the next page. Without them, the carried balance and the totals
