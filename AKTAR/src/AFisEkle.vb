@@ -293,7 +293,7 @@ Partial Public Class AFisEkle
     ''' Quantity, price and amount take digits, backspace and the decimal comma only.
     ''' </summary>
     Private Sub HMiktar_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles HMiktar.KeyPress, HFiyat.KeyPress, HTutar.KeyPress
-        If (Not Char.IsDigit(e.KeyChar) And e.KeyChar <> Chr(8) And e.KeyChar <> ",") Then
+        If (Not Char.IsDigit(e.KeyChar) And e.KeyChar <> ControlChars.Back And e.KeyChar <> ",") Then
             e.Handled = True
         End If
     End Sub

@@ -179,7 +179,7 @@ Partial Public Class BSfaturaEkle
     End Sub
     Private Sub BBelgeNo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles BBelgeNo.KeyPress
         ' Only digits and backspace (Chr 8) can be typed into the document number.
-        If Not Char.IsDigit(e.KeyChar) And e.KeyChar <> Chr(8) Then e.Handled = True
+        If Not Char.IsDigit(e.KeyChar) And e.KeyChar <> ControlChars.Back Then e.Handled = True
     End Sub
     Private Sub BBelgeNo_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BBelgeNo.TextChanged
         ' The description depends on both the number and the title, so both TextChanged handlers
@@ -280,7 +280,7 @@ Partial Public Class BSfaturaEkle
     Private Sub HFiyat_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles HFiyat.KeyPress
         ' Digits, backspace and comma (Chr 44) are allowed. The comma is the decimal separator the
         ' rest of the form expects.
-        If Not Char.IsDigit(e.KeyChar) And e.KeyChar <> Chr(8) And e.KeyChar <> Chr(44) Then e.Handled = True
+        If Not Char.IsDigit(e.KeyChar) And e.KeyChar <> ControlChars.Back And e.KeyChar <> Chr(44) Then e.Handled = True
     End Sub
 
     Private Sub HFiyat_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles HFiyat.Leave

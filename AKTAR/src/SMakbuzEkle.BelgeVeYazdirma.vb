@@ -175,9 +175,9 @@ Partial Public Class SMakbuzEkle
     End Sub
 
     Private Sub BBelgeNo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles BBelgeNo.KeyPress
-        ' Only digits and backspace (ChrW(8)) are let through typing. Pasted text does not pass
+        ' Only digits and backspace are let through typing. Pasted text does not pass
         ' through KeyPress.
-        If Char.IsDigit(e.KeyChar) = False And e.KeyChar <> ChrW(8) Then
+        If Char.IsDigit(e.KeyChar) = False And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
     End Sub

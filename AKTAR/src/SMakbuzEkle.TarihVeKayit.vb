@@ -3,7 +3,7 @@ Partial Public Class SMakbuzEkle
     Inherits System.Windows.Forms.Form
 
     Private Sub HFiyat_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        If Not Char.IsDigit(e.KeyChar) And Not e.KeyChar = Chr(8) And Not e.KeyChar = "," Then
+        If Not Char.IsDigit(e.KeyChar) And Not e.KeyChar = ControlChars.Back And Not e.KeyChar = "," Then
             e.Handled = True
         End If
     End Sub
@@ -17,9 +17,9 @@ Partial Public Class SMakbuzEkle
     End Sub
 
     Private Sub HTutar_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles HTutar.KeyPress
-        ' Only digits, backspace (Chr(8)) and the comma decimal separator reach the box. Every
+        ' Only digits, backspace and the comma decimal separator reach the box. Every
         ' other key is swallowed.
-        If Not Char.IsDigit(e.KeyChar) And Not e.KeyChar = Chr(8) And Not e.KeyChar = "," Then
+        If Not Char.IsDigit(e.KeyChar) And Not e.KeyChar = ControlChars.Back And Not e.KeyChar = "," Then
             e.Handled = True
         End If
     End Sub
@@ -61,7 +61,7 @@ Partial Public Class SMakbuzEkle
 
     Private Sub BGün_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles BGün.KeyPress
         ' Day and month accept digits and backspace only, with no separator.
-        If Not Char.IsDigit(e.KeyChar) And Not e.KeyChar = Chr(8) Then
+        If Not Char.IsDigit(e.KeyChar) And Not e.KeyChar = ControlChars.Back Then
             e.Handled = True
         End If
     End Sub
@@ -94,7 +94,7 @@ Partial Public Class SMakbuzEkle
     End Sub
 
     Private Sub BAy_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles BAy.KeyPress
-        If Not Char.IsDigit(e.KeyChar) And Not e.KeyChar = Chr(8) Then
+        If Not Char.IsDigit(e.KeyChar) And Not e.KeyChar = ControlChars.Back Then
             e.Handled = True
         End If
     End Sub

@@ -141,12 +141,12 @@ Public Class SSiparisTeslim
         BAçıklama.Text = "S.Sip. " & BBelgeNo.Text & " - " & BÜnvan1.Text & " / " & BTarih.Text
     End Sub
     Private Sub HFiyat_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        ' Chr(08) is Backspace and Chr(44) is the comma. Digits, Backspace and comma are accepted.
-        If Char.IsDigit(e.KeyChar) = False And e.KeyChar <> Chr(08) And e.KeyChar <> Chr(44) Then e.Handled = True
+        ' Chr(44) is the comma. Digits, Backspace and comma are accepted.
+        If Char.IsDigit(e.KeyChar) = False And e.KeyChar <> ControlChars.Back And e.KeyChar <> Chr(44) Then e.Handled = True
     End Sub
     Private Sub HMiktar_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles HMiktar.KeyPress
         ' No comma is allowed here, so quantities are whole numbers.
-        If Char.IsDigit(e.KeyChar) = False And e.KeyChar <> Chr(08) Then e.Handled = True
+        If Char.IsDigit(e.KeyChar) = False And e.KeyChar <> ControlChars.Back Then e.Handled = True
     End Sub
     Private Sub HMiktar_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HMiktar.TextChanged
 
@@ -157,7 +157,7 @@ Public Class SSiparisTeslim
         End If
     End Sub
     Private Sub HTutar_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        If Char.IsDigit(e.KeyChar) = False And e.KeyChar <> Chr(08) And e.KeyChar <> Chr(44) Then e.Handled = True
+        If Char.IsDigit(e.KeyChar) = False And e.KeyChar <> ControlChars.Back And e.KeyChar <> Chr(44) Then e.Handled = True
     End Sub
    
     Private Sub BTarih_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)

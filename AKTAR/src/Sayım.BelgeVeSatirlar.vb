@@ -219,9 +219,9 @@ Partial Public Class Sayım
     End Sub
 
     Private Sub BBelgeNo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles BBelgeNo.KeyPress
-        ' Chr(8) is Backspace. Every other non-digit keystroke is discarded, so only digits
+        ' Apart from Backspace, every non-digit keystroke is discarded, so only digits
         ' can be typed.
-        If Not Char.IsDigit(e.KeyChar) And e.KeyChar <> Chr(8) Then e.Handled = True
+        If Not Char.IsDigit(e.KeyChar) And e.KeyChar <> ControlChars.Back Then e.Handled = True
     End Sub
 
     Private Sub BBelgeNo_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BBelgeNo.TextChanged
@@ -333,7 +333,7 @@ Partial Public Class Sayım
 
     Private Sub HFiyat_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles HFiyat.KeyPress
         ' Comma is the only decimal separator accepted.
-        If Not Char.IsDigit(e.KeyChar) And e.KeyChar <> Chr(8) And e.KeyChar <> ","c Then e.Handled = True
+        If Not Char.IsDigit(e.KeyChar) And e.KeyChar <> ControlChars.Back And e.KeyChar <> ","c Then e.Handled = True
     End Sub
 
     Private Sub HFiyat_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles HFiyat.Leave
@@ -367,7 +367,7 @@ Partial Public Class Sayım
     End Sub
 
     Private Sub HMiktar_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles HMiktar.KeyPress
-        If Not Char.IsDigit(e.KeyChar) And e.KeyChar <> Chr(8) And e.KeyChar <> ","c Then e.Handled = True
+        If Not Char.IsDigit(e.KeyChar) And e.KeyChar <> ControlChars.Back And e.KeyChar <> ","c Then e.Handled = True
     End Sub
 
     Private Sub HMiktar_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles HMiktar.Leave
@@ -415,7 +415,7 @@ Partial Public Class Sayım
     End Sub
 
     Private Sub HTutar_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles HTutar.KeyPress
-        If Not Char.IsDigit(e.KeyChar) And e.KeyChar <> Chr(8) And e.KeyChar <> ","c Then e.Handled = True
+        If Not Char.IsDigit(e.KeyChar) And e.KeyChar <> ControlChars.Back And e.KeyChar <> ","c Then e.Handled = True
     End Sub
 
     Private Sub HTutar_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles HTutar.Leave
@@ -462,7 +462,7 @@ Partial Public Class Sayım
     End Sub
 
     Private Sub BGün_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles BGün.KeyPress
-        If Not Char.IsDigit(e.KeyChar) And e.KeyChar <> Chr(8) Then e.Handled = True
+        If Not Char.IsDigit(e.KeyChar) And e.KeyChar <> ControlChars.Back Then e.Handled = True
     End Sub
 
     Private Sub BGün_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles BGün.Leave
@@ -488,7 +488,7 @@ Partial Public Class Sayım
     End Sub
 
     Private Sub BAy_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles BAy.KeyPress
-        If Not Char.IsDigit(e.KeyChar) And e.KeyChar <> Chr(8) Then e.Handled = True
+        If Not Char.IsDigit(e.KeyChar) And e.KeyChar <> ControlChars.Back Then e.Handled = True
     End Sub
 
     Private Sub BAy_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles BAy.Leave

@@ -198,7 +198,7 @@ Partial Public Class Sayım
     End Sub
 
     Private Sub P_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles P.KeyPress
-        If Not Char.IsDigit(e.KeyChar) And e.KeyChar <> Chr(8) Then e.Handled = True
+        If Not Char.IsDigit(e.KeyChar) And e.KeyChar <> ControlChars.Back Then e.Handled = True
     End Sub
 
     Private Sub p_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles P.Leave
@@ -214,7 +214,7 @@ Partial Public Class Sayım
     End Sub
 
     Private Sub S_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles S.KeyPress
-        If Not Char.IsDigit(e.KeyChar) And e.KeyChar <> Chr(8) Then e.Handled = True
+        If Not Char.IsDigit(e.KeyChar) And e.KeyChar <> ControlChars.Back Then e.Handled = True
     End Sub
 
     Private Sub S_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles S.Leave
@@ -344,7 +344,7 @@ Partial Public Class Sayım
     End Sub
 
     Private Sub HKdvOranı_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles HKdvOranı.KeyPress
-        If Not Char.IsDigit(e.KeyChar) And e.KeyChar <> Chr(8) Then e.Handled = True
+        If Not Char.IsDigit(e.KeyChar) And e.KeyChar <> ControlChars.Back Then e.Handled = True
     End Sub
 
     Private Sub HKdvOranı_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles HKdvOranı.Leave
@@ -364,8 +364,8 @@ Partial Public Class Sayım
     End Sub
 
     Private Sub IT_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles IT.KeyPress
-        ' Chr(44) is the comma, allowed here as the decimal separator. Chr(8) is Backspace.
-        If Not Char.IsDigit(e.KeyChar) And e.KeyChar <> Chr(8) And e.KeyChar <> Chr(44) Then e.Handled = True
+        ' Chr(44) is the comma, allowed here as the decimal separator.
+        If Not Char.IsDigit(e.KeyChar) And e.KeyChar <> ControlChars.Back And e.KeyChar <> Chr(44) Then e.Handled = True
     End Sub
 
     Private Sub IT_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles IT.Leave

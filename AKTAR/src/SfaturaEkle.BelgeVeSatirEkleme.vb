@@ -599,7 +599,7 @@ Partial Public Class SfaturaEkle
     Private Sub HFiyat_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles HFiyat.KeyPress
         ' Only digits, backspace (Chr 8) and the comma decimal separator are accepted, so a period
         ' cannot be typed.
-        If Not Char.IsDigit(e.KeyChar) And Not e.KeyChar = Chr(8) And Not e.KeyChar = "," Then
+        If Not Char.IsDigit(e.KeyChar) And Not e.KeyChar = ControlChars.Back And Not e.KeyChar = "," Then
             e.Handled = True
         End If
     End Sub
@@ -646,7 +646,7 @@ Partial Public Class SfaturaEkle
     Private Sub HMiktar_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles HMiktar.KeyPress
 
         ' Quantity takes the same digits, backspace and comma filter as the price.
-        If Not Char.IsDigit(e.KeyChar) And Not e.KeyChar = Chr(8) And Not e.KeyChar = "," Then
+        If Not Char.IsDigit(e.KeyChar) And Not e.KeyChar = ControlChars.Back And Not e.KeyChar = "," Then
             e.Handled = True
         End If
     End Sub

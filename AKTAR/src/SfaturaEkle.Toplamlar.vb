@@ -476,7 +476,7 @@ Partial Public Class SfaturaEkle
     ''' Accepts digits and backspace (code 8) only.
     ''' </summary>
     Private Sub P_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        If Not Char.IsDigit(e.KeyChar) And e.KeyChar <> ChrW(8) Then
+        If Not Char.IsDigit(e.KeyChar) And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
     End Sub
@@ -516,7 +516,7 @@ Partial Public Class SfaturaEkle
     ''' Accepts only digits and backspace, so rates are typed as digit strings such as "08".
     ''' </summary>
     Private Sub HKdvOranı_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles HKdvOranı.KeyPress
-        If Not Char.IsDigit(e.KeyChar) And e.KeyChar <> ChrW(8) Then
+        If Not Char.IsDigit(e.KeyChar) And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
     End Sub
@@ -542,7 +542,7 @@ Partial Public Class SfaturaEkle
 
     Private Sub IT_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles IT.KeyPress
         ' Also allows a comma (code 44), so a decimal part can be typed.
-        If Not Char.IsDigit(e.KeyChar) And e.KeyChar <> ChrW(8) And e.KeyChar <> ChrW(44) Then
+        If Not Char.IsDigit(e.KeyChar) And e.KeyChar <> ControlChars.Back And e.KeyChar <> ChrW(44) Then
             e.Handled = True
         End If
     End Sub

@@ -413,9 +413,9 @@ Public Class StokEkle
 
     Private Sub Fiyat1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Fiyat1.KeyPress
 
-        ' Only digits, backspace (Chr(8)) and a comma can be typed; a dot is refused, so the comma
+        ' Only digits, backspace and a comma can be typed; a dot is refused, so the comma
         ' is the only decimal mark.
-        If Not Char.IsDigit(e.KeyChar) And Not e.KeyChar = Chr(8) And Not e.KeyChar = "," Then
+        If Not Char.IsDigit(e.KeyChar) And Not e.KeyChar = ControlChars.Back And Not e.KeyChar = "," Then
 
             e.Handled = True
 
@@ -425,7 +425,7 @@ Public Class StokEkle
 
     Private Sub Fiyat2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Fiyat2.KeyPress
 
-        If Not Char.IsDigit(e.KeyChar) And Not e.KeyChar = Chr(8) And Not e.KeyChar = "," Then
+        If Not Char.IsDigit(e.KeyChar) And Not e.KeyChar = ControlChars.Back And Not e.KeyChar = "," Then
 
             e.Handled = True
 
@@ -434,7 +434,7 @@ Public Class StokEkle
 
     Private Sub Fiyat3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Fiyat3.KeyPress
 
-        If Not Char.IsDigit(e.KeyChar) And Not e.KeyChar = Chr(8) And Not e.KeyChar = "," Then
+        If Not Char.IsDigit(e.KeyChar) And Not e.KeyChar = ControlChars.Back And Not e.KeyChar = "," Then
 
             e.Handled = True
 
@@ -443,7 +443,7 @@ Public Class StokEkle
 
     Private Sub Fiyat4_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Fiyat4.KeyPress
 
-        If Not Char.IsDigit(e.KeyChar) And Not e.KeyChar = Chr(8) And Not e.KeyChar = "," Then
+        If Not Char.IsDigit(e.KeyChar) And Not e.KeyChar = ControlChars.Back And Not e.KeyChar = "," Then
 
             e.Handled = True
 
@@ -709,7 +709,7 @@ Public Class StokEkle
     End Sub
 
     Private Sub MiktarEkle_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MiktarEkle.KeyPress
-        If Not Char.IsDigit(e.KeyChar) And Not e.KeyChar = Chr(8) And Not e.KeyChar = "," Then
+        If Not Char.IsDigit(e.KeyChar) And Not e.KeyChar = ControlChars.Back And Not e.KeyChar = "," Then
 
             e.Handled = True
 

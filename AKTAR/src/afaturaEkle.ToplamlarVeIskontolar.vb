@@ -603,7 +603,7 @@ Partial Public Class afaturaEkle
     End Sub
 
     Private Sub IT_KeyPress(sender As Object, e As KeyPressEventArgs) Handles IT.KeyPress
-        If Not Char.IsDigit(e.KeyChar) And e.KeyChar <> ChrW(8) And e.KeyChar <> ChrW(44) Then
+        If Not Char.IsDigit(e.KeyChar) And e.KeyChar <> ControlChars.Back And e.KeyChar <> ChrW(44) Then
             e.Handled = True
         End If
     End Sub
@@ -735,7 +735,7 @@ Partial Public Class afaturaEkle
     End Sub
 
     Private Sub Fiyat1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Fiyat1.KeyPress, Fiyat2.KeyPress, Fiyat3.KeyPress
-        If Not Char.IsDigit(e.KeyChar) And Not e.KeyChar = Chr(8) And Not e.KeyChar = "," Then
+        If Not Char.IsDigit(e.KeyChar) And Not e.KeyChar = ControlChars.Back And Not e.KeyChar = "," Then
             e.Handled = True
         End If
     End Sub

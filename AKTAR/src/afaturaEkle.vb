@@ -427,7 +427,7 @@ Partial Public Class afaturaEkle
     End Sub
     Private Sub HFiyat_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles HFiyat.KeyPress
         ' Only digits, backspace and comma get through, so a point or minus sign cannot be typed.
-        If (Not Char.IsDigit(e.KeyChar) And e.KeyChar <> Chr(8) And e.KeyChar <> ",") Then
+        If (Not Char.IsDigit(e.KeyChar) And e.KeyChar <> ControlChars.Back And e.KeyChar <> ",") Then
 
             e.Handled = True
         End If
@@ -465,7 +465,7 @@ Partial Public Class afaturaEkle
     End Sub
 
     Private Sub HMiktar_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles HMiktar.KeyPress
-        If (Not Char.IsDigit(e.KeyChar) And e.KeyChar <> Chr(8) And e.KeyChar <> ",") Then
+        If (Not Char.IsDigit(e.KeyChar) And e.KeyChar <> ControlChars.Back And e.KeyChar <> ",") Then
             ' Rakam, "," ve "Backspace" tuşu değilse işlemi iptal et
             e.Handled = True
         End If
@@ -509,7 +509,7 @@ Partial Public Class afaturaEkle
 
     End Sub
     Private Sub HTutar_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles HTutar.KeyPress
-        If (Not Char.IsDigit(e.KeyChar) And e.KeyChar <> Chr(8) And e.KeyChar <> ",") Then
+        If (Not Char.IsDigit(e.KeyChar) And e.KeyChar <> ControlChars.Back And e.KeyChar <> ",") Then
 
             e.Handled = True
         End If
