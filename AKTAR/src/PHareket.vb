@@ -79,26 +79,25 @@ Public Class PHareket
         galacak = alacak - borç
 
         If borç >= 0 Then
-            ' CSng keeps about seven significant digits before the N2 formatting.
-            ToplamBorç.Text = CSng(borç).ToString("N2")
+            ToplamBorç.Text = borç.ToString("N2")
         Else
             ToplamBorç.Text = "0,00"
         End If
 
         If alacak >= 0 Then
-            ToplamAlacak.Text = CSng(alacak).ToString("N2")
+            ToplamAlacak.Text = alacak.ToString("N2")
         Else
             ToplamAlacak.Text = "0,00"
         End If
 
         If gborç >= 0 Then
-            GenelBorç.Text = CSng(gborç).ToString("N2")
+            GenelBorç.Text = gborç.ToString("N2")
         Else
             GenelBorç.Text = "0,00"
         End If
 
         If galacak >= 0 Then
-            GenelAlacak.Text = CSng(galacak).ToString("N2")
+            GenelAlacak.Text = galacak.ToString("N2")
         Else
             GenelAlacak.Text = "0,00"
         End If

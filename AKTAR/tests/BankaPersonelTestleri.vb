@@ -470,4 +470,24 @@ Public Class BankaPersonelTestleri
                         Assert.Contains(vbTab & "P001" & vbTab, satirlar(1))
                     End Sub)
     End Sub
+
+    ' Two slips of P001 (ÜRETİM) and one of P002 (SATIŞ) in the working year.
+    Private Shared Sub UcPersonelFisi()
+        Dim tarih = Today.Year & "-03-01 00:00:00"
+        Ortam.Sorgu("insert into FIS_PER (FişNo, Tarih, PersonelKodu, Adı, Soyadı, Açıklama, Borç, Alacak, ÇlşBölüm) values " &
+                    "('00001', ?, 'P001', 'AHMET', 'YILMAZ', 'AVANS', 123456.78, 0, 'ÜRETİM'), ('00002', ?, 'P001', 'AHMET', 'YILMAZ', 'MAAŞ', 0, 1000.5, 'ÜRETİM'), " &
+                    "('00003', ?, 'P002', 'AYŞE', 'KAYA', 'MAAŞ', 0, 800, 'SATIŞ')", tarih, tarih, tarih)
+    End Sub
+
+    <Fact>
+    Public Sub Hareket_toplamlari_kurusu_yuvarlamadan_gosterilir()
+        Ortam.Calis(Sub()
+                        Dim liste = PersonelListesi()
+                        UcPersonelFisi()
+                        Dim hareket = Hareketler(liste, 0)
+                        Assert.Equal("123.456,78", hareket.ToplamBorç.Text)
+                        Assert.Equal("1.000,50", hareket.ToplamAlacak.Text)
+                        Assert.Equal("122.456,28", hareket.GenelBorç.Text)
+                    End Sub)
+    End Sub
 End Class
