@@ -117,12 +117,12 @@
 
         ' Jet date literals read month/day/year, so that date becomes #03/05/2016#. Doubled
         ' apostrophes keep a department name inside its quoted literal.
-        raport2 = raport.QueryTables.Add("OLEDB;Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & SabitVt & ";", raport.Range("A1"), "select * from FIS_PER where ÇlşBölüm = '" & Replace(Bölüm.Text, "'", "''") & "' and (((FIS_PER.Tarih)>=#" & AyBas & "/" & GünBas & "/" & YılBas & "#)) and  (((FIS_PER.Tarih)<=#" & AySon & "/" & GünSon & "/" & YılSon & "#)) ORDER BY Tarih,fişno")
+        raport2 = raport.QueryTables.Add("OLEDB;Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & SabitVt & ";", raport.Range("A1"), "select * from FIS_PER where ÇlşBölüm like '" & Replace(Bölüm.Text, "'", "''") & "%' and (((FIS_PER.Tarih)>=#" & AyBas & "/" & GünBas & "/" & YılBas & "#)) and  (((FIS_PER.Tarih)<=#" & AySon & "/" & GünSon & "/" & YılSon & "#)) ORDER BY Tarih,fişno")
 
 
         ' raport2 is reassigned to the ACE query table, and only raport2 is refreshed below.
         If Giris.Office2013.Checked = True Then
-            raport2 = raport.QueryTables.Add("OLEDB;Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & SabitVt & ";", raport.Range("A1"), "select * from FIS_PER where ÇlşBölüm = '" & Replace(Bölüm.Text, "'", "''") & "' and (((FIS_PER.Tarih)>=#" & AyBas & "/" & GünBas & "/" & YılBas & "#)) and  (((FIS_PER.Tarih)<=#" & AySon & "/" & GünSon & "/" & YılSon & "#)) ORDER BY Tarih,fişno")
+            raport2 = raport.QueryTables.Add("OLEDB;Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & SabitVt & ";", raport.Range("A1"), "select * from FIS_PER where ÇlşBölüm like '" & Replace(Bölüm.Text, "'", "''") & "%' and (((FIS_PER.Tarih)>=#" & AyBas & "/" & GünBas & "/" & YılBas & "#)) and  (((FIS_PER.Tarih)<=#" & AySon & "/" & GünSon & "/" & YılSon & "#)) ORDER BY Tarih,fişno")
 
         End If
 

@@ -490,4 +490,23 @@ Public Class BankaPersonelTestleri
                         Assert.Equal("122.456,28", hareket.GenelBorç.Text)
                     End Sub)
     End Sub
+
+    <Fact>
+    Public Sub Tum_hareketler_Excele_bolumun_basiyla_gridde_suzuldugu_gibi_yazilir()
+        Ortam.Calis(Sub()
+                        PersonelListesi()
+                        UcPersonelFisi()
+                        Forms.PListe.HAREKETLERTUMU.PerformClick()
+                        Dim tum = Forms.PTumHareket
+                        Dim dosya = Path.Combine(Ortam.Klasor, "RAPOR", "PERTUMHAREKET.XLS")
+                        tum.Bölüm.Text = "ÜRE"
+                        Assert.Equal("2", tum.KayıtSayısı.Text)
+                        tum.EXCEL.PerformClick()
+                        Assert.Equal(3, File.ReadAllLines(dosya).Length)
+                        tum.Bölüm.Text = ""
+                        Assert.Equal("3", tum.KayıtSayısı.Text)
+                        tum.EXCEL.PerformClick()
+                        Assert.Equal(4, File.ReadAllLines(dosya).Length)
+                    End Sub)
+    End Sub
 End Class
