@@ -188,9 +188,9 @@ Public Class CariEkle
         If e.KeyValue = Keys.F3 Then
             Dim x As String = ""
             Dim s As String = Mid(CariKodu.Text, 1, 1)
-            ' The code is read as one prefix character followed by digits. An empty field or a
-            ' non-numeric tail makes CInt throw.
-            Dim y As Integer = CInt(Mid(CariKodu.Text, 2, 10))
+            ' The code is read as one prefix character followed by digits. Val reads an empty or
+            ' non-numeric tail as 0, so an empty or one-character code gets the first number.
+            Dim y As Integer = Val(Mid(CariKodu.Text, 2, 10))
             y = y + 1
             ' F3 pads to five digits, for example "C00041" becomes "C00042". Above 99999, x stays
             ' empty and only the prefix is left.
@@ -255,7 +255,7 @@ Public Class CariEkle
         Dim s As String = Mid(CariKodu.Text, 1, 1)
         ' The + button uses the same increment as F3 but pads to four digits, for example "C0041"
         ' becomes "C0042". Above 99999, only the prefix is left.
-        Dim y As Integer = CInt(Mid(CariKodu.Text, 2, 10))
+        Dim y As Integer = Val(Mid(CariKodu.Text, 2, 10))
         y = y + 1
         If y <= 9999 Then x = Format(y, "0000")
         If y > 9999 And y <= 99999 Then x = Format(y, "00000")

@@ -201,6 +201,23 @@ Public Class CariTestleri
     End Sub
 
     <Fact>
+    Public Sub Cari_kodu_arti_ve_F3_bos_ya_da_tek_harfli_kodda_ilk_numarayi_verir()
+        Calis(Sub()
+                  Dim ce = Fm.CariEkle
+                  ce.Show()
+                  ce.CariKodu.Text = ""
+                  ce.kodup.PerformClick()
+                  Assert.Equal("0001", ce.CariKodu.Text)
+                  ce.CariKodu.Text = "C"
+                  ce.kodup.PerformClick()
+                  Assert.Equal("C0001", ce.CariKodu.Text)
+                  ce.CariKodu.Text = "C"
+                  Cagir(ce, "cariKodu_KeyDown", ce.CariKodu, New KeyEventArgs(Keys.F3))
+                  Assert.Equal("C00001", ce.CariKodu.Text)
+              End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Hareketi_olan_cari_silinmez_hareketsiz_olan_silinir()
         Calis(Sub()
                   Hesaplar()
