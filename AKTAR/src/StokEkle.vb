@@ -599,9 +599,9 @@ Public Class StokEkle
 
         harf = Mid(StokKodu.Text, 1, 1)
         ' The first character is kept as it is, and the rest (up to ten characters) is read as a
-        ' whole number. "A0009" becomes "A0010" and "A12345" becomes "A12346". An empty or
-        ' non-numeric tail throws an InvalidCastException.
-        sayi = Mid(StokKodu.Text, 2, 10)
+        ' whole number. "A0009" becomes "A0010" and "A12345" becomes "A12346". Val reads an empty
+        ' or non-numeric tail as 0, so an empty or one-character code gets the first number.
+        sayi = Val(Mid(StokKodu.Text, 2, 10))
         sayi = sayi + 1
         rakam = Format(sayi, "0000")
 

@@ -128,6 +128,17 @@ Public Class StokTestleri
     End Sub
 
     <Fact>
+    Public Sub Stok_kodu_arti_tek_harfli_kodda_ilk_numarayi_verir()
+        Ortam.Calis(Sub()
+                        Dim s = AKTAR.My.MyProject.Forms.StokEkle
+                        s.Show()
+                        s.StokKodu.Text = "S"
+                        s.kodup.PerformClick()
+                        Assert.Equal("S0001", s.StokKodu.Text)
+                    End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Stok_karti_listeden_acilir_degistirilir_ve_silinir()
         Ortam.Calis(Sub()
                         IkiKart()
