@@ -18,7 +18,7 @@ Public Class SSiparisDegistir
         k.Fill(tablo)
         baglanti.Close()
         Dim bulunansatirsayisi As Double = tablo.Rows.Count
-        If bulunansatirsayisi > 0 Then
+        If bulunansatirsayisi = 0 Then
             MsgBox("Belge numarasını değiştiriniz.")
             BBelgeNo.Select()
             Exit Sub

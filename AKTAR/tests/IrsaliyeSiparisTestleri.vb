@@ -659,7 +659,7 @@ Public Class IrsaliyeSiparisTestleri
     End Sub
 
     <Fact>
-    Public Sub Siparis_satiri_yalniz_yeni_numaraya_eklenir_toplamlar_tutarlardan()
+    Public Sub Siparis_satiri_acilan_siparise_eklenir_numarasi_olmayana_eklenmez_toplamlar_tutarlardan()
         Ortam.Calis(Sub()
                         Veri()
                         Siparis()
@@ -668,18 +668,17 @@ Public Class IrsaliyeSiparisTestleri
                         d.HStokKodu.Text = "S1" : Tus(d.HStokKodu, Keys.Enter)
                         d.HMiktar.Text = "2" : Ayril(d.HMiktar)
                         d.EKLE.PerformClick()
-                        Assert.Contains("Belge numarasını değiştiriniz.", Ortam.Mesajlar)
-                        Assert.Equal(2, Sayi("select * from SSIPARISH"))
+                        Assert.DoesNotContain("Belge numarasını değiştiriniz.", Ortam.Mesajlar)
+                        Assert.Equal(3, Sayi("select * from SSIPARISH where HBelgeNo=5001"))
+                        Assert.Equal(3, d.dg1.Rows.Count)
+                        Assert.Equal("195,00", d.BToplam.Text)
+                        ' A number with no saved order takes no lines.
                         d.BBelgeNo.Text = "5002"
-                        For Each s In {({"S1", "4"}), ({"S2", "5"})}
-                            d.HStokKodu.Text = s(0) : Tus(d.HStokKodu, Keys.Enter)
-                            d.HMiktar.Text = s(1) : Ayril(d.HMiktar)
-                            d.EKLE.PerformClick()
-                        Next
-                        Assert.Equal(2, Sayi("select * from SSIPARISH where HBelgeNo=5002"))
-                        Assert.Equal("250,00", d.BToplam.Text)
-                        Assert.Equal("275,00", d.BYekün.Text)
-                        Assert.Equal("25,00", d.BKDV.Text)
+                        d.HStokKodu.Text = "S2" : Tus(d.HStokKodu, Keys.Enter)
+                        d.HMiktar.Text = "5" : Ayril(d.HMiktar)
+                        d.EKLE.PerformClick()
+                        Assert.Contains("Belge numarasını değiştiriniz.", Ortam.Mesajlar)
+                        Assert.Equal(0, Sayi("select * from SSIPARISH where HBelgeNo=5002"))
                     End Sub)
     End Sub
 
