@@ -5,8 +5,9 @@ Partial Public Class SİrsaliyeDegistir
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Looks up the typed customer code in CARI and fills the customer fields, or clears them and
-    ''' returns focus to the code box when there is no match.
+    ''' Looks up the typed customer code in CARI and fills the customer fields. When there is no
+    ''' match while the code box has focus, nothing happens, so a code can be typed; otherwise the
+    ''' fields are cleared and focus returns to the code box.
     ''' </summary>
     Private Sub BCariKodu_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BCariKodu.TextChanged
         Dim baglanti As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
@@ -18,6 +19,7 @@ Partial Public Class SİrsaliyeDegistir
         baglanti.Close()
         Dim kayit As Double = tablo.Rows.Count
         If kayit = 0 Or kayit = -1 Then
+            If BCariKodu.Focused Then Exit Sub
             MsgBox(BCariKodu.Text & " Kodlu cari kart bulunamadı.")
             BCariKodu.Text = ""
             BÜnvan1.Text = ""

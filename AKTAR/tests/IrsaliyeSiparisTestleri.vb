@@ -334,6 +334,24 @@ Public Class IrsaliyeSiparisTestleri
     End Sub
 
     <Fact>
+    Public Sub Irsaliye_degistirilirken_cari_kodu_harf_harf_yazilir()
+        Ortam.Calis(Sub()
+                        Veri()
+                        Dim d = IrsaliyeAc(IrsaliyeKaydet())
+                        d.BCariKodu.Focus()
+                        Ortam.Bekle()
+                        Assert.True(d.BCariKodu.Focused)
+                        Ortam.Mesajlar.Clear()
+                        d.BCariKodu.Text = ""
+                        For Each harf In "C002"
+                            d.BCariKodu.Text &= harf
+                        Next
+                        Assert.Empty(Ortam.Mesajlar)
+                        Assert.Equal({"C002", "DENİZ GIDA", "ANKARA"}, {d.BCariKodu.Text, d.BÜnvan1.Text, d.Bİl.Text})
+                    End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Irsaliye_faturalanir_ikinci_kez_faturalanmaz()
         Ortam.Calis(Sub()
                         Veri()
