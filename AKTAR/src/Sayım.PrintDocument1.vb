@@ -203,7 +203,7 @@ Partial Public Class Sayım
         ' optional second copies at other positions.
         e.Graphics.DrawString(BGün.Text, New System.Drawing.Font(ss, boyut, System.Drawing.FontStyle.Regular), New System.Drawing.SolidBrush(System.Drawing.Color.Black), gunx, guny)
         e.Graphics.DrawString(BAy.Text, New System.Drawing.Font(ss, boyut, System.Drawing.FontStyle.Regular), New System.Drawing.SolidBrush(System.Drawing.Color.Black), ayx, ayy)
-        e.Graphics.DrawString("2016", New System.Drawing.Font(ss, boyut, System.Drawing.FontStyle.Regular), New System.Drawing.SolidBrush(System.Drawing.Color.Black), yilx, yily)
+        e.Graphics.DrawString(BYıl.Text, New System.Drawing.Font(ss, boyut, System.Drawing.FontStyle.Regular), New System.Drawing.SolidBrush(System.Drawing.Color.Black), yilx, yily)
         If tarihy = 0 Then
         Else
 
@@ -226,7 +226,7 @@ Partial Public Class Sayım
         If yiltarihy = 0 Then
         Else
 
-            e.Graphics.DrawString("2016", New System.Drawing.Font(ss, boyut, System.Drawing.FontStyle.Regular), New System.Drawing.SolidBrush(System.Drawing.Color.Black), yiltarihx, yiltarihy)
+            e.Graphics.DrawString(BYıl.Text, New System.Drawing.Font(ss, boyut, System.Drawing.FontStyle.Regular), New System.Drawing.SolidBrush(System.Drawing.Color.Black), yiltarihx, yiltarihy)
         End If
 
         'Fatura Saat

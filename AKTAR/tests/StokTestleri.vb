@@ -634,6 +634,25 @@ Public Class StokTestleri
     End Sub
 
     <Fact>
+    Public Sub Sayim_baskisi_yili_belgenin_yil_alanindan_basar()
+        Ortam.Calis(Sub()
+                        Dim s = Sayim("70001")
+                        ' The layout's two year boxes, at (680, 90) and (680, 120): drawn from the
+                        ' year field, they stay blank while it is empty.
+                        Dim yillar = Function()
+                                         Dim pc As New PreviewPrintController()
+                                         s.PrintDocument1.PrintController = pc
+                                         s.PrintDocument1.Print()
+                                         Dim b = CType(pc.GetPreviewPageInfo()(0).Image, Drawing.Bitmap)
+                                         Return {90, 120}.Select(Function(y) Enumerable.Range(680, 60).Any(Function(x) Enumerable.Range(y, 15).Any(Function(j) b.GetPixel(x, j).R < 128))).ToArray()
+                                     End Function
+                        Assert.Equal({True, True}, yillar())
+                        s.BYıl.Text = ""
+                        Assert.Equal({False, False}, yillar())
+                    End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Sayimda_sifir_tutarli_ya_da_kullanilmis_belge_numarali_satir_eklenmez()
         Ortam.Calis(Sub()
                         IkiKart()
