@@ -113,8 +113,8 @@ Public Class StokListe
             StokEkle.Fiyat3.Text = TABLO.Rows(0).ItemArray(9).ToString
             StokEkle.Fiyat4.Text = TABLO.Rows(0).ItemArray(10).ToString
             StokEkle.Barkodu.Text = TABLO.Rows(0).ItemArray(11).ToString
-            ' The picture is looked up as RESIM\<code>.JPG, relative to the current directory.
-            StokEkle.Resim.ImageLocation = ".\RESIM\" & TABLO.Rows(0).ItemArray(0).ToString & ".JPG"
+            ' The picture is looked up as RESIM\<code>.JPG in the program's folder, where the scan is saved.
+            StokEkle.Resim.ImageLocation = My.Application.Info.DirectoryPath & "\RESIM\" & TABLO.Rows(0).ItemArray(0).ToString & ".JPG"
             StokEkle.ShowDialog()
         End If
     End Sub

@@ -62,7 +62,7 @@ Public Class StokResim
     End Sub
 
     Private Sub KAPAT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KAPAT.Click
-        StokEkle.Resim.ImageLocation = ".\RESIM\" + ResimAdı.Text
+        StokEkle.Resim.ImageLocation = My.Application.Info.DirectoryPath & "\RESIM\" + ResimAdı.Text
         Me.Close()
     End Sub
 

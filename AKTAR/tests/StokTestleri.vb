@@ -156,7 +156,7 @@ Public Class StokTestleri
                                                         End Sub)
                         CiftTikla(liste.dgstoklist, 0, "S0001")
                         AKTAR.My.MyProject.Forms.StokEkle = Nothing
-                        Assert.Equal("S0001|KALEM|Ad|18|Dahil|12,5|15|8690000000017|.\RESIM\S0001.JPG", yuklenen)
+                        Assert.Equal("S0001|KALEM|Ad|18|Dahil|12,5|15|8690000000017|" & Ortam.Klasor & "\RESIM\S0001.JPG", yuklenen)
                         Assert.Equal({"KALEM KIRMIZI", "08", 12.5, 11.25}, Ortam.Sorgu("select Stokİsmi, KDVOranı, Fiyat1, Fiyat2 from STOK where StokKodu='S0001'").Rows(0).ItemArray)
 
                         liste = AKTAR.My.MyProject.Forms.StokListe
@@ -241,12 +241,38 @@ Public Class StokTestleri
                         Assert.Empty(Ortam.Mesajlar)
                         Assert.Equal({New Drawing.Size(200, 150), New Drawing.Size(300, 225)}, olculer)
                         Assert.True(File.Exists(yol))
-                        Assert.Equal(".\RESIM\S0007.JPG", s.Resim.ImageLocation)
+                        Assert.Equal(Ortam.Klasor & "\RESIM\S0007.JPG", s.Resim.ImageLocation)
                         For i = 1 To 40
                             If s.Resim.Image IsNot Nothing AndAlso s.Resim.Image.Width = 200 Then Exit For
                             Ortam.Bekle(50)
                         Next
                         Assert.Equal(New Drawing.Size(200, 150), s.Resim.Image.Size)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Taranan_resim_calisma_klasoru_degisse_de_kartta_gorunur()
+        Ortam.Calis(Sub()
+                        Dim s = AKTAR.My.MyProject.Forms.StokEkle
+                        s.StokKodu.Text = "S0008"
+                        s.Show()
+                        ' Another folder made current meanwhile, as a file dialog may leave it.
+                        Ortam.Diyalog = Sub(f) Sonra(f, Sub()
+                                                            Dim r = CType(f, AKTAR.StokResim)
+                                                            r.Yukle.PerformClick()
+                                                            Directory.SetCurrentDirectory(Path.GetTempPath())
+                                                            r.KAPAT.PerformClick()
+                                                        End Sub)
+                        Try
+                            s.ResimEkle.PerformClick()
+                            For i = 1 To 40
+                                If s.Resim.Image IsNot Nothing AndAlso s.Resim.Image.Width = 200 Then Exit For
+                                Ortam.Bekle(50)
+                            Next
+                            Assert.Equal(New Drawing.Size(200, 150), If(s.Resim.Image Is Nothing, Drawing.Size.Empty, s.Resim.Image.Size))
+                        Finally
+                            Directory.SetCurrentDirectory(Ortam.Klasor)
+                        End Try
                     End Sub)
     End Sub
 
