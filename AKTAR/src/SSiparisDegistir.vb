@@ -80,16 +80,16 @@ Public Class SSiparisDegistir
             TOPLAMTUTAR = dg1.Item(9, 0).Value
         End If
         If miktar = 2 Then
-            TOPLAMTUTAR = dg1.Item(9, 0).Value + Convert.ToInt32(dg1.Item(9, 1).Value)
+            TOPLAMTUTAR = dg1.Item(9, 0).Value + Convert.ToDouble(dg1.Item(9, 1).Value)
         End If
         If miktar = 3 Then
-            TOPLAMTUTAR = dg1.Item(9, 0).Value + Convert.ToInt32(dg1.Item(9, 1).Value) + Convert.ToInt32(dg1.Item(9, 2).Value)
+            TOPLAMTUTAR = dg1.Item(9, 0).Value + Convert.ToDouble(dg1.Item(9, 1).Value) + Convert.ToDouble(dg1.Item(9, 2).Value)
         End If
         If miktar = 4 Then
-            TOPLAMTUTAR = dg1.Item(9, 0).Value + Convert.ToInt32(dg1.Item(9, 1).Value) + Convert.ToInt32(dg1.Item(9, 2).Value) + Convert.ToInt32(dg1.Item(9, 3).Value)
+            TOPLAMTUTAR = dg1.Item(9, 0).Value + Convert.ToDouble(dg1.Item(9, 1).Value) + Convert.ToDouble(dg1.Item(9, 2).Value) + Convert.ToDouble(dg1.Item(9, 3).Value)
         End If
         If miktar = 5 Then
-            TOPLAMTUTAR = dg1.Item(9, 0).Value + Convert.ToInt32(dg1.Item(9, 1).Value) + Convert.ToInt32(dg1.Item(9, 2).Value) + Convert.ToInt32(dg1.Item(9, 3).Value) + Convert.ToInt32(dg1.Item(9, 4).Value)
+            TOPLAMTUTAR = dg1.Item(9, 0).Value + Convert.ToDouble(dg1.Item(9, 1).Value) + Convert.ToDouble(dg1.Item(9, 2).Value) + Convert.ToDouble(dg1.Item(9, 3).Value) + Convert.ToDouble(dg1.Item(9, 4).Value)
         End If
         BToplam.Text = TOPLAMTUTAR
         Dim TOPLAMtutar1 As Double
@@ -98,16 +98,16 @@ Public Class SSiparisDegistir
             TOPLAMtutar1 = dg1.Item(10, 0).Value
         End If
         If miktar = 2 Then
-            TOPLAMtutar1 = dg1.Item(10, 0).Value + Convert.ToInt32(dg1.Item(10, 1).Value)
+            TOPLAMtutar1 = dg1.Item(10, 0).Value + Convert.ToDouble(dg1.Item(10, 1).Value)
         End If
         If miktar = 3 Then
-            TOPLAMtutar1 = dg1.Item(10, 0).Value + Convert.ToInt32(dg1.Item(10, 1).Value) + Convert.ToInt32(dg1.Item(10, 2).Value)
+            TOPLAMtutar1 = dg1.Item(10, 0).Value + Convert.ToDouble(dg1.Item(10, 1).Value) + Convert.ToDouble(dg1.Item(10, 2).Value)
         End If
         If miktar = 4 Then
-            TOPLAMtutar1 = dg1.Item(10, 0).Value + Convert.ToInt32(dg1.Item(10, 1).Value) + Convert.ToInt32(dg1.Item(10, 2).Value) + Convert.ToInt32(dg1.Item(10, 3).Value)
+            TOPLAMtutar1 = dg1.Item(10, 0).Value + Convert.ToDouble(dg1.Item(10, 1).Value) + Convert.ToDouble(dg1.Item(10, 2).Value) + Convert.ToDouble(dg1.Item(10, 3).Value)
         End If
         If miktar = 5 Then
-            TOPLAMtutar1 = dg1.Item(10, 0).Value + Convert.ToInt32(dg1.Item(10, 1).Value) + Convert.ToInt32(dg1.Item(10, 2).Value) + Convert.ToInt32(dg1.Item(10, 3).Value) + Convert.ToInt32(dg1.Item(10, 4).Value)
+            TOPLAMtutar1 = dg1.Item(10, 0).Value + Convert.ToDouble(dg1.Item(10, 1).Value) + Convert.ToDouble(dg1.Item(10, 2).Value) + Convert.ToDouble(dg1.Item(10, 3).Value) + Convert.ToDouble(dg1.Item(10, 4).Value)
         End If
         BYekün.Text = TOPLAMtutar1
         ' Both operands were already reformatted to N2 by their TextChanged handlers, so this

@@ -689,7 +689,7 @@ Public Class IrsaliyeSiparisTestleri
                         Assert.DoesNotContain("Belge numarasını değiştiriniz.", Ortam.Mesajlar)
                         Assert.Equal(3, Sayi("select * from SSIPARISH where HBelgeNo=5001"))
                         Assert.Equal(3, d.dg1.Rows.Count)
-                        Assert.Equal("195,00", d.BToplam.Text)
+                        Assert.Equal({"195,00", "23,10", "218,10"}, {d.BToplam.Text, d.BKDV.Text, d.BYekün.Text})
                         ' A number with no saved order takes no lines.
                         d.BBelgeNo.Text = "5002"
                         d.HStokKodu.Text = "S2" : Tus(d.HStokKodu, Keys.Enter)
