@@ -207,8 +207,8 @@ Public Class SSiparisDegistir
         ' Total is price × quantity. For example, 12,50 × 4 gives 50, shown as "50,00". A price of
         ' exactly "0" skips this, so a total typed by hand is kept.
         HTutar.Text = HFiyat.Text * HMiktar.Text
-        HFiyat.Text = CSng(HFiyat.Text).ToString("N2")
-        HTutar.Text = CSng(HTutar.Text).ToString("N2")
+        HFiyat.Text = CDbl(HFiyat.Text).ToString("N2")
+        HTutar.Text = CDbl(HTutar.Text).ToString("N2")
     End Sub
     Private Sub HFiyat_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles HFiyat.TextChanged
         ' An empty box or a lone comma becomes "0", so the multiplication in the Leave handlers
@@ -238,8 +238,8 @@ Public Class SSiparisDegistir
         Else
             HTutar.Text = HFiyat.Text * HMiktar.Text
         End If
-        HFiyat.Text = CSng(HFiyat.Text).ToString("N2")
-        HTutar.Text = CSng(HTutar.Text).ToString("N2")
+        HFiyat.Text = CDbl(HFiyat.Text).ToString("N2")
+        HTutar.Text = CDbl(HTutar.Text).ToString("N2")
     End Sub
     Private Sub HMiktar_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles HMiktar.TextChanged
         ' An empty quantity becomes "0" for the same reason. The selection lets typing overwrite
@@ -269,8 +269,8 @@ Public Class SSiparisDegistir
             ' as "12,50". A quantity of "0" skips the division, so no price is derived from it.
             HFiyat.Text = HTutar.Text / HMiktar.Text
         End If
-        HFiyat.Text = CSng(HFiyat.Text).ToString("N2")
-        HTutar.Text = CSng(HTutar.Text).ToString("N2")
+        HFiyat.Text = CDbl(HFiyat.Text).ToString("N2")
+        HTutar.Text = CDbl(HTutar.Text).ToString("N2")
     End Sub
     Private Sub HTutar_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles HTutar.TextChanged
         ' An empty total becomes "0", so the division and formatting in HTutar_Leave can parse it.
@@ -552,14 +552,14 @@ Public Class SSiparisDegistir
         End If
     End Sub
     Private Sub BToplam_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BToplam.TextChanged
-        ' CSng throws on empty or non-numeric text, so every value written to BToplam, BKDV or
+        ' CDbl throws on empty or non-numeric text, so every value written to BToplam, BKDV or
         ' BYekün must parse as a number. That includes the header values read on load.
-        BToplam.Text = CSng(BToplam.Text).ToString("N2")
+        BToplam.Text = CDbl(BToplam.Text).ToString("N2")
     End Sub
     Private Sub BYekün_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BYekün.TextChanged
-        BYekün.Text = CSng(BYekün.Text).ToString("N2")
+        BYekün.Text = CDbl(BYekün.Text).ToString("N2")
     End Sub
     Private Sub BKDV_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BKDV.TextChanged
-        BKDV.Text = CSng(BKDV.Text).ToString("N2")
+        BKDV.Text = CDbl(BKDV.Text).ToString("N2")
     End Sub
 End Class

@@ -700,6 +700,22 @@ Public Class IrsaliyeSiparisTestleri
                     End Sub)
     End Sub
 
+    <Fact>
+    Public Sub Siparise_eklenen_buyuk_tutar_kurusuyla_yazilir()
+        Ortam.Calis(Sub()
+                        Veri()
+                        Siparis()
+                        Dim d = SiparisAc()
+                        d.HStokKodu.Text = "S1" : Tus(d.HStokKodu, Keys.Enter)
+                        d.HMiktar.Text = "1"
+                        d.HFiyat.Text = "150000,01" : Ayril(d.HFiyat)
+                        Assert.Equal({"150.000,01", "150.000,01"}, {d.HFiyat.Text, d.HTutar.Text})
+                        d.EKLE.PerformClick()
+                        Assert.Equal(150000.01, CDbl(Ortam.Sorgu("select HTutar from SSIPARISH where HBelgeNo=5001 and HTutar>1000").Rows(0)(0)))
+                        Assert.Equal("150.170,01", d.BToplam.Text)
+                    End Sub)
+    End Sub
+
     ' ---------------------------------------------------------------- order delivery
 
     <Fact>
