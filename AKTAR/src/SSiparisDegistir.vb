@@ -125,9 +125,9 @@ Public Class SSiparisDegistir
             k.Fill(tablo)
             baglanti.Close()
             Dim bulunansatirsayisi As Double = tablo.Rows.Count
-            ' Enter moves on to the date only when no SSIPARISB header already uses this number.
-            ' Otherwise focus stays on the number.
-            If bulunansatirsayisi > 0 Then
+            ' Enter moves on to the date only when an SSIPARISB header, the saved order, uses this
+            ' number. Otherwise focus stays on the number.
+            If bulunansatirsayisi = 0 Then
                 MsgBox("Belge numarasını değiştiriniz.")
                 Exit Sub
             End If

@@ -682,6 +682,7 @@ Public Class IrsaliyeSiparisTestleri
                         Veri()
                         Siparis()
                         Dim d = SiparisAc()
+                        Tus(d.BBelgeNo, Keys.Enter)
                         d.BCariKodu.Text = "C001" : Tus(d.BCariKodu, Keys.Enter)
                         d.HStokKodu.Text = "S1" : Tus(d.HStokKodu, Keys.Enter)
                         d.HMiktar.Text = "2" : Ayril(d.HMiktar)
