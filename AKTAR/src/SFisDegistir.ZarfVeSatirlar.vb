@@ -9,8 +9,8 @@ Partial Public Class SFisDegistir
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' This runs on every change of the code box. Each typed character queries the database, so a
-    ''' partial code brings up the not-found message.
+    ''' This runs on every change of the code box. Each typed character queries the database; a
+    ''' partial code typed into the box finds no card and is left as it is, as AFisDegistir does.
     ''' </summary>
     Private Sub BCariKodu_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BCariKodu.TextChanged
         Dim baglanti As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
@@ -23,6 +23,7 @@ Partial Public Class SFisDegistir
         baglanti.Close()
         Dim kayıtSayısı As Double = Tablo.Rows.Count
         If kayıtSayısı = 0 Or kayıtSayısı = -1 Then
+            If BCariKodu.Focused Then Exit Sub
             MsgBox(BCariKodu.Text & " Kodlu cari kart bulunamadı.")
             ' Clearing the code raises this handler again with an empty code.
             BCariKodu.Text = ""

@@ -419,6 +419,21 @@ Public Class SatisFisTestleri
     End Sub
 
     <Fact>
+    Public Sub Satis_fisi_degistirde_cari_kodu_harf_harf_yazilir()
+        Ortam.Calis(Sub()
+                        Dim d = KayitliFis()
+                        Ortam.Sorgu("insert into CARI (CariKodu, İsim1) values ('C002','BORA LTD.')")
+                        d.BCariKodu.Focus()
+                        d.BCariKodu.Text = ""
+                        For Each harf In "C002"
+                            d.BCariKodu.Text &= harf
+                        Next
+                        Assert.DoesNotContain(Ortam.Mesajlar, Function(m) m.Contains("Kodlu cari kart bulunamadı."))
+                        Assert.Equal({"C002", "BORA LTD."}, {d.BCariKodu.Text, d.BÜnvan1.Text})
+                    End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Fis_dizayni_yuklenir_ama_lisanssiz_kaydetmez()
         Ortam.Calis(Sub()
                         Dim fd = AKTAR.My.MyProject.Forms.FisDizaynı
