@@ -137,7 +137,7 @@ Partial Public Class BSfaturaEkle
 
         e.Graphics.DrawString(BGün.Text, New Font(rfont, rboyut, FontStyle.Regular), New SolidBrush(Color.Black), gunx2, guny2)
         e.Graphics.DrawString(BAy.Text, New Font(rfont, rboyut, FontStyle.Regular), New SolidBrush(Color.Black), aymx2, aymy2)
-        e.Graphics.DrawString("2013", New Font(rfont, rboyut, FontStyle.Regular), New SolidBrush(Color.Black), yilx2, yily2)
+        e.Graphics.DrawString(BYıl.Text, New Font(rfont, rboyut, FontStyle.Regular), New SolidBrush(Color.Black), yilx2, yily2)
         If tarihy2 = 0 Then
         Else : e.Graphics.DrawString("Tarih", New Font(rfont, rboyut, FontStyle.Regular), New SolidBrush(Color.Black), tarihx2, tarihy2)
         End If
@@ -149,7 +149,7 @@ Partial Public Class BSfaturaEkle
         Else : e.Graphics.DrawString(BAy.Text, New Font(rfont, rboyut, FontStyle.Regular), New SolidBrush(Color.Black), odemeayx, odemeayy)
         End If
         If odemeyily = 0 Then
-        Else : e.Graphics.DrawString("2013", New Font(rfont, rboyut, FontStyle.Regular), New SolidBrush(Color.Black), odemeyilx, odemeyily)
+        Else : e.Graphics.DrawString(BYıl.Text, New Font(rfont, rboyut, FontStyle.Regular), New SolidBrush(Color.Black), odemeyilx, odemeyily)
         End If
         If saaty = 0 Then
         Else : e.Graphics.DrawString(BSaat.Text, New Font(rfont, rboyut, FontStyle.Regular), New SolidBrush(Color.Black), saatx, saaty)
