@@ -146,13 +146,13 @@ Partial Public Class SfaturaEkle
                 Bİskonto.Text = CDbl(Bİskonto.Text).ToString("N2")
             End If
 
-            ' Here the ratio is taken against the net, so Net * oran equals the VAT already shown.
-            ' Only the grand total moves, to Net + VAT, e.g. 90 + 18 = 108.
+            ' BKDV here is BYekün - BToplam, and BYekün already holds the line discounts, so the
+            ' ratio is the VAT over the subtotal net of the line discounts, as in SFisEkle.
             If KISKTUTAR.Text > 0 Then
                 Dim d As Double = Bİskonto.Text
                 Dim KDV As Double = BKDV.Text
                 Dim Net As Double = BNetToplam.Text
-                Dim oran As Double = KDV / Net
+                Dim oran As Double = (KDV + CDbl(KISKTUTAR.Text)) / (CDbl(BToplam.Text) - CDbl(KISKTUTAR.Text))
                 KDV = Net * oran
                 Dim son As Double = Net + KDV
                 BKDV.Text = KDV
