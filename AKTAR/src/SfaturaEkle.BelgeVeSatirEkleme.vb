@@ -64,7 +64,7 @@ Partial Public Class SfaturaEkle
 
 
             i = i1 + i2 + i3
-            HİskTutar.Text = CType(i, Single).ToString("N2")
+            HİskTutar.Text = CType(i, Double).ToString("N2")
 
 
             '------------------------
@@ -349,7 +349,7 @@ Partial Public Class SfaturaEkle
             End If
 
             BKdv1.Text = kdv1
-            BKdv1.Text = CType(BKdv1.Text, Single).ToString("N2")
+            BKdv1.Text = CType(BKdv1.Text, Double).ToString("N2")
 
             '---------------------------------------------------------------------
             komuta1 = New OleDb.OleDbDataAdapter("SELECT SUM (HTutar - HİskTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='08' ", Bclk2)
@@ -369,7 +369,7 @@ Partial Public Class SfaturaEkle
             End If
 
             BKdv8.Text = km
-            BKdv8.Text = CType(BKdv8.Text, Single).ToString("N2")
+            BKdv8.Text = CType(BKdv8.Text, Double).ToString("N2")
 
             '--------------------------------------------------------------------
             komuta2 = New OleDb.OleDbDataAdapter("SELECT SUM (HTutar - HİskTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='18' ", Bclk2)
@@ -390,7 +390,7 @@ Partial Public Class SfaturaEkle
             End If
 
             BKdv18.Text = kc
-            BKdv18.Text = CType(BKdv18.Text, Single).ToString("N2")
+            BKdv18.Text = CType(BKdv18.Text, Double).ToString("N2")
 
             '-------------------------------------------
             If Bİskonto.Text = "" Or Bİskonto.Text = "0" Then
@@ -591,7 +591,7 @@ Partial Public Class SfaturaEkle
 
             kdv = kdv / 100 + 1
             HFiyat.Text = fyt / kdv
-            HFiyat.Text = CType(HFiyat.Text, Single).ToString("N4")
+            HFiyat.Text = CType(HFiyat.Text, Double).ToString("N4")
             HFiyat.SelectAll()
         End If
     End Sub
@@ -616,8 +616,8 @@ Partial Public Class SfaturaEkle
         HTutar.Text = HFiyat.Text * HMiktar.Text
 
 
-        HFiyat.Text = CType(HFiyat.Text, Single).ToString("N4")
-        HTutar.Text = CType(HTutar.Text, Single).ToString("N2")
+        HFiyat.Text = CType(HFiyat.Text, Double).ToString("N4")
+        HTutar.Text = CType(HTutar.Text, Double).ToString("N2")
 
     End Sub
 

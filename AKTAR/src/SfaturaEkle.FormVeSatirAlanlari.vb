@@ -125,7 +125,7 @@ Partial Public Class SfaturaEkle
                         BYekün.Text = BHNetToplam + BHKDV
                         '------------------------------------
                         BNetToplam.Text = CDbl(BNetToplam.Text).ToString("N2")
-                        OTVTUTAR.Text = CSng(OTVTUTAR.Text).ToString("N2")
+                        OTVTUTAR.Text = CDbl(OTVTUTAR.Text).ToString("N2")
                     End If
                     ' This runs after the branch above has already made a positive net total
                     ' larger, so only one of the two branches applies. With no net total, the tax
@@ -145,7 +145,7 @@ Partial Public Class SfaturaEkle
                         BYekün.Text = BHToplam + BHKDV
                         '--------------------------------------
                         BNetToplam.Text = CDbl(BNetToplam.Text).ToString("N2")
-                        OTVTUTAR.Text = CSng(OTVTUTAR.Text).ToString("N2")
+                        OTVTUTAR.Text = CDbl(OTVTUTAR.Text).ToString("N2")
                     End If
                 End If
                 '--------------------------------------------------
@@ -168,7 +168,7 @@ Partial Public Class SfaturaEkle
                         BYekün.Text = BKdv18.Text + BH2NetToplam
                         '------------------------------------
                         BNetToplam.Text = CDbl(BNetToplam.Text).ToString("N2")
-                        OTVTUTAR.Text = CSng(OTVTUTAR.Text).ToString("N2")
+                        OTVTUTAR.Text = CDbl(OTVTUTAR.Text).ToString("N2")
                     End If
                     '-----------------------------------------------
                     If BNetToplam.Text = 0 Then
@@ -185,7 +185,7 @@ Partial Public Class SfaturaEkle
                         BYekün.Text = BKdv18.Text + BH2Toplam
                         '--------------------------------------
                         BNetToplam.Text = CDbl(BNetToplam.Text).ToString("N2")
-                        OTVTUTAR.Text = CSng(OTVTUTAR.Text).ToString("N2")
+                        OTVTUTAR.Text = CDbl(OTVTUTAR.Text).ToString("N2")
                     End If
                     '----------------------------------------------------------------------
                 End If

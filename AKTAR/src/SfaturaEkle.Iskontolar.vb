@@ -21,7 +21,7 @@ Partial Public Class SfaturaEkle
         End If
         ' N2 formats with the current culture, so the "0,00" comparisons below match only where
         ' the decimal separator is a comma.
-        IT.Text = CSng(IT.Text).ToString("N2")
+        IT.Text = CDbl(IT.Text).ToString("N2")
 
         If Bİskonto.Text = "" OrElse Bİskonto.Text = 0 Then
             Bİskonto.Text = IT.Text
@@ -315,7 +315,7 @@ Partial Public Class SfaturaEkle
 
 
             BKdv1.Text = toparası
-            BKdv1.Text = CSng(BKdv1.Text).ToString("N2")
+            BKdv1.Text = CDbl(BKdv1.Text).ToString("N2")
 
             Dim daComboBrand4 As New OleDbDataAdapter("SELECT SUM (HTutar - HİskTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='08' ",
             baglan0)
@@ -327,7 +327,7 @@ Partial Public Class SfaturaEkle
             daComboBrand4.Fill(dtComboBrand4)
             baglan0.Close()
 
-            ' Held as text, so the product is stored as a string and parsed again by CSng before
+            ' Held as text, so the product is stored as a string and parsed again by CDbl before
             ' N2 formatting.
             Dim toparası8 As String = 0
             If dtComboBrand4.Rows(0).ItemArray(0).ToString() = "" Then
@@ -339,7 +339,7 @@ Partial Public Class SfaturaEkle
 
 
             BKdv8.Text = toparası8
-            BKdv8.Text = CSng(BKdv8.Text).ToString("N2")
+            BKdv8.Text = CDbl(BKdv8.Text).ToString("N2")
 
             Dim daComboBrand5 As New OleDbDataAdapter("SELECT SUM (HTutar - HİskTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='18' ",
            baglan0)
@@ -362,7 +362,7 @@ Partial Public Class SfaturaEkle
 
 
             BKdv18.Text = toparası18
-            BKdv18.Text = CSng(BKdv18.Text).ToString("N2")
+            BKdv18.Text = CDbl(BKdv18.Text).ToString("N2")
 
             ' Total VAT comes from gross minus net over all lines, not from adding up the three
             ' buckets.
@@ -385,7 +385,7 @@ Partial Public Class SfaturaEkle
             I.SelectAll()
         End If
         IT.Text = BToplam.Text / 100 * I.Text
-        IT.Text = CSng(IT.Text).ToString("N2")
+        IT.Text = CDbl(IT.Text).ToString("N2")
 
     End Sub
     Private Sub Hİsk1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Hİsk1.KeyDown
@@ -456,7 +456,7 @@ Partial Public Class SfaturaEkle
         ' Only the sum of the three discount amounts is shown. The reduced HTutarım is not written
         ' back to any field.
         toplam = iskontotutarı + iskontotutarı2 + iskontotutarı3
-        HİskTutar.Text = CSng(toplam).ToString("N2")
+        HİskTutar.Text = CDbl(toplam).ToString("N2")
 
 
     End Sub
@@ -540,7 +540,7 @@ Partial Public Class SfaturaEkle
         HTutarım = HTutarım - iskontotutarı3
 
         toplam = iskontotutarı + iskontotutarı2 + iskontotutarı3
-        HİskTutar.Text = CSng(toplam).ToString("N2")
+        HİskTutar.Text = CDbl(toplam).ToString("N2")
 
     End Sub
     Private Sub Hİsk2_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Hİsk2.MouseClick
@@ -619,7 +619,7 @@ Partial Public Class SfaturaEkle
         HTutarım = HTutarım - iskontotutarı3
 
         toplam = iskontotutarı + iskontotutarı2 + iskontotutarı3
-        HİskTutar.Text = CSng(toplam).ToString("N2")
+        HİskTutar.Text = CDbl(toplam).ToString("N2")
 
     End Sub
     Private Sub Hİsk3_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Hİsk3.MouseClick

@@ -52,7 +52,7 @@ Partial Public Class SfaturaEkle
                 BYekün.Text = net + kdv - tevkifatt - ilk
             End If
 
-            BStopaj.Text = CSng(BStopaj.Text).ToString("N2")
+            BStopaj.Text = CDbl(BStopaj.Text).ToString("N2")
 
         End If
 
@@ -336,7 +336,7 @@ Partial Public Class SfaturaEkle
                         End If
                         BKdv1.Text = toplamkdv1
 
-                        BKdv1.Text = CSng(BKdv1.Text).ToString("N2")
+                        BKdv1.Text = CDbl(BKdv1.Text).ToString("N2")
 
                         Dim dad8 As New OleDb.OleDbDataAdapter("SELECT SUM (HTutar - HİskTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='08' ", conH2)
                         dad8.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
@@ -354,7 +354,7 @@ Partial Public Class SfaturaEkle
 
                         End If
                         BKdv8.Text = toplamkdv8
-                        BKdv8.Text = CSng(BKdv8.Text).ToString("N2")
+                        BKdv8.Text = CDbl(BKdv8.Text).ToString("N2")
 
                         Dim dad18 As New OleDb.OleDbDataAdapter("SELECT SUM (HTutar - HİskTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='18' ", conH2)
                         dad18.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
@@ -373,7 +373,7 @@ Partial Public Class SfaturaEkle
 
                         End If
                         BKdv18.Text = toplamkdv18
-                        BKdv18.Text = CSng(BKdv18.Text).ToString("N2")
+                        BKdv18.Text = CDbl(BKdv18.Text).ToString("N2")
                         If Bİskonto.Text = "" Or Bİskonto.Text = "0" Then
                             BKDV.Text = BYekün.Text - BToplam.Text
 

@@ -20,8 +20,8 @@ Partial Public Class SfaturaEkle
         End If
 
         '*************** FİYAT VE TUTARI DÜZELTİYOR.
-        HFiyat.Text = (CSng(HFiyat.Text)).ToString("N4")
-        HTutar.Text = (CSng(HTutar.Text)).ToString("N2")
+        HFiyat.Text = (CDbl(HFiyat.Text)).ToString("N4")
+        HTutar.Text = (CDbl(HTutar.Text)).ToString("N2")
     End Sub
     Private Sub HMiktar_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles HMiktar.MouseClick
         HMiktar.SelectAll()
@@ -71,7 +71,7 @@ Partial Public Class SfaturaEkle
             ' Removes VAT from the typed amount, for example 118 at 18 percent gives 118 / 1,18 =
             ' 100,00.
             HTutar.Text = Ham / HTt
-            HTutar.Text = (CSng(HTutar.Text)).ToString("N2")
+            HTutar.Text = (CDbl(HTutar.Text)).ToString("N2")
             HTutar.SelectAll()
         End If
 
@@ -85,7 +85,7 @@ Partial Public Class SfaturaEkle
             HKT = HKdvOranı.Text
             HKT = (HKT / 100) + 1
             HTutar.Text = Ham / HKT
-            HTutar.Text = (CSng(HTutar.Text)).ToString("N2")
+            HTutar.Text = (CDbl(HTutar.Text)).ToString("N2")
             HTutar.SelectAll()
         End If
     End Sub
@@ -101,7 +101,7 @@ Partial Public Class SfaturaEkle
 
         Dim TutarFiyat As String
         TutarFiyat = (HMiktar.Text * HFiyat.Text)
-        TutarFiyat = (CSng(TutarFiyat)).ToString("N2")
+        TutarFiyat = (CDbl(TutarFiyat)).ToString("N2")
         ' When the typed amount still matches quantity times price at two decimals, the price is
         ' kept; otherwise the price is worked back from the amount, for example 31 / 3 = 10,3333.
         If TutarFiyat = HTutar.Text Then
@@ -112,8 +112,8 @@ Partial Public Class SfaturaEkle
                 HFiyat.Text = HTutar.Text / HMiktar.Text
             End If
 
-            HFiyat.Text = (CSng(HFiyat.Text)).ToString("N4")
-            HTutar.Text = (CSng(HTutar.Text)).ToString("N2")
+            HFiyat.Text = (CDbl(HFiyat.Text)).ToString("N4")
+            HTutar.Text = (CDbl(HTutar.Text)).ToString("N2")
         End If
 
     End Sub
@@ -283,7 +283,7 @@ Partial Public Class SfaturaEkle
                     HTt = HKdvOranı.Text
                     HTt = (HTt / 100) + 1
                     HFiyat.Text = Ham / HTt
-                    HFiyat.Text = (CSng(HFiyat.Text)).ToString("N4")
+                    HFiyat.Text = (CDbl(HFiyat.Text)).ToString("N4")
                     HFiyat.SelectAll()
                 End If
                 HMiktar.Select()
