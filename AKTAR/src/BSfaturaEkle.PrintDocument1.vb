@@ -206,7 +206,7 @@ Partial Public Class BSfaturaEkle
         Static genelt As Double = 0
         bvms = ""
         Dim d, bvstok, bvmiktar, urunkodu, tsatir, bvstokkod, bvstokadi As String
-        Dim bvy As Single
+        Dim bvy As Double
         Dim rsatirfont As New Font(rfont, rboyut, FontStyle.Regular)
         Dim rsatirfirca As New SolidBrush(Color.Black)
         ' genelt is cleared at the start of every job because it is Static.
@@ -226,12 +226,12 @@ Partial Public Class BSfaturaEkle
                 tsatir = bvdt.Rows(yh - 1).ItemArray(6).ToString
                 d = bvdt.Rows(yh - 1).ItemArray(7).ToString
 
-                ' CSng parses with the current culture. An empty or non-numeric field throws here.
-                bvy = CSng(tsatir)
+                ' CDbl parses with the current culture. An empty or non-numeric field throws here.
+                bvy = CDbl(tsatir)
                 ' On page one the unit price shows four decimals, for example 12.5 prints as
                 ' "12.5000".
                 tsatir = bvy.ToString("N4")
-                bvy = CSng(d)
+                bvy = CDbl(d)
                 d = bvy.ToString("N2")
 
                 If urunkoduy = 0 Then
@@ -318,9 +318,9 @@ Partial Public Class BSfaturaEkle
                         tsatir = bvdt.Rows(yh2 - 1).ItemArray(6).ToString
                         d = bvdt.Rows(yh2 - 1).ItemArray(7).ToString
 
-                        bvy = CSng(tsatir)
+                        bvy = CDbl(tsatir)
                         tsatir = bvy.ToString("N4")
-                        bvy = CSng(d)
+                        bvy = CDbl(d)
                         d = bvy.ToString("N2")
 
 

@@ -228,10 +228,10 @@ Partial Public Class SfaturaEkle
         ' The balance is debit minus credit. Example: BORÇ 1500 and ALACAK 400 give 1100. With an
         ' invoice total of 200, the current balance prints 1,100.00 and the previous one 900.
         Dim Oncekibakiye As Double = Boraalacak - BOraborc
-        Dim Önceki As New Single
+        Dim Önceki As New Double
         Önceki = Oncekibakiye
         Dim first As String = Önceki.ToString("N2")
-        Dim Shdi As New Single
+        Dim Shdi As New Double
         Shdi = Oncekibakiye - BYekün.Text
         Dim Şimdiki As String = Shdi.ToString("N2")
 
@@ -529,7 +529,7 @@ Partial Public Class SfaturaEkle
                     Dim Tutar As String = SfaturaTabla1.Rows(i - 1).ItemArray(7).ToString()
 
                     'Birim Fiyat Float  
-                    Dim singleValue As New Single
+                    Dim singleValue As New Double
                     ' The unit price is first rounded to four decimals.
                     singleValue = birim_fiyatı
                     birim_fiyatı = singleValue.ToString("N4")
@@ -537,13 +537,13 @@ Partial Public Class SfaturaEkle
                     ' BFiyatHane = 2 reparses the four-decimal text and rounds again to two.
                     ' Example: 12.34567 gives 12.3457, then 12.35.
                     If BFiyatHane = 2 Then
-                        Dim singleValuev3 As New Single
+                        Dim singleValuev3 As New Double
                         singleValuev3 = birim_fiyatı
                         birim_fiyatı = singleValuev3.ToString("N2")
                     End If
 
                     ' Tutar FLAT 
-                    Dim singleValue2 As New Single
+                    Dim singleValue2 As New Double
                     singleValue2 = Tutar
                     Tutar = singleValue2.ToString("N2")
 
@@ -818,7 +818,7 @@ Partial Public Class SfaturaEkle
                     ' the last line instead of the totals.
                     e.Graphics.DrawString("Nakli Tutar", New Font(fontAdı, CType(boyut, Single), FontStyle.Regular), New SolidBrush(Color.Black), BPlasiyer_Y, BPlasiyer_X + satiryaz)
 
-                    Dim str_küsut As New Single
+                    Dim str_küsut As New Double
                     str_küsut = onalttoplam
                     nkle = str_küsut.ToString("N2")
 
@@ -852,7 +852,7 @@ Partial Public Class SfaturaEkle
                 ' The carried sum goes one row (20 units) above the first line of page two.
                 e.Graphics.DrawString("Nakli Tutar", New Font(fontAdı, CType(boyut, Single), FontStyle.Regular), New SolidBrush(Color.Black), BPlasiyer_Y, BPlasiyer_X - 20)
 
-                Dim str_küsut As New Single
+                Dim str_küsut As New Double
                 str_küsut = onalttoplam
                 nkle = str_küsut.ToString("N2")
 
@@ -874,11 +874,11 @@ Partial Public Class SfaturaEkle
                     ' On page two the unit price always has two decimals and the quantity column
                     ' is printed as read, whatever BFiyatHane and MiktarDetayı hold. No currency
                     ' signs are drawn here.
-                    Dim singleValue As New Single
+                    Dim singleValue As New Double
                     singleValue = birim_fiyatı
                     birim_fiyatı = singleValue.ToString("N2")
 
-                    Dim singleValue2 As New Single
+                    Dim singleValue2 As New Double
                     singleValue2 = Tutar
                     Tutar = singleValue2.ToString("N2")
 

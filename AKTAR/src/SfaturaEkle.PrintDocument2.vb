@@ -213,8 +213,7 @@ Partial Public Class SfaturaEkle
         ' off it. With BORÇ 1500, ALACAK 400 and BYekün 300, the current balance is 1,100.00 and
         ' the previous one is 800.00.
         Toplam = Borç - Alacak
-        Dim Toplam_ As Single
-        ' Single keeps only about 7 significant digits, so large balances print rounded.
+        Dim Toplam_ As Double
         Toplam_ = Toplam
         Dim SimdiBakiye As String
         SimdiBakiye = Toplam_.ToString("N2")
@@ -481,7 +480,7 @@ Partial Public Class SfaturaEkle
 
                 Dim BirimFiyat As String = dtt.Rows(x - 1).ItemArray(6).ToString()
                 Dim Bedel As String = dtt.Rows(x - 1).ItemArray(7).ToString()
-                Dim yBirimFiyat, yBedel As Single
+                Dim yBirimFiyat, yBedel As Double
 
                 ' The unit price is formatted to four decimals, or to two when mToplamRef is 2, in
                 ' which case the formatted text is parsed again: 3.14159 becomes "3.1416" and then
@@ -699,7 +698,7 @@ Partial Public Class SfaturaEkle
                 ' below the 21st line, in the code and amount columns.
                 e.Graphics.DrawString("Nakli Tutar", New Font(Fontname, Fontsize, FontStyle.Regular), New SolidBrush(Color.Black), mÜnvan1, mİl + (YB))
 
-                Dim ToPlamToplam As Single
+                Dim ToPlamToplam As Double
                 ToPlamToplam = Toplamtoplam_
                 bolunen = ToPlamToplam.ToString("N2")
 
@@ -749,7 +748,7 @@ Partial Public Class SfaturaEkle
                     ' On page 2 the carried amount sits 20 units above the first line position.
                     e.Graphics.DrawString("Nakli Tutar", New Font(Fontname, Fontsize, FontStyle.Regular), New SolidBrush(Color.Black), mÜnvan1, mİl - 20)
 
-                    Dim ToPlamToplam As Single
+                    Dim ToPlamToplam As Double
                     ToPlamToplam = Toplamtoplam_
                     bolunen = ToPlamToplam.ToString("N2")
 
@@ -764,7 +763,7 @@ Partial Public Class SfaturaEkle
                         Dim Miktar As String = dtt.Rows(y - 1).ItemArray(5).ToString()
                         Dim BirimFiyat As String = dtt.Rows(y - 1).ItemArray(6).ToString()
                         Dim Bedel As String = dtt.Rows(y - 1).ItemArray(7).ToString()
-                        Dim yBirimFiyat, yBedel As Single
+                        Dim yBirimFiyat, yBedel As Double
 
 
                         yBirimFiyat = BirimFiyat

@@ -200,9 +200,9 @@ Partial Public Class SfaturaEkle
         ' sonuç4 is printed as Şimdiki Bakiye. Önceki Bakiye is shown as sonuç4 minus BYekün.
         Dim sonuç4 As Double = xB - xA
 
-        Dim bakiye44 As Single = sonuç4
+        Dim bakiye44 As Double = sonuç4
         Dim ekranbakıye44 As String = bakiye44.ToString("N2")
-        Dim bakiye4 As Single = sonuç4 - CType(BYekün.Text, Double)
+        Dim bakiye4 As Double = sonuç4 - CType(BYekün.Text, Double)
         Dim ekranbakıye4 As String = bakiye4.ToString("N2")
         Dim fonk As String = "Tahoma"
         ' Every field uses this font name and size. These numeric strings, and xb1 and xb2 below,
@@ -656,7 +656,7 @@ Partial Public Class SfaturaEkle
             Static Toplam4 As Double = 0
 
             Dim ekbakiye4 As String = ""
-            Dim ara As Single
+            Dim ara As Double
 
             If Toplam42 = 1 Then
                 Toplam4 = 0
@@ -687,15 +687,15 @@ Partial Public Class SfaturaEkle
                     ' Price is always formatted N4 first. When alan6Biçimi = 2, that text is
                     ' parsed back and formatted N2, which relies on the current culture reading
                     ' its own N4 output. Example: 3.14159 becomes "3,1416" and then "3,14".
-                    ara = CSng(alan6)
+                    ara = CDbl(alan6)
                     alan6 = ara.ToString("N4")
 
                     If alan6Biçimi = 2 Then
-                        ara = CSng(alan6)
+                        ara = CDbl(alan6)
                         alan6 = ara.ToString("N2")
                     End If
 
-                    ara = CSng(alan7)
+                    ara = CDbl(alan7)
                     alan7 = ara.ToString("N2")
                     If yAlan1 = 0 Then
                     Else
@@ -1082,7 +1082,7 @@ Partial Public Class SfaturaEkle
                     End If
                 Else
                     ' The carried total on page 1 is drawn in the first copy only, one row below
-                    ' the last item. Toplam4 passes through the Single ara before N2 formatting.
+                    ' the last item. Toplam4 passes through the Double ara before N2 formatting.
                     e.Graphics.DrawString("Nakli Tutar", New Font(fonk, fonk2, FontStyle.Regular), New SolidBrush(Color.Black), xAlan2, yAlan2 + yiciklama)
                     ara = Toplam4
                     ekbakiye4 = ara.ToString("N2")
@@ -1133,9 +1133,9 @@ Partial Public Class SfaturaEkle
                             Dim alan6b As String = dt333.Rows(satırNo - 1).ItemArray(6).ToString
                             Dim alan7b As String = dt333.Rows(satırNo - 1).ItemArray(7).ToString
 
-                            ara = CSng(alan6b)
+                            ara = CDbl(alan6b)
                             alan6b = ara.ToString("N2")
-                            ara = CSng(alan7b)
+                            ara = CDbl(alan7b)
                             alan7b = ara.ToString("N2")
 
                             If yAlan1 = 0 Then
