@@ -62,9 +62,9 @@ Public Class FStokWİn
             SfaturaEkle.HBirim.Text = dt.Rows(0).ItemArray(4).ToString
             SfaturaEkle.HKdvOranı.Text = dt.Rows(0).ItemArray(5).ToString
             SfaturaEkle.HKdvTipi.Text = dt.Rows(0).ItemArray(6).ToString
-            ' The picture is looked up in a RESIM folder under the current directory, named after
-            ' the stock code with a .JPG extension.
-            SfaturaEkle.HResim.ImageLocation = ".\RESIM\" + dt.Rows(0).ItemArray(0).ToString + ".JPG"
+            ' The picture is looked up in the RESIM folder in the program's folder, where the scan is
+            ' saved, named after the stock code with a .JPG extension.
+            SfaturaEkle.HResim.ImageLocation = My.Application.Info.DirectoryPath & "\RESIM\" + dt.Rows(0).ItemArray(0).ToString + ".JPG"
 
             If SfaturaEkle.BUygulanacakFiyat.Text = "Fiyat1" Then SfaturaEkle.HFiyat.Text = dt.Rows(0).ItemArray(7).ToString
 
@@ -254,7 +254,7 @@ Public Class FStokWİn
                 SfaturaEkle.HBirim.Text = dt.Rows(0).ItemArray(4).ToString
                 SfaturaEkle.HKdvOranı.Text = dt.Rows(0).ItemArray(5).ToString
                 SfaturaEkle.HKdvTipi.Text = dt.Rows(0).ItemArray(6).ToString
-                SfaturaEkle.HResim.ImageLocation = ".\RESIM\" + dt.Rows(0).ItemArray(0).ToString + ".JPG"
+                SfaturaEkle.HResim.ImageLocation = My.Application.Info.DirectoryPath & "\RESIM\" + dt.Rows(0).ItemArray(0).ToString + ".JPG"
                 If SfaturaEkle.BUygulanacakFiyat.Text = "Fiyat1" Then SfaturaEkle.HFiyat.Text = dt.Rows(0).ItemArray(7).ToString
                 If SfaturaEkle.BUygulanacakFiyat.Text = "Fiyat2" Then SfaturaEkle.HFiyat.Text = dt.Rows(0).ItemArray(8).ToString
                 If SfaturaEkle.BUygulanacakFiyat.Text = "Fiyat3" Then SfaturaEkle.HFiyat.Text = dt.Rows(0).ItemArray(9).ToString
@@ -310,7 +310,7 @@ Public Class FStokWİn
                 SfaturaEkle.HBirim.Text = dt.Rows(0).ItemArray(4).ToString
                 SfaturaEkle.HKdvOranı.Text = dt.Rows(0).ItemArray(5).ToString
                 SfaturaEkle.HKdvTipi.Text = dt.Rows(0).ItemArray(6).ToString
-                SfaturaEkle.HResim.ImageLocation = ".\RESIM\" + dt.Rows(0).ItemArray(0).ToString + ".JPG"
+                SfaturaEkle.HResim.ImageLocation = My.Application.Info.DirectoryPath & "\RESIM\" + dt.Rows(0).ItemArray(0).ToString + ".JPG"
                 If SfaturaEkle.BUygulanacakFiyat.Text = "Fiyat1" Then SfaturaEkle.HFiyat.Text = dt.Rows(0).ItemArray(7).ToString
                 If SfaturaEkle.BUygulanacakFiyat.Text = "Fiyat2" Then SfaturaEkle.HFiyat.Text = dt.Rows(0).ItemArray(8).ToString
                 If SfaturaEkle.BUygulanacakFiyat.Text = "Fiyat3" Then SfaturaEkle.HFiyat.Text = dt.Rows(0).ItemArray(9).ToString
