@@ -113,9 +113,9 @@ Partial Public Class CariHareket
 
 
         ' Initialised only on the first call. It selects the branch below: page 1 prints rows 1 to
-        ' 60, page 2 rows 61 to 130, page 3 rows 131 to 200, page 4 rows 201 to 270 and page 5
-        ' rows 271 to 340. It is set back to 1 whenever the job ends, so the next print starts on
-        ' page 1.
+        ' 60, page 2 rows 61 to 130, page 3 rows 131 to 200, page 4 rows 201 to 270, page 5
+        ' rows 271 to 340 and each later page the next 70 rows. It is set back to 1 whenever the
+        ' job ends, so the next print starts on page 1.
         Static sayfa As Integer = 1
         ' eski, eskiborc1 and eskitoplam pass state from one page to the next. They hold the debit
         ' total, the credit total and the running balance at the end of the previous page.
@@ -954,7 +954,7 @@ Partial Public Class CariHareket
             e.HasMorePages = False
 
 
-        ElseIf (sayfa = 5) Then
+        ElseIf (sayfa >= 5) Then
 
 
             e.Graphics.DrawString("Tarih", satirFont,
@@ -1002,26 +1002,27 @@ Partial Public Class CariHareket
 
 
             Dim bakiye12 As String = CStr(0)
-            ' Continues the running balance and the totals from the end of page 4.
+            ' Continues the running balance and the totals from the end of the previous page.
             Dim alacak As Double = eskitoplam
 
             Dim toplamborc As Double = eski
             Dim borc As Double = eskiborc1
 
             Dim sayfada1111 As Integer
+            ' Page 5 covers rows 271 to 340, and each later page the next 70 rows.
+            Dim sonsira As Integer = 340 + (sayfa - 5) * 70
 
-            ' Page 5 covers rows 271 to 340 and is the last branch.
-            If kayitsayisi >= 340 Then
-                sayfada1111 = 340
+            If kayitsayisi >= sonsira Then
+                sayfada1111 = sonsira
             End If
-            If kayitsayisi < 340 Then
+            If kayitsayisi < sonsira Then
                 sayfada1111 = kayitsayisi
             End If
 
             Dim derece7 As Integer
             Dim derece71 As Integer
 
-            For sira = 271 To sayfada1111
+            For sira = sonsira - 69 To sayfada1111
 
 
                 Dim tarih1 As Date = FISBILGILERI.Rows(sira - 1).ItemArray(1).ToString()
@@ -1106,14 +1107,22 @@ Partial Public Class CariHareket
             End If
 
 
-            ' The job always ends after page 5, so at most 340 rows are printed. The carried
-            ' values are zeroed here so a following print starts clean.
-            eski = 0
-            eskiborc1 = 0
-            eskitoplam = 0
+            ' Fewer rows than this page's cap means it held the last one. The carried values are
+            ' then zeroed so a following print starts clean; otherwise they seed the next page.
+            If kayitsayisi < sonsira Then
+                eski = 0
+                eskiborc1 = 0
+                eskitoplam = 0
 
-            sayfa = 1
-            e.HasMorePages = False
+                sayfa = 1
+                e.HasMorePages = False
+            Else
+                eski = toplamborc
+                eskiborc1 = borc
+                eskitoplam = alacak
+                sayfa = sayfa + 1
+                e.HasMorePages = True
+            End If
 
         End If
         satirFont.Dispose()

@@ -353,6 +353,26 @@ Public Class CariTestleri
               End Sub)
     End Sub
 
+    ''' n more slips of C0001 (debit 10 each, June 2025), after those of Hesaplar.
+    Private Shared Sub CokHareket(n As Integer)
+        Ortam.Sorgu("insert into FIS_CARI (FişNo,Tarih,CariKodu,İsim1,Açıklama,Borç,Alacak) values " &
+                    String.Join(",", Enumerable.Range(10, n).Select(Function(no) "(" & no & ",'2025-06-01 00:00:00','C0001','AYDIN YAPI','satis',10,0)")))
+    End Sub
+
+    <Fact>
+    Public Sub Ekstre_340_satirdan_sonrakileri_de_yazdirir()
+        Calis(Sub()
+                  Hesaplar()
+                  CokHareket(400)
+                  Dim h = Fm.CariHareket
+                  h.CariKodu.Text = "C0001" : h.Cariİsmi.Text = "AYDIN YAPI"
+                  h.Show()
+                  h.Tarih11.Value = New Date(2025, 1, 1) : h.Tarih22.Value = New Date(2025, 12, 31)
+                  ' 403 rows: 60 on page 1, 70 on each later one, rows 341 to 403 on page 6.
+                  Assert.Equal(6, Sayfalar(h.PrintDocument1))
+              End Sub)
+    End Sub
+
     ' ---- Account slips ----
 
     <Fact>
