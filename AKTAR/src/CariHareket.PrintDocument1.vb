@@ -576,10 +576,21 @@ Partial Public Class CariHareket
                                          satirFirca, 780, 60 + derece, strAlignment)
 
             ' Only a balance above zero gets the debt sentence; a zero or credit balance prints
-            ' none.
-            If alacak > 0 Then
+            ' none. It names EURO or USD when ÖzelKodu holds one, as the other pages do, and TL
+            ' otherwise.
+            If alacak > 0 And ÖzelKodu.Text <> "EURO" And ÖzelKodu.Text <> "USD" Then
                 e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + bakiye12 + " TL Borçludur", satirFont,
                                         satirFirca, 100, 75 + derece)
+            End If
+
+            If alacak > 0 And ÖzelKodu.Text = "EURO" Then
+                e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + bakiye12 + " EURO Borçludur", satirFont,
+                                         satirFirca, 100, 75 + derece)
+            End If
+
+            If alacak > 0 And ÖzelKodu.Text = "USD" Then
+                e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + bakiye12 + " USD Borçludur", satirFont,
+                                         satirFirca, 100, 75 + derece)
             End If
 
             ' Saves this page's closing state for page 3.

@@ -373,6 +373,33 @@ Public Class CariTestleri
               End Sub)
     End Sub
 
+    <Fact>
+    Public Sub Ekstrenin_ikinci_sayfasi_borcu_hesabin_dovizinde_yazar()
+        Calis(Sub()
+                  Hesaplar()
+                  CokHareket(100)
+                  Dim h = Fm.CariHareket
+                  h.CariKodu.Text = "C0001" : h.Cariİsmi.Text = "AYDIN YAPI"
+                  h.Show()
+                  h.Tarih11.Value = New Date(2025, 1, 1) : h.Tarih22.Value = New Date(2025, 12, 31)
+                  ' The statement ends on page 2 in debt; only the currency in its last sentence differs.
+                  Dim sayfa2 = Function(kod As String)
+                                   h.ÖzelKodu.Text = kod
+                                   Dim onizleme As New System.Drawing.Printing.PreviewPrintController
+                                   h.PrintDocument1.PrintController = onizleme
+                                   h.PrintDocument1.Print()
+                                   Assert.Equal(2, onizleme.GetPreviewPageInfo().Length)
+                                   Dim akis As New MemoryStream()
+                                   onizleme.GetPreviewPageInfo()(1).Image.Save(akis, Drawing.Imaging.ImageFormat.Png)
+                                   Return Convert.ToBase64String(akis.ToArray())
+                               End Function
+                  Dim tl = sayfa2("")
+                  Dim euro = sayfa2("EURO")
+                  Assert.NotEqual(tl, euro)
+                  Assert.NotEqual(euro, sayfa2("USD"))
+              End Sub)
+    End Sub
+
     ' ---- Account slips ----
 
     <Fact>
