@@ -64,8 +64,9 @@ Partial Public Class CariHareket
 
     End Sub
     ''' <summary>
-    ''' Everything is drawn in one call and HasMorePages is never set, so the report is a single
-    ''' page.
+    ''' Each call draws one page: the headings, then the rows from IlkSatir on while they and the
+    ''' totals under them fit above the bottom margin. The rows that do not fit go on the next
+    ''' page, and the last page ends with the totals.
     ''' </summary>
     Private Sub PrintDocument2_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument2.PrintPage
 
@@ -141,7 +142,7 @@ Partial Public Class CariHareket
         e.Graphics.DrawString("-----------", New Font(fntAPTETANIM, lngAPFONTKALINLIK, FontStyle.Regular), New SolidBrush(Black), 800, 230, myFormat2)
 
         ' The carried-forward row is fixed at zero, matching the running balance that starts from
-        ' zero below.
+        ' zero on the first page. Later pages repeat it with the headings.
         e.Graphics.DrawString("01.01.xxxx", New Font(fntAPTETANIM, lngAPFONTKALINLIK, FontStyle.Regular), New SolidBrush(Black), 50, 250)
         e.Graphics.DrawString("Nakli Yekün", New Font(fntAPTETANIM, lngAPFONTKALINLIK, FontStyle.Regular), New SolidBrush(Black), 170, 250)
         e.Graphics.DrawString("0,00", New Font(fntAPTETANIM, lngAPFONTKALINLIK, FontStyle.Regular), New SolidBrush(Black), 600, 250, myFormat2)
@@ -149,17 +150,21 @@ Partial Public Class CariHareket
         e.Graphics.DrawString("0,00", New Font(fntAPTETANIM, lngAPFONTKALINLIK, FontStyle.Regular), New SolidBrush(Black), 800, 250, myFormat2)
 
         Dim DegisenBakiye As String = 0
-        Dim FaturaBakiyeBorc As Double = 0
-        Dim FaturaBakiyeBorc2 As Double = 0
-        Dim FaturaBakiyeAlacak As Double = 0
+        ' The running balance and the totals carry on from the page before; IlkSatir is the row
+        ' this page starts at, 1 on the first page.
+        Static FaturaBakiyeBorc As Double = 0
+        Static FaturaBakiyeBorc2 As Double = 0
+        Static FaturaBakiyeAlacak As Double = 0
+        Static IlkSatir As Integer = 1
+        If IlkSatir = 1 Then FaturaBakiyeBorc = 0 : FaturaBakiyeBorc2 = 0 : FaturaBakiyeAlacak = 0
 
 
         Dim SatirNo As Integer
 
         Dim satirFont As New Font(fntAPTETANIM, lngAPFONTKALINLIK, FontStyle.Regular)
         Dim satirFirca As New SolidBrush(Black)
-        ' The loop counts from 1, so each row is read at index SatirNo - 1.
-        For SatirNo = 1 To NumRows
+        ' SatirNo counts from 1, so each row is read at index SatirNo - 1.
+        For SatirNo = IlkSatir To NumRows
             Dim DegisenTarih As Date
             Dim DegisenAciklama, DegisenBorc, DegisenAlacak As String
             DegisenTarih = tablo.Rows(SatirNo - 1).ItemArray(1).ToString
@@ -194,6 +199,15 @@ Partial Public Class CariHareket
             ' Each entry line sits 20 units below the previous one, starting at 270.
             SatirNo0 += 20 ' yazıların arasını 20 birim aşağıya kaydırır.
             SatirNo2 += SatirNo
+            ' When the next row and the totals under it (down to the sentence at 350) would pass
+            ' the bottom margin, the rest go on the next page.
+            If SatirNo < NumRows And 370 + SatirNo0 > e.MarginBounds.Bottom Then
+                IlkSatir = SatirNo + 1
+                e.HasMorePages = True
+                satirFont.Dispose()
+                satirFirca.Dispose()
+                Exit Sub
+            End If
 
         Next
         e.Graphics.DrawString("-----------", satirFont, satirFirca, 600, (270 + SatirNo0), myFormat2)
@@ -208,6 +222,7 @@ Partial Public Class CariHareket
         ' The closing sentence is printed only for a debit balance; a zero or credit balance
         ' prints nothing here.
         If FaturaBakiyeBorc > 0 Then e.Graphics.DrawString("Yukarıdaki cari hesap kartı " & DegisenBakiye & " TL Borçludur", satirFont, satirFirca, 100, (350 + SatirNo0))
+        IlkSatir = 1
         satirFont.Dispose()
         satirFirca.Dispose()
     End Sub

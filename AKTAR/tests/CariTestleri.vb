@@ -400,6 +400,18 @@ Public Class CariTestleri
               End Sub)
     End Sub
 
+    <Fact>
+    Public Sub Tum_hareket_dokumu_sayfaya_sigmayanlari_sonraki_sayfaya_yazar()
+        Calis(Sub()
+                  Hesaplar()
+                  CokHareket(50)
+                  Dim h = Fm.CariHareket
+                  h.CariKodu.Text = "C0001" : h.Cariİsmi.Text = "AYDIN YAPI"
+                  h.Show()
+                  Assert.Equal(2, Sayfalar(h.PrintDocument2))
+              End Sub)
+    End Sub
+
     ' ---- Account slips ----
 
     <Fact>
