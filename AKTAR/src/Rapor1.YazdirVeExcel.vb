@@ -10,9 +10,10 @@ Partial Public Class Rapor1
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Draws the whole report in one PrintPage call and never sets HasMorePages, so the report is
-    ''' always a single page. Rows are filtered by BakiyeTipi, laid out by BOYUT, and followed by
-    ''' the Borç, Alacak and Bakiye totals of the rows actually printed.
+    ''' Draws one page per PrintPage call, from row ilksatir on; when the next row would pass the
+    ''' bottom margin the rest go on the next page. Rows are filtered by BakiyeTipi, laid out by
+    ''' BOYUT, and followed on the last page by the Borç, Alacak and Bakiye totals of the rows
+    ''' actually printed.
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         Dim Carikodu As String
@@ -28,10 +29,10 @@ Partial Public Class Rapor1
 
         Dim ToplamBorc As Double
         Dim ToplamAlacak As Double
-        Dim genelalacak As Double
-        Dim genelborc As Double
+        Static genelalacak As Double
+        Static genelborc As Double
         Dim ToplamBakiye As Double
-        Dim ToplamBakiye1 As Double
+        Static ToplamBakiye1 As Double
         Dim YEKUN As String
         Dim BOSA As String
         Dim SAY0 As String
@@ -44,6 +45,10 @@ Partial Public Class Rapor1
         Dim YBorc As String
         Dim YAlacak As String
         Dim YBakiye As String
+        ' The totals carry on from the page before; ilksatir is the row this page starts at, 1 on
+        ' the first page.
+        Static ilksatir As Integer = 1
+        If ilksatir = 1 Then genelalacak = 0 : genelborc = 0 : ToplamBakiye1 = 0
         ' SAY0 toggles between "0" and "1" for alternate shading. The first printed row is plain,
         ' the second shaded, and so on.
         SAY0 = 0
@@ -125,8 +130,8 @@ Partial Public Class Rapor1
             e.Graphics.DrawString("-----------", New System.Drawing.Font(Font, PunktoPixsel, FontStyle.Regular), New SolidBrush(Color.Black), 700, 30, DAHA1)
             e.Graphics.DrawString("-----------", New System.Drawing.Font(Font, PunktoPixsel, FontStyle.Regular), New SolidBrush(Color.Black), 800, 30, DAHA1)
 
-            ' i runs from 1, so rows are read at index i - 1.
-            For i = 1 To kayitsayisi
+            ' i counts from 1, so rows are read at index i - 1.
+            For i = ilksatir To kayitsayisi
 
                 Carikodu = tablo.Rows(i - 1).ItemArray(0).ToString
                 CariIsmi = tablo.Rows(i - 1).ItemArray(1).ToString
@@ -276,6 +281,13 @@ Partial Public Class Rapor1
                     End If
                 End If
 
+                ' When the next row would pass the bottom margin, the rest go on the next page. After
+                ' the last row that page holds only the headings and the totals.
+                If 40 + sayac + PunktoPixsel1 > e.MarginBounds.Bottom Then
+                    ilksatir = i + 1
+                    e.HasMorePages = True
+                    Return
+                End If
             Next
 
             ' The total rules sit at the next free row position, and the totals are drawn 10 px
@@ -291,6 +303,7 @@ Partial Public Class Rapor1
             e.Graphics.DrawString(Toplam, New System.Drawing.Font(Font, PunktoPixsel, FontStyle.Regular), New SolidBrush(Color.Black), 600, 50 + sayac, DAHA1)
             e.Graphics.DrawString(BOSA, New System.Drawing.Font(Font, PunktoPixsel, FontStyle.Regular), New SolidBrush(Color.Black), 700, 50 + sayac, DAHA1)
             e.Graphics.DrawString(YEKUN, New System.Drawing.Font(Font, PunktoPixsel, FontStyle.Regular), New SolidBrush(Color.Black), 800, 50 + sayac, DAHA1)
+            ilksatir = 1
 
         End If
 

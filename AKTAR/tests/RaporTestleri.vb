@@ -237,4 +237,22 @@ Public Class RaporTestleri
                         Assert.True(sayfa >= 1)
                     End Sub)
     End Sub
+
+    <Fact>
+    Public Sub Cari_bakiye_raporu_sayfaya_sigmayan_carileri_sonraki_sayfaya_yazar()
+        Ortam.Calis(Sub()
+                        For n = 1 To 50
+                            Ortam.Sorgu("INSERT INTO CARI (CariKodu, İsim1) VALUES (?, 'CARI')", "K" & n)
+                            Ortam.Sorgu("INSERT INTO FIS_CARI (FişNo, Tarih, CariKodu, Borç, Alacak) VALUES (?, '2026-03-07 00:00:00', ?, 100, 0)", n, "K" & n)
+                        Next
+                        GirisYuklu()
+                        MyProject.Forms.Giris.CariBakiyeRaporuToolStripMenuItem.PerformClick()
+                        Dim r = MyProject.Forms.Rapor1
+                        r.BOYUT.Text = "NORMAL-ÇİZGİLİ"
+                        Dim onizleme As New Drawing.Printing.PreviewPrintController
+                        r.PrintDocument1.PrintController = onizleme
+                        r.PrintDocument1.Print()
+                        Assert.Equal(2, onizleme.GetPreviewPageInfo().Length)
+                    End Sub)
+    End Sub
 End Class
