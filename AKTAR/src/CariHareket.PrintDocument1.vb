@@ -250,7 +250,7 @@ Partial Public Class CariHareket
                                        satirFirca, 120, 170)
 
             Dim format11 As String
-            format11 = CSng(Borç1).ToString("N2")
+            format11 = CDbl(Borç1).ToString("N2")
 
             e.Graphics.DrawString(format11, satirFont,
                                         satirFirca, 780, 170, strAlignment)
@@ -320,13 +320,11 @@ Partial Public Class CariHareket
                 Dim borc12 As String
                 Dim alacak12 As String
 
-                ' CSng keeps about seven significant digits, so a large amount shows rounded. For
-                ' example, 123456.78 prints as 123,456.80.
-                borc12 = CSng(borc1).ToString("N2")
-                alacak12 = CSng(alacak1).ToString("N2")
+                borc12 = CDbl(borc1).ToString("N2")
+                alacak12 = CDbl(alacak1).ToString("N2")
                 ' Formats the running balance after this row. After the loop, this variable also
                 ' holds the last balance for the totals line.
-                bakiye12 = CSng(alacak).ToString("N2")
+                bakiye12 = CDbl(alacak).ToString("N2")
 
                 e.Graphics.DrawString(tarih1, satirFont,
                                         satirFirca, 50, 185 + derece)
@@ -364,13 +362,13 @@ Partial Public Class CariHareket
 
 
             ' Shows the debit total for the range only; the carried balance is not included.
-            bakiye = CSng(toplamborc).ToString("N2")
+            bakiye = CDbl(toplamborc).ToString("N2")
 
             e.Graphics.DrawString(bakiye, satirFont,
                                        satirFirca, 600, 205 + derece, strAlignment)
 
             ' Shows the credit total for the range only.
-            Format211 = CSng(borc).ToString("N2")
+            Format211 = CDbl(borc).ToString("N2")
 
             e.Graphics.DrawString(Format211, satirFont,
                                          satirFirca, 680, 205 + derece, strAlignment)
@@ -464,7 +462,7 @@ Partial Public Class CariHareket
 
             ' The carried-forward line on later pages shows the running balance at the end of the
             ' previous page.
-            format12 = CSng(eskitoplam).ToString("N2")
+            format12 = CDbl(eskitoplam).ToString("N2")
 
             e.Graphics.DrawString("Nakli Yekün", satirFont,
                                        satirFirca, 170, 30)
@@ -525,11 +523,11 @@ Partial Public Class CariHareket
                 Dim borc12 As String
                 Dim alacak12 As String
 
-                borc12 = CSng(borc1).ToString("N2")
-                alacak12 = CSng(alacak1).ToString("N2")
+                borc12 = CDbl(borc1).ToString("N2")
+                alacak12 = CDbl(alacak1).ToString("N2")
                 ' The running balance continues from the previous page's closing value, not from
                 ' the carried balance in the database.
-                bakiye12 = CSng(alacak).ToString("N2")
+                bakiye12 = CDbl(alacak).ToString("N2")
 
                 e.Graphics.DrawString(tarih1, satirFont,
                                          satirFirca, 50, 45 + derece)
@@ -562,12 +560,12 @@ Partial Public Class CariHareket
 
 
             ' These totals include every earlier page, because they start from eski and eskiborc1.
-            bakiye = CSng(toplamborc).ToString("N2")
+            bakiye = CDbl(toplamborc).ToString("N2")
 
             e.Graphics.DrawString(bakiye, satirFont,
                                    satirFirca, 600, 60 + derece, strAlignment)
 
-            Format211 = CSng(borc).ToString("N2")
+            Format211 = CDbl(borc).ToString("N2")
 
             e.Graphics.DrawString(Format211, satirFont,
                                          satirFirca, 680, 60 + derece, strAlignment)
@@ -653,7 +651,7 @@ Partial Public Class CariHareket
 
             Dim format12 As String = CStr(0)
 
-            format12 = CSng(eskitoplam).ToString("N2")
+            format12 = CDbl(eskitoplam).ToString("N2")
 
             e.Graphics.DrawString("Nakli Yekün", satirFont,
                                        satirFirca, 170, 30)
@@ -707,9 +705,9 @@ Partial Public Class CariHareket
                 Dim borc12 As String
                 Dim alacak12 As String
 
-                borc12 = CSng(borc1).ToString("N2")
-                alacak12 = CSng(alacak1).ToString("N2")
-                bakiye12 = CSng(alacak).ToString("N2")
+                borc12 = CDbl(borc1).ToString("N2")
+                alacak12 = CDbl(alacak1).ToString("N2")
+                bakiye12 = CDbl(alacak).ToString("N2")
 
                 e.Graphics.DrawString(tarih1, satirFont,
                                          satirFirca, 50, 45 + derece5)
@@ -830,7 +828,7 @@ Partial Public Class CariHareket
 
             Dim format12 As String = CStr(0)
 
-            format12 = CSng(eskitoplam).ToString("N2")
+            format12 = CDbl(eskitoplam).ToString("N2")
 
             e.Graphics.DrawString("Nakli Yekün", satirFont,
                                        satirFirca, 170, 30)
@@ -884,9 +882,9 @@ Partial Public Class CariHareket
                 Dim borc12 As String
                 Dim alacak12 As String
 
-                borc12 = CSng(borc1).ToString("N2")
-                alacak12 = CSng(alacak1).ToString("N2")
-                bakiye12 = CSng(alacak).ToString("N2")
+                borc12 = CDbl(borc1).ToString("N2")
+                alacak12 = CDbl(alacak1).ToString("N2")
+                bakiye12 = CDbl(alacak).ToString("N2")
 
                 e.Graphics.DrawString(tarih1, satirFont,
                                          satirFirca, 50, 45 + derece10)
@@ -1003,7 +1001,7 @@ Partial Public Class CariHareket
 
             Dim format12 As String = CStr(0)
 
-            format12 = CSng(eskitoplam).ToString("N2")
+            format12 = CDbl(eskitoplam).ToString("N2")
 
             e.Graphics.DrawString("Nakli Yekün", satirFont,
                                        satirFirca, 170, 30)
@@ -1058,9 +1056,9 @@ Partial Public Class CariHareket
                 Dim borc12 As String
                 Dim alacak12 As String
 
-                borc12 = CSng(borc1).ToString("N2")
-                alacak12 = CSng(alacak1).ToString("N2")
-                bakiye12 = CSng(alacak).ToString("N2")
+                borc12 = CDbl(borc1).ToString("N2")
+                alacak12 = CDbl(alacak1).ToString("N2")
+                bakiye12 = CDbl(alacak).ToString("N2")
 
                 e.Graphics.DrawString(tarih1, satirFont,
                                          satirFirca, 50, 45 + derece7)

@@ -359,6 +359,18 @@ Public Class CariTestleri
                     String.Join(",", Enumerable.Range(10, n).Select(Function(no) "(" & no & ",'2025-06-01 00:00:00','C0001','AYDIN YAPI','satis',10,0)")))
     End Sub
 
+    ''' The preview image of a page (from 0) below y, as PNG text: what the handler drew there,
+    ''' without the print time above it.
+    Friend Shared Function Resim(belge As System.Drawing.Printing.PrintDocument, sayfa As Integer, y As Integer) As String
+        Dim onizleme As New System.Drawing.Printing.PreviewPrintController
+        belge.PrintController = onizleme
+        belge.Print()
+        Dim tam = DirectCast(onizleme.GetPreviewPageInfo()(sayfa).Image, Drawing.Bitmap)
+        Dim akis As New MemoryStream()
+        tam.Clone(New Drawing.Rectangle(0, y, tam.Width, tam.Height - y), tam.PixelFormat).Save(akis, Drawing.Imaging.ImageFormat.Png)
+        Return Convert.ToBase64String(akis.ToArray())
+    End Function
+
     <Fact>
     Public Sub Ekstre_340_satirdan_sonrakileri_de_yazdirir()
         Calis(Sub()
@@ -409,6 +421,22 @@ Public Class CariTestleri
                   h.CariKodu.Text = "C0001" : h.Cariİsmi.Text = "AYDIN YAPI"
                   h.Show()
                   Assert.Equal(2, Sayfalar(h.PrintDocument2))
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Ekstre_yuz_binlik_tutari_kurusuyla_yazar()
+        Calis(Sub()
+                  Hesaplar()
+                  Dim h = Fm.CariHareket
+                  h.CariKodu.Text = "C0001" : h.Cariİsmi.Text = "AYDIN YAPI"
+                  h.Show()
+                  h.Tarih11.Value = New Date(2025, 1, 1) : h.Tarih22.Value = New Date(2025, 12, 31)
+                  ' Single precision printed both amounts, and the totals after them, alike.
+                  Ortam.Sorgu("update FIS_CARI set Borç=123456.78 where FişNo=3")
+                  Dim once = Resim(h.PrintDocument1, 0, 150)
+                  Ortam.Sorgu("update FIS_CARI set Borç=123456.8 where FişNo=3")
+                  Assert.NotEqual(once, Resim(h.PrintDocument1, 0, 150))
               End Sub)
     End Sub
 
