@@ -255,4 +255,23 @@ Public Class RaporTestleri
                         Assert.Equal(2, onizleme.GetPreviewPageInfo().Length)
                     End Sub)
     End Sub
+
+    <Fact>
+    Public Sub Cari_bakiye_raporlari_yuz_binlik_tutari_kurusuyla_yazar()
+        Ortam.Calis(Sub()
+                        OrnekBelgeler()
+                        Ortam.Sorgu("INSERT INTO FIS_CARI (FişNo, Tarih, CariKodu, Borç, Alacak) VALUES (1, '2026-03-07 00:00:00', 'C1', 123456.78, 0)")
+                        GirisYuklu()
+                        MyProject.Forms.Giris.CariBakiyeRaporuToolStripMenuItem.PerformClick()
+                        Dim r = MyProject.Forms.Rapor1
+                        r.Tarih1.Value = New Date(2026, 1, 1) : r.Tarih2.Value = New Date(2026, 12, 31)
+                        r.CariKodu1.Text = "C1" : r.CariKodu2.Text = "C1"
+                        ' Single precision printed both amounts, and the totals, alike.
+                        Dim once1 = CariTestleri.Resim(r.PrintDocument1, 0, 40)
+                        Dim once2 = CariTestleri.Resim(r.PrintDocument2, 0, 50)
+                        Ortam.Sorgu("UPDATE FIS_CARI SET Borç = 123456.8")
+                        Assert.NotEqual(once1, CariTestleri.Resim(r.PrintDocument1, 0, 40))
+                        Assert.NotEqual(once2, CariTestleri.Resim(r.PrintDocument2, 0, 50))
+                    End Sub)
+    End Sub
 End Class
