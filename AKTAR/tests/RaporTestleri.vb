@@ -176,7 +176,13 @@ Public Class RaporTestleri
                         Dim efatura = Sayfa("EFATURA.XLS")
                         Assert.Equal(5, efatura.Count)
                         Assert.Contains(efatura, Function(r) r(0) = "1" AndAlso r(2) = "1234567890" AndAlso r(17) = "KALEM")
-                        Assert.Contains("portaltest", File.ReadAllText(Path.Combine(Ortam.Klasor, "acilanlar.log")))
+                        ' The portal link starts explorer, which notes the address when it runs.
+                        Dim acilanlar = Path.Combine(Ortam.Klasor, "acilanlar.log")
+                        For i = 1 To 60
+                            If File.ReadAllText(acilanlar).Contains("portaltest") Then Exit For
+                            Ortam.Bekle(50)
+                        Next
+                        Assert.Contains("portaltest", File.ReadAllText(acilanlar))
                     End Sub)
     End Sub
 
