@@ -165,7 +165,7 @@ Partial Public Class afaturaEkle
 
                     If CDbl(BNetToplam.Text) = 0 Then
                         Dim KDVHesapla = CDbl(BToplam.Text)
-                        Dim KDV18, KDV8, KDV1 As Double
+                        Dim KDV18 = CDbl(BKdv18.Text), KDV8 = CDbl(BKdv8.Text), KDV1 = CDbl(BKdv1.Text)
                         Dim Efsane3 = (KDV18 + KDV8 + KDV1) * (3 / 10)
                         BTevkifat.Text = Efsane3
                         Dim ViRa As Double
@@ -208,7 +208,7 @@ Partial Public Class afaturaEkle
 
                     If CDbl(BNetToplam.Text) = 0 Then
                         Dim KDVHesapla = CDbl(BToplam.Text)
-                        Dim KDV18, KDV8, KDV1 As Double
+                        Dim KDV18 = CDbl(BKdv18.Text), KDV8 = CDbl(BKdv8.Text), KDV1 = CDbl(BKdv1.Text)
                         Dim Efsane7 = (KDV18 + KDV8 + KDV1) * (7 / 10)
                         BTevkifat.Text = Efsane7
                         Dim ViRa As Double
@@ -254,7 +254,7 @@ Partial Public Class afaturaEkle
 
                     If CDbl(BNetToplam.Text) = 0 Then
                         Dim KDVHesapla = CDbl(BToplam.Text)
-                        Dim KDV18, KDV8, KDV1 As Double
+                        Dim KDV18 = CDbl(BKdv18.Text), KDV8 = CDbl(BKdv8.Text), KDV1 = CDbl(BKdv1.Text)
                         Dim Efsane5 = (KDV18 + KDV8 + KDV1) / 2
                         BTevkifat.Text = Efsane5
                         Dim ViRa As Double
@@ -296,7 +296,7 @@ Partial Public Class afaturaEkle
                     End If
                     If CDbl(BNetToplam.Text) = 0 Then
                         Dim KDVHesapla = CDbl(BToplam.Text)
-                        Dim KDV18, KDV8, KDV1 As Double
+                        Dim KDV18 = CDbl(BKdv18.Text), KDV8 = CDbl(BKdv8.Text), KDV1 = CDbl(BKdv1.Text)
                         Dim Efsane2 = (KDV18 + KDV8 + KDV1) / 5
                         BTevkifat.Text = Efsane2
                         Dim ViRa As Double

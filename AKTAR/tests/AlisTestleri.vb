@@ -524,4 +524,28 @@ Public Class AlisTestleri
                         Assert.True(MyProject.Forms.AFisListe.Visible)
                     End Sub)
     End Sub
+
+    ' ---- totals after a discount is taken off or the last line goes, earlier years, long prints
+
+    ''' The withholding shares on an invoice whose discount was taken off again (net shown as 0):
+    ''' the VAT of 12,00 (9,00 at 18 %, 3,00 at 8 %) is shared, the rest goes into the total.
+    <Fact>
+    Public Sub Tevkifat_iskonto_kaldirilinca_da_kdvden_hesaplanir()
+        Ortam.Calis(Sub()
+                        Veri()
+                        Dim f = YeniFatura()
+                        Satirlar(f)
+                        f.I.Text = "10"
+                        Yaz(f.IT, f.IT.Text)
+                        f.I.Text = "0"
+                        Yaz(f.IT, "0")
+                        Assert.Equal({"0", "12,00", "99,50"}, {f.BNetToplam.Text, f.BKDV.Text, f.BYekün.Text})
+                        For Each pay In {({"3/10", "3,60", "95,90"}), ({"7/10", "8,40", "91,10"}), ({"5/10", "6,00", "93,50"}), ({"2/10", "2,40", "97,10"})}
+                            f.TVar.Checked = False
+                            f.BT.Text = pay(0)
+                            f.TVar.Checked = True
+                            Assert.Equal({pay(1), pay(2)}, {f.BTevkifat.Text, f.BYekün.Text})
+                        Next
+                    End Sub)
+    End Sub
 End Class
