@@ -61,11 +61,10 @@ Partial Public Class AfaturaDegistir
         SİL.Visible = False
         Dim tabloDeger As Double
         tabloDeger = dg1.Rows.Count
-        ' Once the last line is deleted, the method stops here. The header totals and the ledger
-        ' entry then keep their previous values.
+        ' Once the last line is deleted, the totals below come out 0 and the header and the
+        ' ledger entry are written with them.
         If tabloDeger = 0 Or tabloDeger = -1 Then
             MsgBox("satır boş")
-            Exit Sub
         End If
 
         Dim Stoktoplam As New OleDbDataAdapter("SELECT SUM (HTutar) FROM AFATURAH where HBelgeNo=?  ", Baglanti)
@@ -76,9 +75,9 @@ Partial Public Class AfaturaDegistir
         Baglanti.Close()
 
         Dim snc As Double = 0
-        ' At least one line remains at this point, so SUM yields a value. The text is converted to
-        ' Double implicitly.
-        snc = Stoktop.Rows(0).ItemArray(0).ToString
+        ' With no line left SUM yields Null, read as "", and the total stays 0. Otherwise the text
+        ' is converted to Double implicitly.
+        If Stoktop.Rows(0).ItemArray(0).ToString <> "" Then snc = Stoktop.Rows(0).ItemArray(0).ToString
         BToplam.Text = snc
 
         Dim StokKdvtoplam As New OleDbDataAdapter("SELECT SUM (HKdvliTutar) FROM AFATURAH where HBelgeNo=?  ", Baglanti)
@@ -89,7 +88,7 @@ Partial Public Class AfaturaDegistir
         Baglanti.Close()
 
         Dim snc4 As Double = 0
-        snc4 = StokKdvtop.Rows(0).ItemArray(0).ToString
+        If StokKdvtop.Rows(0).ItemArray(0).ToString <> "" Then snc4 = StokKdvtop.Rows(0).ItemArray(0).ToString
         BYekün.Text = snc4
         '-----%1-------
         Dim Kdvtoplam As New OleDbDataAdapter("SELECT SUM (HTutar) FROM AFATURAH where HBelgeNo=? and HKDVOranı='01' ", Baglanti)

@@ -548,4 +548,20 @@ Public Class AlisTestleri
                         Next
                     End Sub)
     End Sub
+
+    <Fact>
+    Public Sub Alis_faturasinin_son_satiri_silinince_toplamlari_ve_carisi_sifirlanir()
+        Ortam.Calis(Sub()
+                        Veri()
+                        Dim d = KayitliFatura()
+                        For i = 1 To 2
+                            Olay(d.dg1, "OnCellContentClick", New DataGridViewCellEventArgs(1, 0))
+                            d.SİL.PerformClick()
+                        Next
+                        Assert.Equal(0, d.dg1.Rows.Count)
+                        Assert.Equal({"0,00", "0,00"}, {d.BKDV.Text, d.BYekün.Text})
+                        Assert.Equal(0.0, Deger("select BYekün from AFATURAB"))
+                        Assert.Equal(0.0, Deger("select sum(Alacak) from FIS_CARI where CariKodu='T001'"))
+                    End Sub)
+    End Sub
 End Class
