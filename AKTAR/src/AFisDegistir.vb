@@ -64,9 +64,9 @@ Public Class AFisDegistir
             adaptordg1.Fill(tabledg1)
             dg1.DataSource = tabledg1
             baglanti.Close()
-            ' The year and time reflect when the form was opened, not the stored invoice. For
-            ' example, 9:05 is shown as "09:05".
-            BYıl.Text = Today.Year
+            ' The year is the stored receipt's (BTarih, position 12); the time reflects when the
+            ' form was opened. For example, 9:05 is shown as "09:05".
+            BYıl.Text = CDate(table.Rows(0).ItemArray(12)).Year
             Dim ssaati, ssaat, sdakika, ssdakika, anow As String
             Dim saat, dakika As Integer
             saat = Now.Hour
@@ -612,7 +612,7 @@ Public Class AFisDegistir
                              "VALUES (?,?,?,?,'AFis',?,'nakit',?,?,'0' )")
         sorgu.Parameters.AddWithValue("?", guncay)
         ' The date is stored as text in the form day.month.year, built from the boxes as typed. It
-        ' is not zero-padded unless the boxes already are. BYıl holds the current year, set on
+        ' is not zero-padded unless the boxes already are. BYıl holds the receipt's year, set on
         ' load.
         sorgu.Parameters.AddWithValue("?", BGün.Text & "." & BAy.Text & "." & BYıl.Text)
         sorgu.Parameters.AddWithValue("?", BCariKodu.Text)

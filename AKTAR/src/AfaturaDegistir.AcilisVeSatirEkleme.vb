@@ -52,7 +52,7 @@ Partial Public Class AfaturaDegistir
         baglanti.Close()
         ' SatırSayısı holds the line count.
         SatırSayısı.Text = tabledg1.Rows.Count
-        BYıl.Text = Today.Year
+        BYıl.Text = CDate(table.Rows(0).ItemArray(12)).Year
         BSaat.Text = Format(Now.Hour, "00") & ":" & Format(Now.Minute, "00")
 
         ' VAT per rate code: the line amounts at '01', '08' and '18' times the rate.

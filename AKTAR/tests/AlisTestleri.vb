@@ -564,4 +564,24 @@ Public Class AlisTestleri
                         Assert.Equal(0.0, Deger("select sum(Alacak) from FIS_CARI where CariKodu='T001'"))
                     End Sub)
     End Sub
+
+    ''' A receipt and an invoice dated in an earlier year: their payment rows carry that year.
+    <Fact>
+    Public Sub Onceki_yilin_belgesinin_odemesi_kendi_tarihiyle_yazilir()
+        Ortam.Calis(Sub()
+                        Veri()
+                        KayitliFis("CARİ HESABA")
+                        KayitliFatura().KAPAT.PerformClick()
+                        For Each t In {"AFISB", "AFATURAB"}
+                            Ortam.Sorgu("update " & t & " set BTarih='2023-03-15 00:00:00', BAy='03', BGün='15'")
+                        Next
+                        CiftTikla(MyProject.Forms.AFisListe.dgafislist, "00007")
+                        MyProject.Forms.AFisDegistir.BÖdeme.Text = "NAKİT"
+                        MyProject.Forms.AFisDegistir.ODEME_KAYDET.PerformClick()
+                        CiftTikla(MyProject.Forms.AFaturaListe.dgafaturalist, "00001")
+                        MyProject.Forms.AfaturaDegistir.BÖdeme.Text = "NAKİT"
+                        MyProject.Forms.AfaturaDegistir.ODEME_KAYDET.PerformClick()
+                        Assert.Equal({New Date(2023, 3, 15)}, Ortam.Sorgu("select distinct Tarih from FIS_CARI").Rows.Cast(Of DataRow).Select(Function(r) CDate(r(0))).ToArray())
+                    End Sub)
+    End Sub
 End Class
