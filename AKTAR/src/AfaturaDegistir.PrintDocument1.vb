@@ -260,7 +260,7 @@ Partial Public Class AfaturaDegistir
     Else
 
       ' These two Statics keep their values between PrintPage calls on this form, so they carry
-      ' the page number and the running total from page one to page two. Every other local,
+      ' the page number and the running total from each page to the next. Every other local,
       ' including the layout and the invoice lines, is read again from the database for each page.
       Static sayfasayisi As Integer = 1
       Static toplamm As Double = 0
@@ -271,8 +271,8 @@ Partial Public Class AfaturaDegistir
       Dim namaz1 As Integer
       Dim namaz2 As Integer
       Dim namaz3 As Integer
-      ' Page one prints rows 1 to 20. Page two prints rows 21 to 40. A third page is never
-      ' requested, so rows past the 40th are not printed.
+      ' Page one prints rows 1 to 20. Page two prints rows 21 to 40, and each later page the
+      ' next 20 rows.
       If sayfasayisi = 1 Then
         ' Cleared at the start of page one, so a second print of the same invoice does not add
         ' onto the previous total.
@@ -434,17 +434,17 @@ Partial Public Class AfaturaDegistir
           e.HasMorePages = False
         Else
 
-          If sayfasayisi = 2 Then
-            ' Caps page two at row 40. For example, 35 rows print rows 21 to 35.
-            If satirsayisi >= 40 Then
-              haneler = 40
+          If sayfasayisi >= 2 Then
+            ' Caps each page at 20 rows. For example, 35 rows print rows 21 to 35 on page two.
+            If satirsayisi >= sayfasayisi * 20 Then
+              haneler = sayfasayisi * 20
             End If
-            If satirsayisi < 40 Then
+            If satirsayisi < sayfasayisi * 20 Then
               haneler = satirsayisi
             End If
 
-            ' On page two the carried total sits one row above the first item row, at base Y - 20.
-            ' namaz2 starts at 0, so row 21 prints at the base Y.
+            ' On later pages the carried total sits one row above the first item row, at base Y -
+            ' 20. namaz2 starts at 0, so the page's first row (21, 41, ...) prints at the base Y.
             e.Graphics.DrawString("Nakli Tutar", New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), ACIKLAMA2X, ACIKLAMA2Y - 20)
 
             tutar = CSng(toplamm)
@@ -452,7 +452,7 @@ Partial Public Class AfaturaDegistir
             e.Graphics.DrawString(knevi, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), ACIKLAMA5X, ACIKLAMA5Y - 20, drawFormat)
 
             ' Rows are 1-based here and 0-based in dt1, hence the i - 1 when reading each row.
-            For i = 21 To haneler
+            For i = (sayfasayisi - 1) * 20 + 1 To haneler
 
 
               Dim bkodu As String = dt1.Rows(i - 1).ItemArray(1).ToString()
@@ -499,13 +499,24 @@ Partial Public Class AfaturaDegistir
                 e.Graphics.DrawString(bnevi, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), DMIKTAR21X, DMIKTAR21Y + namaz2)
               End If
 
+              toplamm = toplamm + kadet8
               namaz2 = namaz2 + 20
 
               namaz3 = namaz3 + i
 
             Next i
 
-            ' Page two stacks the totals every 20 units below TOPLAMY rather than using each
+            ' More rows than this page holds: the carried total goes below its last row, and the
+            ' next page follows.
+            If satirsayisi > sayfasayisi * 20 Then
+              e.Graphics.DrawString("Nakli Tutar", New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), ACIKLAMA2X, ACIKLAMA2Y + namaz2)
+              e.Graphics.DrawString(toplamm.ToString("N2"), New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), ACIKLAMA5X, ACIKLAMA5Y + namaz2, drawFormat)
+              sayfasayisi = sayfasayisi + 1
+              e.HasMorePages = True
+              Exit Sub
+            End If
+
+            ' The last page stacks the totals every 20 units below TOPLAMY rather than using each
             ' field's own layout position. For example, İskonto goes at TOPLAMY + 20 and Yekün at
             ' TOPLAMY + 100.
             e.Graphics.DrawString(BToplam.Text, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), TOPLAMX, TOPLAMY, drawFormat)

@@ -584,4 +584,32 @@ Public Class AlisTestleri
                         Assert.Equal({New Date(2023, 3, 15)}, Ortam.Sorgu("select distinct Tarih from FIS_CARI").Rows.Cast(Of DataRow).Select(Function(r) CDate(r(0))).ToArray())
                     End Sub)
     End Sub
+
+    ''' 45 lines print on three pages: rows 41 to 45 on the third, where the first rows go.
+    <Fact>
+    Public Sub Alis_faturasinin_kirkinci_satirdan_sonrasi_ucuncu_sayfaya_basilir()
+        Ortam.Calis(Sub()
+                        Veri()
+                        Dim d = KayitliFatura()
+                        For n = 3 To 45
+                            Ortam.Sorgu("insert into AFATURAH (HBelgeNo, HStokKodu, HStokAdı, HKdvOranı, HBirim, HMiktar, HFiyat, HTutar, HKdvliTutar, HSatırNo) values ('00001','S001','KALEM','18','ADET',1,5,5,5.9,?)", n)
+                        Next
+                        Dim yazdir = GetType(AKTAR.AfaturaDegistir).GetMethod("PrintDocument1_PrintPage", BindingFlags.NonPublic Or BindingFlags.Instance)
+                        Dim sayfalar As New List(Of System.Drawing.Bitmap)
+                        Do
+                            Dim sayfa As New System.Drawing.Bitmap(850, 1100)
+                            Dim g = System.Drawing.Graphics.FromImage(sayfa)
+                            g.Clear(System.Drawing.Color.White)
+                            Dim a As New System.Drawing.Printing.PrintPageEventArgs(g, New System.Drawing.Rectangle(0, 0, 850, 1100), New System.Drawing.Rectangle(0, 0, 850, 1100), Nothing)
+                            yazdir.Invoke(d, {d, a})
+                            g.Dispose()
+                            sayfalar.Add(sayfa)
+                            If Not a.HasMorePages OrElse sayfalar.Count = 5 Then Exit Do
+                        Loop
+                        Assert.Equal(3, sayfalar.Count)
+                        ' ink where the rows' stock names go (x 160, from y 260)
+                        Dim murekkep = Function(b As System.Drawing.Bitmap) Enumerable.Range(150, 250).Any(Function(x) Enumerable.Range(255, 100).Any(Function(y) b.GetPixel(x, y).R < 128))
+                        Assert.True(murekkep(sayfalar(2)))
+                    End Sub)
+    End Sub
 End Class
