@@ -96,9 +96,8 @@ Public Class AFisDegistir
                 stopxp1 = CDbl(table1.Rows(0).ItemArray(0).ToString) * 0.01
             End If
             BKdv1.Text = stopxp1
-            ' The value goes through Single before N2 formatting. Single keeps about seven
-            ' significant digits.
-            BKdv1.Text = CSng(BKdv1.Text).ToString("N2")
+            ' The value goes through Double before N2 formatting.
+            BKdv1.Text = CDbl(BKdv1.Text).ToString("N2")
 
 
 
@@ -115,7 +114,7 @@ Public Class AFisDegistir
                 stopxp8 = CDbl(table8.Rows(0).ItemArray(0).ToString) * 0.08
             End If
             BKdv8.Text = stopxp8
-            BKdv8.Text = CSng(BKdv8.Text).ToString("N2")
+            BKdv8.Text = CDbl(BKdv8.Text).ToString("N2")
 
             Dim adaptor18 As New OleDb.OleDbDataAdapter("SELECT SUM (HTutar) FROM AFISH where HBelgeNo=? and HKDVOranı='18' ", baglanti)
             adaptor18.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
@@ -130,7 +129,7 @@ Public Class AFisDegistir
                 stopxp18 = CDbl(table18.Rows(0).ItemArray(0).ToString) * 0.18
             End If
             BKdv18.Text = stopxp18
-            BKdv18.Text = CSng(BKdv18.Text).ToString("N2")
+            BKdv18.Text = CDbl(BKdv18.Text).ToString("N2")
         End If
     End Sub
     Private Sub BÜnvan_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -215,7 +214,7 @@ Public Class AFisDegistir
         If e.KeyValue = Keys.Enter Then BBelgeNo.Select()
     End Sub
     Private Sub BToplam_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        BToplam.Text = CSng(BToplam.Text).ToString("N2")
+        BToplam.Text = CDbl(BToplam.Text).ToString("N2")
     End Sub
     ''' <summary>
     ''' Turns a digit string into Turkish number words with no spaces. The input must be digits
@@ -284,7 +283,7 @@ Public Class AFisDegistir
         Return (Strings.Trim(Deger))
     End Function
     Private Sub BKDV_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        BKDV.Text = CSng(BKDV.Text).ToString("N2")
+        BKDV.Text = CDbl(BKDV.Text).ToString("N2")
 
     End Sub
     Private Sub Panel3_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs)
@@ -446,7 +445,7 @@ Public Class AFisDegistir
     ''' </summary>
     Private Sub BYekün_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BYekün.TextChanged
 
-        BYekün.Text = CSng(BYekün.Text).ToString("N2")
+        BYekün.Text = CDbl(BYekün.Text).ToString("N2")
         Dim toplam = BYekün.Text
 
         Dim lira, kurus As String
@@ -814,14 +813,14 @@ Public Class AFisDegistir
 
         ' Totals from the saved lines: subtotal, discount (line discounts and IT), net, grand total
         ' with VAT, VAT per rate code on the amounts before VAT.
-        BToplam.Text = CSng(Toplam("SELECT SUM (HTutar) FROM AFISH where HBelgeNo=?", "")).ToString("N2")
-        Bİskonto.Text = CSng(Toplam("SELECT SUM (HİskTutar) FROM AFISH where HBelgeNo=?", "") + CDbl(IT.Text)).ToString("N2")
-        BNetToplam.Text = CSng(BToplam.Text - Bİskonto.Text).ToString("N2")
+        BToplam.Text = CDbl(Toplam("SELECT SUM (HTutar) FROM AFISH where HBelgeNo=?", "")).ToString("N2")
+        Bİskonto.Text = CDbl(Toplam("SELECT SUM (HİskTutar) FROM AFISH where HBelgeNo=?", "") + CDbl(IT.Text)).ToString("N2")
+        BNetToplam.Text = CDbl(BToplam.Text - Bİskonto.Text).ToString("N2")
         BYekün.Text = Toplam("SELECT SUM (HKdvliTutar) FROM AFISH where HBelgeNo=?", "")
-        BKdv1.Text = CSng(Toplam("SELECT SUM (HTutar) FROM AFISH where HBelgeNo=? and HKDVOranı=?", "01") * 0.01).ToString("N2")
-        BKdv8.Text = CSng(Toplam("SELECT SUM (HTutar) FROM AFISH where HBelgeNo=? and HKDVOranı=?", "08") * 0.08).ToString("N2")
-        BKdv18.Text = CSng(Toplam("SELECT SUM (HTutar) FROM AFISH where HBelgeNo=? and HKDVOranı=?", "18") * 0.18).ToString("N2")
-        BKDV.Text = CSng(BYekün.Text - BToplam.Text).ToString("N2")
+        BKdv1.Text = CDbl(Toplam("SELECT SUM (HTutar) FROM AFISH where HBelgeNo=? and HKDVOranı=?", "01") * 0.01).ToString("N2")
+        BKdv8.Text = CDbl(Toplam("SELECT SUM (HTutar) FROM AFISH where HBelgeNo=? and HKDVOranı=?", "08") * 0.08).ToString("N2")
+        BKdv18.Text = CDbl(Toplam("SELECT SUM (HTutar) FROM AFISH where HBelgeNo=? and HKDVOranı=?", "18") * 0.18).ToString("N2")
+        BKDV.Text = CDbl(BYekün.Text - BToplam.Text).ToString("N2")
 
         Dim baslik As New OleDb.OleDbCommand("UPDATE AFISB SET [BToplam]=?, [BKDV]=?, [BYekün]=?, [BAçıklama1]=?, [BAçıklama2]=?, [Bİskonto]=?, [BNetToplam]=? where BBelgeNo= ?", baglanti)
         baslik.Parameters.AddWithValue("?", BToplam.Text)

@@ -266,7 +266,7 @@ Partial Public Class AfaturaDegistir
       Static toplamm As Double = 0
       Dim knevi As String = ""
       Dim haneler As Integer
-      Dim tutar As Single
+      Dim tutar As Double
       Dim namaz As Integer
       Dim namaz1 As Integer
       Dim namaz2 As Integer
@@ -298,11 +298,11 @@ Partial Public Class AfaturaDegistir
           Dim kadet8 As String = dt1.Rows(i - 1).ItemArray(7).ToString()
 
 
-          ' The quantity and amount texts are parsed with CSng and reformatted using the current
+          ' The quantity and amount texts are parsed with CDbl and reformatted using the current
           ' culture. A non-numeric value in either column throws here.
-          tutar = CSng(kadet)
+          tutar = CDbl(kadet)
           kadet = tutar.ToString("N4")
-          tutar = CSng(kadet8)
+          tutar = CDbl(kadet8)
           kadet8 = tutar.ToString("N2")
 
           If ACIKLAMA1Y = 0 Then
@@ -410,7 +410,7 @@ Partial Public Class AfaturaDegistir
           ' After the loop, namaz equals 20 times the row count, so with 20 rows this line lands
           ' at base Y + 400, one row below the last item.
           e.Graphics.DrawString("Nakli Tutar", New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), ACIKLAMA2X, ACIKLAMA2Y + namaz)
-          tutar = CSng(toplamm)
+          tutar = CDbl(toplamm)
           knevi = tutar.ToString("N2")
           e.Graphics.DrawString(knevi, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), ACIKLAMA5X, ACIKLAMA5Y + namaz, drawFormat)
 
@@ -447,7 +447,7 @@ Partial Public Class AfaturaDegistir
             ' 20. namaz2 starts at 0, so the page's first row (21, 41, ...) prints at the base Y.
             e.Graphics.DrawString("Nakli Tutar", New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), ACIKLAMA2X, ACIKLAMA2Y - 20)
 
-            tutar = CSng(toplamm)
+            tutar = CDbl(toplamm)
             knevi = tutar.ToString("N2")
             e.Graphics.DrawString(knevi, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), ACIKLAMA5X, ACIKLAMA5Y - 20, drawFormat)
 
@@ -464,9 +464,9 @@ Partial Public Class AfaturaDegistir
               Dim kadet8 As String = dt1.Rows(i - 1).ItemArray(7).ToString()
 
 
-              tutar = CSng(kadet)
+              tutar = CDbl(kadet)
               kadet = tutar.ToString("N2")
-              tutar = CSng(kadet8)
+              tutar = CDbl(kadet8)
               kadet8 = tutar.ToString("N2")
               If ACIKLAMA1Y = 0 Then
 

@@ -612,4 +612,21 @@ Public Class AlisTestleri
                         Assert.True(murekkep(sayfalar(2)))
                     End Sub)
     End Sub
+
+    <Fact>
+    Public Sub Alis_fisi_milyonluk_satir_tutari_kurusuyla_kaydedilir()
+        Ortam.Calis(Sub()
+                        Veri()
+                        KayitliFis("CARİ HESABA")
+                        CiftTikla(MyProject.Forms.AFisListe.dgafislist, "00007")
+                        Dim d = MyProject.Forms.AFisDegistir
+                        Olay(d.dg1, "OnCellContentClick", New DataGridViewCellEventArgs(1, 1))
+                        d.HMiktar.Text = "1" : d.HFiyat.Text = "1234567,89" : d.HTutar.Text = "1234567,89"
+                        d.EKLE.PerformClick()
+                        Assert.Equal({"1.234.617,89", "1.333.392,32"}, {d.BToplam.Text, d.BYekün.Text})
+                        Assert.Equal(1234617.89, Deger("select BToplam from AFISB"))
+                        Assert.Equal(1333392.32, Deger("select BYekün from AFISB"))
+                        Assert.Equal(1333392.32, Deger("select Alacak from FIS_CARI where CariKodu='T001'"))
+                    End Sub)
+    End Sub
 End Class
