@@ -154,7 +154,7 @@ Partial Public Class AfaturaDegistir
 
     e.Graphics.DrawString(BGün.Text, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), SAATX, SAATY)
     e.Graphics.DrawString(BAy.Text, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), GÜNX, GÜNY)
-    e.Graphics.DrawString("2013", New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), AYX, AYY)
+    e.Graphics.DrawString(BYıl.Text, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), AYX, AYY)
 
     If TARIHY = 0 Then
 
@@ -176,7 +176,7 @@ Partial Public Class AfaturaDegistir
     If YEKÜNY = 0 Then
 
     Else
-      e.Graphics.DrawString("2013", New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), YEKÜNX, YEKÜNY)
+      e.Graphics.DrawString(BYıl.Text, New Font(fontAdı, boyut, FontStyle.Regular), New SolidBrush(Color.Black), YEKÜNX, YEKÜNY)
     End If
 
     If yYEKÜNY = 0 Then
