@@ -113,9 +113,9 @@ Partial Public Class CariHareket
 
 
         ' Initialised only on the first call. It selects the branch below: page 1 prints rows 1 to
-        ' 60, page 2 rows 61 to 130, page 3 rows 131 to 200, page 4 rows 201 to 270 and page 5
-        ' rows 271 to 340. It is set back to 1 whenever the job ends, so the next print starts on
-        ' page 1.
+        ' 60, page 2 rows 61 to 130, page 3 rows 131 to 200, page 4 rows 201 to 270, page 5
+        ' rows 271 to 340 and each later page the next 70 rows. It is set back to 1 whenever the
+        ' job ends, so the next print starts on page 1.
         Static sayfa As Integer = 1
         ' eski, eskiborc1 and eskitoplam pass state from one page to the next. They hold the debit
         ' total, the credit total and the running balance at the end of the previous page.
@@ -250,7 +250,7 @@ Partial Public Class CariHareket
                                        satirFirca, 120, 170)
 
             Dim format11 As String
-            format11 = CSng(Borç1).ToString("N2")
+            format11 = CDbl(Borç1).ToString("N2")
 
             e.Graphics.DrawString(format11, satirFont,
                                         satirFirca, 780, 170, strAlignment)
@@ -320,13 +320,11 @@ Partial Public Class CariHareket
                 Dim borc12 As String
                 Dim alacak12 As String
 
-                ' CSng keeps about seven significant digits, so a large amount shows rounded. For
-                ' example, 123456.78 prints as 123,456.80.
-                borc12 = CSng(borc1).ToString("N2")
-                alacak12 = CSng(alacak1).ToString("N2")
+                borc12 = CDbl(borc1).ToString("N2")
+                alacak12 = CDbl(alacak1).ToString("N2")
                 ' Formats the running balance after this row. After the loop, this variable also
                 ' holds the last balance for the totals line.
-                bakiye12 = CSng(alacak).ToString("N2")
+                bakiye12 = CDbl(alacak).ToString("N2")
 
                 e.Graphics.DrawString(tarih1, satirFont,
                                         satirFirca, 50, 185 + derece)
@@ -364,13 +362,13 @@ Partial Public Class CariHareket
 
 
             ' Shows the debit total for the range only; the carried balance is not included.
-            bakiye = CSng(toplamborc).ToString("N2")
+            bakiye = CDbl(toplamborc).ToString("N2")
 
             e.Graphics.DrawString(bakiye, satirFont,
                                        satirFirca, 600, 205 + derece, strAlignment)
 
             ' Shows the credit total for the range only.
-            Format211 = CSng(borc).ToString("N2")
+            Format211 = CDbl(borc).ToString("N2")
 
             e.Graphics.DrawString(Format211, satirFont,
                                          satirFirca, 680, 205 + derece, strAlignment)
@@ -464,7 +462,7 @@ Partial Public Class CariHareket
 
             ' The carried-forward line on later pages shows the running balance at the end of the
             ' previous page.
-            format12 = CSng(eskitoplam).ToString("N2")
+            format12 = CDbl(eskitoplam).ToString("N2")
 
             e.Graphics.DrawString("Nakli Yekün", satirFont,
                                        satirFirca, 170, 30)
@@ -525,11 +523,11 @@ Partial Public Class CariHareket
                 Dim borc12 As String
                 Dim alacak12 As String
 
-                borc12 = CSng(borc1).ToString("N2")
-                alacak12 = CSng(alacak1).ToString("N2")
+                borc12 = CDbl(borc1).ToString("N2")
+                alacak12 = CDbl(alacak1).ToString("N2")
                 ' The running balance continues from the previous page's closing value, not from
                 ' the carried balance in the database.
-                bakiye12 = CSng(alacak).ToString("N2")
+                bakiye12 = CDbl(alacak).ToString("N2")
 
                 e.Graphics.DrawString(tarih1, satirFont,
                                          satirFirca, 50, 45 + derece)
@@ -562,12 +560,12 @@ Partial Public Class CariHareket
 
 
             ' These totals include every earlier page, because they start from eski and eskiborc1.
-            bakiye = CSng(toplamborc).ToString("N2")
+            bakiye = CDbl(toplamborc).ToString("N2")
 
             e.Graphics.DrawString(bakiye, satirFont,
                                    satirFirca, 600, 60 + derece, strAlignment)
 
-            Format211 = CSng(borc).ToString("N2")
+            Format211 = CDbl(borc).ToString("N2")
 
             e.Graphics.DrawString(Format211, satirFont,
                                          satirFirca, 680, 60 + derece, strAlignment)
@@ -576,10 +574,21 @@ Partial Public Class CariHareket
                                          satirFirca, 780, 60 + derece, strAlignment)
 
             ' Only a balance above zero gets the debt sentence; a zero or credit balance prints
-            ' none.
-            If alacak > 0 Then
+            ' none. It names EURO or USD when ÖzelKodu holds one, as the other pages do, and TL
+            ' otherwise.
+            If alacak > 0 And ÖzelKodu.Text <> "EURO" And ÖzelKodu.Text <> "USD" Then
                 e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + bakiye12 + " TL Borçludur", satirFont,
                                         satirFirca, 100, 75 + derece)
+            End If
+
+            If alacak > 0 And ÖzelKodu.Text = "EURO" Then
+                e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + bakiye12 + " EURO Borçludur", satirFont,
+                                         satirFirca, 100, 75 + derece)
+            End If
+
+            If alacak > 0 And ÖzelKodu.Text = "USD" Then
+                e.Graphics.DrawString("Yukarıdaki cari hesap kartı " + bakiye12 + " USD Borçludur", satirFont,
+                                         satirFirca, 100, 75 + derece)
             End If
 
             ' Saves this page's closing state for page 3.
@@ -642,7 +651,7 @@ Partial Public Class CariHareket
 
             Dim format12 As String = CStr(0)
 
-            format12 = CSng(eskitoplam).ToString("N2")
+            format12 = CDbl(eskitoplam).ToString("N2")
 
             e.Graphics.DrawString("Nakli Yekün", satirFont,
                                        satirFirca, 170, 30)
@@ -696,9 +705,9 @@ Partial Public Class CariHareket
                 Dim borc12 As String
                 Dim alacak12 As String
 
-                borc12 = CSng(borc1).ToString("N2")
-                alacak12 = CSng(alacak1).ToString("N2")
-                bakiye12 = CSng(alacak).ToString("N2")
+                borc12 = CDbl(borc1).ToString("N2")
+                alacak12 = CDbl(alacak1).ToString("N2")
+                bakiye12 = CDbl(alacak).ToString("N2")
 
                 e.Graphics.DrawString(tarih1, satirFont,
                                          satirFirca, 50, 45 + derece5)
@@ -819,7 +828,7 @@ Partial Public Class CariHareket
 
             Dim format12 As String = CStr(0)
 
-            format12 = CSng(eskitoplam).ToString("N2")
+            format12 = CDbl(eskitoplam).ToString("N2")
 
             e.Graphics.DrawString("Nakli Yekün", satirFont,
                                        satirFirca, 170, 30)
@@ -873,9 +882,9 @@ Partial Public Class CariHareket
                 Dim borc12 As String
                 Dim alacak12 As String
 
-                borc12 = CSng(borc1).ToString("N2")
-                alacak12 = CSng(alacak1).ToString("N2")
-                bakiye12 = CSng(alacak).ToString("N2")
+                borc12 = CDbl(borc1).ToString("N2")
+                alacak12 = CDbl(alacak1).ToString("N2")
+                bakiye12 = CDbl(alacak).ToString("N2")
 
                 e.Graphics.DrawString(tarih1, satirFont,
                                          satirFirca, 50, 45 + derece10)
@@ -954,7 +963,7 @@ Partial Public Class CariHareket
             e.HasMorePages = False
 
 
-        ElseIf (sayfa = 5) Then
+        ElseIf (sayfa >= 5) Then
 
 
             e.Graphics.DrawString("Tarih", satirFont,
@@ -992,7 +1001,7 @@ Partial Public Class CariHareket
 
             Dim format12 As String = CStr(0)
 
-            format12 = CSng(eskitoplam).ToString("N2")
+            format12 = CDbl(eskitoplam).ToString("N2")
 
             e.Graphics.DrawString("Nakli Yekün", satirFont,
                                        satirFirca, 170, 30)
@@ -1002,26 +1011,27 @@ Partial Public Class CariHareket
 
 
             Dim bakiye12 As String = CStr(0)
-            ' Continues the running balance and the totals from the end of page 4.
+            ' Continues the running balance and the totals from the end of the previous page.
             Dim alacak As Double = eskitoplam
 
             Dim toplamborc As Double = eski
             Dim borc As Double = eskiborc1
 
             Dim sayfada1111 As Integer
+            ' Page 5 covers rows 271 to 340, and each later page the next 70 rows.
+            Dim sonsira As Integer = 340 + (sayfa - 5) * 70
 
-            ' Page 5 covers rows 271 to 340 and is the last branch.
-            If kayitsayisi >= 340 Then
-                sayfada1111 = 340
+            If kayitsayisi >= sonsira Then
+                sayfada1111 = sonsira
             End If
-            If kayitsayisi < 340 Then
+            If kayitsayisi < sonsira Then
                 sayfada1111 = kayitsayisi
             End If
 
             Dim derece7 As Integer
             Dim derece71 As Integer
 
-            For sira = 271 To sayfada1111
+            For sira = sonsira - 69 To sayfada1111
 
 
                 Dim tarih1 As Date = FISBILGILERI.Rows(sira - 1).ItemArray(1).ToString()
@@ -1046,9 +1056,9 @@ Partial Public Class CariHareket
                 Dim borc12 As String
                 Dim alacak12 As String
 
-                borc12 = CSng(borc1).ToString("N2")
-                alacak12 = CSng(alacak1).ToString("N2")
-                bakiye12 = CSng(alacak).ToString("N2")
+                borc12 = CDbl(borc1).ToString("N2")
+                alacak12 = CDbl(alacak1).ToString("N2")
+                bakiye12 = CDbl(alacak).ToString("N2")
 
                 e.Graphics.DrawString(tarih1, satirFont,
                                          satirFirca, 50, 45 + derece7)
@@ -1106,14 +1116,22 @@ Partial Public Class CariHareket
             End If
 
 
-            ' The job always ends after page 5, so at most 340 rows are printed. The carried
-            ' values are zeroed here so a following print starts clean.
-            eski = 0
-            eskiborc1 = 0
-            eskitoplam = 0
+            ' Fewer rows than this page's cap means it held the last one. The carried values are
+            ' then zeroed so a following print starts clean; otherwise they seed the next page.
+            If kayitsayisi < sonsira Then
+                eski = 0
+                eskiborc1 = 0
+                eskitoplam = 0
 
-            sayfa = 1
-            e.HasMorePages = False
+                sayfa = 1
+                e.HasMorePages = False
+            Else
+                eski = toplamborc
+                eskiborc1 = borc
+                eskitoplam = alacak
+                sayfa = sayfa + 1
+                e.HasMorePages = True
+            End If
 
         End If
         satirFont.Dispose()

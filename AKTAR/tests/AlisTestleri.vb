@@ -524,4 +524,109 @@ Public Class AlisTestleri
                         Assert.True(MyProject.Forms.AFisListe.Visible)
                     End Sub)
     End Sub
+
+    ' ---- totals after a discount is taken off or the last line goes, earlier years, long prints
+
+    ''' The withholding shares on an invoice whose discount was taken off again (net shown as 0):
+    ''' the VAT of 12,00 (9,00 at 18 %, 3,00 at 8 %) is shared, the rest goes into the total.
+    <Fact>
+    Public Sub Tevkifat_iskonto_kaldirilinca_da_kdvden_hesaplanir()
+        Ortam.Calis(Sub()
+                        Veri()
+                        Dim f = YeniFatura()
+                        Satirlar(f)
+                        f.I.Text = "10"
+                        Yaz(f.IT, f.IT.Text)
+                        f.I.Text = "0"
+                        Yaz(f.IT, "0")
+                        Assert.Equal({"0", "12,00", "99,50"}, {f.BNetToplam.Text, f.BKDV.Text, f.BYekün.Text})
+                        For Each pay In {({"3/10", "3,60", "95,90"}), ({"7/10", "8,40", "91,10"}), ({"5/10", "6,00", "93,50"}), ({"2/10", "2,40", "97,10"})}
+                            f.TVar.Checked = False
+                            f.BT.Text = pay(0)
+                            f.TVar.Checked = True
+                            Assert.Equal({pay(1), pay(2)}, {f.BTevkifat.Text, f.BYekün.Text})
+                        Next
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Alis_faturasinin_son_satiri_silinince_toplamlari_ve_carisi_sifirlanir()
+        Ortam.Calis(Sub()
+                        Veri()
+                        Dim d = KayitliFatura()
+                        For i = 1 To 2
+                            Olay(d.dg1, "OnCellContentClick", New DataGridViewCellEventArgs(1, 0))
+                            d.SİL.PerformClick()
+                        Next
+                        Assert.Equal(0, d.dg1.Rows.Count)
+                        Assert.Equal({"0,00", "0,00"}, {d.BKDV.Text, d.BYekün.Text})
+                        Assert.Equal(0.0, Deger("select BYekün from AFATURAB"))
+                        Assert.Equal(0.0, Deger("select sum(Alacak) from FIS_CARI where CariKodu='T001'"))
+                    End Sub)
+    End Sub
+
+    ''' A receipt and an invoice dated in an earlier year: their payment rows carry that year.
+    <Fact>
+    Public Sub Onceki_yilin_belgesinin_odemesi_kendi_tarihiyle_yazilir()
+        Ortam.Calis(Sub()
+                        Veri()
+                        KayitliFis("CARİ HESABA")
+                        KayitliFatura().KAPAT.PerformClick()
+                        For Each t In {"AFISB", "AFATURAB"}
+                            Ortam.Sorgu("update " & t & " set BTarih='2023-03-15 00:00:00', BAy='03', BGün='15'")
+                        Next
+                        CiftTikla(MyProject.Forms.AFisListe.dgafislist, "00007")
+                        MyProject.Forms.AFisDegistir.BÖdeme.Text = "NAKİT"
+                        MyProject.Forms.AFisDegistir.ODEME_KAYDET.PerformClick()
+                        CiftTikla(MyProject.Forms.AFaturaListe.dgafaturalist, "00001")
+                        MyProject.Forms.AfaturaDegistir.BÖdeme.Text = "NAKİT"
+                        MyProject.Forms.AfaturaDegistir.ODEME_KAYDET.PerformClick()
+                        Assert.Equal({New Date(2023, 3, 15)}, Ortam.Sorgu("select distinct Tarih from FIS_CARI").Rows.Cast(Of DataRow).Select(Function(r) CDate(r(0))).ToArray())
+                    End Sub)
+    End Sub
+
+    ''' 45 lines print on three pages: rows 41 to 45 on the third, where the first rows go.
+    <Fact>
+    Public Sub Alis_faturasinin_kirkinci_satirdan_sonrasi_ucuncu_sayfaya_basilir()
+        Ortam.Calis(Sub()
+                        Veri()
+                        Dim d = KayitliFatura()
+                        For n = 3 To 45
+                            Ortam.Sorgu("insert into AFATURAH (HBelgeNo, HStokKodu, HStokAdı, HKdvOranı, HBirim, HMiktar, HFiyat, HTutar, HKdvliTutar, HSatırNo) values ('00001','S001','KALEM','18','ADET',1,5,5,5.9,?)", n)
+                        Next
+                        Dim yazdir = GetType(AKTAR.AfaturaDegistir).GetMethod("PrintDocument1_PrintPage", BindingFlags.NonPublic Or BindingFlags.Instance)
+                        Dim sayfalar As New List(Of System.Drawing.Bitmap)
+                        Do
+                            Dim sayfa As New System.Drawing.Bitmap(850, 1100)
+                            Dim g = System.Drawing.Graphics.FromImage(sayfa)
+                            g.Clear(System.Drawing.Color.White)
+                            Dim a As New System.Drawing.Printing.PrintPageEventArgs(g, New System.Drawing.Rectangle(0, 0, 850, 1100), New System.Drawing.Rectangle(0, 0, 850, 1100), Nothing)
+                            yazdir.Invoke(d, {d, a})
+                            g.Dispose()
+                            sayfalar.Add(sayfa)
+                            If Not a.HasMorePages OrElse sayfalar.Count = 5 Then Exit Do
+                        Loop
+                        Assert.Equal(3, sayfalar.Count)
+                        ' ink where the rows' stock names go (x 160, from y 260)
+                        Dim murekkep = Function(b As System.Drawing.Bitmap) Enumerable.Range(150, 250).Any(Function(x) Enumerable.Range(255, 100).Any(Function(y) b.GetPixel(x, y).R < 128))
+                        Assert.True(murekkep(sayfalar(2)))
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Alis_fisi_milyonluk_satir_tutari_kurusuyla_kaydedilir()
+        Ortam.Calis(Sub()
+                        Veri()
+                        KayitliFis("CARİ HESABA")
+                        CiftTikla(MyProject.Forms.AFisListe.dgafislist, "00007")
+                        Dim d = MyProject.Forms.AFisDegistir
+                        Olay(d.dg1, "OnCellContentClick", New DataGridViewCellEventArgs(1, 1))
+                        d.HMiktar.Text = "1" : d.HFiyat.Text = "1234567,89" : d.HTutar.Text = "1234567,89"
+                        d.EKLE.PerformClick()
+                        Assert.Equal({"1.234.617,89", "1.333.392,32"}, {d.BToplam.Text, d.BYekün.Text})
+                        Assert.Equal(1234617.89, Deger("select BToplam from AFISB"))
+                        Assert.Equal(1333392.32, Deger("select BYekün from AFISB"))
+                        Assert.Equal(1333392.32, Deger("select Alacak from FIS_CARI where CariKodu='T001'"))
+                    End Sub)
+    End Sub
 End Class

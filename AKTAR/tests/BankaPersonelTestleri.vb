@@ -470,4 +470,43 @@ Public Class BankaPersonelTestleri
                         Assert.Contains(vbTab & "P001" & vbTab, satirlar(1))
                     End Sub)
     End Sub
+
+    ' Two slips of P001 (ÜRETİM) and one of P002 (SATIŞ) in the working year.
+    Private Shared Sub UcPersonelFisi()
+        Dim tarih = Today.Year & "-03-01 00:00:00"
+        Ortam.Sorgu("insert into FIS_PER (FişNo, Tarih, PersonelKodu, Adı, Soyadı, Açıklama, Borç, Alacak, ÇlşBölüm) values " &
+                    "('00001', ?, 'P001', 'AHMET', 'YILMAZ', 'AVANS', 123456.78, 0, 'ÜRETİM'), ('00002', ?, 'P001', 'AHMET', 'YILMAZ', 'MAAŞ', 0, 1000.5, 'ÜRETİM'), " &
+                    "('00003', ?, 'P002', 'AYŞE', 'KAYA', 'MAAŞ', 0, 800, 'SATIŞ')", tarih, tarih, tarih)
+    End Sub
+
+    <Fact>
+    Public Sub Hareket_toplamlari_kurusu_yuvarlamadan_gosterilir()
+        Ortam.Calis(Sub()
+                        Dim liste = PersonelListesi()
+                        UcPersonelFisi()
+                        Dim hareket = Hareketler(liste, 0)
+                        Assert.Equal("123.456,78", hareket.ToplamBorç.Text)
+                        Assert.Equal("1.000,50", hareket.ToplamAlacak.Text)
+                        Assert.Equal("122.456,28", hareket.GenelBorç.Text)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Tum_hareketler_Excele_bolumun_basiyla_gridde_suzuldugu_gibi_yazilir()
+        Ortam.Calis(Sub()
+                        PersonelListesi()
+                        UcPersonelFisi()
+                        Forms.PListe.HAREKETLERTUMU.PerformClick()
+                        Dim tum = Forms.PTumHareket
+                        Dim dosya = Path.Combine(Ortam.Klasor, "RAPOR", "PERTUMHAREKET.XLS")
+                        tum.Bölüm.Text = "ÜRE"
+                        Assert.Equal("2", tum.KayıtSayısı.Text)
+                        tum.EXCEL.PerformClick()
+                        Assert.Equal(3, File.ReadAllLines(dosya).Length)
+                        tum.Bölüm.Text = ""
+                        Assert.Equal("3", tum.KayıtSayısı.Text)
+                        tum.EXCEL.PerformClick()
+                        Assert.Equal(4, File.ReadAllLines(dosya).Length)
+                    End Sub)
+    End Sub
 End Class

@@ -201,6 +201,23 @@ Public Class CariTestleri
     End Sub
 
     <Fact>
+    Public Sub Cari_kodu_arti_ve_F3_bos_ya_da_tek_harfli_kodda_ilk_numarayi_verir()
+        Calis(Sub()
+                  Dim ce = Fm.CariEkle
+                  ce.Show()
+                  ce.CariKodu.Text = ""
+                  ce.kodup.PerformClick()
+                  Assert.Equal("0001", ce.CariKodu.Text)
+                  ce.CariKodu.Text = "C"
+                  ce.kodup.PerformClick()
+                  Assert.Equal("C0001", ce.CariKodu.Text)
+                  ce.CariKodu.Text = "C"
+                  Cagir(ce, "cariKodu_KeyDown", ce.CariKodu, New KeyEventArgs(Keys.F3))
+                  Assert.Equal("C00001", ce.CariKodu.Text)
+              End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Hareketi_olan_cari_silinmez_hareketsiz_olan_silinir()
         Calis(Sub()
                   Hesaplar()
@@ -333,6 +350,93 @@ Public Class CariTestleri
                   Assert.Contains("<td width='100'> 05.01.2025 </td> <td width='350'> devir </td>", govde)
                   Assert.Contains("400,50", govde)
                   Assert.Contains("Borç Bakiye = 1.299,50", govde)
+              End Sub)
+    End Sub
+
+    ''' n more slips of C0001 (debit 10 each, June 2025), after those of Hesaplar.
+    Private Shared Sub CokHareket(n As Integer)
+        Ortam.Sorgu("insert into FIS_CARI (FişNo,Tarih,CariKodu,İsim1,Açıklama,Borç,Alacak) values " &
+                    String.Join(",", Enumerable.Range(10, n).Select(Function(no) "(" & no & ",'2025-06-01 00:00:00','C0001','AYDIN YAPI','satis',10,0)")))
+    End Sub
+
+    ''' The preview image of a page (from 0) below y, as PNG text: what the handler drew there,
+    ''' without the print time above it.
+    Friend Shared Function Resim(belge As System.Drawing.Printing.PrintDocument, sayfa As Integer, y As Integer) As String
+        Dim onizleme As New System.Drawing.Printing.PreviewPrintController
+        belge.PrintController = onizleme
+        belge.Print()
+        Dim tam = DirectCast(onizleme.GetPreviewPageInfo()(sayfa).Image, Drawing.Bitmap)
+        Dim akis As New MemoryStream()
+        tam.Clone(New Drawing.Rectangle(0, y, tam.Width, tam.Height - y), tam.PixelFormat).Save(akis, Drawing.Imaging.ImageFormat.Png)
+        Return Convert.ToBase64String(akis.ToArray())
+    End Function
+
+    <Fact>
+    Public Sub Ekstre_340_satirdan_sonrakileri_de_yazdirir()
+        Calis(Sub()
+                  Hesaplar()
+                  CokHareket(400)
+                  Dim h = Fm.CariHareket
+                  h.CariKodu.Text = "C0001" : h.Cariİsmi.Text = "AYDIN YAPI"
+                  h.Show()
+                  h.Tarih11.Value = New Date(2025, 1, 1) : h.Tarih22.Value = New Date(2025, 12, 31)
+                  ' 403 rows: 60 on page 1, 70 on each later one, rows 341 to 403 on page 6.
+                  Assert.Equal(6, Sayfalar(h.PrintDocument1))
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Ekstrenin_ikinci_sayfasi_borcu_hesabin_dovizinde_yazar()
+        Calis(Sub()
+                  Hesaplar()
+                  CokHareket(100)
+                  Dim h = Fm.CariHareket
+                  h.CariKodu.Text = "C0001" : h.Cariİsmi.Text = "AYDIN YAPI"
+                  h.Show()
+                  h.Tarih11.Value = New Date(2025, 1, 1) : h.Tarih22.Value = New Date(2025, 12, 31)
+                  ' The statement ends on page 2 in debt; only the currency in its last sentence differs.
+                  Dim sayfa2 = Function(kod As String)
+                                   h.ÖzelKodu.Text = kod
+                                   Dim onizleme As New System.Drawing.Printing.PreviewPrintController
+                                   h.PrintDocument1.PrintController = onizleme
+                                   h.PrintDocument1.Print()
+                                   Assert.Equal(2, onizleme.GetPreviewPageInfo().Length)
+                                   Dim akis As New MemoryStream()
+                                   onizleme.GetPreviewPageInfo()(1).Image.Save(akis, Drawing.Imaging.ImageFormat.Png)
+                                   Return Convert.ToBase64String(akis.ToArray())
+                               End Function
+                  Dim tl = sayfa2("")
+                  Dim euro = sayfa2("EURO")
+                  Assert.NotEqual(tl, euro)
+                  Assert.NotEqual(euro, sayfa2("USD"))
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Tum_hareket_dokumu_sayfaya_sigmayanlari_sonraki_sayfaya_yazar()
+        Calis(Sub()
+                  Hesaplar()
+                  CokHareket(50)
+                  Dim h = Fm.CariHareket
+                  h.CariKodu.Text = "C0001" : h.Cariİsmi.Text = "AYDIN YAPI"
+                  h.Show()
+                  Assert.Equal(2, Sayfalar(h.PrintDocument2))
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Ekstre_yuz_binlik_tutari_kurusuyla_yazar()
+        Calis(Sub()
+                  Hesaplar()
+                  Dim h = Fm.CariHareket
+                  h.CariKodu.Text = "C0001" : h.Cariİsmi.Text = "AYDIN YAPI"
+                  h.Show()
+                  h.Tarih11.Value = New Date(2025, 1, 1) : h.Tarih22.Value = New Date(2025, 12, 31)
+                  ' Single precision printed both amounts, and the totals after them, alike.
+                  Ortam.Sorgu("update FIS_CARI set Borç=123456.78 where FişNo=3")
+                  Dim once = Resim(h.PrintDocument1, 0, 150)
+                  Ortam.Sorgu("update FIS_CARI set Borç=123456.8 where FişNo=3")
+                  Assert.NotEqual(once, Resim(h.PrintDocument1, 0, 150))
               End Sub)
     End Sub
 

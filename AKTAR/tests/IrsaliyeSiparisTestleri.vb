@@ -334,6 +334,24 @@ Public Class IrsaliyeSiparisTestleri
     End Sub
 
     <Fact>
+    Public Sub Irsaliye_degistirilirken_cari_kodu_harf_harf_yazilir()
+        Ortam.Calis(Sub()
+                        Veri()
+                        Dim d = IrsaliyeAc(IrsaliyeKaydet())
+                        d.BCariKodu.Focus()
+                        Ortam.Bekle()
+                        Assert.True(d.BCariKodu.Focused)
+                        Ortam.Mesajlar.Clear()
+                        d.BCariKodu.Text = ""
+                        For Each harf In "C002"
+                            d.BCariKodu.Text &= harf
+                        Next
+                        Assert.Empty(Ortam.Mesajlar)
+                        Assert.Equal({"C002", "DENİZ GIDA", "ANKARA"}, {d.BCariKodu.Text, d.BÜnvan1.Text, d.Bİl.Text})
+                    End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Irsaliye_faturalanir_ikinci_kez_faturalanmaz()
         Ortam.Calis(Sub()
                         Veri()
@@ -659,27 +677,43 @@ Public Class IrsaliyeSiparisTestleri
     End Sub
 
     <Fact>
-    Public Sub Siparis_satiri_yalniz_yeni_numaraya_eklenir_toplamlar_tutarlardan()
+    Public Sub Siparis_satiri_acilan_siparise_eklenir_numarasi_olmayana_eklenmez_toplamlar_tutarlardan()
         Ortam.Calis(Sub()
                         Veri()
                         Siparis()
                         Dim d = SiparisAc()
+                        Tus(d.BBelgeNo, Keys.Enter)
                         d.BCariKodu.Text = "C001" : Tus(d.BCariKodu, Keys.Enter)
                         d.HStokKodu.Text = "S1" : Tus(d.HStokKodu, Keys.Enter)
                         d.HMiktar.Text = "2" : Ayril(d.HMiktar)
                         d.EKLE.PerformClick()
-                        Assert.Contains("Belge numarasını değiştiriniz.", Ortam.Mesajlar)
-                        Assert.Equal(2, Sayi("select * from SSIPARISH"))
+                        Assert.DoesNotContain("Belge numarasını değiştiriniz.", Ortam.Mesajlar)
+                        Assert.Equal(3, Sayi("select * from SSIPARISH where HBelgeNo=5001"))
+                        Assert.Equal(3, d.dg1.Rows.Count)
+                        Assert.Equal({"195,00", "23,10", "218,10"}, {d.BToplam.Text, d.BKDV.Text, d.BYekün.Text})
+                        ' A number with no saved order takes no lines.
                         d.BBelgeNo.Text = "5002"
-                        For Each s In {({"S1", "4"}), ({"S2", "5"})}
-                            d.HStokKodu.Text = s(0) : Tus(d.HStokKodu, Keys.Enter)
-                            d.HMiktar.Text = s(1) : Ayril(d.HMiktar)
-                            d.EKLE.PerformClick()
-                        Next
-                        Assert.Equal(2, Sayi("select * from SSIPARISH where HBelgeNo=5002"))
-                        Assert.Equal("250,00", d.BToplam.Text)
-                        Assert.Equal("275,00", d.BYekün.Text)
-                        Assert.Equal("25,00", d.BKDV.Text)
+                        d.HStokKodu.Text = "S2" : Tus(d.HStokKodu, Keys.Enter)
+                        d.HMiktar.Text = "5" : Ayril(d.HMiktar)
+                        d.EKLE.PerformClick()
+                        Assert.Contains("Belge numarasını değiştiriniz.", Ortam.Mesajlar)
+                        Assert.Equal(0, Sayi("select * from SSIPARISH where HBelgeNo=5002"))
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Siparise_eklenen_buyuk_tutar_kurusuyla_yazilir()
+        Ortam.Calis(Sub()
+                        Veri()
+                        Siparis()
+                        Dim d = SiparisAc()
+                        d.HStokKodu.Text = "S1" : Tus(d.HStokKodu, Keys.Enter)
+                        d.HMiktar.Text = "1"
+                        d.HFiyat.Text = "150000,01" : Ayril(d.HFiyat)
+                        Assert.Equal({"150.000,01", "150.000,01"}, {d.HFiyat.Text, d.HTutar.Text})
+                        d.EKLE.PerformClick()
+                        Assert.Equal(150000.01, CDbl(Ortam.Sorgu("select HTutar from SSIPARISH where HBelgeNo=5001 and HTutar>1000").Rows(0)(0)))
+                        Assert.Equal("150.170,01", d.BToplam.Text)
                     End Sub)
     End Sub
 

@@ -176,7 +176,13 @@ Public Class RaporTestleri
                         Dim efatura = Sayfa("EFATURA.XLS")
                         Assert.Equal(5, efatura.Count)
                         Assert.Contains(efatura, Function(r) r(0) = "1" AndAlso r(2) = "1234567890" AndAlso r(17) = "KALEM")
-                        Assert.Contains("portaltest", File.ReadAllText(Path.Combine(Ortam.Klasor, "acilanlar.log")))
+                        ' The portal link starts explorer, which notes the address when it runs.
+                        Dim acilanlar = Path.Combine(Ortam.Klasor, "acilanlar.log")
+                        For i = 1 To 60
+                            If File.ReadAllText(acilanlar).Contains("portaltest") Then Exit For
+                            Ortam.Bekle(50)
+                        Next
+                        Assert.Contains("portaltest", File.ReadAllText(acilanlar))
                     End Sub)
     End Sub
 
@@ -235,6 +241,43 @@ Public Class RaporTestleri
                         r.FYAZDIR.PerformClick()
                         Assert.Empty(Ortam.Mesajlar)
                         Assert.True(sayfa >= 1)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Cari_bakiye_raporu_sayfaya_sigmayan_carileri_sonraki_sayfaya_yazar()
+        Ortam.Calis(Sub()
+                        For n = 1 To 50
+                            Ortam.Sorgu("INSERT INTO CARI (CariKodu, İsim1) VALUES (?, 'CARI')", "K" & n)
+                            Ortam.Sorgu("INSERT INTO FIS_CARI (FişNo, Tarih, CariKodu, Borç, Alacak) VALUES (?, '2026-03-07 00:00:00', ?, 100, 0)", n, "K" & n)
+                        Next
+                        GirisYuklu()
+                        MyProject.Forms.Giris.CariBakiyeRaporuToolStripMenuItem.PerformClick()
+                        Dim r = MyProject.Forms.Rapor1
+                        r.BOYUT.Text = "NORMAL-ÇİZGİLİ"
+                        Dim onizleme As New Drawing.Printing.PreviewPrintController
+                        r.PrintDocument1.PrintController = onizleme
+                        r.PrintDocument1.Print()
+                        Assert.Equal(2, onizleme.GetPreviewPageInfo().Length)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Cari_bakiye_raporlari_yuz_binlik_tutari_kurusuyla_yazar()
+        Ortam.Calis(Sub()
+                        OrnekBelgeler()
+                        Ortam.Sorgu("INSERT INTO FIS_CARI (FişNo, Tarih, CariKodu, Borç, Alacak) VALUES (1, '2026-03-07 00:00:00', 'C1', 123456.78, 0)")
+                        GirisYuklu()
+                        MyProject.Forms.Giris.CariBakiyeRaporuToolStripMenuItem.PerformClick()
+                        Dim r = MyProject.Forms.Rapor1
+                        r.Tarih1.Value = New Date(2026, 1, 1) : r.Tarih2.Value = New Date(2026, 12, 31)
+                        r.CariKodu1.Text = "C1" : r.CariKodu2.Text = "C1"
+                        ' Single precision printed both amounts, and the totals, alike.
+                        Dim once1 = CariTestleri.Resim(r.PrintDocument1, 0, 40)
+                        Dim once2 = CariTestleri.Resim(r.PrintDocument2, 0, 50)
+                        Ortam.Sorgu("UPDATE FIS_CARI SET Borç = 123456.8")
+                        Assert.NotEqual(once1, CariTestleri.Resim(r.PrintDocument1, 0, 40))
+                        Assert.NotEqual(once2, CariTestleri.Resim(r.PrintDocument2, 0, 50))
                     End Sub)
     End Sub
 End Class

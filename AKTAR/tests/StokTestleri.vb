@@ -128,6 +128,17 @@ Public Class StokTestleri
     End Sub
 
     <Fact>
+    Public Sub Stok_kodu_arti_tek_harfli_kodda_ilk_numarayi_verir()
+        Ortam.Calis(Sub()
+                        Dim s = AKTAR.My.MyProject.Forms.StokEkle
+                        s.Show()
+                        s.StokKodu.Text = "S"
+                        s.kodup.PerformClick()
+                        Assert.Equal("S0001", s.StokKodu.Text)
+                    End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Stok_karti_listeden_acilir_degistirilir_ve_silinir()
         Ortam.Calis(Sub()
                         IkiKart()
@@ -145,7 +156,7 @@ Public Class StokTestleri
                                                         End Sub)
                         CiftTikla(liste.dgstoklist, 0, "S0001")
                         AKTAR.My.MyProject.Forms.StokEkle = Nothing
-                        Assert.Equal("S0001|KALEM|Ad|18|Dahil|12,5|15|8690000000017|.\RESIM\S0001.JPG", yuklenen)
+                        Assert.Equal("S0001|KALEM|Ad|18|Dahil|12,5|15|8690000000017|" & Ortam.Klasor & "\RESIM\S0001.JPG", yuklenen)
                         Assert.Equal({"KALEM KIRMIZI", "08", 12.5, 11.25}, Ortam.Sorgu("select Stokİsmi, KDVOranı, Fiyat1, Fiyat2 from STOK where StokKodu='S0001'").Rows(0).ItemArray)
 
                         liste = AKTAR.My.MyProject.Forms.StokListe
@@ -230,12 +241,38 @@ Public Class StokTestleri
                         Assert.Empty(Ortam.Mesajlar)
                         Assert.Equal({New Drawing.Size(200, 150), New Drawing.Size(300, 225)}, olculer)
                         Assert.True(File.Exists(yol))
-                        Assert.Equal(".\RESIM\S0007.JPG", s.Resim.ImageLocation)
+                        Assert.Equal(Ortam.Klasor & "\RESIM\S0007.JPG", s.Resim.ImageLocation)
                         For i = 1 To 40
                             If s.Resim.Image IsNot Nothing AndAlso s.Resim.Image.Width = 200 Then Exit For
                             Ortam.Bekle(50)
                         Next
                         Assert.Equal(New Drawing.Size(200, 150), s.Resim.Image.Size)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Taranan_resim_calisma_klasoru_degisse_de_kartta_gorunur()
+        Ortam.Calis(Sub()
+                        Dim s = AKTAR.My.MyProject.Forms.StokEkle
+                        s.StokKodu.Text = "S0008"
+                        s.Show()
+                        ' Another folder made current meanwhile, as a file dialog may leave it.
+                        Ortam.Diyalog = Sub(f) Sonra(f, Sub()
+                                                            Dim r = CType(f, AKTAR.StokResim)
+                                                            r.Yukle.PerformClick()
+                                                            Directory.SetCurrentDirectory(Path.GetTempPath())
+                                                            r.KAPAT.PerformClick()
+                                                        End Sub)
+                        Try
+                            s.ResimEkle.PerformClick()
+                            For i = 1 To 40
+                                If s.Resim.Image IsNot Nothing AndAlso s.Resim.Image.Width = 200 Then Exit For
+                                Ortam.Bekle(50)
+                            Next
+                            Assert.Equal(New Drawing.Size(200, 150), If(s.Resim.Image Is Nothing, Drawing.Size.Empty, s.Resim.Image.Size))
+                        Finally
+                            Directory.SetCurrentDirectory(Ortam.Klasor)
+                        End Try
                     End Sub)
     End Sub
 
@@ -619,6 +656,25 @@ Public Class StokTestleri
                         Ortam.Cevap = DialogResult.No
                         AKTAR.My.MyProject.Forms.FisStokDegistir.İPTAL.PerformClick()
                         Assert.Equal(4, Ortam.Sorgu("select * from FIS_STOK").Rows.Count)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Sayim_baskisi_yili_belgenin_yil_alanindan_basar()
+        Ortam.Calis(Sub()
+                        Dim s = Sayim("70001")
+                        ' The layout's two year boxes, at (680, 90) and (680, 120): drawn from the
+                        ' year field, they stay blank while it is empty.
+                        Dim yillar = Function()
+                                         Dim pc As New PreviewPrintController()
+                                         s.PrintDocument1.PrintController = pc
+                                         s.PrintDocument1.Print()
+                                         Dim b = CType(pc.GetPreviewPageInfo()(0).Image, Drawing.Bitmap)
+                                         Return {90, 120}.Select(Function(y) Enumerable.Range(680, 60).Any(Function(x) Enumerable.Range(y, 15).Any(Function(j) b.GetPixel(x, j).R < 128))).ToArray()
+                                     End Function
+                        Assert.Equal({True, True}, yillar())
+                        s.BYıl.Text = ""
+                        Assert.Equal({False, False}, yillar())
                     End Sub)
     End Sub
 
