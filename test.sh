@@ -16,9 +16,19 @@ set +e
 # freeing fonts) may leave a copy of the runner behind, holding the output open: the log is
 # written to a file, and that copy is ended.
 # The same crash may also stop a run before its summary (the finalizer freeing a font while a form
-# draws): such a run, with no summary, is run once more.
-for deneme in 1 2; do
-  timeout -k 10 900 xvfb-run -a mono "$OUT/xunit.console.exe" "$OUT/AKTAR.Tests.dll" -noshadow -noappdomain "$@" > "$OUT/test.log" 2>&1
+# draws): such a run, with no summary, is run again, three runs at most.
+# Mono's crash report may itself hang after such a crash, and the shutdown after the summary may
+# hang: once either is in the log, the run is given a few seconds and then ended.
+for deneme in 1 2 3; do
+  timeout -k 10 900 xvfb-run -a mono "$OUT/xunit.console.exe" "$OUT/AKTAR.Tests.dll" -noshadow -noappdomain "$@" > "$OUT/test.log" 2>&1 &
+  kosu=$!
+  while kill -0 $kosu 2>/dev/null; do
+    if grep -aqE "Native Crash Reporting|Total: [0-9]+, Errors" "$OUT/test.log"; then
+      sleep 10
+      pkill -9 -f "$OUT/xunit.console.exe"
+    fi
+    sleep 2
+  done
   pkill -9 -f "$OUT/xunit.console.exe"
   grep -aqE "Total: [0-9]+, Errors" "$OUT/test.log" && break
 done
