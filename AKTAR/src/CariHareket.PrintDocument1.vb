@@ -250,7 +250,7 @@ Partial Public Class CariHareket
                                        satirFirca, 120, 170)
 
             Dim format11 As String
-            format11 = CDbl(Borç1).ToString("N2")
+            format11 = Borç1.ToString("N2")
 
             e.Graphics.DrawString(format11, satirFont,
                                         satirFirca, 780, 170, strAlignment)
@@ -320,11 +320,11 @@ Partial Public Class CariHareket
                 Dim borc12 As String
                 Dim alacak12 As String
 
-                borc12 = CDbl(borc1).ToString("N2")
-                alacak12 = CDbl(alacak1).ToString("N2")
+                borc12 = borc1.ToString("N2")
+                alacak12 = alacak1.ToString("N2")
                 ' Formats the running balance after this row. After the loop, this variable also
                 ' holds the last balance for the totals line.
-                bakiye12 = CDbl(alacak).ToString("N2")
+                bakiye12 = alacak.ToString("N2")
 
                 e.Graphics.DrawString(tarih1, satirFont,
                                         satirFirca, 50, 185 + derece)
@@ -362,13 +362,13 @@ Partial Public Class CariHareket
 
 
             ' Shows the debit total for the range only; the carried balance is not included.
-            bakiye = CDbl(toplamborc).ToString("N2")
+            bakiye = toplamborc.ToString("N2")
 
             e.Graphics.DrawString(bakiye, satirFont,
                                        satirFirca, 600, 205 + derece, strAlignment)
 
             ' Shows the credit total for the range only.
-            Format211 = CDbl(borc).ToString("N2")
+            Format211 = borc.ToString("N2")
 
             e.Graphics.DrawString(Format211, satirFont,
                                          satirFirca, 680, 205 + derece, strAlignment)
@@ -462,7 +462,7 @@ Partial Public Class CariHareket
 
             ' The carried-forward line on later pages shows the running balance at the end of the
             ' previous page.
-            format12 = CDbl(eskitoplam).ToString("N2")
+            format12 = eskitoplam.ToString("N2")
 
             e.Graphics.DrawString("Nakli Yekün", satirFont,
                                        satirFirca, 170, 30)
@@ -523,11 +523,11 @@ Partial Public Class CariHareket
                 Dim borc12 As String
                 Dim alacak12 As String
 
-                borc12 = CDbl(borc1).ToString("N2")
-                alacak12 = CDbl(alacak1).ToString("N2")
+                borc12 = borc1.ToString("N2")
+                alacak12 = alacak1.ToString("N2")
                 ' The running balance continues from the previous page's closing value, not from
                 ' the carried balance in the database.
-                bakiye12 = CDbl(alacak).ToString("N2")
+                bakiye12 = alacak.ToString("N2")
 
                 e.Graphics.DrawString(tarih1, satirFont,
                                          satirFirca, 50, 45 + derece)
@@ -560,12 +560,12 @@ Partial Public Class CariHareket
 
 
             ' These totals include every earlier page, because they start from eski and eskiborc1.
-            bakiye = CDbl(toplamborc).ToString("N2")
+            bakiye = toplamborc.ToString("N2")
 
             e.Graphics.DrawString(bakiye, satirFont,
                                    satirFirca, 600, 60 + derece, strAlignment)
 
-            Format211 = CDbl(borc).ToString("N2")
+            Format211 = borc.ToString("N2")
 
             e.Graphics.DrawString(Format211, satirFont,
                                          satirFirca, 680, 60 + derece, strAlignment)
@@ -651,7 +651,7 @@ Partial Public Class CariHareket
 
             Dim format12 As String = CStr(0)
 
-            format12 = CDbl(eskitoplam).ToString("N2")
+            format12 = eskitoplam.ToString("N2")
 
             e.Graphics.DrawString("Nakli Yekün", satirFont,
                                        satirFirca, 170, 30)
@@ -705,9 +705,9 @@ Partial Public Class CariHareket
                 Dim borc12 As String
                 Dim alacak12 As String
 
-                borc12 = CDbl(borc1).ToString("N2")
-                alacak12 = CDbl(alacak1).ToString("N2")
-                bakiye12 = CDbl(alacak).ToString("N2")
+                borc12 = borc1.ToString("N2")
+                alacak12 = alacak1.ToString("N2")
+                bakiye12 = alacak.ToString("N2")
 
                 e.Graphics.DrawString(tarih1, satirFont,
                                          satirFirca, 50, 45 + derece5)
@@ -828,7 +828,7 @@ Partial Public Class CariHareket
 
             Dim format12 As String = CStr(0)
 
-            format12 = CDbl(eskitoplam).ToString("N2")
+            format12 = eskitoplam.ToString("N2")
 
             e.Graphics.DrawString("Nakli Yekün", satirFont,
                                        satirFirca, 170, 30)
@@ -882,9 +882,9 @@ Partial Public Class CariHareket
                 Dim borc12 As String
                 Dim alacak12 As String
 
-                borc12 = CDbl(borc1).ToString("N2")
-                alacak12 = CDbl(alacak1).ToString("N2")
-                bakiye12 = CDbl(alacak).ToString("N2")
+                borc12 = borc1.ToString("N2")
+                alacak12 = alacak1.ToString("N2")
+                bakiye12 = alacak.ToString("N2")
 
                 e.Graphics.DrawString(tarih1, satirFont,
                                          satirFirca, 50, 45 + derece10)
@@ -1001,7 +1001,7 @@ Partial Public Class CariHareket
 
             Dim format12 As String = CStr(0)
 
-            format12 = CDbl(eskitoplam).ToString("N2")
+            format12 = eskitoplam.ToString("N2")
 
             e.Graphics.DrawString("Nakli Yekün", satirFont,
                                        satirFirca, 170, 30)
@@ -1056,9 +1056,9 @@ Partial Public Class CariHareket
                 Dim borc12 As String
                 Dim alacak12 As String
 
-                borc12 = CDbl(borc1).ToString("N2")
-                alacak12 = CDbl(alacak1).ToString("N2")
-                bakiye12 = CDbl(alacak).ToString("N2")
+                borc12 = borc1.ToString("N2")
+                alacak12 = alacak1.ToString("N2")
+                bakiye12 = alacak.ToString("N2")
 
                 e.Graphics.DrawString(tarih1, satirFont,
                                          satirFirca, 50, 45 + derece7)

@@ -179,9 +179,9 @@ Partial Public Class Rapor1
                     Dim c1a As String = DataSetBul1.Rows(i - 1).ItemArray(0).ToString
                     Dim c2b As String = DataSetBul1.Rows(i - 1).ItemArray(1).ToString
                     Dim ttop As Double = DataSetBul1.Rows(i - 1).ItemArray(2).ToString
-                    Dim a333 As String = CDbl(ttop).ToString("N2")
+                    Dim a333 As String = ttop.ToString("N2")
                     Dim ttop2 As Double = DataSetBul1.Rows(i - 1).ItemArray(3)
-                    Dim a3332 As String = CDbl(ttop2).ToString("N2")
+                    Dim a3332 As String = ttop2.ToString("N2")
                     ' The balance is debit minus credit. For example, Borç 150.00 and Alacak
                     ' 149.50 give 0.50, and Borç 100.00 and Alacak 250.00 give -150.00. A positive
                     ' balance marks a debtor and a negative one a creditor.
@@ -367,9 +367,9 @@ Partial Public Class Rapor1
                 e.Graphics.DrawString("-----------", New Font(raporfont, YSAT, FontStyle.Regular), New SolidBrush(Color.Black), 780, 70 + pstep, formatRight)
                 ' The totals are formatted with N2, which gives two decimals and the current
                 ' culture's group and decimal separators, the same as the row amounts.
-                Dim top33 As String = CDbl(toplab3).ToString("N2")
-                Dim top32 As String = CDbl(toplaal3).ToString("N2")
-                Dim top31 As String = CDbl(toplaborc2).ToString("N2")
+                Dim top33 As String = toplab3.ToString("N2")
+                Dim top32 As String = toplaal3.ToString("N2")
+                Dim top31 As String = toplaborc2.ToString("N2")
 
                 ' The totals sit a fixed 10 below the dashes whatever the font size, at y = 125 in
                 ' the same example. They are grand totals of all pages printed so far, since the
@@ -415,9 +415,9 @@ Partial Public Class Rapor1
                     Dim c1a As String = DataSetBul1.Rows(i - 1).ItemArray(0).ToString
                     Dim c2b As String = DataSetBul1.Rows(i - 1).ItemArray(1).ToString
                     Dim ttop As Double = DataSetBul1.Rows(i - 1).ItemArray(2).ToString
-                    Dim ttop4 As String = CDbl(ttop).ToString("N2")
+                    Dim ttop4 As String = ttop.ToString("N2")
                     Dim ttop2 As Double = DataSetBul1.Rows(i - 1).ItemArray(3)
-                    Dim ttop3 As String = CDbl(ttop2).ToString("N2")
+                    Dim ttop3 As String = ttop2.ToString("N2")
                     Dim ttop32 As Double = ttop - ttop2
                     Dim c7g As String = DataSetBul1.Rows(i - 1).ItemArray(4).ToString
                     If c1a = "00000" Or c1a = "00001" Then
@@ -426,7 +426,7 @@ Partial Public Class Rapor1
                             toplab3 = toplab3 + ttop
                             toplaal3 = toplaal3 + ttop2
                             toplaborc2 = toplaborc2 + ttop32
-                            Dim a433 As String = CDbl(ttop32).ToString("N2")
+                            Dim a433 As String = ttop32.ToString("N2")
                             sayfada4 = sayfada4 + 1
                             If gafe4 = 1 Then
                                 e.Graphics.FillRectangle(Brushes.LightGray, New Rectangle(New Point(5, 70 + pstep), size2))
@@ -459,7 +459,7 @@ Partial Public Class Rapor1
                             toplab3 = toplab3 + ttop
                             toplaal3 = toplaal3 + ttop2
                             toplaborc2 = toplaborc2 + ttop32
-                            Dim a433 As String = CDbl(ttop32).ToString("N2")
+                            Dim a433 As String = ttop32.ToString("N2")
                             sayfada4 = sayfada4 + 1
                             If gafe4 = 1 Then
                                 e.Graphics.FillRectangle(Brushes.LightGray, New Rectangle(New Point(5, 70 + pstep), size2))
@@ -491,7 +491,7 @@ Partial Public Class Rapor1
                                 toplab3 = toplab3 + ttop
                                 toplaal3 = toplaal3 + ttop2
                                 toplaborc2 = toplaborc2 + ttop32
-                                Dim a433 As String = CDbl(ttop32).ToString("N2")
+                                Dim a433 As String = ttop32.ToString("N2")
                                 sayfada4 = sayfada4 + 1
                                 If gafe4 = 1 Then
                                     e.Graphics.FillRectangle(Brushes.LightGray, New Rectangle(New Point(5, 70 + pstep), size2))
@@ -523,7 +523,7 @@ Partial Public Class Rapor1
                             toplab3 = toplab3 + ttop
                             toplaal3 = toplaal3 + ttop2
                             toplaborc2 = toplaborc2 + ttop32
-                            Dim a433 As String = CDbl(ttop32).ToString("N2")
+                            Dim a433 As String = ttop32.ToString("N2")
                             sayfada4 = sayfada4 + 1
                             If gafe4 = 1 Then
                                 e.Graphics.FillRectangle(Brushes.LightGray, New Rectangle(New Point(5, 70 + pstep), size2))
@@ -557,9 +557,9 @@ Partial Public Class Rapor1
                 e.Graphics.DrawString("-----------", New Font(raporfont, YSAT, FontStyle.Regular), New SolidBrush(Color.Black), 580, 70 + pstep, formatRight)
                 e.Graphics.DrawString("-----------", New Font(raporfont, YSAT, FontStyle.Regular), New SolidBrush(Color.Black), 680, 70 + pstep, formatRight)
                 e.Graphics.DrawString("-----------", New Font(raporfont, YSAT, FontStyle.Regular), New SolidBrush(Color.Black), 780, 70 + pstep, formatRight)
-                Dim top33 As String = CDbl(toplab3).ToString("N2")
-                Dim top32 As String = CDbl(toplaal3).ToString("N2")
-                Dim top31 As String = CDbl(toplaborc2).ToString("N2")
+                Dim top33 As String = toplab3.ToString("N2")
+                Dim top32 As String = toplaal3.ToString("N2")
+                Dim top31 As String = toplaborc2.ToString("N2")
 
                 e.Graphics.DrawString(top33, New Font(raporfont, YSAT, FontStyle.Regular), New SolidBrush(Color.Black), 580, 80 + pstep, formatRight)
                 e.Graphics.DrawString(top32, New Font(raporfont, YSAT, FontStyle.Regular), New SolidBrush(Color.Black), 680, 80 + pstep, formatRight)
@@ -594,9 +594,9 @@ Partial Public Class Rapor1
                     Dim c1a As String = DataSetBul1.Rows(i - 1).ItemArray(0).ToString
                     Dim c2b As String = DataSetBul1.Rows(i - 1).ItemArray(1).ToString
                     Dim ttop As Double = DataSetBul1.Rows(i - 1).ItemArray(2).ToString
-                    Dim ttop4 As String = CDbl(ttop).ToString("N2")
+                    Dim ttop4 As String = ttop.ToString("N2")
                     Dim ttop2 As Double = DataSetBul1.Rows(i - 1).ItemArray(3)
-                    Dim ttop3 As String = CDbl(ttop2).ToString("N2")
+                    Dim ttop3 As String = ttop2.ToString("N2")
                     Dim ttop32 As Double = ttop - ttop2
                     Dim c7g As String = DataSetBul1.Rows(i - 1).ItemArray(4).ToString
                     If c1a = "00000" Or c1a = "00001" Then
@@ -605,7 +605,7 @@ Partial Public Class Rapor1
                             toplab3 = toplab3 + ttop
                             toplaal3 = toplaal3 + ttop2
                             toplaborc2 = toplaborc2 + ttop32
-                            Dim a433 As String = CDbl(ttop32).ToString("N2")
+                            Dim a433 As String = ttop32.ToString("N2")
                             sayfada = sayfada + 1
                             If gafe4 = 1 Then
                                 e.Graphics.FillRectangle(Brushes.LightGray, New Rectangle(New Point(5, 70 + pstep), size2))
@@ -636,7 +636,7 @@ Partial Public Class Rapor1
                             toplab3 = toplab3 + ttop
                             toplaal3 = toplaal3 + ttop2
                             toplaborc2 = toplaborc2 + ttop32
-                            Dim a433 As String = CDbl(ttop32).ToString("N2")
+                            Dim a433 As String = ttop32.ToString("N2")
                             sayfada = sayfada + 1
                             If gafe4 = 1 Then
                                 e.Graphics.FillRectangle(Brushes.LightGray, New Rectangle(New Point(5, 70 + pstep), size2))
@@ -668,7 +668,7 @@ Partial Public Class Rapor1
                                 toplab3 = toplab3 + ttop
                                 toplaal3 = toplaal3 + ttop2
                                 toplaborc2 = toplaborc2 + ttop32
-                                Dim a433 As String = CDbl(ttop32).ToString("N2")
+                                Dim a433 As String = ttop32.ToString("N2")
                                 sayfada = sayfada + 1
                                 If gafe4 = 1 Then
                                     e.Graphics.FillRectangle(Brushes.LightGray, New Rectangle(New Point(5, 70 + pstep), size2))
@@ -700,7 +700,7 @@ Partial Public Class Rapor1
                             toplab3 = toplab3 + ttop
                             toplaal3 = toplaal3 + ttop2
                             toplaborc2 = toplaborc2 + ttop32
-                            Dim a433 As String = CDbl(ttop32).ToString("N2")
+                            Dim a433 As String = ttop32.ToString("N2")
                             sayfada = sayfada + 1
                             If gafe4 = 1 Then
                                 e.Graphics.FillRectangle(Brushes.LightGray, New Rectangle(New Point(5, 70 + pstep), size2))
@@ -735,9 +735,9 @@ Partial Public Class Rapor1
                 e.Graphics.DrawString("-----------", New Font(raporfont, YSAT, FontStyle.Regular), New SolidBrush(Color.Black), 580, 70 + pstep, formatRight)
                 e.Graphics.DrawString("-----------", New Font(raporfont, YSAT, FontStyle.Regular), New SolidBrush(Color.Black), 680, 70 + pstep, formatRight)
                 e.Graphics.DrawString("-----------", New Font(raporfont, YSAT, FontStyle.Regular), New SolidBrush(Color.Black), 780, 70 + pstep, formatRight)
-                Dim top33 As String = CDbl(toplab3).ToString("N2")
-                Dim top32 As String = CDbl(toplaal3).ToString("N2")
-                Dim top31 As String = CDbl(toplaborc2).ToString("N2")
+                Dim top33 As String = toplab3.ToString("N2")
+                Dim top32 As String = toplaal3.ToString("N2")
+                Dim top31 As String = toplaborc2.ToString("N2")
 
                 e.Graphics.DrawString(top33, New Font(raporfont, YSAT, FontStyle.Regular), New SolidBrush(Color.Black), 580, 80 + pstep, formatRight)
                 e.Graphics.DrawString(top32, New Font(raporfont, YSAT, FontStyle.Regular), New SolidBrush(Color.Black), 680, 80 + pstep, formatRight)
@@ -774,9 +774,9 @@ Partial Public Class Rapor1
                     Dim c1a As String = DataSetBul1.Rows(i - 1).ItemArray(0).ToString
                     Dim c2b As String = DataSetBul1.Rows(i - 1).ItemArray(1).ToString
                     Dim ttop As Double = DataSetBul1.Rows(i - 1).ItemArray(2).ToString
-                    Dim ttop4 As String = CDbl(ttop).ToString("N2")
+                    Dim ttop4 As String = ttop.ToString("N2")
                     Dim ttop2 As Double = DataSetBul1.Rows(i - 1).ItemArray(3)
-                    Dim ttop3 As String = CDbl(ttop2).ToString("N2")
+                    Dim ttop3 As String = ttop2.ToString("N2")
                     Dim ttop32 As Double = ttop - ttop2
                     Dim c7g As String = DataSetBul1.Rows(i - 1).ItemArray(4).ToString
                     If c1a = "00000" Or c1a = "00001" Then
@@ -785,7 +785,7 @@ Partial Public Class Rapor1
                             toplab3 = toplab3 + ttop
                             toplaal3 = toplaal3 + ttop2
                             toplaborc2 = toplaborc2 + ttop32
-                            Dim a433 As String = CDbl(ttop32).ToString("N2")
+                            Dim a433 As String = ttop32.ToString("N2")
                             sayfada5 = sayfada5 + 1
                             If gafe4 = 1 Then
                                 e.Graphics.FillRectangle(Brushes.LightGray, New Rectangle(New Point(5, 70 + pstep), size2))
@@ -816,7 +816,7 @@ Partial Public Class Rapor1
                             toplab3 = toplab3 + ttop
                             toplaal3 = toplaal3 + ttop2
                             toplaborc2 = toplaborc2 + ttop32
-                            Dim a433 As String = CDbl(ttop32).ToString("N2")
+                            Dim a433 As String = ttop32.ToString("N2")
                             sayfada5 = sayfada5 + 1
                             If gafe4 = 1 Then
                                 e.Graphics.FillRectangle(Brushes.LightGray, New Rectangle(New Point(5, 70 + pstep), size2))
@@ -848,7 +848,7 @@ Partial Public Class Rapor1
                                 toplab3 = toplab3 + ttop
                                 toplaal3 = toplaal3 + ttop2
                                 toplaborc2 = toplaborc2 + ttop32
-                                Dim a433 As String = CDbl(ttop32).ToString("N2")
+                                Dim a433 As String = ttop32.ToString("N2")
                                 sayfada5 = sayfada5 + 1
                                 If gafe4 = 1 Then
                                     e.Graphics.FillRectangle(Brushes.LightGray, New Rectangle(New Point(5, 70 + pstep), size2))
@@ -880,7 +880,7 @@ Partial Public Class Rapor1
                             toplab3 = toplab3 + ttop
                             toplaal3 = toplaal3 + ttop2
                             toplaborc2 = toplaborc2 + ttop32
-                            Dim a433 As String = CDbl(ttop32).ToString("N2")
+                            Dim a433 As String = ttop32.ToString("N2")
                             sayfada5 = sayfada5 + 1
                             If gafe4 = 1 Then
                                 e.Graphics.FillRectangle(Brushes.LightGray, New Rectangle(New Point(5, 70 + pstep), size2))
@@ -914,9 +914,9 @@ Partial Public Class Rapor1
                 e.Graphics.DrawString("-----------", New Font(raporfont, YSAT, FontStyle.Regular), New SolidBrush(Color.Black), 580, 70 + pstep, formatRight)
                 e.Graphics.DrawString("-----------", New Font(raporfont, YSAT, FontStyle.Regular), New SolidBrush(Color.Black), 680, 70 + pstep, formatRight)
                 e.Graphics.DrawString("-----------", New Font(raporfont, YSAT, FontStyle.Regular), New SolidBrush(Color.Black), 780, 70 + pstep, formatRight)
-                Dim top33 As String = CDbl(toplab3).ToString("N2")
-                Dim top32 As String = CDbl(toplaal3).ToString("N2")
-                Dim top31 As String = CDbl(toplaborc2).ToString("N2")
+                Dim top33 As String = toplab3.ToString("N2")
+                Dim top32 As String = toplaal3.ToString("N2")
+                Dim top31 As String = toplaborc2.ToString("N2")
 
                 e.Graphics.DrawString(top33, New Font(raporfont, YSAT, FontStyle.Regular), New SolidBrush(Color.Black), 580, 80 + pstep, formatRight)
                 e.Graphics.DrawString(top32, New Font(raporfont, YSAT, FontStyle.Regular), New SolidBrush(Color.Black), 680, 80 + pstep, formatRight)
@@ -952,9 +952,9 @@ Partial Public Class Rapor1
                     Dim c1a As String = DataSetBul1.Rows(i - 1).ItemArray(0).ToString
                     Dim c2b As String = DataSetBul1.Rows(i - 1).ItemArray(1).ToString
                     Dim ttop As Double = DataSetBul1.Rows(i - 1).ItemArray(2).ToString
-                    Dim ttop4 As String = CDbl(ttop).ToString("N2")
+                    Dim ttop4 As String = ttop.ToString("N2")
                     Dim ttop2 As Double = DataSetBul1.Rows(i - 1).ItemArray(3)
-                    Dim ttop3 As String = CDbl(ttop2).ToString("N2")
+                    Dim ttop3 As String = ttop2.ToString("N2")
                     Dim ttop32 As Double = ttop - ttop2
                     Dim c7g As String = DataSetBul1.Rows(i - 1).ItemArray(4).ToString
                     If c1a = "00000" Or c1a = "00001" Then
@@ -963,7 +963,7 @@ Partial Public Class Rapor1
                             toplab3 = toplab3 + ttop
                             toplaal3 = toplaal3 + ttop2
                             toplaborc2 = toplaborc2 + ttop32
-                            Dim a433 As String = CDbl(ttop32).ToString("N2")
+                            Dim a433 As String = ttop32.ToString("N2")
                             sayfada6 = sayfada6 + 1
                             If gafe4 = 1 Then
                                 e.Graphics.FillRectangle(Brushes.LightGray, New Rectangle(New Point(5, 70 + pstep), size2))
@@ -994,7 +994,7 @@ Partial Public Class Rapor1
                             toplab3 = toplab3 + ttop
                             toplaal3 = toplaal3 + ttop2
                             toplaborc2 = toplaborc2 + ttop32
-                            Dim a433 As String = CDbl(ttop32).ToString("N2")
+                            Dim a433 As String = ttop32.ToString("N2")
                             sayfada6 = sayfada6 + 1
                             If gafe4 = 1 Then
                                 e.Graphics.FillRectangle(Brushes.LightGray, New Rectangle(New Point(5, 70 + pstep), size2))
@@ -1026,7 +1026,7 @@ Partial Public Class Rapor1
                                 toplab3 = toplab3 + ttop
                                 toplaal3 = toplaal3 + ttop2
                                 toplaborc2 = toplaborc2 + ttop32
-                                Dim a433 As String = CDbl(ttop32).ToString("N2")
+                                Dim a433 As String = ttop32.ToString("N2")
                                 sayfada6 = sayfada6 + 1
                                 If gafe4 = 1 Then
                                     e.Graphics.FillRectangle(Brushes.LightGray, New Rectangle(New Point(5, 70 + pstep), size2))
@@ -1058,7 +1058,7 @@ Partial Public Class Rapor1
                             toplab3 = toplab3 + ttop
                             toplaal3 = toplaal3 + ttop2
                             toplaborc2 = toplaborc2 + ttop32
-                            Dim a433 As String = CDbl(ttop32).ToString("N2")
+                            Dim a433 As String = ttop32.ToString("N2")
                             sayfada6 = sayfada6 + 1
                             If gafe4 = 1 Then
                                 e.Graphics.FillRectangle(Brushes.LightGray, New Rectangle(New Point(5, 70 + pstep), size2))
@@ -1092,9 +1092,9 @@ Partial Public Class Rapor1
                 e.Graphics.DrawString("-----------", New Font(raporfont, YSAT, FontStyle.Regular), New SolidBrush(Color.Black), 580, 70 + pstep, formatRight)
                 e.Graphics.DrawString("-----------", New Font(raporfont, YSAT, FontStyle.Regular), New SolidBrush(Color.Black), 680, 70 + pstep, formatRight)
                 e.Graphics.DrawString("-----------", New Font(raporfont, YSAT, FontStyle.Regular), New SolidBrush(Color.Black), 780, 70 + pstep, formatRight)
-                Dim top33 As String = CDbl(toplab3).ToString("N2")
-                Dim top32 As String = CDbl(toplaal3).ToString("N2")
-                Dim top31 As String = CDbl(toplaborc2).ToString("N2")
+                Dim top33 As String = toplab3.ToString("N2")
+                Dim top32 As String = toplaal3.ToString("N2")
+                Dim top31 As String = toplaborc2.ToString("N2")
 
                 e.Graphics.DrawString(top33, New Font(raporfont, YSAT, FontStyle.Regular), New SolidBrush(Color.Black), 580, 80 + pstep, formatRight)
                 e.Graphics.DrawString(top32, New Font(raporfont, YSAT, FontStyle.Regular), New SolidBrush(Color.Black), 680, 80 + pstep, formatRight)

@@ -139,9 +139,9 @@ Partial Public Class Rapor1
                 ' A sum over only null rows comes back as DBNull, and the conversion to Double
                 ' then throws.
                 ToplamBorc = tablo.Rows(i - 1).ItemArray(2).ToString
-                YBorc = CDbl(ToplamBorc).ToString("N2")
+                YBorc = ToplamBorc.ToString("N2")
                 ToplamAlacak = tablo.Rows(i - 1).ItemArray(3)
-                YAlacak = CDbl(ToplamAlacak).ToString("N2")
+                YAlacak = ToplamAlacak.ToString("N2")
                 ToplamBakiye = ToplamBorc - ToplamAlacak
 
                 ' These two account codes are never printed or added to any total, whatever
@@ -161,7 +161,7 @@ Partial Public Class Rapor1
                         ' ToplamBakiye1 always equals genelalacak minus genelborc over the printed
                         ' rows. For example, debits 500 and credits 200 give 300.
                         ToplamBakiye1 = ToplamBakiye1 + ToplamBakiye
-                        YBakiye = CDbl(ToplamBakiye).ToString("N2")
+                        YBakiye = ToplamBakiye.ToString("N2")
                         If SAY0 = 1 Then
                             e.Graphics.FillRectangle(Brushes.LightGray, New Rectangle(New Point(5, 40 + sayac), FbtOzel))
                             SAY0 = 0
@@ -196,7 +196,7 @@ Partial Public Class Rapor1
                         genelalacak = genelalacak + ToplamBorc
                         genelborc = genelborc + ToplamAlacak
                         ToplamBakiye1 = ToplamBakiye1 + ToplamBakiye
-                        YBakiye = CDbl(ToplamBakiye).ToString("N2")
+                        YBakiye = ToplamBakiye.ToString("N2")
                         If SAY0 = 1 Then
                             e.Graphics.FillRectangle(Brushes.LightGray, New Rectangle(New Point(5, 40 + sayac), FbtOzel))
                             SAY0 = 0
@@ -228,7 +228,7 @@ Partial Public Class Rapor1
                             genelalacak = genelalacak + ToplamBorc
                             genelborc = genelborc + ToplamAlacak
                             ToplamBakiye1 = ToplamBakiye1 + ToplamBakiye
-                            YBakiye = CDbl(ToplamBakiye).ToString("N2")
+                            YBakiye = ToplamBakiye.ToString("N2")
                             If SAY0 = 1 Then
                                 e.Graphics.FillRectangle(Brushes.LightGray, New Rectangle(New Point(5, 40 + sayac), FbtOzel))
                                 SAY0 = 0
@@ -260,7 +260,7 @@ Partial Public Class Rapor1
                         genelalacak = genelalacak + ToplamBorc
                         genelborc = genelborc + ToplamAlacak
                         ToplamBakiye1 = ToplamBakiye1 + ToplamBakiye
-                        YBakiye = CDbl(ToplamBakiye).ToString("N2")
+                        YBakiye = ToplamBakiye.ToString("N2")
                         If SAY0 = 1 Then
                             e.Graphics.FillRectangle(Brushes.LightGray, New Rectangle(New Point(5, 40 + sayac), FbtOzel))
                             SAY0 = 0
@@ -293,9 +293,9 @@ Partial Public Class Rapor1
             e.Graphics.DrawString("-----------", New System.Drawing.Font(Font, PunktoPixsel, FontStyle.Regular), New SolidBrush(Color.Black), 700, 40 + sayac, DAHA1)
             e.Graphics.DrawString("-----------", New System.Drawing.Font(Font, PunktoPixsel, FontStyle.Regular), New SolidBrush(Color.Black), 800, 40 + sayac, DAHA1)
 
-            Toplam = CDbl(genelalacak).ToString("N2")
-            BOSA = CDbl(genelborc).ToString("N2")
-            YEKUN = CDbl(ToplamBakiye1).ToString("N2")
+            Toplam = genelalacak.ToString("N2")
+            BOSA = genelborc.ToString("N2")
+            YEKUN = ToplamBakiye1.ToString("N2")
 
             e.Graphics.DrawString(Toplam, New System.Drawing.Font(Font, PunktoPixsel, FontStyle.Regular), New SolidBrush(Color.Black), 600, 50 + sayac, DAHA1)
             e.Graphics.DrawString(BOSA, New System.Drawing.Font(Font, PunktoPixsel, FontStyle.Regular), New SolidBrush(Color.Black), 700, 50 + sayac, DAHA1)

@@ -456,7 +456,7 @@ Partial Public Class SfaturaEkle
         ' Only the sum of the three discount amounts is shown. The reduced HTutarım is not written
         ' back to any field.
         toplam = iskontotutarı + iskontotutarı2 + iskontotutarı3
-        HİskTutar.Text = CDbl(toplam).ToString("N2")
+        HİskTutar.Text = toplam.ToString("N2")
 
 
     End Sub
@@ -540,7 +540,7 @@ Partial Public Class SfaturaEkle
         HTutarım = HTutarım - iskontotutarı3
 
         toplam = iskontotutarı + iskontotutarı2 + iskontotutarı3
-        HİskTutar.Text = CDbl(toplam).ToString("N2")
+        HİskTutar.Text = toplam.ToString("N2")
 
     End Sub
     Private Sub Hİsk2_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Hİsk2.MouseClick
@@ -619,7 +619,7 @@ Partial Public Class SfaturaEkle
         HTutarım = HTutarım - iskontotutarı3
 
         toplam = iskontotutarı + iskontotutarı2 + iskontotutarı3
-        HİskTutar.Text = CDbl(toplam).ToString("N2")
+        HİskTutar.Text = toplam.ToString("N2")
 
     End Sub
     Private Sub Hİsk3_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Hİsk3.MouseClick
