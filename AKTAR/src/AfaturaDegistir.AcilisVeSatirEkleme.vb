@@ -411,7 +411,9 @@ Partial Public Class AfaturaDegistir
                             komut7.Connection = bak7
                             ' Every FIS_STOK row of this document with this stock code gets the
                             ' quantity, price and amount of the line just entered. Other lines'
-                            ' stock rows are left as they are.
+                            ' stock rows are left as they are. As the rows carry no line number,
+                            ' a changed line's code then gets its rows again below, one for each
+                            ' line with that code.
                             komut7.CommandText = "UPDATE FIS_STOK SET [Giren]=?, [Alacak]=?, [Tutar]=? WHERE [BelgeTürü]='AFATURA' and [BelgeNo]=? and [StokKodu]=?"
                             komut7.Parameters.AddWithValue("@Giren", HMiktar.Text)
                             komut7.Parameters.AddWithValue("@Alacak", HFiyat.Text)
@@ -430,6 +432,21 @@ Partial Public Class AfaturaDegistir
                                 komut7.Parameters.AddWithValue("@CariKodu", BCariKodu.Text)
                             End If
                             komut7.ExecuteNonQuery()
+                            If EKLE.Text = "= DEĞİŞTİR" Then
+                                komut7.Parameters.Clear()
+                                komut7.CommandText = "DELETE FROM FIS_STOK WHERE BelgeNo= ? and StokKodu= ? and BelgeTürü= 'AFATURA'"
+                                komut7.Parameters.AddWithValue("@BelgeNo", BBelgeNo.Text)
+                                komut7.Parameters.AddWithValue("@StokKodu", HStokKodu.Text)
+                                komut7.ExecuteNonQuery()
+                                komut7.Parameters.Clear()
+                                komut7.CommandText = "INSERT INTO FIS_STOK ( Giren, Alacak, Tutar, BelgeNo, StokKodu, StokAdı, FişNo, Tarih, Açıklama, BelgeTürü, Kdvli, CariKodu ) SELECT HMiktar, HFiyat, HTutar, HBelgeNo, HStokKodu, HStokAdı, HBelgeNo, ?, ?, 'AFATURA', HKdvliTutar, ? FROM AFATURAH WHERE HBelgeNo=? AND HStokKodu=?"
+                                komut7.Parameters.AddWithValue("@Tarih", BGün.Text & "." & BAy.Text & "." & BYıl.Text)
+                                komut7.Parameters.AddWithValue("@Aciklama", BAçıklama.Text)
+                                komut7.Parameters.AddWithValue("@CariKodu", BCariKodu.Text)
+                                komut7.Parameters.AddWithValue("@HBelgeNo", BBelgeNo.Text)
+                                komut7.Parameters.AddWithValue("@HStokKodu", HStokKodu.Text)
+                                komut7.ExecuteNonQuery()
+                            End If
                             bak7.Close()
                             ' The line fields are cleared only after the FIS_STOK update, because
                             ' that update reads HMiktar, HFiyat, HTutar and HStokKodu. Setting

@@ -34,11 +34,20 @@ Partial Public Class AfaturaDegistir
         ' The same command object is reused for the next statement. Without Clear, the two old
         ' values would still be bound ahead of the new ones.
         SQLELEMANI.Parameters.Clear()
-        ' Stock movements are matched by document number and stock code, not by line number. Every
-        ' FIS_STOK row of this stock code on the invoice is removed.
+        ' Stock movements carry no line number, so every FIS_STOK row of this stock code on the
+        ' invoice is removed, and the lines still on the invoice with that code get theirs again,
+        ' as EKLE writes them.
         SQLELEMANI.CommandText = "DELETE FROM FIS_STOK WHERE BelgeNo= ? and StokKodu= ? and BelgeTürü= 'AFATURA'"
         SQLELEMANI.Parameters.AddWithValue("@BelgeNo", BBelgeNo.Text)
         SQLELEMANI.Parameters.AddWithValue("@StokKodu", HStokKodu.Text)
+        SQLELEMANI.ExecuteNonQuery()
+        SQLELEMANI.Parameters.Clear()
+        SQLELEMANI.CommandText = "INSERT INTO FIS_STOK ( Giren, Alacak, Tutar, BelgeNo, StokKodu, StokAdı, FişNo, Tarih, Açıklama, BelgeTürü, Kdvli, CariKodu ) SELECT HMiktar, HFiyat, HTutar, HBelgeNo, HStokKodu, HStokAdı, HBelgeNo, ?, ?, 'AFATURA', HKdvliTutar, ? FROM AFATURAH WHERE HBelgeNo=? AND HStokKodu=?"
+        SQLELEMANI.Parameters.AddWithValue("@Tarih", BGün.Text & "." & BAy.Text & "." & BYıl.Text)
+        SQLELEMANI.Parameters.AddWithValue("@Aciklama", BAçıklama.Text)
+        SQLELEMANI.Parameters.AddWithValue("@CariKodu", BCariKodu.Text)
+        SQLELEMANI.Parameters.AddWithValue("@HBelgeNo", BBelgeNo.Text)
+        SQLELEMANI.Parameters.AddWithValue("@HStokKodu", HStokKodu.Text)
         SQLELEMANI.ExecuteNonQuery()
         Baglanti.Close()
 

@@ -629,4 +629,30 @@ Public Class AlisTestleri
                         Assert.Equal(1333392.32, Deger("select Alacak from FIS_CARI where CariKodu='T001'"))
                     End Sub)
     End Sub
+
+    ' ---- stock movements of lines that share a stock
+
+    ''' Two lines of one stock on an invoice: changing or deleting one of them leaves the other's
+    ''' stock movement as its line says.
+    <Fact>
+    Public Sub Ayni_stoklu_satirlardan_biri_degisince_ya_da_silinince_digerinin_stok_hareketi_kalir()
+        Ortam.Calis(Sub()
+                        Veri()
+                        Dim d = KayitliFatura()
+                        d.HStokKodu.Text = "S001" : d.HStokAdı.Text = "KALEM" : d.HKdvOranı.Text = "18"
+                        d.HMiktar.Text = "3" : d.HFiyat.Text = "5" : d.HTutar.Text = "15"
+                        d.EKLE.PerformClick()
+                        Dim hareketler = Function() String.Join("|", Ortam.Sorgu("select Giren, Tutar, CariKodu from FIS_STOK where BelgeTürü='AFATURA' and StokKodu='S001' order by Giren desc").Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray)))
+                        ' the first line, 10 × 5, becomes 12 × 5
+                        Olay(d.dg1, "OnCellContentClick", New DataGridViewCellEventArgs(1, 0))
+                        Yaz(d.HMiktar, "12")
+                        d.EKLE.PerformClick()
+                        Assert.Equal("12 60 T001|3 15 T001", hareketler())
+                        ' the third line, 3 × 5, is deleted
+                        Olay(d.dg1, "OnCellContentClick", New DataGridViewCellEventArgs(1, 2))
+                        d.SİL.PerformClick()
+                        Assert.Equal("12 60 T001", hareketler())
+                        Assert.Equal(Deger("select Tarih from FIS_STOK where StokKodu='S002'"), Deger("select Tarih from FIS_STOK where StokKodu='S001'"))
+                    End Sub)
+    End Sub
 End Class
