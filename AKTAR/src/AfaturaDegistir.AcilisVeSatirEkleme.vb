@@ -293,6 +293,8 @@ Partial Public Class AfaturaDegistir
                             bak1.Close()
                             Dim d1 As Double = 0
                             d1 = veritable5.Rows(0).ItemArray(0).ToString
+                            ' Purchase lines carry no discount (d1 is 0): Bİskonto keeps the
+                            ' invoice's discount from the header, as afaturaEkle saved it.
                             Bİskonto.Text = CType(Bİskonto.Text, Double).ToString("N2")
                             ' Net Toplamını bulalım..
                             BNetToplam.Text = BToplam.Text - Bİskonto.Text
@@ -309,8 +311,9 @@ Partial Public Class AfaturaDegistir
                             d4 = veritable7.Rows(0).ItemArray(0).ToString
                             ' This is set before BKDV is computed below. When the TextChanged
                             ' handler is attached, it reformats the value and fills yyekün in
-                            ' words.
-                            BYekün.Text = d4
+                            ' words. With a discount the VAT shrinks with the net, as afaturaEkle
+                            ' works it out: the total is the net plus that VAT.
+                            BYekün.Text = d4 * BNetToplam.Text / BToplam.Text
                             ' KDV 1 .
                             Dim ver2 As OleDbDataAdapter : Dim veritable2 As DataTable
                             ' Rate codes are stored as two-digit text ('01', '08', '18'). A line

@@ -88,6 +88,8 @@ Partial Public Class AfaturaDegistir
         ' is converted to Double implicitly.
         If Stoktop.Rows(0).ItemArray(0).ToString <> "" Then snc = Stoktop.Rows(0).ItemArray(0).ToString
         BToplam.Text = snc
+        ' The net is the total less the invoice's discount, as EKLE works it out.
+        BNetToplam.Text = (snc - Bİskonto.Text).ToString("N2")
 
         Dim StokKdvtoplam As New OleDbDataAdapter("SELECT SUM (HKdvliTutar) FROM AFATURAH where HBelgeNo=?  ", Baglanti)
         StokKdvtoplam.SelectCommand.Parameters.AddWithValue("@HBelgeNo", BBelgeNo.Text)
@@ -156,6 +158,9 @@ Partial Public Class AfaturaDegistir
         ' amounts. Example: 1180 - 1000 gives 180.00.
         BKDV.Text = CDbl(BYekün.Text) - BToplam.Text
         BKDV.Text = CDbl(BKDV.Text).ToString("N2")
+        ' With a discount the VAT shrinks with the net, and the total is the net plus that VAT, as
+        ' EKLE and afaturaEkle work them out. Example: 87,50 less 8,75 turns VAT 12 into 10,80.
+        If snc <> 0 Then BKDV.Text = (BKDV.Text * BNetToplam.Text / snc).ToString("N2") : BYekün.Text = CDbl(BNetToplam.Text) + BKDV.Text
         Dim CARİSİL As OleDbCommand
         CARİSİL = New OleDbCommand
 

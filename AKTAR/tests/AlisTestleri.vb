@@ -630,7 +630,7 @@ Public Class AlisTestleri
                     End Sub)
     End Sub
 
-    ' ---- stock movements of lines that share a stock
+    ' ---- stock movements of lines that share a stock, discounted invoices
 
     ''' Two lines of one stock on an invoice: changing or deleting one of them leaves the other's
     ''' stock movement as its line says.
@@ -653,6 +653,38 @@ Public Class AlisTestleri
                         d.SİL.PerformClick()
                         Assert.Equal("12 60 T001", hareketler())
                         Assert.Equal(Deger("select Tarih from FIS_STOK where StokKodu='S002'"), Deger("select Tarih from FIS_STOK where StokKodu='S001'"))
+                    End Sub)
+    End Sub
+
+    ''' An invoice saved with 10 % off (87,50 less 8,75): a changed or deleted line keeps the
+    ''' discount, and the VAT shrinks with the net, as afaturaEkle works it out.
+    <Fact>
+    Public Sub Iskontolu_alis_faturasinin_satiri_degisince_ve_silinince_kdv_ve_yekun_iskontoyla_hesaplanir()
+        Ortam.Calis(Sub()
+                        Veri()
+                        Dim f = YeniFatura()
+                        Satirlar(f)
+                        f.I.Text = "10"
+                        Yaz(f.IT, f.IT.Text)
+                        f.BVadeGün.Text = "0"
+                        f.BÖdeme.Text = "CARİ HESABA"
+                        f.KAYDET.PerformClick()
+                        Assert.Equal(89.55, Deger("select BYekün from AFATURAB"))
+                        CiftTikla(MyProject.Forms.AFaturaListe.dgafaturalist, "00001")
+                        Dim d = MyProject.Forms.AfaturaDegistir
+                        ' 5 × 7,5 becomes 6 × 7,5: 95,00 less 8,75, VAT 12,60 × 86,25 / 95
+                        Olay(d.dg1, "OnCellContentClick", New DataGridViewCellEventArgs(1, 1))
+                        Yaz(d.HMiktar, "6")
+                        d.EKLE.PerformClick()
+                        Assert.Equal({"8,75", "86,25", "11,44", "97,69"}, {d.Bİskonto.Text, d.BNetToplam.Text, d.BKDV.Text, d.BYekün.Text})
+                        Assert.Equal(97.69, Deger("select BYekün from AFATURAB"))
+                        Assert.Equal(97.69, Deger("select Alacak from FIS_CARI where CariKodu='T001'"))
+                        ' the first line goes: 45,00 less 8,75, VAT 3,60 × 36,25 / 45
+                        Olay(d.dg1, "OnCellContentClick", New DataGridViewCellEventArgs(1, 0))
+                        d.SİL.PerformClick()
+                        Assert.Equal({"36,25", "2,90", "39,15"}, {d.BNetToplam.Text, d.BKDV.Text, d.BYekün.Text})
+                        Assert.Equal({36.25, 2.9, 39.15}, Ortam.Sorgu("select BNetToplam, BKDV, BYekün from AFATURAB").Rows(0).ItemArray.Cast(Of Double)().ToArray())
+                        Assert.Equal(39.15, Deger("select Alacak from FIS_CARI where CariKodu='T001'"))
                     End Sub)
     End Sub
 End Class
