@@ -246,12 +246,14 @@ Partial Public Class afaturaEkle
         BKDV.Text = BYekün.Text - BToplam.Text
 
         ' Once a line exists, the header fields are frozen so later lines stay tied to the same
-        ' document number, date and account.
+        ' document number, date and account; Otomatik No (Button1) goes too, as it would give
+        ' the number anew.
         BBelgeNo.ReadOnly = True
         BGün.ReadOnly = True
         BAy.ReadOnly = True
         BCariKodu.ReadOnly = True
         BCariKodu_Bul.Visible = False
+        Button1.Visible = False
         HStokKodu.Select()
 
 

@@ -630,7 +630,7 @@ Public Class AlisTestleri
                     End Sub)
     End Sub
 
-    ' ---- stock movements of lines that share a stock, discounted invoices
+    ' ---- stock movements of lines that share a stock, discounted invoices, the number once lines exist
 
     ''' Two lines of one stock on an invoice: changing or deleting one of them leaves the other's
     ''' stock movement as its line says.
@@ -685,6 +685,25 @@ Public Class AlisTestleri
                         Assert.Equal({"36,25", "2,90", "39,15"}, {d.BNetToplam.Text, d.BKDV.Text, d.BYekün.Text})
                         Assert.Equal({36.25, 2.9, 39.15}, Ortam.Sorgu("select BNetToplam, BKDV, BYekün from AFATURAB").Rows(0).ItemArray.Cast(Of Double)().ToArray())
                         Assert.Equal(39.15, Deger("select Alacak from FIS_CARI where CariKodu='T001'"))
+                    End Sub)
+    End Sub
+
+    ''' A number typed by hand, then Otomatik No pressed after the first line: the lines stay under
+    ''' the invoice that is saved, and their stock movements are written.
+    <Fact>
+    Public Sub Satir_girildikten_sonra_belge_numarasi_degismez()
+        Ortam.Calis(Sub()
+                        Veri()
+                        Dim f = YeniFatura()
+                        Yaz(f.BBelgeNo, "00005", True)
+                        Satirlar(f)
+                        f.Button1.PerformClick()
+                        Assert.Equal("00005", f.BBelgeNo.Text)
+                        f.BVadeGün.Text = "0"
+                        f.BÖdeme.Text = "CARİ HESABA"
+                        f.KAYDET.PerformClick()
+                        Assert.Equal("00005", Deger("select BBelgeNo from AFATURAB"))
+                        Assert.Equal(15.0, Deger("select sum(Giren) from FIS_STOK where BelgeTürü='AFATURA' and BelgeNo='00005'"))
                     End Sub)
     End Sub
 End Class
