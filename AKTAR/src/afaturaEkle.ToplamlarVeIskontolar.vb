@@ -397,9 +397,9 @@ Partial Public Class afaturaEkle
             ACON1.Close()
             Dim Toplam As Double = Nothing
             Toplam = 0
-            ' With no lines for the document, SUM returns one null row, and its empty string does
-            ' not convert to Double.
-            Toplam = ACTABLE1.Rows.Item(0).ItemArray(0).ToString
+            ' With no lines for the document, SUM returns one null row, read as "": the total
+            ' stays 0.
+            If ACTABLE1.Rows.Item(0).ItemArray(0).ToString <> "" Then Toplam = ACTABLE1.Rows.Item(0).ItemArray(0).ToString
             BToplam.Text = Toplam
 
             Dim ADA As New OleDb.OleDbDataAdapter("SELECT SUM (HKdvliTutar) FROM AFATURAH where HBelgeNo=?", ACON1)
@@ -410,7 +410,7 @@ Partial Public Class afaturaEkle
             ACON1.Close()
             Dim YekünToplam As Double = Nothing
             YekünToplam = 0
-            YekünToplam = ACTABLE.Rows.Item(0).ItemArray(0).ToString
+            If ACTABLE.Rows.Item(0).ItemArray(0).ToString <> "" Then YekünToplam = ACTABLE.Rows.Item(0).ItemArray(0).ToString
             BYekün.Text = YekünToplam
 
             ' BYekün is read back after its handler has reformatted it to N2.
@@ -430,7 +430,7 @@ Partial Public Class afaturaEkle
             ACON1.Close()
             Dim Toplam As Double = Nothing
             Toplam = 0
-            Toplam = ACTABLE1.Rows.Item(0).ItemArray(0).ToString
+            If ACTABLE1.Rows.Item(0).ItemArray(0).ToString <> "" Then Toplam = ACTABLE1.Rows.Item(0).ItemArray(0).ToString
             BToplam.Text = Toplam
 
             Dim ADA As New OleDb.OleDbDataAdapter("SELECT SUM (HKdvliTutar) FROM AFATURAH where HBelgeNo=?", ACON1)
@@ -441,7 +441,7 @@ Partial Public Class afaturaEkle
             ACON1.Close()
             Dim YekünToplam As Double = Nothing
             YekünToplam = 0
-            YekünToplam = ACTABLE.Rows.Item(0).ItemArray(0).ToString
+            If ACTABLE.Rows.Item(0).ItemArray(0).ToString <> "" Then YekünToplam = ACTABLE.Rows.Item(0).ItemArray(0).ToString
             BYekün.Text = YekünToplam
 
             BKDV.Text = CDbl(BYekün.Text) - CDbl(BToplam.Text)
