@@ -145,9 +145,12 @@ Partial Public Class AfaturaDegistir
             dTLxxxx = Mid(dd, 1, 1) & Mid(dd, 3, 3)
         End If
         If dd < 100000 And dd >= 10000 Then
-            ' "12.345,67" gives "12" & "345" = "12345". Amounts of 100000 and above, or below
-            ' zero, match no branch, so both parts stay "0".
+            ' "12.345,67" gives "12" & "345" = "12345". Amounts below zero match no branch, so
+            ' both parts stay "0". Amounts of 100000 and above take the whole part.
             dTLxxxx = Mid(dd, 1, 2) & Mid(dd, 4, 3)
+        End If
+        If dd >= 100000 Then
+            dTLxxxx = Math.Truncate(CDbl(dd)).ToString("0")
         End If
 
         ' KRKRKRKRKRKRKRKRKRKRKRKRKRKKRKRKRKRKRKRKRKRKRKRKRKRKR
@@ -171,6 +174,9 @@ Partial Public Class AfaturaDegistir
         End If
         If dd < 100000 And dd >= 10000 Then
             dKRxxxx = Mid(dd, 8, 2)
+        End If
+        If dd >= 100000 Then
+            dKRxxxx = Mid(dd, Len(dd) - 1, 2)
         End If
         ' Both parts are passed to çevir as digit strings, then joined with "TL " and "Kr".
         yyekün.Text = AFisDegistir.çevir(dTLxxxx) & "TL " & AFisDegistir.çevir(dKRxxxx) & "Kr"

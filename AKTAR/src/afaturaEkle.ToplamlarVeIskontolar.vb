@@ -18,7 +18,7 @@ Partial Public Class afaturaEkle
         ' separators. For example, 1234.56 shown as "1.234,56" gives LeftD "1234" and RightD "56".
         Dstr = BYekün.Text
 
-        ' Only amounts below 100000 are split; larger ones leave both parts at "0".
+        ' Amounts of 100000 or more take the whole part and the last two digits.
         LeftD = "0"
         If CDbl(Dstr) = 0 Then LeftD = "0"
         If CDbl(Dstr) < 10 And CDbl(Dstr) > 0 Then LeftD = Mid(Dstr, 1, 1)
@@ -26,6 +26,7 @@ Partial Public Class afaturaEkle
         If CDbl(Dstr) < 1000 And CDbl(Dstr) > 99.99 Then LeftD = Mid(Dstr, 1, 3)
         If CDbl(Dstr) < 10000 And CDbl(Dstr) > 999.99 Then LeftD = (Mid(Dstr, 1, 1) & Mid(Dstr, 3, 3))
         If CDbl(Dstr) < 100000 And CDbl(Dstr) > 9999.99 Then LeftD = (Mid(Dstr, 1, 2) & Mid(Dstr, 4, 3))
+        If CDbl(Dstr) >= 100000 Then LeftD = Math.Truncate(CDbl(Dstr)).ToString("0")
 
         RightD = "0"
         If CDbl(Dstr) = 0 Then RightD = "0"
@@ -34,6 +35,7 @@ Partial Public Class afaturaEkle
         If CDbl(Dstr) < 1000 And CDbl(Dstr) > 99.99 Then RightD = Mid(Dstr, 5, 2)
         If CDbl(Dstr) < 10000 And CDbl(Dstr) > 999.99 Then RightD = Mid(Dstr, 7, 2)
         If CDbl(Dstr) < 100000 And CDbl(Dstr) > 9999.99 Then RightD = Mid(Dstr, 8, 2)
+        If CDbl(Dstr) >= 100000 Then RightD = Mid(Dstr, Len(Dstr) - 1, 2)
         'Ondalık kısmı ayırma biter
 
 

@@ -453,7 +453,8 @@ Public Class AlisTestleri
                         Dim degistir As New AKTAR.AfaturaDegistir()
                         For Each ornek In {({"5,07", "BeşTLYediKr", "BeşTL YediKr"}),
                                            ({"99,5", "DoksanDokuzTLElliKr", "DoksanDokuzTL ElliKr"}),
-                                           ({"1234,56", "BinİkiYüzOtuzDörtTLElliAltıKr", "BinİkiYüzOtuzDörtTL ElliAltıKr"})}
+                                           ({"1234,56", "BinİkiYüzOtuzDörtTLElliAltıKr", "BinİkiYüzOtuzDörtTL ElliAltıKr"}),
+                                           ({"123456,78", "YüzYirmiÜçBinDörtYüzElliAltıTLYetmişSekizKr", "YüzYirmiÜçBinDörtYüzElliAltıTL YetmişSekizKr"})}
                             fatura.BYekün.Text = ornek(0)
                             degistir.BYekün.Text = ornek(0)
                             Assert.Equal(ornek(1), fatura.yyekün.Text)
