@@ -220,6 +220,17 @@ Partial Public Class AfaturaDegistir
                         ' 0.18 + 200 = 236.
                         Dim HkdvliTutar As String = HTutar.Text * (HKdvOranı.Text / 100) + HTutar.Text
                         If EKLE.Text = "+ EKLE" Then : SatırSayısı.Text = SatırSayısı.Text + 1
+                            ' After a deleted line the count lags behind the numbers still on the
+                            ' invoice: the new line then follows the highest of them, so that no
+                            ' two lines share the number that DEĞİŞTİR and SİL go by.
+                            Dim bakno As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
+                            Dim verno As New OleDbDataAdapter("SELECT MAX (HSatırNo) FROM AFATURAH where HBelgeNo=?", bakno)
+                            verno.SelectCommand.Parameters.AddWithValue("@HBelgeNo", BBelgeNo.Text)
+                            bakno.Open()
+                            Dim tableno As New DataTable
+                            verno.Fill(tableno)
+                            bakno.Close()
+                            If tableno.Rows(0).ItemArray(0).ToString <> "" Then SatırSayısı.Text = tableno.Rows(0).ItemArray(0) + 1
                         End If
                         Dim bak As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
                         Dim komut As New OleDbCommand

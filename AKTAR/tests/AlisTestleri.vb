@@ -707,4 +707,24 @@ Public Class AlisTestleri
                         Assert.Equal(15.0, Deger("select sum(Giren) from FIS_STOK where BelgeTürü='AFATURA' and BelgeNo='00005'"))
                     End Sub)
     End Sub
+
+    ''' A line added after the first line was deleted takes a number of its own, so changing the
+    ''' other line leaves it as it is.
+    <Fact>
+    Public Sub Silinen_satirdan_sonra_eklenen_satir_kendi_numarasini_alir()
+        Ortam.Calis(Sub()
+                        Veri()
+                        Dim d = KayitliFatura()
+                        Olay(d.dg1, "OnCellContentClick", New DataGridViewCellEventArgs(1, 0))
+                        d.SİL.PerformClick()
+                        d.HStokKodu.Text = "S001" : d.HStokAdı.Text = "KALEM" : d.HKdvOranı.Text = "18"
+                        d.HMiktar.Text = "3" : d.HFiyat.Text = "5" : d.HTutar.Text = "15"
+                        d.EKLE.PerformClick()
+                        ' the DEFTER line, 5 × 7,5, becomes 6 × 7,5
+                        Olay(d.dg1, "OnCellContentClick", New DataGridViewCellEventArgs(1, 0))
+                        Yaz(d.HMiktar, "6")
+                        d.EKLE.PerformClick()
+                        Assert.Equal("2 S002 6|3 S001 3", String.Join("|", Ortam.Sorgu("select HSatırNo, HStokKodu, HMiktar from AFATURAH order by HSatırNo").Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray))))
+                    End Sub)
+    End Sub
 End Class
