@@ -663,6 +663,8 @@ Partial Public Class afaturaEkle
                 If BTevkifat.Text = "" Then BTevkifat.Text = 0
                 Dim tevkifatt As Double = BTevkifat.Text
                 Dim net As Double = BNetToplam.Text
+                ' A net of 0 means no discount (see TVar_CheckedChanged): the subtotal is the base.
+                If net = 0 Then net = BToplam.Text
                 Dim kdv As Double = BKDV.Text
                 BYekün.Text = net + kdv - tevkifatt - ilk
             End If

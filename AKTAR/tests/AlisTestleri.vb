@@ -727,4 +727,21 @@ Public Class AlisTestleri
                         Assert.Equal("2 S002 6|3 S001 3", String.Join("|", Ortam.Sorgu("select HSatırNo, HStokKodu, HMiktar from AFATURAH order by HSatırNo").Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray))))
                     End Sub)
     End Sub
+
+    ''' A discount taken off again leaves the net shown as 0 (no discount): a stopaj then comes off
+    ''' the total of 87,50 with its VAT of 12,00, as the withholding shares do.
+    <Fact>
+    Public Sub Iskonto_kaldirilinca_stopaj_toplamdan_dusulur()
+        Ortam.Calis(Sub()
+                        Veri()
+                        Dim f = YeniFatura()
+                        Satirlar(f)
+                        f.I.Text = "10"
+                        Yaz(f.IT, f.IT.Text)
+                        f.I.Text = "0"
+                        Yaz(f.IT, "0")
+                        Yaz(f.BStopaj, "5")
+                        Assert.Equal({"0", "5,00", "94,50"}, {f.BNetToplam.Text, f.BStopaj.Text, f.BYekün.Text})
+                    End Sub)
+    End Sub
 End Class
