@@ -339,9 +339,21 @@ Partial Public Class SFisDegistir
         ' The command is reused, so the first statement's parameters must be cleared or they would
         ' be sent again, ahead of the new ones.
         komut82.Parameters.Clear()
-        ' This matches on stock code alone, so every stock movement of this slip with that code is
-        ' removed.
+        ' This matches on stock code alone (FIS_STOK has no line number), so every stock movement
+        ' of this slip with that code is removed.
         komut82.CommandText = "DELETE FROM FIS_STOK WHERE BelgeNo= ? and StokKodu= ? and BelgeTürü= 'SFiS'"
+        komut82.Parameters.AddWithValue("?", BBelgeNo.Text)
+        komut82.Parameters.AddWithValue("?", HStokKodu.Text)
+        komut82.ExecuteNonQuery()
+        ' The lines still on the slip with that code get their movements back, with the values
+        ' that EKLE's FIS_STOK insert writes for a new line.
+        komut82.Parameters.Clear()
+        komut82.CommandText = "INSERT INTO FIS_STOK ( Çıkan, Alacak, Tutar, BelgeNo, StokKodu, StokAdı, FişNo, Tarih, Açıklama, BelgeTürü, Kdvli, CariKodu ) SELECT HMiktar, HFiyat, HTutar, ?, HStokKodu, HStokAdı, ?, ?, ?, 'SFiS', HKdvliTutar, ? FROM SFISH WHERE HBelgeNo=? AND HStokKodu=?"
+        komut82.Parameters.AddWithValue("?", BBelgeNo.Text)
+        komut82.Parameters.AddWithValue("?", BBelgeNo.Text)
+        komut82.Parameters.AddWithValue("?", BGün.Text & "." & BAy.Text & "." & BYıl.Text)
+        komut82.Parameters.AddWithValue("?", BAçıklama.Text)
+        komut82.Parameters.AddWithValue("?", BCariKodu.Text)
         komut82.Parameters.AddWithValue("?", BBelgeNo.Text)
         komut82.Parameters.AddWithValue("?", HStokKodu.Text)
         komut82.ExecuteNonQuery()
@@ -358,7 +370,8 @@ Partial Public Class SFisDegistir
         command12.Fill(ds12)
         dg1.DataSource = ds12
         connection12.Close()
-        ' The line fields are cleared only after both deletes have used HStokKodu and HHSatırno.
+        ' The line fields are cleared only after the deletes and the insert have used HStokKodu and
+        ' HHSatırno.
         HStokKodu.Text = ""
         HStokAdı.Text = ""
         HKdvOranı.Text = "00"

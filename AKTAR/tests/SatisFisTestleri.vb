@@ -419,6 +419,27 @@ Public Class SatisFisTestleri
     End Sub
 
     <Fact>
+    Public Sub Satis_fisi_degistirde_ayni_stoklu_satir_silinince_digerinin_stok_hareketi_kalir()
+        Ortam.Calis(Sub()
+                        Dim f = YeniFis()
+                        Satir(f, "S01", "4")
+                        Satir(f, "S02", "2")
+                        Satir(f, "S01", "8")
+                        f.BÖdeme.Text = "CARİ HESABA"
+                        Tikla(f.KAYDET)
+                        Olay(AKTAR.My.MyProject.Forms.SFisListe.dgsfislist, "OnCellDoubleClick", New DataGridViewCellEventArgs(0, 0))
+                        Dim d = AKTAR.My.MyProject.Forms.SFisDegistir
+                        Olay(d.dg1, "OnCellContentClick", New DataGridViewCellEventArgs(2, 0))
+                        Tikla(d.SİL)
+                        ' The other KALEM line (8 × 12,50, 118 with VAT) keeps its movement.
+                        Dim s = Ortam.Sorgu("select Çıkan, Alacak, Tutar, Kdvli, CariKodu, Açıklama from FIS_STOK where StokKodu='S01' and BelgeNo='100001' and BelgeTürü='SFiS'")
+                        Assert.Equal(1, s.Rows.Count)
+                        Assert.Equal({"8", "12.5", "100", "118", "C001", d.BAçıklama.Text}, s.Rows(0).ItemArray.Select(Function(x) Convert.ToString(x, Globalization.CultureInfo.InvariantCulture)).ToArray())
+                        Assert.Equal(2.0, Sayi("select sum(Çıkan) from FIS_STOK where StokKodu='S02'"))
+                    End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Satis_fisi_degistirde_cari_kodu_harf_harf_yazilir()
         Ortam.Calis(Sub()
                         Dim d = KayitliFis()
