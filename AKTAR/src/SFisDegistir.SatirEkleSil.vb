@@ -385,11 +385,10 @@ Partial Public Class SFisDegistir
         ''hareketlerin sayısını belirlemeye yarıyor. 
         Dim RowSayısı22 As Double
         RowSayısı22 = dg1.Rows.Count
-        ' When the last line was deleted, the handler stops here and the header and customer
-        ' totals are not rewritten.
+        ' When the last line was deleted, the sums below come out 0 and the header and customer
+        ' totals are written with them.
         If RowSayısı22 = 0 Or RowSayısı22 = -1 Then
             MsgBox("satır boş")
-            Exit Sub
         End If
 
         '' HTUTAR SATIRTOPLAM
@@ -401,7 +400,8 @@ Partial Public Class SFisDegistir
         connection12.Close()
         Dim stoktoplam22 As Double
         stoktoplam22 = 0
-        stoktoplam22 = ds22.Rows(0).ItemArray(0).ToString
+        ' With no line left SUM yields Null, read as "", and the total stays 0.
+        If ds22.Rows(0).ItemArray(0).ToString <> "" Then stoktoplam22 = ds22.Rows(0).ItemArray(0).ToString
         BToplam.Text = stoktoplam22
 
         ''HKDVTUTAR SATIRKDV
@@ -414,7 +414,7 @@ Partial Public Class SFisDegistir
         connection12.Close()
         Dim stoktoplam22kdvliTutar As Double
         stoktoplam22kdvliTutar = 0
-        stoktoplam22kdvliTutar = ds22kdvliTutar.Rows(0).ItemArray(0).ToString
+        If ds22kdvliTutar.Rows(0).ItemArray(0).ToString <> "" Then stoktoplam22kdvliTutar = ds22kdvliTutar.Rows(0).ItemArray(0).ToString
         BYekün.Text = stoktoplam22kdvliTutar
 
         ''%1

@@ -440,6 +440,23 @@ Public Class SatisFisTestleri
     End Sub
 
     <Fact>
+    Public Sub Satis_fisi_degistirde_son_satir_silinince_toplamlar_ve_cari_sifirlanir()
+        Ortam.Calis(Sub()
+                        Dim d = KayitliFis()
+                        For i = 1 To 2
+                            Olay(d.dg1, "OnCellContentClick", New DataGridViewCellEventArgs(2, 0))
+                            Tikla(d.SİL)
+                        Next
+                        Assert.Equal(0, d.dg1.Rows.Count)
+                        Assert.Equal({"0,00", "0,00", "0,00"}, {d.BKDV.Text, d.BYekün.Text, d.BNetToplam.Text})
+                        Dim b = Ortam.Sorgu("select BToplam, BKDV, BYekün from SFISB where BBelgeNo=100001").Rows(0)
+                        Assert.Equal({0.0, 0.0, 0.0}, b.ItemArray.Select(Function(x) CDbl(x)).ToArray())
+                        Assert.Equal(0.0, Sayi("select sum(Borç) from FIS_CARI where BelgeNo='100001'"))
+                        Assert.Equal(0.0, Sayi("select count(*) from FIS_STOK where BelgeNo='100001'"))
+                    End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Satis_fisi_degistirde_cari_kodu_harf_harf_yazilir()
         Ortam.Calis(Sub()
                         Dim d = KayitliFis()
