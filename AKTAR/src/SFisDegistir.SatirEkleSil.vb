@@ -229,7 +229,10 @@ Partial Public Class SFisDegistir
         If Bİskonto.Text = "" Or Bİskonto.Text = "0" Then
             ' VAT is the sum with VAT minus the sum without it. For example, 118 - 100 gives 18.
             BKDV.Text = BYekün.Text - BToplam.Text
-        Else : BKDV.Text = BYekün.Text - BNetToplam.Text
+            ' BYekün holds the lines after their own discounts, with VAT, but not IT's discount,
+            ' which the net has taken off too: it is added back. For example, 500 less 50 on the
+            ' line at 18 % and 10 in IT give 531 - 440 - 10 = 81.
+        Else : BKDV.Text = BYekün.Text - BNetToplam.Text - bisbir
         End If
         BKDV.Text = CType(BKDV.Text, Decimal).ToString("N2")
 
@@ -240,7 +243,7 @@ Partial Public Class SFisDegistir
         Dim komut8 As New OleDbCommand
         baglan8.Open()
         komut8.Connection = baglan8
-        ' BYekün comes from the stored line amounts with VAT, before any discount.
+        ' BYekün comes from the stored line amounts with VAT, before IT's discount.
         komut8.CommandText = "UPDATE SFISB SET [BToplam]=?, [BKDV]=?, [BYekün]=?, [BAçıklama1]=?, [BAçıklama2]=?, [Bİskonto]=?, [BNetToplam]=? where BBelgeNo= ?"
         komut8.Parameters.AddWithValue("?", BToplam.Text)
         komut8.Parameters.AddWithValue("?", BKDV.Text)

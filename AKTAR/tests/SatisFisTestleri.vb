@@ -419,6 +419,31 @@ Public Class SatisFisTestleri
     End Sub
 
     <Fact>
+    Public Sub Satis_fisi_degistirde_iskontolu_satir_kaydinda_kdv_iskontoyu_katmaz()
+        Ortam.Calis(Sub()
+                        Dim f = YeniFis()
+                        f.HStokKodu.Text = "S01"
+                        Tus(f.HStokKodu, Keys.Enter)
+                        Yaz(f.HMiktar, "40")
+                        f.HİskTutar.Text = "50"
+                        Tikla(f.EKLE)
+                        Satir(f, "S02", "2")
+                        f.BÖdeme.Text = "CARİ HESABA"
+                        Tikla(f.KAYDET)
+                        Olay(AKTAR.My.MyProject.Forms.SFisListe.dgsfislist, "OnCellDoubleClick", New DataGridViewCellEventArgs(0, 0))
+                        Dim d = AKTAR.My.MyProject.Forms.SFisDegistir
+                        d.IT.Text = "10"
+                        Olay(d.dg1, "OnCellContentClick", New DataGridViewCellEventArgs(2, 1))
+                        Yaz(d.HMiktar, "5")
+                        Tikla(d.EKLE)
+                        ' 500 less its line discount of 50 at 18 % and 5 × 40 at 8 %: VAT 81 + 16, the
+                        ' discounts (50 on the line, 10 in IT) not counted in it.
+                        Assert.Equal({"60,00", "640,00", "97,00"}, {d.Bİskonto.Text, d.BNetToplam.Text, d.BKDV.Text})
+                        Assert.Equal(97.0, Sayi("select BKDV from SFISB where BBelgeNo=100001"), 6)
+                    End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Satis_fisi_degistirde_ayni_stoklu_satir_silinince_digerinin_stok_hareketi_kalir()
         Ortam.Calis(Sub()
                         Dim f = YeniFis()
