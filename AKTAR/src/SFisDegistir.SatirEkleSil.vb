@@ -262,9 +262,15 @@ Partial Public Class SFisDegistir
         ' The closed connection is reopened, which OleDbConnection allows.
         baglan8.Open()
         baglan55.Connection = baglan8
-        ' Every customer account row of this slip with type 'SFiS' gets the gross amount as debit
-        ' and a zero credit.
-        baglan55.CommandText = "UPDATE FIS_CARI SET [Borç]=?, [Alacak]='0' WHERE [BelgeTürü]='SFiS' and [BelgeNo]=?"
+        ' Each 'SFiS' ledger row of this slip keeps its side: the debits (the account's, and KASA's
+        ' or the card's on a cash or card slip) and the account's collection credit take the
+        ' gross amount.
+        baglan55.CommandText = "UPDATE FIS_CARI SET [Borç]=?, [Alacak]='0' WHERE [BelgeTürü]='SFiS' and [BelgeNo]=? and [Alacak]=0"
+        baglan55.Parameters.AddWithValue("?", BYekün.Text)
+        baglan55.Parameters.AddWithValue("?", BBelgeNo.Text)
+        baglan55.ExecuteNonQuery()
+        baglan55.Parameters.Clear()
+        baglan55.CommandText = "UPDATE FIS_CARI SET [Alacak]=? WHERE [BelgeTürü]='SFiS' and [BelgeNo]=? and [Alacak]<>0"
         baglan55.Parameters.AddWithValue("?", BYekün.Text)
         baglan55.Parameters.AddWithValue("?", BBelgeNo.Text)
         baglan55.ExecuteNonQuery()
@@ -480,7 +486,12 @@ Partial Public Class SFisDegistir
         Dim baglan55 As New OleDbCommand
         connection12.Open()
         baglan55.Connection = connection12
-        baglan55.CommandText = "UPDATE FIS_CARI SET [Borç]=?, [Alacak]='0' WHERE [BelgeTürü]='SFiS' and [BelgeNo]=?"
+        baglan55.CommandText = "UPDATE FIS_CARI SET [Borç]=?, [Alacak]='0' WHERE [BelgeTürü]='SFiS' and [BelgeNo]=? and [Alacak]=0"
+        baglan55.Parameters.AddWithValue("?", BYekün.Text)
+        baglan55.Parameters.AddWithValue("?", BBelgeNo.Text)
+        baglan55.ExecuteNonQuery()
+        baglan55.Parameters.Clear()
+        baglan55.CommandText = "UPDATE FIS_CARI SET [Alacak]=? WHERE [BelgeTürü]='SFiS' and [BelgeNo]=? and [Alacak]<>0"
         baglan55.Parameters.AddWithValue("?", BYekün.Text)
         baglan55.Parameters.AddWithValue("?", BBelgeNo.Text)
         baglan55.ExecuteNonQuery()

@@ -444,6 +444,30 @@ Public Class SatisFisTestleri
     End Sub
 
     <Fact>
+    Public Sub Nakit_satis_fisinin_satiri_degistirilince_tahsilati_ve_kasasi_yerinde_kalir()
+        Ortam.Calis(Sub()
+                        Dim f = YeniFis()
+                        Satir(f, "S01", "4")
+                        Satir(f, "S02", "2")
+                        f.BÖdeme.Text = "NAKİT"
+                        Tikla(f.KAYDET)
+                        Olay(AKTAR.My.MyProject.Forms.SFisListe.dgsfislist, "OnCellDoubleClick", New DataGridViewCellEventArgs(0, 0))
+                        Dim d = AKTAR.My.MyProject.Forms.SFisDegistir
+                        Olay(d.dg1, "OnCellContentClick", New DataGridViewCellEventArgs(2, 0))
+                        Yaz(d.HMiktar, "10")
+                        Tikla(d.EKLE)
+                        ' 233,90 now: debited to the account and taken back as cash, into KASA.
+                        Dim cari = "select sum(Borç), sum(Alacak) from FIS_CARI where BelgeNo='100001' and CariKodu="
+                        Assert.Equal({233.9, 233.9}, Ortam.Sorgu(cari & "'C001'").Rows(0).ItemArray.Select(Function(x) CDbl(x)).ToArray())
+                        Assert.Equal({233.9, 0.0}, Ortam.Sorgu(cari & "'00000'").Rows(0).ItemArray.Select(Function(x) CDbl(x)).ToArray())
+                        Olay(d.dg1, "OnCellContentClick", New DataGridViewCellEventArgs(2, 1))
+                        Tikla(d.SİL)
+                        Assert.Equal({147.5, 147.5}, Ortam.Sorgu(cari & "'C001'").Rows(0).ItemArray.Select(Function(x) CDbl(x)).ToArray())
+                        Assert.Equal({147.5, 0.0}, Ortam.Sorgu(cari & "'00000'").Rows(0).ItemArray.Select(Function(x) CDbl(x)).ToArray())
+                    End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Satis_fisi_degistirde_ayni_stoklu_satir_silinince_digerinin_stok_hareketi_kalir()
         Ortam.Calis(Sub()
                         Dim f = YeniFis()
