@@ -71,8 +71,9 @@ Partial Public Class SFisDegistir
         ' it.
         dg1.DataSource = iadtb
         bgnect.Close()
-        ' Shows the current year, not a value read from the invoice.
-        BYıl.Text = Today.Year
+        ' The year is the stored slip's (BTarih, position 12), so a new line's stock movement and
+        ' the payment's ledger rows are dated in it.
+        BYıl.Text = CDate(bgndtb.Rows(0).ItemArray(12)).Year
 
         Dim MyFileX As String
         Dim Hours As Integer

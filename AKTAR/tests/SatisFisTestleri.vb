@@ -467,6 +467,27 @@ Public Class SatisFisTestleri
                     End Sub)
     End Sub
 
+    ''' A receipt dated in an earlier year: a line added to it and its payment rows carry that year.
+    <Fact>
+    Public Sub Onceki_yilin_satis_fisine_eklenen_satir_ve_odemesi_kendi_tarihiyle_yazilir()
+        Ortam.Calis(Sub()
+                        Dim f = YeniFis()
+                        Satir(f, "S01", "4")
+                        f.BÖdeme.Text = "CARİ HESABA"
+                        Tikla(f.KAYDET)
+                        Ortam.Sorgu("update SFISB set BTarih='2023-03-15 00:00:00', BAy='03', BGün='15'")
+                        Olay(AKTAR.My.MyProject.Forms.SFisListe.dgsfislist, "OnCellDoubleClick", New DataGridViewCellEventArgs(0, 0))
+                        Dim d = AKTAR.My.MyProject.Forms.SFisDegistir
+                        d.HStokKodu.Text = "S02" : d.HStokAdı.Text = "DEFTER" : d.HKdvOranı.Text = "08" : d.HFiyat.Text = "40"
+                        Yaz(d.HMiktar, "1")
+                        Tikla(d.EKLE)
+                        d.BÖdeme.Text = "NAKİT"
+                        Tikla(d.KAYDET)
+                        Assert.Equal(New Date(2023, 3, 15), CDate(Ortam.Sorgu("select Tarih from FIS_STOK where StokKodu='S02'").Rows(0)(0)))
+                        Assert.Equal({New Date(2023, 3, 15)}, Ortam.Sorgu("select distinct Tarih from FIS_CARI").Rows.Cast(Of DataRow).Select(Function(r) CDate(r(0))).ToArray())
+                    End Sub)
+    End Sub
+
     <Fact>
     Public Sub Satis_fisi_degistirde_ayni_stoklu_satir_silinince_digerinin_stok_hareketi_kalir()
         Ortam.Calis(Sub()
