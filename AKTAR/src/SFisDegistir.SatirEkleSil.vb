@@ -300,6 +300,26 @@ Partial Public Class SFisDegistir
             komut5.Parameters.AddWithValue("?", BCariKodu.Text)
         End If
         komut5.ExecuteNonQuery()
+        ' FIS_STOK has no line number, so the UPDATE also gave the changed line's values to the
+        ' other lines with its stock code: as in SİL, that code's movements are written again
+        ' from the lines on the slip.
+        If EKLE.Text = "= DEĞİŞTİR" Then
+            komut5.Parameters.Clear()
+            komut5.CommandText = "DELETE FROM FIS_STOK WHERE BelgeNo= ? and StokKodu= ? and BelgeTürü= 'SFiS'"
+            komut5.Parameters.AddWithValue("?", BBelgeNo.Text)
+            komut5.Parameters.AddWithValue("?", HStokKodu.Text)
+            komut5.ExecuteNonQuery()
+            komut5.Parameters.Clear()
+            komut5.CommandText = "INSERT INTO FIS_STOK ( Çıkan, Alacak, Tutar, BelgeNo, StokKodu, StokAdı, FişNo, Tarih, Açıklama, BelgeTürü, Kdvli, CariKodu ) SELECT HMiktar, HFiyat, HTutar, ?, HStokKodu, HStokAdı, ?, ?, ?, 'SFiS', HKdvliTutar, ? FROM SFISH WHERE HBelgeNo=? AND HStokKodu=?"
+            komut5.Parameters.AddWithValue("?", BBelgeNo.Text)
+            komut5.Parameters.AddWithValue("?", BBelgeNo.Text)
+            komut5.Parameters.AddWithValue("?", BGün.Text & "." & BAy.Text & "." & BYıl.Text)
+            komut5.Parameters.AddWithValue("?", BAçıklama.Text)
+            komut5.Parameters.AddWithValue("?", BCariKodu.Text)
+            komut5.Parameters.AddWithValue("?", BBelgeNo.Text)
+            komut5.Parameters.AddWithValue("?", HStokKodu.Text)
+            komut5.ExecuteNonQuery()
+        End If
         baglan5.Close()
 
         'Eklenecek stok bilgilerini kutucuklardan siliyoruz.

@@ -510,6 +510,25 @@ Public Class SatisFisTestleri
     End Sub
 
     <Fact>
+    Public Sub Satis_fisi_degistirde_ayni_stoklu_satir_degisince_yalniz_kendi_stok_hareketi_degisir()
+        Ortam.Calis(Sub()
+                        Dim f = YeniFis()
+                        Satir(f, "S01", "4")
+                        Satir(f, "S02", "2")
+                        Satir(f, "S01", "8")
+                        f.BÖdeme.Text = "CARİ HESABA"
+                        Tikla(f.KAYDET)
+                        Olay(AKTAR.My.MyProject.Forms.SFisListe.dgsfislist, "OnCellDoubleClick", New DataGridViewCellEventArgs(0, 0))
+                        Dim d = AKTAR.My.MyProject.Forms.SFisDegistir
+                        Olay(d.dg1, "OnCellContentClick", New DataGridViewCellEventArgs(2, 0))
+                        Yaz(d.HMiktar, "10")
+                        Tikla(d.EKLE)
+                        ' 10 × 12,50 (147,50 with VAT) and the other KALEM line's 8 (118).
+                        Assert.Equal({"10|147,5", "8|118"}, Ortam.Sorgu("select Çıkan, Kdvli from FIS_STOK where StokKodu='S01' order by Çıkan desc").Rows.Cast(Of DataRow).Select(Function(r) CDbl(r(0)) & "|" & CDbl(r(1))).ToArray())
+                    End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Satis_fisi_degistirde_son_satir_silinince_toplamlar_ve_cari_sifirlanir()
         Ortam.Calis(Sub()
                         Dim d = KayitliFis()
