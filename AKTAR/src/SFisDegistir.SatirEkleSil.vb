@@ -54,9 +54,15 @@ Partial Public Class SFisDegistir
         ' using the current culture.
         Dim HTutarKdvli As String = HTutar.Text * (HKdvOranı.Text / 100) + HTutar.Text
 
-        ' Only a new line takes the next number. A changed line keeps the number in HHSatırno,
+        ' Only a new line takes the next number, after the highest on the slip (after a delete the
+        ' count alone would repeat the last line's). A changed line keeps the number in HHSatırno,
         ' which the UPDATE uses to find it.
-        If EKLE.Text = "+ EKLE" Then SatırSayısı.Text = SatırSayısı.Text + 1
+        If EKLE.Text = "+ EKLE" Then
+            For Each satir As DataGridViewRow In dg1.Rows
+                If CDbl(satir.Cells(9).Value) > CDbl(SatırSayısı.Text) Then SatırSayısı.Text = satir.Cells(9).Value
+            Next
+            SatırSayısı.Text = SatırSayısı.Text + 1
+        End If
 
         ' Each step opens its own connection and there is no transaction, so a failure partway
         ' leaves the earlier writes in place.

@@ -529,6 +529,30 @@ Public Class SatisFisTestleri
     End Sub
 
     <Fact>
+    Public Sub Satis_fisi_degistirde_silinen_satirdan_sonra_eklenen_satir_yeni_numara_alir()
+        Ortam.Calis(Sub()
+                        Dim f = YeniFis()
+                        Satir(f, "S01", "4")
+                        Satir(f, "S02", "2")
+                        Satir(f, "S01", "8")
+                        f.BÖdeme.Text = "CARİ HESABA"
+                        Tikla(f.KAYDET)
+                        Olay(AKTAR.My.MyProject.Forms.SFisListe.dgsfislist, "OnCellDoubleClick", New DataGridViewCellEventArgs(0, 0))
+                        Dim d = AKTAR.My.MyProject.Forms.SFisDegistir
+                        Olay(d.dg1, "OnCellContentClick", New DataGridViewCellEventArgs(2, 0))
+                        Tikla(d.SİL)
+                        d.HStokKodu.Text = "S02" : d.HStokAdı.Text = "DEFTER" : d.HKdvOranı.Text = "08" : d.HFiyat.Text = "40"
+                        Yaz(d.HMiktar, "1")
+                        Tikla(d.EKLE)
+                        ' Lines 2 and 3 are left, so the new one is 4; deleting it leaves line 3.
+                        Assert.Equal({2L, 3L, 4L}, Ortam.Sorgu("select HSatırNo from SFISH order by HSatırNo").Rows.Cast(Of DataRow).Select(Function(r) CLng(r(0))).ToArray())
+                        Olay(d.dg1, "OnCellContentClick", New DataGridViewCellEventArgs(2, 2))
+                        Tikla(d.SİL)
+                        Assert.Equal({"S02|2", "S01|8"}, Ortam.Sorgu("select HStokKodu, HMiktar from SFISH order by HSatırNo").Rows.Cast(Of DataRow).Select(Function(r) r(0) & "|" & CDbl(r(1))).ToArray())
+                    End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Satis_fisi_degistirde_son_satir_silinince_toplamlar_ve_cari_sifirlanir()
         Ortam.Calis(Sub()
                         Dim d = KayitliFis()
