@@ -957,10 +957,14 @@ Partial Public Class SfaturaEkle
                 e.Graphics.DrawString("NetToplam", New Font(fontAdı, CType(boyut, Single), FontStyle.Regular), New SolidBrush(Color.Black), Bdeğer0_Y - 200, Bdeğer0_X + 40)
 
 
-                e.Graphics.DrawString("Kdv % 18", New Font(fontAdı, CType(boyut, Single), FontStyle.Regular), New SolidBrush(Color.Black), Bdeğer0_Y - 200, Bdeğer0_X + 60)
+                ' BKDV is the VAT of every rate together, so its label names no rate; the
+                ' withholding label prints only on a withholding invoice, with its share.
+                e.Graphics.DrawString("Kdv", New Font(fontAdı, CType(boyut, Single), FontStyle.Regular), New SolidBrush(Color.Black), Bdeğer0_Y - 200, Bdeğer0_X + 60)
 
 
-                e.Graphics.DrawString("Tevkifat 5/10", New Font(fontAdı, CType(boyut, Single), FontStyle.Regular), New SolidBrush(Color.Black), Bdeğer0_Y - 200, Bdeğer0_X + 80)
+                If TVar.Checked = True Then
+                    e.Graphics.DrawString("Tevkifat " & BT.Text, New Font(fontAdı, CType(boyut, Single), FontStyle.Regular), New SolidBrush(Color.Black), Bdeğer0_Y - 200, Bdeğer0_X + 80)
+                End If
 
 
                 e.Graphics.DrawString("Yekün", New Font(fontAdı, CType(boyut, Single), FontStyle.Regular), New SolidBrush(Color.Black), Bdeğer0_Y - 200, Bdeğer0_X + 100)

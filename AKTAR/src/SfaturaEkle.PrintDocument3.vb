@@ -1184,8 +1184,12 @@ Partial Public Class SfaturaEkle
                         e.Graphics.DrawString("Toplam", New Font(fonk, fonk2, FontStyle.Regular), New SolidBrush(Color.Black), xToplam - 200, yToplam)
                         e.Graphics.DrawString("İskonto", New Font(fonk, fonk2, FontStyle.Regular), New SolidBrush(Color.Black), xToplam - 200, yToplam + 20)
                         e.Graphics.DrawString("NetToplam", New Font(fonk, fonk2, FontStyle.Regular), New SolidBrush(Color.Black), xToplam - 200, yToplam + 40)
-                        e.Graphics.DrawString("Kdv % 18", New Font(fonk, fonk2, FontStyle.Regular), New SolidBrush(Color.Black), xToplam - 200, yToplam + 60)
-                        e.Graphics.DrawString("Tevkifat 5/10", New Font(fonk, fonk2, FontStyle.Regular), New SolidBrush(Color.Black), xToplam - 200, yToplam + 80)
+                        ' BKDV is the VAT of every rate together, so its label names no rate; the
+                        ' withholding label prints only on a withholding invoice, with its share.
+                        e.Graphics.DrawString("Kdv", New Font(fonk, fonk2, FontStyle.Regular), New SolidBrush(Color.Black), xToplam - 200, yToplam + 60)
+                        If TVar.Checked = True Then
+                            e.Graphics.DrawString("Tevkifat " & BT.Text, New Font(fonk, fonk2, FontStyle.Regular), New SolidBrush(Color.Black), xToplam - 200, yToplam + 80)
+                        End If
                         e.Graphics.DrawString("Yekün", New Font(fonk, fonk2, FontStyle.Regular), New SolidBrush(Color.Black), xToplam - 200, yToplam + 100)
                         e.Graphics.DrawString(KISKTUTAR.Text, New Font(fonk, fonk2, FontStyle.Regular), New SolidBrush(Color.Black), xToplam - 400, yToplam + 20, Fm134)
                         ' Toplam42 goes back to 1 only here and after a one-page invoice. If a job
