@@ -388,8 +388,8 @@ Partial Public Class SfaturaDegistir
             komut7 = New OleDbCommand
 
             ' The stock movement is found by document number, stock code and stock name; if a
-            ' changed line has a new code or name, no row matches and the update quietly
-            ' affects nothing.
+            ' changed line has a new name, no row matches and the update affects nothing. A
+            ' changed line's movements are written again from the lines below.
             baglanti7.Open()
             komut7.Connection = baglanti7
             If HStokKodu.Text = "" Then
@@ -420,6 +420,23 @@ Partial Public Class SfaturaDegistir
             End If
 
             komut7.ExecuteNonQuery()
+            ' FIS_STOK has no line number, so the update above sets every movement of this stock
+            ' code to the changed line: they are all written again, one for each line with the code.
+            If EKLE.Text = "= DEĞİŞTİR" Then
+                komut7.CommandText = "DELETE FROM FIS_STOK WHERE BelgeNo= ? and StokKodu= ? and BelgeTürü= 'SFATURA'"
+                komut7.Parameters.Clear()
+                komut7.Parameters.AddWithValue("?", BBelgeNo.Text)
+                komut7.Parameters.AddWithValue("?", HStokKodu.Text)
+                komut7.ExecuteNonQuery()
+                komut7.CommandText = "INSERT INTO FIS_STOK ( Çıkan, Alacak, Tutar, BelgeNo, StokKodu, StokAdı, FişNo, Tarih, Açıklama, BelgeTürü, Kdvli, CariKodu ) SELECT HMiktar, HFiyat, HTutar, HBelgeNo, HStokKodu, HStokAdı, HBelgeNo, ?, ?, 'SFATURA', HKdvliTutar, ? FROM SFATURAH WHERE HBelgeNo= ? and HStokKodu= ?"
+                komut7.Parameters.Clear()
+                komut7.Parameters.AddWithValue("?", BGün.Text & "." & BAy.Text & "." & BYıl.Text)
+                komut7.Parameters.AddWithValue("?", BAçıklama.Text)
+                komut7.Parameters.AddWithValue("?", BCariKodu.Text)
+                komut7.Parameters.AddWithValue("?", BBelgeNo.Text)
+                komut7.Parameters.AddWithValue("?", HStokKodu.Text)
+                komut7.ExecuteNonQuery()
+            End If
             baglanti7.Close()
 
             '######### FIS_CARI ve FIS_STOK #########
@@ -494,12 +511,21 @@ Partial Public Class SfaturaDegistir
             komut2.Parameters.AddWithValue("?", BBelgeNo.Text)
             komut2.Parameters.AddWithValue("?", HHSatırno.Text)
             komut2.ExecuteNonQuery()
-            ' Removes every SFATURA stock movement for this document and stock code, not just
-            ' the one for the deleted line, so other lines with the same code lose theirs too.
+            ' Removes every SFATURA stock movement for this document and stock code (FIS_STOK
+            ' has no line number), then writes again one for each line still holding the code.
             komut2.CommandText = "DELETE FROM FIS_STOK WHERE BelgeNo= ? and StokKodu= ? and BelgeTürü= 'SFATURA'"
             ' The command is reused, so the two earlier values must go; "?" binds by position
             ' and old values would fill the new placeholders first.
             komut2.Parameters.Clear()
+            komut2.Parameters.AddWithValue("?", BBelgeNo.Text)
+            komut2.Parameters.AddWithValue("?", HStokKodu.Text)
+            komut2.ExecuteNonQuery()
+            ' The same values as EKLE writes for a new line's movement.
+            komut2.CommandText = "INSERT INTO FIS_STOK ( Çıkan, Alacak, Tutar, BelgeNo, StokKodu, StokAdı, FişNo, Tarih, Açıklama, BelgeTürü, Kdvli, CariKodu ) SELECT HMiktar, HFiyat, HTutar, HBelgeNo, HStokKodu, HStokAdı, HBelgeNo, ?, ?, 'SFATURA', HKdvliTutar, ? FROM SFATURAH WHERE HBelgeNo= ? and HStokKodu= ?"
+            komut2.Parameters.Clear()
+            komut2.Parameters.AddWithValue("?", BGün.Text & "." & BAy.Text & "." & BYıl.Text)
+            komut2.Parameters.AddWithValue("?", BAçıklama.Text)
+            komut2.Parameters.AddWithValue("?", BCariKodu.Text)
             komut2.Parameters.AddWithValue("?", BBelgeNo.Text)
             komut2.Parameters.AddWithValue("?", HStokKodu.Text)
             komut2.ExecuteNonQuery()
