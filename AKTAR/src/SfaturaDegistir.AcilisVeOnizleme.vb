@@ -67,7 +67,7 @@ Partial Public Class SfaturaDegistir
         iadat.Fill(iadtb)
         dg1.DataSource = iadtb
         bgnect.Close()
-        BYıl.Text = Today.Year
+        BYıl.Text = CDate(bgndtb.Rows(0).ItemArray(12)).Year
         HMiktar.Text = "0"
         HFiyat.Text = "0"
         HTutar.Text = "0"
