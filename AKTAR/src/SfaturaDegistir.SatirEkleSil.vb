@@ -591,6 +591,34 @@ Partial Public Class SfaturaDegistir
 
             '############SEÇİLİ BELGE NO TOPLAMI ALMAK SON############
 
+            '############SEÇİLİ BELGE NO TOPLAM İNDİRİM ALMAK ############
+
+            ' As EKLE does: the remaining lines' discounts plus IT, and the net after them.
+            Dim kdvtoplam7 As OleDbDataAdapter
+            kdvtoplam7 = New OleDbDataAdapter("SELECT SUM (HİskTutar) FROM SFATURAH where HBelgeNo=?  ", baglanti222)
+            kdvtoplam7.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
+            baglanti222.Open()
+            Dim kdvsum7 As DataTable
+            kdvsum7 = New DataTable
+            kdvtoplam7.Fill(kdvsum7)
+            baglanti222.Close()
+            Dim Toplam11 As Double = 0
+            Toplam11 = kdvsum7.Rows(0).ItemArray(0).ToString
+
+            KISKTUTAR.Text = Toplam11
+            KISKTUTAR.Text = CType(KISKTUTAR.Text, Double).ToString("N2")
+            Dim toplamkalemiskonto As Double
+            Dim toplamfaturaiskonto As Double
+            toplamkalemiskonto = KISKTUTAR.Text
+            toplamfaturaiskonto = IT.Text
+
+            Bİskonto.Text = toplamkalemiskonto + toplamfaturaiskonto
+            Bİskonto.Text = CType(Bİskonto.Text, Double).ToString("N2")
+            BNetToplam.Text = BToplam.Text - Bİskonto.Text
+            BNetToplam.Text = CType(BNetToplam.Text, Double).ToString("N2")
+
+            '#############SEÇİLİ BELGE NO TOPLAM İNDİRİM ALMAK SON#############
+
             '############SEÇİLİ BELGE NO kdvliTOPLAMI ALMAK ############
 
             Dim kdvtoplam11 As OleDbDataAdapter
@@ -674,9 +702,9 @@ Partial Public Class SfaturaDegistir
             '############SEÇİLİ BELGE NO kdvliTOPLAMı %18 TOPLAM ALMAK SON############
 
             '############## KDV HESAPLAMASI ####################
-            BKDV.Text = BYekün.Text - BToplam.Text
-            ' Discounts are not recalculated on delete; the header receives Bİskonto and
-            ' BNetToplam as they currently stand.
+            ' BYekün is the sum of the lines after their discounts, so the VAT is taken off the
+            ' net; with no discount the net equals BToplam.
+            BKDV.Text = BYekün.Text - BNetToplam.Text
             BKDV.Text = CType(BKDV.Text, Single).ToString("N2")
             '############## KDV HESAPLAMASI SON ####################
 
