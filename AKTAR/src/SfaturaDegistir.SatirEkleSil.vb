@@ -567,11 +567,11 @@ Partial Public Class SfaturaDegistir
             EKLE.Text = "+ EKLE"
             SİL.Visible = False
 
-            ' If the last line was deleted, the header and ledger keep their previous totals.
+            ' If the last line was deleted, the totals below come out 0 and the header and
+            ' ledger are written with them.
             Dim toplamsatirsayisi As Double = dg1.Rows.Count
             If toplamsatirsayisi = 0 Or toplamsatirsayisi = -1 Then
                 MsgBox("satır boş")
-                Exit Sub
             End If
             '############SEÇİLİ BELGE NO TOPLAMI ALMAK ############
 
@@ -585,7 +585,8 @@ Partial Public Class SfaturaDegistir
             fat_kalem_toplami.Fill(sum_fat_kalem_toplam)
             baglanti222.Close()
             Dim sonuc2 As Double = 0
-            sonuc2 = sum_fat_kalem_toplam.Rows(0).ItemArray(0).ToString
+            ' With no line left SUM yields Null, read as "", and the total stays 0.
+            If sum_fat_kalem_toplam.Rows(0).ItemArray(0).ToString <> "" Then sonuc2 = sum_fat_kalem_toplam.Rows(0).ItemArray(0).ToString
 
             BToplam.Text = sonuc2
 
@@ -603,7 +604,7 @@ Partial Public Class SfaturaDegistir
             kdvtoplam7.Fill(kdvsum7)
             baglanti222.Close()
             Dim Toplam11 As Double = 0
-            Toplam11 = kdvsum7.Rows(0).ItemArray(0).ToString
+            If kdvsum7.Rows(0).ItemArray(0).ToString <> "" Then Toplam11 = kdvsum7.Rows(0).ItemArray(0).ToString
 
             KISKTUTAR.Text = Toplam11
             KISKTUTAR.Text = CType(KISKTUTAR.Text, Double).ToString("N2")
@@ -630,7 +631,7 @@ Partial Public Class SfaturaDegistir
             kdvtoplam11.Fill(kdvsum11)
             baglanti222.Close()
             Dim kdvliToplam As Double = 0
-            kdvliToplam = kdvsum11.Rows(0).ItemArray(0).ToString
+            If kdvsum11.Rows(0).ItemArray(0).ToString <> "" Then kdvliToplam = kdvsum11.Rows(0).ItemArray(0).ToString
             BYekün.Text = kdvliToplam
 
             '#############SEÇİLİ BELGE NO TOPLAMI ALMAK SON#############
