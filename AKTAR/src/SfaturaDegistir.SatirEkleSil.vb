@@ -370,12 +370,15 @@ Partial Public Class SfaturaDegistir
             ' reused here.
             baglanti3.Open()
             komut6.Connection = baglanti3
-            ' The ledger entry's debit becomes the VAT-inclusive total and its credit is
-            ' zeroed; if no SFATURA entry exists for this number, nothing is updated and no
-            ' error is raised.
-            komut6.CommandText = "UPDATE FIS_CARI SET [Borç]=?, [Alacak]='0' WHERE [BelgeTürü]='SFATURA' and [BelgeNo]=?"
+            ' The debit rows (the customer's, and for cash or card the settlement account's) get
+            ' the VAT-inclusive total as debit, and the payment's credit row gets it as credit;
+            ' if no SFATURA entry exists for this number, nothing is updated and no error is
+            ' raised.
+            komut6.CommandText = "UPDATE FIS_CARI SET [Borç]=?, [Alacak]='0' WHERE [BelgeTürü]='SFATURA' and [BelgeNo]=? and [Alacak]=0"
             komut6.Parameters.AddWithValue("?", BYekün.Text)
             komut6.Parameters.AddWithValue("?", BBelgeNo.Text)
+            komut6.ExecuteNonQuery()
+            komut6.CommandText = "UPDATE FIS_CARI SET [Alacak]=? WHERE [BelgeTürü]='SFATURA' and [BelgeNo]=? and [Alacak]<>0"
             komut6.ExecuteNonQuery()
             baglanti3.Close()
 
@@ -722,10 +725,13 @@ Partial Public Class SfaturaDegistir
             baglanti222.Open()
             komut6.Connection = baglanti222
             ' Here the ledger is written before the header, the reverse of the add path; the
-            ' two updates do not depend on each other.
-            komut6.CommandText = "UPDATE FIS_CARI SET [Borç]=?, [Alacak]='0' WHERE [BelgeTürü]='SFATURA' and [BelgeNo]=?"
+            ' two updates do not depend on each other. Debit rows take the total as debit, the
+            ' payment's credit row as credit.
+            komut6.CommandText = "UPDATE FIS_CARI SET [Borç]=?, [Alacak]='0' WHERE [BelgeTürü]='SFATURA' and [BelgeNo]=? and [Alacak]=0"
             komut6.Parameters.AddWithValue("?", BYekün.Text)
             komut6.Parameters.AddWithValue("?", BBelgeNo.Text)
+            komut6.ExecuteNonQuery()
+            komut6.CommandText = "UPDATE FIS_CARI SET [Alacak]=? WHERE [BelgeTürü]='SFATURA' and [BelgeNo]=? and [Alacak]<>0"
             komut6.ExecuteNonQuery()
             baglanti222.Close()
 
