@@ -91,7 +91,7 @@ Partial Public Class SfaturaDegistir
             kdv1 = dtb2.Rows(0).ItemArray(0).ToString * 0.01
         End If
         BKdv1.Text = kdv1
-        BKdv1.Text = CSng(BKdv1.Text).ToString("N2")
+        BKdv1.Text = CDbl(BKdv1.Text).ToString("N2")
 
         Dim dtr8 As New OleDbDataAdapter("SELECT SUM (HTutar - HİskTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='08' ", bgnect)
         dtr8.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
@@ -105,7 +105,7 @@ Partial Public Class SfaturaDegistir
             kdv8 = dtb8.Rows(0).ItemArray(0).ToString * 0.08
         End If
         BKdv8.Text = kdv8
-        BKdv8.Text = CSng(BKdv8.Text).ToString("N2")
+        BKdv8.Text = CDbl(BKdv8.Text).ToString("N2")
 
         Dim dtr18 As New OleDbDataAdapter("SELECT SUM (HTutar - HİskTutar) FROM SFATURAH where HBelgeNo=? and HKDVOranı='18' ", bgnect)
         dtr18.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
@@ -119,7 +119,7 @@ Partial Public Class SfaturaDegistir
             kdv18 = dtb18.Rows(0).ItemArray(0).ToString * 0.18
         End If
         BKdv18.Text = kdv18
-        BKdv18.Text = CSng(BKdv18.Text).ToString("N2")
+        BKdv18.Text = CDbl(BKdv18.Text).ToString("N2")
     End Sub
 
     Private Sub KAPAT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KAPAT.Click

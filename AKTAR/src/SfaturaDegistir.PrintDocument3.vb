@@ -773,8 +773,8 @@ Partial Public Class SfaturaDegistir
                     Dim AKRABA6 As String = myrow11.Rows(gg - 1).ItemArray(6).ToString
                     Dim AKRABA7 As String = myrow11.Rows(gg - 1).ItemArray(7).ToString
                     ' For example, 12.5 prints as "12,5000", or as "12,50" when column 98 is 2.
-                    AKRABA6 = CSng(AKRABA6).ToString("N4")
-                    If rsYÜKSEKLİKA5YATAY = 2 Then AKRABA6 = CSng(AKRABA6).ToString("N2")
+                    AKRABA6 = CDbl(AKRABA6).ToString("N4")
+                    If rsYÜKSEKLİKA5YATAY = 2 Then AKRABA6 = CDbl(AKRABA6).ToString("N2")
                     AKRABA7 = CDbl(AKRABA7).ToString("N2")
 
                     If rsYUKARISAGüstBELGENOTasarımHDAHK = 0 Then
@@ -1270,7 +1270,7 @@ Partial Public Class SfaturaDegistir
                     ' On the continuation page the price is always N2. The quantity prints as
                     ' stored, without MiktarDetayı and without the zero-quantity check. Rows print
                     ' only at the first copy's positions.
-                    akraba6 = CSng(akraba6).ToString("N2")
+                    akraba6 = CDbl(akraba6).ToString("N2")
                     akraba7 = CDbl(akraba7).ToString("N2")
 
                     If rsYUKARISAGüstBELGENOTasarımHDAHK = 0 Then

@@ -271,7 +271,7 @@ Partial Public Class SfaturaDegistir
 
 
             BKdv1.Text = kdvyek1
-            BKdv1.Text = CType(BKdv1.Text, Single).ToString("N2")
+            BKdv1.Text = CType(BKdv1.Text, Double).ToString("N2")
 
             '############SEÇİLİ BELGE NO kdvliTOPLAMı %01 TOPLAM ALMAK SON############
 
@@ -294,7 +294,7 @@ Partial Public Class SfaturaDegistir
 
 
             BKdv8.Text = kdvyek2
-            BKdv8.Text = CType(BKdv8.Text, Single).ToString("N2")
+            BKdv8.Text = CType(BKdv8.Text, Double).ToString("N2")
 
             '############SEÇİLİ BELGE NO kdvliTOPLAMı %08 TOPLAM ALMAK SON############
 
@@ -317,7 +317,7 @@ Partial Public Class SfaturaDegistir
 
 
             BKdv18.Text = kdvyek3
-            BKdv18.Text = CType(BKdv18.Text, Single).ToString("N2")
+            BKdv18.Text = CType(BKdv18.Text, Double).ToString("N2")
 
             '############SEÇİLİ BELGE NO kdvliTOPLAMı %18 TOPLAM ALMAK SON############
 
@@ -332,7 +332,7 @@ Partial Public Class SfaturaDegistir
 
             End If
             '############## KDV HESAPLAMASI SON ####################
-            BKDV.Text = CType(BKDV.Text, Single).ToString("N2")
+            BKDV.Text = CType(BKDV.Text, Double).ToString("N2")
 
 
             '^^^^^^^^^^^^^^^^^^^SEÇİLİ FATURA İNFO GÜNCELLEM  ^^^^^^^^^^^^^^^^^^^^^^^
@@ -657,7 +657,7 @@ Partial Public Class SfaturaDegistir
 
 
             BKdv1.Text = kdvyek1
-            BKdv1.Text = CType(BKdv1.Text, Single).ToString("N2")
+            BKdv1.Text = CType(BKdv1.Text, Double).ToString("N2")
 
             '############SEÇİLİ BELGE NO kdvliTOPLAMı %01 TOPLAM ALMAK SON############
 
@@ -679,7 +679,7 @@ Partial Public Class SfaturaDegistir
 
 
             BKdv8.Text = kdvyek2
-            BKdv8.Text = CType(BKdv8.Text, Single).ToString("N2")
+            BKdv8.Text = CType(BKdv8.Text, Double).ToString("N2")
 
             '############SEÇİLİ BELGE NO kdvliTOPLAMı %08 TOPLAM ALMAK SON############
 
@@ -701,7 +701,7 @@ Partial Public Class SfaturaDegistir
 
 
             BKdv18.Text = kdvyek3
-            BKdv18.Text = CType(BKdv18.Text, Single).ToString("N2")
+            BKdv18.Text = CType(BKdv18.Text, Double).ToString("N2")
 
             '############SEÇİLİ BELGE NO kdvliTOPLAMı %18 TOPLAM ALMAK SON############
 
@@ -709,7 +709,7 @@ Partial Public Class SfaturaDegistir
             ' BYekün is the sum of the lines after their discounts, so the VAT is taken off the
             ' net; with no discount the net equals BToplam.
             BKDV.Text = BYekün.Text - BNetToplam.Text
-            BKDV.Text = CType(BKDV.Text, Single).ToString("N2")
+            BKDV.Text = CType(BKDV.Text, Double).ToString("N2")
             '############## KDV HESAPLAMASI SON ####################
 
 

@@ -157,8 +157,8 @@ Partial Public Class SfaturaDegistir
         End If
         ' Price is kept to 4 decimals and amount to 2. The same pair of formats is applied after
         ' every recalculation.
-        HFiyat.Text = CSng(HFiyat.Text).ToString("N4")
-        HTutar.Text = CSng(HTutar.Text).ToString("N2")
+        HFiyat.Text = CDbl(HFiyat.Text).ToString("N4")
+        HTutar.Text = CDbl(HTutar.Text).ToString("N2")
 
     End Sub
 
@@ -184,7 +184,7 @@ Partial Public Class SfaturaDegistir
             F3 = HKdvOranı.Text
             F3 = F3 / 100 + 1
             HFiyat.Text = F2 / F3
-            HFiyat.Text = CSng(HFiyat.Text).ToString("N4") : HFiyat.SelectAll()
+            HFiyat.Text = CDbl(HFiyat.Text).ToString("N4") : HFiyat.SelectAll()
         End If
 
     End Sub
@@ -197,8 +197,8 @@ Partial Public Class SfaturaDegistir
         ' A price of exactly "0" leaves the amount untouched.
         If HFiyat.Text = "0" Then Exit Sub
         HTutar.Text = HFiyat.Text * HMiktar.Text
-        HFiyat.Text = CSng(HFiyat.Text).ToString("N4")
-        HTutar.Text = CSng(HTutar.Text).ToString("N2")
+        HFiyat.Text = CDbl(HFiyat.Text).ToString("N4")
+        HTutar.Text = CDbl(HTutar.Text).ToString("N2")
     End Sub
 
     Private Sub HFiyat_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles HFiyat.MouseClick
@@ -221,7 +221,7 @@ Partial Public Class SfaturaDegistir
             F3 = HKdvOranı.Text
             F3 = F3 / 100 + 1
             HTutar.Text = F2 / F3
-            HTutar.Text = CSng(HTutar.Text).ToString("N2") : HTutar.SelectAll() : Exit Sub
+            HTutar.Text = CDbl(HTutar.Text).ToString("N2") : HTutar.SelectAll() : Exit Sub
         End If
     End Sub
 
@@ -233,15 +233,15 @@ Partial Public Class SfaturaDegistir
         Dim ht As String
         ' Compares the shown amount with quantity × price at 2 decimals. If they match, the amount
         ' was not edited and the price is kept.
-        ht = HMiktar.Text * HFiyat.Text : ht = CSng(ht).ToString("N2")
+        ht = HMiktar.Text * HFiyat.Text : ht = CDbl(ht).ToString("N2")
         If ht = HTutar.Text Then Exit Sub
         ' An edited amount sets the unit price to amount / quantity. This is skipped for a zero
         ' quantity to avoid dividing by zero.
         If Not HMiktar.Text = "0" Then
             HFiyat.Text = HTutar.Text / HMiktar.Text
         End If
-        HFiyat.Text = CSng(HFiyat.Text).ToString("N4")
-        HTutar.Text = CSng(HTutar.Text).ToString("N2")
+        HFiyat.Text = CDbl(HFiyat.Text).ToString("N4")
+        HTutar.Text = CDbl(HTutar.Text).ToString("N2")
     End Sub
 
     Private Sub HTutar_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles HTutar.MouseClick
@@ -269,8 +269,8 @@ Partial Public Class SfaturaDegistir
 
         ' Switches the add button into change mode and offers delete for the selected line.
         EKLE.Text = "= DEĞİŞTİR" : SİL.Visible = True
-        HFiyat.Text = CSng(HFiyat.Text).ToString("N4")
-        HTutar.Text = CSng(HTutar.Text).ToString("N2")
+        HFiyat.Text = CDbl(HFiyat.Text).ToString("N4")
+        HTutar.Text = CDbl(HTutar.Text).ToString("N2")
     End Sub
 
 End Class

@@ -480,9 +480,9 @@ Partial Public Class SfaturaDegistir
                 ' The price always gets four decimals first. When _BCariSay is 2, that N4 text is
                 ' parsed back and rounded to two. Example: 12.34567 → "12,3457" → "12,35". The
                 ' second rounding works on the four-decimal value, not on the stored one.
-                _BFİYATx = CSng(_BFİYATx).ToString("N4")
+                _BFİYATx = CDbl(_BFİYATx).ToString("N4")
                 If _BCariSay = 2 Then
-                    _BFİYATx = CSng(_BFİYATx).ToString("N2")
+                    _BFİYATx = CDbl(_BFİYATx).ToString("N2")
                 Else
                 End If
                 _Bky2yx = CDbl(_Bky2yx).ToString("N2")
@@ -838,9 +838,9 @@ Partial Public Class SfaturaDegistir
                 End If
                 Dim _BFİYATx = FormTable3.Rows(y - 1).ItemArray(6).ToString
                 Dim _Bky2yx = FormTable3.Rows(y - 1).ItemArray(7).ToString
-                _BFİYATx = CSng(_BFİYATx).ToString("N4")
+                _BFİYATx = CDbl(_BFİYATx).ToString("N4")
                 If _BCariSay = 2 Then
-                    _BFİYATx = CSng(_BFİYATx).ToString("N2")
+                    _BFİYATx = CDbl(_BFİYATx).ToString("N2")
                 Else
                 End If
                 _Bky2yx = CDbl(_Bky2yx).ToString("N2")
@@ -986,9 +986,9 @@ Partial Public Class SfaturaDegistir
                 End If
                 Dim _BFİYATx = FormTable3.Rows(z - 1).ItemArray(6).ToString
                 Dim _Bky2yx = FormTable3.Rows(z - 1).ItemArray(7).ToString
-                _BFİYATx = CSng(_BFİYATx).ToString("N4")
+                _BFİYATx = CDbl(_BFİYATx).ToString("N4")
                 If _BCariSay = 2 Then
-                    _BFİYATx = CSng(_BFİYATx).ToString("N2")
+                    _BFİYATx = CDbl(_BFİYATx).ToString("N2")
                 Else
                 End If
                 _Bky2yx = CDbl(_Bky2yx).ToString("N2")
@@ -1130,9 +1130,9 @@ Partial Public Class SfaturaDegistir
                 End If
                 Dim _BFİYATx = FormTable3.Rows(q - 1).ItemArray(6).ToString
                 Dim _Bky2yx = FormTable3.Rows(q - 1).ItemArray(7).ToString
-                _BFİYATx = CSng(_BFİYATx).ToString("N4")
+                _BFİYATx = CDbl(_BFİYATx).ToString("N4")
                 If _BCariSay = 2 Then
-                    _BFİYATx = CSng(_BFİYATx).ToString("N2")
+                    _BFİYATx = CDbl(_BFİYATx).ToString("N2")
                 Else
                 End If
                 _Bky2yx = CDbl(_Bky2yx).ToString("N2")
@@ -1269,9 +1269,9 @@ Partial Public Class SfaturaDegistir
                 End If
                 Dim _BFİYATx = FormTable3.Rows(w - 1).ItemArray(6).ToString
                 Dim _Bky2yx = FormTable3.Rows(w - 1).ItemArray(7).ToString
-                _BFİYATx = CSng(_BFİYATx).ToString("N4")
+                _BFİYATx = CDbl(_BFİYATx).ToString("N4")
                 If _BCariSay = 2 Then
-                    _BFİYATx = CSng(_BFİYATx).ToString("N2")
+                    _BFİYATx = CDbl(_BFİYATx).ToString("N2")
                 Else
                 End If
                 _Bky2yx = CDbl(_Bky2yx).ToString("N2")
@@ -1410,9 +1410,9 @@ Partial Public Class SfaturaDegistir
                 End If
                 Dim _BFİYATx = FormTable3.Rows(j - 1).ItemArray(6).ToString
                 Dim _Bky2yx = FormTable3.Rows(j - 1).ItemArray(7).ToString
-                _BFİYATx = CSng(_BFİYATx).ToString("N4")
+                _BFİYATx = CDbl(_BFİYATx).ToString("N4")
                 If _BCariSay = 2 Then
-                    _BFİYATx = CSng(_BFİYATx).ToString("N2")
+                    _BFİYATx = CDbl(_BFİYATx).ToString("N2")
                 Else
                 End If
                 _Bky2yx = CDbl(_Bky2yx).ToString("N2")
@@ -1552,9 +1552,9 @@ Partial Public Class SfaturaDegistir
                 End If
                 Dim _BFİYATx = FormTable3.Rows(k - 1).ItemArray(6).ToString
                 Dim _Bky2yx = FormTable3.Rows(k - 1).ItemArray(7).ToString
-                _BFİYATx = CSng(_BFİYATx).ToString("N4")
+                _BFİYATx = CDbl(_BFİYATx).ToString("N4")
                 If _BCariSay = 2 Then
-                    _BFİYATx = CSng(_BFİYATx).ToString("N2")
+                    _BFİYATx = CDbl(_BFİYATx).ToString("N2")
                 Else
                 End If
                 _Bky2yx = CDbl(_Bky2yx).ToString("N2")
@@ -1696,9 +1696,9 @@ Partial Public Class SfaturaDegistir
                 End If
                 Dim _BFİYATx = FormTable3.Rows(l - 1).ItemArray(6).ToString
                 Dim _Bky2yx = FormTable3.Rows(l - 1).ItemArray(7).ToString
-                _BFİYATx = CSng(_BFİYATx).ToString("N4")
+                _BFİYATx = CDbl(_BFİYATx).ToString("N4")
                 If _BCariSay = 2 Then
-                    _BFİYATx = CSng(_BFİYATx).ToString("N2")
+                    _BFİYATx = CDbl(_BFİYATx).ToString("N2")
                 Else
                 End If
                 _Bky2yx = CDbl(_Bky2yx).ToString("N2")
@@ -1839,9 +1839,9 @@ Partial Public Class SfaturaDegistir
                 End If
                 Dim _BFİYATx = FormTable3.Rows(m - 1).ItemArray(6).ToString
                 Dim _Bky2yx = FormTable3.Rows(m - 1).ItemArray(7).ToString
-                _BFİYATx = CSng(_BFİYATx).ToString("N4")
+                _BFİYATx = CDbl(_BFİYATx).ToString("N4")
                 If _BCariSay = 2 Then
-                    _BFİYATx = CSng(_BFİYATx).ToString("N2")
+                    _BFİYATx = CDbl(_BFİYATx).ToString("N2")
                 Else
                 End If
                 _Bky2yx = CDbl(_Bky2yx).ToString("N2")
@@ -1980,9 +1980,9 @@ Partial Public Class SfaturaDegistir
                 End If
                 Dim _BFİYATx = FormTable3.Rows(n - 1).ItemArray(6).ToString
                 Dim _Bky2yx = FormTable3.Rows(n - 1).ItemArray(7).ToString
-                _BFİYATx = CSng(_BFİYATx).ToString("N4")
+                _BFİYATx = CDbl(_BFİYATx).ToString("N4")
                 If _BCariSay = 2 Then
-                    _BFİYATx = CSng(_BFİYATx).ToString("N2")
+                    _BFİYATx = CDbl(_BFİYATx).ToString("N2")
                 Else
                 End If
                 _Bky2yx = CDbl(_Bky2yx).ToString("N2")
@@ -2121,9 +2121,9 @@ Partial Public Class SfaturaDegistir
                 End If
                 Dim _BFİYATx = FormTable3.Rows(o - 1).ItemArray(6).ToString
                 Dim _Bky2yx = FormTable3.Rows(o - 1).ItemArray(7).ToString
-                _BFİYATx = CSng(_BFİYATx).ToString("N4")
+                _BFİYATx = CDbl(_BFİYATx).ToString("N4")
                 If _BCariSay = 2 Then
-                    _BFİYATx = CSng(_BFİYATx).ToString("N2")
+                    _BFİYATx = CDbl(_BFİYATx).ToString("N2")
                 Else
                 End If
                 _Bky2yx = CDbl(_Bky2yx).ToString("N2")
@@ -2262,9 +2262,9 @@ Partial Public Class SfaturaDegistir
                 End If
                 Dim _BFİYATx = FormTable3.Rows(p - 1).ItemArray(6).ToString
                 Dim _Bky2yx = FormTable3.Rows(p - 1).ItemArray(7).ToString
-                _BFİYATx = CSng(_BFİYATx).ToString("N4")
+                _BFİYATx = CDbl(_BFİYATx).ToString("N4")
                 If _BCariSay = 2 Then
-                    _BFİYATx = CSng(_BFİYATx).ToString("N2")
+                    _BFİYATx = CDbl(_BFİYATx).ToString("N2")
                 Else
                 End If
                 _Bky2yx = CDbl(_Bky2yx).ToString("N2")
@@ -2404,9 +2404,9 @@ Partial Public Class SfaturaDegistir
                 End If
                 Dim _BFİYATx = FormTable3.Rows(r - 1).ItemArray(6).ToString
                 Dim _Bky2yx = FormTable3.Rows(r - 1).ItemArray(7).ToString
-                _BFİYATx = CSng(_BFİYATx).ToString("N4")
+                _BFİYATx = CDbl(_BFİYATx).ToString("N4")
                 If _BCariSay = 2 Then
-                    _BFİYATx = CSng(_BFİYATx).ToString("N2")
+                    _BFİYATx = CDbl(_BFİYATx).ToString("N2")
                 Else
                 End If
                 _Bky2yx = CDbl(_Bky2yx).ToString("N2")
@@ -2550,9 +2550,9 @@ Partial Public Class SfaturaDegistir
                 End If
                 Dim _BFİYATx = FormTable3.Rows(s - 1).ItemArray(6).ToString
                 Dim _Bky2yx = FormTable3.Rows(s - 1).ItemArray(7).ToString
-                _BFİYATx = CSng(_BFİYATx).ToString("N4")
+                _BFİYATx = CDbl(_BFİYATx).ToString("N4")
                 If _BCariSay = 2 Then
-                    _BFİYATx = CSng(_BFİYATx).ToString("N2")
+                    _BFİYATx = CDbl(_BFİYATx).ToString("N2")
                 Else
                 End If
                 _Bky2yx = CDbl(_Bky2yx).ToString("N2")
@@ -2693,9 +2693,9 @@ Partial Public Class SfaturaDegistir
                 End If
                 Dim _BFİYATx = FormTable3.Rows(t - 1).ItemArray(6).ToString
                 Dim _Bky2yx = FormTable3.Rows(t - 1).ItemArray(7).ToString
-                _BFİYATx = CSng(_BFİYATx).ToString("N4")
+                _BFİYATx = CDbl(_BFİYATx).ToString("N4")
                 If _BCariSay = 2 Then
-                    _BFİYATx = CSng(_BFİYATx).ToString("N2")
+                    _BFİYATx = CDbl(_BFİYATx).ToString("N2")
                 Else
                 End If
                 _Bky2yx = CDbl(_Bky2yx).ToString("N2")
