@@ -752,14 +752,15 @@ Partial Public Class SfaturaEkle
 
 
                     'Toplam , kdv ,Tevkifat ,yekün
-                    If BTevkifat.Text = "" Or BTevkifat.Text = "0" Then
+                    If TVar.Checked = False Then
                     Else
-                        ' This runs only when there is a tevkifat amount. It draws a four-row
-                        ' summary stacked from 260 to 200 units above the Bdeğer8 position, 20
-                        ' units apart.
+                        ' This runs only on a withholding invoice (a cleared box leaves "0,00" in
+                        ' BTevkifat). It draws a four-row summary stacked from 260 to 200 units
+                        ' above the Bdeğer8 position, 20 units apart; BKDV is the VAT of every
+                        ' rate, and the withholding share is the invoice's own.
                         e.Graphics.DrawString("Toplam : " & BToplam.Text, New Font(fontAdı, CType(boyut, Single), FontStyle.Regular), New SolidBrush(Color.Black), Bdeğer8_Y, Bdeğer8_X - 260, string_yazdır)
-                        e.Graphics.DrawString("Kdv %8 : " & BKDV.Text, New Font(fontAdı, CType(boyut, Single), FontStyle.Regular), New SolidBrush(Color.Black), Bdeğer8_Y, Bdeğer8_X - 240, string_yazdır)
-                        e.Graphics.DrawString("Tevkifat 5/10 : " & BTevkifat.Text, New Font(fontAdı, CType(boyut, Single), FontStyle.Regular), New SolidBrush(Color.Black), Bdeğer8_Y, Bdeğer8_X - 220, string_yazdır)
+                        e.Graphics.DrawString("Kdv : " & BKDV.Text, New Font(fontAdı, CType(boyut, Single), FontStyle.Regular), New SolidBrush(Color.Black), Bdeğer8_Y, Bdeğer8_X - 240, string_yazdır)
+                        e.Graphics.DrawString("Tevkifat " & BT.Text & " : " & BTevkifat.Text, New Font(fontAdı, CType(boyut, Single), FontStyle.Regular), New SolidBrush(Color.Black), Bdeğer8_Y, Bdeğer8_X - 220, string_yazdır)
                         e.Graphics.DrawString("Genel Toplam : " & BYekün.Text, New Font(fontAdı, CType(boyut, Single), FontStyle.Regular), New SolidBrush(Color.Black), Bdeğer8_Y, Bdeğer8_X - 200, string_yazdır)
 
                     End If
