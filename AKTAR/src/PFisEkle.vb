@@ -99,8 +99,9 @@ Public Class PFisEkle
                                 KOMUT5.Connection = baglanti
                                 ' This updates every 'Banka Fiş' row with this BelgeNo, including
                                 ' extra rows added through BankaTekrar, so they all get the same
-                                ' date, bank and amount. If no such row exists, nothing is
-                                ' written, because this statement never inserts.
+                                ' date, bank and amount. If no such row exists (the slip had no
+                                ' bank advance when it was saved), the bank slip is inserted below
+                                ' as BankaTekrar inserts one.
                                 KOMUT5.CommandText = "UPDATE FIS_CARI SET [Tarih]=?,[Açıklama]=?, [Banka]=?, [Borç]=?  where [BelgeNo]=? AND [BelgeTürü]='Banka Fiş'"
                                 KOMUT5.Parameters.AddWithValue("@Tarih", Tarih.Text)
                                 KOMUT5.Parameters.AddWithValue("@Açıklama", "PERSONEL-" & Adı.Text & " " & Soyadı.Text & "-" & Açıklama.Text)
@@ -115,7 +116,7 @@ Public Class PFisEkle
                                 ' the prefix or the type text must be made in every one of them,
                                 ' or existing bank slips are no longer found.
                                 KOMUT5.Parameters.AddWithValue("@BelgeNo", "P" & FişNo.Text)
-                                KOMUT5.ExecuteNonQuery()
+                                Dim guncellenen As Integer = KOMUT5.ExecuteNonQuery()
 
 
                                 ' This message is shown after the bank slip update whether or not
@@ -126,7 +127,8 @@ Public Class PFisEkle
                                 ' In update mode, ticking BankaTekrar adds one more bank slip for
                                 ' the current bank advance. This is in addition to updating the
                                 ' existing one, so the advance is then recorded twice in FIS_CARI.
-                                If BankaTekrar.Checked = True Then
+                                ' Where the update found no bank slip, this adds the first one.
+                                If BankaTekrar.Checked = True Or guncellenen = 0 Then
                                     If bankaavans.Text = "0" Then
 
                                     Else

@@ -509,4 +509,27 @@ Public Class BankaPersonelTestleri
                         Assert.Equal(4, File.ReadAllLines(dosya).Length)
                     End Sub)
     End Sub
+
+    <Fact>
+    Public Sub Banka_avansi_sonradan_eklenen_personel_fisi_bankaya_yazilir()
+        Ortam.Calis(Sub()
+                        PersonelFisi(Hareketler(PersonelListesi(), 0), "03-2021", "500", "0")
+                        Assert.Equal(0L, Deger("select count(*) from FIS_CARI where BelgeNo = 'P00001'"))
+                        ' The slip opened from PHareket's grid and given a bank advance, the repeat box left
+                        ' empty; then changed once more.
+                        For Each tutar In {"2500", "3000"}
+                            Forms.PFisEkle = Nothing
+                            Ortam.Diyalog = Sub(f)
+                                                Dim fis = CType(f, AKTAR.PFisEkle)
+                                                Cagir(fis, "Banka_MouseClick", fis.Banka, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+                                                fis.bankaavans.Text = tutar
+                                                fis.EKLE.PerformClick()
+                                            End Sub
+                            Cagir(Forms.PHareket, "dgcarilist_CellContentDoubleClick", Forms.PHareket.dgcarilist, New DataGridViewCellEventArgs(1, 0))
+                            Assert.Equal(1L, Deger("select count(*) from FIS_CARI where BelgeNo = 'P00001'"))
+                            Assert.Equal("8;Banka Fiş;" & tutar & ";0;B01", String.Join(";", Ortam.Sorgu("select FişNo, BelgeTürü, Borç, Alacak, Banka from FIS_CARI where BelgeNo = 'P00001'").Rows(0).ItemArray))
+                        Next
+                        Assert.Equal("3000;3500", String.Join(";", Ortam.Sorgu("select BankaAvans, Borç from FIS_PER").Rows(0).ItemArray))
+                    End Sub)
+    End Sub
 End Class
