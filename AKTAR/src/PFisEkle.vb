@@ -396,16 +396,24 @@ Public Class PFisEkle
             If nakitavans.Text = "" Then
                 nakitavans.Text = 0
             End If
+            If nakitavans2.Text = "" Then
+                nakitavans2.Text = 0
+            End If
             If bankaavans.Text = "" Then
                 bankaavans.Text = 0
+            End If
+            If besavans.Text = "" Then
+                besavans.Text = 0
             End If
 
 
             'KALAN
 
             Dim nak As Double = nakitavans.Text
+            Dim nak2 As Double = nakitavans2.Text
             Dim ban As Double = bankaavans.Text
-            Dim topavans As Double = nak + ban
+            Dim bes As Double = besavans.Text
+            Dim topavans As Double = nak + nak2 + ban + bes
             Dim toplamücre As Double = toplamücret.Text
             ' The remainder is the total wage minus the advances. For example, 3.750,00 − (500 +
             ' 1.000) = 2.250,00. It goes negative when advances exceed the wage.
@@ -448,15 +456,23 @@ Public Class PFisEkle
             If nakitavans.Text = "" Then
                 nakitavans.Text = 0
             End If
+            If nakitavans2.Text = "" Then
+                nakitavans2.Text = 0
+            End If
             If bankaavans.Text = "" Then
                 bankaavans.Text = 0
+            End If
+            If besavans.Text = "" Then
+                besavans.Text = 0
             End If
 
 
             'KALAN
             Dim nak As Double = nakitavans.Text
+            Dim nak2 As Double = nakitavans2.Text
             Dim ban As Double = bankaavans.Text
-            Dim topavans As Double = nak + ban
+            Dim bes As Double = besavans.Text
+            Dim topavans As Double = nak + nak2 + ban + bes
             Dim toplamücre As Double = toplamücret.Text
             Dim ka As Double = toplamücre - topavans
             kalan.Text = ka
@@ -662,16 +678,24 @@ Public Class PFisEkle
             If nakitavans.Text = "" Then
                 nakitavans.Text = 0
             End If
+            If nakitavans2.Text = "" Then
+                nakitavans2.Text = 0
+            End If
             If bankaavans.Text = "" Then
                 bankaavans.Text = 0
+            End If
+            If besavans.Text = "" Then
+                besavans.Text = 0
             End If
 
 
             'KALAN
 
             Dim nak As Double = nakitavans.Text
+            Dim nak2 As Double = nakitavans2.Text
             Dim ban As Double = bankaavans.Text
-            Dim topavans As Double = nak + ban
+            Dim bes As Double = besavans.Text
+            Dim topavans As Double = nak + nak2 + ban + bes
             Dim toplamücre As Double = toplamücret.Text
             Dim ka As Double = toplamücre - topavans
             kalan.Text = ka
@@ -718,16 +742,24 @@ Public Class PFisEkle
             If nakitavans.Text = "" Then
                 nakitavans.Text = 0
             End If
+            If nakitavans2.Text = "" Then
+                nakitavans2.Text = 0
+            End If
             If bankaavans.Text = "" Then
                 bankaavans.Text = 0
+            End If
+            If besavans.Text = "" Then
+                besavans.Text = 0
             End If
 
 
             'KALAN
 
             Dim nak As Double = nakitavans.Text
+            Dim nak2 As Double = nakitavans2.Text
             Dim ban As Double = bankaavans.Text
-            Dim topavans As Double = nak + ban
+            Dim bes As Double = besavans.Text
+            Dim topavans As Double = nak + nak2 + ban + bes
             Dim toplamücre As Double = toplamücret.Text
             Dim ka As Double = toplamücre - topavans
             kalan.Text = ka

@@ -532,4 +532,33 @@ Public Class BankaPersonelTestleri
                         Assert.Equal("3000;3500", String.Join(";", Ortam.Sorgu("select BankaAvans, Borç from FIS_PER").Rows(0).ItemArray))
                     End Sub)
     End Sub
+
+    ' A new slip of P001 (day wage 1.000, 8 hours, so 125 an overtime hour): the fields are typed in
+    ' the given order, and after each the remainder, Borç and the total wage are noted.
+    Private Shared Function PersonelFisiSirayla(alanlar As String()(), notlar As List(Of String)) As DataRow
+        Forms.PFisEkle = Nothing
+        Ortam.Diyalog = Sub(f)
+                            If Not TypeOf f Is AKTAR.PFisEkle Then f.Close() : Return
+                            Dim fis = CType(f, AKTAR.PFisEkle)
+                            fis.Dönem.Text = "03-2021"
+                            For Each alan In alanlar
+                                CType(fis.GetType().GetProperty(alan(0), BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(fis), TextBox).Text = alan(1)
+                                notlar.Add(fis.kalan.Text & "/" & fis.Borç.Text & "/" & fis.toplamücret.Text)
+                            Next
+                            fis.EKLE.PerformClick()
+                        End Sub
+        Hareketler(PersonelListesi(), 0).CARİFİŞEKLE.PerformClick()
+        Return Ortam.Sorgu("select Kalan, Borç, ToplamÜcret, Alacak from FIS_PER").Rows(0)
+    End Function
+
+    <Fact>
+    Public Sub Personel_fisinde_kalan_ikinci_nakit_ve_BES_avansini_da_duser()
+        Ortam.Calis(Sub()
+                        Dim notlar As New List(Of String)
+                        Dim fis = PersonelFisiSirayla({({"nakitavans", "500"}), ({"nakitavans2", "250"}), ({"besavans", "100"}), ({"ygün", "22"}), ({"msaat", "4"}), ({"kesinti1", "300"}), ({"eklenti1", "200"})}, notlar)
+                        ' The advances are 500 + 250 + 100 = 850 after each change.
+                        Assert.Equal({"21.150,00/850,00/22.000,00", "21.650,00/850,00/22.500,00", "21.350,00/850,00/22.200,00", "21.550,00/850,00/22.400,00"}, notlar.Skip(3))
+                        Assert.Equal("21550;850;22400;22400", String.Join(";", fis.ItemArray))
+                    End Sub)
+    End Sub
 End Class
