@@ -387,10 +387,18 @@ Public Class PFisEkle
             'TOPLAM ÜCRET TOPLAMI
             Dim tyüc As Double = tyücreti.Text
             Dim tmüc As Double = tmücreti.Text
+            If kesinti1.Text = "" Then
+                kesinti1.Text = 0
+            End If
+            If eklenti1.Text = "" Then
+                eklenti1.Text = 0
+            End If
+            Dim kes As Double = kesinti1.Text
+            Dim ekl As Double = eklenti1.Text
 
-            ' Total wage is day total plus overtime total. For example, 3.300,00 + 450,00 =
-            ' 3.750,00.
-            toplamücret.Text = tyüc + tmüc
+            ' Total wage is day total plus overtime total plus additions minus deductions. For
+            ' example, 3.300,00 + 450,00 + 150,00 − 100,00 = 3.800,00.
+            toplamücret.Text = tyüc + tmüc + ekl - kes
             toplamücret.Text = CSng(toplamücret.Text).ToString("N2")
 
             If nakitavans.Text = "" Then
@@ -449,8 +457,16 @@ Public Class PFisEkle
             'TOPLAM ÜCRET TOPLAMI
             Dim tyüc As Double = tyücreti.Text
             Dim tmüc As Double = tmücreti.Text
+            If kesinti1.Text = "" Then
+                kesinti1.Text = 0
+            End If
+            If eklenti1.Text = "" Then
+                eklenti1.Text = 0
+            End If
+            Dim kes As Double = kesinti1.Text
+            Dim ekl As Double = eklenti1.Text
 
-            toplamücret.Text = tyüc + tmüc
+            toplamücret.Text = tyüc + tmüc + ekl - kes
             toplamücret.Text = CSng(toplamücret.Text).ToString("N2")
 
             If nakitavans.Text = "" Then

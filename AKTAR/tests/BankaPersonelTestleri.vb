@@ -552,6 +552,17 @@ Public Class BankaPersonelTestleri
     End Function
 
     <Fact>
+    Public Sub Personel_fisinde_gun_ve_mesai_degisince_toplam_ucret_kesinti_ve_eklentiyi_tutar()
+        Ortam.Calis(Sub()
+                        Dim notlar As New List(Of String)
+                        Dim fis = PersonelFisiSirayla({({"kesinti1", "300"}), ({"eklenti1", "200"}), ({"nakitavans", "500"}), ({"ygün", "22"}), ({"msaat", "4"})}, notlar)
+                        ' 22 days of 1.000 + 4 hours of 125 + 200 added - 300 deducted.
+                        Assert.Equal({"21.400,00/500,00/21.900,00", "21.900,00/500,00/22.400,00"}, notlar.Skip(3))
+                        Assert.Equal("21900;500;22400;22400", String.Join(";", fis.ItemArray))
+                    End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Personel_fisinde_kalan_ikinci_nakit_ve_BES_avansini_da_duser()
         Ortam.Calis(Sub()
                         Dim notlar As New List(Of String)
