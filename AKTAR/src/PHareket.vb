@@ -143,8 +143,8 @@ Public Class PHareket
             End If
             PFisEkle.ygünücreti.Text = CSng(PFisEkle.ygünücreti.Text).ToString("N2")
             ' The hourly wage is the daily wage divided by the daily hours, so 800 over 8 hours
-            ' gives 100.00.
-            PFisEkle.msaatücreti.Text = (PFisEkle.ygünücreti.Text) / (Me.saat.Text)
+            ' gives 100.00; an employee with no daily hours has an hourly wage of 0.
+            PFisEkle.msaatücreti.Text = If(Me.saat.Text = "", 0, (PFisEkle.ygünücreti.Text) / (Me.saat.Text))
             If PFisEkle.msaatücreti.Text = "" Then
                 PFisEkle.msaatücreti.Text = 0
             End If
@@ -181,7 +181,7 @@ Public Class PHareket
                 PFisEkle.ygünücreti.Text = 0
             End If
             PFisEkle.ygünücreti.Text = CSng(PFisEkle.ygünücreti.Text).ToString("N2")
-            PFisEkle.msaatücreti.Text = (PFisEkle.ygünücreti.Text) / (Me.saat.Text)
+            PFisEkle.msaatücreti.Text = If(Me.saat.Text = "", 0, (PFisEkle.ygünücreti.Text) / (Me.saat.Text))
             If PFisEkle.msaatücreti.Text = "" Then
                 PFisEkle.msaatücreti.Text = 0
             End If

@@ -572,4 +572,17 @@ Public Class BankaPersonelTestleri
                         Assert.Equal("21550;850;22400;22400", String.Join(";", fis.ItemArray))
                     End Sub)
     End Sub
+
+    <Fact>
+    Public Sub Gunluk_calisma_saati_bos_personele_fis_eklenir()
+        Ortam.Calis(Sub()
+                        Dim liste = PersonelListesi()
+                        Ortam.Sorgu("update PERSONEL set GünlükÇlşSaati = null where PersonelKodu = 'P002'")
+                        liste.CariKodu.Text = "P002"
+                        Dim hareket = Hareketler(liste, 0)
+                        Assert.Equal("", hareket.saat.Text)
+                        PersonelFisi(hareket, "03-2021", "0", "0")
+                        Assert.Equal("P002;0;17600", String.Join(";", Ortam.Sorgu("select PersonelKodu, MesaiSaatÜcreti, ToplamÜcret from FIS_PER").Rows(0).ItemArray))
+                    End Sub)
+    End Sub
 End Class
