@@ -301,7 +301,7 @@ Public Class PFisEkle
 
     Private Sub Borç_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Borç.KeyPress
         ' Only digits, backspace and a comma can be typed. The comma is the decimal mark, so the
-        ' CSng and Double conversions below assume a culture that reads a comma as the decimal
+        ' CDbl and Double conversions below assume a culture that reads a comma as the decimal
         ' separator.
         If Char.IsDigit(e.KeyChar) = False And e.KeyChar <> ChrW(Keys.Back) And e.KeyChar <> "," Then
             e.Handled = True
@@ -317,9 +317,8 @@ Public Class PFisEkle
             Exit Sub
         Else
             ' The value is reformatted with two decimals and group separators. For example,
-            ' "1234,5" becomes "1.234,50". CSng keeps about seven significant digits, so very
-            ' large amounts lose their last digits.
-            Borç.Text = CSng(Borç.Text).ToString("N2")
+            ' "1234,5" becomes "1.234,50".
+            Borç.Text = CDbl(Borç.Text).ToString("N2")
         End If
     End Sub
     Private Sub Borç_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Borç.MouseClick
@@ -343,7 +342,7 @@ Public Class PFisEkle
         If Alacak.Text = "0" Then
             Exit Sub
         Else
-            Alacak.Text = CSng(Alacak.Text).ToString("N2")
+            Alacak.Text = CDbl(Alacak.Text).ToString("N2")
         End If
     End Sub
 
@@ -382,7 +381,7 @@ Public Class PFisEkle
             tyücreti.Text = ygünücreti.Text * ygün.Text
             ' Day total is day rate × days. For example, "150,00" × "22" = 3300, shown as
             ' "3.300,00" under a culture that uses a comma for decimals.
-            tyücreti.Text = CSng(tyücreti.Text).ToString("N2")
+            tyücreti.Text = CDbl(tyücreti.Text).ToString("N2")
 
             'TOPLAM ÜCRET TOPLAMI
             Dim tyüc As Double = tyücreti.Text
@@ -399,7 +398,7 @@ Public Class PFisEkle
             ' Total wage is day total plus overtime total plus additions minus deductions. For
             ' example, 3.300,00 + 450,00 + 150,00 − 100,00 = 3.800,00.
             toplamücret.Text = tyüc + tmüc + ekl - kes
-            toplamücret.Text = CSng(toplamücret.Text).ToString("N2")
+            toplamücret.Text = CDbl(toplamücret.Text).ToString("N2")
 
             If nakitavans.Text = "" Then
                 nakitavans.Text = 0
@@ -427,12 +426,12 @@ Public Class PFisEkle
             ' 1.000) = 2.250,00. It goes negative when advances exceed the wage.
             Dim ka As Double = toplamücre - topavans
             kalan.Text = ka
-            kalan.Text = CSng(kalan.Text).ToString("N2")
+            kalan.Text = CDbl(kalan.Text).ToString("N2")
 
             ' Alacak always mirrors the total wage, and Borç always mirrors the summed advances.
             ' Both are refreshed on every recalculation.
-            Alacak.Text = CSng(toplamücre).ToString("N2")
-            Borç.Text = CSng(topavans).ToString("N2")
+            Alacak.Text = toplamücre.ToString("N2")
+            Borç.Text = topavans.ToString("N2")
 
         End If
     End Sub
@@ -453,7 +452,7 @@ Public Class PFisEkle
             tmücreti.Text = msaatücreti.Text * msaat.Text
             ' Overtime total is the hourly overtime rate × overtime hours. For example, "30,00" ×
             ' "15" = 450, shown as "450,00".
-            tmücreti.Text = CSng(tmücreti.Text).ToString("N2")
+            tmücreti.Text = CDbl(tmücreti.Text).ToString("N2")
             'TOPLAM ÜCRET TOPLAMI
             Dim tyüc As Double = tyücreti.Text
             Dim tmüc As Double = tmücreti.Text
@@ -467,7 +466,7 @@ Public Class PFisEkle
             Dim ekl As Double = eklenti1.Text
 
             toplamücret.Text = tyüc + tmüc + ekl - kes
-            toplamücret.Text = CSng(toplamücret.Text).ToString("N2")
+            toplamücret.Text = CDbl(toplamücret.Text).ToString("N2")
 
             If nakitavans.Text = "" Then
                 nakitavans.Text = 0
@@ -492,11 +491,11 @@ Public Class PFisEkle
             Dim toplamücre As Double = toplamücret.Text
             Dim ka As Double = toplamücre - topavans
             kalan.Text = ka
-            kalan.Text = CSng(kalan.Text).ToString("N2")
+            kalan.Text = CDbl(kalan.Text).ToString("N2")
 
 
-            Alacak.Text = CSng(toplamücre).ToString("N2")
-            Borç.Text = CSng(topavans).ToString("N2")
+            Alacak.Text = toplamücre.ToString("N2")
+            Borç.Text = topavans.ToString("N2")
         End If
     End Sub
 
@@ -543,10 +542,10 @@ Public Class PFisEkle
         kalan.Text = ka
         ' "N2" keeps the minus sign, so an overdrawn slip shows, for example, 1.000 − 1.200 as
         ' "-200,00".
-        kalan.Text = CSng(kalan.Text).ToString("N2")
+        kalan.Text = CDbl(kalan.Text).ToString("N2")
 
-        Alacak.Text = CSng(toplamücre).ToString("N2")
-        Borç.Text = CSng(topavans).ToString("N2")
+        Alacak.Text = toplamücre.ToString("N2")
+        Borç.Text = topavans.ToString("N2")
 
     End Sub
 
@@ -584,10 +583,10 @@ Public Class PFisEkle
         Dim toplamücre As Double = toplamücret.Text
         Dim ka As Double = toplamücre - topavans
         kalan.Text = ka
-        kalan.Text = CSng(kalan.Text).ToString("N2")
+        kalan.Text = CDbl(kalan.Text).ToString("N2")
 
-        Alacak.Text = CSng(toplamücre).ToString("N2")
-        Borç.Text = CSng(topavans).ToString("N2")
+        Alacak.Text = toplamücre.ToString("N2")
+        Borç.Text = topavans.ToString("N2")
 
         ' The bank list is shown only while the bank advance is above zero, which matches the
         ' save-time rule that a nonzero bank advance needs a bank.
@@ -678,7 +677,7 @@ Public Class PFisEkle
 
             'TOPLAM YEVMİYE ÜCRETİ
             tyücreti.Text = ygünücreti.Text * ygün.Text
-            tyücreti.Text = CSng(tyücreti.Text).ToString("N2")
+            tyücreti.Text = CDbl(tyücreti.Text).ToString("N2")
 
             'TOPLAM ÜCRET TOPLAMI
             Dim tyüc As Double = tyücreti.Text
@@ -689,7 +688,7 @@ Public Class PFisEkle
             ' 100 = 3.800.
             Dim tümücret As Double = tyüc + tmüc + ekl - kes
 
-            toplamücret.Text = CSng(tümücret).ToString("N2")
+            toplamücret.Text = tümücret.ToString("N2")
 
             If nakitavans.Text = "" Then
                 nakitavans.Text = 0
@@ -715,10 +714,10 @@ Public Class PFisEkle
             Dim toplamücre As Double = toplamücret.Text
             Dim ka As Double = toplamücre - topavans
             kalan.Text = ka
-            kalan.Text = CSng(kalan.Text).ToString("N2")
+            kalan.Text = CDbl(kalan.Text).ToString("N2")
 
-            Alacak.Text = CSng(toplamücre).ToString("N2")
-            Borç.Text = CSng(topavans).ToString("N2")
+            Alacak.Text = toplamücre.ToString("N2")
+            Borç.Text = topavans.ToString("N2")
 
         End If
 
@@ -744,7 +743,7 @@ Public Class PFisEkle
 
             'TOPLAM YEVMİYE ÜCRETİ
             tyücreti.Text = ygünücreti.Text * ygün.Text
-            tyücreti.Text = CSng(tyücreti.Text).ToString("N2")
+            tyücreti.Text = CDbl(tyücreti.Text).ToString("N2")
 
             'TOPLAM ÜCRET TOPLAMI
             Dim tyüc As Double = tyücreti.Text
@@ -753,7 +752,7 @@ Public Class PFisEkle
             Dim ekl As Double = eklenti1.Text
             Dim tümücret As Double = tyüc + tmüc + ekl - kes
 
-            toplamücret.Text = CSng(tümücret).ToString("N2")
+            toplamücret.Text = tümücret.ToString("N2")
 
             If nakitavans.Text = "" Then
                 nakitavans.Text = 0
@@ -779,10 +778,10 @@ Public Class PFisEkle
             Dim toplamücre As Double = toplamücret.Text
             Dim ka As Double = toplamücre - topavans
             kalan.Text = ka
-            kalan.Text = CSng(kalan.Text).ToString("N2")
+            kalan.Text = CDbl(kalan.Text).ToString("N2")
 
-            Alacak.Text = CSng(toplamücre).ToString("N2")
-            Borç.Text = CSng(topavans).ToString("N2")
+            Alacak.Text = toplamücre.ToString("N2")
+            Borç.Text = topavans.ToString("N2")
 
         End If
 
@@ -816,10 +815,10 @@ Public Class PFisEkle
         Dim toplamücre As Double = toplamücret.Text
         Dim ka As Double = toplamücre - topavans
         kalan.Text = ka
-        kalan.Text = CSng(kalan.Text).ToString("N2")
+        kalan.Text = CDbl(kalan.Text).ToString("N2")
 
-        Alacak.Text = CSng(toplamücre).ToString("N2")
-        Borç.Text = CSng(topavans).ToString("N2")
+        Alacak.Text = toplamücre.ToString("N2")
+        Borç.Text = topavans.ToString("N2")
 
 
     End Sub
@@ -931,10 +930,10 @@ Public Class PFisEkle
         Dim toplamücre As Double = toplamücret.Text
         Dim ka As Double = toplamücre - topavans
         kalan.Text = ka
-        kalan.Text = CSng(kalan.Text).ToString("N2")
+        kalan.Text = CDbl(kalan.Text).ToString("N2")
 
-        Alacak.Text = CSng(toplamücre).ToString("N2")
-        Borç.Text = CSng(topavans).ToString("N2")
+        Alacak.Text = toplamücre.ToString("N2")
+        Borç.Text = topavans.ToString("N2")
 
 
     End Sub

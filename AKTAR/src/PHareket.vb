@@ -141,14 +141,14 @@ Public Class PHareket
             If PFisEkle.ygünücreti.Text = "" Then
                 PFisEkle.ygünücreti.Text = 0
             End If
-            PFisEkle.ygünücreti.Text = CSng(PFisEkle.ygünücreti.Text).ToString("N2")
+            PFisEkle.ygünücreti.Text = CDbl(PFisEkle.ygünücreti.Text).ToString("N2")
             ' The hourly wage is the daily wage divided by the daily hours, so 800 over 8 hours
             ' gives 100.00; an employee with no daily hours has an hourly wage of 0.
             PFisEkle.msaatücreti.Text = If(Me.saat.Text = "", 0, (PFisEkle.ygünücreti.Text) / (Me.saat.Text))
             If PFisEkle.msaatücreti.Text = "" Then
                 PFisEkle.msaatücreti.Text = 0
             End If
-            PFisEkle.msaatücreti.Text = CSng(PFisEkle.msaatücreti.Text).ToString("N2")
+            PFisEkle.msaatücreti.Text = CDbl(PFisEkle.msaatücreti.Text).ToString("N2")
             PFisEkle.ygün.Text = "0"
             PFisEkle.msaat.Text = "0"
             PFisEkle.tyücreti.Text = "0"
@@ -180,12 +180,12 @@ Public Class PHareket
             If PFisEkle.ygünücreti.Text = "" Then
                 PFisEkle.ygünücreti.Text = 0
             End If
-            PFisEkle.ygünücreti.Text = CSng(PFisEkle.ygünücreti.Text).ToString("N2")
+            PFisEkle.ygünücreti.Text = CDbl(PFisEkle.ygünücreti.Text).ToString("N2")
             PFisEkle.msaatücreti.Text = If(Me.saat.Text = "", 0, (PFisEkle.ygünücreti.Text) / (Me.saat.Text))
             If PFisEkle.msaatücreti.Text = "" Then
                 PFisEkle.msaatücreti.Text = 0
             End If
-            PFisEkle.msaatücreti.Text = CSng(PFisEkle.msaatücreti.Text).ToString("N2")
+            PFisEkle.msaatücreti.Text = CDbl(PFisEkle.msaatücreti.Text).ToString("N2")
             PFisEkle.ygün.Text = "0"
             PFisEkle.msaat.Text = "0"
             PFisEkle.tyücreti.Text = "0"

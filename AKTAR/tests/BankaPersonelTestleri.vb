@@ -585,4 +585,16 @@ Public Class BankaPersonelTestleri
                         Assert.Equal("P002;0;17600", String.Join(";", Ortam.Sorgu("select PersonelKodu, MesaiSaatÜcreti, ToplamÜcret from FIS_PER").Rows(0).ItemArray))
                     End Sub)
     End Sub
+
+    <Fact>
+    Public Sub Personel_fisi_alti_haneli_ucreti_kurusuyla_kaydeder()
+        Ortam.Calis(Sub()
+                        Dim liste = PersonelListesi()
+                        Ortam.Sorgu("update PERSONEL set ÜcretGün = 6818.19 where PersonelKodu = 'P002'")
+                        liste.CariKodu.Text = "P002"
+                        PersonelFisi(Hareketler(liste, 0), "03-2021", "0", "0")
+                        ' 22 days of 6.818,19.
+                        Assert.Equal("6818,19;150000,18;150000,18;150000,18", String.Join(";", Ortam.Sorgu("select YevmiyeGünÜcreti, ToplamÜcret, Kalan, Alacak from FIS_PER").Rows(0).ItemArray))
+                    End Sub)
+    End Sub
 End Class
