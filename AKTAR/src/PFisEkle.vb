@@ -60,9 +60,9 @@ Public Class PFisEkle
                                 Dim KOMUT As New OleDbCommand
                                 baglanti.Open()
                                 KOMUT.Connection = baglanti
-                                KOMUT.CommandText = "UPDATE FIS_PER SET [FişNo]=?, [Tarih]=?, [PersonelKodu]=?, [Adı]=?, [Soyadı]=?, [Açıklama]=?, [Borç]=?, [Alacak]=?, [ÇlşBölüm]=?, [GünlükÇlşSaati]=?, [YevmiyeGünÜcreti]=?, [YevmiyeGün]=?, [ToplamYevmiyeÜcreti]=?, [MesaiSaatÜcreti]=?, [MesaiSaat]=?, [ToplamMesaiÜcreti]=?, [ToplamÜcret]=?, [NakitAvans]=?, [BankaAvans]=?, [BesAvans]=?, [Kalan]=?, [Kesinti1]=?, [Eklenti1]=?, [Banka]=?,[Dönem]=? where [FişNo]=?"
+                                KOMUT.CommandText = "UPDATE FIS_PER SET [FişNo]=?, [Tarih]=?, [PersonelKodu]=?, [Adı]=?, [Soyadı]=?, [Açıklama]=?, [Borç]=?, [Alacak]=?, [ÇlşBölüm]=?, [GünlükÇlşSaati]=?, [YevmiyeGünÜcreti]=?, [YevmiyeGün]=?, [ToplamYevmiyeÜcreti]=?, [MesaiSaatÜcreti]=?, [MesaiSaat]=?, [ToplamMesaiÜcreti]=?, [ToplamÜcret]=?, [NakitAvans]=?, [NakitAvans2]=?, [BankaAvans]=?, [BesAvans]=?, [Kalan]=?, [Kesinti1]=?, [Eklenti1]=?, [Banka]=?,[Dönem]=? where [FişNo]=?"
                                 ' The parameters must be added in exactly the order of the ?
-                                ' placeholders: 25 for SET, then one for WHERE. Their names are
+                                ' placeholders: 26 for SET, then one for WHERE. Their names are
                                 ' ignored by OleDb.
                                 KOMUT.Parameters.AddWithValue("@FişNo", FişNo.Text)
                                 KOMUT.Parameters.AddWithValue("@Tarih", Tarih.Text)
@@ -82,6 +82,7 @@ Public Class PFisEkle
                                 KOMUT.Parameters.AddWithValue("@ToplamMesaiÜcreti", tmücreti.Text)
                                 KOMUT.Parameters.AddWithValue("@ToplamÜcret", toplamücret.Text)
                                 KOMUT.Parameters.AddWithValue("@NakitAvans", nakitavans.Text)
+                                KOMUT.Parameters.AddWithValue("@NakitAvans2", nakitavans2.Text)
                                 KOMUT.Parameters.AddWithValue("@BankaAvans", bankaavans.Text)
                                 KOMUT.Parameters.AddWithValue("@BesAvans", besavans.Text)
                                 KOMUT.Parameters.AddWithValue("@Kalan", kalan.Text)
@@ -195,9 +196,9 @@ Public Class PFisEkle
                                 baglanti.Open()
 
                                 yeni.Connection = baglanti
-                                ' The 25 placeholders are matched by position to the 25 parameters
+                                ' The 26 placeholders are matched by position to the 26 parameters
                                 ' below, in the same column order as the field list.
-                                yeni.CommandText = "insert into FIS_PER ([FişNo], [Tarih], [PersonelKodu], [Adı], [Soyadı], [Açıklama], [Borç], [Alacak],[ÇlşBölüm],[GünlükÇlşSaati],[YevmiyeGünÜcreti],[YevmiyeGün],[ToplamYevmiyeÜcreti],[MesaiSaatÜcreti],[MesaiSaat],[ToplamMesaiÜcreti],[ToplamÜcret],[NakitAvans],[BankaAvans],[BesAvans],[Kalan],[Kesinti1],[Eklenti1],[Banka],[Dönem]) VALUES (?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)"
+                                yeni.CommandText = "insert into FIS_PER ([FişNo], [Tarih], [PersonelKodu], [Adı], [Soyadı], [Açıklama], [Borç], [Alacak],[ÇlşBölüm],[GünlükÇlşSaati],[YevmiyeGünÜcreti],[YevmiyeGün],[ToplamYevmiyeÜcreti],[MesaiSaatÜcreti],[MesaiSaat],[ToplamMesaiÜcreti],[ToplamÜcret],[NakitAvans],[NakitAvans2],[BankaAvans],[BesAvans],[Kalan],[Kesinti1],[Eklenti1],[Banka],[Dönem]) VALUES (?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)"
                                 yeni.Parameters.AddWithValue("@FişNo", FişNo.Text)
                                 yeni.Parameters.AddWithValue("@Tarih", Tarih.Text)
                                 yeni.Parameters.AddWithValue("@PersonelKodu", PersonelKodu.Text)
@@ -216,6 +217,7 @@ Public Class PFisEkle
                                 yeni.Parameters.AddWithValue("@ToplamMesaiÜcreti", tmücreti.Text)
                                 yeni.Parameters.AddWithValue("@ToplamÜcret", toplamücret.Text)
                                 yeni.Parameters.AddWithValue("@NakitAvans", nakitavans.Text)
+                                yeni.Parameters.AddWithValue("@NakitAvans2", nakitavans2.Text)
                                 yeni.Parameters.AddWithValue("@BankaAvans", bankaavans.Text)
                                 yeni.Parameters.AddWithValue("@BesAvans", besavans.Text)
                                 yeni.Parameters.AddWithValue("@Kalan", kalan.Text)

@@ -597,4 +597,27 @@ Public Class BankaPersonelTestleri
                         Assert.Equal("6818,19;150000,18;150000,18;150000,18", String.Join(";", Ortam.Sorgu("select YevmiyeGünÜcreti, ToplamÜcret, Kalan, Alacak from FIS_PER").Rows(0).ItemArray))
                     End Sub)
     End Sub
+
+    ' Opens P001's first slip from PHareket's grid, as a double click does; degistir changes it.
+    Private Shared Sub FisiAc(degistir As Action(Of AKTAR.PFisEkle))
+        Forms.PFisEkle = Nothing
+        Ortam.Diyalog = Sub(f) degistir(CType(f, AKTAR.PFisEkle))
+        Cagir(Forms.PHareket, "dgcarilist_CellContentDoubleClick", Forms.PHareket.dgcarilist, New DataGridViewCellEventArgs(1, 0))
+    End Sub
+
+    <Fact>
+    Public Sub Personel_fisinin_ikinci_nakit_avansi_kaydedilir_ve_fis_degisince_kalir()
+        Ortam.Calis(Sub()
+                        PersonelFisiSirayla({({"nakitavans", "500"}), ({"nakitavans2", "250"}), ({"ygün", "22"})}, New List(Of String))
+                        Assert.Equal("250;750;21250", String.Join(";", Ortam.Sorgu("select NakitAvans2, Borç, Kalan from FIS_PER").Rows(0).ItemArray))
+                        Dim acilan = ""
+                        FisiAc(Sub(fis)
+                                   acilan = fis.nakitavans2.Text
+                                   fis.Açıklama.Text = "MART"
+                                   fis.EKLE.PerformClick()
+                               End Sub)
+                        Assert.Equal("250", acilan)
+                        Assert.Equal("250;750;21250;MART", String.Join(";", Ortam.Sorgu("select NakitAvans2, Borç, Kalan, Açıklama from FIS_PER").Rows(0).ItemArray))
+                    End Sub)
+    End Sub
 End Class
