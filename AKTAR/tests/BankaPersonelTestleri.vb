@@ -620,4 +620,23 @@ Public Class BankaPersonelTestleri
                         Assert.Equal("250;750;21250;MART", String.Join(";", Ortam.Sorgu("select NakitAvans2, Borç, Kalan, Açıklama from FIS_PER").Rows(0).ItemArray))
                     End Sub)
     End Sub
+
+    <Fact>
+    Public Sub Arka_arkaya_eklenen_personel_fisi_oncekinin_ikinci_nakit_avansini_almaz()
+        Ortam.Calis(Sub()
+                        PersonelFisiSirayla({({"nakitavans", "500"}), ({"nakitavans2", "250"}), ({"ygün", "22"})}, New List(Of String))
+                        ' The next slip from the same screen: the program shows the same form again, which
+                        ' Ortam hands on only once, so a timer of the test fills it in.
+                        Dim zamanlayici As New Timer() With {.Interval = 50}
+                        AddHandler zamanlayici.Tick, Sub()
+                                                         If Not Forms.PFisEkle.Visible Then Return
+                                                         zamanlayici.Stop()
+                                                         Forms.PFisEkle.ygün.Text = "20"
+                                                         Forms.PFisEkle.EKLE.PerformClick()
+                                                     End Sub
+                        zamanlayici.Start()
+                        Forms.PHareket.CARİFİŞEKLE.PerformClick()
+                        Assert.Equal("0;0;20000", String.Join(";", Ortam.Sorgu("select NakitAvans2, Borç, Kalan from FIS_PER where FişNo = '00002'").Rows(0).ItemArray))
+                    End Sub)
+    End Sub
 End Class
