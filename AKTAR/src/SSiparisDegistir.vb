@@ -91,6 +91,11 @@ Public Class SSiparisDegistir
         If miktar = 5 Then
             TOPLAMTUTAR = dg1.Item(9, 0).Value + Convert.ToDouble(dg1.Item(9, 1).Value) + Convert.ToDouble(dg1.Item(9, 2).Value) + Convert.ToDouble(dg1.Item(9, 3).Value) + Convert.ToDouble(dg1.Item(9, 4).Value)
         End If
+        If miktar > 5 Then
+            For i As Integer = 0 To miktar - 1
+                TOPLAMTUTAR = TOPLAMTUTAR + Convert.ToDouble(dg1.Item(9, i).Value)
+            Next
+        End If
         BToplam.Text = TOPLAMTUTAR
         Dim TOPLAMtutar1 As Double
         TOPLAMtutar1 = 0
@@ -108,6 +113,11 @@ Public Class SSiparisDegistir
         End If
         If miktar = 5 Then
             TOPLAMtutar1 = dg1.Item(10, 0).Value + Convert.ToDouble(dg1.Item(10, 1).Value) + Convert.ToDouble(dg1.Item(10, 2).Value) + Convert.ToDouble(dg1.Item(10, 3).Value) + Convert.ToDouble(dg1.Item(10, 4).Value)
+        End If
+        If miktar > 5 Then
+            For i As Integer = 0 To miktar - 1
+                TOPLAMtutar1 = TOPLAMtutar1 + Convert.ToDouble(dg1.Item(10, i).Value)
+            Next
         End If
         BYekün.Text = TOPLAMtutar1
         ' Both operands were already reformatted to N2 by their TextChanged handlers, so this

@@ -717,6 +717,24 @@ Public Class IrsaliyeSiparisTestleri
                     End Sub)
     End Sub
 
+    <Fact>
+    Public Sub Acilan_siparise_altinci_satir_eklenince_toplamlar_her_satirdan()
+        Ortam.Calis(Sub()
+                        Veri()
+                        Siparis()
+                        Dim d = SiparisAc()
+                        d.BCariKodu.Text = "C001" : Tus(d.BCariKodu, Keys.Enter)
+                        For n = 1 To 4
+                            d.HStokKodu.Text = "S1" : Tus(d.HStokKodu, Keys.Enter)
+                            d.HMiktar.Text = "1" : Ayril(d.HMiktar)
+                            d.EKLE.PerformClick()
+                        Next
+                        Assert.Equal(6, d.dg1.Rows.Count)
+                        ' 170 + 4 × 12,50, and 188,60 + 4 × 14,75.
+                        Assert.Equal({"220,00", "27,60", "247,60"}, {d.BToplam.Text, d.BKDV.Text, d.BYekün.Text})
+                    End Sub)
+    End Sub
+
     ' ---------------------------------------------------------------- order delivery
 
     <Fact>
