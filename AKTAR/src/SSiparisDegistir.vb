@@ -153,6 +153,11 @@ Public Class SSiparisDegistir
         FCariWin.Show()
     End Sub
     Private Sub SSIPARIS_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The entry row starts at zero, as in SSiparisEkle, so the Leave handlers always multiply
+        ' and format numbers.
+        HMiktar.Text = "0"
+        HFiyat.Text = "0"
+        HTutar.Text = "0"
         Dim baglanti As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
         Dim l As New OleDb.OleDbDataAdapter("select * from SSIPARISB where BBelgeNo=? ", baglanti)
         ' Load looks up the header by whatever BBelgeNo holds, so the caller sets BBelgeNo.Text

@@ -735,6 +735,23 @@ Public Class IrsaliyeSiparisTestleri
                     End Sub)
     End Sub
 
+    <Fact>
+    Public Sub Acilan_siparise_fiyati_elle_girilen_satir_eklenir()
+        Ortam.Calis(Sub()
+                        Veri()
+                        Siparis()
+                        Dim d = SiparisAc()
+                        ' No customer lookup on the opened order: the stock lookup fills no price.
+                        d.HStokKodu.Text = "S1" : Tus(d.HStokKodu, Keys.Enter)
+                        d.HMiktar.Text = "2" : Ayril(d.HMiktar)
+                        d.HFiyat.Text = "12,5" : Ayril(d.HFiyat)
+                        Assert.Equal("25,00", d.HTutar.Text)
+                        d.EKLE.PerformClick()
+                        Assert.Equal(3, Sayi("select * from SSIPARISH where HBelgeNo=5001"))
+                        Assert.Equal("195,00", d.BToplam.Text)
+                    End Sub)
+    End Sub
+
     ' ---------------------------------------------------------------- order delivery
 
     <Fact>
