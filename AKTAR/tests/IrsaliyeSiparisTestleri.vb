@@ -752,6 +752,21 @@ Public Class IrsaliyeSiparisTestleri
                     End Sub)
     End Sub
 
+    <Fact>
+    Public Sub Acilan_siparise_sifir_tutarli_satir_eklenmez()
+        Ortam.Calis(Sub()
+                        Veri()
+                        Siparis()
+                        Dim d = SiparisAc()
+                        d.HStokKodu.Text = "S1" : Tus(d.HStokKodu, Keys.Enter)
+                        Ayril(d.HTutar)
+                        Assert.Equal("0,00", d.HTutar.Text)
+                        d.EKLE.PerformClick()
+                        Assert.Contains("Dikkat.Hareket Satırındaki TUTAR sıfır olamaz.", Ortam.Mesajlar)
+                        Assert.Equal(2, Sayi("select * from SSIPARISH where HBelgeNo=5001"))
+                    End Sub)
+    End Sub
+
     ' ---------------------------------------------------------------- order delivery
 
     <Fact>
