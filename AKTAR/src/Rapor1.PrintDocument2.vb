@@ -178,9 +178,9 @@ Partial Public Class Rapor1
                 For i = 1 To tepe
                     Dim c1a As String = DataSetBul1.Rows(i - 1).ItemArray(0).ToString
                     Dim c2b As String = DataSetBul1.Rows(i - 1).ItemArray(1).ToString
-                    Dim ttop As Double = DataSetBul1.Rows(i - 1).ItemArray(2).ToString
+                    Dim ttop As Double = If(IsDBNull(DataSetBul1.Rows(i - 1).ItemArray(2)), 0, DataSetBul1.Rows(i - 1).ItemArray(2))
                     Dim a333 As String = ttop.ToString("N2")
-                    Dim ttop2 As Double = DataSetBul1.Rows(i - 1).ItemArray(3)
+                    Dim ttop2 As Double = If(IsDBNull(DataSetBul1.Rows(i - 1).ItemArray(3)), 0, DataSetBul1.Rows(i - 1).ItemArray(3))
                     Dim a3332 As String = ttop2.ToString("N2")
                     ' The balance is debit minus credit. For example, Borç 150.00 and Alacak
                     ' 149.50 give 0.50, and Borç 100.00 and Alacak 250.00 give -150.00. A positive
@@ -414,9 +414,9 @@ Partial Public Class Rapor1
                     ' used on page 1.
                     Dim c1a As String = DataSetBul1.Rows(i - 1).ItemArray(0).ToString
                     Dim c2b As String = DataSetBul1.Rows(i - 1).ItemArray(1).ToString
-                    Dim ttop As Double = DataSetBul1.Rows(i - 1).ItemArray(2).ToString
+                    Dim ttop As Double = If(IsDBNull(DataSetBul1.Rows(i - 1).ItemArray(2)), 0, DataSetBul1.Rows(i - 1).ItemArray(2))
                     Dim ttop4 As String = ttop.ToString("N2")
-                    Dim ttop2 As Double = DataSetBul1.Rows(i - 1).ItemArray(3)
+                    Dim ttop2 As Double = If(IsDBNull(DataSetBul1.Rows(i - 1).ItemArray(3)), 0, DataSetBul1.Rows(i - 1).ItemArray(3))
                     Dim ttop3 As String = ttop2.ToString("N2")
                     Dim ttop32 As Double = ttop - ttop2
                     Dim c7g As String = DataSetBul1.Rows(i - 1).ItemArray(4).ToString
@@ -593,9 +593,9 @@ Partial Public Class Rapor1
                 For i = ilksatir2 To tepe
                     Dim c1a As String = DataSetBul1.Rows(i - 1).ItemArray(0).ToString
                     Dim c2b As String = DataSetBul1.Rows(i - 1).ItemArray(1).ToString
-                    Dim ttop As Double = DataSetBul1.Rows(i - 1).ItemArray(2).ToString
+                    Dim ttop As Double = If(IsDBNull(DataSetBul1.Rows(i - 1).ItemArray(2)), 0, DataSetBul1.Rows(i - 1).ItemArray(2))
                     Dim ttop4 As String = ttop.ToString("N2")
-                    Dim ttop2 As Double = DataSetBul1.Rows(i - 1).ItemArray(3)
+                    Dim ttop2 As Double = If(IsDBNull(DataSetBul1.Rows(i - 1).ItemArray(3)), 0, DataSetBul1.Rows(i - 1).ItemArray(3))
                     Dim ttop3 As String = ttop2.ToString("N2")
                     Dim ttop32 As Double = ttop - ttop2
                     Dim c7g As String = DataSetBul1.Rows(i - 1).ItemArray(4).ToString
@@ -773,9 +773,9 @@ Partial Public Class Rapor1
                 For i = ilksatir2 To tepe
                     Dim c1a As String = DataSetBul1.Rows(i - 1).ItemArray(0).ToString
                     Dim c2b As String = DataSetBul1.Rows(i - 1).ItemArray(1).ToString
-                    Dim ttop As Double = DataSetBul1.Rows(i - 1).ItemArray(2).ToString
+                    Dim ttop As Double = If(IsDBNull(DataSetBul1.Rows(i - 1).ItemArray(2)), 0, DataSetBul1.Rows(i - 1).ItemArray(2))
                     Dim ttop4 As String = ttop.ToString("N2")
-                    Dim ttop2 As Double = DataSetBul1.Rows(i - 1).ItemArray(3)
+                    Dim ttop2 As Double = If(IsDBNull(DataSetBul1.Rows(i - 1).ItemArray(3)), 0, DataSetBul1.Rows(i - 1).ItemArray(3))
                     Dim ttop3 As String = ttop2.ToString("N2")
                     Dim ttop32 As Double = ttop - ttop2
                     Dim c7g As String = DataSetBul1.Rows(i - 1).ItemArray(4).ToString
@@ -951,9 +951,9 @@ Partial Public Class Rapor1
                 For i = ilksatir2 To tepe
                     Dim c1a As String = DataSetBul1.Rows(i - 1).ItemArray(0).ToString
                     Dim c2b As String = DataSetBul1.Rows(i - 1).ItemArray(1).ToString
-                    Dim ttop As Double = DataSetBul1.Rows(i - 1).ItemArray(2).ToString
+                    Dim ttop As Double = If(IsDBNull(DataSetBul1.Rows(i - 1).ItemArray(2)), 0, DataSetBul1.Rows(i - 1).ItemArray(2))
                     Dim ttop4 As String = ttop.ToString("N2")
-                    Dim ttop2 As Double = DataSetBul1.Rows(i - 1).ItemArray(3)
+                    Dim ttop2 As Double = If(IsDBNull(DataSetBul1.Rows(i - 1).ItemArray(3)), 0, DataSetBul1.Rows(i - 1).ItemArray(3))
                     Dim ttop3 As String = ttop2.ToString("N2")
                     Dim ttop32 As Double = ttop - ttop2
                     Dim c7g As String = DataSetBul1.Rows(i - 1).ItemArray(4).ToString

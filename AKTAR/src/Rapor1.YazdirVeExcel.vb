@@ -136,11 +136,10 @@ Partial Public Class Rapor1
                 Carikodu = tablo.Rows(i - 1).ItemArray(0).ToString
                 CariIsmi = tablo.Rows(i - 1).ItemArray(1).ToString
                 Telefon = tablo.Rows(i - 1).ItemArray(4).ToString
-                ' A sum over only null rows comes back as DBNull, and the conversion to Double
-                ' then throws.
-                ToplamBorc = tablo.Rows(i - 1).ItemArray(2).ToString
+                ' A sum over only null rows comes back as DBNull, and is read as 0.
+                ToplamBorc = If(IsDBNull(tablo.Rows(i - 1).ItemArray(2)), 0, tablo.Rows(i - 1).ItemArray(2))
                 YBorc = ToplamBorc.ToString("N2")
-                ToplamAlacak = tablo.Rows(i - 1).ItemArray(3)
+                ToplamAlacak = If(IsDBNull(tablo.Rows(i - 1).ItemArray(3)), 0, tablo.Rows(i - 1).ItemArray(3))
                 YAlacak = ToplamAlacak.ToString("N2")
                 ToplamBakiye = ToplamBorc - ToplamAlacak
 

@@ -280,4 +280,23 @@ Public Class RaporTestleri
                         Assert.NotEqual(once2, CariTestleri.Resim(r.PrintDocument2, 0, 50))
                     End Sub)
     End Sub
+
+    <Fact>
+    Public Sub Cari_bakiye_raporlari_alacagi_bos_hareketleri_sifir_sayar()
+        Ortam.Calis(Sub()
+                        OrnekBelgeler()
+                        ' An entry whose credit was left empty: the account's credit sum is null.
+                        Ortam.Sorgu("INSERT INTO FIS_CARI (FişNo, Tarih, CariKodu, Borç, Alacak) VALUES (1, '2026-03-07 00:00:00', 'C1', 172, NULL)")
+                        GirisYuklu()
+                        MyProject.Forms.Giris.CariBakiyeRaporuToolStripMenuItem.PerformClick()
+                        Dim r = MyProject.Forms.Rapor1
+                        r.Tarih1.Value = New Date(2026, 1, 1) : r.Tarih2.Value = New Date(2026, 12, 31)
+                        r.CariKodu1.Text = "C1" : r.CariKodu2.Text = "C1"
+                        Dim bos1 = CariTestleri.Resim(r.PrintDocument1, 0, 40)
+                        Dim bos2 = CariTestleri.Resim(r.PrintDocument2, 0, 50)
+                        Ortam.Sorgu("UPDATE FIS_CARI SET Alacak = 0")
+                        Assert.Equal(CariTestleri.Resim(r.PrintDocument1, 0, 40), bos1)
+                        Assert.Equal(CariTestleri.Resim(r.PrintDocument2, 0, 50), bos2)
+                    End Sub)
+    End Sub
 End Class
