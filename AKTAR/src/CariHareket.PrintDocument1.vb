@@ -220,8 +220,9 @@ Partial Public Class CariHareket
 
             Dim FirmaTelefonNO1 As String
 
-            ' No earlier entries means no group row, and the carried debit is then taken as zero.
-            If kayitsayisi3 = 0 Then
+            ' No earlier entries means no group row, and the carried debit is then taken as zero,
+            ' as it is when the earlier debits are all empty and their sum is null.
+            If kayitsayisi3 = 0 OrElse IsDBNull(fistoplamborc.Rows(0).ItemArray(1)) Then
 
                 FirmaTelefonNO1 = 0
 
@@ -232,7 +233,7 @@ Partial Public Class CariHareket
             End If
             Dim FirmaTelefonNO12 As Double
 
-            If kayitsayisi4 = 0 Then
+            If kayitsayisi4 = 0 OrElse IsDBNull(fistoplamalacak.Rows(0).ItemArray(1)) Then
 
                 FirmaTelefonNO12 = 0
 
@@ -297,10 +298,9 @@ Partial Public Class CariHareket
                 Dim vademiz As String = FISBILGILERI.Rows(sira - 1).ItemArray(14).ToString()
 
 
-                ' An empty cell gives an empty string here. It cannot convert to Double, and the
-                ' conversion throws.
-                Dim borc1 As Double = FISBILGILERI.Rows(sira - 1).ItemArray(8).ToString()
-                Dim alacak1 As Double = FISBILGILERI.Rows(sira - 1).ItemArray(9).ToString()
+                ' An empty cell is read as 0.
+                Dim borc1 As Double = If(IsDBNull(FISBILGILERI.Rows(sira - 1).ItemArray(8)), 0, FISBILGILERI.Rows(sira - 1).ItemArray(8))
+                Dim alacak1 As Double = If(IsDBNull(FISBILGILERI.Rows(sira - 1).ItemArray(9)), 0, FISBILGILERI.Rows(sira - 1).ItemArray(9))
 
                 ' Only positive amounts count. A zero or negative debit or credit leaves the
                 ' balance and the totals unchanged. Example: carried 1,100.00, then debit 200
@@ -504,8 +504,8 @@ Partial Public Class CariHareket
                 Dim tarih1 As Date = FISBILGILERI.Rows(sira - 1).ItemArray(1).ToString()
                 Dim aciklama As String = FISBILGILERI.Rows(sira - 1).ItemArray(7).ToString()
 
-                Dim borc1 As Double = FISBILGILERI.Rows(sira - 1).ItemArray(8).ToString()
-                Dim alacak1 As Double = FISBILGILERI.Rows(sira - 1).ItemArray(9).ToString()
+                Dim borc1 As Double = If(IsDBNull(FISBILGILERI.Rows(sira - 1).ItemArray(8)), 0, FISBILGILERI.Rows(sira - 1).ItemArray(8))
+                Dim alacak1 As Double = If(IsDBNull(FISBILGILERI.Rows(sira - 1).ItemArray(9)), 0, FISBILGILERI.Rows(sira - 1).ItemArray(9))
 
                 If borc1 > 0 Then
                     alacak = alacak + borc1
@@ -686,8 +686,8 @@ Partial Public Class CariHareket
                 Dim tarih1 As Date = FISBILGILERI.Rows(sira - 1).ItemArray(1).ToString()
                 Dim aciklama As String = FISBILGILERI.Rows(sira - 1).ItemArray(7).ToString()
 
-                Dim borc1 As Double = FISBILGILERI.Rows(sira - 1).ItemArray(8).ToString()
-                Dim alacak1 As Double = FISBILGILERI.Rows(sira - 1).ItemArray(9).ToString()
+                Dim borc1 As Double = If(IsDBNull(FISBILGILERI.Rows(sira - 1).ItemArray(8)), 0, FISBILGILERI.Rows(sira - 1).ItemArray(8))
+                Dim alacak1 As Double = If(IsDBNull(FISBILGILERI.Rows(sira - 1).ItemArray(9)), 0, FISBILGILERI.Rows(sira - 1).ItemArray(9))
 
                 If borc1 > 0 Then
                     alacak = alacak + borc1
@@ -863,8 +863,8 @@ Partial Public Class CariHareket
                 Dim tarih1 As Date = FISBILGILERI.Rows(sira - 1).ItemArray(1).ToString()
                 Dim aciklama As String = FISBILGILERI.Rows(sira - 1).ItemArray(7).ToString()
 
-                Dim borc1 As Double = FISBILGILERI.Rows(sira - 1).ItemArray(8).ToString()
-                Dim alacak1 As Double = FISBILGILERI.Rows(sira - 1).ItemArray(9).ToString()
+                Dim borc1 As Double = If(IsDBNull(FISBILGILERI.Rows(sira - 1).ItemArray(8)), 0, FISBILGILERI.Rows(sira - 1).ItemArray(8))
+                Dim alacak1 As Double = If(IsDBNull(FISBILGILERI.Rows(sira - 1).ItemArray(9)), 0, FISBILGILERI.Rows(sira - 1).ItemArray(9))
 
                 If borc1 > 0 Then
                     alacak = alacak + borc1
@@ -1037,8 +1037,8 @@ Partial Public Class CariHareket
                 Dim tarih1 As Date = FISBILGILERI.Rows(sira - 1).ItemArray(1).ToString()
                 Dim aciklama As String = FISBILGILERI.Rows(sira - 1).ItemArray(7).ToString()
 
-                Dim borc1 As Double = FISBILGILERI.Rows(sira - 1).ItemArray(8).ToString()
-                Dim alacak1 As Double = FISBILGILERI.Rows(sira - 1).ItemArray(9).ToString()
+                Dim borc1 As Double = If(IsDBNull(FISBILGILERI.Rows(sira - 1).ItemArray(8)), 0, FISBILGILERI.Rows(sira - 1).ItemArray(8))
+                Dim alacak1 As Double = If(IsDBNull(FISBILGILERI.Rows(sira - 1).ItemArray(9)), 0, FISBILGILERI.Rows(sira - 1).ItemArray(9))
 
                 If borc1 > 0 Then
                     alacak = alacak + borc1

@@ -169,12 +169,11 @@ Partial Public Class CariHareket
             Dim DegisenAciklama, DegisenBorc, DegisenAlacak As String
             DegisenTarih = tablo.Rows(SatirNo - 1).ItemArray(1).ToString
             DegisenAciklama = tablo.Rows(SatirNo - 1).ItemArray(7).ToString
-            DegisenBorc = tablo.Rows(SatirNo - 1).ItemArray(8).ToString
-            DegisenAlacak = tablo.Rows(SatirNo - 1).ItemArray(9).ToString
+            DegisenBorc = If(IsDBNull(tablo.Rows(SatirNo - 1).ItemArray(8)), 0, tablo.Rows(SatirNo - 1).ItemArray(8)).ToString
+            DegisenAlacak = If(IsDBNull(tablo.Rows(SatirNo - 1).ItemArray(9)), 0, tablo.Rows(SatirNo - 1).ItemArray(9)).ToString
             ' FaturaBakiyeBorc is the running balance, debit minus credit; FaturaBakiyeBorc2 and
             ' FaturaBakiyeAlacak are the debit and credit totals. With debit 100, then credit 40,
-            ' the balance goes 100, then 60. An empty amount cell cannot be converted to a number
-            ' and throws.
+            ' the balance goes 100, then 60. An empty amount cell is read as 0.
             If DegisenBorc > 0 Then FaturaBakiyeBorc += DegisenBorc
             If DegisenAlacak > 0 Then FaturaBakiyeBorc -= DegisenAlacak
             If DegisenBorc > 0 Then FaturaBakiyeBorc2 += DegisenBorc

@@ -440,6 +440,24 @@ Public Class CariTestleri
               End Sub)
     End Sub
 
+    <Fact>
+    Public Sub Ekstre_ve_hareket_raporu_alacagi_bos_hareketi_sifir_sayar()
+        Calis(Sub()
+                  Hesaplar()
+                  Dim h = Fm.CariHareket
+                  h.CariKodu.Text = "C0001" : h.Cariİsmi.Text = "AYDIN YAPI"
+                  h.Show()
+                  ' The debits' credits left empty: the carried credit sum (5 Jan) is null too.
+                  h.Tarih11.Value = New Date(2025, 2, 1) : h.Tarih22.Value = New Date(2025, 12, 31)
+                  Ortam.Sorgu("update FIS_CARI set Alacak=null where FişNo in (1,3)")
+                  Dim ekstre = Resim(h.PrintDocument1, 0, 150)
+                  Dim rapor = Resim(h.PrintDocument2, 0, 200)
+                  Ortam.Sorgu("update FIS_CARI set Alacak=0 where FişNo in (1,3)")
+                  Assert.Equal(Resim(h.PrintDocument1, 0, 150), ekstre)
+                  Assert.Equal(Resim(h.PrintDocument2, 0, 200), rapor)
+              End Sub)
+    End Sub
+
     ' ---- Account slips ----
 
     <Fact>
