@@ -156,6 +156,8 @@ Public Class RaporTestleri
     Public Sub Efatura_menusu_efatura_listesini_acar_ve_excel_e_yazar()
         Ortam.Calis(Sub()
                         OrnekBelgeler()
+                        ' The list takes the working year's invoices: the year of the sample invoices.
+                        Ortam.Sorgu("UPDATE PARAMETRELER SET ÇalışmaYılı='2026'")
                         GirisYuklu()
                         Dim kayitSayisi As String = Nothing
                         Ortam.Diyalog = Sub(f)
@@ -297,6 +299,36 @@ Public Class RaporTestleri
                         Ortam.Sorgu("UPDATE FIS_CARI SET Alacak = 0")
                         Assert.Equal(CariTestleri.Resim(r.PrintDocument1, 0, 40), bos1)
                         Assert.Equal(CariTestleri.Resim(r.PrintDocument2, 0, 50), bos2)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Efatura_listesi_ve_excel_i_calisma_yilinin_faturalarini_alir()
+        Ortam.Calis(Sub()
+                        OrnekBelgeler()
+                        Ortam.Sorgu("UPDATE PARAMETRELER SET ÇalışmaYılı='2026'")
+                        ' An invoice of the year before, with its line.
+                        Ortam.Sorgu("INSERT INTO SFATURAB (BBelgeNo, BTipi, BCariKodu, BÜnvan, BAy, BGün, BTarih, BToplam, BKDV, BYekün) VALUES " &
+                                    "(4, 'NAKİT', 'C1', 'ALFA LTD', '12', '31', '2025-12-31 00:00:00', 100, 18, 118)")
+                        Ortam.Sorgu("INSERT INTO SFATURAH (HBelgeNo, HStokKodu, HStokAdı, HKdvOranı, HBirim, HMiktar, HFiyat, HTutar, HSatırNo) VALUES " &
+                                    "(4, 'S2', 'DEFTER', '18', 'ADET', 10, 10, 100, 1)")
+                        GirisYuklu()
+                        Dim kayitSayisi As String = Nothing
+                        Ortam.Diyalog = Sub(f)
+                                            If TypeOf f Is AKTAR.EFaturaYönetimi Then
+                                                Dim yonetim = CType(f, AKTAR.EFaturaYönetimi)
+                                                kayitSayisi = yonetim.KayıtSayısı.Text
+                                                yonetim.EXCEL.PerformClick()
+                                            ElseIf TypeOf f Is AKTAR.EfaturaMenu Then
+                                                CType(f, AKTAR.EfaturaMenu).EFATURAYONETIMI.PerformClick()
+                                            End If
+                                            f.Close()
+                                        End Sub
+                        MyProject.Forms.EfaturaMenu.ShowDialog()
+                        Assert.Equal("4", kayitSayisi)
+                        Dim efatura = Sayfa("EFATURA.XLS")
+                        Assert.Equal(5, efatura.Count)
+                        Assert.DoesNotContain(efatura, Function(r) r(0) = "4")
                     End Sub)
     End Sub
 End Class
