@@ -186,11 +186,11 @@ Partial Public Class AFisEkle
     End Sub
 
     Private Sub BToplam_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BToplam.TextChanged
-        BToplam.Text = CSng(BToplam.Text).ToString("N2")
+        BToplam.Text = CDbl(BToplam.Text).ToString("N2")
     End Sub
 
     Private Sub BKDV_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BKDV.TextChanged
-        BKDV.Text = CSng(BKDV.Text).ToString("N2")
+        BKDV.Text = CDbl(BKDV.Text).ToString("N2")
     End Sub
 
     ''' <summary>
@@ -198,7 +198,7 @@ Partial Public Class AFisEkle
     ''' the N2 text by position, e.g. "1.234,56" gives "1234" and "56" (totals up to 99.999,99).
     ''' </summary>
     Private Sub BYekün_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BYekün.TextChanged
-        BYekün.Text = CSng(BYekün.Text).ToString("N2")
+        BYekün.Text = CDbl(BYekün.Text).ToString("N2")
         Dim toplam = BYekün.Text
         Dim lira, kurus As String
         lira = "0"
@@ -301,8 +301,8 @@ Partial Public Class AFisEkle
     Private Sub HMiktar_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles HMiktar.Leave
         ' Amount = price × quantity, e.g. 2,5 × 40 = 100,00; a zero quantity keeps the amount.
         If HMiktar.Text <> 0 Then HTutar.Text = HFiyat.Text * HMiktar.Text
-        HFiyat.Text = CSng(HFiyat.Text).ToString("N4")
-        HTutar.Text = CSng(HTutar.Text).ToString("N2")
+        HFiyat.Text = CDbl(HFiyat.Text).ToString("N4")
+        HTutar.Text = CDbl(HTutar.Text).ToString("N2")
     End Sub
 
     Private Sub HMiktar_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles HMiktar.MouseClick
@@ -329,7 +329,7 @@ Partial Public Class AFisEkle
             Dim a As Double = HFiyat.Text
             Dim b As Double = HKdvOranı.Text
             HFiyat.Text = a / ((b / 100) + 1)
-            HFiyat.Text = CSng(HFiyat.Text).ToString("N4")
+            HFiyat.Text = CDbl(HFiyat.Text).ToString("N4")
             HFiyat.SelectAll()
         End If
     End Sub
@@ -337,8 +337,8 @@ Partial Public Class AFisEkle
     Private Sub HFiyat_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles HFiyat.Leave
         If HFiyat.Text = "0" Then Exit Sub
         HTutar.Text = HFiyat.Text * HMiktar.Text
-        HFiyat.Text = CSng(HFiyat.Text).ToString("N4")
-        HTutar.Text = CSng(HTutar.Text).ToString("N2")
+        HFiyat.Text = CDbl(HFiyat.Text).ToString("N4")
+        HTutar.Text = CDbl(HTutar.Text).ToString("N2")
     End Sub
 
     Private Sub HFiyat_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles HFiyat.MouseClick
@@ -351,7 +351,7 @@ Partial Public Class AFisEkle
             Dim a As Double = HTutar.Text
             Dim b As Double = HKdvOranı.Text
             HTutar.Text = a / ((b / 100) + 1)
-            HTutar.Text = CSng(HTutar.Text).ToString("N2")
+            HTutar.Text = CDbl(HTutar.Text).ToString("N2")
             HTutar.SelectAll()
         End If
     End Sub
@@ -361,11 +361,11 @@ Partial Public Class AFisEkle
     ''' </summary>
     Private Sub HTutar_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles HTutar.Leave
         Dim a As String = HMiktar.Text * HFiyat.Text
-        a = CSng(a).ToString("N2")
+        a = CDbl(a).ToString("N2")
         If a = HTutar.Text Then Exit Sub
         If HMiktar.Text <> "0" Then HFiyat.Text = HTutar.Text / HMiktar.Text
-        HFiyat.Text = CSng(HFiyat.Text).ToString("N4")
-        HTutar.Text = CSng(HTutar.Text).ToString("N2")
+        HFiyat.Text = CDbl(HFiyat.Text).ToString("N4")
+        HTutar.Text = CDbl(HTutar.Text).ToString("N2")
     End Sub
 
     Private Sub HTutar_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles HTutar.MouseClick
@@ -476,14 +476,14 @@ Partial Public Class AFisEkle
 
         ' Totals from the saved lines: subtotal, line discounts, net, grand total with VAT.
         BToplam.Text = Toplam("SELECT SUM (HTutar) FROM AFISH where HBelgeNo=?", "")
-        KISKTUTAR.Text = CSng(Toplam("SELECT SUM (HİskTutar) FROM AFISH where HBelgeNo=?", "")).ToString("N2")
-        Bİskonto.Text = CSng(CDbl(KISKTUTAR.Text) + CDbl(IT.Text)).ToString("N2")
-        BNetToplam.Text = CSng(BToplam.Text - Bİskonto.Text).ToString("N2")
+        KISKTUTAR.Text = CDbl(Toplam("SELECT SUM (HİskTutar) FROM AFISH where HBelgeNo=?", "")).ToString("N2")
+        Bİskonto.Text = CDbl(CDbl(KISKTUTAR.Text) + CDbl(IT.Text)).ToString("N2")
+        BNetToplam.Text = CDbl(BToplam.Text - Bİskonto.Text).ToString("N2")
         BYekün.Text = Toplam("SELECT SUM (HKdvliTutar) FROM AFISH where HBelgeNo=?", "")
         ' VAT per rate code on the amounts before VAT, e.g. 1.000 at '18' gives 180,00.
-        BKdv1.Text = CSng(Toplam("SELECT SUM (HTutar) FROM AFISH where HBelgeNo=? and HKDVOranı=?", "01") * 0.01).ToString("N2")
-        BKdv8.Text = CSng(Toplam("SELECT SUM (HTutar) FROM AFISH where HBelgeNo=? and HKDVOranı=?", "08") * 0.08).ToString("N2")
-        BKdv18.Text = CSng(Toplam("SELECT SUM (HTutar) FROM AFISH where HBelgeNo=? and HKDVOranı=?", "18") * 0.18).ToString("N2")
+        BKdv1.Text = CDbl(Toplam("SELECT SUM (HTutar) FROM AFISH where HBelgeNo=? and HKDVOranı=?", "01") * 0.01).ToString("N2")
+        BKdv8.Text = CDbl(Toplam("SELECT SUM (HTutar) FROM AFISH where HBelgeNo=? and HKDVOranı=?", "08") * 0.08).ToString("N2")
+        BKdv18.Text = CDbl(Toplam("SELECT SUM (HTutar) FROM AFISH where HBelgeNo=? and HKDVOranı=?", "18") * 0.18).ToString("N2")
         BKDV.Text = BYekün.Text - BToplam.Text
 
         ' With a line saved, the number, date and account stay fixed for this receipt.

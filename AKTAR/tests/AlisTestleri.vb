@@ -631,6 +631,28 @@ Public Class AlisTestleri
                     End Sub)
     End Sub
 
+    ''' A new receipt's line of 1 × 123.456,78 at 18 %: its price, amount and totals keep their cents
+    ''' on screen and in the saved rows.
+    <Fact>
+    Public Sub Alis_fisi_girisinde_yuz_binlik_tutar_kurusuyla_kaydedilir()
+        Ortam.Calis(Sub()
+                        Veri()
+                        Dim f = YeniFis()
+                        Yaz(f.BBelgeNo, "00007", True)
+                        Yaz(f.BCariKodu, "T001", True)
+                        Yaz(f.HStokKodu, "S001", True)
+                        Yaz(f.HMiktar, "1")
+                        Yaz(f.HFiyat, "123456,78")
+                        Assert.Equal({"123.456,7800", "123.456,78"}, {f.HFiyat.Text, f.HTutar.Text})
+                        f.EKLE.PerformClick()
+                        Assert.Equal({"123.456,78", "22.222,22", "145.679,00"}, {f.BToplam.Text, f.BKdv18.Text, f.BYekün.Text})
+                        f.BÖdeme.Text = "CARİ HESABA"
+                        f.KAYDET.PerformClick()
+                        Assert.Equal({123456.78, 123456.78}, Ortam.Sorgu("select HFiyat, HTutar from AFISH").Rows(0).ItemArray.Cast(Of Double)().ToArray())
+                        Assert.Equal(123456.78, Deger("select BToplam from AFISB"))
+                    End Sub)
+    End Sub
+
     ' ---- stock movements of lines that share a stock, discounted invoices, the number once lines exist
 
     ''' Two lines of one stock on an invoice: changing or deleting one of them leaves the other's
