@@ -440,8 +440,8 @@ Public Class AFisDegistir
     ''' then splits that text into lira and kuruş digits by fixed positions. The positions assume
     ''' the current culture's N2 layout, with a one-character group separator and two decimals. For
     ''' example, 1234.56 shown as "1.234,56" gives lira "1" &amp; "234" = "1234" and kurus "56".
-    ''' A total of zero, a negative total or one of 100000 or more matches no branch, so both parts
-    ''' stay "0".
+    ''' A total of 100000 or more takes its whole part and the last two digits. A total of zero or
+    ''' a negative total matches no branch, so both parts stay "0".
     ''' </summary>
     Private Sub BYekün_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BYekün.TextChanged
 
@@ -456,6 +456,7 @@ Public Class AFisDegistir
         If CDbl(toplam) < 1000 And CDbl(toplam) >= 100 Then lira = Mid(toplam, 1, 3)
         If CDbl(toplam) < 10000 And CDbl(toplam) >= 1000 Then lira = Mid(toplam, 1, 1) & Mid(toplam, 3, 3)
         If CDbl(toplam) < 100000 And CDbl(toplam) >= 10000 Then lira = Mid(toplam, 1, 2) & Mid(toplam, 4, 3)
+        If CDbl(toplam) >= 100000 Then lira = Math.Truncate(CDbl(toplam)).ToString("0")
 
         kurus = "0" : If CDbl(toplam) = 0 Then kurus = "0"
         If CDbl(toplam) < 10 And CDbl(toplam) > 0 Then kurus = Mid(toplam, 3, 2)
@@ -463,6 +464,7 @@ Public Class AFisDegistir
         If CDbl(toplam) < 1000 And CDbl(toplam) >= 100 Then kurus = Mid(toplam, 5, 2)
         If CDbl(toplam) < 10000 And CDbl(toplam) >= 1000 Then kurus = Mid(toplam, 7, 2)
         If CDbl(toplam) < 100000 And CDbl(toplam) >= 10000 Then kurus = Mid(toplam, 8, 2)
+        If CDbl(toplam) >= 100000 Then kurus = Mid(toplam, Len(toplam) - 1, 2)
 
         ' Each part goes through çevir, so both must be digits only. For example, 5,07 gives "Beş"
         ' + "TL " + "Yedi" + "Kr".

@@ -195,7 +195,8 @@ Partial Public Class AFisEkle
 
     ''' <summary>
     ''' Formats the grand total to N2 and writes it in words into yyekün, lira and kuruş cut out of
-    ''' the N2 text by position, e.g. "1.234,56" gives "1234" and "56" (totals up to 99.999,99).
+    ''' the N2 text by position, e.g. "1.234,56" gives "1234" and "56"; from 100.000 on, the lira are
+    ''' the whole part and the kuruş the last two digits.
     ''' </summary>
     Private Sub BYekün_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BYekün.TextChanged
         BYekün.Text = CDbl(BYekün.Text).ToString("N2")
@@ -207,12 +208,14 @@ Partial Public Class AFisEkle
         If CDbl(toplam) < 1000 And CDbl(toplam) >= 100 Then lira = Mid(toplam, 1, 3)
         If CDbl(toplam) < 10000 And CDbl(toplam) >= 1000 Then lira = Mid(toplam, 1, 1) & Mid(toplam, 3, 3)
         If CDbl(toplam) < 100000 And CDbl(toplam) >= 10000 Then lira = Mid(toplam, 1, 2) & Mid(toplam, 4, 3)
+        If CDbl(toplam) >= 100000 Then lira = Math.Truncate(CDbl(toplam)).ToString("0")
         kurus = "0"
         If CDbl(toplam) < 10 And CDbl(toplam) > 0 Then kurus = Mid(toplam, 3, 2)
         If CDbl(toplam) < 100 And CDbl(toplam) >= 10 Then kurus = Mid(toplam, 4, 2)
         If CDbl(toplam) < 1000 And CDbl(toplam) >= 100 Then kurus = Mid(toplam, 5, 2)
         If CDbl(toplam) < 10000 And CDbl(toplam) >= 1000 Then kurus = Mid(toplam, 7, 2)
         If CDbl(toplam) < 100000 And CDbl(toplam) >= 10000 Then kurus = Mid(toplam, 8, 2)
+        If CDbl(toplam) >= 100000 Then kurus = Mid(toplam, Len(toplam) - 1, 2)
         yyekün.Text = AFisDegistir.çevir(lira) & "TL " & AFisDegistir.çevir(kurus) & "Kr"
     End Sub
 

@@ -451,6 +451,8 @@ Public Class AlisTestleri
         Ortam.Calis(Sub()
                         Dim fatura As New AKTAR.afaturaEkle()
                         Dim degistir As New AKTAR.AfaturaDegistir()
+                        Dim fis As New AKTAR.AFisEkle()
+                        Dim fisDegistir As New AKTAR.AFisDegistir()
                         For Each ornek In {({"5,07", "BeşTLYediKr", "BeşTL YediKr"}),
                                            ({"99,5", "DoksanDokuzTLElliKr", "DoksanDokuzTL ElliKr"}),
                                            ({"1234,56", "BinİkiYüzOtuzDörtTLElliAltıKr", "BinİkiYüzOtuzDörtTL ElliAltıKr"}),
@@ -459,9 +461,14 @@ Public Class AlisTestleri
                             degistir.BYekün.Text = ornek(0)
                             Assert.Equal(ornek(1), fatura.yyekün.Text)
                             Assert.Equal(ornek(2), degistir.yyekün.Text)
+                            fis.BYekün.Text = ornek(0)
+                            fisDegistir.BYekün.Text = ornek(0)
+                            Assert.Equal({ornek(2), ornek(2)}, {fis.yyekün.Text, fisDegistir.yyekün.Text})
                         Next
                         fatura.Dispose()
                         degistir.Dispose()
+                        fis.Dispose()
+                        fisDegistir.Dispose()
                     End Sub)
     End Sub
 
