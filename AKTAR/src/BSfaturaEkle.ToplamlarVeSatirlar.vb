@@ -22,8 +22,8 @@ Partial Public Class BSfaturaEkle
         Dim tamkisim As String
         Dim ondalikkisim As String
         tamkisim = "0"
-        ' Amounts of 100000 or more, and negative amounts, match no range and keep "0" in both
-        ' parts.
+        ' Negative amounts match no range and keep "0" in both parts. Amounts of 100000 or more
+        ' take the whole part.
         If sayi = 0 Then tamkisim = "0"
         If sayi < 10 And sayi > 0 Then tamkisim = Mid(sayi, 1, 1)
         If sayi < 100 And sayi >= 10 Then tamkisim = Mid(sayi, 1, 2)
@@ -32,6 +32,7 @@ Partial Public Class BSfaturaEkle
         ' read as "1" + "234" = "1234". These offsets fit only "." grouping with a "," decimal.
         If sayi < 10000 And sayi >= 1000 Then tamkisim = Mid(sayi, 1, 1) + Mid(sayi, 3, 3)
         If sayi < 100000 And sayi >= 10000 Then tamkisim = Mid(sayi, 1, 2) + Mid(sayi, 4, 3)
+        If sayi >= 100000 Then tamkisim = Math.Truncate(CDbl(sayi)).ToString("0")
 
         ondalikkisim = "0"
 
@@ -43,6 +44,7 @@ Partial Public Class BSfaturaEkle
         If sayi < 1000 And sayi >= 100 Then ondalikkisim = Mid(sayi, 5, 2)
         If sayi < 10000 And sayi >= 1000 Then ondalikkisim = Mid(sayi, 7, 2)
         If sayi < 100000 And sayi >= 10000 Then ondalikkisim = Mid(sayi, 8, 2)
+        If sayi >= 100000 Then ondalikkisim = Mid(sayi, Len(sayi) - 1, 2)
         yyekün.Text = çevir(tamkisim) + "TL" + çevir(ondalikkisim) + "Kr"
     End Sub
     Public Function çevir(ByVal sayi As String) As String

@@ -297,6 +297,7 @@ Partial Public Class SMakbuzEkle
         If s < 1000 And s >= 100 Then s1 = Mid(s, 1, 3)
         If s < 10000 And s >= 1000 Then s1 = Mid(s, 1, 1) + Mid(s, 3, 3)
         If s < 100000 And s >= 10000 Then s1 = Mid(s, 1, 2) + Mid(s, 4, 3)
+        If s >= 100000 Then s1 = Math.Truncate(CDbl(s)).ToString("0")
         s2 = "0"
         If s = 0 Then s2 = "0"
         If s < 10 And s > 0 Then s2 = Mid(s, 3, 2)
@@ -304,6 +305,7 @@ Partial Public Class SMakbuzEkle
         If s < 1000 And s >= 100 Then s2 = Mid(s, 5, 2)
         If s < 10000 And s >= 1000 Then s2 = Mid(s, 7, 2)
         If s < 100000 And s >= 10000 Then s2 = Mid(s, 8, 2)
+        If s >= 100000 Then s2 = Mid(s, Len(s) - 1, 2)
         yyekün.Text = AFisDegistir.çevir(s1) + "TL " + AFisDegistir.çevir(s2) + "Kr"
     End Sub
 

@@ -646,6 +646,16 @@ Public Class SatisFisTestleri
     End Sub
 
     <Fact>
+    Public Sub Makbuz_yuz_binlik_yekunu_yaziyla_yazar()
+        Ortam.Calis(Sub()
+                        Dim m = YeniMakbuz()
+                        m.BYekün.Text = "123456,78"
+                        Assert.Equal("123.456,78", m.BYekün.Text)
+                        Assert.Equal("YüzYirmiÜçBinDörtYüzElliAltıTL YetmişSekizKr", m.yyekün.Text)
+                    End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Makbuz_on_satirdan_fazlasinda_toplamlar_tum_satirlardan_hesaplanir()
         Ortam.Calis(Sub()
                         Dim m = YeniMakbuz()
