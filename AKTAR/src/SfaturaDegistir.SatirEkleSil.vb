@@ -11,8 +11,8 @@ Partial Public Class SfaturaDegistir
     ''' </summary>
     Private Sub EKLE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EKLE.Click
 
-        ' SatırSayısı holds the running line number written to HSatırNo on insert: the next
-        ' after the lines the grid shows.
+        ' SatırSayısı holds the count of the lines the grid shows, for the 20-line limit; a new
+        ' line's number (HSatırNo) is set from it below.
         SatırSayısı.Text = dg1.Rows.Count
 
         Dim hatasoruksicaksilsin As MsgBoxResult
@@ -97,6 +97,17 @@ Partial Public Class SfaturaDegistir
         ' Only a new line gets a new number; a changed line keeps the number in HHSatırno.
         If EKLE.Text = "+ EKLE" Then
             SatırSayısı.Text = SatırSayısı.Text + 1
+            ' After a deleted line the count lags behind the numbers still on the invoice: the
+            ' new line then follows the highest of them, so that no two lines share the number
+            ' that DEĞİŞTİR and SİL go by.
+            Dim bakno As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
+            Dim verno As New OleDbDataAdapter("SELECT MAX (HSatırNo) FROM SFATURAH where HBelgeNo=?", bakno)
+            verno.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
+            bakno.Open()
+            Dim tableno As New DataTable
+            verno.Fill(tableno)
+            bakno.Close()
+            If tableno.Rows(0).ItemArray(0).ToString <> "" Then SatırSayısı.Text = tableno.Rows(0).ItemArray(0) + 1
         End If
         '############SATIRI İNDİRME KISMI BAŞLA#############
         Dim dosyayolu2 As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb"
