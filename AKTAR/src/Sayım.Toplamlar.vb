@@ -33,9 +33,9 @@ Partial Public Class Sayım
         aralık = BYekün.Text
         TL = "0"
         If aralık = 0 Then TL = "0"
-        ' These ranges cover 0 to 99999.99 only. Above that, TL and Kr stay "0". Each Mid start
-        ' and length depends on the exact N2 layout, so a change of format or culture breaks the
-        ' split.
+        ' These ranges cover 0 to 99999.99; from 100000 up, TL is the whole part and Kr the last
+        ' two characters. Each Mid start and length depends on the exact N2 layout, so a change of
+        ' format or culture breaks the split.
         If aralık < 10 And aralık > 0 Then TL = Mid(aralık, 1, 1)
         If aralık < 100 And aralık >= 10 Then TL = Mid(aralık, 1, 2)
         If aralık < 1000 And aralık >= 100 Then TL = Mid(aralık, 1, 3)
@@ -44,6 +44,7 @@ Partial Public Class Sayım
         ' "56" from positions 7 and 8.
         If aralık < 10000 And aralık >= 1000 Then TL = Mid(aralık, 1, 1) + (Mid(aralık, 3, 3))
         If aralık < 100000 And aralık >= 10000 Then TL = Mid(aralık, 1, 2) + (Mid(aralık, 4, 3))
+        If aralık >= 100000 Then TL = Math.Truncate(CDbl(aralık)).ToString("0")
         Kr = "0"
         If aralık = 0 Then Kr = "0"
         If aralık < 10 And aralık > 0 Then Kr = Mid(aralık, 3, 2)
@@ -51,6 +52,7 @@ Partial Public Class Sayım
         If aralık < 1000 And aralık >= 100 Then Kr = Mid(aralık, 5, 2)
         If aralık < 10000 And aralık >= 1000 Then Kr = Mid(aralık, 7, 2)
         If aralık < 100000 And aralık >= 10000 Then Kr = Mid(aralık, 8, 2)
+        If aralık >= 100000 Then Kr = Mid(aralık, Len(aralık) - 1, 2)
         yyekün.Text = çevir(TL) + "TL" + çevir(Kr) + "Kr"
 
 

@@ -445,6 +445,23 @@ Public Class StokTestleri
                     End Sub)
     End Sub
 
+    ''' A total of six digits is spelled in words.
+    <Fact>
+    Public Sub Sayimda_yuz_binlik_yekun_yaziyla_ve_tutarlar_kurusuyla_yazilir()
+        Ortam.Calis(Sub()
+                        IkiKart()
+                        Dim s = Sayim("70001")
+                        s.HStokKodu.Text = "S0001"
+                        Enter(s.HStokKodu)
+                        s.HKdvOranı.Text = "00"
+                        s.HMiktar.Text = "1"
+                        s.HFiyat.Text = "123456,78"
+                        Olay(s.HFiyat, "OnLeave", EventArgs.Empty)
+                        Olay(s.EKLE, "OnClick", EventArgs.Empty)
+                        Assert.Equal({"123.456,78", "YüzYirmiÜçBinDörtYüzElliAltıTLYetmişSekizKr"}, {s.BYekün.Text, s.yyekün.Text})
+                    End Sub)
+    End Sub
+
     <Fact>
     Public Sub Sayim_iptal_edilince_stok_hareketleri_de_silinir()
         Ortam.Calis(Sub()
