@@ -141,9 +141,9 @@ Partial Public Class Sayım
             Kdv1 = CDbl(dsK1.Rows(0).ItemArray(0).ToString) * 0.01
         End If
         BKdv1.Text = Kdv1
-        ' Round-trip through Single to show two decimals in the current culture, so 2.5
+        ' Round-trip through Double to show two decimals in the current culture, so 2.5
         ' becomes 2.50.
-        BKdv1.Text = CSng(BKdv1.Text).ToString("N2")
+        BKdv1.Text = CDbl(BKdv1.Text).ToString("N2")
 
         'KDV8
         Dim ButtonDataAdapterK8 As New OleDbDataAdapter("SELECT SUM (HTutar) FROM AFATURAH where HBelgeNo=? and HKDVOranı='08' ", connB)
@@ -161,7 +161,7 @@ Partial Public Class Sayım
         End If
 
         BKdv8.Text = Kdv8
-        BKdv8.Text = CSng(BKdv8.Text).ToString("N2")
+        BKdv8.Text = CDbl(BKdv8.Text).ToString("N2")
 
         'KDV18
         Dim ButtonDataAdapterK18 As New OleDbDataAdapter("SELECT SUM (HTutar) FROM AFATURAH where HBelgeNo=? and HKDVOranı='18' ", connB)
@@ -178,7 +178,7 @@ Partial Public Class Sayım
             Kdv18 = CDbl(dsK18.Rows(0).ItemArray(0).ToString) * 0.18
         End If
         BKdv18.Text = Kdv18
-        BKdv18.Text = CSng(BKdv18.Text).ToString("N2")
+        BKdv18.Text = CDbl(BKdv18.Text).ToString("N2")
 
         'YEKÜN SONU-------------------------------------------------------------
         BKDV.Text = CDbl(BYekün.Text) - CDbl(BToplam.Text)

@@ -15,7 +15,7 @@ Partial Public Class Sayım
 
             ' For example, a total of 250 at 12 percent gives 30, shown as 30.00.
             IT.Text = BToplam.Text / 100 * I.Text
-            IT.Text = CSng(IT.Text).ToString("N2")
+            IT.Text = CDbl(IT.Text).ToString("N2")
         End If
     End Sub
 End Class

@@ -306,8 +306,8 @@ Partial Public Class Sayım
             BKDV.Text = ebkdv
             BYekün.Text = kdvsiz
 
-            BNetToplam.Text = CSng(BNetToplam.Text).ToString("N2")
-            Bİskonto.Text = CSng(Bİskonto.Text).ToString("N2")
+            BNetToplam.Text = CDbl(BNetToplam.Text).ToString("N2")
+            Bİskonto.Text = CDbl(Bİskonto.Text).ToString("N2")
         Else
             Bİskonto.Text = 0
         End If
@@ -318,7 +318,7 @@ Partial Public Class Sayım
     End Sub
 
     Private Sub BTevkifat_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTevkifat.TextChanged
-        BTevkifat.Text = CSng(BTevkifat.Text).ToString("N2")
+        BTevkifat.Text = CDbl(BTevkifat.Text).ToString("N2")
     End Sub
 
 
@@ -326,9 +326,9 @@ Partial Public Class Sayım
     End Sub
 
     Private Sub PT_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PT.TextChanged
-        ' An empty field is set to 0 because CSng of an empty string throws.
+        ' An empty field is set to 0 because CDbl of an empty string throws.
         If PT.Text = "" Then PT.Text = 0
-        PT.Text = CSng(PT.Text).ToString("N2")
+        PT.Text = CDbl(PT.Text).ToString("N2")
     End Sub
 
     Private Sub BCariKodu_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles BCariKodu.KeyPress
@@ -342,7 +342,7 @@ Partial Public Class Sayım
 
     Private Sub ST_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ST.TextChanged
         If ST.Text = "" Then ST.Text = 0
-        ST.Text = CSng(ST.Text).ToString("N2")
+        ST.Text = CDbl(ST.Text).ToString("N2")
     End Sub
 
     Private Sub HKdvOranı_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles HKdvOranı.KeyPress
@@ -378,7 +378,7 @@ Partial Public Class Sayım
             If IT.Text = "" Then
                 IT.Text = 0
             End If
-            IT.Text = CSng(IT.Text).ToString("N2")
+            IT.Text = CDbl(IT.Text).ToString("N2")
             ' Copying the value into Bİskonto raises its TextChanged, which reloads the totals and
             ' applies the discount.
             Bİskonto.Text = IT.Text
@@ -506,7 +506,7 @@ Partial Public Class Sayım
             KDV1 = tablo9.Rows(0).ItemArray(0).ToString() * 0.01
         End If
         BKdv1.Text = KDV1
-        BKdv1.Text = CSng(BKdv1.Text).ToString("N2")
+        BKdv1.Text = CDbl(BKdv1.Text).ToString("N2")
 
 
         Dim KDV8 As String
@@ -525,7 +525,7 @@ Partial Public Class Sayım
             KDV8 = tablo10.Rows(0).ItemArray(0).ToString() * 0.08
         End If
         BKdv8.Text = KDV8
-        BKdv8.Text = CSng(BKdv8.Text).ToString("N2")
+        BKdv8.Text = CDbl(BKdv8.Text).ToString("N2")
 
         Dim KDV18 As String
 
@@ -543,7 +543,7 @@ Partial Public Class Sayım
             KDV18 = tablo11.Rows(0).ItemArray(0).ToString() * 0.18
         End If
         BKdv18.Text = KDV18
-        BKdv18.Text = CSng(BKdv18.Text).ToString("N2")
+        BKdv18.Text = CDbl(BKdv18.Text).ToString("N2")
 
         BKDV.Text = BYekün.Text - BToplam.Text
 

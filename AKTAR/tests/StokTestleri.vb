@@ -445,7 +445,8 @@ Public Class StokTestleri
                     End Sub)
     End Sub
 
-    ''' A total of six digits is spelled in words.
+    ''' A total of six digits is spelled in words, and the net total, discount and VAT keep their
+    ''' cents (single precision rounded 123.456,78 to 123.456,80).
     <Fact>
     Public Sub Sayimda_yuz_binlik_yekun_yaziyla_ve_tutarlar_kurusuyla_yazilir()
         Ortam.Calis(Sub()
@@ -459,6 +460,26 @@ Public Class StokTestleri
                         Olay(s.HFiyat, "OnLeave", EventArgs.Empty)
                         Olay(s.EKLE, "OnClick", EventArgs.Empty)
                         Assert.Equal({"123.456,78", "YüzYirmiÜçBinDörtYüzElliAltıTLYetmişSekizKr"}, {s.BYekün.Text, s.yyekün.Text})
+                        s.IT.Text = "0,01"
+                        Olay(s.IT, "OnLeave", EventArgs.Empty)
+                        Assert.Equal({"0,01", "123.456,77", "123.456,77", "YüzYirmiÜçBinDörtYüzElliAltıTLYetmişYediKr"},
+                                     {s.Bİskonto.Text, s.BNetToplam.Text, s.BYekün.Text, s.yyekün.Text})
+                        ' 18 % of 685.870,99 is 123.456,78: after adding a line and after deleting one.
+                        s = Sayim("70002")
+                        For Each kart In {({"S0001", "685870,99"}), ({"S0002", "10"})}
+                            s.HStokKodu.Text = kart(0)
+                            Enter(s.HStokKodu)
+                            s.HKdvOranı.Text = "18"
+                            s.HMiktar.Text = "1"
+                            s.HFiyat.Text = kart(1)
+                            Olay(s.HFiyat, "OnLeave", EventArgs.Empty)
+                            Olay(s.EKLE, "OnClick", EventArgs.Empty)
+                            If kart(0) = "S0001" Then Assert.Equal("123.456,78", s.BKdv18.Text)
+                        Next
+                        Olay(s.dg1, "OnCellContentClick", New DataGridViewCellEventArgs(1, 1))
+                        Assert.Equal("S0002", s.HStokKodu.Text)
+                        Olay(s.SİL, "OnClick", EventArgs.Empty)
+                        Assert.Equal("123.456,78", s.BKdv18.Text)
                     End Sub)
     End Sub
 
