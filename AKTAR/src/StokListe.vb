@@ -203,7 +203,7 @@ Public Class StokListe
                 ' Fiyat1 must not be null: its text is converted to Double under the current
                 ' culture.
                 FİYAT = TABLO_evraklar.Rows(i - 1).ItemArray(1).ToString
-                Dim FİYAT_soncas As Single = CType(FİYAT, Single)
+                Dim FİYAT_soncas As Double = CType(FİYAT, Double)
                 DEGER1son = FİYAT_soncas.ToString("N2")
                 e.Graphics.DrawString(DEGER1, New Font(FONT_ADI, 14, FontStyle.Regular), New SolidBrush(Color.Black), 5, 70 + MAL_ROW)
                 e.Graphics.DrawString(DEGER2, New Font(FONT_ADI, 14, FontStyle.Regular), New SolidBrush(Color.Black), 5, 90 + MAL_ROW)
@@ -234,7 +234,7 @@ Public Class StokListe
                     DEGER2 = Mid(DEGER11, 23, 22)
                     Dim FİYAT As Double
                     FİYAT = TABLO_evraklar.Rows(i - 1).ItemArray(1).ToString
-                    Dim FİYAT_soncas As Single = CType(FİYAT, Single)
+                    Dim FİYAT_soncas As Double = CType(FİYAT, Double)
                     DEGER1son = FİYAT_soncas.ToString("N2")
                     e.Graphics.DrawString(DEGER1, New Font(FONT_ADI, 14, FontStyle.Regular), New SolidBrush(Color.Black), 270, 70 + MAL_ROW)
                     e.Graphics.DrawString(DEGER2, New Font(FONT_ADI, 14, FontStyle.Regular), New SolidBrush(Color.Black), 270, 90 + MAL_ROW)
@@ -263,7 +263,7 @@ Public Class StokListe
                     DEGER2 = Mid(DEGER11, 23, 22)
                     Dim FİYAT As Double
                     FİYAT = TABLO_evraklar.Rows(i - 1).ItemArray(1).ToString
-                    Dim FİYAT_soncas As Single = CType(FİYAT, Single)
+                    Dim FİYAT_soncas As Double = CType(FİYAT, Double)
                     DEGER1son = FİYAT_soncas.ToString("N2")
                     e.Graphics.DrawString(DEGER1, New Font(FONT_ADI, 14, FontStyle.Regular), New SolidBrush(Color.Black), 540, 70 + MAL_ROW)
                     e.Graphics.DrawString(DEGER2, New Font(FONT_ADI, 14, FontStyle.Regular), New SolidBrush(Color.Black), 540, 90 + MAL_ROW)

@@ -820,6 +820,20 @@ Public Class StokTestleri
                     End Sub)
     End Sub
 
+    ''' A shelf label's price of six digits prints with its own cents: 78 and 80 kuruş print apart.
+    <Fact>
+    Public Sub Raf_etiketi_yuz_binlik_fiyati_kurusuyla_basar()
+        Ortam.Calis(Sub()
+                        IkiKart()
+                        Calistir("update STOK set GrupKodu = 'x', Fiyat1 = 123456.78 where StokKodu = 'S0001'")
+                        Dim liste = AKTAR.My.MyProject.Forms.StokListe
+                        liste.Show()
+                        Dim once = CariTestleri.Resim(liste.PrintDocument1, 0, 0)
+                        Calistir("update STOK set Fiyat1 = 123456.8 where StokKodu = 'S0001'")
+                        Assert.NotEqual(once, CariTestleri.Resim(liste.PrintDocument1, 0, 0))
+                    End Sub)
+    End Sub
+
     <Fact>
     Public Sub Stok_hareketleri_secilen_karta_ve_cariye_gore_ayiklanir()
         Ortam.Calis(Sub()
