@@ -44,7 +44,7 @@ Public Class SSiparisEkle
             BBelgeNo.Select()
             Exit Sub
         End If
-        If HTutar.Text = "0" Then
+        If CDbl(HTutar.Text) = 0 Then
             MsgBox("Dikkat.Hareket Satırındaki TUTAR sıfır olamaz.")
             HStokKodu.Select()
             Exit Sub

@@ -637,6 +637,8 @@ Public Class IrsaliyeSiparisTestleri
                         f.HTutar.Text = "0"
                         f.EKLE.PerformClick()
                         Assert.Contains("Dikkat.Hareket Satırındaki TUTAR sıfır olamaz.", Ortam.Mesajlar)
+                        ' The stock looked up again under C002's price list: 1 × 12,50.
+                        Tus(f.HStokKodu, Keys.Enter)
                         f.HMiktar.Text = "1" : Ayril(f.HMiktar)
                         f.EKLE.PerformClick()
                         Assert.Equal(1, Sayi("select * from SSIPARISH where HBelgeNo=5002"))
@@ -764,6 +766,23 @@ Public Class IrsaliyeSiparisTestleri
                         d.EKLE.PerformClick()
                         Assert.Contains("Dikkat.Hareket Satırındaki TUTAR sıfır olamaz.", Ortam.Mesajlar)
                         Assert.Equal(2, Sayi("select * from SSIPARISH where HBelgeNo=5001"))
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Yeni_siparise_sifir_tutarli_satir_eklenmez()
+        Ortam.Calis(Sub()
+                        Veri()
+                        MyProject.Forms.SSiparisListe.Show()
+                        MyProject.Forms.SSiparisListe.EKLE.PerformClick()
+                        Dim f = MyProject.Forms.SSiparisEkle
+                        f.BBelgeNo.Text = "5001" : Tus(f.BBelgeNo, Keys.Enter)
+                        f.HStokKodu.Text = "S1" : Tus(f.HStokKodu, Keys.Enter)
+                        Ayril(f.HTutar)
+                        Assert.Equal("0,00", f.HTutar.Text)
+                        f.EKLE.PerformClick()
+                        Assert.Contains("Dikkat.Hareket Satırındaki TUTAR sıfır olamaz.", Ortam.Mesajlar)
+                        Assert.Equal(0, Sayi("select * from SSIPARISH"))
                     End Sub)
     End Sub
 
