@@ -255,8 +255,8 @@ Public Class SSiparisEkle
             Exit Sub
         End If
         HTutar.Text = HFiyat.Text * HMiktar.Text
-        HFiyat.Text = CSng(HFiyat.Text).ToString("N2")
-        HTutar.Text = CSng(HTutar.Text).ToString("N2")
+        HFiyat.Text = CDbl(HFiyat.Text).ToString("N2")
+        HTutar.Text = CDbl(HTutar.Text).ToString("N2")
     End Sub
     Private Sub HFiyat_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles HFiyat.TextChanged
         If HFiyat.Text = "" Or HFiyat.Text = "," Then
@@ -280,8 +280,8 @@ Public Class SSiparisEkle
         Else
             HTutar.Text = HFiyat.Text * HMiktar.Text
         End If
-        HFiyat.Text = CSng(HFiyat.Text).ToString("N2")
-        HTutar.Text = CSng(HTutar.Text).ToString("N2")
+        HFiyat.Text = CDbl(HFiyat.Text).ToString("N2")
+        HTutar.Text = CDbl(HTutar.Text).ToString("N2")
     End Sub
     Private Sub HMiktar_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles HMiktar.TextChanged
         If HMiktar.Text = "" Then
@@ -300,8 +300,8 @@ Public Class SSiparisEkle
         Else
             HFiyat.Text = HTutar.Text / HMiktar.Text
         End If
-        HFiyat.Text = CSng(HFiyat.Text).ToString("N2")
-        HTutar.Text = CSng(HTutar.Text).ToString("N2")
+        HFiyat.Text = CDbl(HFiyat.Text).ToString("N2")
+        HTutar.Text = CDbl(HTutar.Text).ToString("N2")
     End Sub
     Private Sub HTutar_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles HTutar.TextChanged
         If HTutar.Text = "" Then
@@ -310,13 +310,13 @@ Public Class SSiparisEkle
         End If
     End Sub
     Private Sub BToplam_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BToplam.TextChanged
-        BToplam.Text = CSng(BToplam.Text).ToString("N2")
+        BToplam.Text = CDbl(BToplam.Text).ToString("N2")
     End Sub
     Private Sub BYekün_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BYekün.TextChanged
-        BYekün.Text = CSng(BYekün.Text).ToString("N2")
+        BYekün.Text = CDbl(BYekün.Text).ToString("N2")
     End Sub
     Private Sub BKDV_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BKDV.TextChanged
-        BKDV.Text = CSng(BKDV.Text).ToString("N2")
+        BKDV.Text = CDbl(BKDV.Text).ToString("N2")
     End Sub
 
     '#################################################################################################################

@@ -786,6 +786,28 @@ Public Class IrsaliyeSiparisTestleri
                     End Sub)
     End Sub
 
+    <Fact>
+    Public Sub Yeni_siparise_eklenen_buyuk_tutar_kurusuyla_yazilir()
+        Ortam.Calis(Sub()
+                        Veri()
+                        MyProject.Forms.SSiparisListe.Show()
+                        MyProject.Forms.SSiparisListe.EKLE.PerformClick()
+                        Dim f = MyProject.Forms.SSiparisEkle
+                        f.BBelgeNo.Text = "5001" : Tus(f.BBelgeNo, Keys.Enter)
+                        f.BCariKodu.Text = "C001" : Tus(f.BCariKodu, Keys.Enter)
+                        f.HStokKodu.Text = "S1" : Tus(f.HStokKodu, Keys.Enter)
+                        f.HMiktar.Text = "1" : Ayril(f.HMiktar)
+                        f.HFiyat.Text = "150000,01" : Ayril(f.HFiyat)
+                        Assert.Equal({"150.000,01", "150.000,01"}, {f.HFiyat.Text, f.HTutar.Text})
+                        f.EKLE.PerformClick()
+                        Assert.Equal(150000.01, CDbl(Ortam.Sorgu("select HTutar from SSIPARISH where HBelgeNo=5001").Rows(0)(0)))
+                        ' 150.000,01 at 18 %: 177.000,0118.
+                        Assert.Equal({"150.000,01", "177.000,01"}, {f.BToplam.Text, f.BYekün.Text})
+                        f.KAYDET.PerformClick()
+                        Assert.Equal(150000.01, CDbl(Ortam.Sorgu("select BToplam from SSIPARISB where BBelgeNo=5001").Rows(0)(0)))
+                    End Sub)
+    End Sub
+
     ' ---------------------------------------------------------------- order delivery
 
     <Fact>
