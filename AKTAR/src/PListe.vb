@@ -132,7 +132,7 @@ Partial Public Class PListe
             Dim borc As String
             Dim alacak As String
             Dim Bakiyeson As String
-            Dim floatYazdır As Single
+            Dim floatYazdır As Double
             ' Page 1 always starts at the first row. i is 1-based, so every read uses i - 1.
             For i As Integer = 1 To sonuc
                 kod = tablo.Rows(i - 1).ItemArray(0).ToString
@@ -144,15 +144,14 @@ Partial Public Class PListe
                 ' Sum gives Null and ToString gives an empty string. CDbl then throws
                 ' InvalidCastException and the page stops.
                 borçtoplam = CDbl(tablo.Rows(i - 1).ItemArray(3).ToString)
-                ' Display values go through Single, which keeps about seven significant
-                ' digits. For large amounts the printed figure can differ in its last digits
-                ' from the Double that feeds the balance and the totals.
-                floatYazdır = CSng(borçtoplam)
+                ' Display values go through Double, like the balance and the totals, so large
+                ' amounts print with their cents.
+                floatYazdır = CDbl(borçtoplam)
                 borc = floatYazdır.ToString("N2")
                 ' The Object is converted to Double implicitly. A Null sum arrives as DBNull
                 ' and throws InvalidCastException here.
                 alacaktoplam = tablo.Rows(i - 1).ItemArray(4)
-                floatYazdır = CSng(alacaktoplam)
+                floatYazdır = CDbl(alacaktoplam)
                 alacak = floatYazdır.ToString("N2")
                 ' The balance is paid minus salary. Example: Ödenen 1500 and Maaş 1200 give
                 ' 300, a debtor. Ödenen 800 and Maaş 1200 give -400, a creditor.
@@ -170,7 +169,7 @@ Partial Public Class PListe
                     BorcTop += borçtoplam
                     alacakTop += alacaktoplam
                     BakiyeTop += bakiye
-                    floatYazdır = CSng(bakiye)
+                    floatYazdır = CDbl(bakiye)
                     Bakiyeson = floatYazdır.ToString("N2")
                     ' Each row is drawn at y = 140 + satiracma. With NORMAL, rows fall at 140,
                     ' 155, 170 and so on.
@@ -200,7 +199,7 @@ Partial Public Class PListe
                     BorcTop += borçtoplam
                     alacakTop += alacaktoplam
                     BakiyeTop += bakiye
-                    floatYazdır = CSng(bakiye)
+                    floatYazdır = CDbl(bakiye)
                     Bakiyeson = floatYazdır.ToString("N2")
                     e.Graphics.DrawString(kod, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 10, 140 + satiracma)
                     e.Graphics.DrawString(Adı & " " & Soyadı, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 150, 140 + satiracma)
@@ -226,7 +225,7 @@ Partial Public Class PListe
                         BorcTop += borçtoplam
                         alacakTop += alacaktoplam
                         BakiyeTop += bakiye
-                        floatYazdır = CSng(bakiye)
+                        floatYazdır = CDbl(bakiye)
                         Bakiyeson = floatYazdır.ToString("N2")
                         e.Graphics.DrawString(kod, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 10, 140 + satiracma)
                         e.Graphics.DrawString(Adı & " " & Soyadı, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 150, 140 + satiracma)
@@ -254,7 +253,7 @@ Partial Public Class PListe
                     BorcTop += borçtoplam
                     alacakTop += alacaktoplam
                     BakiyeTop += bakiye
-                    floatYazdır = CSng(bakiye)
+                    floatYazdır = CDbl(bakiye)
                     Bakiyeson = floatYazdır.ToString("N2")
                     e.Graphics.DrawString(kod, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 10, 140 + satiracma)
                     e.Graphics.DrawString(Adı & " " & Soyadı, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 150, 140 + satiracma)
@@ -289,11 +288,11 @@ a0:
             Dim stToplambor As String
             Dim stToplamalacak As String
             Dim stToplamBakiye As String
-            floatYazdır = CSng(BorcTop)
+            floatYazdır = CDbl(BorcTop)
             stToplambor = floatYazdır.ToString("N2")
-            floatYazdır = CSng(alacakTop)
+            floatYazdır = CDbl(alacakTop)
             stToplamalacak = floatYazdır.ToString("N2")
-            floatYazdır = CSng(BakiyeTop)
+            floatYazdır = CDbl(BakiyeTop)
             stToplamBakiye = floatYazdır.ToString("N2")
             ' With no printed rows, satiracma is 0, so the dashes land at 140 and the zero
             ' totals at 150.
@@ -350,7 +349,7 @@ a0:
             Dim borc As String
             Dim alacak As String
             Dim Bakiyeson As String
-            Dim floatYazdır As Single
+            Dim floatYazdır As Double
             ' If the previous page stopped exactly on the last row, kacinci is past sonuc and
             ' the loop does not run. Example: 68 rows fill page 1. Page 2 then shows only the
             ' headers, dashes and zero totals, and the job ends on the following call.
@@ -360,10 +359,10 @@ a0:
                 Soyadı = tablo.Rows(i - 1).ItemArray(2).ToString
                 bölüm = tablo.Rows(i - 1).ItemArray(5).ToString
                 borçtoplam = CDbl(tablo.Rows(i - 1).ItemArray(3).ToString)
-                floatYazdır = CSng(borçtoplam)
+                floatYazdır = CDbl(borçtoplam)
                 borc = floatYazdır.ToString("N2")
                 alacaktoplam = tablo.Rows(i - 1).ItemArray(4)
-                floatYazdır = CSng(alacaktoplam)
+                floatYazdır = CDbl(alacaktoplam)
                 alacak = floatYazdır.ToString("N2")
                 bakiye = borçtoplam - alacaktoplam
                 ' Same exclusion as on page 1. The jump to b0 still counts the row toward the
@@ -375,7 +374,7 @@ a0:
                     BorcTop += borçtoplam
                     alacakTop += alacaktoplam
                     BakiyeTop += bakiye
-                    floatYazdır = CSng(bakiye)
+                    floatYazdır = CDbl(bakiye)
                     Bakiyeson = floatYazdır.ToString("N2")
                     e.Graphics.DrawString(kod, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 10, 140 + satiracma1)
                     e.Graphics.DrawString(Adı & " " & Soyadı, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 150, 140 + satiracma1)
@@ -398,7 +397,7 @@ a0:
                     BorcTop += borçtoplam
                     alacakTop += alacaktoplam
                     BakiyeTop += bakiye
-                    floatYazdır = CSng(bakiye)
+                    floatYazdır = CDbl(bakiye)
                     Bakiyeson = floatYazdır.ToString("N2")
                     e.Graphics.DrawString(kod, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 10, 140 + satiracma1)
                     e.Graphics.DrawString(Adı & " " & Soyadı, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 150, 140 + satiracma1)
@@ -422,7 +421,7 @@ a0:
                         BorcTop += borçtoplam
                         alacakTop += alacaktoplam
                         BakiyeTop += bakiye
-                        floatYazdır = CSng(bakiye)
+                        floatYazdır = CDbl(bakiye)
                         Bakiyeson = floatYazdır.ToString("N2")
                         e.Graphics.DrawString(kod, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 10, 140 + satiracma1)
                         e.Graphics.DrawString(Adı & " " & Soyadı, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 150, 140 + satiracma1)
@@ -447,7 +446,7 @@ a0:
                     BorcTop += borçtoplam
                     alacakTop += alacaktoplam
                     BakiyeTop += bakiye
-                    floatYazdır = CSng(bakiye)
+                    floatYazdır = CDbl(bakiye)
                     Bakiyeson = floatYazdır.ToString("N2")
                     e.Graphics.DrawString(kod, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 10, 140 + satiracma1)
                     e.Graphics.DrawString(Adı & " " & Soyadı, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 150, 140 + satiracma1)
@@ -478,11 +477,11 @@ b0:
             Dim stToplambor As String
             Dim stToplamalacak As String
             Dim stToplamBakiye As String
-            floatYazdır = CSng(BorcTop)
+            floatYazdır = CDbl(BorcTop)
             stToplambor = floatYazdır.ToString("N2")
-            floatYazdır = CSng(alacakTop)
+            floatYazdır = CDbl(alacakTop)
             stToplamalacak = floatYazdır.ToString("N2")
-            floatYazdır = CSng(BakiyeTop)
+            floatYazdır = CDbl(BakiyeTop)
             stToplamBakiye = floatYazdır.ToString("N2")
             e.Graphics.DrawString(stToplambor, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 620, 150 + satiracma1, sf)
             e.Graphics.DrawString(stToplamalacak, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 700, 150 + satiracma1, sf)
@@ -532,7 +531,7 @@ b0:
             Dim borc As String
             Dim alacak As String
             Dim Bakiyeson As String
-            Dim floatYazdır As Single
+            Dim floatYazdır As Double
             ' Runs from the first row not yet visited. If that index is past sonuc, the loop
             ' is skipped and only zero totals print.
             For i As Integer = kacinci To sonuc
@@ -541,10 +540,10 @@ b0:
                 Soyadı = tablo.Rows(i - 1).ItemArray(2).ToString
                 bölüm = tablo.Rows(i - 1).ItemArray(5).ToString
                 borçtoplam = CDbl(tablo.Rows(i - 1).ItemArray(3).ToString)
-                floatYazdır = CSng(borçtoplam)
+                floatYazdır = CDbl(borçtoplam)
                 borc = floatYazdır.ToString("N2")
                 alacaktoplam = tablo.Rows(i - 1).ItemArray(4)
-                floatYazdır = CSng(alacaktoplam)
+                floatYazdır = CDbl(alacaktoplam)
                 alacak = floatYazdır.ToString("N2")
                 bakiye = borçtoplam - alacaktoplam
                 ' Excluded codes jump to c0 and still count toward the limit.
@@ -554,7 +553,7 @@ b0:
                     BorcTop += borçtoplam
                     alacakTop += alacaktoplam
                     BakiyeTop += bakiye
-                    floatYazdır = CSng(bakiye)
+                    floatYazdır = CDbl(bakiye)
                     Bakiyeson = floatYazdır.ToString("N2")
                     e.Graphics.DrawString(kod, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 10, 140 + satiracma1)
                     e.Graphics.DrawString(Adı & " " & Soyadı, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 150, 140 + satiracma1)
@@ -577,7 +576,7 @@ b0:
                     BorcTop += borçtoplam
                     alacakTop += alacaktoplam
                     BakiyeTop += bakiye
-                    floatYazdır = CSng(bakiye)
+                    floatYazdır = CDbl(bakiye)
                     Bakiyeson = floatYazdır.ToString("N2")
                     e.Graphics.DrawString(kod, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 10, 140 + satiracma1)
                     e.Graphics.DrawString(Adı & " " & Soyadı, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 150, 140 + satiracma1)
@@ -601,7 +600,7 @@ b0:
                         BorcTop += borçtoplam
                         alacakTop += alacaktoplam
                         BakiyeTop += bakiye
-                        floatYazdır = CSng(bakiye)
+                        floatYazdır = CDbl(bakiye)
                         Bakiyeson = floatYazdır.ToString("N2")
                         e.Graphics.DrawString(kod, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 10, 140 + satiracma1)
                         e.Graphics.DrawString(Adı & " " & Soyadı, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 150, 140 + satiracma1)
@@ -625,7 +624,7 @@ b0:
                     BorcTop += borçtoplam
                     alacakTop += alacaktoplam
                     BakiyeTop += bakiye
-                    floatYazdır = CSng(bakiye)
+                    floatYazdır = CDbl(bakiye)
                     Bakiyeson = floatYazdır.ToString("N2")
                     e.Graphics.DrawString(kod, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 10, 140 + satiracma1)
                     e.Graphics.DrawString(Adı & " " & Soyadı, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 150, 140 + satiracma1)
@@ -654,11 +653,11 @@ c0:
             Dim stToplambor As String
             Dim stToplamalacak As String
             Dim stToplamBakiye As String
-            floatYazdır = CSng(BorcTop)
+            floatYazdır = CDbl(BorcTop)
             stToplambor = floatYazdır.ToString("N2")
-            floatYazdır = CSng(alacakTop)
+            floatYazdır = CDbl(alacakTop)
             stToplamalacak = floatYazdır.ToString("N2")
-            floatYazdır = CSng(BakiyeTop)
+            floatYazdır = CDbl(BakiyeTop)
             stToplamBakiye = floatYazdır.ToString("N2")
             e.Graphics.DrawString(stToplambor, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 620, 150 + satiracma1, sf)
             e.Graphics.DrawString(stToplamalacak, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 700, 150 + satiracma1, sf)
@@ -707,7 +706,7 @@ c0:
             Dim borc As String
             Dim alacak As String
             Dim Bakiyeson As String
-            Dim floatYazdır As Single
+            Dim floatYazdır As Double
             ' Starts at the first row not yet visited on earlier pages.
             For i As Integer = kacinci To sonuc
                 kod = tablo.Rows(i - 1).ItemArray(0).ToString
@@ -715,10 +714,10 @@ c0:
                 Soyadı = tablo.Rows(i - 1).ItemArray(2).ToString
                 bölüm = tablo.Rows(i - 1).ItemArray(5).ToString
                 borçtoplam = CDbl(tablo.Rows(i - 1).ItemArray(3).ToString)
-                floatYazdır = CSng(borçtoplam)
+                floatYazdır = CDbl(borçtoplam)
                 borc = floatYazdır.ToString("N2")
                 alacaktoplam = tablo.Rows(i - 1).ItemArray(4)
-                floatYazdır = CSng(alacaktoplam)
+                floatYazdır = CDbl(alacaktoplam)
                 alacak = floatYazdır.ToString("N2")
                 bakiye = borçtoplam - alacaktoplam
                 ' Excluded codes jump to d0 and still count toward the limit.
@@ -728,7 +727,7 @@ c0:
                     BorcTop += borçtoplam
                     alacakTop += alacaktoplam
                     BakiyeTop += bakiye
-                    floatYazdır = CSng(bakiye)
+                    floatYazdır = CDbl(bakiye)
                     Bakiyeson = floatYazdır.ToString("N2")
                     e.Graphics.DrawString(kod, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 10, 140 + satiracma1)
                     e.Graphics.DrawString(Adı & " " & Soyadı, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 150, 140 + satiracma1)
@@ -751,7 +750,7 @@ c0:
                     BorcTop += borçtoplam
                     alacakTop += alacaktoplam
                     BakiyeTop += bakiye
-                    floatYazdır = CSng(bakiye)
+                    floatYazdır = CDbl(bakiye)
                     Bakiyeson = floatYazdır.ToString("N2")
                     e.Graphics.DrawString(kod, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 10, 140 + satiracma1)
                     e.Graphics.DrawString(Adı & " " & Soyadı, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 150, 140 + satiracma1)
@@ -775,7 +774,7 @@ c0:
                         BorcTop += borçtoplam
                         alacakTop += alacaktoplam
                         BakiyeTop += bakiye
-                        floatYazdır = CSng(bakiye)
+                        floatYazdır = CDbl(bakiye)
                         Bakiyeson = floatYazdır.ToString("N2")
                         e.Graphics.DrawString(kod, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 10, 140 + satiracma1)
                         e.Graphics.DrawString(Adı & " " & Soyadı, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 150, 140 + satiracma1)
@@ -799,7 +798,7 @@ c0:
                     BorcTop += borçtoplam
                     alacakTop += alacaktoplam
                     BakiyeTop += bakiye
-                    floatYazdır = CSng(bakiye)
+                    floatYazdır = CDbl(bakiye)
                     Bakiyeson = floatYazdır.ToString("N2")
                     e.Graphics.DrawString(kod, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 10, 140 + satiracma1)
                     e.Graphics.DrawString(Adı & " " & Soyadı, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 150, 140 + satiracma1)
@@ -828,11 +827,11 @@ d0:
             Dim stToplambor As String
             Dim stToplamalacak As String
             Dim stToplamBakiye As String
-            floatYazdır = CSng(BorcTop)
+            floatYazdır = CDbl(BorcTop)
             stToplambor = floatYazdır.ToString("N2")
-            floatYazdır = CSng(alacakTop)
+            floatYazdır = CDbl(alacakTop)
             stToplamalacak = floatYazdır.ToString("N2")
-            floatYazdır = CSng(BakiyeTop)
+            floatYazdır = CDbl(BakiyeTop)
             stToplamBakiye = floatYazdır.ToString("N2")
             e.Graphics.DrawString(stToplambor, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 620, 150 + satiracma1, sf)
             e.Graphics.DrawString(stToplamalacak, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 700, 150 + satiracma1, sf)
@@ -881,17 +880,17 @@ d0:
             Dim borc As String
             Dim alacak As String
             Dim Bakiyeson As String
-            Dim floatYazdır As Single
+            Dim floatYazdır As Double
             For i As Integer = kacinci To sonuc
                 kod = tablo.Rows(i - 1).ItemArray(0).ToString
                 Adı = tablo.Rows(i - 1).ItemArray(1).ToString
                 Soyadı = tablo.Rows(i - 1).ItemArray(2).ToString
                 bölüm = tablo.Rows(i - 1).ItemArray(5).ToString
                 borçtoplam = CDbl(tablo.Rows(i - 1).ItemArray(3).ToString)
-                floatYazdır = CSng(borçtoplam)
+                floatYazdır = CDbl(borçtoplam)
                 borc = floatYazdır.ToString("N2")
                 alacaktoplam = tablo.Rows(i - 1).ItemArray(4)
-                floatYazdır = CSng(alacaktoplam)
+                floatYazdır = CDbl(alacaktoplam)
                 alacak = floatYazdır.ToString("N2")
                 bakiye = borçtoplam - alacaktoplam
                 ' Excluded codes jump to e0 and still count as visited.
@@ -901,7 +900,7 @@ d0:
                     BorcTop += borçtoplam
                     alacakTop += alacaktoplam
                     BakiyeTop += bakiye
-                    floatYazdır = CSng(bakiye)
+                    floatYazdır = CDbl(bakiye)
                     Bakiyeson = floatYazdır.ToString("N2")
                     e.Graphics.DrawString(kod, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 10, 140 + satiracma1)
                     e.Graphics.DrawString(Adı & " " & Soyadı, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 150, 140 + satiracma1)
@@ -924,7 +923,7 @@ d0:
                     BorcTop += borçtoplam
                     alacakTop += alacaktoplam
                     BakiyeTop += bakiye
-                    floatYazdır = CSng(bakiye)
+                    floatYazdır = CDbl(bakiye)
                     Bakiyeson = floatYazdır.ToString("N2")
                     e.Graphics.DrawString(kod, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 10, 140 + satiracma1)
                     e.Graphics.DrawString(Adı & " " & Soyadı, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 150, 140 + satiracma1)
@@ -948,7 +947,7 @@ d0:
                         BorcTop += borçtoplam
                         alacakTop += alacaktoplam
                         BakiyeTop += bakiye
-                        floatYazdır = CSng(bakiye)
+                        floatYazdır = CDbl(bakiye)
                         Bakiyeson = floatYazdır.ToString("N2")
                         e.Graphics.DrawString(kod, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 10, 140 + satiracma1)
                         e.Graphics.DrawString(Adı & " " & Soyadı, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 150, 140 + satiracma1)
@@ -972,7 +971,7 @@ d0:
                     BorcTop += borçtoplam
                     alacakTop += alacaktoplam
                     BakiyeTop += bakiye
-                    floatYazdır = CSng(bakiye)
+                    floatYazdır = CDbl(bakiye)
                     Bakiyeson = floatYazdır.ToString("N2")
                     e.Graphics.DrawString(kod, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 10, 140 + satiracma1)
                     e.Graphics.DrawString(Adı & " " & Soyadı, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 150, 140 + satiracma1)
@@ -1000,11 +999,11 @@ e0:
             Dim stToplambor As String
             Dim stToplamalacak As String
             Dim stToplamBakiye As String
-            floatYazdır = CSng(BorcTop)
+            floatYazdır = CDbl(BorcTop)
             stToplambor = floatYazdır.ToString("N2")
-            floatYazdır = CSng(alacakTop)
+            floatYazdır = CDbl(alacakTop)
             stToplamalacak = floatYazdır.ToString("N2")
-            floatYazdır = CSng(BakiyeTop)
+            floatYazdır = CDbl(BakiyeTop)
             stToplamBakiye = floatYazdır.ToString("N2")
             e.Graphics.DrawString(stToplambor, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 620, 150 + satiracma1, sf)
             e.Graphics.DrawString(stToplamalacak, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 700, 150 + satiracma1, sf)

@@ -439,6 +439,21 @@ Public Class BankaPersonelTestleri
     End Sub
 
     <Fact>
+    Public Sub Bakiye_raporu_yuz_binlik_tutari_kurusuyla_yazar()
+        Ortam.Calis(Sub()
+                        Dim liste = PersonelListesi()
+                        Ortam.Sorgu("insert into FIS_PER (FişNo, PersonelKodu, Adı, Soyadı, Borç, Alacak, ÇlşBölüm, Dönem) values ('00001', 'P001', 'AHMET', 'YILMAZ', 150000.01, 0, 'ÜRETİM', '03-2021')")
+                        liste.ROZET.PerformClick()
+                        liste.DönemSeç.Text = "03-2021"
+                        liste.BölümSec.Text = ""
+                        ' Below the printing time: the paid amount, the balance and their totals.
+                        Dim once = CariTestleri.Resim(liste.PrintDocument1, 0, 100)
+                        Ortam.Sorgu("update FIS_PER set Borç = 150000.02")
+                        Assert.NotEqual(once, CariTestleri.Resim(liste.PrintDocument1, 0, 100))
+                    End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Hareketler_ve_tum_hareketler_suzulur_ve_Excele_yazilir()
         Ortam.Calis(Sub()
                         Dim liste = PersonelListesi()
