@@ -140,9 +140,9 @@ Public Class Rapor5
             gidecekkdv1 = 0
             gidecekiskonto1 = 0
         Else
-            gidecekkdv = CSng(gidecekmiktar).ToString("N2")
-            gidecekkdv1 = CSng(gidecekmiktar1).ToString("N2")
-            gidecekiskonto1 = CSng(gidecekiskonto).ToString("N2")
+            gidecekkdv = CDbl(gidecekmiktar).ToString("N2")
+            gidecekkdv1 = CDbl(gidecekmiktar1).ToString("N2")
+            gidecekiskonto1 = CDbl(gidecekiskonto).ToString("N2")
         End If
         e.Graphics.DrawString(fatadiz + " " + fmdsyfsrdnjlf, New Font("Tahoma", 10, FontStyle.Regular), New SolidBrush(Color.Black), 550, 5)
         e.Graphics.DrawString("CARİ HESAP HAREKET RAPORU ", New Font("Tahoma", 20, FontStyle.Regular), New SolidBrush(Color.Red), 50, 5)
@@ -178,9 +178,9 @@ Public Class Rapor5
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
-                    gidecekkdv1 = CSng(gidecekmiktar1).ToString("N2")
+                    gidecekkdv1 = CDbl(gidecekmiktar1).ToString("N2")
                     e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
-                    gidecekiskonto1 = CSng(gidecekiskonto).ToString("N2")
+                    gidecekiskonto1 = CDbl(gidecekiskonto).ToString("N2")
                     e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
@@ -198,9 +198,9 @@ Public Class Rapor5
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
-                    gidecekkdv1 = CSng(gidecekmiktar1).ToString("N2")
+                    gidecekkdv1 = CDbl(gidecekmiktar1).ToString("N2")
                     e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
-                    gidecekiskonto1 = CSng(gidecekiskonto).ToString("N2")
+                    gidecekiskonto1 = CDbl(gidecekiskonto).ToString("N2")
                     e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
@@ -215,9 +215,9 @@ Public Class Rapor5
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
-                    gidecekkdv1 = CSng(gidecekmiktar1).ToString("N2")
+                    gidecekkdv1 = CDbl(gidecekmiktar1).ToString("N2")
                     e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
-                    gidecekiskonto1 = CSng(gidecekiskonto).ToString("N2")
+                    gidecekiskonto1 = CDbl(gidecekiskonto).ToString("N2")
                     e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
@@ -232,9 +232,9 @@ Public Class Rapor5
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
-                    gidecekkdv1 = CSng(gidecekmiktar1).ToString("N2")
+                    gidecekkdv1 = CDbl(gidecekmiktar1).ToString("N2")
                     e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
-                    gidecekiskonto1 = CSng(gidecekiskonto).ToString("N2")
+                    gidecekiskonto1 = CDbl(gidecekiskonto).ToString("N2")
                     e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
@@ -249,9 +249,9 @@ Public Class Rapor5
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
-                    gidecekkdv1 = CSng(gidecekmiktar1).ToString("N2")
+                    gidecekkdv1 = CDbl(gidecekmiktar1).ToString("N2")
                     e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
-                    gidecekiskonto1 = CSng(gidecekiskonto).ToString("N2")
+                    gidecekiskonto1 = CDbl(gidecekiskonto).ToString("N2")
                     e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
@@ -266,9 +266,9 @@ Public Class Rapor5
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
-                    gidecekkdv1 = CSng(gidecekmiktar1).ToString("N2")
+                    gidecekkdv1 = CDbl(gidecekmiktar1).ToString("N2")
                     e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
-                    gidecekiskonto1 = CSng(gidecekiskonto).ToString("N2")
+                    gidecekiskonto1 = CDbl(gidecekiskonto).ToString("N2")
                     e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
@@ -283,9 +283,9 @@ Public Class Rapor5
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
-                    gidecekkdv1 = CSng(gidecekmiktar1).ToString("N2")
+                    gidecekkdv1 = CDbl(gidecekmiktar1).ToString("N2")
                     e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
-                    gidecekiskonto1 = CSng(gidecekiskonto).ToString("N2")
+                    gidecekiskonto1 = CDbl(gidecekiskonto).ToString("N2")
                     e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
@@ -300,9 +300,9 @@ Public Class Rapor5
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
-                    gidecekkdv1 = CSng(gidecekmiktar1).ToString("N2")
+                    gidecekkdv1 = CDbl(gidecekmiktar1).ToString("N2")
                     e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
-                    gidecekiskonto1 = CSng(gidecekiskonto).ToString("N2")
+                    gidecekiskonto1 = CDbl(gidecekiskonto).ToString("N2")
                     e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
@@ -317,9 +317,9 @@ Public Class Rapor5
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
-                    gidecekkdv1 = CSng(gidecekmiktar1).ToString("N2")
+                    gidecekkdv1 = CDbl(gidecekmiktar1).ToString("N2")
                     e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
-                    gidecekiskonto1 = CSng(gidecekiskonto).ToString("N2")
+                    gidecekiskonto1 = CDbl(gidecekiskonto).ToString("N2")
                     e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
@@ -334,9 +334,9 @@ Public Class Rapor5
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
-                    gidecekkdv1 = CSng(gidecekmiktar1).ToString("N2")
+                    gidecekkdv1 = CDbl(gidecekmiktar1).ToString("N2")
                     e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
-                    gidecekiskonto1 = CSng(gidecekiskonto).ToString("N2")
+                    gidecekiskonto1 = CDbl(gidecekiskonto).ToString("N2")
                     e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
@@ -351,9 +351,9 @@ Public Class Rapor5
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
-                    gidecekkdv1 = CSng(gidecekmiktar1).ToString("N2")
+                    gidecekkdv1 = CDbl(gidecekmiktar1).ToString("N2")
                     e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
-                    gidecekiskonto1 = CSng(gidecekiskonto).ToString("N2")
+                    gidecekiskonto1 = CDbl(gidecekiskonto).ToString("N2")
                     e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
@@ -368,9 +368,9 @@ Public Class Rapor5
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
-                    gidecekkdv1 = CSng(gidecekmiktar1).ToString("N2")
+                    gidecekkdv1 = CDbl(gidecekmiktar1).ToString("N2")
                     e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
-                    gidecekiskonto1 = CSng(gidecekiskonto).ToString("N2")
+                    gidecekiskonto1 = CDbl(gidecekiskonto).ToString("N2")
                     e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
@@ -385,9 +385,9 @@ Public Class Rapor5
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
-                    gidecekkdv1 = CSng(gidecekmiktar1).ToString("N2")
+                    gidecekkdv1 = CDbl(gidecekmiktar1).ToString("N2")
                     e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
-                    gidecekiskonto1 = CSng(gidecekiskonto).ToString("N2")
+                    gidecekiskonto1 = CDbl(gidecekiskonto).ToString("N2")
                     e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
@@ -402,9 +402,9 @@ Public Class Rapor5
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
-                    gidecekkdv1 = CSng(gidecekmiktar1).ToString("N2")
+                    gidecekkdv1 = CDbl(gidecekmiktar1).ToString("N2")
                     e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
-                    gidecekiskonto1 = CSng(gidecekiskonto).ToString("N2")
+                    gidecekiskonto1 = CDbl(gidecekiskonto).ToString("N2")
                     e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
@@ -419,9 +419,9 @@ Public Class Rapor5
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
-                    gidecekkdv1 = CSng(gidecekmiktar1).ToString("N2")
+                    gidecekkdv1 = CDbl(gidecekmiktar1).ToString("N2")
                     e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
-                    gidecekiskonto1 = CSng(gidecekiskonto).ToString("N2")
+                    gidecekiskonto1 = CDbl(gidecekiskonto).ToString("N2")
                     e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
@@ -457,9 +457,9 @@ Public Class Rapor5
                 End If
                 ' The totals were updated from the raw values above; from here on mvz and mvz1
                 ' hold display text only.
-                mvz = CSng(mvz).ToString("N2")
-                mvz1 = CSng(mvz1).ToString("N2")
-                gidecekkdv = CSng(gidecekmiktar).ToString("N2")
+                mvz = CDbl(mvz).ToString("N2")
+                mvz1 = CDbl(mvz1).ToString("N2")
+                gidecekkdv = CDbl(gidecekmiktar).ToString("N2")
                 ' The entry counts as one line here; each stock line adds one more below.
                 Fhsayisi += 1
 
@@ -515,8 +515,8 @@ Public Class Rapor5
                         End If
                         ' The unit price uses four decimals (N4) and the line total two (N2), both
                         ' with the current culture's separators.
-                        NYeniStokS = CSng(NYeniStokS).ToString("N4")
-                        NYeniStokT = CSng(NYeniStokT).ToString("N2")
+                        NYeniStokS = CDbl(NYeniStokS).ToString("N4")
+                        NYeniStokT = CDbl(NYeniStokT).ToString("N2")
                         e.Graphics.DrawString(stokisim, New Font(raporfont, yaziBoyutu - 1, FontStyle.Regular), New SolidBrush(Color.Black), 130, 100 + FaturaSırtoplam)
                         e.Graphics.DrawString(newsntr + "  " + NYeniStokK, New Font(raporfont, yaziBoyutu - 1, FontStyle.Regular), New SolidBrush(Color.Black), 400, 100 + FaturaSırtoplam, sf)
                         e.Graphics.DrawString(NYeniStokS, New Font(raporfont, yaziBoyutu - 1, FontStyle.Regular), New SolidBrush(Color.Black), 470, 100 + FaturaSırtoplam, sf)
@@ -534,9 +534,9 @@ Public Class Rapor5
             e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
             e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
             e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
-            gidecekkdv1 = CSng(gidecekmiktar1).ToString("N2")
+            gidecekkdv1 = CDbl(gidecekmiktar1).ToString("N2")
             e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
-            gidecekiskonto1 = CSng(gidecekiskonto).ToString("N2")
+            gidecekiskonto1 = CDbl(gidecekiskonto).ToString("N2")
             e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
             e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 

@@ -284,6 +284,26 @@ Public Class RaporTestleri
     End Sub
 
     <Fact>
+    Public Sub Cari_hesap_detay_raporu_yuz_binlik_tutari_kurusuyla_yazar()
+        Ortam.Calis(Sub()
+                        OrnekBelgeler()
+                        Ortam.Sorgu("INSERT INTO FIS_CARI (FişNo, Tarih, CariKodu, BelgeNo, Açıklama, Borç, Alacak) VALUES (1, '2026-03-07 00:00:00', 'C1', '1', 'SATIŞ', 150000.01, 0)")
+                        Ortam.Sorgu("INSERT INTO FIS_STOK (FişNo, Tarih, StokKodu, StokAdı, BelgeNo, CariKodu, Giren, Çıkan, Tutar) VALUES (1, '2026-03-07 00:00:00', 'S2', 'DEFTER', '1', 'C1', 0, 1, 150000.01)")
+                        GirisYuklu()
+                        MyProject.Forms.Giris.CariHesapAyrıntToolStripMenuItem.PerformClick()
+                        Dim r = MyProject.Forms.Rapor5
+                        r.CariKodu.Text = "C1" : r.Cariİsmi.Text = "ALFA LTD"
+                        r.Tarih11.Value = New Date(2026, 1, 1) : r.Tarih22.Value = New Date(2026, 12, 31)
+                        ' Below the printing time: the entry's debit and balance, the stock line's
+                        ' price and amount, and the totals.
+                        Dim once = CariTestleri.Resim(r.PrintDocument1, 0, 40)
+                        Ortam.Sorgu("UPDATE FIS_CARI SET Borç = 150000.02")
+                        Ortam.Sorgu("UPDATE FIS_STOK SET Tutar = 150000.02")
+                        Assert.NotEqual(once, CariTestleri.Resim(r.PrintDocument1, 0, 40))
+                    End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Cari_bakiye_raporlari_alacagi_bos_hareketleri_sifir_sayar()
         Ortam.Calis(Sub()
                         OrnekBelgeler()
