@@ -437,8 +437,9 @@ Public Class Rapor5
                 Tarih00 = tablo000.Rows(SRNO - 1).ItemArray(1).ToString
                 kodu = tablo000.Rows(SRNO - 1).ItemArray(7).ToString
                 miktar = tablo000.Rows(SRNO - 1).ItemArray(5).ToString
-                mvz = tablo000.Rows(SRNO - 1).ItemArray(8).ToString
-                mvz1 = tablo000.Rows(SRNO - 1).ItemArray(9).ToString
+                ' An empty debit or credit is read as 0.
+                mvz = If(IsDBNull(tablo000.Rows(SRNO - 1).ItemArray(8)), 0, tablo000.Rows(SRNO - 1).ItemArray(8)).ToString
+                mvz1 = If(IsDBNull(tablo000.Rows(SRNO - 1).ItemArray(9)), 0, tablo000.Rows(SRNO - 1).ItemArray(9)).ToString
                 ' Only positive amounts count. Column 8 is the debit and column 9 the credit, and
                 ' the balance moves by debit minus credit. Example: a debit of 100 followed by a
                 ' credit of 40 prints balances of 100.00 and 60.00, with a debit total of 100 and

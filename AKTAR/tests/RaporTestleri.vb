@@ -304,6 +304,23 @@ Public Class RaporTestleri
     End Sub
 
     <Fact>
+    Public Sub Cari_hesap_detay_raporu_alacagi_bos_hareketi_sifir_sayar()
+        Ortam.Calis(Sub()
+                        OrnekBelgeler()
+                        ' An entry whose credit was left empty, as in the balance reports' case.
+                        Ortam.Sorgu("INSERT INTO FIS_CARI (FişNo, Tarih, CariKodu, BelgeNo, Açıklama, Borç, Alacak) VALUES (1, '2026-03-07 00:00:00', 'C1', '1', 'SATIŞ', 172, NULL)")
+                        GirisYuklu()
+                        MyProject.Forms.Giris.CariHesapAyrıntToolStripMenuItem.PerformClick()
+                        Dim r = MyProject.Forms.Rapor5
+                        r.CariKodu.Text = "C1" : r.Cariİsmi.Text = "ALFA LTD"
+                        r.Tarih11.Value = New Date(2026, 1, 1) : r.Tarih22.Value = New Date(2026, 12, 31)
+                        Dim bos = CariTestleri.Resim(r.PrintDocument1, 0, 40)
+                        Ortam.Sorgu("UPDATE FIS_CARI SET Alacak = 0")
+                        Assert.Equal(CariTestleri.Resim(r.PrintDocument1, 0, 40), bos)
+                    End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Cari_bakiye_raporlari_alacagi_bos_hareketleri_sifir_sayar()
         Ortam.Calis(Sub()
                         OrnekBelgeler()
