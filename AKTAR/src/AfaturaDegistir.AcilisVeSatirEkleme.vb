@@ -145,9 +145,12 @@ Partial Public Class AfaturaDegistir
             dTLxxxx = Mid(dd, 1, 1) & Mid(dd, 3, 3)
         End If
         If dd < 100000 And dd >= 10000 Then
-            ' "12.345,67" gives "12" & "345" = "12345". Amounts of 100000 and above, or below
-            ' zero, match no branch, so both parts stay "0".
+            ' "12.345,67" gives "12" & "345" = "12345". Amounts below zero match no branch, so
+            ' both parts stay "0". Amounts of 100000 and above take the whole part.
             dTLxxxx = Mid(dd, 1, 2) & Mid(dd, 4, 3)
+        End If
+        If dd >= 100000 Then
+            dTLxxxx = Math.Truncate(CDbl(dd)).ToString("0")
         End If
 
         ' KRKRKRKRKRKRKRKRKRKRKRKRKRKKRKRKRKRKRKRKRKRKRKRKRKRKR
@@ -171,6 +174,9 @@ Partial Public Class AfaturaDegistir
         End If
         If dd < 100000 And dd >= 10000 Then
             dKRxxxx = Mid(dd, 8, 2)
+        End If
+        If dd >= 100000 Then
+            dKRxxxx = Mid(dd, Len(dd) - 1, 2)
         End If
         ' Both parts are passed to çevir as digit strings, then joined with "TL " and "Kr".
         yyekün.Text = AFisDegistir.çevir(dTLxxxx) & "TL " & AFisDegistir.çevir(dKRxxxx) & "Kr"
@@ -214,6 +220,17 @@ Partial Public Class AfaturaDegistir
                         ' 0.18 + 200 = 236.
                         Dim HkdvliTutar As String = HTutar.Text * (HKdvOranı.Text / 100) + HTutar.Text
                         If EKLE.Text = "+ EKLE" Then : SatırSayısı.Text = SatırSayısı.Text + 1
+                            ' After a deleted line the count lags behind the numbers still on the
+                            ' invoice: the new line then follows the highest of them, so that no
+                            ' two lines share the number that DEĞİŞTİR and SİL go by.
+                            Dim bakno As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
+                            Dim verno As New OleDbDataAdapter("SELECT MAX (HSatırNo) FROM AFATURAH where HBelgeNo=?", bakno)
+                            verno.SelectCommand.Parameters.AddWithValue("@HBelgeNo", BBelgeNo.Text)
+                            bakno.Open()
+                            Dim tableno As New DataTable
+                            verno.Fill(tableno)
+                            bakno.Close()
+                            If tableno.Rows(0).ItemArray(0).ToString <> "" Then SatırSayısı.Text = tableno.Rows(0).ItemArray(0) + 1
                         End If
                         Dim bak As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
                         Dim komut As New OleDbCommand
@@ -293,6 +310,8 @@ Partial Public Class AfaturaDegistir
                             bak1.Close()
                             Dim d1 As Double = 0
                             d1 = veritable5.Rows(0).ItemArray(0).ToString
+                            ' Purchase lines carry no discount (d1 is 0): Bİskonto keeps the
+                            ' invoice's discount from the header, as afaturaEkle saved it.
                             Bİskonto.Text = CType(Bİskonto.Text, Double).ToString("N2")
                             ' Net Toplamını bulalım..
                             BNetToplam.Text = BToplam.Text - Bİskonto.Text
@@ -309,8 +328,9 @@ Partial Public Class AfaturaDegistir
                             d4 = veritable7.Rows(0).ItemArray(0).ToString
                             ' This is set before BKDV is computed below. When the TextChanged
                             ' handler is attached, it reformats the value and fills yyekün in
-                            ' words.
-                            BYekün.Text = d4
+                            ' words. With a discount the VAT shrinks with the net, as afaturaEkle
+                            ' works it out: the total is the net plus that VAT.
+                            BYekün.Text = d4 * BNetToplam.Text / BToplam.Text
                             ' KDV 1 .
                             Dim ver2 As OleDbDataAdapter : Dim veritable2 As DataTable
                             ' Rate codes are stored as two-digit text ('01', '08', '18'). A line
@@ -411,7 +431,9 @@ Partial Public Class AfaturaDegistir
                             komut7.Connection = bak7
                             ' Every FIS_STOK row of this document with this stock code gets the
                             ' quantity, price and amount of the line just entered. Other lines'
-                            ' stock rows are left as they are.
+                            ' stock rows are left as they are. As the rows carry no line number,
+                            ' a changed line's code then gets its rows again below, one for each
+                            ' line with that code.
                             komut7.CommandText = "UPDATE FIS_STOK SET [Giren]=?, [Alacak]=?, [Tutar]=? WHERE [BelgeTürü]='AFATURA' and [BelgeNo]=? and [StokKodu]=?"
                             komut7.Parameters.AddWithValue("@Giren", HMiktar.Text)
                             komut7.Parameters.AddWithValue("@Alacak", HFiyat.Text)
@@ -430,6 +452,21 @@ Partial Public Class AfaturaDegistir
                                 komut7.Parameters.AddWithValue("@CariKodu", BCariKodu.Text)
                             End If
                             komut7.ExecuteNonQuery()
+                            If EKLE.Text = "= DEĞİŞTİR" Then
+                                komut7.Parameters.Clear()
+                                komut7.CommandText = "DELETE FROM FIS_STOK WHERE BelgeNo= ? and StokKodu= ? and BelgeTürü= 'AFATURA'"
+                                komut7.Parameters.AddWithValue("@BelgeNo", BBelgeNo.Text)
+                                komut7.Parameters.AddWithValue("@StokKodu", HStokKodu.Text)
+                                komut7.ExecuteNonQuery()
+                                komut7.Parameters.Clear()
+                                komut7.CommandText = "INSERT INTO FIS_STOK ( Giren, Alacak, Tutar, BelgeNo, StokKodu, StokAdı, FişNo, Tarih, Açıklama, BelgeTürü, Kdvli, CariKodu ) SELECT HMiktar, HFiyat, HTutar, HBelgeNo, HStokKodu, HStokAdı, HBelgeNo, ?, ?, 'AFATURA', HKdvliTutar, ? FROM AFATURAH WHERE HBelgeNo=? AND HStokKodu=?"
+                                komut7.Parameters.AddWithValue("@Tarih", BGün.Text & "." & BAy.Text & "." & BYıl.Text)
+                                komut7.Parameters.AddWithValue("@Aciklama", BAçıklama.Text)
+                                komut7.Parameters.AddWithValue("@CariKodu", BCariKodu.Text)
+                                komut7.Parameters.AddWithValue("@HBelgeNo", BBelgeNo.Text)
+                                komut7.Parameters.AddWithValue("@HStokKodu", HStokKodu.Text)
+                                komut7.ExecuteNonQuery()
+                            End If
                             bak7.Close()
                             ' The line fields are cleared only after the FIS_STOK update, because
                             ' that update reads HMiktar, HFiyat, HTutar and HStokKodu. Setting

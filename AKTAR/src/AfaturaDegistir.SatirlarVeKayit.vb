@@ -34,11 +34,20 @@ Partial Public Class AfaturaDegistir
         ' The same command object is reused for the next statement. Without Clear, the two old
         ' values would still be bound ahead of the new ones.
         SQLELEMANI.Parameters.Clear()
-        ' Stock movements are matched by document number and stock code, not by line number. Every
-        ' FIS_STOK row of this stock code on the invoice is removed.
+        ' Stock movements carry no line number, so every FIS_STOK row of this stock code on the
+        ' invoice is removed, and the lines still on the invoice with that code get theirs again,
+        ' as EKLE writes them.
         SQLELEMANI.CommandText = "DELETE FROM FIS_STOK WHERE BelgeNo= ? and StokKodu= ? and BelgeTürü= 'AFATURA'"
         SQLELEMANI.Parameters.AddWithValue("@BelgeNo", BBelgeNo.Text)
         SQLELEMANI.Parameters.AddWithValue("@StokKodu", HStokKodu.Text)
+        SQLELEMANI.ExecuteNonQuery()
+        SQLELEMANI.Parameters.Clear()
+        SQLELEMANI.CommandText = "INSERT INTO FIS_STOK ( Giren, Alacak, Tutar, BelgeNo, StokKodu, StokAdı, FişNo, Tarih, Açıklama, BelgeTürü, Kdvli, CariKodu ) SELECT HMiktar, HFiyat, HTutar, HBelgeNo, HStokKodu, HStokAdı, HBelgeNo, ?, ?, 'AFATURA', HKdvliTutar, ? FROM AFATURAH WHERE HBelgeNo=? AND HStokKodu=?"
+        SQLELEMANI.Parameters.AddWithValue("@Tarih", BGün.Text & "." & BAy.Text & "." & BYıl.Text)
+        SQLELEMANI.Parameters.AddWithValue("@Aciklama", BAçıklama.Text)
+        SQLELEMANI.Parameters.AddWithValue("@CariKodu", BCariKodu.Text)
+        SQLELEMANI.Parameters.AddWithValue("@HBelgeNo", BBelgeNo.Text)
+        SQLELEMANI.Parameters.AddWithValue("@HStokKodu", HStokKodu.Text)
         SQLELEMANI.ExecuteNonQuery()
         Baglanti.Close()
 
@@ -79,6 +88,8 @@ Partial Public Class AfaturaDegistir
         ' is converted to Double implicitly.
         If Stoktop.Rows(0).ItemArray(0).ToString <> "" Then snc = Stoktop.Rows(0).ItemArray(0).ToString
         BToplam.Text = snc
+        ' The net is the total less the invoice's discount, as EKLE works it out.
+        BNetToplam.Text = (snc - Bİskonto.Text).ToString("N2")
 
         Dim StokKdvtoplam As New OleDbDataAdapter("SELECT SUM (HKdvliTutar) FROM AFATURAH where HBelgeNo=?  ", Baglanti)
         StokKdvtoplam.SelectCommand.Parameters.AddWithValue("@HBelgeNo", BBelgeNo.Text)
@@ -147,6 +158,9 @@ Partial Public Class AfaturaDegistir
         ' amounts. Example: 1180 - 1000 gives 180.00.
         BKDV.Text = CDbl(BYekün.Text) - BToplam.Text
         BKDV.Text = CDbl(BKDV.Text).ToString("N2")
+        ' With a discount the VAT shrinks with the net, and the total is the net plus that VAT, as
+        ' EKLE and afaturaEkle work them out. Example: 87,50 less 8,75 turns VAT 12 into 10,80.
+        If snc <> 0 Then BKDV.Text = (BKDV.Text * BNetToplam.Text / snc).ToString("N2") : BYekün.Text = CDbl(BNetToplam.Text) + BKDV.Text
         Dim CARİSİL As OleDbCommand
         CARİSİL = New OleDbCommand
 

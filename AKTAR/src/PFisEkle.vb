@@ -60,9 +60,9 @@ Public Class PFisEkle
                                 Dim KOMUT As New OleDbCommand
                                 baglanti.Open()
                                 KOMUT.Connection = baglanti
-                                KOMUT.CommandText = "UPDATE FIS_PER SET [FişNo]=?, [Tarih]=?, [PersonelKodu]=?, [Adı]=?, [Soyadı]=?, [Açıklama]=?, [Borç]=?, [Alacak]=?, [ÇlşBölüm]=?, [GünlükÇlşSaati]=?, [YevmiyeGünÜcreti]=?, [YevmiyeGün]=?, [ToplamYevmiyeÜcreti]=?, [MesaiSaatÜcreti]=?, [MesaiSaat]=?, [ToplamMesaiÜcreti]=?, [ToplamÜcret]=?, [NakitAvans]=?, [BankaAvans]=?, [BesAvans]=?, [Kalan]=?, [Kesinti1]=?, [Eklenti1]=?, [Banka]=?,[Dönem]=? where [FişNo]=?"
+                                KOMUT.CommandText = "UPDATE FIS_PER SET [FişNo]=?, [Tarih]=?, [PersonelKodu]=?, [Adı]=?, [Soyadı]=?, [Açıklama]=?, [Borç]=?, [Alacak]=?, [ÇlşBölüm]=?, [GünlükÇlşSaati]=?, [YevmiyeGünÜcreti]=?, [YevmiyeGün]=?, [ToplamYevmiyeÜcreti]=?, [MesaiSaatÜcreti]=?, [MesaiSaat]=?, [ToplamMesaiÜcreti]=?, [ToplamÜcret]=?, [NakitAvans]=?, [NakitAvans2]=?, [BankaAvans]=?, [BesAvans]=?, [Kalan]=?, [Kesinti1]=?, [Eklenti1]=?, [Banka]=?,[Dönem]=? where [FişNo]=?"
                                 ' The parameters must be added in exactly the order of the ?
-                                ' placeholders: 25 for SET, then one for WHERE. Their names are
+                                ' placeholders: 26 for SET, then one for WHERE. Their names are
                                 ' ignored by OleDb.
                                 KOMUT.Parameters.AddWithValue("@FişNo", FişNo.Text)
                                 KOMUT.Parameters.AddWithValue("@Tarih", Tarih.Text)
@@ -82,6 +82,7 @@ Public Class PFisEkle
                                 KOMUT.Parameters.AddWithValue("@ToplamMesaiÜcreti", tmücreti.Text)
                                 KOMUT.Parameters.AddWithValue("@ToplamÜcret", toplamücret.Text)
                                 KOMUT.Parameters.AddWithValue("@NakitAvans", nakitavans.Text)
+                                KOMUT.Parameters.AddWithValue("@NakitAvans2", nakitavans2.Text)
                                 KOMUT.Parameters.AddWithValue("@BankaAvans", bankaavans.Text)
                                 KOMUT.Parameters.AddWithValue("@BesAvans", besavans.Text)
                                 KOMUT.Parameters.AddWithValue("@Kalan", kalan.Text)
@@ -99,8 +100,9 @@ Public Class PFisEkle
                                 KOMUT5.Connection = baglanti
                                 ' This updates every 'Banka Fiş' row with this BelgeNo, including
                                 ' extra rows added through BankaTekrar, so they all get the same
-                                ' date, bank and amount. If no such row exists, nothing is
-                                ' written, because this statement never inserts.
+                                ' date, bank and amount. If no such row exists (the slip had no
+                                ' bank advance when it was saved), the bank slip is inserted below
+                                ' as BankaTekrar inserts one.
                                 KOMUT5.CommandText = "UPDATE FIS_CARI SET [Tarih]=?,[Açıklama]=?, [Banka]=?, [Borç]=?  where [BelgeNo]=? AND [BelgeTürü]='Banka Fiş'"
                                 KOMUT5.Parameters.AddWithValue("@Tarih", Tarih.Text)
                                 KOMUT5.Parameters.AddWithValue("@Açıklama", "PERSONEL-" & Adı.Text & " " & Soyadı.Text & "-" & Açıklama.Text)
@@ -115,7 +117,7 @@ Public Class PFisEkle
                                 ' the prefix or the type text must be made in every one of them,
                                 ' or existing bank slips are no longer found.
                                 KOMUT5.Parameters.AddWithValue("@BelgeNo", "P" & FişNo.Text)
-                                KOMUT5.ExecuteNonQuery()
+                                Dim guncellenen As Integer = KOMUT5.ExecuteNonQuery()
 
 
                                 ' This message is shown after the bank slip update whether or not
@@ -126,7 +128,8 @@ Public Class PFisEkle
                                 ' In update mode, ticking BankaTekrar adds one more bank slip for
                                 ' the current bank advance. This is in addition to updating the
                                 ' existing one, so the advance is then recorded twice in FIS_CARI.
-                                If BankaTekrar.Checked = True Then
+                                ' Where the update found no bank slip, this adds the first one.
+                                If BankaTekrar.Checked = True Or guncellenen = 0 Then
                                     If bankaavans.Text = "0" Then
 
                                     Else
@@ -193,9 +196,9 @@ Public Class PFisEkle
                                 baglanti.Open()
 
                                 yeni.Connection = baglanti
-                                ' The 25 placeholders are matched by position to the 25 parameters
+                                ' The 26 placeholders are matched by position to the 26 parameters
                                 ' below, in the same column order as the field list.
-                                yeni.CommandText = "insert into FIS_PER ([FişNo], [Tarih], [PersonelKodu], [Adı], [Soyadı], [Açıklama], [Borç], [Alacak],[ÇlşBölüm],[GünlükÇlşSaati],[YevmiyeGünÜcreti],[YevmiyeGün],[ToplamYevmiyeÜcreti],[MesaiSaatÜcreti],[MesaiSaat],[ToplamMesaiÜcreti],[ToplamÜcret],[NakitAvans],[BankaAvans],[BesAvans],[Kalan],[Kesinti1],[Eklenti1],[Banka],[Dönem]) VALUES (?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)"
+                                yeni.CommandText = "insert into FIS_PER ([FişNo], [Tarih], [PersonelKodu], [Adı], [Soyadı], [Açıklama], [Borç], [Alacak],[ÇlşBölüm],[GünlükÇlşSaati],[YevmiyeGünÜcreti],[YevmiyeGün],[ToplamYevmiyeÜcreti],[MesaiSaatÜcreti],[MesaiSaat],[ToplamMesaiÜcreti],[ToplamÜcret],[NakitAvans],[NakitAvans2],[BankaAvans],[BesAvans],[Kalan],[Kesinti1],[Eklenti1],[Banka],[Dönem]) VALUES (?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)"
                                 yeni.Parameters.AddWithValue("@FişNo", FişNo.Text)
                                 yeni.Parameters.AddWithValue("@Tarih", Tarih.Text)
                                 yeni.Parameters.AddWithValue("@PersonelKodu", PersonelKodu.Text)
@@ -214,6 +217,7 @@ Public Class PFisEkle
                                 yeni.Parameters.AddWithValue("@ToplamMesaiÜcreti", tmücreti.Text)
                                 yeni.Parameters.AddWithValue("@ToplamÜcret", toplamücret.Text)
                                 yeni.Parameters.AddWithValue("@NakitAvans", nakitavans.Text)
+                                yeni.Parameters.AddWithValue("@NakitAvans2", nakitavans2.Text)
                                 yeni.Parameters.AddWithValue("@BankaAvans", bankaavans.Text)
                                 yeni.Parameters.AddWithValue("@BesAvans", besavans.Text)
                                 yeni.Parameters.AddWithValue("@Kalan", kalan.Text)
@@ -299,7 +303,7 @@ Public Class PFisEkle
 
     Private Sub Borç_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Borç.KeyPress
         ' Only digits, backspace and a comma can be typed. The comma is the decimal mark, so the
-        ' CSng and Double conversions below assume a culture that reads a comma as the decimal
+        ' CDbl and Double conversions below assume a culture that reads a comma as the decimal
         ' separator.
         If Char.IsDigit(e.KeyChar) = False And e.KeyChar <> ChrW(Keys.Back) And e.KeyChar <> "," Then
             e.Handled = True
@@ -315,9 +319,8 @@ Public Class PFisEkle
             Exit Sub
         Else
             ' The value is reformatted with two decimals and group separators. For example,
-            ' "1234,5" becomes "1.234,50". CSng keeps about seven significant digits, so very
-            ' large amounts lose their last digits.
-            Borç.Text = CSng(Borç.Text).ToString("N2")
+            ' "1234,5" becomes "1.234,50".
+            Borç.Text = CDbl(Borç.Text).ToString("N2")
         End If
     End Sub
     Private Sub Borç_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Borç.MouseClick
@@ -341,7 +344,7 @@ Public Class PFisEkle
         If Alacak.Text = "0" Then
             Exit Sub
         Else
-            Alacak.Text = CSng(Alacak.Text).ToString("N2")
+            Alacak.Text = CDbl(Alacak.Text).ToString("N2")
         End If
     End Sub
 
@@ -380,41 +383,57 @@ Public Class PFisEkle
             tyücreti.Text = ygünücreti.Text * ygün.Text
             ' Day total is day rate × days. For example, "150,00" × "22" = 3300, shown as
             ' "3.300,00" under a culture that uses a comma for decimals.
-            tyücreti.Text = CSng(tyücreti.Text).ToString("N2")
+            tyücreti.Text = CDbl(tyücreti.Text).ToString("N2")
 
             'TOPLAM ÜCRET TOPLAMI
             Dim tyüc As Double = tyücreti.Text
             Dim tmüc As Double = tmücreti.Text
+            If kesinti1.Text = "" Then
+                kesinti1.Text = 0
+            End If
+            If eklenti1.Text = "" Then
+                eklenti1.Text = 0
+            End If
+            Dim kes As Double = kesinti1.Text
+            Dim ekl As Double = eklenti1.Text
 
-            ' Total wage is day total plus overtime total. For example, 3.300,00 + 450,00 =
-            ' 3.750,00.
-            toplamücret.Text = tyüc + tmüc
-            toplamücret.Text = CSng(toplamücret.Text).ToString("N2")
+            ' Total wage is day total plus overtime total plus additions minus deductions. For
+            ' example, 3.300,00 + 450,00 + 150,00 − 100,00 = 3.800,00.
+            toplamücret.Text = tyüc + tmüc + ekl - kes
+            toplamücret.Text = CDbl(toplamücret.Text).ToString("N2")
 
             If nakitavans.Text = "" Then
                 nakitavans.Text = 0
             End If
+            If nakitavans2.Text = "" Then
+                nakitavans2.Text = 0
+            End If
             If bankaavans.Text = "" Then
                 bankaavans.Text = 0
+            End If
+            If besavans.Text = "" Then
+                besavans.Text = 0
             End If
 
 
             'KALAN
 
             Dim nak As Double = nakitavans.Text
+            Dim nak2 As Double = nakitavans2.Text
             Dim ban As Double = bankaavans.Text
-            Dim topavans As Double = nak + ban
+            Dim bes As Double = besavans.Text
+            Dim topavans As Double = nak + nak2 + ban + bes
             Dim toplamücre As Double = toplamücret.Text
             ' The remainder is the total wage minus the advances. For example, 3.750,00 − (500 +
             ' 1.000) = 2.250,00. It goes negative when advances exceed the wage.
             Dim ka As Double = toplamücre - topavans
             kalan.Text = ka
-            kalan.Text = CSng(kalan.Text).ToString("N2")
+            kalan.Text = CDbl(kalan.Text).ToString("N2")
 
             ' Alacak always mirrors the total wage, and Borç always mirrors the summed advances.
             ' Both are refreshed on every recalculation.
-            Alacak.Text = CSng(toplamücre).ToString("N2")
-            Borç.Text = CSng(topavans).ToString("N2")
+            Alacak.Text = toplamücre.ToString("N2")
+            Borç.Text = topavans.ToString("N2")
 
         End If
     End Sub
@@ -435,34 +454,50 @@ Public Class PFisEkle
             tmücreti.Text = msaatücreti.Text * msaat.Text
             ' Overtime total is the hourly overtime rate × overtime hours. For example, "30,00" ×
             ' "15" = 450, shown as "450,00".
-            tmücreti.Text = CSng(tmücreti.Text).ToString("N2")
+            tmücreti.Text = CDbl(tmücreti.Text).ToString("N2")
             'TOPLAM ÜCRET TOPLAMI
             Dim tyüc As Double = tyücreti.Text
             Dim tmüc As Double = tmücreti.Text
+            If kesinti1.Text = "" Then
+                kesinti1.Text = 0
+            End If
+            If eklenti1.Text = "" Then
+                eklenti1.Text = 0
+            End If
+            Dim kes As Double = kesinti1.Text
+            Dim ekl As Double = eklenti1.Text
 
-            toplamücret.Text = tyüc + tmüc
-            toplamücret.Text = CSng(toplamücret.Text).ToString("N2")
+            toplamücret.Text = tyüc + tmüc + ekl - kes
+            toplamücret.Text = CDbl(toplamücret.Text).ToString("N2")
 
             If nakitavans.Text = "" Then
                 nakitavans.Text = 0
             End If
+            If nakitavans2.Text = "" Then
+                nakitavans2.Text = 0
+            End If
             If bankaavans.Text = "" Then
                 bankaavans.Text = 0
+            End If
+            If besavans.Text = "" Then
+                besavans.Text = 0
             End If
 
 
             'KALAN
             Dim nak As Double = nakitavans.Text
+            Dim nak2 As Double = nakitavans2.Text
             Dim ban As Double = bankaavans.Text
-            Dim topavans As Double = nak + ban
+            Dim bes As Double = besavans.Text
+            Dim topavans As Double = nak + nak2 + ban + bes
             Dim toplamücre As Double = toplamücret.Text
             Dim ka As Double = toplamücre - topavans
             kalan.Text = ka
-            kalan.Text = CSng(kalan.Text).ToString("N2")
+            kalan.Text = CDbl(kalan.Text).ToString("N2")
 
 
-            Alacak.Text = CSng(toplamücre).ToString("N2")
-            Borç.Text = CSng(topavans).ToString("N2")
+            Alacak.Text = toplamücre.ToString("N2")
+            Borç.Text = topavans.ToString("N2")
         End If
     End Sub
 
@@ -509,10 +544,10 @@ Public Class PFisEkle
         kalan.Text = ka
         ' "N2" keeps the minus sign, so an overdrawn slip shows, for example, 1.000 − 1.200 as
         ' "-200,00".
-        kalan.Text = CSng(kalan.Text).ToString("N2")
+        kalan.Text = CDbl(kalan.Text).ToString("N2")
 
-        Alacak.Text = CSng(toplamücre).ToString("N2")
-        Borç.Text = CSng(topavans).ToString("N2")
+        Alacak.Text = toplamücre.ToString("N2")
+        Borç.Text = topavans.ToString("N2")
 
     End Sub
 
@@ -550,10 +585,10 @@ Public Class PFisEkle
         Dim toplamücre As Double = toplamücret.Text
         Dim ka As Double = toplamücre - topavans
         kalan.Text = ka
-        kalan.Text = CSng(kalan.Text).ToString("N2")
+        kalan.Text = CDbl(kalan.Text).ToString("N2")
 
-        Alacak.Text = CSng(toplamücre).ToString("N2")
-        Borç.Text = CSng(topavans).ToString("N2")
+        Alacak.Text = toplamücre.ToString("N2")
+        Borç.Text = topavans.ToString("N2")
 
         ' The bank list is shown only while the bank advance is above zero, which matches the
         ' save-time rule that a nonzero bank advance needs a bank.
@@ -644,7 +679,7 @@ Public Class PFisEkle
 
             'TOPLAM YEVMİYE ÜCRETİ
             tyücreti.Text = ygünücreti.Text * ygün.Text
-            tyücreti.Text = CSng(tyücreti.Text).ToString("N2")
+            tyücreti.Text = CDbl(tyücreti.Text).ToString("N2")
 
             'TOPLAM ÜCRET TOPLAMI
             Dim tyüc As Double = tyücreti.Text
@@ -655,28 +690,36 @@ Public Class PFisEkle
             ' 100 = 3.800.
             Dim tümücret As Double = tyüc + tmüc + ekl - kes
 
-            toplamücret.Text = CSng(tümücret).ToString("N2")
+            toplamücret.Text = tümücret.ToString("N2")
 
             If nakitavans.Text = "" Then
                 nakitavans.Text = 0
             End If
+            If nakitavans2.Text = "" Then
+                nakitavans2.Text = 0
+            End If
             If bankaavans.Text = "" Then
                 bankaavans.Text = 0
+            End If
+            If besavans.Text = "" Then
+                besavans.Text = 0
             End If
 
 
             'KALAN
 
             Dim nak As Double = nakitavans.Text
+            Dim nak2 As Double = nakitavans2.Text
             Dim ban As Double = bankaavans.Text
-            Dim topavans As Double = nak + ban
+            Dim bes As Double = besavans.Text
+            Dim topavans As Double = nak + nak2 + ban + bes
             Dim toplamücre As Double = toplamücret.Text
             Dim ka As Double = toplamücre - topavans
             kalan.Text = ka
-            kalan.Text = CSng(kalan.Text).ToString("N2")
+            kalan.Text = CDbl(kalan.Text).ToString("N2")
 
-            Alacak.Text = CSng(toplamücre).ToString("N2")
-            Borç.Text = CSng(topavans).ToString("N2")
+            Alacak.Text = toplamücre.ToString("N2")
+            Borç.Text = topavans.ToString("N2")
 
         End If
 
@@ -702,7 +745,7 @@ Public Class PFisEkle
 
             'TOPLAM YEVMİYE ÜCRETİ
             tyücreti.Text = ygünücreti.Text * ygün.Text
-            tyücreti.Text = CSng(tyücreti.Text).ToString("N2")
+            tyücreti.Text = CDbl(tyücreti.Text).ToString("N2")
 
             'TOPLAM ÜCRET TOPLAMI
             Dim tyüc As Double = tyücreti.Text
@@ -711,28 +754,36 @@ Public Class PFisEkle
             Dim ekl As Double = eklenti1.Text
             Dim tümücret As Double = tyüc + tmüc + ekl - kes
 
-            toplamücret.Text = CSng(tümücret).ToString("N2")
+            toplamücret.Text = tümücret.ToString("N2")
 
             If nakitavans.Text = "" Then
                 nakitavans.Text = 0
             End If
+            If nakitavans2.Text = "" Then
+                nakitavans2.Text = 0
+            End If
             If bankaavans.Text = "" Then
                 bankaavans.Text = 0
+            End If
+            If besavans.Text = "" Then
+                besavans.Text = 0
             End If
 
 
             'KALAN
 
             Dim nak As Double = nakitavans.Text
+            Dim nak2 As Double = nakitavans2.Text
             Dim ban As Double = bankaavans.Text
-            Dim topavans As Double = nak + ban
+            Dim bes As Double = besavans.Text
+            Dim topavans As Double = nak + nak2 + ban + bes
             Dim toplamücre As Double = toplamücret.Text
             Dim ka As Double = toplamücre - topavans
             kalan.Text = ka
-            kalan.Text = CSng(kalan.Text).ToString("N2")
+            kalan.Text = CDbl(kalan.Text).ToString("N2")
 
-            Alacak.Text = CSng(toplamücre).ToString("N2")
-            Borç.Text = CSng(topavans).ToString("N2")
+            Alacak.Text = toplamücre.ToString("N2")
+            Borç.Text = topavans.ToString("N2")
 
         End If
 
@@ -766,10 +817,10 @@ Public Class PFisEkle
         Dim toplamücre As Double = toplamücret.Text
         Dim ka As Double = toplamücre - topavans
         kalan.Text = ka
-        kalan.Text = CSng(kalan.Text).ToString("N2")
+        kalan.Text = CDbl(kalan.Text).ToString("N2")
 
-        Alacak.Text = CSng(toplamücre).ToString("N2")
-        Borç.Text = CSng(topavans).ToString("N2")
+        Alacak.Text = toplamücre.ToString("N2")
+        Borç.Text = topavans.ToString("N2")
 
 
     End Sub
@@ -881,10 +932,10 @@ Public Class PFisEkle
         Dim toplamücre As Double = toplamücret.Text
         Dim ka As Double = toplamücre - topavans
         kalan.Text = ka
-        kalan.Text = CSng(kalan.Text).ToString("N2")
+        kalan.Text = CDbl(kalan.Text).ToString("N2")
 
-        Alacak.Text = CSng(toplamücre).ToString("N2")
-        Borç.Text = CSng(topavans).ToString("N2")
+        Alacak.Text = toplamücre.ToString("N2")
+        Borç.Text = topavans.ToString("N2")
 
 
     End Sub

@@ -140,9 +140,9 @@ Public Class Rapor5
             gidecekkdv1 = 0
             gidecekiskonto1 = 0
         Else
-            gidecekkdv = CSng(gidecekmiktar).ToString("N2")
-            gidecekkdv1 = CSng(gidecekmiktar1).ToString("N2")
-            gidecekiskonto1 = CSng(gidecekiskonto).ToString("N2")
+            gidecekkdv = CDbl(gidecekmiktar).ToString("N2")
+            gidecekkdv1 = CDbl(gidecekmiktar1).ToString("N2")
+            gidecekiskonto1 = CDbl(gidecekiskonto).ToString("N2")
         End If
         e.Graphics.DrawString(fatadiz + " " + fmdsyfsrdnjlf, New Font("Tahoma", 10, FontStyle.Regular), New SolidBrush(Color.Black), 550, 5)
         e.Graphics.DrawString("CARİ HESAP HAREKET RAPORU ", New Font("Tahoma", 20, FontStyle.Regular), New SolidBrush(Color.Red), 50, 5)
@@ -178,9 +178,9 @@ Public Class Rapor5
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
-                    gidecekkdv1 = CSng(gidecekmiktar1).ToString("N2")
+                    gidecekkdv1 = CDbl(gidecekmiktar1).ToString("N2")
                     e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
-                    gidecekiskonto1 = CSng(gidecekiskonto).ToString("N2")
+                    gidecekiskonto1 = CDbl(gidecekiskonto).ToString("N2")
                     e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
@@ -198,9 +198,9 @@ Public Class Rapor5
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
-                    gidecekkdv1 = CSng(gidecekmiktar1).ToString("N2")
+                    gidecekkdv1 = CDbl(gidecekmiktar1).ToString("N2")
                     e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
-                    gidecekiskonto1 = CSng(gidecekiskonto).ToString("N2")
+                    gidecekiskonto1 = CDbl(gidecekiskonto).ToString("N2")
                     e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
@@ -215,9 +215,9 @@ Public Class Rapor5
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
-                    gidecekkdv1 = CSng(gidecekmiktar1).ToString("N2")
+                    gidecekkdv1 = CDbl(gidecekmiktar1).ToString("N2")
                     e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
-                    gidecekiskonto1 = CSng(gidecekiskonto).ToString("N2")
+                    gidecekiskonto1 = CDbl(gidecekiskonto).ToString("N2")
                     e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
@@ -232,9 +232,9 @@ Public Class Rapor5
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
-                    gidecekkdv1 = CSng(gidecekmiktar1).ToString("N2")
+                    gidecekkdv1 = CDbl(gidecekmiktar1).ToString("N2")
                     e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
-                    gidecekiskonto1 = CSng(gidecekiskonto).ToString("N2")
+                    gidecekiskonto1 = CDbl(gidecekiskonto).ToString("N2")
                     e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
@@ -249,9 +249,9 @@ Public Class Rapor5
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
-                    gidecekkdv1 = CSng(gidecekmiktar1).ToString("N2")
+                    gidecekkdv1 = CDbl(gidecekmiktar1).ToString("N2")
                     e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
-                    gidecekiskonto1 = CSng(gidecekiskonto).ToString("N2")
+                    gidecekiskonto1 = CDbl(gidecekiskonto).ToString("N2")
                     e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
@@ -266,9 +266,9 @@ Public Class Rapor5
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
-                    gidecekkdv1 = CSng(gidecekmiktar1).ToString("N2")
+                    gidecekkdv1 = CDbl(gidecekmiktar1).ToString("N2")
                     e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
-                    gidecekiskonto1 = CSng(gidecekiskonto).ToString("N2")
+                    gidecekiskonto1 = CDbl(gidecekiskonto).ToString("N2")
                     e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
@@ -283,9 +283,9 @@ Public Class Rapor5
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
-                    gidecekkdv1 = CSng(gidecekmiktar1).ToString("N2")
+                    gidecekkdv1 = CDbl(gidecekmiktar1).ToString("N2")
                     e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
-                    gidecekiskonto1 = CSng(gidecekiskonto).ToString("N2")
+                    gidecekiskonto1 = CDbl(gidecekiskonto).ToString("N2")
                     e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
@@ -300,9 +300,9 @@ Public Class Rapor5
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
-                    gidecekkdv1 = CSng(gidecekmiktar1).ToString("N2")
+                    gidecekkdv1 = CDbl(gidecekmiktar1).ToString("N2")
                     e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
-                    gidecekiskonto1 = CSng(gidecekiskonto).ToString("N2")
+                    gidecekiskonto1 = CDbl(gidecekiskonto).ToString("N2")
                     e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
@@ -317,9 +317,9 @@ Public Class Rapor5
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
-                    gidecekkdv1 = CSng(gidecekmiktar1).ToString("N2")
+                    gidecekkdv1 = CDbl(gidecekmiktar1).ToString("N2")
                     e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
-                    gidecekiskonto1 = CSng(gidecekiskonto).ToString("N2")
+                    gidecekiskonto1 = CDbl(gidecekiskonto).ToString("N2")
                     e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
@@ -334,9 +334,9 @@ Public Class Rapor5
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
-                    gidecekkdv1 = CSng(gidecekmiktar1).ToString("N2")
+                    gidecekkdv1 = CDbl(gidecekmiktar1).ToString("N2")
                     e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
-                    gidecekiskonto1 = CSng(gidecekiskonto).ToString("N2")
+                    gidecekiskonto1 = CDbl(gidecekiskonto).ToString("N2")
                     e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
@@ -351,9 +351,9 @@ Public Class Rapor5
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
-                    gidecekkdv1 = CSng(gidecekmiktar1).ToString("N2")
+                    gidecekkdv1 = CDbl(gidecekmiktar1).ToString("N2")
                     e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
-                    gidecekiskonto1 = CSng(gidecekiskonto).ToString("N2")
+                    gidecekiskonto1 = CDbl(gidecekiskonto).ToString("N2")
                     e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
@@ -368,9 +368,9 @@ Public Class Rapor5
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
-                    gidecekkdv1 = CSng(gidecekmiktar1).ToString("N2")
+                    gidecekkdv1 = CDbl(gidecekmiktar1).ToString("N2")
                     e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
-                    gidecekiskonto1 = CSng(gidecekiskonto).ToString("N2")
+                    gidecekiskonto1 = CDbl(gidecekiskonto).ToString("N2")
                     e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
@@ -385,9 +385,9 @@ Public Class Rapor5
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
-                    gidecekkdv1 = CSng(gidecekmiktar1).ToString("N2")
+                    gidecekkdv1 = CDbl(gidecekmiktar1).ToString("N2")
                     e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
-                    gidecekiskonto1 = CSng(gidecekiskonto).ToString("N2")
+                    gidecekiskonto1 = CDbl(gidecekiskonto).ToString("N2")
                     e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
@@ -402,9 +402,9 @@ Public Class Rapor5
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
-                    gidecekkdv1 = CSng(gidecekmiktar1).ToString("N2")
+                    gidecekkdv1 = CDbl(gidecekmiktar1).ToString("N2")
                     e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
-                    gidecekiskonto1 = CSng(gidecekiskonto).ToString("N2")
+                    gidecekiskonto1 = CDbl(gidecekiskonto).ToString("N2")
                     e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
@@ -419,9 +419,9 @@ Public Class Rapor5
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
-                    gidecekkdv1 = CSng(gidecekmiktar1).ToString("N2")
+                    gidecekkdv1 = CDbl(gidecekmiktar1).ToString("N2")
                     e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
-                    gidecekiskonto1 = CSng(gidecekiskonto).ToString("N2")
+                    gidecekiskonto1 = CDbl(gidecekiskonto).ToString("N2")
                     e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
@@ -437,8 +437,9 @@ Public Class Rapor5
                 Tarih00 = tablo000.Rows(SRNO - 1).ItemArray(1).ToString
                 kodu = tablo000.Rows(SRNO - 1).ItemArray(7).ToString
                 miktar = tablo000.Rows(SRNO - 1).ItemArray(5).ToString
-                mvz = tablo000.Rows(SRNO - 1).ItemArray(8).ToString
-                mvz1 = tablo000.Rows(SRNO - 1).ItemArray(9).ToString
+                ' An empty debit or credit is read as 0.
+                mvz = If(IsDBNull(tablo000.Rows(SRNO - 1).ItemArray(8)), 0, tablo000.Rows(SRNO - 1).ItemArray(8)).ToString
+                mvz1 = If(IsDBNull(tablo000.Rows(SRNO - 1).ItemArray(9)), 0, tablo000.Rows(SRNO - 1).ItemArray(9)).ToString
                 ' Only positive amounts count. Column 8 is the debit and column 9 the credit, and
                 ' the balance moves by debit minus credit. Example: a debit of 100 followed by a
                 ' credit of 40 prints balances of 100.00 and 60.00, with a debit total of 100 and
@@ -457,9 +458,9 @@ Public Class Rapor5
                 End If
                 ' The totals were updated from the raw values above; from here on mvz and mvz1
                 ' hold display text only.
-                mvz = CSng(mvz).ToString("N2")
-                mvz1 = CSng(mvz1).ToString("N2")
-                gidecekkdv = CSng(gidecekmiktar).ToString("N2")
+                mvz = CDbl(mvz).ToString("N2")
+                mvz1 = CDbl(mvz1).ToString("N2")
+                gidecekkdv = CDbl(gidecekmiktar).ToString("N2")
                 ' The entry counts as one line here; each stock line adds one more below.
                 Fhsayisi += 1
 
@@ -515,8 +516,8 @@ Public Class Rapor5
                         End If
                         ' The unit price uses four decimals (N4) and the line total two (N2), both
                         ' with the current culture's separators.
-                        NYeniStokS = CSng(NYeniStokS).ToString("N4")
-                        NYeniStokT = CSng(NYeniStokT).ToString("N2")
+                        NYeniStokS = CDbl(NYeniStokS).ToString("N4")
+                        NYeniStokT = CDbl(NYeniStokT).ToString("N2")
                         e.Graphics.DrawString(stokisim, New Font(raporfont, yaziBoyutu - 1, FontStyle.Regular), New SolidBrush(Color.Black), 130, 100 + FaturaSırtoplam)
                         e.Graphics.DrawString(newsntr + "  " + NYeniStokK, New Font(raporfont, yaziBoyutu - 1, FontStyle.Regular), New SolidBrush(Color.Black), 400, 100 + FaturaSırtoplam, sf)
                         e.Graphics.DrawString(NYeniStokS, New Font(raporfont, yaziBoyutu - 1, FontStyle.Regular), New SolidBrush(Color.Black), 470, 100 + FaturaSırtoplam, sf)
@@ -534,9 +535,9 @@ Public Class Rapor5
             e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
             e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
             e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
-            gidecekkdv1 = CSng(gidecekmiktar1).ToString("N2")
+            gidecekkdv1 = CDbl(gidecekmiktar1).ToString("N2")
             e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
-            gidecekiskonto1 = CSng(gidecekiskonto).ToString("N2")
+            gidecekiskonto1 = CDbl(gidecekiskonto).ToString("N2")
             e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
             e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 

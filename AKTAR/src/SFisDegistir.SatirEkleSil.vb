@@ -54,9 +54,15 @@ Partial Public Class SFisDegistir
         ' using the current culture.
         Dim HTutarKdvli As String = HTutar.Text * (HKdvOranı.Text / 100) + HTutar.Text
 
-        ' Only a new line takes the next number. A changed line keeps the number in HHSatırno,
+        ' Only a new line takes the next number, after the highest on the slip (after a delete the
+        ' count alone would repeat the last line's). A changed line keeps the number in HHSatırno,
         ' which the UPDATE uses to find it.
-        If EKLE.Text = "+ EKLE" Then SatırSayısı.Text = SatırSayısı.Text + 1
+        If EKLE.Text = "+ EKLE" Then
+            For Each satir As DataGridViewRow In dg1.Rows
+                If CDbl(satir.Cells(9).Value) > CDbl(SatırSayısı.Text) Then SatırSayısı.Text = satir.Cells(9).Value
+            Next
+            SatırSayısı.Text = SatırSayısı.Text + 1
+        End If
 
         ' Each step opens its own connection and there is no transaction, so a failure partway
         ' leaves the earlier writes in place.
@@ -229,7 +235,10 @@ Partial Public Class SFisDegistir
         If Bİskonto.Text = "" Or Bİskonto.Text = "0" Then
             ' VAT is the sum with VAT minus the sum without it. For example, 118 - 100 gives 18.
             BKDV.Text = BYekün.Text - BToplam.Text
-        Else : BKDV.Text = BYekün.Text - BNetToplam.Text
+            ' BYekün holds the lines after their own discounts, with VAT, but not IT's discount,
+            ' which the net has taken off too: it is added back. For example, 500 less 50 on the
+            ' line at 18 % and 10 in IT give 531 - 440 - 10 = 81.
+        Else : BKDV.Text = BYekün.Text - BNetToplam.Text - bisbir
         End If
         BKDV.Text = CType(BKDV.Text, Decimal).ToString("N2")
 
@@ -240,7 +249,7 @@ Partial Public Class SFisDegistir
         Dim komut8 As New OleDbCommand
         baglan8.Open()
         komut8.Connection = baglan8
-        ' BYekün comes from the stored line amounts with VAT, before any discount.
+        ' BYekün comes from the stored line amounts with VAT, before IT's discount.
         komut8.CommandText = "UPDATE SFISB SET [BToplam]=?, [BKDV]=?, [BYekün]=?, [BAçıklama1]=?, [BAçıklama2]=?, [Bİskonto]=?, [BNetToplam]=? where BBelgeNo= ?"
         komut8.Parameters.AddWithValue("?", BToplam.Text)
         komut8.Parameters.AddWithValue("?", BKDV.Text)
@@ -259,9 +268,15 @@ Partial Public Class SFisDegistir
         ' The closed connection is reopened, which OleDbConnection allows.
         baglan8.Open()
         baglan55.Connection = baglan8
-        ' Every customer account row of this slip with type 'SFiS' gets the gross amount as debit
-        ' and a zero credit.
-        baglan55.CommandText = "UPDATE FIS_CARI SET [Borç]=?, [Alacak]='0' WHERE [BelgeTürü]='SFiS' and [BelgeNo]=?"
+        ' Each 'SFiS' ledger row of this slip keeps its side: the debits (the account's, and KASA's
+        ' or the card's on a cash or card slip) and the account's collection credit take the
+        ' gross amount.
+        baglan55.CommandText = "UPDATE FIS_CARI SET [Borç]=?, [Alacak]='0' WHERE [BelgeTürü]='SFiS' and [BelgeNo]=? and [Alacak]=0"
+        baglan55.Parameters.AddWithValue("?", BYekün.Text)
+        baglan55.Parameters.AddWithValue("?", BBelgeNo.Text)
+        baglan55.ExecuteNonQuery()
+        baglan55.Parameters.Clear()
+        baglan55.CommandText = "UPDATE FIS_CARI SET [Alacak]=? WHERE [BelgeTürü]='SFiS' and [BelgeNo]=? and [Alacak]<>0"
         baglan55.Parameters.AddWithValue("?", BYekün.Text)
         baglan55.Parameters.AddWithValue("?", BBelgeNo.Text)
         baglan55.ExecuteNonQuery()
@@ -291,6 +306,26 @@ Partial Public Class SFisDegistir
             komut5.Parameters.AddWithValue("?", BCariKodu.Text)
         End If
         komut5.ExecuteNonQuery()
+        ' FIS_STOK has no line number, so the UPDATE also gave the changed line's values to the
+        ' other lines with its stock code: as in SİL, that code's movements are written again
+        ' from the lines on the slip.
+        If EKLE.Text = "= DEĞİŞTİR" Then
+            komut5.Parameters.Clear()
+            komut5.CommandText = "DELETE FROM FIS_STOK WHERE BelgeNo= ? and StokKodu= ? and BelgeTürü= 'SFiS'"
+            komut5.Parameters.AddWithValue("?", BBelgeNo.Text)
+            komut5.Parameters.AddWithValue("?", HStokKodu.Text)
+            komut5.ExecuteNonQuery()
+            komut5.Parameters.Clear()
+            komut5.CommandText = "INSERT INTO FIS_STOK ( Çıkan, Alacak, Tutar, BelgeNo, StokKodu, StokAdı, FişNo, Tarih, Açıklama, BelgeTürü, Kdvli, CariKodu ) SELECT HMiktar, HFiyat, HTutar, ?, HStokKodu, HStokAdı, ?, ?, ?, 'SFiS', HKdvliTutar, ? FROM SFISH WHERE HBelgeNo=? AND HStokKodu=?"
+            komut5.Parameters.AddWithValue("?", BBelgeNo.Text)
+            komut5.Parameters.AddWithValue("?", BBelgeNo.Text)
+            komut5.Parameters.AddWithValue("?", BGün.Text & "." & BAy.Text & "." & BYıl.Text)
+            komut5.Parameters.AddWithValue("?", BAçıklama.Text)
+            komut5.Parameters.AddWithValue("?", BCariKodu.Text)
+            komut5.Parameters.AddWithValue("?", BBelgeNo.Text)
+            komut5.Parameters.AddWithValue("?", HStokKodu.Text)
+            komut5.ExecuteNonQuery()
+        End If
         baglan5.Close()
 
         'Eklenecek stok bilgilerini kutucuklardan siliyoruz.
@@ -339,9 +374,21 @@ Partial Public Class SFisDegistir
         ' The command is reused, so the first statement's parameters must be cleared or they would
         ' be sent again, ahead of the new ones.
         komut82.Parameters.Clear()
-        ' This matches on stock code alone, so every stock movement of this slip with that code is
-        ' removed.
+        ' This matches on stock code alone (FIS_STOK has no line number), so every stock movement
+        ' of this slip with that code is removed.
         komut82.CommandText = "DELETE FROM FIS_STOK WHERE BelgeNo= ? and StokKodu= ? and BelgeTürü= 'SFiS'"
+        komut82.Parameters.AddWithValue("?", BBelgeNo.Text)
+        komut82.Parameters.AddWithValue("?", HStokKodu.Text)
+        komut82.ExecuteNonQuery()
+        ' The lines still on the slip with that code get their movements back, with the values
+        ' that EKLE's FIS_STOK insert writes for a new line.
+        komut82.Parameters.Clear()
+        komut82.CommandText = "INSERT INTO FIS_STOK ( Çıkan, Alacak, Tutar, BelgeNo, StokKodu, StokAdı, FişNo, Tarih, Açıklama, BelgeTürü, Kdvli, CariKodu ) SELECT HMiktar, HFiyat, HTutar, ?, HStokKodu, HStokAdı, ?, ?, ?, 'SFiS', HKdvliTutar, ? FROM SFISH WHERE HBelgeNo=? AND HStokKodu=?"
+        komut82.Parameters.AddWithValue("?", BBelgeNo.Text)
+        komut82.Parameters.AddWithValue("?", BBelgeNo.Text)
+        komut82.Parameters.AddWithValue("?", BGün.Text & "." & BAy.Text & "." & BYıl.Text)
+        komut82.Parameters.AddWithValue("?", BAçıklama.Text)
+        komut82.Parameters.AddWithValue("?", BCariKodu.Text)
         komut82.Parameters.AddWithValue("?", BBelgeNo.Text)
         komut82.Parameters.AddWithValue("?", HStokKodu.Text)
         komut82.ExecuteNonQuery()
@@ -358,7 +405,8 @@ Partial Public Class SFisDegistir
         command12.Fill(ds12)
         dg1.DataSource = ds12
         connection12.Close()
-        ' The line fields are cleared only after both deletes have used HStokKodu and HHSatırno.
+        ' The line fields are cleared only after the deletes and the insert have used HStokKodu and
+        ' HHSatırno.
         HStokKodu.Text = ""
         HStokAdı.Text = ""
         HKdvOranı.Text = "00"
@@ -372,11 +420,10 @@ Partial Public Class SFisDegistir
         ''hareketlerin sayısını belirlemeye yarıyor. 
         Dim RowSayısı22 As Double
         RowSayısı22 = dg1.Rows.Count
-        ' When the last line was deleted, the handler stops here and the header and customer
-        ' totals are not rewritten.
+        ' When the last line was deleted, the sums below come out 0 and the header and customer
+        ' totals are written with them.
         If RowSayısı22 = 0 Or RowSayısı22 = -1 Then
             MsgBox("satır boş")
-            Exit Sub
         End If
 
         '' HTUTAR SATIRTOPLAM
@@ -388,7 +435,8 @@ Partial Public Class SFisDegistir
         connection12.Close()
         Dim stoktoplam22 As Double
         stoktoplam22 = 0
-        stoktoplam22 = ds22.Rows(0).ItemArray(0).ToString
+        ' With no line left SUM yields Null, read as "", and the total stays 0.
+        If ds22.Rows(0).ItemArray(0).ToString <> "" Then stoktoplam22 = ds22.Rows(0).ItemArray(0).ToString
         BToplam.Text = stoktoplam22
 
         ''HKDVTUTAR SATIRKDV
@@ -401,7 +449,7 @@ Partial Public Class SFisDegistir
         connection12.Close()
         Dim stoktoplam22kdvliTutar As Double
         stoktoplam22kdvliTutar = 0
-        stoktoplam22kdvliTutar = ds22kdvliTutar.Rows(0).ItemArray(0).ToString
+        If ds22kdvliTutar.Rows(0).ItemArray(0).ToString <> "" Then stoktoplam22kdvliTutar = ds22kdvliTutar.Rows(0).ItemArray(0).ToString
         BYekün.Text = stoktoplam22kdvliTutar
 
         ''%1
@@ -464,7 +512,12 @@ Partial Public Class SFisDegistir
         Dim baglan55 As New OleDbCommand
         connection12.Open()
         baglan55.Connection = connection12
-        baglan55.CommandText = "UPDATE FIS_CARI SET [Borç]=?, [Alacak]='0' WHERE [BelgeTürü]='SFiS' and [BelgeNo]=?"
+        baglan55.CommandText = "UPDATE FIS_CARI SET [Borç]=?, [Alacak]='0' WHERE [BelgeTürü]='SFiS' and [BelgeNo]=? and [Alacak]=0"
+        baglan55.Parameters.AddWithValue("?", BYekün.Text)
+        baglan55.Parameters.AddWithValue("?", BBelgeNo.Text)
+        baglan55.ExecuteNonQuery()
+        baglan55.Parameters.Clear()
+        baglan55.CommandText = "UPDATE FIS_CARI SET [Alacak]=? WHERE [BelgeTürü]='SFiS' and [BelgeNo]=? and [Alacak]<>0"
         baglan55.Parameters.AddWithValue("?", BYekün.Text)
         baglan55.Parameters.AddWithValue("?", BBelgeNo.Text)
         baglan55.ExecuteNonQuery()

@@ -23,7 +23,7 @@ Public Class SSiparisDegistir
             BBelgeNo.Select()
             Exit Sub
         End If
-        If HTutar.Text = "0" Then
+        If CDbl(HTutar.Text) = 0 Then
             MsgBox("Dikkat.Hareket Satırındaki TUTAR sıfır olamaz.")
             HStokKodu.Select()
             Exit Sub
@@ -91,6 +91,11 @@ Public Class SSiparisDegistir
         If miktar = 5 Then
             TOPLAMTUTAR = dg1.Item(9, 0).Value + Convert.ToDouble(dg1.Item(9, 1).Value) + Convert.ToDouble(dg1.Item(9, 2).Value) + Convert.ToDouble(dg1.Item(9, 3).Value) + Convert.ToDouble(dg1.Item(9, 4).Value)
         End If
+        If miktar > 5 Then
+            For i As Integer = 0 To miktar - 1
+                TOPLAMTUTAR = TOPLAMTUTAR + Convert.ToDouble(dg1.Item(9, i).Value)
+            Next
+        End If
         BToplam.Text = TOPLAMTUTAR
         Dim TOPLAMtutar1 As Double
         TOPLAMtutar1 = 0
@@ -108,6 +113,11 @@ Public Class SSiparisDegistir
         End If
         If miktar = 5 Then
             TOPLAMtutar1 = dg1.Item(10, 0).Value + Convert.ToDouble(dg1.Item(10, 1).Value) + Convert.ToDouble(dg1.Item(10, 2).Value) + Convert.ToDouble(dg1.Item(10, 3).Value) + Convert.ToDouble(dg1.Item(10, 4).Value)
+        End If
+        If miktar > 5 Then
+            For i As Integer = 0 To miktar - 1
+                TOPLAMtutar1 = TOPLAMtutar1 + Convert.ToDouble(dg1.Item(10, i).Value)
+            Next
         End If
         BYekün.Text = TOPLAMtutar1
         ' Both operands were already reformatted to N2 by their TextChanged handlers, so this
@@ -143,6 +153,11 @@ Public Class SSiparisDegistir
         FCariWin.Show()
     End Sub
     Private Sub SSIPARIS_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The entry row starts at zero, as in SSiparisEkle, so the Leave handlers always multiply
+        ' and format numbers.
+        HMiktar.Text = "0"
+        HFiyat.Text = "0"
+        HTutar.Text = "0"
         Dim baglanti As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
         Dim l As New OleDb.OleDbDataAdapter("select * from SSIPARISB where BBelgeNo=? ", baglanti)
         ' Load looks up the header by whatever BBelgeNo holds, so the caller sets BBelgeNo.Text

@@ -11,8 +11,8 @@ Partial Public Class SfaturaDegistir
     ''' </summary>
     Private Sub EKLE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EKLE.Click
 
-        ' SatırSayısı holds the running line number written to HSatırNo on insert: the next
-        ' after the lines the grid shows.
+        ' SatırSayısı holds the count of the lines the grid shows, for the 20-line limit; a new
+        ' line's number (HSatırNo) is set from it below.
         SatırSayısı.Text = dg1.Rows.Count
 
         Dim hatasoruksicaksilsin As MsgBoxResult
@@ -97,6 +97,17 @@ Partial Public Class SfaturaDegistir
         ' Only a new line gets a new number; a changed line keeps the number in HHSatırno.
         If EKLE.Text = "+ EKLE" Then
             SatırSayısı.Text = SatırSayısı.Text + 1
+            ' After a deleted line the count lags behind the numbers still on the invoice: the
+            ' new line then follows the highest of them, so that no two lines share the number
+            ' that DEĞİŞTİR and SİL go by.
+            Dim bakno As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb")
+            Dim verno As New OleDbDataAdapter("SELECT MAX (HSatırNo) FROM SFATURAH where HBelgeNo=?", bakno)
+            verno.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
+            bakno.Open()
+            Dim tableno As New DataTable
+            verno.Fill(tableno)
+            bakno.Close()
+            If tableno.Rows(0).ItemArray(0).ToString <> "" Then SatırSayısı.Text = tableno.Rows(0).ItemArray(0) + 1
         End If
         '############SATIRI İNDİRME KISMI BAŞLA#############
         Dim dosyayolu2 As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DATA.mdb"
@@ -271,7 +282,7 @@ Partial Public Class SfaturaDegistir
 
 
             BKdv1.Text = kdvyek1
-            BKdv1.Text = CType(BKdv1.Text, Single).ToString("N2")
+            BKdv1.Text = CType(BKdv1.Text, Double).ToString("N2")
 
             '############SEÇİLİ BELGE NO kdvliTOPLAMı %01 TOPLAM ALMAK SON############
 
@@ -294,7 +305,7 @@ Partial Public Class SfaturaDegistir
 
 
             BKdv8.Text = kdvyek2
-            BKdv8.Text = CType(BKdv8.Text, Single).ToString("N2")
+            BKdv8.Text = CType(BKdv8.Text, Double).ToString("N2")
 
             '############SEÇİLİ BELGE NO kdvliTOPLAMı %08 TOPLAM ALMAK SON############
 
@@ -317,7 +328,7 @@ Partial Public Class SfaturaDegistir
 
 
             BKdv18.Text = kdvyek3
-            BKdv18.Text = CType(BKdv18.Text, Single).ToString("N2")
+            BKdv18.Text = CType(BKdv18.Text, Double).ToString("N2")
 
             '############SEÇİLİ BELGE NO kdvliTOPLAMı %18 TOPLAM ALMAK SON############
 
@@ -332,7 +343,7 @@ Partial Public Class SfaturaDegistir
 
             End If
             '############## KDV HESAPLAMASI SON ####################
-            BKDV.Text = CType(BKDV.Text, Single).ToString("N2")
+            BKDV.Text = CType(BKDV.Text, Double).ToString("N2")
 
 
             '^^^^^^^^^^^^^^^^^^^SEÇİLİ FATURA İNFO GÜNCELLEM  ^^^^^^^^^^^^^^^^^^^^^^^
@@ -370,12 +381,15 @@ Partial Public Class SfaturaDegistir
             ' reused here.
             baglanti3.Open()
             komut6.Connection = baglanti3
-            ' The ledger entry's debit becomes the VAT-inclusive total and its credit is
-            ' zeroed; if no SFATURA entry exists for this number, nothing is updated and no
-            ' error is raised.
-            komut6.CommandText = "UPDATE FIS_CARI SET [Borç]=?, [Alacak]='0' WHERE [BelgeTürü]='SFATURA' and [BelgeNo]=?"
+            ' The debit rows (the customer's, and for cash or card the settlement account's) get
+            ' the VAT-inclusive total as debit, and the payment's credit row gets it as credit;
+            ' if no SFATURA entry exists for this number, nothing is updated and no error is
+            ' raised.
+            komut6.CommandText = "UPDATE FIS_CARI SET [Borç]=?, [Alacak]='0' WHERE [BelgeTürü]='SFATURA' and [BelgeNo]=? and [Alacak]=0"
             komut6.Parameters.AddWithValue("?", BYekün.Text)
             komut6.Parameters.AddWithValue("?", BBelgeNo.Text)
+            komut6.ExecuteNonQuery()
+            komut6.CommandText = "UPDATE FIS_CARI SET [Alacak]=? WHERE [BelgeTürü]='SFATURA' and [BelgeNo]=? and [Alacak]<>0"
             komut6.ExecuteNonQuery()
             baglanti3.Close()
 
@@ -388,8 +402,8 @@ Partial Public Class SfaturaDegistir
             komut7 = New OleDbCommand
 
             ' The stock movement is found by document number, stock code and stock name; if a
-            ' changed line has a new code or name, no row matches and the update quietly
-            ' affects nothing.
+            ' changed line has a new name, no row matches and the update affects nothing. A
+            ' changed line's movements are written again from the lines below.
             baglanti7.Open()
             komut7.Connection = baglanti7
             If HStokKodu.Text = "" Then
@@ -420,6 +434,23 @@ Partial Public Class SfaturaDegistir
             End If
 
             komut7.ExecuteNonQuery()
+            ' FIS_STOK has no line number, so the update above sets every movement of this stock
+            ' code to the changed line: they are all written again, one for each line with the code.
+            If EKLE.Text = "= DEĞİŞTİR" Then
+                komut7.CommandText = "DELETE FROM FIS_STOK WHERE BelgeNo= ? and StokKodu= ? and BelgeTürü= 'SFATURA'"
+                komut7.Parameters.Clear()
+                komut7.Parameters.AddWithValue("?", BBelgeNo.Text)
+                komut7.Parameters.AddWithValue("?", HStokKodu.Text)
+                komut7.ExecuteNonQuery()
+                komut7.CommandText = "INSERT INTO FIS_STOK ( Çıkan, Alacak, Tutar, BelgeNo, StokKodu, StokAdı, FişNo, Tarih, Açıklama, BelgeTürü, Kdvli, CariKodu ) SELECT HMiktar, HFiyat, HTutar, HBelgeNo, HStokKodu, HStokAdı, HBelgeNo, ?, ?, 'SFATURA', HKdvliTutar, ? FROM SFATURAH WHERE HBelgeNo= ? and HStokKodu= ?"
+                komut7.Parameters.Clear()
+                komut7.Parameters.AddWithValue("?", BGün.Text & "." & BAy.Text & "." & BYıl.Text)
+                komut7.Parameters.AddWithValue("?", BAçıklama.Text)
+                komut7.Parameters.AddWithValue("?", BCariKodu.Text)
+                komut7.Parameters.AddWithValue("?", BBelgeNo.Text)
+                komut7.Parameters.AddWithValue("?", HStokKodu.Text)
+                komut7.ExecuteNonQuery()
+            End If
             baglanti7.Close()
 
             '######### FIS_CARI ve FIS_STOK #########
@@ -494,12 +525,21 @@ Partial Public Class SfaturaDegistir
             komut2.Parameters.AddWithValue("?", BBelgeNo.Text)
             komut2.Parameters.AddWithValue("?", HHSatırno.Text)
             komut2.ExecuteNonQuery()
-            ' Removes every SFATURA stock movement for this document and stock code, not just
-            ' the one for the deleted line, so other lines with the same code lose theirs too.
+            ' Removes every SFATURA stock movement for this document and stock code (FIS_STOK
+            ' has no line number), then writes again one for each line still holding the code.
             komut2.CommandText = "DELETE FROM FIS_STOK WHERE BelgeNo= ? and StokKodu= ? and BelgeTürü= 'SFATURA'"
             ' The command is reused, so the two earlier values must go; "?" binds by position
             ' and old values would fill the new placeholders first.
             komut2.Parameters.Clear()
+            komut2.Parameters.AddWithValue("?", BBelgeNo.Text)
+            komut2.Parameters.AddWithValue("?", HStokKodu.Text)
+            komut2.ExecuteNonQuery()
+            ' The same values as EKLE writes for a new line's movement.
+            komut2.CommandText = "INSERT INTO FIS_STOK ( Çıkan, Alacak, Tutar, BelgeNo, StokKodu, StokAdı, FişNo, Tarih, Açıklama, BelgeTürü, Kdvli, CariKodu ) SELECT HMiktar, HFiyat, HTutar, HBelgeNo, HStokKodu, HStokAdı, HBelgeNo, ?, ?, 'SFATURA', HKdvliTutar, ? FROM SFATURAH WHERE HBelgeNo= ? and HStokKodu= ?"
+            komut2.Parameters.Clear()
+            komut2.Parameters.AddWithValue("?", BGün.Text & "." & BAy.Text & "." & BYıl.Text)
+            komut2.Parameters.AddWithValue("?", BAçıklama.Text)
+            komut2.Parameters.AddWithValue("?", BCariKodu.Text)
             komut2.Parameters.AddWithValue("?", BBelgeNo.Text)
             komut2.Parameters.AddWithValue("?", HStokKodu.Text)
             komut2.ExecuteNonQuery()
@@ -541,11 +581,11 @@ Partial Public Class SfaturaDegistir
             EKLE.Text = "+ EKLE"
             SİL.Visible = False
 
-            ' If the last line was deleted, the header and ledger keep their previous totals.
+            ' If the last line was deleted, the totals below come out 0 and the header and
+            ' ledger are written with them.
             Dim toplamsatirsayisi As Double = dg1.Rows.Count
             If toplamsatirsayisi = 0 Or toplamsatirsayisi = -1 Then
                 MsgBox("satır boş")
-                Exit Sub
             End If
             '############SEÇİLİ BELGE NO TOPLAMI ALMAK ############
 
@@ -559,11 +599,40 @@ Partial Public Class SfaturaDegistir
             fat_kalem_toplami.Fill(sum_fat_kalem_toplam)
             baglanti222.Close()
             Dim sonuc2 As Double = 0
-            sonuc2 = sum_fat_kalem_toplam.Rows(0).ItemArray(0).ToString
+            ' With no line left SUM yields Null, read as "", and the total stays 0.
+            If sum_fat_kalem_toplam.Rows(0).ItemArray(0).ToString <> "" Then sonuc2 = sum_fat_kalem_toplam.Rows(0).ItemArray(0).ToString
 
             BToplam.Text = sonuc2
 
             '############SEÇİLİ BELGE NO TOPLAMI ALMAK SON############
+
+            '############SEÇİLİ BELGE NO TOPLAM İNDİRİM ALMAK ############
+
+            ' As EKLE does: the remaining lines' discounts plus IT, and the net after them.
+            Dim kdvtoplam7 As OleDbDataAdapter
+            kdvtoplam7 = New OleDbDataAdapter("SELECT SUM (HİskTutar) FROM SFATURAH where HBelgeNo=?  ", baglanti222)
+            kdvtoplam7.SelectCommand.Parameters.AddWithValue("?", BBelgeNo.Text)
+            baglanti222.Open()
+            Dim kdvsum7 As DataTable
+            kdvsum7 = New DataTable
+            kdvtoplam7.Fill(kdvsum7)
+            baglanti222.Close()
+            Dim Toplam11 As Double = 0
+            If kdvsum7.Rows(0).ItemArray(0).ToString <> "" Then Toplam11 = kdvsum7.Rows(0).ItemArray(0).ToString
+
+            KISKTUTAR.Text = Toplam11
+            KISKTUTAR.Text = CType(KISKTUTAR.Text, Double).ToString("N2")
+            Dim toplamkalemiskonto As Double
+            Dim toplamfaturaiskonto As Double
+            toplamkalemiskonto = KISKTUTAR.Text
+            toplamfaturaiskonto = IT.Text
+
+            Bİskonto.Text = toplamkalemiskonto + toplamfaturaiskonto
+            Bİskonto.Text = CType(Bİskonto.Text, Double).ToString("N2")
+            BNetToplam.Text = BToplam.Text - Bİskonto.Text
+            BNetToplam.Text = CType(BNetToplam.Text, Double).ToString("N2")
+
+            '#############SEÇİLİ BELGE NO TOPLAM İNDİRİM ALMAK SON#############
 
             '############SEÇİLİ BELGE NO kdvliTOPLAMI ALMAK ############
 
@@ -576,7 +645,7 @@ Partial Public Class SfaturaDegistir
             kdvtoplam11.Fill(kdvsum11)
             baglanti222.Close()
             Dim kdvliToplam As Double = 0
-            kdvliToplam = kdvsum11.Rows(0).ItemArray(0).ToString
+            If kdvsum11.Rows(0).ItemArray(0).ToString <> "" Then kdvliToplam = kdvsum11.Rows(0).ItemArray(0).ToString
             BYekün.Text = kdvliToplam
 
             '#############SEÇİLİ BELGE NO TOPLAMI ALMAK SON#############
@@ -599,7 +668,7 @@ Partial Public Class SfaturaDegistir
 
 
             BKdv1.Text = kdvyek1
-            BKdv1.Text = CType(BKdv1.Text, Single).ToString("N2")
+            BKdv1.Text = CType(BKdv1.Text, Double).ToString("N2")
 
             '############SEÇİLİ BELGE NO kdvliTOPLAMı %01 TOPLAM ALMAK SON############
 
@@ -621,7 +690,7 @@ Partial Public Class SfaturaDegistir
 
 
             BKdv8.Text = kdvyek2
-            BKdv8.Text = CType(BKdv8.Text, Single).ToString("N2")
+            BKdv8.Text = CType(BKdv8.Text, Double).ToString("N2")
 
             '############SEÇİLİ BELGE NO kdvliTOPLAMı %08 TOPLAM ALMAK SON############
 
@@ -643,15 +712,15 @@ Partial Public Class SfaturaDegistir
 
 
             BKdv18.Text = kdvyek3
-            BKdv18.Text = CType(BKdv18.Text, Single).ToString("N2")
+            BKdv18.Text = CType(BKdv18.Text, Double).ToString("N2")
 
             '############SEÇİLİ BELGE NO kdvliTOPLAMı %18 TOPLAM ALMAK SON############
 
             '############## KDV HESAPLAMASI ####################
-            BKDV.Text = BYekün.Text - BToplam.Text
-            ' Discounts are not recalculated on delete; the header receives Bİskonto and
-            ' BNetToplam as they currently stand.
-            BKDV.Text = CType(BKDV.Text, Single).ToString("N2")
+            ' BYekün is the sum of the lines after their discounts, so the VAT is taken off the
+            ' net; with no discount the net equals BToplam.
+            BKDV.Text = BYekün.Text - BNetToplam.Text
+            BKDV.Text = CType(BKDV.Text, Double).ToString("N2")
             '############## KDV HESAPLAMASI SON ####################
 
 
@@ -667,10 +736,13 @@ Partial Public Class SfaturaDegistir
             baglanti222.Open()
             komut6.Connection = baglanti222
             ' Here the ledger is written before the header, the reverse of the add path; the
-            ' two updates do not depend on each other.
-            komut6.CommandText = "UPDATE FIS_CARI SET [Borç]=?, [Alacak]='0' WHERE [BelgeTürü]='SFATURA' and [BelgeNo]=?"
+            ' two updates do not depend on each other. Debit rows take the total as debit, the
+            ' payment's credit row as credit.
+            komut6.CommandText = "UPDATE FIS_CARI SET [Borç]=?, [Alacak]='0' WHERE [BelgeTürü]='SFATURA' and [BelgeNo]=? and [Alacak]=0"
             komut6.Parameters.AddWithValue("?", BYekün.Text)
             komut6.Parameters.AddWithValue("?", BBelgeNo.Text)
+            komut6.ExecuteNonQuery()
+            komut6.CommandText = "UPDATE FIS_CARI SET [Alacak]=? WHERE [BelgeTürü]='SFATURA' and [BelgeNo]=? and [Alacak]<>0"
             komut6.ExecuteNonQuery()
             baglanti222.Close()
 

@@ -18,7 +18,7 @@ Partial Public Class afaturaEkle
         ' separators. For example, 1234.56 shown as "1.234,56" gives LeftD "1234" and RightD "56".
         Dstr = BYekün.Text
 
-        ' Only amounts below 100000 are split; larger ones leave both parts at "0".
+        ' Amounts of 100000 or more take the whole part and the last two digits.
         LeftD = "0"
         If CDbl(Dstr) = 0 Then LeftD = "0"
         If CDbl(Dstr) < 10 And CDbl(Dstr) > 0 Then LeftD = Mid(Dstr, 1, 1)
@@ -26,6 +26,7 @@ Partial Public Class afaturaEkle
         If CDbl(Dstr) < 1000 And CDbl(Dstr) > 99.99 Then LeftD = Mid(Dstr, 1, 3)
         If CDbl(Dstr) < 10000 And CDbl(Dstr) > 999.99 Then LeftD = (Mid(Dstr, 1, 1) & Mid(Dstr, 3, 3))
         If CDbl(Dstr) < 100000 And CDbl(Dstr) > 9999.99 Then LeftD = (Mid(Dstr, 1, 2) & Mid(Dstr, 4, 3))
+        If CDbl(Dstr) >= 100000 Then LeftD = Math.Truncate(CDbl(Dstr)).ToString("0")
 
         RightD = "0"
         If CDbl(Dstr) = 0 Then RightD = "0"
@@ -34,6 +35,7 @@ Partial Public Class afaturaEkle
         If CDbl(Dstr) < 1000 And CDbl(Dstr) > 99.99 Then RightD = Mid(Dstr, 5, 2)
         If CDbl(Dstr) < 10000 And CDbl(Dstr) > 999.99 Then RightD = Mid(Dstr, 7, 2)
         If CDbl(Dstr) < 100000 And CDbl(Dstr) > 9999.99 Then RightD = Mid(Dstr, 8, 2)
+        If CDbl(Dstr) >= 100000 Then RightD = Mid(Dstr, Len(Dstr) - 1, 2)
         'Ondalık kısmı ayırma biter
 
 
@@ -397,9 +399,9 @@ Partial Public Class afaturaEkle
             ACON1.Close()
             Dim Toplam As Double = Nothing
             Toplam = 0
-            ' With no lines for the document, SUM returns one null row, and its empty string does
-            ' not convert to Double.
-            Toplam = ACTABLE1.Rows.Item(0).ItemArray(0).ToString
+            ' With no lines for the document, SUM returns one null row, read as "": the total
+            ' stays 0.
+            If ACTABLE1.Rows.Item(0).ItemArray(0).ToString <> "" Then Toplam = ACTABLE1.Rows.Item(0).ItemArray(0).ToString
             BToplam.Text = Toplam
 
             Dim ADA As New OleDb.OleDbDataAdapter("SELECT SUM (HKdvliTutar) FROM AFATURAH where HBelgeNo=?", ACON1)
@@ -410,7 +412,7 @@ Partial Public Class afaturaEkle
             ACON1.Close()
             Dim YekünToplam As Double = Nothing
             YekünToplam = 0
-            YekünToplam = ACTABLE.Rows.Item(0).ItemArray(0).ToString
+            If ACTABLE.Rows.Item(0).ItemArray(0).ToString <> "" Then YekünToplam = ACTABLE.Rows.Item(0).ItemArray(0).ToString
             BYekün.Text = YekünToplam
 
             ' BYekün is read back after its handler has reformatted it to N2.
@@ -430,7 +432,7 @@ Partial Public Class afaturaEkle
             ACON1.Close()
             Dim Toplam As Double = Nothing
             Toplam = 0
-            Toplam = ACTABLE1.Rows.Item(0).ItemArray(0).ToString
+            If ACTABLE1.Rows.Item(0).ItemArray(0).ToString <> "" Then Toplam = ACTABLE1.Rows.Item(0).ItemArray(0).ToString
             BToplam.Text = Toplam
 
             Dim ADA As New OleDb.OleDbDataAdapter("SELECT SUM (HKdvliTutar) FROM AFATURAH where HBelgeNo=?", ACON1)
@@ -441,7 +443,7 @@ Partial Public Class afaturaEkle
             ACON1.Close()
             Dim YekünToplam As Double = Nothing
             YekünToplam = 0
-            YekünToplam = ACTABLE.Rows.Item(0).ItemArray(0).ToString
+            If ACTABLE.Rows.Item(0).ItemArray(0).ToString <> "" Then YekünToplam = ACTABLE.Rows.Item(0).ItemArray(0).ToString
             BYekün.Text = YekünToplam
 
             BKDV.Text = CDbl(BYekün.Text) - CDbl(BToplam.Text)
@@ -661,6 +663,8 @@ Partial Public Class afaturaEkle
                 If BTevkifat.Text = "" Then BTevkifat.Text = 0
                 Dim tevkifatt As Double = BTevkifat.Text
                 Dim net As Double = BNetToplam.Text
+                ' A net of 0 means no discount (see TVar_CheckedChanged): the subtotal is the base.
+                If net = 0 Then net = BToplam.Text
                 Dim kdv As Double = BKDV.Text
                 BYekün.Text = net + kdv - tevkifatt - ilk
             End If

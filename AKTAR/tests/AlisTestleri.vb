@@ -451,16 +451,24 @@ Public Class AlisTestleri
         Ortam.Calis(Sub()
                         Dim fatura As New AKTAR.afaturaEkle()
                         Dim degistir As New AKTAR.AfaturaDegistir()
+                        Dim fis As New AKTAR.AFisEkle()
+                        Dim fisDegistir As New AKTAR.AFisDegistir()
                         For Each ornek In {({"5,07", "BeşTLYediKr", "BeşTL YediKr"}),
                                            ({"99,5", "DoksanDokuzTLElliKr", "DoksanDokuzTL ElliKr"}),
-                                           ({"1234,56", "BinİkiYüzOtuzDörtTLElliAltıKr", "BinİkiYüzOtuzDörtTL ElliAltıKr"})}
+                                           ({"1234,56", "BinİkiYüzOtuzDörtTLElliAltıKr", "BinİkiYüzOtuzDörtTL ElliAltıKr"}),
+                                           ({"123456,78", "YüzYirmiÜçBinDörtYüzElliAltıTLYetmişSekizKr", "YüzYirmiÜçBinDörtYüzElliAltıTL YetmişSekizKr"})}
                             fatura.BYekün.Text = ornek(0)
                             degistir.BYekün.Text = ornek(0)
                             Assert.Equal(ornek(1), fatura.yyekün.Text)
                             Assert.Equal(ornek(2), degistir.yyekün.Text)
+                            fis.BYekün.Text = ornek(0)
+                            fisDegistir.BYekün.Text = ornek(0)
+                            Assert.Equal({ornek(2), ornek(2)}, {fis.yyekün.Text, fisDegistir.yyekün.Text})
                         Next
                         fatura.Dispose()
                         degistir.Dispose()
+                        fis.Dispose()
+                        fisDegistir.Dispose()
                     End Sub)
     End Sub
 
@@ -627,6 +635,142 @@ Public Class AlisTestleri
                         Assert.Equal(1234617.89, Deger("select BToplam from AFISB"))
                         Assert.Equal(1333392.32, Deger("select BYekün from AFISB"))
                         Assert.Equal(1333392.32, Deger("select Alacak from FIS_CARI where CariKodu='T001'"))
+                    End Sub)
+    End Sub
+
+    ''' A new receipt's line of 1 × 123.456,78 at 18 %: its price, amount and totals keep their cents
+    ''' on screen and in the saved rows.
+    <Fact>
+    Public Sub Alis_fisi_girisinde_yuz_binlik_tutar_kurusuyla_kaydedilir()
+        Ortam.Calis(Sub()
+                        Veri()
+                        Dim f = YeniFis()
+                        Yaz(f.BBelgeNo, "00007", True)
+                        Yaz(f.BCariKodu, "T001", True)
+                        Yaz(f.HStokKodu, "S001", True)
+                        Yaz(f.HMiktar, "1")
+                        Yaz(f.HFiyat, "123456,78")
+                        Assert.Equal({"123.456,7800", "123.456,78"}, {f.HFiyat.Text, f.HTutar.Text})
+                        f.EKLE.PerformClick()
+                        Assert.Equal({"123.456,78", "22.222,22", "145.679,00"}, {f.BToplam.Text, f.BKdv18.Text, f.BYekün.Text})
+                        f.BÖdeme.Text = "CARİ HESABA"
+                        f.KAYDET.PerformClick()
+                        Assert.Equal({123456.78, 123456.78}, Ortam.Sorgu("select HFiyat, HTutar from AFISH").Rows(0).ItemArray.Cast(Of Double)().ToArray())
+                        Assert.Equal(123456.78, Deger("select BToplam from AFISB"))
+                    End Sub)
+    End Sub
+
+    ' ---- stock movements of lines that share a stock, discounted invoices, the number once lines exist
+
+    ''' Two lines of one stock on an invoice: changing or deleting one of them leaves the other's
+    ''' stock movement as its line says.
+    <Fact>
+    Public Sub Ayni_stoklu_satirlardan_biri_degisince_ya_da_silinince_digerinin_stok_hareketi_kalir()
+        Ortam.Calis(Sub()
+                        Veri()
+                        Dim d = KayitliFatura()
+                        d.HStokKodu.Text = "S001" : d.HStokAdı.Text = "KALEM" : d.HKdvOranı.Text = "18"
+                        d.HMiktar.Text = "3" : d.HFiyat.Text = "5" : d.HTutar.Text = "15"
+                        d.EKLE.PerformClick()
+                        Dim hareketler = Function() String.Join("|", Ortam.Sorgu("select Giren, Tutar, CariKodu from FIS_STOK where BelgeTürü='AFATURA' and StokKodu='S001' order by Giren desc").Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray)))
+                        ' the first line, 10 × 5, becomes 12 × 5
+                        Olay(d.dg1, "OnCellContentClick", New DataGridViewCellEventArgs(1, 0))
+                        Yaz(d.HMiktar, "12")
+                        d.EKLE.PerformClick()
+                        Assert.Equal("12 60 T001|3 15 T001", hareketler())
+                        ' the third line, 3 × 5, is deleted
+                        Olay(d.dg1, "OnCellContentClick", New DataGridViewCellEventArgs(1, 2))
+                        d.SİL.PerformClick()
+                        Assert.Equal("12 60 T001", hareketler())
+                        Assert.Equal(Deger("select Tarih from FIS_STOK where StokKodu='S002'"), Deger("select Tarih from FIS_STOK where StokKodu='S001'"))
+                    End Sub)
+    End Sub
+
+    ''' An invoice saved with 10 % off (87,50 less 8,75): a changed or deleted line keeps the
+    ''' discount, and the VAT shrinks with the net, as afaturaEkle works it out.
+    <Fact>
+    Public Sub Iskontolu_alis_faturasinin_satiri_degisince_ve_silinince_kdv_ve_yekun_iskontoyla_hesaplanir()
+        Ortam.Calis(Sub()
+                        Veri()
+                        Dim f = YeniFatura()
+                        Satirlar(f)
+                        f.I.Text = "10"
+                        Yaz(f.IT, f.IT.Text)
+                        f.BVadeGün.Text = "0"
+                        f.BÖdeme.Text = "CARİ HESABA"
+                        f.KAYDET.PerformClick()
+                        Assert.Equal(89.55, Deger("select BYekün from AFATURAB"))
+                        CiftTikla(MyProject.Forms.AFaturaListe.dgafaturalist, "00001")
+                        Dim d = MyProject.Forms.AfaturaDegistir
+                        ' 5 × 7,5 becomes 6 × 7,5: 95,00 less 8,75, VAT 12,60 × 86,25 / 95
+                        Olay(d.dg1, "OnCellContentClick", New DataGridViewCellEventArgs(1, 1))
+                        Yaz(d.HMiktar, "6")
+                        d.EKLE.PerformClick()
+                        Assert.Equal({"8,75", "86,25", "11,44", "97,69"}, {d.Bİskonto.Text, d.BNetToplam.Text, d.BKDV.Text, d.BYekün.Text})
+                        Assert.Equal(97.69, Deger("select BYekün from AFATURAB"))
+                        Assert.Equal(97.69, Deger("select Alacak from FIS_CARI where CariKodu='T001'"))
+                        ' the first line goes: 45,00 less 8,75, VAT 3,60 × 36,25 / 45
+                        Olay(d.dg1, "OnCellContentClick", New DataGridViewCellEventArgs(1, 0))
+                        d.SİL.PerformClick()
+                        Assert.Equal({"36,25", "2,90", "39,15"}, {d.BNetToplam.Text, d.BKDV.Text, d.BYekün.Text})
+                        Assert.Equal({36.25, 2.9, 39.15}, Ortam.Sorgu("select BNetToplam, BKDV, BYekün from AFATURAB").Rows(0).ItemArray.Cast(Of Double)().ToArray())
+                        Assert.Equal(39.15, Deger("select Alacak from FIS_CARI where CariKodu='T001'"))
+                    End Sub)
+    End Sub
+
+    ''' A number typed by hand, then Otomatik No pressed after the first line: the lines stay under
+    ''' the invoice that is saved, and their stock movements are written.
+    <Fact>
+    Public Sub Satir_girildikten_sonra_belge_numarasi_degismez()
+        Ortam.Calis(Sub()
+                        Veri()
+                        Dim f = YeniFatura()
+                        Yaz(f.BBelgeNo, "00005", True)
+                        Satirlar(f)
+                        f.Button1.PerformClick()
+                        Assert.Equal("00005", f.BBelgeNo.Text)
+                        f.BVadeGün.Text = "0"
+                        f.BÖdeme.Text = "CARİ HESABA"
+                        f.KAYDET.PerformClick()
+                        Assert.Equal("00005", Deger("select BBelgeNo from AFATURAB"))
+                        Assert.Equal(15.0, Deger("select sum(Giren) from FIS_STOK where BelgeTürü='AFATURA' and BelgeNo='00005'"))
+                    End Sub)
+    End Sub
+
+    ''' A line added after the first line was deleted takes a number of its own, so changing the
+    ''' other line leaves it as it is.
+    <Fact>
+    Public Sub Silinen_satirdan_sonra_eklenen_satir_kendi_numarasini_alir()
+        Ortam.Calis(Sub()
+                        Veri()
+                        Dim d = KayitliFatura()
+                        Olay(d.dg1, "OnCellContentClick", New DataGridViewCellEventArgs(1, 0))
+                        d.SİL.PerformClick()
+                        d.HStokKodu.Text = "S001" : d.HStokAdı.Text = "KALEM" : d.HKdvOranı.Text = "18"
+                        d.HMiktar.Text = "3" : d.HFiyat.Text = "5" : d.HTutar.Text = "15"
+                        d.EKLE.PerformClick()
+                        ' the DEFTER line, 5 × 7,5, becomes 6 × 7,5
+                        Olay(d.dg1, "OnCellContentClick", New DataGridViewCellEventArgs(1, 0))
+                        Yaz(d.HMiktar, "6")
+                        d.EKLE.PerformClick()
+                        Assert.Equal("2 S002 6|3 S001 3", String.Join("|", Ortam.Sorgu("select HSatırNo, HStokKodu, HMiktar from AFATURAH order by HSatırNo").Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray))))
+                    End Sub)
+    End Sub
+
+    ''' A discount taken off again leaves the net shown as 0 (no discount): a stopaj then comes off
+    ''' the total of 87,50 with its VAT of 12,00, as the withholding shares do.
+    <Fact>
+    Public Sub Iskonto_kaldirilinca_stopaj_toplamdan_dusulur()
+        Ortam.Calis(Sub()
+                        Veri()
+                        Dim f = YeniFatura()
+                        Satirlar(f)
+                        f.I.Text = "10"
+                        Yaz(f.IT, f.IT.Text)
+                        f.I.Text = "0"
+                        Yaz(f.IT, "0")
+                        Yaz(f.BStopaj, "5")
+                        Assert.Equal({"0", "5,00", "94,50"}, {f.BNetToplam.Text, f.BStopaj.Text, f.BYekün.Text})
                     End Sub)
     End Sub
 End Class

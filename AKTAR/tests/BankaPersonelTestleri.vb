@@ -439,6 +439,21 @@ Public Class BankaPersonelTestleri
     End Sub
 
     <Fact>
+    Public Sub Bakiye_raporu_yuz_binlik_tutari_kurusuyla_yazar()
+        Ortam.Calis(Sub()
+                        Dim liste = PersonelListesi()
+                        Ortam.Sorgu("insert into FIS_PER (FişNo, PersonelKodu, Adı, Soyadı, Borç, Alacak, ÇlşBölüm, Dönem) values ('00001', 'P001', 'AHMET', 'YILMAZ', 150000.01, 0, 'ÜRETİM', '03-2021')")
+                        liste.ROZET.PerformClick()
+                        liste.DönemSeç.Text = "03-2021"
+                        liste.BölümSec.Text = ""
+                        ' Below the printing time: the paid amount, the balance and their totals.
+                        Dim once = CariTestleri.Resim(liste.PrintDocument1, 0, 100)
+                        Ortam.Sorgu("update FIS_PER set Borç = 150000.02")
+                        Assert.NotEqual(once, CariTestleri.Resim(liste.PrintDocument1, 0, 100))
+                    End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Hareketler_ve_tum_hareketler_suzulur_ve_Excele_yazilir()
         Ortam.Calis(Sub()
                         Dim liste = PersonelListesi()
@@ -507,6 +522,136 @@ Public Class BankaPersonelTestleri
                         Assert.Equal("3", tum.KayıtSayısı.Text)
                         tum.EXCEL.PerformClick()
                         Assert.Equal(4, File.ReadAllLines(dosya).Length)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Banka_avansi_sonradan_eklenen_personel_fisi_bankaya_yazilir()
+        Ortam.Calis(Sub()
+                        PersonelFisi(Hareketler(PersonelListesi(), 0), "03-2021", "500", "0")
+                        Assert.Equal(0L, Deger("select count(*) from FIS_CARI where BelgeNo = 'P00001'"))
+                        ' The slip opened from PHareket's grid and given a bank advance, the repeat box left
+                        ' empty; then changed once more.
+                        For Each tutar In {"2500", "3000"}
+                            Forms.PFisEkle = Nothing
+                            Ortam.Diyalog = Sub(f)
+                                                Dim fis = CType(f, AKTAR.PFisEkle)
+                                                Cagir(fis, "Banka_MouseClick", fis.Banka, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+                                                fis.bankaavans.Text = tutar
+                                                fis.EKLE.PerformClick()
+                                            End Sub
+                            Cagir(Forms.PHareket, "dgcarilist_CellContentDoubleClick", Forms.PHareket.dgcarilist, New DataGridViewCellEventArgs(1, 0))
+                            Assert.Equal(1L, Deger("select count(*) from FIS_CARI where BelgeNo = 'P00001'"))
+                            Assert.Equal("8;Banka Fiş;" & tutar & ";0;B01", String.Join(";", Ortam.Sorgu("select FişNo, BelgeTürü, Borç, Alacak, Banka from FIS_CARI where BelgeNo = 'P00001'").Rows(0).ItemArray))
+                        Next
+                        Assert.Equal("3000;3500", String.Join(";", Ortam.Sorgu("select BankaAvans, Borç from FIS_PER").Rows(0).ItemArray))
+                    End Sub)
+    End Sub
+
+    ' A new slip of P001 (day wage 1.000, 8 hours, so 125 an overtime hour): the fields are typed in
+    ' the given order, and after each the remainder, Borç and the total wage are noted.
+    Private Shared Function PersonelFisiSirayla(alanlar As String()(), notlar As List(Of String)) As DataRow
+        Forms.PFisEkle = Nothing
+        Ortam.Diyalog = Sub(f)
+                            If Not TypeOf f Is AKTAR.PFisEkle Then f.Close() : Return
+                            Dim fis = CType(f, AKTAR.PFisEkle)
+                            fis.Dönem.Text = "03-2021"
+                            For Each alan In alanlar
+                                CType(fis.GetType().GetProperty(alan(0), BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(fis), TextBox).Text = alan(1)
+                                notlar.Add(fis.kalan.Text & "/" & fis.Borç.Text & "/" & fis.toplamücret.Text)
+                            Next
+                            fis.EKLE.PerformClick()
+                        End Sub
+        Hareketler(PersonelListesi(), 0).CARİFİŞEKLE.PerformClick()
+        Return Ortam.Sorgu("select Kalan, Borç, ToplamÜcret, Alacak from FIS_PER").Rows(0)
+    End Function
+
+    <Fact>
+    Public Sub Personel_fisinde_gun_ve_mesai_degisince_toplam_ucret_kesinti_ve_eklentiyi_tutar()
+        Ortam.Calis(Sub()
+                        Dim notlar As New List(Of String)
+                        Dim fis = PersonelFisiSirayla({({"kesinti1", "300"}), ({"eklenti1", "200"}), ({"nakitavans", "500"}), ({"ygün", "22"}), ({"msaat", "4"})}, notlar)
+                        ' 22 days of 1.000 + 4 hours of 125 + 200 added - 300 deducted.
+                        Assert.Equal({"21.400,00/500,00/21.900,00", "21.900,00/500,00/22.400,00"}, notlar.Skip(3))
+                        Assert.Equal("21900;500;22400;22400", String.Join(";", fis.ItemArray))
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Personel_fisinde_kalan_ikinci_nakit_ve_BES_avansini_da_duser()
+        Ortam.Calis(Sub()
+                        Dim notlar As New List(Of String)
+                        Dim fis = PersonelFisiSirayla({({"nakitavans", "500"}), ({"nakitavans2", "250"}), ({"besavans", "100"}), ({"ygün", "22"}), ({"msaat", "4"}), ({"kesinti1", "300"}), ({"eklenti1", "200"})}, notlar)
+                        ' The advances are 500 + 250 + 100 = 850 after each change.
+                        Assert.Equal({"21.150,00/850,00/22.000,00", "21.650,00/850,00/22.500,00", "21.350,00/850,00/22.200,00", "21.550,00/850,00/22.400,00"}, notlar.Skip(3))
+                        Assert.Equal("21550;850;22400;22400", String.Join(";", fis.ItemArray))
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Gunluk_calisma_saati_bos_personele_fis_eklenir()
+        Ortam.Calis(Sub()
+                        Dim liste = PersonelListesi()
+                        Ortam.Sorgu("update PERSONEL set GünlükÇlşSaati = null where PersonelKodu = 'P002'")
+                        liste.CariKodu.Text = "P002"
+                        Dim hareket = Hareketler(liste, 0)
+                        Assert.Equal("", hareket.saat.Text)
+                        PersonelFisi(hareket, "03-2021", "0", "0")
+                        Assert.Equal("P002;0;17600", String.Join(";", Ortam.Sorgu("select PersonelKodu, MesaiSaatÜcreti, ToplamÜcret from FIS_PER").Rows(0).ItemArray))
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Personel_fisi_alti_haneli_ucreti_kurusuyla_kaydeder()
+        Ortam.Calis(Sub()
+                        Dim liste = PersonelListesi()
+                        Ortam.Sorgu("update PERSONEL set ÜcretGün = 6818.19 where PersonelKodu = 'P002'")
+                        liste.CariKodu.Text = "P002"
+                        PersonelFisi(Hareketler(liste, 0), "03-2021", "0", "0")
+                        ' 22 days of 6.818,19.
+                        Assert.Equal("6818,19;150000,18;150000,18;150000,18", String.Join(";", Ortam.Sorgu("select YevmiyeGünÜcreti, ToplamÜcret, Kalan, Alacak from FIS_PER").Rows(0).ItemArray))
+                    End Sub)
+    End Sub
+
+    ' Opens P001's first slip from PHareket's grid, as a double click does; degistir changes it.
+    Private Shared Sub FisiAc(degistir As Action(Of AKTAR.PFisEkle))
+        Forms.PFisEkle = Nothing
+        Ortam.Diyalog = Sub(f) degistir(CType(f, AKTAR.PFisEkle))
+        Cagir(Forms.PHareket, "dgcarilist_CellContentDoubleClick", Forms.PHareket.dgcarilist, New DataGridViewCellEventArgs(1, 0))
+    End Sub
+
+    <Fact>
+    Public Sub Personel_fisinin_ikinci_nakit_avansi_kaydedilir_ve_fis_degisince_kalir()
+        Ortam.Calis(Sub()
+                        PersonelFisiSirayla({({"nakitavans", "500"}), ({"nakitavans2", "250"}), ({"ygün", "22"})}, New List(Of String))
+                        Assert.Equal("250;750;21250", String.Join(";", Ortam.Sorgu("select NakitAvans2, Borç, Kalan from FIS_PER").Rows(0).ItemArray))
+                        Dim acilan = ""
+                        FisiAc(Sub(fis)
+                                   acilan = fis.nakitavans2.Text
+                                   fis.Açıklama.Text = "MART"
+                                   fis.EKLE.PerformClick()
+                               End Sub)
+                        Assert.Equal("250", acilan)
+                        Assert.Equal("250;750;21250;MART", String.Join(";", Ortam.Sorgu("select NakitAvans2, Borç, Kalan, Açıklama from FIS_PER").Rows(0).ItemArray))
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Arka_arkaya_eklenen_personel_fisi_oncekinin_ikinci_nakit_avansini_almaz()
+        Ortam.Calis(Sub()
+                        PersonelFisiSirayla({({"nakitavans", "500"}), ({"nakitavans2", "250"}), ({"ygün", "22"})}, New List(Of String))
+                        ' The next slip from the same screen: the program shows the same form again, which
+                        ' Ortam hands on only once, so a timer of the test fills it in.
+                        Dim zamanlayici As New Timer() With {.Interval = 50}
+                        AddHandler zamanlayici.Tick, Sub()
+                                                         If Not Forms.PFisEkle.Visible Then Return
+                                                         zamanlayici.Stop()
+                                                         Forms.PFisEkle.ygün.Text = "20"
+                                                         Forms.PFisEkle.EKLE.PerformClick()
+                                                     End Sub
+                        zamanlayici.Start()
+                        Forms.PHareket.CARİFİŞEKLE.PerformClick()
+                        Assert.Equal("0;0;20000", String.Join(";", Ortam.Sorgu("select NakitAvans2, Borç, Kalan from FIS_PER where FişNo = '00002'").Rows(0).ItemArray))
                     End Sub)
     End Sub
 End Class

@@ -637,6 +637,8 @@ Public Class IrsaliyeSiparisTestleri
                         f.HTutar.Text = "0"
                         f.EKLE.PerformClick()
                         Assert.Contains("Dikkat.Hareket Satırındaki TUTAR sıfır olamaz.", Ortam.Mesajlar)
+                        ' The stock looked up again under C002's price list: 1 × 12,50.
+                        Tus(f.HStokKodu, Keys.Enter)
                         f.HMiktar.Text = "1" : Ayril(f.HMiktar)
                         f.EKLE.PerformClick()
                         Assert.Equal(1, Sayi("select * from SSIPARISH where HBelgeNo=5002"))
@@ -714,6 +716,95 @@ Public Class IrsaliyeSiparisTestleri
                         d.EKLE.PerformClick()
                         Assert.Equal(150000.01, CDbl(Ortam.Sorgu("select HTutar from SSIPARISH where HBelgeNo=5001 and HTutar>1000").Rows(0)(0)))
                         Assert.Equal("150.170,01", d.BToplam.Text)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Acilan_siparise_altinci_satir_eklenince_toplamlar_her_satirdan()
+        Ortam.Calis(Sub()
+                        Veri()
+                        Siparis()
+                        Dim d = SiparisAc()
+                        d.BCariKodu.Text = "C001" : Tus(d.BCariKodu, Keys.Enter)
+                        For n = 1 To 4
+                            d.HStokKodu.Text = "S1" : Tus(d.HStokKodu, Keys.Enter)
+                            d.HMiktar.Text = "1" : Ayril(d.HMiktar)
+                            d.EKLE.PerformClick()
+                        Next
+                        Assert.Equal(6, d.dg1.Rows.Count)
+                        ' 170 + 4 × 12,50, and 188,60 + 4 × 14,75.
+                        Assert.Equal({"220,00", "27,60", "247,60"}, {d.BToplam.Text, d.BKDV.Text, d.BYekün.Text})
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Acilan_siparise_fiyati_elle_girilen_satir_eklenir()
+        Ortam.Calis(Sub()
+                        Veri()
+                        Siparis()
+                        Dim d = SiparisAc()
+                        ' No customer lookup on the opened order: the stock lookup fills no price.
+                        d.HStokKodu.Text = "S1" : Tus(d.HStokKodu, Keys.Enter)
+                        d.HMiktar.Text = "2" : Ayril(d.HMiktar)
+                        d.HFiyat.Text = "12,5" : Ayril(d.HFiyat)
+                        Assert.Equal("25,00", d.HTutar.Text)
+                        d.EKLE.PerformClick()
+                        Assert.Equal(3, Sayi("select * from SSIPARISH where HBelgeNo=5001"))
+                        Assert.Equal("195,00", d.BToplam.Text)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Acilan_siparise_sifir_tutarli_satir_eklenmez()
+        Ortam.Calis(Sub()
+                        Veri()
+                        Siparis()
+                        Dim d = SiparisAc()
+                        d.HStokKodu.Text = "S1" : Tus(d.HStokKodu, Keys.Enter)
+                        Ayril(d.HTutar)
+                        Assert.Equal("0,00", d.HTutar.Text)
+                        d.EKLE.PerformClick()
+                        Assert.Contains("Dikkat.Hareket Satırındaki TUTAR sıfır olamaz.", Ortam.Mesajlar)
+                        Assert.Equal(2, Sayi("select * from SSIPARISH where HBelgeNo=5001"))
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Yeni_siparise_sifir_tutarli_satir_eklenmez()
+        Ortam.Calis(Sub()
+                        Veri()
+                        MyProject.Forms.SSiparisListe.Show()
+                        MyProject.Forms.SSiparisListe.EKLE.PerformClick()
+                        Dim f = MyProject.Forms.SSiparisEkle
+                        f.BBelgeNo.Text = "5001" : Tus(f.BBelgeNo, Keys.Enter)
+                        f.HStokKodu.Text = "S1" : Tus(f.HStokKodu, Keys.Enter)
+                        Ayril(f.HTutar)
+                        Assert.Equal("0,00", f.HTutar.Text)
+                        f.EKLE.PerformClick()
+                        Assert.Contains("Dikkat.Hareket Satırındaki TUTAR sıfır olamaz.", Ortam.Mesajlar)
+                        Assert.Equal(0, Sayi("select * from SSIPARISH"))
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Yeni_siparise_eklenen_buyuk_tutar_kurusuyla_yazilir()
+        Ortam.Calis(Sub()
+                        Veri()
+                        MyProject.Forms.SSiparisListe.Show()
+                        MyProject.Forms.SSiparisListe.EKLE.PerformClick()
+                        Dim f = MyProject.Forms.SSiparisEkle
+                        f.BBelgeNo.Text = "5001" : Tus(f.BBelgeNo, Keys.Enter)
+                        f.BCariKodu.Text = "C001" : Tus(f.BCariKodu, Keys.Enter)
+                        f.HStokKodu.Text = "S1" : Tus(f.HStokKodu, Keys.Enter)
+                        f.HMiktar.Text = "1" : Ayril(f.HMiktar)
+                        f.HFiyat.Text = "150000,01" : Ayril(f.HFiyat)
+                        Assert.Equal({"150.000,01", "150.000,01"}, {f.HFiyat.Text, f.HTutar.Text})
+                        f.EKLE.PerformClick()
+                        Assert.Equal(150000.01, CDbl(Ortam.Sorgu("select HTutar from SSIPARISH where HBelgeNo=5001").Rows(0)(0)))
+                        ' 150.000,01 at 18 %: 177.000,0118.
+                        Assert.Equal({"150.000,01", "177.000,01"}, {f.BToplam.Text, f.BYekün.Text})
+                        f.KAYDET.PerformClick()
+                        Assert.Equal(150000.01, CDbl(Ortam.Sorgu("select BToplam from SSIPARISB where BBelgeNo=5001").Rows(0)(0)))
                     End Sub)
     End Sub
 

@@ -156,6 +156,8 @@ Public Class RaporTestleri
     Public Sub Efatura_menusu_efatura_listesini_acar_ve_excel_e_yazar()
         Ortam.Calis(Sub()
                         OrnekBelgeler()
+                        ' The list takes the working year's invoices: the year of the sample invoices.
+                        Ortam.Sorgu("UPDATE PARAMETRELER SET ÇalışmaYılı='2026'")
                         GirisYuklu()
                         Dim kayitSayisi As String = Nothing
                         Ortam.Diyalog = Sub(f)
@@ -278,6 +280,92 @@ Public Class RaporTestleri
                         Ortam.Sorgu("UPDATE FIS_CARI SET Borç = 123456.8")
                         Assert.NotEqual(once1, CariTestleri.Resim(r.PrintDocument1, 0, 40))
                         Assert.NotEqual(once2, CariTestleri.Resim(r.PrintDocument2, 0, 50))
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Cari_hesap_detay_raporu_yuz_binlik_tutari_kurusuyla_yazar()
+        Ortam.Calis(Sub()
+                        OrnekBelgeler()
+                        Ortam.Sorgu("INSERT INTO FIS_CARI (FişNo, Tarih, CariKodu, BelgeNo, Açıklama, Borç, Alacak) VALUES (1, '2026-03-07 00:00:00', 'C1', '1', 'SATIŞ', 150000.01, 0)")
+                        Ortam.Sorgu("INSERT INTO FIS_STOK (FişNo, Tarih, StokKodu, StokAdı, BelgeNo, CariKodu, Giren, Çıkan, Tutar) VALUES (1, '2026-03-07 00:00:00', 'S2', 'DEFTER', '1', 'C1', 0, 1, 150000.01)")
+                        GirisYuklu()
+                        MyProject.Forms.Giris.CariHesapAyrıntToolStripMenuItem.PerformClick()
+                        Dim r = MyProject.Forms.Rapor5
+                        r.CariKodu.Text = "C1" : r.Cariİsmi.Text = "ALFA LTD"
+                        r.Tarih11.Value = New Date(2026, 1, 1) : r.Tarih22.Value = New Date(2026, 12, 31)
+                        ' Below the printing time: the entry's debit and balance, the stock line's
+                        ' price and amount, and the totals.
+                        Dim once = CariTestleri.Resim(r.PrintDocument1, 0, 40)
+                        Ortam.Sorgu("UPDATE FIS_CARI SET Borç = 150000.02")
+                        Ortam.Sorgu("UPDATE FIS_STOK SET Tutar = 150000.02")
+                        Assert.NotEqual(once, CariTestleri.Resim(r.PrintDocument1, 0, 40))
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Cari_hesap_detay_raporu_alacagi_bos_hareketi_sifir_sayar()
+        Ortam.Calis(Sub()
+                        OrnekBelgeler()
+                        ' An entry whose credit was left empty, as in the balance reports' case.
+                        Ortam.Sorgu("INSERT INTO FIS_CARI (FişNo, Tarih, CariKodu, BelgeNo, Açıklama, Borç, Alacak) VALUES (1, '2026-03-07 00:00:00', 'C1', '1', 'SATIŞ', 172, NULL)")
+                        GirisYuklu()
+                        MyProject.Forms.Giris.CariHesapAyrıntToolStripMenuItem.PerformClick()
+                        Dim r = MyProject.Forms.Rapor5
+                        r.CariKodu.Text = "C1" : r.Cariİsmi.Text = "ALFA LTD"
+                        r.Tarih11.Value = New Date(2026, 1, 1) : r.Tarih22.Value = New Date(2026, 12, 31)
+                        Dim bos = CariTestleri.Resim(r.PrintDocument1, 0, 40)
+                        Ortam.Sorgu("UPDATE FIS_CARI SET Alacak = 0")
+                        Assert.Equal(CariTestleri.Resim(r.PrintDocument1, 0, 40), bos)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Cari_bakiye_raporlari_alacagi_bos_hareketleri_sifir_sayar()
+        Ortam.Calis(Sub()
+                        OrnekBelgeler()
+                        ' An entry whose credit was left empty: the account's credit sum is null.
+                        Ortam.Sorgu("INSERT INTO FIS_CARI (FişNo, Tarih, CariKodu, Borç, Alacak) VALUES (1, '2026-03-07 00:00:00', 'C1', 172, NULL)")
+                        GirisYuklu()
+                        MyProject.Forms.Giris.CariBakiyeRaporuToolStripMenuItem.PerformClick()
+                        Dim r = MyProject.Forms.Rapor1
+                        r.Tarih1.Value = New Date(2026, 1, 1) : r.Tarih2.Value = New Date(2026, 12, 31)
+                        r.CariKodu1.Text = "C1" : r.CariKodu2.Text = "C1"
+                        Dim bos1 = CariTestleri.Resim(r.PrintDocument1, 0, 40)
+                        Dim bos2 = CariTestleri.Resim(r.PrintDocument2, 0, 50)
+                        Ortam.Sorgu("UPDATE FIS_CARI SET Alacak = 0")
+                        Assert.Equal(CariTestleri.Resim(r.PrintDocument1, 0, 40), bos1)
+                        Assert.Equal(CariTestleri.Resim(r.PrintDocument2, 0, 50), bos2)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Efatura_listesi_ve_excel_i_calisma_yilinin_faturalarini_alir()
+        Ortam.Calis(Sub()
+                        OrnekBelgeler()
+                        Ortam.Sorgu("UPDATE PARAMETRELER SET ÇalışmaYılı='2026'")
+                        ' An invoice of the year before, with its line.
+                        Ortam.Sorgu("INSERT INTO SFATURAB (BBelgeNo, BTipi, BCariKodu, BÜnvan, BAy, BGün, BTarih, BToplam, BKDV, BYekün) VALUES " &
+                                    "(4, 'NAKİT', 'C1', 'ALFA LTD', '12', '31', '2025-12-31 00:00:00', 100, 18, 118)")
+                        Ortam.Sorgu("INSERT INTO SFATURAH (HBelgeNo, HStokKodu, HStokAdı, HKdvOranı, HBirim, HMiktar, HFiyat, HTutar, HSatırNo) VALUES " &
+                                    "(4, 'S2', 'DEFTER', '18', 'ADET', 10, 10, 100, 1)")
+                        GirisYuklu()
+                        Dim kayitSayisi As String = Nothing
+                        Ortam.Diyalog = Sub(f)
+                                            If TypeOf f Is AKTAR.EFaturaYönetimi Then
+                                                Dim yonetim = CType(f, AKTAR.EFaturaYönetimi)
+                                                kayitSayisi = yonetim.KayıtSayısı.Text
+                                                yonetim.EXCEL.PerformClick()
+                                            ElseIf TypeOf f Is AKTAR.EfaturaMenu Then
+                                                CType(f, AKTAR.EfaturaMenu).EFATURAYONETIMI.PerformClick()
+                                            End If
+                                            f.Close()
+                                        End Sub
+                        MyProject.Forms.EfaturaMenu.ShowDialog()
+                        Assert.Equal("4", kayitSayisi)
+                        Dim efatura = Sayfa("EFATURA.XLS")
+                        Assert.Equal(5, efatura.Count)
+                        Assert.DoesNotContain(efatura, Function(r) r(0) = "4")
                     End Sub)
     End Sub
 End Class

@@ -419,6 +419,157 @@ Public Class SatisFisTestleri
     End Sub
 
     <Fact>
+    Public Sub Satis_fisi_degistirde_iskontolu_satir_kaydinda_kdv_iskontoyu_katmaz()
+        Ortam.Calis(Sub()
+                        Dim f = YeniFis()
+                        f.HStokKodu.Text = "S01"
+                        Tus(f.HStokKodu, Keys.Enter)
+                        Yaz(f.HMiktar, "40")
+                        f.HİskTutar.Text = "50"
+                        Tikla(f.EKLE)
+                        Satir(f, "S02", "2")
+                        f.BÖdeme.Text = "CARİ HESABA"
+                        Tikla(f.KAYDET)
+                        Olay(AKTAR.My.MyProject.Forms.SFisListe.dgsfislist, "OnCellDoubleClick", New DataGridViewCellEventArgs(0, 0))
+                        Dim d = AKTAR.My.MyProject.Forms.SFisDegistir
+                        d.IT.Text = "10"
+                        Olay(d.dg1, "OnCellContentClick", New DataGridViewCellEventArgs(2, 1))
+                        Yaz(d.HMiktar, "5")
+                        Tikla(d.EKLE)
+                        ' 500 less its line discount of 50 at 18 % and 5 × 40 at 8 %: VAT 81 + 16, the
+                        ' discounts (50 on the line, 10 in IT) not counted in it.
+                        Assert.Equal({"60,00", "640,00", "97,00"}, {d.Bİskonto.Text, d.BNetToplam.Text, d.BKDV.Text})
+                        Assert.Equal(97.0, Sayi("select BKDV from SFISB where BBelgeNo=100001"), 6)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Nakit_satis_fisinin_satiri_degistirilince_tahsilati_ve_kasasi_yerinde_kalir()
+        Ortam.Calis(Sub()
+                        Dim f = YeniFis()
+                        Satir(f, "S01", "4")
+                        Satir(f, "S02", "2")
+                        f.BÖdeme.Text = "NAKİT"
+                        Tikla(f.KAYDET)
+                        Olay(AKTAR.My.MyProject.Forms.SFisListe.dgsfislist, "OnCellDoubleClick", New DataGridViewCellEventArgs(0, 0))
+                        Dim d = AKTAR.My.MyProject.Forms.SFisDegistir
+                        Olay(d.dg1, "OnCellContentClick", New DataGridViewCellEventArgs(2, 0))
+                        Yaz(d.HMiktar, "10")
+                        Tikla(d.EKLE)
+                        ' 233,90 now: debited to the account and taken back as cash, into KASA.
+                        Dim cari = "select sum(Borç), sum(Alacak) from FIS_CARI where BelgeNo='100001' and CariKodu="
+                        Assert.Equal({233.9, 233.9}, Ortam.Sorgu(cari & "'C001'").Rows(0).ItemArray.Select(Function(x) CDbl(x)).ToArray())
+                        Assert.Equal({233.9, 0.0}, Ortam.Sorgu(cari & "'00000'").Rows(0).ItemArray.Select(Function(x) CDbl(x)).ToArray())
+                        Olay(d.dg1, "OnCellContentClick", New DataGridViewCellEventArgs(2, 1))
+                        Tikla(d.SİL)
+                        Assert.Equal({147.5, 147.5}, Ortam.Sorgu(cari & "'C001'").Rows(0).ItemArray.Select(Function(x) CDbl(x)).ToArray())
+                        Assert.Equal({147.5, 0.0}, Ortam.Sorgu(cari & "'00000'").Rows(0).ItemArray.Select(Function(x) CDbl(x)).ToArray())
+                    End Sub)
+    End Sub
+
+    ''' A receipt dated in an earlier year: a line added to it and its payment rows carry that year.
+    <Fact>
+    Public Sub Onceki_yilin_satis_fisine_eklenen_satir_ve_odemesi_kendi_tarihiyle_yazilir()
+        Ortam.Calis(Sub()
+                        Dim f = YeniFis()
+                        Satir(f, "S01", "4")
+                        f.BÖdeme.Text = "CARİ HESABA"
+                        Tikla(f.KAYDET)
+                        Ortam.Sorgu("update SFISB set BTarih='2023-03-15 00:00:00', BAy='03', BGün='15'")
+                        Olay(AKTAR.My.MyProject.Forms.SFisListe.dgsfislist, "OnCellDoubleClick", New DataGridViewCellEventArgs(0, 0))
+                        Dim d = AKTAR.My.MyProject.Forms.SFisDegistir
+                        d.HStokKodu.Text = "S02" : d.HStokAdı.Text = "DEFTER" : d.HKdvOranı.Text = "08" : d.HFiyat.Text = "40"
+                        Yaz(d.HMiktar, "1")
+                        Tikla(d.EKLE)
+                        d.BÖdeme.Text = "NAKİT"
+                        Tikla(d.KAYDET)
+                        Assert.Equal(New Date(2023, 3, 15), CDate(Ortam.Sorgu("select Tarih from FIS_STOK where StokKodu='S02'").Rows(0)(0)))
+                        Assert.Equal({New Date(2023, 3, 15)}, Ortam.Sorgu("select distinct Tarih from FIS_CARI").Rows.Cast(Of DataRow).Select(Function(r) CDate(r(0))).ToArray())
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Satis_fisi_degistirde_ayni_stoklu_satir_silinince_digerinin_stok_hareketi_kalir()
+        Ortam.Calis(Sub()
+                        Dim f = YeniFis()
+                        Satir(f, "S01", "4")
+                        Satir(f, "S02", "2")
+                        Satir(f, "S01", "8")
+                        f.BÖdeme.Text = "CARİ HESABA"
+                        Tikla(f.KAYDET)
+                        Olay(AKTAR.My.MyProject.Forms.SFisListe.dgsfislist, "OnCellDoubleClick", New DataGridViewCellEventArgs(0, 0))
+                        Dim d = AKTAR.My.MyProject.Forms.SFisDegistir
+                        Olay(d.dg1, "OnCellContentClick", New DataGridViewCellEventArgs(2, 0))
+                        Tikla(d.SİL)
+                        ' The other KALEM line (8 × 12,50, 118 with VAT) keeps its movement.
+                        Dim s = Ortam.Sorgu("select Çıkan, Alacak, Tutar, Kdvli, CariKodu, Açıklama from FIS_STOK where StokKodu='S01' and BelgeNo='100001' and BelgeTürü='SFiS'")
+                        Assert.Equal(1, s.Rows.Count)
+                        Assert.Equal({"8", "12.5", "100", "118", "C001", d.BAçıklama.Text}, s.Rows(0).ItemArray.Select(Function(x) Convert.ToString(x, Globalization.CultureInfo.InvariantCulture)).ToArray())
+                        Assert.Equal(2.0, Sayi("select sum(Çıkan) from FIS_STOK where StokKodu='S02'"))
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Satis_fisi_degistirde_ayni_stoklu_satir_degisince_yalniz_kendi_stok_hareketi_degisir()
+        Ortam.Calis(Sub()
+                        Dim f = YeniFis()
+                        Satir(f, "S01", "4")
+                        Satir(f, "S02", "2")
+                        Satir(f, "S01", "8")
+                        f.BÖdeme.Text = "CARİ HESABA"
+                        Tikla(f.KAYDET)
+                        Olay(AKTAR.My.MyProject.Forms.SFisListe.dgsfislist, "OnCellDoubleClick", New DataGridViewCellEventArgs(0, 0))
+                        Dim d = AKTAR.My.MyProject.Forms.SFisDegistir
+                        Olay(d.dg1, "OnCellContentClick", New DataGridViewCellEventArgs(2, 0))
+                        Yaz(d.HMiktar, "10")
+                        Tikla(d.EKLE)
+                        ' 10 × 12,50 (147,50 with VAT) and the other KALEM line's 8 (118).
+                        Assert.Equal({"10|147,5", "8|118"}, Ortam.Sorgu("select Çıkan, Kdvli from FIS_STOK where StokKodu='S01' order by Çıkan desc").Rows.Cast(Of DataRow).Select(Function(r) CDbl(r(0)) & "|" & CDbl(r(1))).ToArray())
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Satis_fisi_degistirde_silinen_satirdan_sonra_eklenen_satir_yeni_numara_alir()
+        Ortam.Calis(Sub()
+                        Dim f = YeniFis()
+                        Satir(f, "S01", "4")
+                        Satir(f, "S02", "2")
+                        Satir(f, "S01", "8")
+                        f.BÖdeme.Text = "CARİ HESABA"
+                        Tikla(f.KAYDET)
+                        Olay(AKTAR.My.MyProject.Forms.SFisListe.dgsfislist, "OnCellDoubleClick", New DataGridViewCellEventArgs(0, 0))
+                        Dim d = AKTAR.My.MyProject.Forms.SFisDegistir
+                        Olay(d.dg1, "OnCellContentClick", New DataGridViewCellEventArgs(2, 0))
+                        Tikla(d.SİL)
+                        d.HStokKodu.Text = "S02" : d.HStokAdı.Text = "DEFTER" : d.HKdvOranı.Text = "08" : d.HFiyat.Text = "40"
+                        Yaz(d.HMiktar, "1")
+                        Tikla(d.EKLE)
+                        ' Lines 2 and 3 are left, so the new one is 4; deleting it leaves line 3.
+                        Assert.Equal({2L, 3L, 4L}, Ortam.Sorgu("select HSatırNo from SFISH order by HSatırNo").Rows.Cast(Of DataRow).Select(Function(r) CLng(r(0))).ToArray())
+                        Olay(d.dg1, "OnCellContentClick", New DataGridViewCellEventArgs(2, 2))
+                        Tikla(d.SİL)
+                        Assert.Equal({"S02|2", "S01|8"}, Ortam.Sorgu("select HStokKodu, HMiktar from SFISH order by HSatırNo").Rows.Cast(Of DataRow).Select(Function(r) r(0) & "|" & CDbl(r(1))).ToArray())
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Satis_fisi_degistirde_son_satir_silinince_toplamlar_ve_cari_sifirlanir()
+        Ortam.Calis(Sub()
+                        Dim d = KayitliFis()
+                        For i = 1 To 2
+                            Olay(d.dg1, "OnCellContentClick", New DataGridViewCellEventArgs(2, 0))
+                            Tikla(d.SİL)
+                        Next
+                        Assert.Equal(0, d.dg1.Rows.Count)
+                        Assert.Equal({"0,00", "0,00", "0,00"}, {d.BKDV.Text, d.BYekün.Text, d.BNetToplam.Text})
+                        Dim b = Ortam.Sorgu("select BToplam, BKDV, BYekün from SFISB where BBelgeNo=100001").Rows(0)
+                        Assert.Equal({0.0, 0.0, 0.0}, b.ItemArray.Select(Function(x) CDbl(x)).ToArray())
+                        Assert.Equal(0.0, Sayi("select sum(Borç) from FIS_CARI where BelgeNo='100001'"))
+                        Assert.Equal(0.0, Sayi("select count(*) from FIS_STOK where BelgeNo='100001'"))
+                    End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Satis_fisi_degistirde_cari_kodu_harf_harf_yazilir()
         Ortam.Calis(Sub()
                         Dim d = KayitliFis()
@@ -491,6 +642,16 @@ Public Class SatisFisTestleri
                         Assert.Equal(2.0, Sayi("select count(*) from SMAKBUZH where HBelgeNo=501"))
                         Assert.Equal(1470.0, Sayi("select Borç from FIS_CARI where BelgeTürü='SMakbuz' and CariKodu='C001'"))
                         Assert.Equal("1", AKTAR.My.MyProject.Forms.SMakbuzListe.KayıtSayısı.Text)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Makbuz_yuz_binlik_yekunu_yaziyla_yazar()
+        Ortam.Calis(Sub()
+                        Dim m = YeniMakbuz()
+                        m.BYekün.Text = "123456,78"
+                        Assert.Equal("123.456,78", m.BYekün.Text)
+                        Assert.Equal("YüzYirmiÜçBinDörtYüzElliAltıTL YetmişSekizKr", m.yyekün.Text)
                     End Sub)
     End Sub
 

@@ -445,6 +445,44 @@ Public Class StokTestleri
                     End Sub)
     End Sub
 
+    ''' A total of six digits is spelled in words, and the net total, discount and VAT keep their
+    ''' cents (single precision rounded 123.456,78 to 123.456,80).
+    <Fact>
+    Public Sub Sayimda_yuz_binlik_yekun_yaziyla_ve_tutarlar_kurusuyla_yazilir()
+        Ortam.Calis(Sub()
+                        IkiKart()
+                        Dim s = Sayim("70001")
+                        s.HStokKodu.Text = "S0001"
+                        Enter(s.HStokKodu)
+                        s.HKdvOranı.Text = "00"
+                        s.HMiktar.Text = "1"
+                        s.HFiyat.Text = "123456,78"
+                        Olay(s.HFiyat, "OnLeave", EventArgs.Empty)
+                        Olay(s.EKLE, "OnClick", EventArgs.Empty)
+                        Assert.Equal({"123.456,78", "YüzYirmiÜçBinDörtYüzElliAltıTLYetmişSekizKr"}, {s.BYekün.Text, s.yyekün.Text})
+                        s.IT.Text = "0,01"
+                        Olay(s.IT, "OnLeave", EventArgs.Empty)
+                        Assert.Equal({"0,01", "123.456,77", "123.456,77", "YüzYirmiÜçBinDörtYüzElliAltıTLYetmişYediKr"},
+                                     {s.Bİskonto.Text, s.BNetToplam.Text, s.BYekün.Text, s.yyekün.Text})
+                        ' 18 % of 685.870,99 is 123.456,78: after adding a line and after deleting one.
+                        s = Sayim("70002")
+                        For Each kart In {({"S0001", "685870,99"}), ({"S0002", "10"})}
+                            s.HStokKodu.Text = kart(0)
+                            Enter(s.HStokKodu)
+                            s.HKdvOranı.Text = "18"
+                            s.HMiktar.Text = "1"
+                            s.HFiyat.Text = kart(1)
+                            Olay(s.HFiyat, "OnLeave", EventArgs.Empty)
+                            Olay(s.EKLE, "OnClick", EventArgs.Empty)
+                            If kart(0) = "S0001" Then Assert.Equal("123.456,78", s.BKdv18.Text)
+                        Next
+                        Olay(s.dg1, "OnCellContentClick", New DataGridViewCellEventArgs(1, 1))
+                        Assert.Equal("S0002", s.HStokKodu.Text)
+                        Olay(s.SİL, "OnClick", EventArgs.Empty)
+                        Assert.Equal("123.456,78", s.BKdv18.Text)
+                    End Sub)
+    End Sub
+
     <Fact>
     Public Sub Sayim_iptal_edilince_stok_hareketleri_de_silinir()
         Ortam.Calis(Sub()
@@ -779,6 +817,20 @@ Public Class StokTestleri
                         liste.ROZET.PerformClick()
                         liste.ETİKET.PerformClick()
                         Assert.True(onizlendi)
+                    End Sub)
+    End Sub
+
+    ''' A shelf label's price of six digits prints with its own cents: 78 and 80 kuruş print apart.
+    <Fact>
+    Public Sub Raf_etiketi_yuz_binlik_fiyati_kurusuyla_basar()
+        Ortam.Calis(Sub()
+                        IkiKart()
+                        Calistir("update STOK set GrupKodu = 'x', Fiyat1 = 123456.78 where StokKodu = 'S0001'")
+                        Dim liste = AKTAR.My.MyProject.Forms.StokListe
+                        liste.Show()
+                        Dim once = CariTestleri.Resim(liste.PrintDocument1, 0, 0)
+                        Calistir("update STOK set Fiyat1 = 123456.8 where StokKodu = 'S0001'")
+                        Assert.NotEqual(once, CariTestleri.Resim(liste.PrintDocument1, 0, 0))
                     End Sub)
     End Sub
 
