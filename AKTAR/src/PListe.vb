@@ -146,12 +146,12 @@ Partial Public Class PListe
                 borçtoplam = CDbl(tablo.Rows(i - 1).ItemArray(3).ToString)
                 ' Display values go through Double, like the balance and the totals, so large
                 ' amounts print with their cents.
-                floatYazdır = CDbl(borçtoplam)
+                floatYazdır = borçtoplam
                 borc = floatYazdır.ToString("N2")
                 ' The Object is converted to Double implicitly. A Null sum arrives as DBNull
                 ' and throws InvalidCastException here.
                 alacaktoplam = tablo.Rows(i - 1).ItemArray(4)
-                floatYazdır = CDbl(alacaktoplam)
+                floatYazdır = alacaktoplam
                 alacak = floatYazdır.ToString("N2")
                 ' The balance is paid minus salary. Example: Ödenen 1500 and Maaş 1200 give
                 ' 300, a debtor. Ödenen 800 and Maaş 1200 give -400, a creditor.
@@ -169,7 +169,7 @@ Partial Public Class PListe
                     BorcTop += borçtoplam
                     alacakTop += alacaktoplam
                     BakiyeTop += bakiye
-                    floatYazdır = CDbl(bakiye)
+                    floatYazdır = bakiye
                     Bakiyeson = floatYazdır.ToString("N2")
                     ' Each row is drawn at y = 140 + satiracma. With NORMAL, rows fall at 140,
                     ' 155, 170 and so on.
@@ -199,7 +199,7 @@ Partial Public Class PListe
                     BorcTop += borçtoplam
                     alacakTop += alacaktoplam
                     BakiyeTop += bakiye
-                    floatYazdır = CDbl(bakiye)
+                    floatYazdır = bakiye
                     Bakiyeson = floatYazdır.ToString("N2")
                     e.Graphics.DrawString(kod, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 10, 140 + satiracma)
                     e.Graphics.DrawString(Adı & " " & Soyadı, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 150, 140 + satiracma)
@@ -225,7 +225,7 @@ Partial Public Class PListe
                         BorcTop += borçtoplam
                         alacakTop += alacaktoplam
                         BakiyeTop += bakiye
-                        floatYazdır = CDbl(bakiye)
+                        floatYazdır = bakiye
                         Bakiyeson = floatYazdır.ToString("N2")
                         e.Graphics.DrawString(kod, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 10, 140 + satiracma)
                         e.Graphics.DrawString(Adı & " " & Soyadı, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 150, 140 + satiracma)
@@ -253,7 +253,7 @@ Partial Public Class PListe
                     BorcTop += borçtoplam
                     alacakTop += alacaktoplam
                     BakiyeTop += bakiye
-                    floatYazdır = CDbl(bakiye)
+                    floatYazdır = bakiye
                     Bakiyeson = floatYazdır.ToString("N2")
                     e.Graphics.DrawString(kod, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 10, 140 + satiracma)
                     e.Graphics.DrawString(Adı & " " & Soyadı, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 150, 140 + satiracma)
@@ -288,11 +288,11 @@ a0:
             Dim stToplambor As String
             Dim stToplamalacak As String
             Dim stToplamBakiye As String
-            floatYazdır = CDbl(BorcTop)
+            floatYazdır = BorcTop
             stToplambor = floatYazdır.ToString("N2")
-            floatYazdır = CDbl(alacakTop)
+            floatYazdır = alacakTop
             stToplamalacak = floatYazdır.ToString("N2")
-            floatYazdır = CDbl(BakiyeTop)
+            floatYazdır = BakiyeTop
             stToplamBakiye = floatYazdır.ToString("N2")
             ' With no printed rows, satiracma is 0, so the dashes land at 140 and the zero
             ' totals at 150.
@@ -359,10 +359,10 @@ a0:
                 Soyadı = tablo.Rows(i - 1).ItemArray(2).ToString
                 bölüm = tablo.Rows(i - 1).ItemArray(5).ToString
                 borçtoplam = CDbl(tablo.Rows(i - 1).ItemArray(3).ToString)
-                floatYazdır = CDbl(borçtoplam)
+                floatYazdır = borçtoplam
                 borc = floatYazdır.ToString("N2")
                 alacaktoplam = tablo.Rows(i - 1).ItemArray(4)
-                floatYazdır = CDbl(alacaktoplam)
+                floatYazdır = alacaktoplam
                 alacak = floatYazdır.ToString("N2")
                 bakiye = borçtoplam - alacaktoplam
                 ' Same exclusion as on page 1. The jump to b0 still counts the row toward the
@@ -374,7 +374,7 @@ a0:
                     BorcTop += borçtoplam
                     alacakTop += alacaktoplam
                     BakiyeTop += bakiye
-                    floatYazdır = CDbl(bakiye)
+                    floatYazdır = bakiye
                     Bakiyeson = floatYazdır.ToString("N2")
                     e.Graphics.DrawString(kod, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 10, 140 + satiracma1)
                     e.Graphics.DrawString(Adı & " " & Soyadı, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 150, 140 + satiracma1)
@@ -397,7 +397,7 @@ a0:
                     BorcTop += borçtoplam
                     alacakTop += alacaktoplam
                     BakiyeTop += bakiye
-                    floatYazdır = CDbl(bakiye)
+                    floatYazdır = bakiye
                     Bakiyeson = floatYazdır.ToString("N2")
                     e.Graphics.DrawString(kod, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 10, 140 + satiracma1)
                     e.Graphics.DrawString(Adı & " " & Soyadı, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 150, 140 + satiracma1)
@@ -421,7 +421,7 @@ a0:
                         BorcTop += borçtoplam
                         alacakTop += alacaktoplam
                         BakiyeTop += bakiye
-                        floatYazdır = CDbl(bakiye)
+                        floatYazdır = bakiye
                         Bakiyeson = floatYazdır.ToString("N2")
                         e.Graphics.DrawString(kod, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 10, 140 + satiracma1)
                         e.Graphics.DrawString(Adı & " " & Soyadı, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 150, 140 + satiracma1)
@@ -446,7 +446,7 @@ a0:
                     BorcTop += borçtoplam
                     alacakTop += alacaktoplam
                     BakiyeTop += bakiye
-                    floatYazdır = CDbl(bakiye)
+                    floatYazdır = bakiye
                     Bakiyeson = floatYazdır.ToString("N2")
                     e.Graphics.DrawString(kod, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 10, 140 + satiracma1)
                     e.Graphics.DrawString(Adı & " " & Soyadı, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 150, 140 + satiracma1)
@@ -477,11 +477,11 @@ b0:
             Dim stToplambor As String
             Dim stToplamalacak As String
             Dim stToplamBakiye As String
-            floatYazdır = CDbl(BorcTop)
+            floatYazdır = BorcTop
             stToplambor = floatYazdır.ToString("N2")
-            floatYazdır = CDbl(alacakTop)
+            floatYazdır = alacakTop
             stToplamalacak = floatYazdır.ToString("N2")
-            floatYazdır = CDbl(BakiyeTop)
+            floatYazdır = BakiyeTop
             stToplamBakiye = floatYazdır.ToString("N2")
             e.Graphics.DrawString(stToplambor, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 620, 150 + satiracma1, sf)
             e.Graphics.DrawString(stToplamalacak, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 700, 150 + satiracma1, sf)
@@ -540,10 +540,10 @@ b0:
                 Soyadı = tablo.Rows(i - 1).ItemArray(2).ToString
                 bölüm = tablo.Rows(i - 1).ItemArray(5).ToString
                 borçtoplam = CDbl(tablo.Rows(i - 1).ItemArray(3).ToString)
-                floatYazdır = CDbl(borçtoplam)
+                floatYazdır = borçtoplam
                 borc = floatYazdır.ToString("N2")
                 alacaktoplam = tablo.Rows(i - 1).ItemArray(4)
-                floatYazdır = CDbl(alacaktoplam)
+                floatYazdır = alacaktoplam
                 alacak = floatYazdır.ToString("N2")
                 bakiye = borçtoplam - alacaktoplam
                 ' Excluded codes jump to c0 and still count toward the limit.
@@ -553,7 +553,7 @@ b0:
                     BorcTop += borçtoplam
                     alacakTop += alacaktoplam
                     BakiyeTop += bakiye
-                    floatYazdır = CDbl(bakiye)
+                    floatYazdır = bakiye
                     Bakiyeson = floatYazdır.ToString("N2")
                     e.Graphics.DrawString(kod, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 10, 140 + satiracma1)
                     e.Graphics.DrawString(Adı & " " & Soyadı, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 150, 140 + satiracma1)
@@ -576,7 +576,7 @@ b0:
                     BorcTop += borçtoplam
                     alacakTop += alacaktoplam
                     BakiyeTop += bakiye
-                    floatYazdır = CDbl(bakiye)
+                    floatYazdır = bakiye
                     Bakiyeson = floatYazdır.ToString("N2")
                     e.Graphics.DrawString(kod, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 10, 140 + satiracma1)
                     e.Graphics.DrawString(Adı & " " & Soyadı, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 150, 140 + satiracma1)
@@ -600,7 +600,7 @@ b0:
                         BorcTop += borçtoplam
                         alacakTop += alacaktoplam
                         BakiyeTop += bakiye
-                        floatYazdır = CDbl(bakiye)
+                        floatYazdır = bakiye
                         Bakiyeson = floatYazdır.ToString("N2")
                         e.Graphics.DrawString(kod, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 10, 140 + satiracma1)
                         e.Graphics.DrawString(Adı & " " & Soyadı, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 150, 140 + satiracma1)
@@ -624,7 +624,7 @@ b0:
                     BorcTop += borçtoplam
                     alacakTop += alacaktoplam
                     BakiyeTop += bakiye
-                    floatYazdır = CDbl(bakiye)
+                    floatYazdır = bakiye
                     Bakiyeson = floatYazdır.ToString("N2")
                     e.Graphics.DrawString(kod, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 10, 140 + satiracma1)
                     e.Graphics.DrawString(Adı & " " & Soyadı, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 150, 140 + satiracma1)
@@ -653,11 +653,11 @@ c0:
             Dim stToplambor As String
             Dim stToplamalacak As String
             Dim stToplamBakiye As String
-            floatYazdır = CDbl(BorcTop)
+            floatYazdır = BorcTop
             stToplambor = floatYazdır.ToString("N2")
-            floatYazdır = CDbl(alacakTop)
+            floatYazdır = alacakTop
             stToplamalacak = floatYazdır.ToString("N2")
-            floatYazdır = CDbl(BakiyeTop)
+            floatYazdır = BakiyeTop
             stToplamBakiye = floatYazdır.ToString("N2")
             e.Graphics.DrawString(stToplambor, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 620, 150 + satiracma1, sf)
             e.Graphics.DrawString(stToplamalacak, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 700, 150 + satiracma1, sf)
@@ -714,10 +714,10 @@ c0:
                 Soyadı = tablo.Rows(i - 1).ItemArray(2).ToString
                 bölüm = tablo.Rows(i - 1).ItemArray(5).ToString
                 borçtoplam = CDbl(tablo.Rows(i - 1).ItemArray(3).ToString)
-                floatYazdır = CDbl(borçtoplam)
+                floatYazdır = borçtoplam
                 borc = floatYazdır.ToString("N2")
                 alacaktoplam = tablo.Rows(i - 1).ItemArray(4)
-                floatYazdır = CDbl(alacaktoplam)
+                floatYazdır = alacaktoplam
                 alacak = floatYazdır.ToString("N2")
                 bakiye = borçtoplam - alacaktoplam
                 ' Excluded codes jump to d0 and still count toward the limit.
@@ -727,7 +727,7 @@ c0:
                     BorcTop += borçtoplam
                     alacakTop += alacaktoplam
                     BakiyeTop += bakiye
-                    floatYazdır = CDbl(bakiye)
+                    floatYazdır = bakiye
                     Bakiyeson = floatYazdır.ToString("N2")
                     e.Graphics.DrawString(kod, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 10, 140 + satiracma1)
                     e.Graphics.DrawString(Adı & " " & Soyadı, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 150, 140 + satiracma1)
@@ -750,7 +750,7 @@ c0:
                     BorcTop += borçtoplam
                     alacakTop += alacaktoplam
                     BakiyeTop += bakiye
-                    floatYazdır = CDbl(bakiye)
+                    floatYazdır = bakiye
                     Bakiyeson = floatYazdır.ToString("N2")
                     e.Graphics.DrawString(kod, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 10, 140 + satiracma1)
                     e.Graphics.DrawString(Adı & " " & Soyadı, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 150, 140 + satiracma1)
@@ -774,7 +774,7 @@ c0:
                         BorcTop += borçtoplam
                         alacakTop += alacaktoplam
                         BakiyeTop += bakiye
-                        floatYazdır = CDbl(bakiye)
+                        floatYazdır = bakiye
                         Bakiyeson = floatYazdır.ToString("N2")
                         e.Graphics.DrawString(kod, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 10, 140 + satiracma1)
                         e.Graphics.DrawString(Adı & " " & Soyadı, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 150, 140 + satiracma1)
@@ -798,7 +798,7 @@ c0:
                     BorcTop += borçtoplam
                     alacakTop += alacaktoplam
                     BakiyeTop += bakiye
-                    floatYazdır = CDbl(bakiye)
+                    floatYazdır = bakiye
                     Bakiyeson = floatYazdır.ToString("N2")
                     e.Graphics.DrawString(kod, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 10, 140 + satiracma1)
                     e.Graphics.DrawString(Adı & " " & Soyadı, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 150, 140 + satiracma1)
@@ -827,11 +827,11 @@ d0:
             Dim stToplambor As String
             Dim stToplamalacak As String
             Dim stToplamBakiye As String
-            floatYazdır = CDbl(BorcTop)
+            floatYazdır = BorcTop
             stToplambor = floatYazdır.ToString("N2")
-            floatYazdır = CDbl(alacakTop)
+            floatYazdır = alacakTop
             stToplamalacak = floatYazdır.ToString("N2")
-            floatYazdır = CDbl(BakiyeTop)
+            floatYazdır = BakiyeTop
             stToplamBakiye = floatYazdır.ToString("N2")
             e.Graphics.DrawString(stToplambor, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 620, 150 + satiracma1, sf)
             e.Graphics.DrawString(stToplamalacak, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 700, 150 + satiracma1, sf)
@@ -887,10 +887,10 @@ d0:
                 Soyadı = tablo.Rows(i - 1).ItemArray(2).ToString
                 bölüm = tablo.Rows(i - 1).ItemArray(5).ToString
                 borçtoplam = CDbl(tablo.Rows(i - 1).ItemArray(3).ToString)
-                floatYazdır = CDbl(borçtoplam)
+                floatYazdır = borçtoplam
                 borc = floatYazdır.ToString("N2")
                 alacaktoplam = tablo.Rows(i - 1).ItemArray(4)
-                floatYazdır = CDbl(alacaktoplam)
+                floatYazdır = alacaktoplam
                 alacak = floatYazdır.ToString("N2")
                 bakiye = borçtoplam - alacaktoplam
                 ' Excluded codes jump to e0 and still count as visited.
@@ -900,7 +900,7 @@ d0:
                     BorcTop += borçtoplam
                     alacakTop += alacaktoplam
                     BakiyeTop += bakiye
-                    floatYazdır = CDbl(bakiye)
+                    floatYazdır = bakiye
                     Bakiyeson = floatYazdır.ToString("N2")
                     e.Graphics.DrawString(kod, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 10, 140 + satiracma1)
                     e.Graphics.DrawString(Adı & " " & Soyadı, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 150, 140 + satiracma1)
@@ -923,7 +923,7 @@ d0:
                     BorcTop += borçtoplam
                     alacakTop += alacaktoplam
                     BakiyeTop += bakiye
-                    floatYazdır = CDbl(bakiye)
+                    floatYazdır = bakiye
                     Bakiyeson = floatYazdır.ToString("N2")
                     e.Graphics.DrawString(kod, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 10, 140 + satiracma1)
                     e.Graphics.DrawString(Adı & " " & Soyadı, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 150, 140 + satiracma1)
@@ -947,7 +947,7 @@ d0:
                         BorcTop += borçtoplam
                         alacakTop += alacaktoplam
                         BakiyeTop += bakiye
-                        floatYazdır = CDbl(bakiye)
+                        floatYazdır = bakiye
                         Bakiyeson = floatYazdır.ToString("N2")
                         e.Graphics.DrawString(kod, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 10, 140 + satiracma1)
                         e.Graphics.DrawString(Adı & " " & Soyadı, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 150, 140 + satiracma1)
@@ -971,7 +971,7 @@ d0:
                     BorcTop += borçtoplam
                     alacakTop += alacaktoplam
                     BakiyeTop += bakiye
-                    floatYazdır = CDbl(bakiye)
+                    floatYazdır = bakiye
                     Bakiyeson = floatYazdır.ToString("N2")
                     e.Graphics.DrawString(kod, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 10, 140 + satiracma1)
                     e.Graphics.DrawString(Adı & " " & Soyadı, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 150, 140 + satiracma1)
@@ -999,11 +999,11 @@ e0:
             Dim stToplambor As String
             Dim stToplamalacak As String
             Dim stToplamBakiye As String
-            floatYazdır = CDbl(BorcTop)
+            floatYazdır = BorcTop
             stToplambor = floatYazdır.ToString("N2")
-            floatYazdır = CDbl(alacakTop)
+            floatYazdır = alacakTop
             stToplamalacak = floatYazdır.ToString("N2")
-            floatYazdır = CDbl(BakiyeTop)
+            floatYazdır = BakiyeTop
             stToplamBakiye = floatYazdır.ToString("N2")
             e.Graphics.DrawString(stToplambor, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 620, 150 + satiracma1, sf)
             e.Graphics.DrawString(stToplamalacak, New Font(fontismi, fontb, FontStyle.Regular), New SolidBrush(Color.Black), 700, 150 + satiracma1, sf)

@@ -140,9 +140,9 @@ Public Class Rapor5
             gidecekkdv1 = 0
             gidecekiskonto1 = 0
         Else
-            gidecekkdv = CDbl(gidecekmiktar).ToString("N2")
-            gidecekkdv1 = CDbl(gidecekmiktar1).ToString("N2")
-            gidecekiskonto1 = CDbl(gidecekiskonto).ToString("N2")
+            gidecekkdv = gidecekmiktar.ToString("N2")
+            gidecekkdv1 = gidecekmiktar1.ToString("N2")
+            gidecekiskonto1 = gidecekiskonto.ToString("N2")
         End If
         e.Graphics.DrawString(fatadiz + " " + fmdsyfsrdnjlf, New Font("Tahoma", 10, FontStyle.Regular), New SolidBrush(Color.Black), 550, 5)
         e.Graphics.DrawString("CARİ HESAP HAREKET RAPORU ", New Font("Tahoma", 20, FontStyle.Regular), New SolidBrush(Color.Red), 50, 5)
@@ -178,9 +178,9 @@ Public Class Rapor5
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
-                    gidecekkdv1 = CDbl(gidecekmiktar1).ToString("N2")
+                    gidecekkdv1 = gidecekmiktar1.ToString("N2")
                     e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
-                    gidecekiskonto1 = CDbl(gidecekiskonto).ToString("N2")
+                    gidecekiskonto1 = gidecekiskonto.ToString("N2")
                     e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
@@ -198,9 +198,9 @@ Public Class Rapor5
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
-                    gidecekkdv1 = CDbl(gidecekmiktar1).ToString("N2")
+                    gidecekkdv1 = gidecekmiktar1.ToString("N2")
                     e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
-                    gidecekiskonto1 = CDbl(gidecekiskonto).ToString("N2")
+                    gidecekiskonto1 = gidecekiskonto.ToString("N2")
                     e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
@@ -215,9 +215,9 @@ Public Class Rapor5
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
-                    gidecekkdv1 = CDbl(gidecekmiktar1).ToString("N2")
+                    gidecekkdv1 = gidecekmiktar1.ToString("N2")
                     e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
-                    gidecekiskonto1 = CDbl(gidecekiskonto).ToString("N2")
+                    gidecekiskonto1 = gidecekiskonto.ToString("N2")
                     e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
@@ -232,9 +232,9 @@ Public Class Rapor5
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
-                    gidecekkdv1 = CDbl(gidecekmiktar1).ToString("N2")
+                    gidecekkdv1 = gidecekmiktar1.ToString("N2")
                     e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
-                    gidecekiskonto1 = CDbl(gidecekiskonto).ToString("N2")
+                    gidecekiskonto1 = gidecekiskonto.ToString("N2")
                     e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
@@ -249,9 +249,9 @@ Public Class Rapor5
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
-                    gidecekkdv1 = CDbl(gidecekmiktar1).ToString("N2")
+                    gidecekkdv1 = gidecekmiktar1.ToString("N2")
                     e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
-                    gidecekiskonto1 = CDbl(gidecekiskonto).ToString("N2")
+                    gidecekiskonto1 = gidecekiskonto.ToString("N2")
                     e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
@@ -266,9 +266,9 @@ Public Class Rapor5
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
-                    gidecekkdv1 = CDbl(gidecekmiktar1).ToString("N2")
+                    gidecekkdv1 = gidecekmiktar1.ToString("N2")
                     e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
-                    gidecekiskonto1 = CDbl(gidecekiskonto).ToString("N2")
+                    gidecekiskonto1 = gidecekiskonto.ToString("N2")
                     e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
@@ -283,9 +283,9 @@ Public Class Rapor5
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
-                    gidecekkdv1 = CDbl(gidecekmiktar1).ToString("N2")
+                    gidecekkdv1 = gidecekmiktar1.ToString("N2")
                     e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
-                    gidecekiskonto1 = CDbl(gidecekiskonto).ToString("N2")
+                    gidecekiskonto1 = gidecekiskonto.ToString("N2")
                     e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
@@ -300,9 +300,9 @@ Public Class Rapor5
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
-                    gidecekkdv1 = CDbl(gidecekmiktar1).ToString("N2")
+                    gidecekkdv1 = gidecekmiktar1.ToString("N2")
                     e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
-                    gidecekiskonto1 = CDbl(gidecekiskonto).ToString("N2")
+                    gidecekiskonto1 = gidecekiskonto.ToString("N2")
                     e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
@@ -317,9 +317,9 @@ Public Class Rapor5
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
-                    gidecekkdv1 = CDbl(gidecekmiktar1).ToString("N2")
+                    gidecekkdv1 = gidecekmiktar1.ToString("N2")
                     e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
-                    gidecekiskonto1 = CDbl(gidecekiskonto).ToString("N2")
+                    gidecekiskonto1 = gidecekiskonto.ToString("N2")
                     e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
@@ -334,9 +334,9 @@ Public Class Rapor5
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
-                    gidecekkdv1 = CDbl(gidecekmiktar1).ToString("N2")
+                    gidecekkdv1 = gidecekmiktar1.ToString("N2")
                     e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
-                    gidecekiskonto1 = CDbl(gidecekiskonto).ToString("N2")
+                    gidecekiskonto1 = gidecekiskonto.ToString("N2")
                     e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
@@ -351,9 +351,9 @@ Public Class Rapor5
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
-                    gidecekkdv1 = CDbl(gidecekmiktar1).ToString("N2")
+                    gidecekkdv1 = gidecekmiktar1.ToString("N2")
                     e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
-                    gidecekiskonto1 = CDbl(gidecekiskonto).ToString("N2")
+                    gidecekiskonto1 = gidecekiskonto.ToString("N2")
                     e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
@@ -368,9 +368,9 @@ Public Class Rapor5
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
-                    gidecekkdv1 = CDbl(gidecekmiktar1).ToString("N2")
+                    gidecekkdv1 = gidecekmiktar1.ToString("N2")
                     e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
-                    gidecekiskonto1 = CDbl(gidecekiskonto).ToString("N2")
+                    gidecekiskonto1 = gidecekiskonto.ToString("N2")
                     e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
@@ -385,9 +385,9 @@ Public Class Rapor5
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
-                    gidecekkdv1 = CDbl(gidecekmiktar1).ToString("N2")
+                    gidecekkdv1 = gidecekmiktar1.ToString("N2")
                     e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
-                    gidecekiskonto1 = CDbl(gidecekiskonto).ToString("N2")
+                    gidecekiskonto1 = gidecekiskonto.ToString("N2")
                     e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
@@ -402,9 +402,9 @@ Public Class Rapor5
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
-                    gidecekkdv1 = CDbl(gidecekmiktar1).ToString("N2")
+                    gidecekkdv1 = gidecekmiktar1.ToString("N2")
                     e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
-                    gidecekiskonto1 = CDbl(gidecekiskonto).ToString("N2")
+                    gidecekiskonto1 = gidecekiskonto.ToString("N2")
                     e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
@@ -419,9 +419,9 @@ Public Class Rapor5
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
-                    gidecekkdv1 = CDbl(gidecekmiktar1).ToString("N2")
+                    gidecekkdv1 = gidecekmiktar1.ToString("N2")
                     e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
-                    gidecekiskonto1 = CDbl(gidecekiskonto).ToString("N2")
+                    gidecekiskonto1 = gidecekiskonto.ToString("N2")
                     e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
                     e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
@@ -460,7 +460,7 @@ Public Class Rapor5
                 ' hold display text only.
                 mvz = CDbl(mvz).ToString("N2")
                 mvz1 = CDbl(mvz1).ToString("N2")
-                gidecekkdv = CDbl(gidecekmiktar).ToString("N2")
+                gidecekkdv = gidecekmiktar.ToString("N2")
                 ' The entry counts as one line here; each stock line adds one more below.
                 Fhsayisi += 1
 
@@ -535,9 +535,9 @@ Public Class Rapor5
             e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 100 + FaturaSırtoplam, sf)
             e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 100 + FaturaSırtoplam, sf)
             e.Graphics.DrawString("-----------", New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 100 + FaturaSırtoplam, sf)
-            gidecekkdv1 = CDbl(gidecekmiktar1).ToString("N2")
+            gidecekkdv1 = gidecekmiktar1.ToString("N2")
             e.Graphics.DrawString(gidecekkdv1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 580, 120 + FaturaSırtoplam, sf)
-            gidecekiskonto1 = CDbl(gidecekiskonto).ToString("N2")
+            gidecekiskonto1 = gidecekiskonto.ToString("N2")
             e.Graphics.DrawString(gidecekiskonto1, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 680, 120 + FaturaSırtoplam, sf)
             e.Graphics.DrawString(gidecekkdv, New Font(raporfont, yaziBoyutu, FontStyle.Regular), New SolidBrush(Color.Black), 780, 120 + FaturaSırtoplam, sf)
 
